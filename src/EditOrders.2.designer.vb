@@ -1,0 +1,51 @@
+Partial Class EditOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C_mapcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_deptcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_taxcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_terrcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ponumTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_shipviaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents C_routeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_termsComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents C_dteconfirmDateTimePicker As DateTimePicker
+    Friend WithEvents C_dterequireDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents m_LoadOutCheckBox As CheckBox
+    Friend WithEvents m_PostPaymentCheckBox As CheckBox
+    Friend WithEvents m_PrintCheckBox As CheckBox
+    Friend WithEvents C_typeorderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_statcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InventoryDataSet As EvmeRel.InventoryDataSet
+    Friend WithEvents InventoryBindingSource As BindingSource
+    Friend WithEvents InventoryTableAdapter As EvmeRel.InventoryDataSetTableAdapters.InventoryTableAdapter
+    Friend WithEvents TableAdapterManagerInvt As EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents C_userspTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_usercfTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dteclosedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdEdit As System.Windows.Forms.Button
+    Friend WithEvents InvoiceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InvoiceTableAdapter As EvmeRel.OrdersDataSetTableAdapters.InvoiceTableAdapter
+    Friend WithEvents InvC_invnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CustomerDataSet As EvmeRel.CustomerDataSet
+    Friend WithEvents BillingBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BillingTableAdapter As EvmeRel.CustomerDataSetTableAdapters.BillingTableAdapter
+    Friend WithEvents TableAdapterManagerCust As EvmeRel.CustomerDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents ShipToTableAdapter As EvmeRel.CustomerDataSetTableAdapters.ShipToTableAdapter
+    Friend WithEvents BillingC_custnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipToBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ShipToC_shipnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_GetNextPanel As System.Windows.Forms.Panel
+    Friend WithEvents m_GetNextPanelOrdNo As System.Windows.Forms.TextBox
+    Friend WithEvents m_ShippingPanel As System.Windows.Forms.Panel
+    Friend WithEvents CmdAdd5 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract5 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd4 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd3 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd2 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd1 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract4 As System.Windows.Forms.Button
+End Class

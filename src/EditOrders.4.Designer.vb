@@ -1,0 +1,61 @@
+Partial Class EditOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DetailC_qtyshipTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_qtybackTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discid6TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aloc2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_GetNextQuit As System.Windows.Forms.Button
+    Friend WithEvents LoadDataThread1 As LoadDataThread
+    Friend WithEvents m_PrtCopies As System.Windows.Forms.TextBox
+    Friend WithEvents WarehouseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WarehouseTableAdapter As EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter
+    Friend WithEvents m_GetNewItemPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+	Friend WithEvents SubInvtListBindingSource As System.Windows.Forms.BindingSource
+	Friend WithEvents SubInvtListTableAdapter As EvmeRel.InventoryDataSetTableAdapters.SubInvtListTableAdapter
+    Friend WithEvents m_WarehouseCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents m_AuxRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents SubInvtListDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents m_VPNRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_DescripRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_ItemNoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_TypeIDFilter As System.Windows.Forms.TextBox
+    Friend WithEvents InventoryDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+	Friend WithEvents c_type As System.Windows.Forms.DataGridViewTextBoxColumn
+	Friend WithEvents c_color As System.Windows.Forms.DataGridViewTextBoxColumn
+	Friend WithEvents c_avgbox As System.Windows.Forms.DataGridViewTextBoxColumn
+	Friend WithEvents DataGridViewTextBoxColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+	Friend WithEvents DataGridViewTextBoxColumn37 As DataGridViewTextBoxColumn
+	Friend WithEvents DataGridViewTextBoxColumn35 As DataGridViewTextBoxColumn
+	Friend WithEvents c_nonstock As DataGridViewCheckBoxColumn
+	Friend WithEvents DataGridViewTextBoxColumn29 As DataGridViewTextBoxColumn
+	Friend WithEvents ItemC_altdisc4CheckBox As CheckBox
+	Friend WithEvents ItemC_altdisc3CheckBox As CheckBox
+	Friend WithEvents ItemC_altdisc2CheckBox As CheckBox
+	Friend WithEvents ItemC_altdisc1CheckBox As CheckBox
+	Friend WithEvents ItemC_altuom3TextBox As TextBox
+	Friend WithEvents ItemC_altuom2TextBox As TextBox
+	Friend WithEvents ItemC_altuom1TextBox As TextBox
+	Friend WithEvents ItemC_uomTextBox As TextBox
+	Friend WithEvents ItemC_avgboxTextBox As TextBox
+	Friend WithEvents ItemC_dtepoetaTextBox As TextBox
+	Friend WithEvents m_AvailableTextBox As TextBox
+	Friend WithEvents ItemC_alocTextBox As TextBox
+	Friend WithEvents ItemC_onhandTextBox As TextBox
+    Friend WithEvents ItemC_onorderTextBox As TextBox
+	Friend WithEvents ItemC_altqty2TextBox As TextBox
+	Friend WithEvents ItemC_altqty1TextBox As TextBox
+    Friend WithEvents ItemC_price5TextBox As TextBox
+    Friend WithEvents ItemC_price3TextBox As TextBox
+    Friend WithEvents ItemC_price2TextBox As TextBox
+    Friend WithEvents ItemC_price1TextBox As TextBox
+    Friend WithEvents ItemC_discontinuedCheckBox As CheckBox
+    Friend WithEvents ItemC_altqty4TextBox As TextBox
+    Friend WithEvents ItemC_altqty3TextBox As TextBox
+
+End Class

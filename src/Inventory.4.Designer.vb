@@ -1,0 +1,52 @@
+Partial Class Inventory
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C_curt09TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curt01TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq12TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq11TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq09TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq08TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq07TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq06TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq05TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq04TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq03TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq02TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lastq01TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq12TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq11TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq08TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq07TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq06TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq05TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq04TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq03TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq02TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq09TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtq01TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents vp_LastQTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents vp_CurtQTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_qty5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_qty4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_qty3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_qty2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_qty1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_disc5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_disc4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_disc3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_disc2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_disc1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer4 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents C_dtepoetaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_pointlockCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_alocTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_onhandTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_onorderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_reorderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dtelstpoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_costTextBox As System.Windows.Forms.TextBox
+End Class

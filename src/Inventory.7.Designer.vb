@@ -1,0 +1,54 @@
+Partial Class Inventory
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CmdComt2Detail As Button
+    Friend WithEvents CmdComt1Detail As Button
+    Friend WithEvents DetailC_subtotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_totpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_funitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_runitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_qtyordTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_uomTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_outsidecutCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_chopsizeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discamtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_invtkeyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_itemkeyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_sortkeyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_sortlockCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_altidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_altqtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_costTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_typeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_classTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_typesaleComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents DetailC_descripTextBox As TextBox
+    Friend WithEvents DetailC_itemnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_TotCost As TextBox
+    Friend WithEvents m_TotSale As TextBox
+    Friend WithEvents Label67 As Label
+    Friend WithEvents ItemDeleteCmd As Button
+    Friend WithEvents Label66 As Label
+    Friend WithEvents ItemCancelCmd As Button
+    Friend WithEvents ItemApplyCmd As Button
+    Friend WithEvents ItemAddCmd As Button
+    Friend WithEvents ShapeContainer8 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape10 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents BomKitDataGridView As DataGridView
+    Friend WithEvents ItemC_nonstockCheckBox As CheckBox
+    Friend WithEvents ItemC_mcrabbetTextBox As TextBox
+    Friend WithEvents ItemC_mcheightTextBox As TextBox
+    Friend WithEvents ItemC_mcwidthTextBox As TextBox
+    Friend WithEvents ItemC_costTextBox As TextBox
+    Friend WithEvents ItemC_frmtypeTextBox As TextBox
+    Friend WithEvents ItemC_colorTextBox As TextBox
+    Friend WithEvents ItemC_classTextBox As TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class Inventory
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents CmdApply As System.Windows.Forms.Button
+    Friend WithEvents CmdEdit As System.Windows.Forms.Button
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents CmdMoveFirstRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMovePrvRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMoveLastRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdDeleteRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents MainTab As System.Windows.Forms.TabPage
+    Friend WithEvents HistoryTab As System.Windows.Forms.TabPage
+    Friend WithEvents AdjustTab As System.Windows.Forms.TabPage
+    Friend WithEvents PopUpsTab As System.Windows.Forms.TabPage
+    Friend WithEvents AltVendorTab As System.Windows.Forms.TabPage
+    Friend WithEvents InventoryDataSet As EvmeRel.InventoryDataSet
+    Friend WithEvents InventoryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InventoryTableAdapter As EvmeRel.InventoryDataSetTableAdapters.InventoryTableAdapter
+    Friend WithEvents TableAdapterManager As EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents InventoryDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents m_TypeIDFilter As System.Windows.Forms.TextBox
+    Friend WithEvents m_ItemNoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_DescripRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_VPNRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_AuxRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_CatalogRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_WarehouseCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_dteupdatedTextbox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dteaddedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_itemnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents C_descripTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents C_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_classComboBox As System.Windows.Forms.ComboBox
+End Class

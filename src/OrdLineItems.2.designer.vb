@@ -1,0 +1,50 @@
+Partial Class OrdLineItems
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents CmdCancelEdit As Button
+    Friend WithEvents CmdApply As Button
+    Friend WithEvents FormHeader As Label
+    Friend WithEvents OrdersDataSet As OrdersDataSet
+    Friend WithEvents DetailsBindingSource As BindingSource
+    Friend WithEvents DetailsTableAdapter As OrdersDataSetTableAdapters.DetailsTableAdapter
+    Friend WithEvents TableAdapterManager As OrdersDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents m_CutBot3 As TextBox
+    Friend WithEvents m_CutBot2 As TextBox
+    Friend WithEvents m_CutBot1 As TextBox
+    Friend WithEvents m_CutTop3 As TextBox
+    Friend WithEvents m_CutTop2 As TextBox
+    Friend WithEvents m_CutTop1 As TextBox
+    Friend WithEvents m_CutRight3 As TextBox
+    Friend WithEvents m_CutRight2 As TextBox
+    Friend WithEvents m_CutRight1 As TextBox
+    Friend WithEvents m_CutLeft3 As TextBox
+    Friend WithEvents m_CutLeft2 As TextBox
+    Friend WithEvents m_CutLeft1 As TextBox
+    Friend WithEvents DetailC_discountonCheckBox As CheckBox
+    Friend WithEvents DetailC_outsidecutCheckBox As CheckBox
+    Friend WithEvents DetailC_chopsizeTextBox As TextBox
+    Friend WithEvents DetailC_right3TextBox As TextBox
+    Friend WithEvents DetailC_right2TextBox As TextBox
+    Friend WithEvents DetailC_right1TextBox As TextBox
+    Friend WithEvents DetailC_left3TextBox As TextBox
+    Friend WithEvents DetailC_left2TextBox As TextBox
+    Friend WithEvents DetailC_left1TextBox As TextBox
+    Friend WithEvents DetailC_discdepTextBox As TextBox
+    Friend WithEvents DetailC_aqty5TextBox As TextBox
+    Friend WithEvents DetailC_aqty4TextBox As TextBox
+    Friend WithEvents DetailC_aqty3TextBox As TextBox
+    Friend WithEvents DetailC_aqty2TextBox As TextBox
+    Friend WithEvents DetailC_aqty1TextBox As TextBox
+    Friend WithEvents DetailC_aprice5TextBox As TextBox
+    Friend WithEvents DetailC_aprice4TextBox As TextBox
+    Friend WithEvents DetailC_aprice3TextBox As TextBox
+    Friend WithEvents DetailC_aprice2TextBox As TextBox
+    Friend WithEvents DetailC_aprice1TextBox As TextBox
+    Friend WithEvents DetailC_typesaleComboBox As ComboBox
+    Friend WithEvents DetailC_descripTextBox As TextBox
+    Friend WithEvents DetailC_itemnoTextBox As TextBox
+    Friend WithEvents SystemDataSet As SystemDataSet
+    Friend WithEvents SelOptionsBindingSource As BindingSource
+    Friend WithEvents SelOptionsTableAdapter As SystemDataSetTableAdapters.SelOptionsTableAdapter
+End Class

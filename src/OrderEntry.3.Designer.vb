@@ -1,0 +1,51 @@
+Partial Class OrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ShipToC_glvendorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipToC_mdvendorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_shipviaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents LookUp1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents LookUp1TableAdapter As SystemDataSetTableAdapters.LookUp1TableAdapter
+    Friend WithEvents C_ponumTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_mapcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_deptcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_taxcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_terrcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_inhouseCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_subtotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_shippingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_taxitemCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_salestaxCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_sltaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_shipamtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_totsaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_colamtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_cashdiscCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_discbalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_discamtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ibalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_totbalpluscolTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer3 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents C_convquoteCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Comt1ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents Comt3ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents Comt2ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents ShipToC_comt3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipToC_comt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipToC_comt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipToC_hotnotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BillingC_noteTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_cytaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_cttaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_sttaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_commamtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_commbaseTextBox As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class OrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DetailC_right2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_chopsizeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents DetailC_runitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_funitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_totpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_subtotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_sltaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_salestaxCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_totsaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_outsidecutCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CmdComt3Detail As System.Windows.Forms.Button
+    Friend WithEvents CmdComt2Detail As System.Windows.Forms.Button
+    Friend WithEvents CmdComt1Detail As System.Windows.Forms.Button
+    Friend WithEvents DetailC_comt3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_comt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_comt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discountonCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Items As System.Windows.Forms.TabPage
+    Friend WithEvents InventoryDataSet As EvmeRel.InventoryDataSet
+    Friend WithEvents InventoryBindingSource As BindingSource
+    Friend WithEvents InventoryTableAdapter As EvmeRel.InventoryDataSetTableAdapters.InventoryTableAdapter
+    Friend WithEvents TableAdapterManagerInvt As EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents InventoryDataGridView As DataGridView
+    Friend WithEvents m_WarehouseCheckBox As CheckBox
+    Friend WithEvents m_CatalogRadio As RadioButton
+    Friend WithEvents m_AuxRadio As RadioButton
+    Friend WithEvents m_VPNRadio As RadioButton
+    Friend WithEvents m_DescripRadio As RadioButton
+    Friend WithEvents m_ItemNoRadio As RadioButton
+    Friend WithEvents m_TypeIDFilter As TextBox
+    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn37 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As DataGridViewTextBoxColumn
+    Friend WithEvents ItemC_altitemsTextBox As TextBox
+    Friend WithEvents ItemC_auxitemnoTextBox As TextBox
+    Friend WithEvents ItemC_vpartnoTextBox As TextBox
+    Friend WithEvents ItemC_catalogTextBox As TextBox
+    Friend WithEvents ItemC_vendnoTextBox As TextBox
+    Friend WithEvents ItemC_locationTextBox As TextBox
+    Friend WithEvents ItemC_descripTextBox As TextBox
+    Friend WithEvents ItemC_itemnoTextBox As TextBox
+    Friend WithEvents ItemC_dteupdatedTextBox As TextBox
+    Friend WithEvents ItemC_dteaddedTextBox As TextBox
+End Class

@@ -1,0 +1,60 @@
+Partial Class OrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CmdSubstract2 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract1 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd4 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd3 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd2 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd1 As System.Windows.Forms.Button
+    Friend WithEvents CmdAdd5 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract5 As System.Windows.Forms.Button
+    Friend WithEvents ShapeContainer6 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape5 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents BillingC_balanceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BillingC_pbalanceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BillingC_cbalanceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BillingStatus As System.Windows.Forms.Label
+    Friend WithEvents C_dteshipDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents C_dteconfirmDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ShipHeader As System.Windows.Forms.Label
+    Friend WithEvents ShipMentDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DetailC_discid6TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discid5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ShipC_runitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipC_funitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipC_subtotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipC_totpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvoiceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InvoiceTableAdapter As EvmeRel.OrdersDataSetTableAdapters.InvoiceTableAdapter
+    Friend WithEvents InvC_invnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dtedueTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_userctTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer7 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape7 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape6 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape8 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents m_PostPaymentCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents m_PrintCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PaymentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PaymentTableAdapter As EvmeRel.OrdersDataSetTableAdapters.PaymentTableAdapter
+    Friend WithEvents CashC_cashidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_refnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_companyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_custnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_dtepaidDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CashC_amtpaidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_openbalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_typeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PaymentTypeOptions As System.Windows.Forms.BindingSource
+    Friend WithEvents CashC_noteTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_useridTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_arcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_batchTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_cardvcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_cardnumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_cardnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CashC_cardexpdteTextBox As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class OrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents CmdCancelEdit As Button
+    Friend WithEvents CmdApply As Button
+    Friend WithEvents CmdEdit As Button
+    Friend WithEvents FormHeader As Label
+    Friend WithEvents BaseBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents CmdMoveFirstRec As ToolStripButton
+    Friend WithEvents CmdMovePrvRec As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As ToolStripButton
+    Friend WithEvents CmdMoveLastRec As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents CmdAddNewRec As ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents CmdDeleteRec As ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents CmdSaveAll As ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents CmdRefresh As ToolStripButton
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents Header As TabPage
+    Friend WithEvents Details As TabPage
+    Friend WithEvents Payment As TabPage
+    Friend WithEvents C_dteaddedTextBox As TextBox
+    Friend WithEvents m_TypeIDFilterCustNo As TextBox
+    Friend WithEvents m_TypeIDFilterName As TextBox
+    Friend WithEvents OrdersDataSet As EvmeRel.OrdersDataSet
+    Friend WithEvents MasterBindingSource As BindingSource
+    Friend WithEvents MasterTableAdapter As EvmeRel.OrdersDataSetTableAdapters.MasterTableAdapter
+    Friend WithEvents TableAdapterManager As EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents MasterDataGridView As DataGridView
+    Friend WithEvents m_TypeIDFilterOrderNo As TextBox
+    Friend WithEvents m_FilterType As ComboBox
+    Friend WithEvents ShipTo As TabPage
+    Friend WithEvents Shipment As TabPage
+    Friend WithEvents DetailsBindingSource As BindingSource
+    Friend WithEvents DetailsTableAdapter As EvmeRel.OrdersDataSetTableAdapters.DetailsTableAdapter
+    Friend WithEvents DetailsDataGridView As DataGridView
+    Friend WithEvents CustomerDataSet As EvmeRel.CustomerDataSet
+    Friend WithEvents BillingBindingSource As BindingSource
+    Friend WithEvents BillingTableAdapter As EvmeRel.CustomerDataSetTableAdapters.BillingTableAdapter
+    Friend WithEvents TableAdapterManagerCust As EvmeRel.CustomerDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents BillingDataGridView As DataGridView
+    Friend WithEvents ShipToTableAdapter As EvmeRel.CustomerDataSetTableAdapters.ShipToTableAdapter
+    Friend WithEvents ShipToBindingSource As BindingSource
+    Friend WithEvents ShipToDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn98 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn100 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn101 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn102 As DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,55 @@
+Partial Class OrderEntry3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C_addonTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dteclosedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_wholesaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_taxableTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdTypeOrder As System.Windows.Forms.ComboBox
+    Friend WithEvents ShipToC_mapcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_DefaultRoutes As System.Windows.Forms.Label
+    Friend WithEvents DetailC_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_invnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_shipnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_custnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemDeleteCmd As System.Windows.Forms.Button
+    Friend WithEvents ItemCancelCmd As System.Windows.Forms.Button
+    Friend WithEvents ItemApplyCmd As System.Windows.Forms.Button
+    Friend WithEvents ItemAddCmd As System.Windows.Forms.Button
+    Friend WithEvents CmdPrint As System.Windows.Forms.Button
+    Friend WithEvents CmdPost As System.Windows.Forms.Button
+    Friend WithEvents CmdConfirm As System.Windows.Forms.Button
+    Friend WithEvents CmdAddOn As System.Windows.Forms.Button
+    Friend WithEvents DetailC_descripTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_itemnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_typesaleComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SelOptionsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SelOptionsTableAdapter As EvmeRel.SystemDataSetTableAdapters.SelOptionsTableAdapter
+    Friend WithEvents DetailC_aprice3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discdepTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_uomTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer4 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents DetailC_qtyordTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_chopsizeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents DetailC_runitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_funitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discTextBox As System.Windows.Forms.TextBox
+End Class

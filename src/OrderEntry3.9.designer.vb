@@ -1,0 +1,54 @@
+Partial Class OrderEntry3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DetailKitTableAdapter As EvmeRel.OrdersDataSetTableAdapters.DetailKitTableAdapter
+    Friend WithEvents ItemC_altvnd2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemC_altvnd1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemC_altvnd3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_spare2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_spare1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_done2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_spare4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_spare3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutLeft3 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutLeft2 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutLeft1 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutTop3 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutTop2 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutTop1 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutRight3 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutRight2 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutRight1 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutBot3 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutBot2 As System.Windows.Forms.TextBox
+    Friend WithEvents m_CutBot1 As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_discid5 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn49 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn78 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn6 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents c_aloc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_footage2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_altqty As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_discid4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_footage As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_keyid As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_typesale As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemC_costshpTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_TypeIDFilterPhone As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_locphone As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_orderfromTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LoadDataThread1 As LoadDataThread
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents LinkShipLabels As System.Windows.Forms.LinkLabel
+End Class

@@ -1,0 +1,49 @@
+Partial Class Payment
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents CmdCancelEdit As Button
+    Friend WithEvents CmdApply As Button
+    Friend WithEvents CmdPost As Button
+    Friend WithEvents FormHeader As Label
+    Friend WithEvents BaseBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents CmdMoveFirstRec As ToolStripButton
+    Friend WithEvents CmdMovePrvRec As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As ToolStripButton
+    Friend WithEvents CmdMoveLastRec As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents CmdSaveAll As ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents m_WarehouseCode As TextBox
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents BillingTab As TabPage
+    Friend WithEvents PaymentTab As TabPage
+    Friend WithEvents CustomerDataSet As EvmeRel.CustomerDataSet
+    Friend WithEvents BillingBindingSource As BindingSource
+    Friend WithEvents BillingTableAdapter As EvmeRel.CustomerDataSetTableAdapters.BillingTableAdapter
+    Friend WithEvents TableAdapterManagerCust As EvmeRel.CustomerDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents BillingDataGridView As DataGridView
+    Friend WithEvents m_TypeIDFilterCustNo As TextBox
+    Friend WithEvents m_TypeIDFilter As TextBox
+    Friend WithEvents C_holddaysTextBox As TextBox
+    Friend WithEvents C_crdlimitTextBox As TextBox
+    Friend WithEvents C_lockalertCheckBox As CheckBox
+    Friend WithEvents C_autoalertCheckBox As CheckBox
+    Friend WithEvents C_crdalertCheckBox As CheckBox
+    Friend WithEvents C_prtstateCheckBox As CheckBox
+    Friend WithEvents C_taxitemCheckBox As CheckBox
+    Friend WithEvents C_salestaxCheckBox As CheckBox
+    Friend WithEvents C_termsComboBox As ComboBox
+    Friend WithEvents C_noteTextBox As TextBox
+    Friend WithEvents C_classTextBox As TextBox
+    Friend WithEvents C_mobilephoneTextBox As TextBox
+    Friend WithEvents C_locfaxphoneTextBox As TextBox
+    Friend WithEvents C_tolphoneTextBox As TextBox
+    Friend WithEvents C_locphoneTextBox As TextBox
+    Friend WithEvents C_contactTextBox As TextBox
+    Friend WithEvents C_stateTextBox As TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class PoOrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents m_TypeIDFilterName As System.Windows.Forms.TextBox
+    Friend WithEvents C_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdPost As System.Windows.Forms.Button
+    Friend WithEvents CmdPrint As System.Windows.Forms.Button
+    Friend WithEvents C_dteupdatedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_custnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_addressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_companyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_invnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dteaddedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_userctTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dteconfirmDispyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdConfirm As System.Windows.Forms.Button
+    Friend WithEvents C_convquoteCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_shipviaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents C_dterequireDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents C_termsComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Comt3ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents VendorC_noteTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Comt2ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents Comt1ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents C_comt3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdReCalTot As System.Windows.Forms.Button
+    Friend WithEvents C_totsaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VendorC_mobilephoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VendorC_locfaxphoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VendorC_tolphoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VendorC_locphoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VendorC_contactTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_WarehouseCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents m_CatalogRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_AuxRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_VPNRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_DescripRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_ItemNoRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents m_TypeIDFilter As TextBox
+    Friend WithEvents VendorDataGridView As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As DataGridViewTextBoxColumn
+    Friend WithEvents m_VendorFilterCustNo As TextBox
+    Friend WithEvents m_VendorFilterName As TextBox
+    Friend WithEvents VendorC_zipTextBox As TextBox
+End Class

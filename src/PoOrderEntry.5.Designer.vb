@@ -1,0 +1,56 @@
+Partial Class PoOrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DetailC_comt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_comt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_outsidecutCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_totsaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_sltaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_salestaxCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_subtotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_totpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_funitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_runitpriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_chopsizeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_right1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_left1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_qtyordTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdComt3Detail As System.Windows.Forms.Button
+    Friend WithEvents CmdComt2Detail As System.Windows.Forms.Button
+    Friend WithEvents DetailC_footageTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discdepTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_spare4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_spare3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_spare2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_spare1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_done2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_aprice4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discid6TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discid5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_altidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discamtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_addonTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_doneCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_descripTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_itemkeyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_sortkeyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_sortlockCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_itemnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aqty1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aprice1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discid1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_altqtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discid4TextBox As System.Windows.Forms.TextBox
+End Class

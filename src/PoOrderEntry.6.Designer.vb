@@ -1,0 +1,63 @@
+Partial Class PoOrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DetailC_discid3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_discid2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_typeorderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_uomComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents LookUp1BindingSourceUOM As System.Windows.Forms.BindingSource
+    Friend WithEvents DetailC_dteshipTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aloc3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_locationTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_costTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_dterequireTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_wholesaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_taxableTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_sttaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_shipCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_cytaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_cttaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_statcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_alocTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_classTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aloc2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_qtybackTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_typeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_qtyshipTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_invtkeyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_shipnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_custnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_footage2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_invnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ItemC_uomTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer4 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents DetailC_typesaleTextBox As System.Windows.Forms.TextBox
+
+    Friend WithEvents WarehouseDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WhC_selnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WhC_addr4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WhC_addr3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WhC_addr2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WhC_addr1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdSetVendor As System.Windows.Forms.Button
+    Friend WithEvents C_shipnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShipMentDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ShipHeader As Label
+    Friend WithEvents C_dteshipDateTimePicker As DateTimePicker
+    Friend WithEvents DataGridViewTextBoxColumn28 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn30 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn31 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn49 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn26 As DataGridViewTextBoxColumn
+    Friend WithEvents c_itemkey As DataGridViewTextBoxColumn
+End Class

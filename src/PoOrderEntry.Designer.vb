@@ -1,0 +1,57 @@
+Partial Class PoOrderEntry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents CmdApply As System.Windows.Forms.Button
+    Friend WithEvents CmdEdit As System.Windows.Forms.Button
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents CmdMoveFirstRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMovePrvRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMoveLastRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdDeleteRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdPrtQue As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Header As System.Windows.Forms.TabPage
+    Friend WithEvents Details As System.Windows.Forms.TabPage
+    Friend WithEvents InventoryDataSet As EvmeRel.InventoryDataSet
+    Friend WithEvents MasterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MasterTableAdapter As EvmeRel.InventoryDataSetTableAdapters.MasterTableAdapter
+    Friend WithEvents TableAdapterManager As EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents MasterDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DetailsTableAdapter As EvmeRel.InventoryDataSetTableAdapters.DetailsTableAdapter
+    Friend WithEvents DetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DetailsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents InventoryTableAdapter As EvmeRel.InventoryDataSetTableAdapters.InventoryTableAdapter
+    Friend WithEvents InventoryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VendorTableAdapter As EvmeRel.InventoryDataSetTableAdapters.VendorTableAdapter
+    Friend WithEvents VendorBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Items As System.Windows.Forms.TabPage
+    Friend WithEvents Vendor As System.Windows.Forms.TabPage
+    Friend WithEvents Shipment As System.Windows.Forms.TabPage
+    Friend WithEvents SystemDataSet As EvmeRel.SystemDataSet
+    Friend WithEvents TermsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TermsTableAdapter As EvmeRel.SystemDataSetTableAdapters.TermsTableAdapter
+    Friend WithEvents TableAdapterManagerSys As EvmeRel.SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents LookUp1TableAdapter As EvmeRel.SystemDataSetTableAdapters.LookUp1TableAdapter
+    Friend WithEvents LookUp1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WarehouseTableAdapter As EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter
+    Friend WithEvents WarehouseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents m_TypeIDFilterOrderNo As System.Windows.Forms.TextBox
+    Friend WithEvents m_TypeIDFilterCustNo As System.Windows.Forms.TextBox
+End Class

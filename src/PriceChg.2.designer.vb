@@ -1,0 +1,54 @@
+Partial Class PriceChg
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents CmdApply As System.Windows.Forms.Button
+    Friend WithEvents CmdEdit As System.Windows.Forms.Button
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents CmdMoveFirstRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMovePrvRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMoveLastRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdDeleteRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents InventoryDataSet As EvmeRel.InventoryDataSet
+    Friend WithEvents GlobalPriceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GlobalPriceTableAdapter As EvmeRel.InventoryDataSetTableAdapters.GlobalPriceTableAdapter
+    Friend WithEvents TableAdapterManager As EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents C_dteupdatedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dteaddedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabMain As System.Windows.Forms.TabPage
+    Friend WithEvents TabUpdate As System.Windows.Forms.TabPage
+    Friend WithEvents C_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_descripTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_catname2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_catname1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_catalog2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_catalog1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_vendnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_vendnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents C_updtypeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_rate5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_rate4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_rate3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_rate2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_rate1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ratecostTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_altrate4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_altrate3TextBox As System.Windows.Forms.TextBox
+End Class

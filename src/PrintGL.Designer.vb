@@ -1,0 +1,229 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PrintGL
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PrintGL))
+        Me.PrintHeader = New System.Windows.Forms.Label()
+        Me.m_PrtVersion = New System.Windows.Forms.TextBox()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.C_acctnoTextBox = New System.Windows.Forms.TextBox()
+        Me.C_keyidTextBox = New System.Windows.Forms.TextBox()
+        Me.JournalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.GeneralDataSet = New EvmeRel.GeneralDataSet()
+        Me.AccountsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.WarehouseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SystemDataSet = New EvmeRel.SystemDataSet()
+        Me.WarehouseTableAdapter = New EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter()
+        Me.TableAdapterManager1 = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
+        Me.AccountsTableAdapter = New EvmeRel.GeneralDataSetTableAdapters.AccountsTableAdapter()
+        Me.TableAdapterManager = New EvmeRel.GeneralDataSetTableAdapters.TableAdapterManager()
+        Me.JournalTableAdapter = New EvmeRel.GeneralDataSetTableAdapters.JournalTableAdapter()
+        CType(Me.JournalBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GeneralDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AccountsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.WarehouseBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PrintHeader
+        '
+        Me.PrintHeader.AutoSize = True
+        Me.PrintHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PrintHeader.Location = New System.Drawing.Point(19, 6)
+        Me.PrintHeader.Name = "PrintHeader"
+        Me.PrintHeader.Size = New System.Drawing.Size(57, 20)
+        Me.PrintHeader.TabIndex = 1
+        Me.PrintHeader.Text = "Label1"
+        Me.PrintHeader.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'm_PrtVersion
+        '
+        Me.m_PrtVersion.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.m_PrtVersion.Location = New System.Drawing.Point(732, 4)
+        Me.m_PrtVersion.MaxLength = 200
+        Me.m_PrtVersion.Name = "m_PrtVersion"
+        Me.m_PrtVersion.ReadOnly = True
+        Me.m_PrtVersion.Size = New System.Drawing.Size(150, 20)
+        Me.m_PrtVersion.TabIndex = 3
+        Me.m_PrtVersion.TabStop = False
+        Me.m_PrtVersion.Text = "Version Number"
+        Me.m_PrtVersion.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Bottom
+        ReportDataSource1.Name = "SystemDataSet_Warehouse"
+        ReportDataSource1.Value = Me.WarehouseBindingSource
+        ReportDataSource2.Name = "GeneralDataSet_Accounts"
+        ReportDataSource2.Value = Me.AccountsBindingSource
+        ReportDataSource3.Name = "GeneralDataSet_Journal"
+        ReportDataSource3.Value = Me.JournalBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DisplayName = "Journal"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = ""
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 39)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.ShowBackButton = False
+        Me.ReportViewer1.ShowDocumentMapButton = False
+        Me.ReportViewer1.Size = New System.Drawing.Size(884, 575)
+        Me.ReportViewer1.TabIndex = 0
+        Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.PageWidth
+        '
+        'C_acctnoTextBox
+        '
+        Me.C_acctnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsBindingSource, "c_acctno", True))
+        Me.C_acctnoTextBox.Location = New System.Drawing.Point(697, 8)
+        Me.C_acctnoTextBox.MaxLength = 8
+        Me.C_acctnoTextBox.Name = "C_acctnoTextBox"
+        Me.C_acctnoTextBox.ReadOnly = True
+        Me.C_acctnoTextBox.Size = New System.Drawing.Size(20, 20)
+        Me.C_acctnoTextBox.TabIndex = 4
+        Me.C_acctnoTextBox.TabStop = False
+        '
+        'C_keyidTextBox
+        '
+        Me.C_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.JournalBindingSource, "c_keyid", True))
+        Me.C_keyidTextBox.Location = New System.Drawing.Point(675, 8)
+        Me.C_keyidTextBox.MaxLength = 10
+        Me.C_keyidTextBox.Name = "C_keyidTextBox"
+        Me.C_keyidTextBox.ReadOnly = True
+        Me.C_keyidTextBox.Size = New System.Drawing.Size(20, 20)
+        Me.C_keyidTextBox.TabIndex = 6
+        Me.C_keyidTextBox.TabStop = False
+        '
+        'JournalBindingSource
+        '
+        Me.JournalBindingSource.DataMember = "Journal"
+        Me.JournalBindingSource.DataSource = Me.GeneralDataSet
+        '
+        'GeneralDataSet
+        '
+        Me.GeneralDataSet.DataSetName = "GeneralDataSet"
+        Me.GeneralDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'AccountsBindingSource
+        '
+        Me.AccountsBindingSource.DataMember = "Accounts"
+        Me.AccountsBindingSource.DataSource = Me.GeneralDataSet
+        '
+        'WarehouseBindingSource
+        '
+        Me.WarehouseBindingSource.DataMember = "Warehouse"
+        Me.WarehouseBindingSource.DataSource = Me.SystemDataSet
+        '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'WarehouseTableAdapter
+        '
+        Me.WarehouseTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager1
+        '
+        Me.TableAdapterManager1.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager1.CatalogTableAdapter = Nothing
+        Me.TableAdapterManager1.ChopMatrixTableAdapter = Nothing
+        Me.TableAdapterManager1.Connection = Nothing
+        Me.TableAdapterManager1.LookUp1TableAdapter = Nothing
+        Me.TableAdapterManager1.LookUp2TableAdapter = Nothing
+        Me.TableAdapterManager1.MnuOptionsTableAdapter = Nothing
+        Me.TableAdapterManager1.SalesCallTableAdapter = Nothing
+        Me.TableAdapterManager1.SelOptionsTableAdapter = Nothing
+        Me.TableAdapterManager1.TaxCodesTableAdapter = Nothing
+        Me.TableAdapterManager1.TermsTableAdapter = Nothing
+        Me.TableAdapterManager1.UnitInchesTableAdapter = Nothing
+        Me.TableAdapterManager1.UpdateOrder = EvmeRel.SystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager1.UserGroupsTableAdapter = Nothing
+        Me.TableAdapterManager1.UserLicenseTableAdapter = Nothing
+        Me.TableAdapterManager1.UsersTableAdapter = Nothing
+        Me.TableAdapterManager1.WarehouseTableAdapter = Nothing
+        Me.TableAdapterManager1.ZipcodeTableAdapter = Nothing
+        '
+        'AccountsTableAdapter
+        '
+        Me.AccountsTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.AccountsTableAdapter = Me.AccountsTableAdapter
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.GLsystemTableAdapter = Nothing
+        Me.TableAdapterManager.JournalTableAdapter = Nothing
+        Me.TableAdapterManager.LinkCodesTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.GeneralDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'JournalTableAdapter
+        '
+        Me.JournalTableAdapter.ClearBeforeFill = True
+        '
+        'PrintGL
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(884, 614)
+        Me.Controls.Add(Me.C_keyidTextBox)
+        Me.Controls.Add(Me.C_acctnoTextBox)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Controls.Add(Me.m_PrtVersion)
+        Me.Controls.Add(Me.PrintHeader)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MaximumSize = New System.Drawing.Size(900, 650)
+        Me.MinimumSize = New System.Drawing.Size(900, 650)
+        Me.Name = "PrintGL"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Print General Ledger"
+        CType(Me.JournalBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GeneralDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AccountsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.WarehouseBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents PrintHeader As Label
+    Friend WithEvents m_PrtVersion As TextBox
+    Friend WithEvents SystemDataSet As SystemDataSet
+    Friend WithEvents WarehouseBindingSource As BindingSource
+    Friend WithEvents WarehouseTableAdapter As SystemDataSetTableAdapters.WarehouseTableAdapter
+    Friend WithEvents TableAdapterManager1 As SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents GeneralDataSet As GeneralDataSet
+    Friend WithEvents AccountsBindingSource As BindingSource
+    Friend WithEvents AccountsTableAdapter As GeneralDataSetTableAdapters.AccountsTableAdapter
+    Friend WithEvents TableAdapterManager As GeneralDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents JournalTableAdapter As GeneralDataSetTableAdapters.JournalTableAdapter
+    Friend WithEvents C_acctnoTextBox As TextBox
+    Friend WithEvents JournalBindingSource As BindingSource
+    Friend WithEvents C_keyidTextBox As TextBox
+End Class

@@ -1,0 +1,261 @@
+Imports CustomReports
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PrintPayments
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PrintPayments))
+        Me.WarehouseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SystemDataSet = New EvmeRel.SystemDataSet()
+        Me.PaymentBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.OrdersDataSet = New EvmeRel.OrdersDataSet()
+        Me.PrintHeader = New System.Windows.Forms.Label()
+        Me.m_PrtVersion = New System.Windows.Forms.TextBox()
+        Me.WarehouseTableAdapter = New EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter()
+        Me.TableAdapterManager1 = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.TableAdapterManager = New EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager()
+        Me.PaymentTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.PaymentTableAdapter()
+        Me.DistributionBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DistributionTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.DistributionTableAdapter()
+        Me.C_cashidTextBox = New System.Windows.Forms.TextBox()
+        Me.LoadDataThreadRpt1 = New EvmeRel.LoadDataThreadRpt(Me.components)
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.TempDistributionBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TempDistributionTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.TempDistributionTableAdapter()
+        Me.TempPaymentBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TempPaymentTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.TempPaymentTableAdapter()
+        CType(Me.WarehouseBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PaymentBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.OrdersDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DistributionBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TempDistributionBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TempPaymentBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'WarehouseBindingSource
+        '
+        Me.WarehouseBindingSource.DataMember = "Warehouse"
+        Me.WarehouseBindingSource.DataSource = Me.SystemDataSet
+        '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'PaymentBindingSource
+        '
+        Me.PaymentBindingSource.DataMember = "Payment"
+        Me.PaymentBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'OrdersDataSet
+        '
+        Me.OrdersDataSet.DataSetName = "OrdersDataSet"
+        Me.OrdersDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'PrintHeader
+        '
+        Me.PrintHeader.AutoSize = True
+        Me.PrintHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PrintHeader.Location = New System.Drawing.Point(19, 6)
+        Me.PrintHeader.Name = "PrintHeader"
+        Me.PrintHeader.Size = New System.Drawing.Size(57, 20)
+        Me.PrintHeader.TabIndex = 1
+        Me.PrintHeader.Text = "Label1"
+        Me.PrintHeader.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'm_PrtVersion
+        '
+        Me.m_PrtVersion.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.m_PrtVersion.Location = New System.Drawing.Point(732, 4)
+        Me.m_PrtVersion.MaxLength = 200
+        Me.m_PrtVersion.Name = "m_PrtVersion"
+        Me.m_PrtVersion.ReadOnly = True
+        Me.m_PrtVersion.Size = New System.Drawing.Size(150, 20)
+        Me.m_PrtVersion.TabIndex = 3
+        Me.m_PrtVersion.TabStop = False
+        Me.m_PrtVersion.Text = "Version Number"
+        Me.m_PrtVersion.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'WarehouseTableAdapter
+        '
+        Me.WarehouseTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager1
+        '
+        Me.TableAdapterManager1.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager1.CatalogTableAdapter = Nothing
+        Me.TableAdapterManager1.ChopMatrixTableAdapter = Nothing
+        Me.TableAdapterManager1.Connection = Nothing
+        Me.TableAdapterManager1.LookUp1TableAdapter = Nothing
+        Me.TableAdapterManager1.LookUp2TableAdapter = Nothing
+        Me.TableAdapterManager1.MnuOptionsTableAdapter = Nothing
+        Me.TableAdapterManager1.SalesCallTableAdapter = Nothing
+        Me.TableAdapterManager1.SelOptionsTableAdapter = Nothing
+        Me.TableAdapterManager1.TaxCodesTableAdapter = Nothing
+        Me.TableAdapterManager1.TermsTableAdapter = Nothing
+        Me.TableAdapterManager1.UnitInchesTableAdapter = Nothing
+        Me.TableAdapterManager1.UpdateOrder = EvmeRel.SystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager1.UserGroupsTableAdapter = Nothing
+        Me.TableAdapterManager1.UserLicenseTableAdapter = Nothing
+        Me.TableAdapterManager1.UsersTableAdapter = Nothing
+        Me.TableAdapterManager1.WarehouseTableAdapter = Nothing
+        Me.TableAdapterManager1.ZipcodeTableAdapter = Nothing
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Bottom
+        ReportDataSource1.Name = "SystemDataSet_Warehouse"
+        ReportDataSource1.Value = Me.WarehouseBindingSource
+        ReportDataSource2.Name = "OrdersDataSet_Payment"
+        ReportDataSource2.Value = Me.PaymentBindingSource
+        ReportDataSource3.Name = "OrdersDataSet_TempPayment"
+        ReportDataSource3.Value = Me.TempPaymentBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DisplayName = "Payments"
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = ""
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 39)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.ShowBackButton = False
+        Me.ReportViewer1.ShowDocumentMapButton = False
+        Me.ReportViewer1.Size = New System.Drawing.Size(884, 575)
+        Me.ReportViewer1.TabIndex = 0
+        Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.PageWidth
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.Connection = Nothing
+        Me.TableAdapterManager.DetailKitTableAdapter = Nothing
+        Me.TableAdapterManager.DetailsTableAdapter = Nothing
+        Me.TableAdapterManager.DistributionTableAdapter = Nothing
+        Me.TableAdapterManager.InvoiceTableAdapter = Nothing
+        Me.TableAdapterManager.LostSalesTableAdapter = Nothing
+        Me.TableAdapterManager.MasterTableAdapter = Nothing
+        Me.TableAdapterManager.PaymentTableAdapter = Nothing
+        Me.TableAdapterManager.PrintQueueTableAdapter = Nothing
+        Me.TableAdapterManager.TempDistributionTableAdapter = Nothing
+        Me.TableAdapterManager.TempPaymentTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'PaymentTableAdapter
+        '
+        Me.PaymentTableAdapter.ClearBeforeFill = True
+        '
+        'DistributionBindingSource
+        '
+        Me.DistributionBindingSource.DataMember = "Distribution"
+        Me.DistributionBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'DistributionTableAdapter
+        '
+        Me.DistributionTableAdapter.ClearBeforeFill = True
+        '
+        'C_cashidTextBox
+        '
+        Me.C_cashidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cashid", True))
+        Me.C_cashidTextBox.Location = New System.Drawing.Point(696, 9)
+        Me.C_cashidTextBox.Name = "C_cashidTextBox"
+        Me.C_cashidTextBox.ReadOnly = True
+        Me.C_cashidTextBox.Size = New System.Drawing.Size(20, 20)
+        Me.C_cashidTextBox.TabIndex = 21
+        Me.C_cashidTextBox.TabStop = False
+        '
+        'LoadDataThreadRpt1
+        '
+        '
+        'Timer1
+        '
+        '
+        'TempDistributionBindingSource
+        '
+        Me.TempDistributionBindingSource.DataMember = "TempDistribution"
+        Me.TempDistributionBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'TempDistributionTableAdapter
+        '
+        Me.TempDistributionTableAdapter.ClearBeforeFill = True
+        '
+        'TempPaymentBindingSource
+        '
+        Me.TempPaymentBindingSource.DataMember = "TempPayment"
+        Me.TempPaymentBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'TempPaymentTableAdapter
+        '
+        Me.TempPaymentTableAdapter.ClearBeforeFill = True
+        '
+        'PrintPayments
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(884, 614)
+        Me.Controls.Add(Me.C_cashidTextBox)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Controls.Add(Me.m_PrtVersion)
+        Me.Controls.Add(Me.PrintHeader)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MaximumSize = New System.Drawing.Size(900, 650)
+        Me.MinimumSize = New System.Drawing.Size(900, 650)
+        Me.Name = "PrintPayments"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Reports"
+        CType(Me.WarehouseBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PaymentBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OrdersDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DistributionBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TempDistributionBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TempPaymentBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents PrintHeader As System.Windows.Forms.Label
+    Friend WithEvents m_PrtVersion As System.Windows.Forms.TextBox
+    Friend WithEvents OrdersDataSet As OrdersDataSet
+    Friend WithEvents TableAdapterManager As OrdersDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents SystemDataSet As SystemDataSet
+    Friend WithEvents WarehouseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WarehouseTableAdapter As SystemDataSetTableAdapters.WarehouseTableAdapter
+    Friend WithEvents TableAdapterManager1 As SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents PaymentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PaymentTableAdapter As OrdersDataSetTableAdapters.PaymentTableAdapter
+    Friend WithEvents DistributionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DistributionTableAdapter As OrdersDataSetTableAdapters.DistributionTableAdapter
+    Friend WithEvents C_cashidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LoadDataThreadRpt1 As EvmeRel.LoadDataThreadRpt
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TempDistributionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TempDistributionTableAdapter As OrdersDataSetTableAdapters.TempDistributionTableAdapter
+    Friend WithEvents TempPaymentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TempPaymentTableAdapter As OrdersDataSetTableAdapters.TempPaymentTableAdapter
+End Class

@@ -1,0 +1,50 @@
+Partial Class SalesCallFM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C_misc4ShipToTextBox As TextBox
+    Friend WithEvents Label93 As Label
+    Friend WithEvents C_misc3ShipToTextBox As TextBox
+    Friend WithEvents C_dteupdatedShipToTextBox As TextBox
+    Friend WithEvents C_misc2ShipToTextBox As TextBox
+    Friend WithEvents C_noteShipToTextBox As TextBox
+    Friend WithEvents C_framerTextBox As TextBox
+    Friend WithEvents C_dteaddedShipToTextBox As TextBox
+    Friend WithEvents C_misc1ShipToTextBox As TextBox
+    Friend WithEvents C_otherTextBox As TextBox
+    Friend WithEvents C_lstsyncShipToTextBox As TextBox
+    Friend WithEvents C_selnameShipToTextBox As TextBox
+    Friend WithEvents C_custnoShipToTextBox As TextBox
+    Friend WithEvents C_shipnoTextBox As TextBox
+    Friend WithEvents SystemDataSet As EvmeRel.SystemDataSet
+    Friend WithEvents LookUp1BindingSource As BindingSource
+    Friend WithEvents LookUp1TableAdapter As EvmeRel.SystemDataSetTableAdapters.LookUp1TableAdapter
+    Friend WithEvents TableAdapterManagerSys As EvmeRel.SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents C_misc5ShipToWarehouseComboBox As ComboBox
+    Friend WithEvents C_shipviaComboBox As ComboBox
+    Friend WithEvents C_taxcodeTextBox As TextBox
+    Friend WithEvents C_terrcodeTextBox As TextBox
+    Friend WithEvents C_route5TextBox As TextBox
+    Friend WithEvents C_route4TextBox As TextBox
+    Friend WithEvents C_route3TextBox As TextBox
+    Friend WithEvents C_route2TextBox As TextBox
+    Friend WithEvents C_route1TextBox As TextBox
+    Friend WithEvents C_companyShipToTextBox As TextBox
+    Friend WithEvents C_mobilephoneShipToTextBox As TextBox
+    Friend WithEvents C_locfaxphoneShipToTextBox As TextBox
+    Friend WithEvents C_tolphoneShipToTextBox As TextBox
+    Friend WithEvents C_locphoneShipToTextBox As TextBox
+    Friend WithEvents C_contactShipToTextBox As TextBox
+    Friend WithEvents C_stateShipToTextBox As TextBox
+    Friend WithEvents C_zipShipToTextBox As TextBox
+    Friend WithEvents C_cityShipToTextBox As TextBox
+    Friend WithEvents C_addr4ShipToTextBox As TextBox
+    Friend WithEvents C_addr3ShipToTextBox As TextBox
+    Friend WithEvents C_addr2ShipToTextBox As TextBox
+    Friend WithEvents C_addr1ShipToTextBox As TextBox
+    Friend WithEvents C_activeShipToCheckBox As CheckBox
+    Friend WithEvents C_lcdateTextBox As TextBox
+    Friend WithEvents C_weekincTextBox As TextBox
+    Friend WithEvents C_bushoursTextBox As TextBox
+    Friend WithEvents C_ncdateDateTimePicker As DateTimePicker
+    Friend WithEvents C_managerTextBox As TextBox
+End Class

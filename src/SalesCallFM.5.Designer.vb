@@ -1,0 +1,53 @@
+Partial Class SalesCallFM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabNotes As System.Windows.Forms.TabPage
+    Friend WithEvents TabLostSales As System.Windows.Forms.TabPage
+    Friend WithEvents C_hotnotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HotNoteShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents Comt3ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents Comt2ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents Comt1ShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents C_comt3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_comt1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_fbvendorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_mbvendorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_glvendorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_mdvendorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents eMailShipToCmd As System.Windows.Forms.Button
+    Friend WithEvents C_emaillistShipToCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_mailnameShipToTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_maillistShipToCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_mapcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_classShipToTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_websiteShipToTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_emailShipToTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LostSalesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents LostSalesTableAdapter As EvmeRel.OrdersDataSetTableAdapters.LostSalesTableAdapter
+    Friend WithEvents LostSalesDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents m_TotSalesAmtLost As System.Windows.Forms.TextBox
+    Friend WithEvents m_TotSalesQtyLost As System.Windows.Forms.TextBox
+    Friend WithEvents LostSalesItemNoFilter As System.Windows.Forms.TextBox
+    Friend WithEvents LostSalesCmdSetFilter As System.Windows.Forms.Button
+    Friend WithEvents LostSalesToDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents LostSalesFromDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DataGridViewTextBoxColumn76 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn77 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn99 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn82 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn83 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn87 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn84 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn85 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn86 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn89 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn97 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn98 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn94 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn88 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn91 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn92 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn101 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn96 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

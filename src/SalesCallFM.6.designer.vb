@@ -1,0 +1,57 @@
+Partial Class SalesCallFM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn93 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn95 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn100 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn102 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn103 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn90 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn104 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn44 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn105 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn106 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn75 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn80 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn81 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn66 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_dteship As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn67 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn68 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn73 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_aloc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn69 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn78 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents c_uom As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn79 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn70 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn71 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn72 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn109 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn74 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_SlsCall_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_terrcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_salesmanTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_dtepostedDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents C_SlsCall_shipnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_custnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_note3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_note2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_note1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_SlsCall_note4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CmdSalesCallNote3 As System.Windows.Forms.Button
+    Friend WithEvents CmdSalesCallNote2 As System.Windows.Forms.Button
+    Friend WithEvents CmdSalesCallNote1 As System.Windows.Forms.Button
+    Friend WithEvents C_donea1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea0CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea6CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea9CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea8CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_donea7CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents m_SalesCallHeader001 As System.Windows.Forms.Label
+End Class

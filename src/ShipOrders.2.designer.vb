@@ -1,0 +1,49 @@
+Partial Class ShipOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C_mapcodeTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_deptcodeTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_taxcodeTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_terrcodeTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_comt3TextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_comt2TextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_comt1TextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_ponumTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_shipviaComboBox As Global.System.Windows.Forms.ComboBox
+    Friend WithEvents C_routeTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_termsComboBox As Global.System.Windows.Forms.ComboBox
+    Friend WithEvents C_dteconfirmDateTimePicker As Global.System.Windows.Forms.DateTimePicker
+    Friend WithEvents C_dteshipDateTimePicker As Global.System.Windows.Forms.DateTimePicker
+    Friend WithEvents m_LoadOutCheckBox As Global.System.Windows.Forms.CheckBox
+    Friend WithEvents m_PostPaymentCheckBox As Global.System.Windows.Forms.CheckBox
+    Friend WithEvents m_PrintCheckBox As Global.System.Windows.Forms.CheckBox
+    Friend WithEvents C_typeorderTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_statcodeTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents InventoryDataSet As EvmeRel.InventoryDataSet
+    Friend WithEvents InventoryBindingSource As Global.System.Windows.Forms.BindingSource
+    Friend WithEvents InventoryTableAdapter As EvmeRel.InventoryDataSetTableAdapters.InventoryTableAdapter
+    Friend WithEvents TableAdapterManagerInvt As EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents C_userspTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_usercfTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents C_dteclosedTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents CmdEdit As Global.System.Windows.Forms.Button
+    Friend WithEvents InvoiceBindingSource As Global.System.Windows.Forms.BindingSource
+    Friend WithEvents InvoiceTableAdapter As EvmeRel.OrdersDataSetTableAdapters.InvoiceTableAdapter
+    Friend WithEvents InvC_invnoTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents CustomerDataSet As EvmeRel.CustomerDataSet
+    Friend WithEvents BillingBindingSource As Global.System.Windows.Forms.BindingSource
+    Friend WithEvents BillingTableAdapter As EvmeRel.CustomerDataSetTableAdapters.BillingTableAdapter
+    Friend WithEvents TableAdapterManagerCust As EvmeRel.CustomerDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents ShipToTableAdapter As EvmeRel.CustomerDataSetTableAdapters.ShipToTableAdapter
+    Friend WithEvents BillingC_custnoTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents ShipToBindingSource As Global.System.Windows.Forms.BindingSource
+    Friend WithEvents ShipToC_shipnoTextBox As Global.System.Windows.Forms.TextBox
+    Friend WithEvents m_GetNextPanel As Global.System.Windows.Forms.Panel
+    Friend WithEvents m_GetNextPanelOrdNo As Global.System.Windows.Forms.TextBox
+    Friend WithEvents m_ShippingPanel As Global.System.Windows.Forms.Panel
+    Friend WithEvents CmdAdd5 As Global.System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract5 As Global.System.Windows.Forms.Button
+    Friend WithEvents CmdAdd4 As Global.System.Windows.Forms.Button
+    Friend WithEvents CmdAdd3 As Global.System.Windows.Forms.Button
+    Friend WithEvents CmdAdd2 As Global.System.Windows.Forms.Button
+End Class

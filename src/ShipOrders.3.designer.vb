@@ -1,0 +1,66 @@
+Partial Class ShipOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CmdAdd1 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract4 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract3 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract2 As System.Windows.Forms.Button
+    Friend WithEvents CmdSubstract1 As System.Windows.Forms.Button
+    Friend WithEvents m_DefUPS4 As System.Windows.Forms.TextBox
+    Friend WithEvents m_DefUPS3 As System.Windows.Forms.TextBox
+    Friend WithEvents m_DefUPS2 As System.Windows.Forms.TextBox
+    Friend WithEvents m_DefUPS1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents m_TotalShipAmt As System.Windows.Forms.TextBox
+    Friend WithEvents m_UPS4Header As System.Windows.Forms.Label
+    Friend WithEvents m_UPS3Header As System.Windows.Forms.Label
+    Friend WithEvents m_UPS2Header As System.Windows.Forms.Label
+    Friend WithEvents m_UPS1Header As System.Windows.Forms.Label
+    Friend WithEvents C_ups1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_ups4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_ShippingPanelApply As System.Windows.Forms.Button
+    Friend WithEvents m_GetNextPrtQueue As System.Windows.Forms.Button
+    Friend WithEvents m_GetNextSearch As System.Windows.Forms.Button
+    Friend WithEvents DetailC_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_invtkeyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_invnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_dteshipTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_aloc3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_locationTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_costTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_taxableTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_statcodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents m_GetNextPanelHeader As System.Windows.Forms.Label
+    Friend WithEvents C_sttaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_cttaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_cytaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_taxableTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_wholesaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_costTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_discdaysTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HistoryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents HistoryTableAdapter As EvmeRel.CustomerDataSetTableAdapters.HistoryTableAdapter
+    Friend WithEvents HistC_keyidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailKitBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DetailKitTableAdapter As EvmeRel.OrdersDataSetTableAdapters.DetailKitTableAdapter
+    Friend WithEvents LostSalesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents LostSalesTableAdapter As EvmeRel.OrdersDataSetTableAdapters.LostSalesTableAdapter
+    Friend WithEvents C_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_dterequireDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents C_dtedueTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_cardidTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_useredTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_taxitemCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents C_inhouseCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DetailC_warehouseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_itemnoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_descripTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_qtyordTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_chopsizeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_footage2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailC_uomTextBox As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class Warehouse
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents CmdApply As System.Windows.Forms.Button
+    Friend WithEvents CmdEdit As System.Windows.Forms.Button
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents CmdMoveFirstRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMovePrvRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMoveLastRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdDeleteRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents CmdSaveAll As ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents C_dteaddedTextBox As TextBox
+    Friend WithEvents C_dteupdatedTextBox As TextBox
+    Friend WithEvents SystemDataSet As SystemDataSet
+    Friend WithEvents WarehouseBindingSource As BindingSource
+    Friend WithEvents WarehouseTableAdapter As SystemDataSetTableAdapters.WarehouseTableAdapter
+    Friend WithEvents TableAdapterManager As SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents C_sysidTextBox As TextBox
+    Friend WithEvents C_companyTextBox As TextBox
+    Friend WithEvents C_addr2TextBox As TextBox
+    Friend WithEvents C_addr1TextBox As TextBox
+    Friend WithEvents C_addr3TextBox As TextBox
+    Friend WithEvents C_addr4TextBox As TextBox
+    Friend WithEvents C_locphoneTextBox As TextBox
+    Friend WithEvents C_tolphoneTextBox As TextBox
+    Friend WithEvents C_locfaxphoneTextBox As TextBox
+    Friend WithEvents C_tolfaxphoneTextBox As TextBox
+    Friend WithEvents C_wocounterTextBox As TextBox
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents C_wocounteraTextBox As TextBox
+    Friend WithEvents C_pocounterTextBox As TextBox
+    Friend WithEvents C_pocounteraTextBox As TextBox
+    Friend WithEvents C_chcounterTextBox As TextBox
+    Friend WithEvents C_chcounteraTextBox As TextBox
+    Friend WithEvents C_ctcounterTextBox As TextBox
+    Friend WithEvents C_ctcounteraTextBox As TextBox
+    Friend WithEvents C_shcounterTextBox As TextBox
+End Class
