@@ -1,0 +1,2 @@
+' The program keeps its state in shared modules and shows modal forms: tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
