@@ -1,0 +1,20 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and the tests, then runs the tests under Mono on Xvfb.
+# Prints "N passed, N failed" as its last test line; exits non-zero on a build error or a failed test.
+set -eu
+cd "$(dirname "$0")/.."
+export MONO_IOMAP=all
+for p in stubs/*/*.vbproj; do [ -e "$p" ] && dotnet build "$p" -c Release -nologo -v q -clp:NoSummary; done
+dotnet build tests/EvmeRel.Tests -nologo -v q -clp:NoSummary
+runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
+out=$(mktemp)
+set +e
+xvfb-run -a -s "-screen 0 1280x1024x24" timeout 3000 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
+set -e
+line=$(grep -E '^ +EvmeRel.Tests.dll +Total: [0-9]+' "$out" | tail -1)
+num() { grep -oE "$1: [0-9]+" <<<"$line" | grep -oE '[0-9]+' || echo 0; }
+total=$(num Total); errors=$(num Errors); failed=$(num Failed); skipped=$(num Skipped)
+[ -n "$line" ] || errors=1
+rm -f "$out"
+echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"
+[ "$((failed + errors))" -eq 0 ]
