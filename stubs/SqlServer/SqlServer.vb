@@ -77,10 +77,34 @@ Public Module Program
                         End Using
                     Next
                 Next
+                NormalizeDates(cn, t)
                 t.Commit()
             End Using
         End Using
         File.Move(tmp, DbFile)
+    End Sub
+
+    ' datetime values are kept as text "yyyy-MM-dd HH:mm:ss.fff" so that they compare in date order;
+    ' literals in the scripts ('2024-01-31', ...) are brought to that form.
+    Private Sub NormalizeDates(cn As SqliteConnection, t As SqliteTransaction)
+        Dim columns As New List(Of String())
+        Using cmd = cn.CreateCommand()
+            cmd.Transaction = t
+            cmd.CommandText = "SELECT m.name, c.name, c.type FROM sqlite_master m, pragma_table_info(m.name) c WHERE m.type = 'table'"
+            Using rd = cmd.ExecuteReader()
+                Do While rd.Read()
+                    Dim type = ColType.FromDeclared(rd.GetString(2))
+                    If type IsNot Nothing AndAlso type.Kind = "datetime" Then columns.Add({rd.GetString(0), rd.GetString(1)})
+                Loop
+            End Using
+        End Using
+        For Each c In columns
+            Using cmd = cn.CreateCommand()
+                cmd.Transaction = t
+                cmd.CommandText = String.Format("UPDATE [{0}] SET [{1}] = strftime('%Y-%m-%d %H:%M:%f', [{1}]) WHERE typeof([{1}]) = 'text' AND strftime('%Y-%m-%d %H:%M:%f', [{1}]) IS NOT NULL", c(0), c(1))
+                cmd.ExecuteNonQuery()
+            End Using
+        Next
     End Sub
 
 End Module

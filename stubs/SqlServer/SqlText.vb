@@ -129,6 +129,7 @@ Public Module SqlText
             s = s.Remove(top.Index, top.Length).Insert(top.Index, "SELECT " & top.Groups(1).Value)
         End If
         If isCreateTable Then
+            s = Regex.Replace(s, "\(\s*max\s*\)", "(2147483647)", Opt)
             ' String columns compare as SQL Server's default collation does (see SsCompare).
             s = Regex.Replace(s, "(?<![\w\[])(n?char|n?varchar|n?text|sysname)(\s*\(\s*(\d+|max)\s*\))?", "$0 COLLATE SSCI", Opt)
             s = Regex.Replace(s, "\b(NON)?CLUSTERED\b", "", Opt)

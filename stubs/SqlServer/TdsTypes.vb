@@ -73,6 +73,9 @@ Public Class ColType
             End If
         Next
         If kind = "" Then kind = "int"
+        ' datetime values are kept as text (see DateText): GETDATE(), MAX(c_dte...) and the like
+        If kind = "nvarchar" AndAlso rows.All(Function(r) Not TypeOf r(col) Is String OrElse
+            Text.RegularExpressions.Regex.IsMatch(CStr(r(col)), "^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$")) Then kind = "datetime"
         Dim c As New ColType With {.Kind = kind, .Length = Math.Max(maxLen, 1)}
         If kind = "nvarchar" AndAlso maxLen > 4000 Then c.Kind = "nvarcharmax"
         Return c
