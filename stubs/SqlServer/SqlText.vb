@@ -112,7 +112,7 @@ Public Module SqlText
             End If
             i += 1
         Loop
-        If limit IsNot Nothing Then sb.Append(" LIMIT ").Append(limit)
+        If limit IsNot Nothing Then sb.Append(vbLf & "LIMIT ").Append(limit)
         Return sb.ToString()
     End Function
 
