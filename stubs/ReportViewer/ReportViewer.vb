@@ -30,18 +30,12 @@ Namespace Microsoft.Reporting.WinForms
     Public Class ReportParameter
         Private ReadOnly m_Values As New StringCollection()
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(name As String)
-            Me.Name = name
-        End Sub
-
         Public Sub New(name As String, value As String)
             Me.Name = name
             m_Values.Add(value)
         End Sub
 
+        ''' <summary>A multi-value parameter (PrintCustomer passes its call-sheet header lines).</summary>
         Public Sub New(name As String, values As String())
             Me.Name = name
             m_Values.AddRange(values)
@@ -57,14 +51,6 @@ Namespace Microsoft.Reporting.WinForms
     End Class
 
     Public Class ReportDataSource
-        Public Sub New()
-        End Sub
-
-        Public Sub New(name As String, value As Object)
-            Me.Name = name
-            Me.Value = value
-        End Sub
-
         Public Property Name As String
 
         ''' <summary>The rows: a BindingSource, DataTable, DataView or any list.</summary>
