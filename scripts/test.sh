@@ -11,7 +11,7 @@ out=$(mktemp)
 set +e
 xvfb-run -a -s "-screen 0 1280x1024x24" timeout 3000 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
 set -e
-line=$(grep -E '^ +EvmeRel.Tests.dll +Total: [0-9]+' "$out" | tail -1)
+line=$(grep -E '^ +EvmeRel\.Tests(\.dll)? +Total: [0-9]+' "$out" | tail -1)
 num() { grep -oE "$1: [0-9]+" <<<"$line" | grep -oE '[0-9]+' || echo 0; }
 total=$(num Total); errors=$(num Errors); failed=$(num Failed); skipped=$(num Skipped)
 [ -n "$line" ] || errors=1

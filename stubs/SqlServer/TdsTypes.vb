@@ -32,7 +32,7 @@ Public Class ColType
             Case "datetime", "datetime2", "smalldatetime", "date"
                 c.Kind = "datetime"
             Case "nchar", "char", "nvarchar", "varchar", "sysname"
-                c.Kind = If(name.EndsWith("char"), "nchar", "nvarchar")
+                c.Kind = If(name = "nchar" OrElse name = "char", "nchar", "nvarchar")
                 c.Length = 1
                 If name = "sysname" Then c.Length = 128
                 If args.Length > 0 Then
