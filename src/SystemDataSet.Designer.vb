@@ -43,6 +43,8 @@ Partial Public Class SystemDataSet
 
     Private tableUserLicense As UserLicenseDataTable
 
+    Private tableSysMisc As SysMiscDataTable
+
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
@@ -112,6 +114,9 @@ Partial Public Class SystemDataSet
             End If
             If (Not (ds.Tables("UserLicense")) Is Nothing) Then
                 Me.Tables.Add(New UserLicenseDataTable(ds.Tables("UserLicense")))
+            End If
+            If (Not (ds.Tables("SysMisc")) Is Nothing) Then
+                Me.Tables.Add(New SysMiscDataTable(ds.Tables("SysMisc")))
             End If
             Me.GetSerializationData(info, context)
             Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
@@ -190,7 +195,10 @@ Partial Public Class SystemDataSet
             If (Not (ds.Tables("UserLicense")) Is Nothing) Then
                 Me.Tables.Add(New UserLicenseDataTable(ds.Tables("UserLicense")))
             End If
-            Me.GetSerializationData(reader)
+            If (Not (ds.Tables("SysMisc")) Is Nothing) Then
+                Me.Tables.Add(New SysMiscDataTable(ds.Tables("SysMisc")))
+            End If
+            Me.Merge(ds) : Me.InitVars
         Else
             Me.ReadXml(reader)
         End If
@@ -301,6 +309,12 @@ Partial Public Class SystemDataSet
                 Me.tableUserLicense.InitVars
             End If
         End If
+        Me.tableSysMisc = CType(Me.Tables("SysMisc"),SysMiscDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSysMisc) Is Nothing) Then
+                Me.tableSysMisc.InitVars
+            End If
+        End If
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -340,6 +354,8 @@ Partial Public Class SystemDataSet
         Me.Tables.Add(Me.tableUserGroups)
         Me.tableUserLicense = New UserLicenseDataTable()
         Me.Tables.Add(Me.tableUserLicense)
+        Me.tableSysMisc = New SysMiscDataTable()
+        Me.Tables.Add(Me.tableSysMisc)
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -418,6 +434,11 @@ Partial Public Class SystemDataSet
     End Function
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeSysMisc() As Boolean
+        Return false
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
         If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
             Me.InitVars
@@ -453,5 +474,7 @@ Partial Public Class SystemDataSet
     Public Delegate Sub UserGroupsRowChangeEventHandler(ByVal sender As Object, ByVal e As UserGroupsRowChangeEvent)
 
     Public Delegate Sub UserLicenseRowChangeEventHandler(ByVal sender As Object, ByVal e As UserLicenseRowChangeEvent)
+
+    Public Delegate Sub SysMiscRowChangeEventHandler(ByVal sender As Object, ByVal e As SysMiscRowChangeEvent)
 
 End Class
