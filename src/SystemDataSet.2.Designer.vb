@@ -6368,7 +6368,7 @@ Partial Public Class SystemDataSet
             Me.columnc_logon.MaxLength = 1
             Me.columnc_logoff.MaxLength = 20
             Me.columnc_warehouse.MaxLength = 250
-            Me.columnc_defaults.MaxLength = 100
+            Me.columnc_defaults.MaxLength = 50
             Me.columnc_emailadr.MaxLength = 75
             Me.columnc_emailid.MaxLength = 75
             Me.columnc_emailpw.MaxLength = 50

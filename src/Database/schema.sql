@@ -300,7 +300,7 @@ CREATE TABLE [dbo].[Users] (
     [c_logon] nvarchar(1) NULL,
     [c_logoff] nvarchar(20) NULL,
     [c_warehouse] nvarchar(250) NULL,
-    [c_defaults] nvarchar(100) NULL,
+    [c_defaults] nvarchar(50) NULL,
     [c_emailadr] nvarchar(75) NULL,
     [c_emailid] nvarchar(75) NULL,
     [c_emailpw] nvarchar(50) NULL,
