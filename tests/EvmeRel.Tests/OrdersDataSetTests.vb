@@ -192,6 +192,12 @@ Public Class OrdersDataSetTests
         Assert.Equal("I2,M3", Keys(ds.Invoice))
         ds.TempPayment.Merge(ds.Payment)
         Assert.Equal("P1,P2,T1,T2", Keys(ds.TempPayment))
+        ' the report threads read rows of a clone late bound
+        Dim clone As DataSet = ds.Clone()
+        clone.Tables("Invoice").Merge(ds.Invoice)
+        Dim cloned As Object = clone.Tables("Invoice").Rows.Find("I2      ")
+        Assert.IsType(Of OrdersDataSet.InvoiceRow)(cloned)
+        Assert.Equal("C1", cloned.c_custno.Trim())
     End Sub
 
     <Fact>
