@@ -84,7 +84,7 @@ Public Class InventoryDataSetTests
         Assert.Equal("K1,K5", Keys(t))
         ds.SubInvtList.Merge(ds.Inventory)
         Assert.Equal("K1,K5", Keys(ds.SubInvtList))
-        Assert.Equal(1.5D, ds.SubInvtList.FindByc_keyid("K5")("c_spare1"))
+        Assert.Equal(1.5D, CDec(ds.SubInvtList.FindByc_keyid("K5")("c_spare1")))
 
         Dim sub1 As New SubInvtListTableAdapter
         sub1.Fill(ds.SubInvtList)
@@ -180,7 +180,7 @@ Public Class InventoryDataSetTests
         Assert.Equal("A1,A3", Keys(ds.Adjust))
         ata.FillByPurgeDate(ds.Adjust, #2/1/2020#)
         Assert.Equal("A1", Keys(ds.Adjust))
-        Assert.Equal(4D, ds.Adjust.FindByc_keyid("A1")("c_newonhand"))
+        Assert.Equal(4D, CDec(ds.Adjust.FindByc_keyid("A1")("c_newonhand")))
 
         Dim vta As New VendorTableAdapter
         vta.FillByActive(ds.Vendor, True)
@@ -200,7 +200,7 @@ Public Class InventoryDataSetTests
         Dim gta As New GlobalPriceTableAdapter
         gta.Fill(ds.GlobalPrice)
         Assert.Equal("00001,00002", Keys(ds.GlobalPrice))
-        Assert.Equal(1.12345D, ds.GlobalPrice.FindByc_keyid("00001")("c_rate1"))
+        Assert.Equal(1.12345D, CDec(ds.GlobalPrice.FindByc_keyid("00001")("c_rate1")))
         Assert.Equal(3, ds.GlobalPrice.FindByc_keyid("00001")("c_updcount"))
     End Sub
 
@@ -239,7 +239,7 @@ Public Class InventoryDataSetTests
         ita.Fill(check.Inventory)
         Assert.Equal("K1,K3,K4,K5,K6", Keys(check.Inventory))
         Assert.Equal("Changed", check.Inventory.FindByc_keyid("K1")("c_descrip"))
-        Assert.Equal(12.5D, check.Inventory.FindByc_keyid("K1")("c_onhand"))
+        Assert.Equal(12.5D, CDec(check.Inventory.FindByc_keyid("K1")("c_onhand")))
         Assert.Equal(#5/6/2021 7:08:09 AM#, check.Inventory.FindByc_keyid("K6")("c_lstsync"))
         Dim mta As New MasterTableAdapter
         mta.Fill(check.Master)
