@@ -31,7 +31,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=EvmeRel;User ID=evmerel;Password=evmerel;Encrypt=False")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=EvmeRel;User ID=evmerel;Password=evmerel;Encrypt=False;Persist Security Info=True")>  _
         Public ReadOnly Property EvmeRelOrdersConnectionString() As String
             Get
                 Return CType(Me("EvmeRelOrdersConnectionString"),String)
