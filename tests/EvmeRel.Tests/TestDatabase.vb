@@ -57,7 +57,7 @@ Public Module TestDatabase
             Throw New InvalidOperationException("The SQL Server stand-in did not start: " & text)
         End If
         SqlConnection.ClearAllPools()
-        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=EvmeRel;User ID=evmerel;Password=evmerel;Encrypt=False"
+        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=EvmeRel;User ID=evmerel;Password=evmerel;Encrypt=False;Persist Security Info=True"
         Global.EvmeRel.My.MySettings.Default("EvmeRelOrdersConnectionString") = ConnectionString
     End Sub
 
