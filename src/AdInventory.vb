@@ -110,7 +110,7 @@ Partial Public Class AdInventory
             newUpdInvoice.ShowDialog()
         End Using
         ' Read only after the dialog above has closed.
-        Dim v_Pass As String = f_ReturnValuesC({25, 1})
+        Dim v_Pass As String = f_ReturnValuesC(25, 1)
         Dim v_Title As String = "Editer Security"
         Dim v_DefaultResponse As String = ""
         Dim v_Message As String = "Please enter the Admin Editer Password:"

@@ -102,7 +102,7 @@ Public Class AdOrdMaster
         Dim AdminPassword As String
         ' The value f_ReturnValuesC gives for {25, 1} is the password the typed entry must equal,
         ' case included.
-        AdminPassword = f_ReturnValuesC({25, 1})
+        AdminPassword = f_ReturnValuesC(25, 1)
 
         Dim myPrompt As String = "Please enter the Admin Editer Password:"
         Dim myTitle As String = "Editer Security"
@@ -176,7 +176,7 @@ Public Class AdOrdMaster
 
         ' A result beginning "NOGOOD" means no counter was found, and the add is abandoned before
         ' any row exists.
-        p_Counter = f_ReturnValuesC({9, 1})
+        p_Counter = f_ReturnValuesC(9, 1)
 
         If Mid(p_Counter, 1, 6) = "NOGOOD" Then
             v_Msg = "Counter not found... Check with administrator..."
@@ -904,7 +904,7 @@ UpdTrackOrders:
 
             ' The failure message is shown, but UpdTrackOrders still goes on to empty the array
             ' and start the next batch.
-            If Mid(f_ReturnValuesC({9, 1}), 1, 6) = "NOGOOD" Then
+            If Mid(f_ReturnValuesC(9, 1), 1, 6) = "NOGOOD" Then
                 v_Msg = "Unable to Update TrackOrders... Check with administrator..."
                 v_MsgIcon = 1
                 p_GetOkOnly()

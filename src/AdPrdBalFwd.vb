@@ -1,6 +1,6 @@
 Imports System.Data
 Imports System.Data.OleDb.OleDbConnection
-Imports System.Collections.IEnumerable
+'Imports System.Collections.IEnumerable
 
 ''' <summary>
 ''' Edits the PrdBalFwd rows of CustomerDataSet in a bound grid and rebuilds them from invoices and

@@ -197,7 +197,7 @@ Public Class ChartAccounts
                 frmAx.ShowDialog()
             End Using
             Dim vp_Password As String
-            vp_Password = f_ReturnValuesC({10, 1})
+            vp_Password = f_ReturnValuesC(10, 1)
             Dim vp_ans As String
             vp_ans = InputBox("Please enter the Delete Password:", "Delete Security", "")
             If Not vp_ans = vp_Password Then
@@ -257,7 +257,7 @@ Public Class ChartAccounts
             frmAx.TopLevel = True
             frmAx.ShowDialog()
         End Using
-        vp_Password = f_ReturnValuesC({10, 1})
+        vp_Password = f_ReturnValuesC(10, 1)
         Dim vp_ans As String
         vp_ans = InputBox("Please enter the System Password:", "Save All Security", "")
         ' A mismatch, including a cancelled InputBox that returns an empty string, ends the

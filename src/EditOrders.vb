@@ -59,9 +59,9 @@ Partial Public Class EditOrders
     ''' form instance shares them, and two open copies of the form keep separate values. Boolean
     ''' fields start False until code sets them.
     ''' </summary>
-    Dim vp_ItemAccessSet As Boolean, _
-    vp_IsTermsCardNo As Boolean, _
-    m_WebOrdersExist As Boolean
+    'Dim vp_ItemAccessSet As Boolean, _
+    'vp_IsTermsCardNo As Boolean, _
+    'm_WebOrdersExist As Boolean
 
     ''' <summary>
     ''' vp_IsCornerSamples is a String, unlike the flags around it, and starts as Nothing. NoAry is
@@ -69,26 +69,26 @@ Partial Public Class EditOrders
     ''' 32767; with VB's default integer overflow checking, adding 1 to 32767 throws
     ''' OverflowException rather than wrapping to -32768.
     ''' </summary>
-    Dim vp_IsCornerSamples As String, _
-    vp_PostShipment As Boolean, _
-    vp_PostMode As Boolean, _
-    vp_InputHasChgCell As Boolean, _
-    vp_CallOpenOrdList As Boolean, _
-    vp_AddingNewOrder As Boolean, _
-    vp_NewOrderNumber As String, _
-    vp_ReConfirmOrder As Boolean, _
-    vp_CreateConfirmOrder As Boolean, _
-    vp_AddingNewOrderAddOn As Boolean, _
-    NoAry() As Object, _
-    vp_UpdTotals As Boolean, _
-    vp_InputHasChg As Boolean, _
-    vp_AllowSaveAll As Boolean, _
-    vp_HasNotPrintedQue As Boolean, _
-    vp_ValidateEntry As Boolean, _
-    vp_IsApplyOn As Boolean, _
-    vp_KeyIDCount As Int16, _
-    vp_AddOn As Boolean, _
-    vp_DiscPriceChg As Boolean
+    'Dim vp_IsCornerSamples As String, _
+    'vp_PostShipment As Boolean, _
+    'vp_PostMode As Boolean, _
+    'vp_InputHasChgCell As Boolean, _
+    'vp_CallOpenOrdList As Boolean, _
+    'vp_AddingNewOrder As Boolean, _
+    'vp_NewOrderNumber As String, _
+    'vp_ReConfirmOrder As Boolean, _
+    'vp_CreateConfirmOrder As Boolean, _
+    'vp_AddingNewOrderAddOn As Boolean, _
+    'NoAry() As Object, _
+    'vp_UpdTotals As Boolean, _
+    'vp_InputHasChg As Boolean, _
+    'vp_AllowSaveAll As Boolean, _
+    'vp_HasNotPrintedQue As Boolean, _
+    'vp_ValidateEntry As Boolean, _
+    'vp_IsApplyOn As Boolean, _
+    'vp_KeyIDCount As Int16, _
+    'vp_AddOn As Boolean, _
+    'vp_DiscPriceChg As Boolean
 
     ''' <summary>
     ''' Decimal starts at 0 and keeps base-10 values exactly. Adding 0.10 ten times gives exactly

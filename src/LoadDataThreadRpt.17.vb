@@ -21,21 +21,21 @@ Partial Public Class LoadDataThreadRpt
         ' later one character at a time as a set of switches, and v_TransTypes selects which
         ' processing blocks run. Slot 20 is not read here; it is written near the end as the
         ' result status.
-        v_TransTypes = Trim(f_ReturnValuesC({10, 1}))
-        v_FromZips = Trim(f_ReturnValuesC({11, 1}))
-        v_AcctTypes = Trim(f_ReturnValuesC({12, 1}))
-        v_TerrCodes = Trim(f_ReturnValuesC({13, 1}))
-        v_FromDate = f_ReturnValuesC({14, 1})
-        v_UpToDate = f_ReturnValuesC({15, 1})
-        v_RouteCode = Trim(f_ReturnValuesC({16, 1}))
-        v_CustSel = Trim(f_ReturnValuesC({17, 1}))
-        v_ShipVia = Trim(f_ReturnValuesC({18, 1}))
-        v_FromSites = Trim(f_ReturnValuesC({19, 1}))
-        v_ToSites = Trim(f_ReturnValuesC({21, 1}))
+        v_TransTypes = Trim(f_ReturnValuesC(10, 1))
+        v_FromZips = Trim(f_ReturnValuesC(11, 1))
+        v_AcctTypes = Trim(f_ReturnValuesC(12, 1))
+        v_TerrCodes = Trim(f_ReturnValuesC(13, 1))
+        v_FromDate = f_ReturnValuesC(14, 1)
+        v_UpToDate = f_ReturnValuesC(15, 1)
+        v_RouteCode = Trim(f_ReturnValuesC(16, 1))
+        v_CustSel = Trim(f_ReturnValuesC(17, 1))
+        v_ShipVia = Trim(f_ReturnValuesC(18, 1))
+        v_FromSites = Trim(f_ReturnValuesC(19, 1))
+        v_ToSites = Trim(f_ReturnValuesC(21, 1))
         ' Unlike the other criteria, the customer number is not trimmed before it is passed to the
         ' history fill.
-        v_CustNo = f_ReturnValuesC({25, 1})
-        v_TaxCode = Trim(f_ReturnValuesC({23, 1}))
+        v_CustNo = f_ReturnValuesC(25, 1)
+        v_TaxCode = Trim(f_ReturnValuesC(23, 1))
 
         ' v_CancelLoadDataSet is checked between every stage so a cancel request stops the work
         ' before the next table is loaded or processed.

@@ -11,7 +11,7 @@ Partial Public Class LoadDataThreadRpt
   Private Sub LoadCustomerAR()
 
     ' Used only as the "of N" total in progress text; it does not limit the loop.
-    Dim v_totrecs As String = f_ReturnValuesC({12, 1})
+    Dim v_totrecs As String = f_ReturnValuesC(12, 1)
     Dim m_updRec As String = "0"
     Dim v_ibal As Decimal = 0.0
     Dim v_fbal As Decimal = 0.0
@@ -37,7 +37,7 @@ Partial Public Class LoadDataThreadRpt
 
     ' "000000" makes the PrdBalFwd fill load every customer. The variable is later reused as the
     ' current customer inside the loop.
-    v_custno = Trim(f_ReturnValuesC({16, 1}))
+    v_custno = Trim(f_ReturnValuesC(16, 1))
 
     If v_CancelLoadDataSet Then
       RaiseEvent LoadDataSetCancel()

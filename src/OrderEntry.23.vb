@@ -65,23 +65,23 @@ Partial Public Class OrderEntry
                 ' Starts from the tier-0 price. Each nested tier applies only while its threshold
                 ' is met and positive, so a zero threshold stops the walk. Example: thresholds 10,
                 ' 25, 0 with qty 30 give the tier-2 price; qty 20 gives tier 1.
-                vl_Price = Me.DeclareSystemVar.v_OrderPrice(0)  'current price
+                vl_Price = DeclareSystemVar.v_OrderPrice(0)  'current price
 
                 If Me.DetailC_discountonCheckBox.CheckState = CheckState.Checked Then 'customer discount for volume
-                    If vl_QtyOrd >= Me.DeclareSystemVar.v_OrderQty(1) And Me.DeclareSystemVar.v_OrderQty(1) > 0 Then    'get sale price       
-                        vl_Price = Me.DeclareSystemVar.v_OrderPrice(1)  'current price
+                    If vl_QtyOrd >= DeclareSystemVar.v_OrderQty(1) And DeclareSystemVar.v_OrderQty(1) > 0 Then    'get sale price       
+                        vl_Price = DeclareSystemVar.v_OrderPrice(1)  'current price
 
-                        If vl_QtyOrd >= Me.DeclareSystemVar.v_OrderQty(2) And Me.DeclareSystemVar.v_OrderQty(2) > 0 Then    'get vl_Price
-                            vl_Price = Me.DeclareSystemVar.v_OrderPrice(2)  'current price
+                        If vl_QtyOrd >= DeclareSystemVar.v_OrderQty(2) And DeclareSystemVar.v_OrderQty(2) > 0 Then    'get vl_Price
+                            vl_Price = DeclareSystemVar.v_OrderPrice(2)  'current price
 
-                            If vl_QtyOrd >= Me.DeclareSystemVar.v_OrderQty(3) And Me.DeclareSystemVar.v_OrderQty(3) > 0 Then    'get sale price
-                                vl_Price = Me.DeclareSystemVar.v_OrderPrice(3)  'current price
+                            If vl_QtyOrd >= DeclareSystemVar.v_OrderQty(3) And DeclareSystemVar.v_OrderQty(3) > 0 Then    'get sale price
+                                vl_Price = DeclareSystemVar.v_OrderPrice(3)  'current price
 
-                                If vl_QtyOrd >= Me.DeclareSystemVar.v_OrderQty(4) And Me.DeclareSystemVar.v_OrderQty(4) > 0 Then    'get sale price  
-                                    vl_Price = Me.DeclareSystemVar.v_OrderPrice(4)  'current price
+                                If vl_QtyOrd >= DeclareSystemVar.v_OrderQty(4) And DeclareSystemVar.v_OrderQty(4) > 0 Then    'get sale price  
+                                    vl_Price = DeclareSystemVar.v_OrderPrice(4)  'current price
 
-                                    If vl_QtyOrd >= Me.DeclareSystemVar.v_OrderQty(5) And Me.DeclareSystemVar.v_OrderQty(5) > 0 Then    'get sale price
-                                        vl_Price = Me.DeclareSystemVar.v_OrderPrice(5)  'current price
+                                    If vl_QtyOrd >= DeclareSystemVar.v_OrderQty(5) And DeclareSystemVar.v_OrderQty(5) > 0 Then    'get sale price
+                                        vl_Price = DeclareSystemVar.v_OrderPrice(5)  'current price
                                     End If
                                 End If
                             End If
@@ -93,9 +93,9 @@ Partial Public Class OrderEntry
                 ' Square; other sale types are defaulted without a message.
                 If vl_LinFt = 0.0 Then 'linear footage parameters
                     If Trim(Me.DetailC_typesaleComboBox.Text) = "Chop" Or Trim(Me.DetailC_typesaleComboBox.Text) = "Join" Or Trim(Me.DetailC_typesaleComboBox.Text) = "Square" Then
-                        Me.DeclareSystemVar.v_Msg = "InValid United Inches Calculation - No Chop Footage Set, it will be set to 1.00"
-                        Me.DeclareSystemVar.v_MsgIcon = 3 'information icon
-                        Me.Main.p_GetOkOnly()
+                        DeclareSystemVar.v_Msg = "InValid United Inches Calculation - No Chop Footage Set, it will be set to 1.00"
+                        DeclareSystemVar.v_MsgIcon = 3 'information icon
+                        Main.p_GetOkOnly()
                     End If
                     vl_LinFt = 1.0
                 End If
@@ -129,7 +129,7 @@ Partial Public Class OrderEntry
 
                 ' Discount amount is the tier-0 price minus the chosen price. Example: 5.00 − 4.25
                 ' gives 0.75. It goes negative if the chosen price is above tier 0.
-                vl_DiscAmt = Me.DeclareSystemVar.v_OrderPrice(0) - vl_Price
+                vl_DiscAmt = DeclareSystemVar.v_OrderPrice(0) - vl_Price
 
                 ' Waste is added for Chop and Join sales but not for returns. Example: usage 24
                 ' with waste 0.10 becomes 26.4. Footage and item total are left alone, so waste
@@ -187,8 +187,8 @@ Partial Public Class OrderEntry
             Me.DetailC_salestaxCheckBox.CheckState = CheckState.Checked Then
             vl_taxable = vl_Subtotal
 
-            Me.Main.p_PassValuesC(20, Me.C_taxcodeTextBox.Text)
-            Me.Main.p_PassValuesC(21, vl_Subtotal.ToString("N2"))
+            Main.p_PassValuesC(20, Me.C_taxcodeTextBox.Text)
+            Main.p_PassValuesC(21, vl_Subtotal.ToString("N2"))
 
             Using vpform As New OrderUpdates
                 vpform.ReceiveVars("Tax Codes", Me.C_dteaddedTextBox.Text, NoAry)
@@ -196,9 +196,9 @@ Partial Public Class OrderEntry
                 vpform.ShowDialog()
             End Using
 
-            Decimal.TryParse(Me.Main.f_ReturnValuesC(New String() {20, 1}), vl_stttx) 'get state tax
-            Decimal.TryParse(Me.Main.f_ReturnValuesC(New String() {21, 1}), vl_ctytx) 'get city tax 
-            Decimal.TryParse(Me.Main.f_ReturnValuesC(New String() {22, 1}), vl_ctttx) 'get county tax
+            Decimal.TryParse(Main.f_ReturnValuesC(New String() {20, 1}), vl_stttx) 'get state tax
+            Decimal.TryParse(Main.f_ReturnValuesC(New String() {21, 1}), vl_ctytx) 'get city tax 
+            Decimal.TryParse(Main.f_ReturnValuesC(New String() {22, 1}), vl_ctttx) 'get county tax
             vl_sltax = vl_stttx + vl_ctytx + vl_ctttx 'get total tax
         Else
             ' Without tax, the subtotal is reported as wholesale, and the taxable amount and all

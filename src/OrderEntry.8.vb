@@ -1,8 +1,8 @@
 Partial Public Class OrderEntry
     Inherits System.Windows.Forms.Form
 
-    Dim vp_AddingNewItem, vp_PostShipment, vp_InputHasChgCell, vp_AddingNewOrder, vp_AddingNewOrderSet,
-            vp_InputHasChg, vp_InputHasChg2, vp_FillDetails As Boolean
+    'Dim vp_AddingNewItem, vp_PostShipment, vp_InputHasChgCell, vp_AddingNewOrder, vp_AddingNewOrderSet,
+            'vp_InputHasChg, vp_InputHasChg2, vp_FillDetails As Boolean
     'Variable oldTermsIndex
     ''' <summary>
     ''' Collection amount is recalculated on leaving the box only while vp_InputHasChg is True, so

@@ -67,39 +67,39 @@ Partial Public Class OrderEntry
     Friend WithEvents WarehouseTableAdapter As EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter
     Friend WithEvents m_BackToTopLink As System.Windows.Forms.LinkLabel
 
-    Private vp_PostShipment As Boolean 'TRUE ACCESSED WHEN CLICK POST SHIPMENT ON SHIP TO FORM
-    Private vp_AddingNewOrderSet As Boolean 'AT LEAT ONE ORDER SET IN SO THAT NAV CAN BE SET UP
-    Private vp_InputHasChg As Boolean 'RETURN TRUE IF GOOD TO SAVE INPUT OR CELL CHANGE EVENT TRIGGERED FORM SAVE
-    Private vp_InputHasChg2 As Boolean 'RETURN TRUE IF GOOD TO SAVE INPUT OR CELL CHANGE EVENT TRIGGERED FROM SHIP TO FORM SAVE
+    'Private vp_PostShipment As Boolean 'TRUE ACCESSED WHEN CLICK POST SHIPMENT ON SHIP TO FORM
+    'Private vp_AddingNewOrderSet As Boolean 'AT LEAT ONE ORDER SET IN SO THAT NAV CAN BE SET UP
+    'Private vp_InputHasChg As Boolean 'RETURN TRUE IF GOOD TO SAVE INPUT OR CELL CHANGE EVENT TRIGGERED FORM SAVE
+    'Private vp_InputHasChg2 As Boolean 'RETURN TRUE IF GOOD TO SAVE INPUT OR CELL CHANGE EVENT TRIGGERED FROM SHIP TO FORM SAVE
     ''' <summary>
     ''' Without an initializer this holds False until code first assigns it. Any check that reads it
     ''' before that assignment sees False.
     ''' </summary>
-    Private vp_ValidateEntry As Boolean 'KEEP TRUE UNLESS WE WANT TO OMITT VALIDATION BEFORE SAVE ALL COMMAND
-    Private vp_IsApplyOn As Boolean 'KEEPS TRACK OF APPLY CMD STATUS ON DETAILS GRIDS
-    Private vp_IsTabLoading As Boolean 'SET TO TRUE IN DO SOMETHING HERE SUB KEEP FALSE UNLESS LOADING TAB CONTENTS
-    Private vp_IncMentCounter As Boolean 'SET TO TRUE INCLUDE TOTALS IN DETAILS WITH NO MENT CODES
-    Private vp_FillDetails As Boolean
-    Private vp_PaymentPosted As Boolean
-    Private vp_PaymentLoaded As Boolean 'WILL BE TRUE ONCE PAYMENT FORM IS LOADED OR SHOWN
-    Private vp_IsManualPrt As Boolean 'WHEN FORMAL PRINT CMD IS CLICKED ON CHANGE TO TRUE
-    Private vp_HasDetailsChg As Boolean 'SET TRUE IF DETAILS DATA ROW HAS CHANGED ( ADD OR EDIT ) ACCESS WITH SHOWING PAYMENT FORM TO SET COMMENTS
-    Private vp_LastMTuInches As String
-    Private vp_LastMTuInches2 As String
-    Private vp_GLprogCode As String 'will be true once order is loaded as Basis for not allowing to modify glprog code on items
+    'Private vp_ValidateEntry As Boolean 'KEEP TRUE UNLESS WE WANT TO OMITT VALIDATION BEFORE SAVE ALL COMMAND
+    'Private vp_IsApplyOn As Boolean 'KEEPS TRACK OF APPLY CMD STATUS ON DETAILS GRIDS
+    'Private vp_IsTabLoading As Boolean 'SET TO TRUE IN DO SOMETHING HERE SUB KEEP FALSE UNLESS LOADING TAB CONTENTS
+    'Private vp_IncMentCounter As Boolean 'SET TO TRUE INCLUDE TOTALS IN DETAILS WITH NO MENT CODES
+    'Private vp_FillDetails As Boolean
+    'Private vp_PaymentPosted As Boolean
+    'Private vp_PaymentLoaded As Boolean 'WILL BE TRUE ONCE PAYMENT FORM IS LOADED OR SHOWN
+    'Private vp_IsManualPrt As Boolean 'WHEN FORMAL PRINT CMD IS CLICKED ON CHANGE TO TRUE
+    'Private vp_HasDetailsChg As Boolean 'SET TRUE IF DETAILS DATA ROW HAS CHANGED ( ADD OR EDIT ) ACCESS WITH SHOWING PAYMENT FORM TO SET COMMENTS
+    'Private vp_LastMTuInches As String
+    'Private vp_LastMTuInches2 As String
+    'Private vp_GLprogCode As String 'will be true once order is loaded as Basis for not allowing to modify glprog code on items
     ''' <summary>
     ''' Decimal keeps base-ten amounts exact: 0.10 + 0.20 gives exactly 0.30, which Double does not.
     ''' In an expression that mixes it with a Double, the result becomes Double and loses that
     ''' exactness.
     ''' </summary>
-    Private vp_6252Amt As Decimal 'keep track of 6250 6252 di= trib amt used when (pay form)JobCosted checkbox is clicked
-    Private vp_LastConfirmDte As Date
+    'Private vp_6252Amt As Decimal 'keep track of 6250 6252 di= trib amt used when (pay form)JobCosted checkbox is clicked
+    'Private vp_LastConfirmDte As Date
 
 
     'USER CAN TURN BACK ONOFF SET COUNTER FOR TURNINGON AND OFF INV DURING LOADING
     'COUNTER CAN ALSO BE USED TO LIMIT USERS PROGRESSIVE KEYID ON DETAILS
 
-    Private vp_ShippingAuto As String 'holds shipping grp on or off P2
+    'Private vp_ShippingAuto As String 'holds shipping grp on or off P2
 
     ''' <summary>
     ''' Typed as the base DataSet, this field does not expose the OrdersDataSet table properties

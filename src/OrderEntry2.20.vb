@@ -240,7 +240,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 999"
             If lv_TextBoxNm.StartsWith("m_CutLeft1") Then
                 If Main.f_IsValidInterger(m_CutLeft1.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutLeft1.Focus()
                     Exit Sub
@@ -254,7 +254,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 31"
             If lv_TextBoxNm.StartsWith("m_CutLeft2") Then
                 If Main.f_IsValidInterger(m_CutLeft2.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutLeft2.Focus()
                     Exit Sub
@@ -273,7 +273,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 32"
             If lv_TextBoxNm.StartsWith("m_CutLeft3") Then
                 If Main.f_IsValidInterger(m_CutLeft3.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutLeft3.Focus()
                     Exit Sub
@@ -299,7 +299,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 999"
             If lv_TextBoxNm.StartsWith("m_CutTop1") Then
                 If Main.f_IsValidInterger(m_CutTop1.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutTop1.Focus()
                     Exit Sub
@@ -313,7 +313,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 31"
             If lv_TextBoxNm.StartsWith("m_CutTop2") Then
                 If Main.f_IsValidInterger(m_CutTop2.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutTop2.Focus()
                     Exit Sub
@@ -356,7 +356,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 999"
             If lv_TextBoxNm.StartsWith("m_CutRight1") Then
                 If Main.f_IsValidInterger(m_CutRight1.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutRight1.Focus()
                     Exit Sub
@@ -370,7 +370,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 31"
             If lv_TextBoxNm.StartsWith("m_CutRight2") Then
                 If Main.f_IsValidInterger(m_CutRight2.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutRight2.Focus()
                     Exit Sub
@@ -420,7 +420,7 @@ Partial Public Class OrderEntry2
             v_Msg = "Invalid Input - enter a numeric value from 0 to 31"
             If lv_TextBoxNm.StartsWith("m_CutBot2") Then
                 If Main.f_IsValidInterger(m_CutBot2.Text) = False Then
-                    Main.v_MsgIcon = 3
+                    v_MsgIcon = 3
                     Main.p_GetOkOnly()
                     m_CutBot2.Focus()
                     Exit Sub

@@ -72,13 +72,13 @@ Partial Public Class OrderEntry2
             vp_FillDetails = FItemTrue
             ' A confirmation always prints; payment and load-out are disabled here, though
             ' load-out can still come up ticked from character 6 of the defaults.
-            m_PrintCheckBox.CheckState = vbChecked
-            m_PostPaymentCheckBox.CheckState = vbUnchecked
+            m_PrintCheckBox.CheckState = CheckState.Checked
+            m_PostPaymentCheckBox.CheckState = CheckState.Unchecked
             m_PostPaymentCheckBox.Enabled = FItemFalse
-            m_LoadOutCheckBox.CheckState = vbUnchecked
+            m_LoadOutCheckBox.CheckState = CheckState.Unchecked
             m_LoadOutCheckBox.Enabled = FItemFalse
             If Mid(v_UserDefaults, 6, 1) = "Y" Then
-                m_LoadOutCheckBox.CheckState = vbChecked
+                m_LoadOutCheckBox.CheckState = CheckState.Checked
             End If
 
             TabControl1.SelectedTab = Shipment
@@ -107,38 +107,38 @@ Partial Public Class OrderEntry2
             vp_FillDetails = FItemTrue
             ' Print, payment and load-out defaults come from characters 4, 5 and 6 of
             ' v_UserDefaults; the override checks after them run later, so they win.
-            m_PrintCheckBox.CheckState = vbUnchecked
-            m_PostPaymentCheckBox.CheckState = vbUnchecked
+            m_PrintCheckBox.CheckState = CheckState.Unchecked
+            m_PostPaymentCheckBox.CheckState = CheckState.Unchecked
             m_PostPaymentCheckBox.Enabled = FItemTrue
-            m_LoadOutCheckBox.CheckState = vbUnchecked
+            m_LoadOutCheckBox.CheckState = CheckState.Unchecked
             m_LoadOutCheckBox.Enabled = FItemTrue
 
             If Mid(v_UserDefaults, 4, 1) = "Y" Then
-                m_PrintCheckBox.CheckState = vbChecked
+                m_PrintCheckBox.CheckState = CheckState.Checked
             End If
             If Mid(v_UserDefaults, 5, 1) = "Y" Then
-                m_PostPaymentCheckBox.CheckState = vbChecked
+                m_PostPaymentCheckBox.CheckState = CheckState.Checked
             End If
             If Mid(v_UserDefaults, 6, 1) = "Y" Then
-                m_LoadOutCheckBox.CheckState = vbChecked
+                m_LoadOutCheckBox.CheckState = CheckState.Checked
             End If
 
             ' GetChar is 1-based and throws an ArgumentException if v_UsersOptions is shorter than
             ' 32 characters, unlike the Mid calls above.
             If GetChar(v_UsersOptions, 32) = "N" Then
-                m_PostPaymentCheckBox.CheckState = vbUnchecked
+                m_PostPaymentCheckBox.CheckState = CheckState.Unchecked
                 m_PostPaymentCheckBox.Enabled = FItemFalse
             End If
 
             ' An "R" type order never posts payment, whatever the user default says.
             If C_typeorderTextBox.Text = "R" Then
-                m_PostPaymentCheckBox.CheckState = vbUnchecked
+                m_PostPaymentCheckBox.CheckState = CheckState.Unchecked
                 m_PostPaymentCheckBox.Enabled = FItemFalse
             End If
             ' Or evaluates both sides; either an in-house order or a False
             ' v_cWareHouseOpt(FItemEleven) turns payment off and locks the box.
-            If C_inhouseCheckBox.CheckState = vbChecked Or v_cWareHouseOpt(FItemEleven) = FItemFalse Then
-                m_PostPaymentCheckBox.CheckState = vbUnchecked
+            If C_inhouseCheckBox.CheckState = CheckState.Checked Or v_cWareHouseOpt(FItemEleven) = FItemFalse Then
+                m_PostPaymentCheckBox.CheckState = CheckState.Unchecked
                 m_PostPaymentCheckBox.Enabled = FItemFalse
             End If
 

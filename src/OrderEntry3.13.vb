@@ -348,7 +348,7 @@ Partial Public Class OrderEntry3
             frm_OrderUpd.ShowDialog()
         End Using
         ' The day count is read back from slot {23, 1} as text.
-        Dim vRetVal As String = f_ReturnValuesC({23, 1})
+        Dim vRetVal As String = f_ReturnValuesC(23, 1)
 
         Dim d_Val As Decimal = v_Days
         ' If the text does not parse, d_Val becomes zero and the due date equals the base date.
@@ -383,7 +383,7 @@ Partial Public Class OrderEntry3
         End Using
         ' Both dialogs answer in the same slot {9, 1}. The batch number is therefore copied into
         ' its own variable before the second dialog overwrites the slot.
-        Dim vRetVal As String = f_ReturnValuesC({9, 1})
+        Dim vRetVal As String = f_ReturnValuesC(9, 1)
         Dim v_NewBatch As String = vRetVal
         ' Only the first six characters are compared, so any answer that begins with "NOGOOD"
         ' counts as a failure.
@@ -402,7 +402,7 @@ Partial Public Class OrderEntry3
             frm_MiscUpd.ShowDialog()
         End Using
         ' Reads the cash ID from the slot the second dialog has just filled.
-        vRetVal = f_ReturnValuesC({9, 1})
+        vRetVal = f_ReturnValuesC(9, 1)
         Dim v_NewCashID As String = vRetVal
         If Mid(vRetVal, 1, 6) = "NOGOOD" Then
             v_Msg = "Counter not found... Check with administrator..."

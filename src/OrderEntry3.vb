@@ -28,7 +28,7 @@ Partial Public Class OrderEntry3
     Friend WithEvents WarehouseTableAdapter As EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter
     Friend WithEvents m_BackToTopLink As System.Windows.Forms.LinkLabel
 
-    Dim vp_LastPeriodDate As Date
+    'Dim vp_LastPeriodDate As Date
 
 
     Dim vp_PostShipment As Boolean ''tells me if a shipment routine has been clicked
@@ -40,11 +40,11 @@ Partial Public Class OrderEntry3
     Dim vp_ValidateEntry As Boolean 'validates that a selection from a list has been made
     Dim vp_IsApplyOn As Boolean 'verifies that an edit was made on current form
 
-    Dim vp_LastMTuInches As String
-    Dim vp_LastUSuInches2 As String
-    Dim vp_LastMTuInches2 As String
+    'Dim vp_LastMTuInches As String
+    'Dim vp_LastUSuInches2 As String
+    'Dim vp_LastMTuInches2 As String
 
-    Dim vp_LastConfirmDte As Date
+    'Dim vp_LastConfirmDte As Date
 
 
     ''' <summary>

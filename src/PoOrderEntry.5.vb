@@ -20,22 +20,22 @@ Partial Public Class PoOrderEntry
         ' Each Name prefix is distinct, so at most one branch runs and only the matching text box
         ' receives the returned comment.
         If v_txt.StartsWith("Comt1ShipTo") Then
-            C_comt1TextBox.Text = f_ReturnValuesC({5, 1})
+            C_comt1TextBox.Text = f_ReturnValuesC(5, 1)
         End If
         If v_txt.StartsWith("Comt2ShipTo") Then
-            C_comt2TextBox.Text = f_ReturnValuesC({5, 1})
+            C_comt2TextBox.Text = f_ReturnValuesC(5, 1)
         End If
         If v_txt.StartsWith("Comt3ShipTo") Then
-            C_comt3TextBox.Text = f_ReturnValuesC({5, 1})
+            C_comt3TextBox.Text = f_ReturnValuesC(5, 1)
         End If
         If v_txt.StartsWith("CmdComt1Detail") Then
-            DetailC_comt1TextBox.Text = f_ReturnValuesC({5, 1})
+            DetailC_comt1TextBox.Text = f_ReturnValuesC(5, 1)
         End If
         If v_txt.StartsWith("CmdComt2Detail") Then
-            DetailC_comt2TextBox.Text = f_ReturnValuesC({5, 1})
+            DetailC_comt2TextBox.Text = f_ReturnValuesC(5, 1)
         End If
         If v_txt.StartsWith("CmdComt3Detail") Then
-            DetailC_comt3TextBox.Text = f_ReturnValuesC({5, 1})
+            DetailC_comt3TextBox.Text = f_ReturnValuesC(5, 1)
         End If
     End Sub
 

@@ -222,7 +222,7 @@ Public Class PrintApPayments
         If vp_SkipLoad Then
             ' Slot 20 holds "1" when LoadReport failed on no records or no warehouse and left its
             ' text in v_Msg. Other skip reasons close the form without a message.
-            If f_ReturnValuesC({20, 1}) = "1" Then
+            If f_ReturnValuesC(20, 1) = "1" Then
                 v_MsgIcon = 3
                 p_GetOkOnly()
             End If
@@ -246,7 +246,7 @@ Public Class PrintApPayments
 
         'Send Key Value - Start
 
-        If f_IsThisCharPresent("12", f_ReturnValuesC({20, 1})) Then
+        If f_IsThisCharPresent("12", f_ReturnValuesC(20, 1)) Then
             ' Exits before counting records when slot 20's value passes the f_IsThisCharPresent
             ' test against "12". ReceiveVars writes "2" there, and the failure paths below write
             ' "1".

@@ -149,7 +149,7 @@ Public Class RptArMast
                     LookUp.TopLevel = True
                     LookUp.ShowDialog()
                 End Using
-                m_Territory.Text = f_ReturnValuesC({5, 1})  'plugin value
+                m_Territory.Text = f_ReturnValuesC(5, 1)  'plugin value
             End If
             ' Cleared even when the box was blank and no dialog opened.
             vp_ValidateEntry = False

@@ -279,7 +279,7 @@ Public Class RptWork
         ' Writing the result back raises TextChanged, which re-arms vp_ValidateEntry. The reset on
         ' the next line must come after this write, or the next focus change would reopen the
         ' lookup.
-        m_Route.Text = Main.f_ReturnValuesC({5, 1})
+        m_Route.Text = Main.f_ReturnValuesC(5, 1)
       End If
       ' Also runs when the box is blank. Clearing a code therefore leaves it blank with no lookup,
       ' which the Build handler later turns into the all-zero placeholder.
@@ -303,7 +303,7 @@ Public Class RptWork
           LookUpForm.TopLevel = True
           LookUpForm.ShowDialog()
         End Using
-        m_Territory.Text = Main.f_ReturnValuesC({5, 1})
+        m_Territory.Text = Main.f_ReturnValuesC(5, 1)
       End If
       vp_ValidateEntry = False
     End If
@@ -328,7 +328,7 @@ Public Class RptWork
           LookUp1Form.TopLevel = True
           LookUp1Form.ShowDialog()
         End Using
-        m_TaxCode.Text = Main.f_ReturnValuesC({5, 1})
+        m_TaxCode.Text = Main.f_ReturnValuesC(5, 1)
       End If
       vp_ValidateEntry = False
     End If
@@ -350,7 +350,7 @@ Public Class RptWork
           LookUp2Form.TopLevel = True
           LookUp2Form.ShowDialog()
         End Using
-        m_Salesman.Text = Main.f_ReturnValuesC({5, 1})
+        m_Salesman.Text = Main.f_ReturnValuesC(5, 1)
       End If
       vp_ValidateEntry = False
     End If
@@ -547,11 +547,11 @@ Public Class RptWork
         LookUp1Form.TopLevel = True
         LookUp1Form.ShowDialog()
       End Using
-      m_Catalog.Text = Trim(Main.f_ReturnValuesC({11, 1}))
+      m_Catalog.Text = Trim(Main.f_ReturnValuesC(11, 1))
       ' Keeps the box within its MaxLength of 6. For example, an 8-character result keeps only its
       ' first 6 characters.
       If Len(m_Catalog.Text) > 6 Then
-        m_Catalog.Text = Mid(Main.f_ReturnValuesC({11, 1}), 1, 6)
+        m_Catalog.Text = Mid(Main.f_ReturnValuesC(11, 1), 1, 6)
       End If
     End If
   End Sub
@@ -571,8 +571,8 @@ Public Class RptWork
         LookUp1Form.ShowDialog()
       End Using
 
-      If Not ValidationUtilities.f_IsStringEmpty(Main.f_ReturnValuesC({11, 1})) Then
-        m_VendNo.Text = Trim(Main.f_ReturnValuesC({11, 1}))
+      If Not ValidationUtilities.f_IsStringEmpty(Main.f_ReturnValuesC(11, 1)) Then
+        m_VendNo.Text = Trim(Main.f_ReturnValuesC(11, 1))
       End If
     End If
   End Sub

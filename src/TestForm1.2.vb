@@ -215,15 +215,15 @@ Partial Public Class TestForm1
         ' whether reading leaves the stored value in place, and the second store shows whether it
         ' replaces the first.
         p_PassValuesC(12, "Testing from EvmeRel 2015 - One")
-        Dim c As String = f_ReturnValuesC({12, 1})
+        Dim c As String = f_ReturnValuesC(12, 1)
         MsgBox("1st Send - " & c)
-        c = f_ReturnValuesC({12, 1})
+        c = f_ReturnValuesC(12, 1)
         MsgBox("2nd Send - " & c)
 
         p_PassValuesC(12, "Testing from EvmeRel 2015 - Two")
-        c = f_ReturnValuesC({12, 1})
+        c = f_ReturnValuesC(12, 1)
         MsgBox("3rd Send - " & c)
-        c = f_ReturnValuesC({12, 1})
+        c = f_ReturnValuesC(12, 1)
         MsgBox("4th Send - " & c)
 
     End Sub
