@@ -576,6 +576,23 @@ Public Class AdPrdBalFwd
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' Writes the balance-forward lines collected in vp_arPrdBalFwdAry, customer by customer:
+    ''' PostPrdBalFwdID keys the customer's lines (column 12 "Done") and SubUpdPrdBalFwdCust writes
+    ''' them with the master "M" row and saves them.
+    ''' </summary>
+    Private Sub SubUpdatePrdBalFwd()
+        Dim cCustNo As String
+        For v_Lupx As Int32 = 0 To 39999
+            If f_IsStringEmpty(vp_arPrdBalFwdAry(v_Lupx, 0)) Then Exit For
+            If vp_arPrdBalFwdAry(v_Lupx, 12) <> "Done" Then
+                cCustNo = Trim(vp_arPrdBalFwdAry(v_Lupx, 0))
+                PostPrdBalFwdID(cCustNo)
+                SubUpdPrdBalFwdCust(cCustNo)
+            End If
+        Next
+    End Sub
     ''' <summary>
     ''' Rewrites one customer's balance-forward rows. It needs PostPrdBalFwdID to have run first,
     ''' because only array lines marked "Done" are written. The cutoff is the picked date minus one

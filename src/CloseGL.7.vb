@@ -107,5 +107,51 @@ Partial Public Class CloseGL
 
     End Sub
 
+    ''' <summary>
+    ''' Writes the history lines staged in vp_arHistoryAry as new History rows. Lines not yet keyed
+    ''' get their key from PostHistoryID first (customer number plus the next 6-digit sequence,
+    ''' column 12 "Done"); PostHistoryID refills History for each customer, so the rows are added
+    ''' only once every line is keyed, and only the lines keyed here, so none is added twice. The
+    ''' rows are saved with the caller's UpdateAll of CustomerDataSet.
+    ''' </summary>
+    Private Sub SubUpdateHistory()
+        'In vp_arHistoryAry: 0-KeyId (CustNo until keyed) , 1-InvNo , 2-RefNo , 3-Description , 4-TranDate , 5-Debit , 6-Credit
+        ' 7-DiscAmt , 8-CustNo , 9-TypeCode , 10-CashId , 11-Balance , 12-Done
+        Dim vLastRow As Integer = UBound(vp_arHistoryAry, 1)
+        Dim vNewKey(vLastRow) As Boolean
+        Dim vLoopCtr As Integer
+        For vLoopCtr = 0 To vLastRow
+            If f_IsStringEmpty(vp_arHistoryAry(vLoopCtr, 0)) Then Exit For
+            vNewKey(vLoopCtr) = (vp_arHistoryAry(vLoopCtr, 12) <> "Done")
+        Next
+        For vLoopCtr = 0 To vLastRow
+            If f_IsStringEmpty(vp_arHistoryAry(vLoopCtr, 0)) Then Exit For
+            If vp_arHistoryAry(vLoopCtr, 12) <> "Done" Then
+                ' Keys every line of this customer at once.
+                Dim cCustNo As String = vp_arHistoryAry(vLoopCtr, 0)
+                PostHistoryID(cCustNo)
+            End If
+        Next
+        For vLoopCtr = 0 To vLastRow
+            If f_IsStringEmpty(vp_arHistoryAry(vLoopCtr, 0)) Then Exit For
+            If vNewKey(vLoopCtr) And vp_arHistoryAry(vLoopCtr, 12) = "Done" Then
+                Dim v_DR As DataRow = CustomerDataSet.History.NewRow()
+                v_DR("c_keyid") = vp_arHistoryAry(vLoopCtr, 0)
+                v_DR("c_invno") = vp_arHistoryAry(vLoopCtr, 1)
+                v_DR("c_refno") = vp_arHistoryAry(vLoopCtr, 2)
+                v_DR("c_descrip") = vp_arHistoryAry(vLoopCtr, 3)
+                v_DR("c_trandte") = CDate(vp_arHistoryAry(vLoopCtr, 4))
+                v_DR("c_debit") = vp_arHistoryAry(vLoopCtr, 5)
+                v_DR("c_credit") = vp_arHistoryAry(vLoopCtr, 6)
+                v_DR("c_discamt") = vp_arHistoryAry(vLoopCtr, 7)
+                v_DR("c_custno") = vp_arHistoryAry(vLoopCtr, 8)
+                v_DR("c_typecode") = vp_arHistoryAry(vLoopCtr, 9)
+                v_DR("c_cashid") = vp_arHistoryAry(vLoopCtr, 10)
+                v_DR("c_balance") = vp_arHistoryAry(vLoopCtr, 11)
+                CustomerDataSet.History.Rows.Add(v_DR)
+            End If
+        Next
+    End Sub
+
 
 End Class
