@@ -657,4 +657,44 @@ Partial Public Class LoadDataThreadRpt
             RaiseEvent LoadDataSetError(zProCess)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Loads the inventory for the PrintInventory report into t_DataSetClone1's Inventory table.
+    ''' As with the other reports, slot 20 gets "0" when rows were found and "1" (with a message in
+    ''' v_Msg) when there is nothing to report, and LoadDataSetComplete is raised either way.
+    ''' </summary>
+    Private Sub LoadPrintInventory()
+
+        If v_CancelLoadDataSet = True Then
+            RaiseEvent LoadDataSetCancel()
+            Exit Sub
+        End If
+
+        Dim zProCess As String = "Inventory"
+        Try
+            RaiseEvent UpdProgressBar("Loading " & t_ThisForm & " Inventory Data....")
+            t_InventoryTableAdapter.Fill(t_InventoryDataSet.Inventory)
+            t_DataSetClone1.Tables("Inventory").Clear()
+            t_DataSetClone1.Tables("Inventory").Merge(t_InventoryDataSet.Inventory)
+            t_InventoryDataSet.Inventory.Clear()
+            '
+            If v_CancelLoadDataSet = True Then
+                RaiseEvent LoadDataSetCancel()
+                Exit Sub
+            End If
+            '
+            If t_DataSetClone1.Tables("Inventory").Rows.Count = 0 Then
+                v_Msg = "No Inventory Items found to report for Criteria given..."
+                p_PassValuesC(20, "1")
+                RaiseEvent LoadDataSetComplete(t_DataSetClone1, t_DataSetClone2, t_DataSetClone3, t_DataSetClone4)
+                Exit Sub
+            End If
+            '
+            p_PassValuesC(20, "0")
+            RaiseEvent LoadDataSetComplete(t_DataSetClone1, t_DataSetClone2, t_DataSetClone3, t_DataSetClone4)
+            '
+        Catch ex As Exception
+            RaiseEvent LoadDataSetError(zProCess)
+        End Try
+    End Sub
 End Class

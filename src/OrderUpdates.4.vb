@@ -120,4 +120,104 @@ Partial Public Class OrderUpdates
         End If
     End Function
 
+    ''' <summary>
+    ''' Global discounts: the rules kept under the key "GLOBAL" apply to every customer.
+    ''' </summary>
+    Private Sub LoadGlobal()
+        DiscountTableAdapter.FillByCustNo(CustomerDataSet.Discount, "GLOBAL")
+        LoadDiscRules("Global")
+    End Sub
+
+    ''' <summary>
+    ''' Discount-class rules: the rules kept under the customer's discount class (first six
+    ''' characters, e.g. "CLSD07").
+    ''' </summary>
+    Private Sub LoadDiscClass()
+        If ValidationUtilities.f_IsStringEmpty(vp_cSentDiscClass) Then Exit Sub
+        DiscountTableAdapter.FillByCustNo(CustomerDataSet.Discount, Mid(vp_cSentDiscClass, 1, 6))
+        LoadDiscRules("Class")
+    End Sub
+
+    ''' <summary>
+    ''' Customer rules: the rules kept under the customer number itself.
+    ''' </summary>
+    Private Sub LoadDiscCust()
+        If ValidationUtilities.f_IsStringEmpty(vp_cSentCustNo) Then Exit Sub
+        DiscountTableAdapter.FillByCustNo(CustomerDataSet.Discount, vp_cSentCustNo)
+        LoadDiscRules("Customer")
+    End Sub
+
+    ''' <summary>
+    ''' Sale prices: the rules kept under the key "ONSALE" apply to every customer.
+    ''' </summary>
+    Private Sub LoadOnSale()
+        DiscountTableAdapter.FillByCustNo(CustomerDataSet.Discount, "ONSALE")
+        LoadDiscRules("OnSale")
+    End Sub
+
+    ''' <summary>
+    ''' Applies each active, dated rule of the loaded Discount rows that fits the item (the same
+    ''' item type, vendor, catalog and item number checks as the markup) through LoadDiscountsGood.
+    ''' A rule naming the item itself may replace a lower price. When a tier is written the line
+    ''' takes the source (cDiscDep) and the rule's ids: 1 "Y", 2 "Y" when the rule accumulates the
+    ''' quantities of the order's lines, 3 the rule's code id. Markup rules ("003") were applied
+    ''' before and are skipped here.
+    ''' </summary>
+    Private Sub LoadDiscRules(ByVal cDiscDep As String)
+        Dim vL_WriteDisc As Boolean
+        For Each row As Object In CustomerDataSet.Discount.Rows
+            If Mid(row.c_disctype, 1, 3) = "003" Then Continue For
+            If Not ((row.c_active) And (row.c_strdate <= vp_cSentDate) And (row.c_enddate >= vp_cSentDate)) Then Continue For
+
+            'CHECK: ITEMTYPE
+            vL_WriteDisc = (Trim(vp_cSentItemType) = Mid(row.c_itemtype, 1, 3))
+
+            'CHECK: ALLVENDORS
+            If vL_WriteDisc AndAlso (Not row.c_allvendors) AndAlso (Not (Mid(vp_cSentVendor, 1, 6) = row.c_vendno)) Then
+                vL_WriteDisc = False
+                If (Not ValidationUtilities.f_IsStringEmpty(vp_cSentVendor1)) AndAlso (Mid(vp_cSentVendor1, 1, 6) = row.c_vendno) Then vL_WriteDisc = True
+                If (Not ValidationUtilities.f_IsStringEmpty(vp_cSentVendor2)) AndAlso (Mid(vp_cSentVendor2, 1, 6) = row.c_vendno) Then vL_WriteDisc = True
+                If (Not ValidationUtilities.f_IsStringEmpty(vp_cSentVendor3)) AndAlso (Mid(vp_cSentVendor3, 1, 6) = row.c_vendno) Then vL_WriteDisc = True
+            End If
+
+            'CHECK: CATALOG2
+            If (Not row.c_catalog2 = "ZNU") AndAlso (Not Mid(vp_cSentCatalog, 4, 3) = row.c_catalog2) Then vL_WriteDisc = False
+            'CHECK: CATALOG1
+            If (Not row.c_catalog1 = "ZNU") AndAlso (Not Mid(vp_cSentCatalog, 1, 3) = row.c_catalog1) Then vL_WriteDisc = False
+
+            'CHECK: ITEMNO
+            vp_cItemNoDrillDown = False
+            If Not (Mid(row.c_itemno, 1, 5) = "ZNULL") Then
+                If Not (Trim(vp_cSentItemNo) = Trim(row.c_itemno)) Then
+                    vL_WriteDisc = False
+                Else
+                    vp_cItemNoDrillDown = True
+                End If
+            End If
+
+            If vL_WriteDisc Then
+                Single.TryParse(row.c_disc1, v_OrderDisc(1))
+                Single.TryParse(row.c_disc2, v_OrderDisc(2))
+                Single.TryParse(row.c_disc3, v_OrderDisc(3))
+                Single.TryParse(row.c_disc4, v_OrderDisc(4))
+                Single.TryParse(row.c_disc5, v_OrderDisc(5))
+                Int16.TryParse(row.c_qty1, v_OrderQty(6))
+                Int16.TryParse(row.c_qty2, v_OrderQty(7))
+                Int16.TryParse(row.c_qty3, v_OrderQty(8))
+                Int16.TryParse(row.c_qty4, v_OrderQty(9))
+                Int16.TryParse(row.c_qty5, v_OrderQty(10))
+                vp_cDiscType = row.c_disctype
+
+                If LoadDiscountsGood("Y") Then
+                    vp_cReturnDiscDep = cDiscDep
+                    vp_cReturnDiscID1 = "Y"
+                    vp_cReturnDiscID2 = "N"
+                    If row.c_accumulate Then vp_cReturnDiscID2 = "Y"
+                    vp_cReturnDiscID3 = Trim(row.c_codeid)
+                End If
+            End If
+        Next
+        vp_cItemNoDrillDown = False
+    End Sub
+
 End Class

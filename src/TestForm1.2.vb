@@ -228,4 +228,58 @@ Partial Public Class TestForm1
 
     End Sub
 
+    ''' <summary>
+    ''' Turns the rich text shown in RichTextBox1 into HTML: a span for each run of the same font
+    ''' and colour (bold, italic and underline kept), line breaks as &lt;br&gt; and the HTML
+    ''' characters escaped. The text is read from the box itself; sRTF is not read.
+    ''' </summary>
+    Private Function sRTF_To_HTML(ByVal sRTF As String) As String
+        Dim sHTML As New System.Text.StringBuilder
+        Dim sText As String = RichTextBox1.Text
+        Dim vLastFont As Font = Nothing
+        Dim vLastColor As Color = Color.Empty
+        Dim vSpanOpen As Boolean = False
+
+        sHTML.Append("<html><body>")
+        For i As Integer = 0 To sText.Length - 1
+            RichTextBox1.Select(i, 1)
+            Dim vFont As Font = RichTextBox1.SelectionFont
+            Dim vColor As Color = RichTextBox1.SelectionColor
+            If vFont IsNot Nothing AndAlso (vLastFont Is Nothing OrElse Not vFont.Equals(vLastFont) OrElse vColor <> vLastColor) Then
+                If vSpanOpen Then sHTML.Append("</span>")
+                sHTML.Append("<span style=""font-family:" & vFont.Name &
+                             ";font-size:" & vFont.SizeInPoints.ToString(System.Globalization.CultureInfo.InvariantCulture) & "pt" &
+                             ";color:" & ColorTranslator.ToHtml(Color.FromArgb(vColor.ToArgb)) & ";")
+                If vFont.Bold Then sHTML.Append("font-weight:bold;")
+                If vFont.Italic Then sHTML.Append("font-style:italic;")
+                If vFont.Underline Then sHTML.Append("text-decoration:underline;")
+                sHTML.Append(""">")
+                vSpanOpen = True
+                vLastFont = vFont
+                vLastColor = vColor
+            End If
+            Select Case sText.Chars(i)
+                Case ControlChars.Lf
+                    sHTML.Append("<br>" & vbCrLf)
+                Case ControlChars.Cr
+                Case ControlChars.Tab
+                    sHTML.Append("&nbsp;&nbsp;&nbsp;&nbsp;")
+                Case "<"c
+                    sHTML.Append("&lt;")
+                Case ">"c
+                    sHTML.Append("&gt;")
+                Case "&"c
+                    sHTML.Append("&amp;")
+                Case """"c
+                    sHTML.Append("&quot;")
+                Case Else
+                    sHTML.Append(sText.Chars(i))
+            End Select
+        Next
+        If vSpanOpen Then sHTML.Append("</span>")
+        sHTML.Append("</body></html>")
+        RichTextBox1.Select(0, 0)
+        Return sHTML.ToString
+    End Function
+
 End Class 'TestForm1
