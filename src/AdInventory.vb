@@ -56,6 +56,8 @@ Partial Public Class AdInventory
     Dim m_DataSetClone1 As DataSet               ' Used to set up Clone dataset will be used to initialize binding source filter
     Dim m_DataSetClone2 As DataSet               ' Used to set up Clone dataset will be used to initialize binding source filter
     Dim m_DataTablesUpd As String                ' Defined to hold data tables to be updated
+    Dim vp_Waitcnt As Int16 = 0                  ' Rows counted since the last SysTimeOut pause
+    Dim vp_WaitcntTimes As Int16 = 1             ' The pause comes every v_WaitMaxCnt * vp_WaitcntTimes rows
 
     ''' <summary>
     ''' When checked, both inventory filters also require c_warehouse to match the first three

@@ -1,6 +1,7 @@
 Partial Public Class AdOrdMastDtl
     Inherits System.Windows.Forms.Form
 
+    Dim m_DataSetClone1 As DataSet      'Holds the first dataset delivered by the load thread
     Dim m_DataSetClone2 As DataSet      'Clones and holds the dataset after used by DataGridView
 
     ''' <summary>

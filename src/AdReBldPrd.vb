@@ -20,6 +20,10 @@ Partial Public Class AdReBldPrd
     ''' </summary>
     Dim vp_RebuildShipping As Boolean
 
+    Dim m_DataSetClone1 As DataSet               ' Customer tables delivered by the load thread
+    Dim m_DataSetClone2 As DataSet               ' Orders tables delivered by the load thread
+    Dim m_DataTablesUpd As String                ' Flag string read by position: which tables to merge
+
     ''' <summary>
     ''' Fills the LookUp2 table through FillByNotStates with the argument "3", then clears both
     ''' check boxes so that the customer save has to be chosen again on every load.

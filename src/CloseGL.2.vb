@@ -57,4 +57,11 @@ Partial Public Class CloseGL
 
     'Required by the Windows Form Designer
 
+    ''' <summary>
+    ''' Stop-sign icon code as Main.p_GetOkOnly reads v_MsgIcon.
+    ''' </summary>
+    Private Enum col_Msg
+        [Error] = 1
+    End Enum
+
 End Class

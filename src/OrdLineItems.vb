@@ -32,4 +32,13 @@ Partial Public Class OrdLineItems
     Friend WithEvents m_BackToTopLink As System.Windows.Forms.LinkLabel
     Friend WithEvents ItemC_popcodeTextBox As System.Windows.Forms.TextBox
 
+    ''' <summary>
+    ''' Message icon codes as Main.p_GetOkOnly reads v_MsgIcon.
+    ''' </summary>
+    Private NotInheritable Class ygMessageBox
+        Public Enum enumIcon
+            exclamation = 3
+        End Enum
+    End Class
+
 End Class

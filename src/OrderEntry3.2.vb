@@ -112,4 +112,30 @@ Partial Public Class OrderEntry3
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Message icon codes as Main.p_GetOkOnly and p_GetYesNo read v_MsgIcon.
+    ''' </summary>
+    Private Enum MsgIconEn
+        Alert = 1
+        Question = 2
+        Info = 3
+    End Enum
+
+    ''' <summary>
+    ''' Shared value slots (p_PassValuesC / f_ReturnValuesC): 9 carries the journal result,
+    ''' 11 the delete password.
+    ''' </summary>
+    Private Enum GetCartOrJournalEN
+        GLjournalValue = 9
+        CartTotalsValue = 11
+    End Enum
+
+    ''' <summary>
+    ''' Second argument of f_ReturnValuesC, the slot the value is returned in.
+    ''' </summary>
+    Private Enum GetAryValueEN
+        GLJournalPosTestFlag = 1
+        CartOrJournalTotals = 1
+    End Enum
+
 End Class

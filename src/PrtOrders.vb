@@ -98,4 +98,18 @@ Partial Public Class PrtOrders
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Index of the print-chop-labels option in v_cWareHouseOpt.
+    ''' </summary>
+    Private Enum e_cWareHouse
+        c_Trac = 3
+    End Enum
+
+    ''' <summary>
+    ''' Information icon code as Main.p_GetOkOnly reads v_MsgIcon.
+    ''' </summary>
+    Private Enum e_msgIcon
+        e_vbInformation = 4
+    End Enum
+
 End Class

@@ -117,4 +117,12 @@ Partial Public Class ShipOrders
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Index of the default-route option (c_defroute) in v_cWareHouseOpt: when set, the route
+    ''' box is left blank.
+    ''' </summary>
+    Private Enum Sop
+        Firefly = 4
+    End Enum
+
 End Class
