@@ -227,7 +227,7 @@ Partial Class GLUpdates
 
     End Sub
 
-    Friend WithEvents ProgressBar1 As ProgressBar
+    Friend WithEvents ProgressBar1 As Windows.Forms.ProgressBar
     Friend WithEvents Timer1 As Timer
     Friend WithEvents UpdTitle As Label
     Friend WithEvents GeneralDataSet As GeneralDataSet
