@@ -373,7 +373,7 @@ Public Class PrintPayables
     ''' is handled only when the UI thread processes that message.
     ''' </summary>
     Private Sub LoadDataThreadRpt1_LoadDataSetComplete(ByRef t_CloneName1 As DataSet, ByRef t_CloneName2 As DataSet, ByRef t_CloneName3 As DataSet, ByRef t_CloneName4 As DataSet) Handles LoadDataThreadRpt1.LoadDataSetComplete
-        Debug.Print("Enter LoadDataThreadRpt1_LoadDataSetComplete from : " + LoadDataThreadRpt1.CalledFormC)
+        Debug.Print("Enter LoadDataThreadRpt1_LoadDataSetComplete from : " + LoadDataThreadRpt1.t_ThisForm)
 
         'Notice the use of BeginInvoke. BeginInvoke takes a 
         'delegate that points at a method you want to run, and a list of parameters,
@@ -391,7 +391,7 @@ Public Class PrintPayables
     'error handling delegate
 
     Private Sub LoadDataThreadRpt1_LoadDataSetError(ByRef t_TableName As String) Handles LoadDataThreadRpt1.LoadDataSetError
-        Debug.Print("Enter LoadDataThreadRpt1_LoadDataSetError from : " + LoadDataThreadRpt1.CalledFormC)
+        Debug.Print("Enter LoadDataThreadRpt1_LoadDataSetError from : " + LoadDataThreadRpt1.t_ThisForm)
 
         'Notice the use of BeginInvoke. BeginInvoke takes a 
         'delegate that points at a method you want to run, and a list of parameters,
@@ -423,7 +423,7 @@ Public Class PrintPayables
     'Cancel Option
 
     Private Sub LoadDataThreadRpt1_LoadDataSetCancel() Handles LoadDataThreadRpt1.LoadDataSetCancel
-        Debug.Print("Enter LoadDataThreadRpt1_LoadDataSetCancel from : " + LoadDataThreadRpt1.CalledFormC)
+        Debug.Print("Enter LoadDataThreadRpt1_LoadDataSetCancel from : " + LoadDataThreadRpt1.t_ThisForm)
 
         Debug.Print("      Invoke m_CancelHandle from LoadDataThreadRpt1_LoadDataSetCancel...")
 
