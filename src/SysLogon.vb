@@ -269,7 +269,7 @@ Public Class SysLogon
                 v_Msg = "This action will change your password... So you should use this new password next time you logon... Are you Sure?   Save this new password..."
                 v_MsgIcon = 3
                 Call p_GetYesNo()
-                If v_ans = "Y" Then
+                If v_ans = "Yes" Then
                     For Each row As DataRow In SystemDataSet.Users
                         If row.RowState <> DataRowState.Deleted Then
                             If Trim(row.Item("c_username")) = vl_UserName And _
