@@ -17,7 +17,7 @@ Public NotInheritable Class Harness
 
     Private Shared vp_Work As BlockingCollection(Of Action)
     Private Shared vp_UiThread As Thread
-    Private Shared ReadOnly vp_Answers As New Queue(Of Action(Of Form))
+    Private Shared ReadOnly vp_Answers As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
     Private Shared ReadOnly vp_Seen As New List(Of Form)
     Private Shared ReadOnly vp_Closing As New List(Of Form)
     Private Shared vp_Deadline As Date
@@ -30,12 +30,12 @@ Public NotInheritable Class Harness
 
     ''' <summary>The next window (a message box or any form) gets this button clicked, e.g. "Yes", "No", "OK".</summary>
     Public Shared Sub Answer(ByVal buttonText As String)
-        Queue(Sub(f) ClickButton(f, buttonText))
+        Queue(Nothing, Sub(f) ClickButton(f, buttonText))
     End Sub
 
     ''' <summary>The next window is an InputBox: type the text and click OK.</summary>
     Public Shared Sub Input(ByVal text As String)
-        Queue(Sub(f)
+        Queue(Nothing, Sub(f)
                   f.Controls.OfType(Of TextBox)().First().Text = text
                   ClickButton(f, "OK")
               End Sub)
@@ -47,10 +47,15 @@ Public NotInheritable Class Harness
     ''' can go on with the same form afterwards.
     ''' </summary>
     Public Shared Sub OnForm(Of T As Form)(ByVal handler As Action(Of T))
-        Queue(Sub(f)
+        Queue(GetType(T), Sub(f)
                   If Not TypeOf f Is T Then Throw New InvalidOperationException("Expected a " & GetType(T).Name & ", but '" & f.Text & "' (" & f.GetType().Name & ") was shown")
                   handler(CType(f, T))
               End Sub)
+    End Sub
+
+    ''' <summary>The next window is a T that does its work and closes by itself (e.g. MiscUpdates).</summary>
+    Public Shared Sub Expect(Of T As Form)()
+        OnForm(Of T)(Sub(f) Return)
     End Sub
 
     ''' <summary>Clicks the button whose caption (without its '&amp;') is buttonText.</summary>
@@ -119,9 +124,9 @@ Public NotInheritable Class Harness
         If vl_Left > 0 Then Fail(vl_Left & " queued answer(s) had no window to answer; windows: " & String.Join(", ", Windows))
     End Sub
 
-    Private Shared Sub Queue(ByVal handler As Action(Of Form))
+    Private Shared Sub Queue(ByVal target As Type, ByVal handler As Action(Of Form))
         SyncLock vp_Answers
-            vp_Answers.Enqueue(handler)
+            vp_Answers.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(target, handler))
         End SyncLock
     End Sub
 
@@ -163,9 +168,15 @@ Public NotInheritable Class Harness
                 Next
                 Exit Sub
             End If
-            ' Only the top window (the last opened that is still showing) is answered, so a form whose
-            ' Load shows a message box gets its answer after that box is answered and its Load is done.
-            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated)
+            ' Only the top window is answered: the last opened that is showing and is modal (a message
+            ' box, an input box, a ShowDialog form) or of the type the next OnForm waits for. So a
+            ' form whose Load shows a message box gets its answer after that box and its Load are
+            ' done, and forms shown without ShowDialog (progress bars, the main menu) are left alone.
+            Dim vl_Next As Type = Nothing
+            SyncLock vp_Answers
+                If vp_Answers.Count > 0 Then vl_Next = vp_Answers.Peek().Key
+            End SyncLock
+            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
             If vl_Top Is Nothing OrElse vp_Seen.Contains(vl_Top) Then Exit Sub
             vp_Seen.Add(vl_Top)
             Dim vl_Text As String = MessageText(vl_Top)
@@ -173,19 +184,19 @@ Public NotInheritable Class Harness
             If vl_Text IsNot Nothing Then Messages.Add(vl_Text)
             Dim vl_Answer As Action(Of Form) = Nothing
             SyncLock vp_Answers
-                If vp_Answers.Count > 0 Then vl_Answer = vp_Answers.Dequeue()
+                If vp_Answers.Count > 0 Then vl_Answer = vp_Answers.Dequeue().Value
             End SyncLock
             If vl_Answer Is Nothing Then
                 vp_Failure = "No answer queued for window '" & vl_Top.Text & "'" & If(vl_Text Is Nothing, "", ": " & vl_Text)
                 Exit Sub
             End If
             vl_Top.BeginInvoke(New MethodInvoker(Sub()
-                                                Try
-                                                    vl_Answer(vl_Top)
-                                                Catch ex As Exception
-                                                    If vp_Failure Is Nothing Then vp_Failure = "Answering '" & vl_Top.Text & "' failed: " & ex.ToString()
-                                                End Try
-                                            End Sub))
+                                                     Try
+                                                         vl_Answer(vl_Top)
+                                                     Catch ex As Exception
+                                                         If vp_Failure Is Nothing Then vp_Failure = "Answering '" & vl_Top.Text & "' failed: " & ex.ToString()
+                                                     End Try
+                                                 End Sub))
         Catch ex As Exception
             If vp_Failure Is Nothing Then vp_Failure = "Harness: " & ex.ToString()
         End Try
