@@ -102,9 +102,10 @@ Public NotInheritable Class Harness
                         Finally
                             vl_Timer.Stop()
                             vl_Timer.Dispose()
-                            ' Windows the action left open (shown without ShowDialog) are closed for the next test.
+                            ' Windows the action left showing (shown without ShowDialog) are closed for the next
+                            ' test; hidden ones (the shared progress bar) are kept.
                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(vl_Before).ToArray()
-                                f.Close()
+                                If f.Visible Then f.Close()
                             Next
                             vl_Done.Set()
                         End Try
