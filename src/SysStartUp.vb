@@ -168,7 +168,7 @@ Public Class SysStartUp
                             '
                             ' Convert Key ExpDate to aabbccyyyy value in Key Date
                             '
-                            Dim v_GetDate As Boolean = f_ReturnStrDate(False, vp_sysExpDate)  ' True = Numeric     issue a false to return date as a string
+                            Dim v_GetDate As Boolean : f_ReturnStrDate(False, vp_sysExpDate)  ' True = Numeric     issue a false to return date as a string
                             vp_sysCharDate = v_StrToDayDate
                             vp_keyCharDate = Mid(vp_sysCharDate, 1, 2) & Mid(vp_sysCharDate, 4, 2) & Mid(vp_sysCharDate, 7, 4)
                             '   bbbbbbbb   value to be Encrypted 08 digits
@@ -420,7 +420,7 @@ Public Class SysStartUp
                             '
                             ' Convert Key ExpDate to aabbccyyyy value in Key Date
                             '
-                            Dim v_GetDate As Boolean = f_ReturnStrDate(False, vp_sysExpDate)  ' True = Numeric     issue a false to return date as a string
+                            Dim v_GetDate As Boolean : f_ReturnStrDate(False, vp_sysExpDate)  ' True = Numeric     issue a false to return date as a string
                             vp_sysCharDate = v_StrToDayDate
                             vp_keyCharDate = Mid(vp_sysCharDate, 1, 2) & Mid(vp_sysCharDate, 4, 2) & Mid(vp_sysCharDate, 7, 4)
                             '   bbbbbbbb   value to be Encrypted 08 digits
@@ -890,7 +890,7 @@ Public Class SysStartUp
             Next
             vp_licCnt = vp_licCnt - vp_sysKeyCnt
             Dim vp_UserLicense = Me.SystemDataSet.UserLicense.NewRow()
-            Dim v_GetDate As Boolean = f_GetStrDate(True)
+            Dim v_GetDate As Boolean : f_GetStrDate(True)
             '
             'write the actual records
             '
