@@ -8,8 +8,9 @@ Imports System.Threading
 ''' start and never hangs. A test queues one answer per window it expects, in the order they will
 ''' appear (Answer, Input, OnForm), then calls Run with the action that opens the first window.
 ''' The action runs on one long-lived UI thread; while it runs, a WinForms Timer watches
-''' Application.OpenForms for each newly shown form (message boxes included) and hands it to the
-''' next queued answer. Messages and Windows record what was shown, for the test to assert on.
+''' Application.OpenForms and hands each newly shown top window (a message box, an input box, a
+''' ShowDialog form, or a form of the type the next OnForm waits for) to the next queued answer.
+''' Messages and Windows record what was shown, for the test to assert on.
 ''' An unexpected window, a failing answer, an unused answer or the time-out fails the test; on a
 ''' failure every open window is closed so that the action returns instead of hanging.
 ''' </summary>
