@@ -1,0 +1,354 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class BusClosePrd
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.GeneralDataSet = New EvmeRel.GeneralDataSet()
+        Me.SystemDataSet = New EvmeRel.SystemDataSet()
+        Me.BusStatusTableAdapter = New EvmeRel.GeneralDataSetTableAdapters.BusStatusTableAdapter()
+        Me.TableAdapterManager = New EvmeRel.GeneralDataSetTableAdapters.TableAdapterManager()
+        Me.WarehouseTableAdapter = New EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter()
+        Me.TableAdapterManager1 = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
+        Me.BusStatusBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.WarehouseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BusStatusDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FormHeader = New System.Windows.Forms.Label()
+        Me.C_curtprdTextBox = New System.Windows.Forms.TextBox()
+        Me.C_curtprdTextBoxLabel = New System.Windows.Forms.Label()
+        Me.C_lstcldateTextBox = New System.Windows.Forms.TextBox()
+        Me.C_lstcldateTextBoxLabel = New System.Windows.Forms.Label()
+        Me.CmdApply = New System.Windows.Forms.Button()
+        Me.CmdCancelEdit = New System.Windows.Forms.Button()
+        CType(Me.BusStatusDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BusStatusBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.WarehouseBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GeneralDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BusStatusDataGridView
+        '
+        Me.BusStatusDataGridView.AllowUserToAddRows = False
+        Me.BusStatusDataGridView.AllowUserToDeleteRows = False
+        Me.BusStatusDataGridView.AutoGenerateColumns = False
+        Me.BusStatusDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.BusStatusDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewColumn1, Me.DataGridViewColumn2, Me.DataGridViewColumn3, Me.DataGridViewColumn4, Me.DataGridViewColumn5, Me.DataGridViewColumn6, Me.DataGridViewColumn7, Me.DataGridViewColumn8, Me.DataGridViewColumn9, Me.DataGridViewColumn10, Me.DataGridViewColumn11, Me.DataGridViewColumn12, Me.DataGridViewColumn13, Me.DataGridViewColumn14, Me.DataGridViewColumn15})
+        Me.BusStatusDataGridView.DataSource = Me.BusStatusBindingSource
+        Me.BusStatusDataGridView.Location = New System.Drawing.Point(12, 32)
+        Me.BusStatusDataGridView.MultiSelect = False
+        Me.BusStatusDataGridView.Name = "BusStatusDataGridView"
+        Me.BusStatusDataGridView.ReadOnly = True
+        Me.BusStatusDataGridView.RowHeadersWidth = 20
+        Me.BusStatusDataGridView.Size = New System.Drawing.Size(876, 200)
+        Me.BusStatusDataGridView.TabIndex = 0
+        '
+        'DataGridViewColumn1
+        '
+        Me.DataGridViewColumn1.DataPropertyName = "c_keyid"
+        Me.DataGridViewColumn1.HeaderText = "Account"
+        Me.DataGridViewColumn1.Name = "DataGridViewColumn1"
+        Me.DataGridViewColumn1.Width = 90
+        '
+        'DataGridViewColumn2
+        '
+        Me.DataGridViewColumn2.DataPropertyName = "c_balance"
+        Me.DataGridViewColumn2.HeaderText = "Balance"
+        Me.DataGridViewColumn2.Name = "DataGridViewColumn2"
+        Me.DataGridViewColumn2.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn2.Width = 90
+        '
+        'DataGridViewColumn3
+        '
+        Me.DataGridViewColumn3.DataPropertyName = "c_periodbal"
+        Me.DataGridViewColumn3.HeaderText = "Period Bal"
+        Me.DataGridViewColumn3.Name = "DataGridViewColumn3"
+        Me.DataGridViewColumn3.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn3.Width = 90
+        '
+        'DataGridViewColumn4
+        '
+        Me.DataGridViewColumn4.DataPropertyName = "c_curt01"
+        Me.DataGridViewColumn4.HeaderText = "Prd 01"
+        Me.DataGridViewColumn4.Name = "DataGridViewColumn4"
+        Me.DataGridViewColumn4.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn4.Width = 90
+        '
+        'DataGridViewColumn5
+        '
+        Me.DataGridViewColumn5.DataPropertyName = "c_curt02"
+        Me.DataGridViewColumn5.HeaderText = "Prd 02"
+        Me.DataGridViewColumn5.Name = "DataGridViewColumn5"
+        Me.DataGridViewColumn5.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn5.Width = 90
+        '
+        'DataGridViewColumn6
+        '
+        Me.DataGridViewColumn6.DataPropertyName = "c_curt03"
+        Me.DataGridViewColumn6.HeaderText = "Prd 03"
+        Me.DataGridViewColumn6.Name = "DataGridViewColumn6"
+        Me.DataGridViewColumn6.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn6.Width = 90
+        '
+        'DataGridViewColumn7
+        '
+        Me.DataGridViewColumn7.DataPropertyName = "c_curt04"
+        Me.DataGridViewColumn7.HeaderText = "Prd 04"
+        Me.DataGridViewColumn7.Name = "DataGridViewColumn7"
+        Me.DataGridViewColumn7.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn7.Width = 90
+        '
+        'DataGridViewColumn8
+        '
+        Me.DataGridViewColumn8.DataPropertyName = "c_curt05"
+        Me.DataGridViewColumn8.HeaderText = "Prd 05"
+        Me.DataGridViewColumn8.Name = "DataGridViewColumn8"
+        Me.DataGridViewColumn8.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn8.Width = 90
+        '
+        'DataGridViewColumn9
+        '
+        Me.DataGridViewColumn9.DataPropertyName = "c_curt06"
+        Me.DataGridViewColumn9.HeaderText = "Prd 06"
+        Me.DataGridViewColumn9.Name = "DataGridViewColumn9"
+        Me.DataGridViewColumn9.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn9.Width = 90
+        '
+        'DataGridViewColumn10
+        '
+        Me.DataGridViewColumn10.DataPropertyName = "c_curt07"
+        Me.DataGridViewColumn10.HeaderText = "Prd 07"
+        Me.DataGridViewColumn10.Name = "DataGridViewColumn10"
+        Me.DataGridViewColumn10.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn10.Width = 90
+        '
+        'DataGridViewColumn11
+        '
+        Me.DataGridViewColumn11.DataPropertyName = "c_curt08"
+        Me.DataGridViewColumn11.HeaderText = "Prd 08"
+        Me.DataGridViewColumn11.Name = "DataGridViewColumn11"
+        Me.DataGridViewColumn11.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn11.Width = 90
+        '
+        'DataGridViewColumn12
+        '
+        Me.DataGridViewColumn12.DataPropertyName = "c_curt09"
+        Me.DataGridViewColumn12.HeaderText = "Prd 09"
+        Me.DataGridViewColumn12.Name = "DataGridViewColumn12"
+        Me.DataGridViewColumn12.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn12.Width = 90
+        '
+        'DataGridViewColumn13
+        '
+        Me.DataGridViewColumn13.DataPropertyName = "c_curt10"
+        Me.DataGridViewColumn13.HeaderText = "Prd 10"
+        Me.DataGridViewColumn13.Name = "DataGridViewColumn13"
+        Me.DataGridViewColumn13.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn13.Width = 90
+        '
+        'DataGridViewColumn14
+        '
+        Me.DataGridViewColumn14.DataPropertyName = "c_curt11"
+        Me.DataGridViewColumn14.HeaderText = "Prd 11"
+        Me.DataGridViewColumn14.Name = "DataGridViewColumn14"
+        Me.DataGridViewColumn14.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn14.Width = 90
+        '
+        'DataGridViewColumn15
+        '
+        Me.DataGridViewColumn15.DataPropertyName = "c_curt12"
+        Me.DataGridViewColumn15.HeaderText = "Prd 12"
+        Me.DataGridViewColumn15.Name = "DataGridViewColumn15"
+        Me.DataGridViewColumn15.DefaultCellStyle = New System.Windows.Forms.DataGridViewCellStyle() With {.Format = "N2", .Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight}
+        Me.DataGridViewColumn15.Width = 90
+        '
+        'BusStatusBindingSource
+        '
+        Me.BusStatusBindingSource.DataMember = "BusStatus"
+        Me.BusStatusBindingSource.DataSource = Me.GeneralDataSet
+        '
+        'WarehouseBindingSource
+        '
+        Me.WarehouseBindingSource.DataMember = "Warehouse"
+        Me.WarehouseBindingSource.DataSource = Me.SystemDataSet
+        '
+        'GeneralDataSet
+        '
+        Me.GeneralDataSet.DataSetName = "GeneralDataSet"
+        Me.GeneralDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'BusStatusTableAdapter
+        '
+        Me.BusStatusTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.BusStatusTableAdapter = Me.BusStatusTableAdapter
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.GeneralDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'WarehouseTableAdapter
+        '
+        Me.WarehouseTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager1
+        '
+        Me.TableAdapterManager1.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager1.WarehouseTableAdapter = Me.WarehouseTableAdapter
+        Me.TableAdapterManager1.UpdateOrder = EvmeRel.SystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'FormHeader
+        '
+        Me.FormHeader.AutoSize = True
+        Me.FormHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormHeader.Location = New System.Drawing.Point(12, 9)
+        Me.FormHeader.Name = "FormHeader"
+        Me.FormHeader.TabIndex = 1
+        Me.FormHeader.Text = "Close Business Status Period"
+        '
+        'C_curtprdTextBoxLabel
+        '
+        Me.C_curtprdTextBoxLabel.AutoSize = True
+        Me.C_curtprdTextBoxLabel.Location = New System.Drawing.Point(12, 245)
+        Me.C_curtprdTextBoxLabel.Name = "C_curtprdTextBoxLabel"
+        Me.C_curtprdTextBoxLabel.Text = "Current Period"
+        '
+        'C_curtprdTextBox
+        '
+        Me.C_curtprdTextBox.Location = New System.Drawing.Point(127, 242)
+        Me.C_curtprdTextBox.Name = "C_curtprdTextBox"
+        Me.C_curtprdTextBox.Size = New System.Drawing.Size(40, 20)
+        Me.C_curtprdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WarehouseBindingSource, "c_curtprd", True))
+        Me.C_curtprdTextBox.TabIndex = 2
+        '
+        'C_lstcldateTextBoxLabel
+        '
+        Me.C_lstcldateTextBoxLabel.AutoSize = True
+        Me.C_lstcldateTextBoxLabel.Location = New System.Drawing.Point(392, 245)
+        Me.C_lstcldateTextBoxLabel.Name = "C_lstcldateTextBoxLabel"
+        Me.C_lstcldateTextBoxLabel.Text = "Last Close"
+        '
+        'C_lstcldateTextBox
+        '
+        Me.C_lstcldateTextBox.Location = New System.Drawing.Point(507, 242)
+        Me.C_lstcldateTextBox.Name = "C_lstcldateTextBox"
+        Me.C_lstcldateTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.C_lstcldateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WarehouseBindingSource, "c_lstcldate", True))
+        Me.C_lstcldateTextBox.TabIndex = 3
+        '
+        'CmdApply
+        '
+        Me.CmdApply.Location = New System.Drawing.Point(12, 276)
+        Me.CmdApply.Name = "CmdApply"
+        Me.CmdApply.Size = New System.Drawing.Size(100, 23)
+        Me.CmdApply.TabIndex = 4
+        Me.CmdApply.Text = "Close Period"
+        Me.CmdApply.UseVisualStyleBackColor = True
+        '
+        'CmdCancelEdit
+        '
+        Me.CmdCancelEdit.Location = New System.Drawing.Point(120, 276)
+        Me.CmdCancelEdit.Name = "CmdCancelEdit"
+        Me.CmdCancelEdit.Size = New System.Drawing.Size(100, 23)
+        Me.CmdCancelEdit.TabIndex = 5
+        Me.CmdCancelEdit.Text = "Exit"
+        Me.CmdCancelEdit.UseVisualStyleBackColor = True
+        '
+        'BusClosePrd
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(900, 311)
+        Me.Controls.Add(Me.BusStatusDataGridView)
+        Me.Controls.Add(Me.FormHeader)
+        Me.Controls.Add(Me.C_curtprdTextBox)
+        Me.Controls.Add(Me.C_curtprdTextBoxLabel)
+        Me.Controls.Add(Me.C_lstcldateTextBox)
+        Me.Controls.Add(Me.C_lstcldateTextBoxLabel)
+        Me.Controls.Add(Me.CmdApply)
+        Me.Controls.Add(Me.CmdCancelEdit)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "BusClosePrd"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "General Ledger / Close Period (BS)"
+        CType(Me.BusStatusDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BusStatusBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.WarehouseBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GeneralDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents GeneralDataSet As EvmeRel.GeneralDataSet
+    Friend WithEvents SystemDataSet As EvmeRel.SystemDataSet
+    Friend WithEvents BusStatusTableAdapter As EvmeRel.GeneralDataSetTableAdapters.BusStatusTableAdapter
+    Friend WithEvents TableAdapterManager As EvmeRel.GeneralDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents WarehouseTableAdapter As EvmeRel.SystemDataSetTableAdapters.WarehouseTableAdapter
+    Friend WithEvents TableAdapterManager1 As EvmeRel.SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents BusStatusBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WarehouseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BusStatusDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents C_curtprdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_curtprdTextBoxLabel As System.Windows.Forms.Label
+    Friend WithEvents C_lstcldateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents C_lstcldateTextBoxLabel As System.Windows.Forms.Label
+    Friend WithEvents CmdApply As System.Windows.Forms.Button
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+End Class
