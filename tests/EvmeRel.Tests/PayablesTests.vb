@@ -194,4 +194,71 @@ Public Class PayablesTests
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM apMaster")))
     End Sub
 
+    ''' <summary>Builds a payables report from RptApMast and returns the invoice numbers its report shows.</summary>
+    Private Shared Function PayablesReport(ByVal reportType As String) As String()
+        Dim vl_Shown As New List(Of String)
+        Harness.OnForm(Of RptApMast)(Sub(f)
+                                         Harness.ClickButton(f, "Build")
+                                         f.Close()
+                                     End Sub)
+        Harness.OnForm(Of PrintPayables)(Sub(f)
+                                             Harness.WaitUntil(Function() f.ReportViewer1.ReportData IsNot Nothing, 20)
+                                             For Each vl_Row As DataRow In f.ReportViewer1.ReportData.Tables("GeneralDataSet_apMaster").Rows
+                                                 vl_Shown.Add(vl_Row("c_invno"))
+                                             Next
+                                             f.Close()
+                                         End Sub)
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptApMast
+                            m_Rpt.ReceiveVars(reportType)
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub)
+        vl_Shown.Sort()
+        Return vl_Shown.ToArray()
+    End Function
+
+    <Fact>
+    Public Sub PayablesReportsShowTheRowsTheyName()
+        NewBooks()
+        AddPayable("P0000001", "V00001", "INV-A", "M", 100D, 100D, "O", True)
+        AddPayable("P0000002", "V00001", "INV-B", "M", 200D, 200D, "O", False)
+        AddPayable("P0000003", "V00002", "INV-C", "M", 300D, 0D, "C", True)
+        Assert.Equal({"INV-A", "INV-B"}, PayablesReport("C"))
+        Assert.Equal({"INV-A"}, PayablesReport("A"))
+        Assert.Equal({"INV-A", "INV-B", "INV-C"}, PayablesReport("H"))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentsReportShowsTheChecksWritten()
+        NewBooks()
+        Dim vl_Insert As String = "INSERT INTO apRegister (c_cashid, c_vendno, c_company, c_warehouse, c_trandate, c_trantype, c_refno, c_debit, c_credit, c_balance, c_cleared) " &
+                                  "VALUES (@p0, @p1, 'Vendor', '001', @p2, @p3, @p0, 0, @p4, 0, 0)"
+        Scalar(vl_Insert, "0000001001", "V00001", Date.Today, "C", 500D)
+        Scalar(vl_Insert, "5001", "V00002", Date.Today, "W", 200D)
+        Scalar(vl_Insert, "OLD1", "V00002", Date.Today.AddYears(-1), "C", 50D)
+        Dim vl_Shown As New List(Of String)
+        Harness.OnForm(Of RptApPayment)(Sub(f)
+                                            Harness.ClickButton(f, "Build")
+                                            f.Close()
+                                        End Sub)
+        Harness.OnForm(Of PrintApPayments)(Sub(f)
+                                               Harness.WaitUntil(Function() f.ReportViewer1.ReportData IsNot Nothing, 20)
+                                               For Each vl_Row As DataRow In f.ReportViewer1.ReportData.Tables("GeneralDataSet_apRegister").Rows
+                                                   vl_Shown.Add(Trim(vl_Row("c_cashid")) & " " & CDec(vl_Row("c_balance")).ToString("0.00"))
+                                               Next
+                                               f.Close()
+                                           End Sub)
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptApPayment
+                            m_Rpt.ReceiveVars("A")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub)
+        vl_Shown.Sort()
+        Assert.Equal({"0000001001 -500.00", "5001 -200.00"}, vl_Shown.ToArray())
+    End Sub
+
 End Class
