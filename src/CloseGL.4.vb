@@ -19,14 +19,15 @@ Partial Public Class CloseGL
     ''' </summary>
     Private Sub SetDates()
 
-        m_From_DateTimePicker.Text = C_lastcloseTextBox.Text
+        ' Value, not Text: Mono's DateTimePicker parses Text only in its own display format.
+        m_From_DateTimePicker.Value = CDate(C_lastcloseTextBox.Text)
 
         Dim vNextPeriod As String
         Dim vSavePeriod As String
 
         ' Starts the range on the day after the last close, and To starts on that same day.
         m_From_DateTimePicker.Value = m_From_DateTimePicker.Value.AddDays(1.0)
-        m_To_DateTimePicker.Text = CStr(m_From_DateTimePicker.Value)
+        m_To_DateTimePicker.Value = CDate(CStr(m_From_DateTimePicker.Value))
         vSavePeriod = Main.f_ReturnPeriodNSD(m_To_DateTimePicker.Value)
 
         vNextPeriod = Main.f_ReturnPeriodNSD(m_To_DateTimePicker.Value)

@@ -769,6 +769,8 @@ Partial Class CloseGL
         'C_periodbalTextBox
         '
         Me.C_periodbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsBindingSource, "c_periodbal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        ' Amount displays (this, C_balance, C_debit, C_credit): Mono validates every control on Close and cannot parse their empty text back, which kept the form from closing.
+        Me.C_periodbalTextBox.CausesValidation = False
         Me.C_periodbalTextBox.Location = New System.Drawing.Point(759, 78)
         Me.C_periodbalTextBox.Name = "C_periodbalTextBox"
         Me.C_periodbalTextBox.ReadOnly = True
@@ -780,6 +782,7 @@ Partial Class CloseGL
         'C_balanceTextBox
         '
         Me.C_balanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsBindingSource, "c_balance", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_balanceTextBox.CausesValidation = False
         Me.C_balanceTextBox.Location = New System.Drawing.Point(622, 78)
         Me.C_balanceTextBox.MaxLength = 14
         Me.C_balanceTextBox.Name = "C_balanceTextBox"
@@ -1003,6 +1006,7 @@ Partial Class CloseGL
         'C_debitTextBox
         '
         Me.C_debitTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsBindingSource, "c_debit", True))
+        Me.C_debitTextBox.CausesValidation = False
         Me.C_debitTextBox.Location = New System.Drawing.Point(395, 78)
         Me.C_debitTextBox.MaxLength = 14
         Me.C_debitTextBox.Name = "C_debitTextBox"
@@ -1015,6 +1019,7 @@ Partial Class CloseGL
         'C_creditTextBox
         '
         Me.C_creditTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsBindingSource, "c_credit", True))
+        Me.C_creditTextBox.CausesValidation = False
         Me.C_creditTextBox.Location = New System.Drawing.Point(509, 78)
         Me.C_creditTextBox.MaxLength = 14
         Me.C_creditTextBox.Name = "C_creditTextBox"
