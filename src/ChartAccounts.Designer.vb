@@ -231,6 +231,8 @@ Partial Class ChartAccounts
         'C_curt13TextBox
         '
         Me.C_curt13TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsBindingSource, "c_curt13", True))
+        ' Hidden box: Mono validates every control on Close and cannot parse its empty text back, which kept the form from closing.
+        Me.C_curt13TextBox.CausesValidation = False
         Me.C_curt13TextBox.Location = New System.Drawing.Point(504, 38)
         Me.C_curt13TextBox.Name = "C_curt13TextBox"
         Me.C_curt13TextBox.ReadOnly = True
