@@ -1,0 +1,335 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Terms
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.CmdCancelEdit = New System.Windows.Forms.Button()
+        Me.TermsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn2 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn3 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn4 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn5 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn6 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.TermsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SystemDataSet = New EvmeRel.SystemDataSet()
+        Me.FormHeader = New System.Windows.Forms.Label()
+        Me.BaseBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdSaveAll = New System.Windows.Forms.ToolStripButton()
+        Me.TermsTableAdapter = New EvmeRel.SystemDataSetTableAdapters.TermsTableAdapter()
+        Me.TableAdapterManager = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
+        CType(Me.TermsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TermsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BaseBindingNavigator.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'CmdCancelEdit
+        '
+        Me.CmdCancelEdit.Location = New System.Drawing.Point(867, 344)
+        Me.CmdCancelEdit.Name = "CmdCancelEdit"
+        Me.CmdCancelEdit.Size = New System.Drawing.Size(75, 23)
+        Me.CmdCancelEdit.TabIndex = 2
+        Me.CmdCancelEdit.Text = "Cancel"
+        Me.CmdCancelEdit.UseVisualStyleBackColor = True
+        '
+        'TermsDataGridView
+        '
+        Me.TermsDataGridView.AutoGenerateColumns = False
+        Me.TermsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.TermsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewCheckBoxColumn3, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewCheckBoxColumn5, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewCheckBoxColumn6})
+        Me.TermsDataGridView.DataSource = Me.TermsBindingSource
+        Me.TermsDataGridView.Location = New System.Drawing.Point(5, 36)
+        Me.TermsDataGridView.MultiSelect = False
+        Me.TermsDataGridView.Name = "TermsDataGridView"
+        Me.TermsDataGridView.RowHeadersWidth = 20
+        Me.TermsDataGridView.Size = New System.Drawing.Size(940, 300)
+        Me.TermsDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "c_keyid"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Key"
+        Me.DataGridViewTextBoxColumn1.MaxInputLength = 6
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.Width = 50
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "c_codeid"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Code"
+        Me.DataGridViewTextBoxColumn2.MaxInputLength = 3
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.Width = 45
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "c_typeid"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Type"
+        Me.DataGridViewTextBoxColumn3.MaxInputLength = 2
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.Width = 40
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "c_level"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Level"
+        Me.DataGridViewTextBoxColumn4.MaxInputLength = 1
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.Width = 40
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "c_selname"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn5.MaxInputLength = 55
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.Width = 200
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "c_netdays"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Net Days"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.Width = 55
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "c_cashdays"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "Disc Days"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.Width = 55
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "c_cashdisc"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Disc %"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.Width = 55
+        '
+        'DataGridViewCheckBoxColumn1
+        '
+        Me.DataGridViewCheckBoxColumn1.DataPropertyName = "c_iscashdisc"
+        Me.DataGridViewCheckBoxColumn1.HeaderText = "Cash Disc"
+        Me.DataGridViewCheckBoxColumn1.Name = "DataGridViewCheckBoxColumn1"
+        Me.DataGridViewCheckBoxColumn1.Width = 55
+        '
+        'DataGridViewCheckBoxColumn2
+        '
+        Me.DataGridViewCheckBoxColumn2.DataPropertyName = "c_isbillon"
+        Me.DataGridViewCheckBoxColumn2.HeaderText = "Bill"
+        Me.DataGridViewCheckBoxColumn2.Name = "DataGridViewCheckBoxColumn2"
+        Me.DataGridViewCheckBoxColumn2.Width = 40
+        '
+        'DataGridViewCheckBoxColumn3
+        '
+        Me.DataGridViewCheckBoxColumn3.DataPropertyName = "c_iscardon"
+        Me.DataGridViewCheckBoxColumn3.HeaderText = "Card"
+        Me.DataGridViewCheckBoxColumn3.Name = "DataGridViewCheckBoxColumn3"
+        Me.DataGridViewCheckBoxColumn3.Width = 40
+        '
+        'DataGridViewCheckBoxColumn4
+        '
+        Me.DataGridViewCheckBoxColumn4.DataPropertyName = "c_ispasswordon"
+        Me.DataGridViewCheckBoxColumn4.HeaderText = "Password"
+        Me.DataGridViewCheckBoxColumn4.Name = "DataGridViewCheckBoxColumn4"
+        Me.DataGridViewCheckBoxColumn4.Width = 55
+        '
+        'DataGridViewCheckBoxColumn5
+        '
+        Me.DataGridViewCheckBoxColumn5.DataPropertyName = "c_isfeeon"
+        Me.DataGridViewCheckBoxColumn5.HeaderText = "Fee"
+        Me.DataGridViewCheckBoxColumn5.Name = "DataGridViewCheckBoxColumn5"
+        Me.DataGridViewCheckBoxColumn5.Width = 40
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "c_feerate"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Fee Rate"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.Width = 55
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "c_flatfee"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "Flat Fee"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.Width = 55
+        '
+        'DataGridViewCheckBoxColumn6
+        '
+        Me.DataGridViewCheckBoxColumn6.DataPropertyName = "c_active"
+        Me.DataGridViewCheckBoxColumn6.HeaderText = "Active"
+        Me.DataGridViewCheckBoxColumn6.Name = "DataGridViewCheckBoxColumn6"
+        Me.DataGridViewCheckBoxColumn6.Width = 50
+        '
+        'TermsBindingSource
+        '
+        Me.TermsBindingSource.DataMember = "Terms"
+        Me.TermsBindingSource.DataSource = Me.SystemDataSet
+        '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FormHeader
+        '
+        Me.FormHeader.AutoSize = True
+        Me.FormHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormHeader.Location = New System.Drawing.Point(12, 9)
+        Me.FormHeader.Name = "FormHeader"
+        Me.FormHeader.Size = New System.Drawing.Size(143, 16)
+        Me.FormHeader.TabIndex = 31
+        Me.FormHeader.Text = "Terms"
+        '
+        'BaseBindingNavigator
+        '
+        Me.BaseBindingNavigator.AddNewItem = Nothing
+        Me.BaseBindingNavigator.BindingSource = Me.TermsBindingSource
+        Me.BaseBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.BaseBindingNavigator.DeleteItem = Nothing
+        Me.BaseBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
+        Me.BaseBindingNavigator.MoveFirstItem = Nothing
+        Me.BaseBindingNavigator.MoveLastItem = Nothing
+        Me.BaseBindingNavigator.MoveNextItem = Nothing
+        Me.BaseBindingNavigator.MovePreviousItem = Nothing
+        Me.BaseBindingNavigator.Name = "BaseBindingNavigator"
+        Me.BaseBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BaseBindingNavigator.Size = New System.Drawing.Size(952, 25)
+        Me.BaseBindingNavigator.TabIndex = 32
+        Me.BaseBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdSaveAll
+        '
+        Me.CmdSaveAll.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdSaveAll.Name = "CmdSaveAll"
+        Me.CmdSaveAll.Size = New System.Drawing.Size(52, 22)
+        Me.CmdSaveAll.Text = "Save All"
+        Me.CmdSaveAll.ToolTipText = "Save all changes back to Data Store"
+        '
+        'TermsTableAdapter
+        '
+        Me.TermsTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.TermsTableAdapter = Me.TermsTableAdapter
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.SystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'Terms
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(952, 400)
+        Me.Controls.Add(Me.BaseBindingNavigator)
+        Me.Controls.Add(Me.FormHeader)
+        Me.Controls.Add(Me.CmdCancelEdit)
+        Me.Controls.Add(Me.TermsDataGridView)
+        Me.MaximizeBox = False
+        Me.Name = "Terms"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "System LookUp Tables"
+        CType(Me.TermsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TermsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BaseBindingNavigator.ResumeLayout(False)
+        Me.BaseBindingNavigator.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SystemDataSet As SystemDataSet
+    Friend WithEvents TermsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TermsTableAdapter As SystemDataSetTableAdapters.TermsTableAdapter
+    Friend WithEvents TableAdapterManager As SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents TermsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn2 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn3 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn4 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn5 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn6 As System.Windows.Forms.DataGridViewCheckBoxColumn
+End Class

@@ -1,0 +1,286 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UsersForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.CmdCancelEdit = New System.Windows.Forms.Button()
+        Me.CmdWareOptions = New System.Windows.Forms.Button()
+        Me.UsersDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn2 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.UsersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SystemDataSet = New EvmeRel.SystemDataSet()
+        Me.FormHeader = New System.Windows.Forms.Label()
+        Me.BaseBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdSaveAll = New System.Windows.Forms.ToolStripButton()
+        Me.UsersTableAdapter = New EvmeRel.SystemDataSetTableAdapters.UsersTableAdapter()
+        Me.TableAdapterManager = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
+        CType(Me.UsersDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.UsersBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BaseBindingNavigator.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'CmdCancelEdit
+        '
+        Me.CmdCancelEdit.Location = New System.Drawing.Point(867, 344)
+        Me.CmdCancelEdit.Name = "CmdCancelEdit"
+        Me.CmdCancelEdit.Size = New System.Drawing.Size(75, 23)
+        Me.CmdCancelEdit.TabIndex = 2
+        Me.CmdCancelEdit.Text = "Cancel"
+        Me.CmdCancelEdit.UseVisualStyleBackColor = True
+        '
+        'CmdWareOptions
+        '
+        Me.CmdWareOptions.Location = New System.Drawing.Point(8, 344)
+        Me.CmdWareOptions.Name = "CmdWareOptions"
+        Me.CmdWareOptions.Size = New System.Drawing.Size(120, 23)
+        Me.CmdWareOptions.TabIndex = 3
+        Me.CmdWareOptions.Text = "Warehouse Access"
+        Me.CmdWareOptions.UseVisualStyleBackColor = True
+        '
+        'UsersDataGridView
+        '
+        Me.UsersDataGridView.AutoGenerateColumns = False
+        Me.UsersDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.UsersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewTextBoxColumn7})
+        Me.UsersDataGridView.DataSource = Me.UsersBindingSource
+        Me.UsersDataGridView.Location = New System.Drawing.Point(5, 36)
+        Me.UsersDataGridView.MultiSelect = False
+        Me.UsersDataGridView.Name = "UsersDataGridView"
+        Me.UsersDataGridView.RowHeadersWidth = 20
+        Me.UsersDataGridView.Size = New System.Drawing.Size(940, 300)
+        Me.UsersDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "c_userid"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "User ID"
+        Me.DataGridViewTextBoxColumn1.MaxInputLength = 3
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.Width = 50
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "c_username"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "User Name"
+        Me.DataGridViewTextBoxColumn2.MaxInputLength = 25
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.Width = 110
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "c_password"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Password"
+        Me.DataGridViewTextBoxColumn3.MaxInputLength = 25
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.Width = 90
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "c_fullname"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Full Name"
+        Me.DataGridViewTextBoxColumn4.MaxInputLength = 50
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.Width = 140
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "c_selname"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Display Name"
+        Me.DataGridViewTextBoxColumn5.MaxInputLength = 50
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.Width = 140
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "c_usergroup"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Group"
+        Me.DataGridViewTextBoxColumn6.MaxInputLength = 50
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.Width = 120
+        '
+        'DataGridViewCheckBoxColumn1
+        '
+        Me.DataGridViewCheckBoxColumn1.DataPropertyName = "c_active"
+        Me.DataGridViewCheckBoxColumn1.HeaderText = "Active"
+        Me.DataGridViewCheckBoxColumn1.Name = "DataGridViewCheckBoxColumn1"
+        Me.DataGridViewCheckBoxColumn1.Width = 50
+        '
+        'DataGridViewCheckBoxColumn2
+        '
+        Me.DataGridViewCheckBoxColumn2.DataPropertyName = "c_allowchg"
+        Me.DataGridViewCheckBoxColumn2.HeaderText = "May Change"
+        Me.DataGridViewCheckBoxColumn2.Name = "DataGridViewCheckBoxColumn2"
+        Me.DataGridViewCheckBoxColumn2.Width = 60
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "c_emailadr"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "E-Mail"
+        Me.DataGridViewTextBoxColumn7.MaxInputLength = 75
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        Me.DataGridViewTextBoxColumn7.Width = 150
+        '
+        'UsersBindingSource
+        '
+        Me.UsersBindingSource.DataMember = "Users"
+        Me.UsersBindingSource.DataSource = Me.SystemDataSet
+        '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FormHeader
+        '
+        Me.FormHeader.AutoSize = True
+        Me.FormHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormHeader.Location = New System.Drawing.Point(12, 9)
+        Me.FormHeader.Name = "FormHeader"
+        Me.FormHeader.Size = New System.Drawing.Size(143, 16)
+        Me.FormHeader.TabIndex = 31
+        Me.FormHeader.Text = "Users"
+        '
+        'BaseBindingNavigator
+        '
+        Me.BaseBindingNavigator.AddNewItem = Nothing
+        Me.BaseBindingNavigator.BindingSource = Me.UsersBindingSource
+        Me.BaseBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.BaseBindingNavigator.DeleteItem = Nothing
+        Me.BaseBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
+        Me.BaseBindingNavigator.MoveFirstItem = Nothing
+        Me.BaseBindingNavigator.MoveLastItem = Nothing
+        Me.BaseBindingNavigator.MoveNextItem = Nothing
+        Me.BaseBindingNavigator.MovePreviousItem = Nothing
+        Me.BaseBindingNavigator.Name = "BaseBindingNavigator"
+        Me.BaseBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BaseBindingNavigator.Size = New System.Drawing.Size(952, 25)
+        Me.BaseBindingNavigator.TabIndex = 32
+        Me.BaseBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdSaveAll
+        '
+        Me.CmdSaveAll.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdSaveAll.Name = "CmdSaveAll"
+        Me.CmdSaveAll.Size = New System.Drawing.Size(52, 22)
+        Me.CmdSaveAll.Text = "Save All"
+        Me.CmdSaveAll.ToolTipText = "Save all changes back to Data Store"
+        '
+        'UsersTableAdapter
+        '
+        Me.UsersTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.UsersTableAdapter = Me.UsersTableAdapter
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.SystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'UsersForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(952, 400)
+        Me.Controls.Add(Me.BaseBindingNavigator)
+        Me.Controls.Add(Me.FormHeader)
+        Me.Controls.Add(Me.CmdWareOptions)
+        Me.Controls.Add(Me.CmdCancelEdit)
+        Me.Controls.Add(Me.UsersDataGridView)
+        Me.MaximizeBox = False
+        Me.Name = "UsersForm"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "System Security"
+        CType(Me.UsersDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.UsersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BaseBindingNavigator.ResumeLayout(False)
+        Me.BaseBindingNavigator.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents CmdWareOptions As System.Windows.Forms.Button
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SystemDataSet As SystemDataSet
+    Friend WithEvents UsersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UsersTableAdapter As SystemDataSetTableAdapters.UsersTableAdapter
+    Friend WithEvents TableAdapterManager As SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents UsersDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn2 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
