@@ -56,6 +56,8 @@ Partial Class SetDefPrinters
         '
         'SysMiscDataGridView
         '
+        Me.SysMiscDataGridView.AllowUserToAddRows = False
+        Me.SysMiscDataGridView.AllowUserToDeleteRows = False
         Me.SysMiscDataGridView.AutoGenerateColumns = False
         Me.SysMiscDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SysMiscDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})

@@ -39,6 +39,8 @@ Partial Class States
         Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
         Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
         Me.CmdSaveAll = New System.Windows.Forms.ToolStripButton()
         Me.LookUp2TableAdapter = New EvmeRel.SystemDataSetTableAdapters.LookUp2TableAdapter()
         Me.TableAdapterManager = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
@@ -60,6 +62,8 @@ Partial Class States
         '
         'LookUp2DataGridView
         '
+        Me.LookUp2DataGridView.AllowUserToAddRows = False
+        Me.LookUp2DataGridView.AllowUserToDeleteRows = False
         Me.LookUp2DataGridView.AutoGenerateColumns = False
         Me.LookUp2DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LookUp2DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewCheckBoxColumn1})
@@ -140,12 +144,12 @@ Partial Class States
         '
         'BaseBindingNavigator
         '
-        Me.BaseBindingNavigator.AddNewItem = Nothing
+        Me.BaseBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.BaseBindingNavigator.BindingSource = Me.LookUp2BindingSource
         Me.BaseBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.BaseBindingNavigator.DeleteItem = Nothing
+        Me.BaseBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.BaseBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
+        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
         Me.BaseBindingNavigator.MoveFirstItem = Nothing
         Me.BaseBindingNavigator.MoveLastItem = Nothing
         Me.BaseBindingNavigator.MoveNextItem = Nothing
@@ -181,6 +185,20 @@ Partial Class States
         '
         Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
         Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(52, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(52, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
         '
         'CmdSaveAll
         '
@@ -230,6 +248,8 @@ Partial Class States
     Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
     Friend WithEvents SystemDataSet As SystemDataSet
     Friend WithEvents LookUp2BindingSource As System.Windows.Forms.BindingSource

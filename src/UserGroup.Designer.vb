@@ -37,6 +37,8 @@ Partial Class UserGroup
         Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
         Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
         Me.CmdSaveAll = New System.Windows.Forms.ToolStripButton()
         Me.UserGroupsTableAdapter = New EvmeRel.SystemDataSetTableAdapters.UserGroupsTableAdapter()
         Me.TableAdapterManager = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
@@ -67,6 +69,8 @@ Partial Class UserGroup
         '
         'UserGroupsDataGridView
         '
+        Me.UserGroupsDataGridView.AllowUserToAddRows = False
+        Me.UserGroupsDataGridView.AllowUserToDeleteRows = False
         Me.UserGroupsDataGridView.AutoGenerateColumns = False
         Me.UserGroupsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.UserGroupsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn2})
@@ -123,12 +127,12 @@ Partial Class UserGroup
         '
         'BaseBindingNavigator
         '
-        Me.BaseBindingNavigator.AddNewItem = Nothing
+        Me.BaseBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.BaseBindingNavigator.BindingSource = Me.UserGroupsBindingSource
         Me.BaseBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.BaseBindingNavigator.DeleteItem = Nothing
+        Me.BaseBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.BaseBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
+        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
         Me.BaseBindingNavigator.MoveFirstItem = Nothing
         Me.BaseBindingNavigator.MoveLastItem = Nothing
         Me.BaseBindingNavigator.MoveNextItem = Nothing
@@ -164,6 +168,20 @@ Partial Class UserGroup
         '
         Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
         Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(52, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(52, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
         '
         'CmdSaveAll
         '
@@ -215,6 +233,8 @@ Partial Class UserGroup
     Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
     Friend WithEvents SystemDataSet As SystemDataSet
     Friend WithEvents UserGroupsBindingSource As System.Windows.Forms.BindingSource

@@ -41,6 +41,8 @@ Partial Class ZipCode
         Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
         Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
         Me.CmdSaveAll = New System.Windows.Forms.ToolStripButton()
         Me.ZipcodeTableAdapter = New EvmeRel.SystemDataSetTableAdapters.ZipcodeTableAdapter()
         Me.TableAdapterManager = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
@@ -62,6 +64,8 @@ Partial Class ZipCode
         '
         'ZipcodeDataGridView
         '
+        Me.ZipcodeDataGridView.AllowUserToAddRows = False
+        Me.ZipcodeDataGridView.AllowUserToDeleteRows = False
         Me.ZipcodeDataGridView.AutoGenerateColumns = False
         Me.ZipcodeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ZipcodeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewCheckBoxColumn1})
@@ -158,12 +162,12 @@ Partial Class ZipCode
         '
         'BaseBindingNavigator
         '
-        Me.BaseBindingNavigator.AddNewItem = Nothing
+        Me.BaseBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.BaseBindingNavigator.BindingSource = Me.ZipcodeBindingSource
         Me.BaseBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.BaseBindingNavigator.DeleteItem = Nothing
+        Me.BaseBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.BaseBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
+        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.CmdSaveAll, Me.BindingNavigatorSeparator1})
         Me.BaseBindingNavigator.MoveFirstItem = Nothing
         Me.BaseBindingNavigator.MoveLastItem = Nothing
         Me.BaseBindingNavigator.MoveNextItem = Nothing
@@ -199,6 +203,20 @@ Partial Class ZipCode
         '
         Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
         Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(52, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(52, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
         '
         'CmdSaveAll
         '
@@ -248,6 +266,8 @@ Partial Class ZipCode
     Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
     Friend WithEvents SystemDataSet As SystemDataSet
     Friend WithEvents ZipcodeBindingSource As System.Windows.Forms.BindingSource
