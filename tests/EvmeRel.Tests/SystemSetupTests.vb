@@ -18,6 +18,16 @@ Public Class SystemSetupTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The navigator's Add new, then the user clicks into the new (last) row: Mono's grid moves the
+    ''' position back to the first row when a row is added.
+    ''' </summary>
+    Private Shared Function AddGridRow(ByVal addNew As ToolStripButton, ByVal bs As BindingSource) As DataRowView
+        addNew.PerformClick()
+        bs.Position = bs.Count - 1
+        Return CType(bs.Current, DataRowView)
+    End Function
+
     ''' <summary>What a user types into the grid's new row: the binding source's new row, left for Save All to commit.</summary>
     Private Shared Sub NewGridRow(ByVal bs As BindingSource, ByVal ParamArray values() As Object)
         Dim vl_Row As DataRowView = CType(bs.AddNew(), DataRowView)
@@ -111,5 +121,114 @@ Public Class SystemSetupTests
         Dim vl_Mine = ds.SysMisc.Where(Function(r) Trim(r.c_typekeyid) = "001").OrderBy(Function(r) r.c_typesubid).ToList()
         Assert.Equal("01,02,03,04", String.Join(",", vl_Mine.Select(Function(r) Trim(r.c_typesubid))))
         Assert.Equal("LaserJet", Trim(vl_Mine(1).c_miscchr100))
+    End Sub
+
+    ''' <summary>A user's click in a grid cell's content (a check box column): the grid raises CellContentClick.</summary>
+    Private Shared Sub ClickCell(ByVal grid As DataGridView)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+    End Sub
+
+    <Fact>
+    Public Sub NewUserWithGroupLogsOnAtTheNextStartAndSeesOnlyTheMenuItemsTheGroupAllows()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        ' the menu options the group editor lists (data of this test)
+        Dim vl_Options As New SystemDataSet
+        For n As Short = 1 To 110
+            vl_Options.MnuOptions.AddMnuOptionsRow(n, "Option " & n, "", False)
+        Next
+        Call New MnuOptionsTableAdapter().Update(vl_Options.MnuOptions)
+
+        ' System > Security > User Groups: group 002 may use everything but options 4 (warehouse setup) and 5 (misc lookup)
+        Harness.OnForm(Of UserGroup)(Sub(f)
+                                         Dim vl_Row As DataRowView = AddGridRow(f.BindingNavigatorAddNewItem, f.UserGroupsBindingSource)
+                                         vl_Row("c_usergroupid") = "002"
+                                         vl_Row("c_active") = True
+                                         f.CmdMenuOptions.PerformClick()
+                                         f.CmdSaveAll.PerformClick()
+                                         f.CmdCancelEdit.PerformClick()
+                                     End Sub)
+        Harness.OnForm(Of MnuOptions)(Sub(f)
+                                          Assert.Equal("002", f.SetHeader.Text)
+                                          For Each r As SystemDataSet.MnuOptionsRow In f.SystemDataSet.MnuOptions
+                                              Assert.False(r.c_selected, "menu option " & r.c_storeid & " of " & DeclareSystemVar.v_PassVarC(0))
+                                              r.c_selected = r.c_storeid <> 4 And r.c_storeid <> 5
+                                          Next
+                                          ClickCell(f.MnuOptionsDataGridView)
+                                          f.CmdApply.PerformClick()
+                                      End Sub)
+        Harness.Answer("Yes")
+        Harness.Run(Sub() OpenModal(New UserGroup))
+
+        ' System > Security > Users: user 002 of group 002, allowed into warehouse 001
+        Harness.OnForm(Of UsersForm)(Sub(f)
+                                         Dim vl_Row As DataRowView = AddGridRow(f.BindingNavigatorAddNewItem, f.UsersBindingSource)
+                                         vl_Row("c_userid") = "002"
+                                         vl_Row("c_username") = "Clerk"
+                                         vl_Row("c_password") = "clerk2"
+                                         vl_Row("c_fullname") = "Counter Clerk"
+                                         vl_Row("c_selname") = "002 Counter Clerk"
+                                         vl_Row("c_usergroup") = "002 Clerks"
+                                         vl_Row("c_active") = True
+                                         vl_Row("c_allowchg") = False
+                                         f.CmdWareOptions.PerformClick()
+                                         f.CmdSaveAll.PerformClick()
+                                         f.CmdCancelEdit.PerformClick()
+                                     End Sub)
+        Harness.OnForm(Of WareOptions)(Sub(f)
+                                           For Each r As SystemDataSet.WarehouseRow In f.SystemDataSet.Warehouse
+                                               Assert.False(r.c_active, "warehouse " & r.c_sysid)
+                                               r.c_active = True
+                                           Next
+                                           ClickCell(f.WarehouseDataGridView)
+                                           f.CmdApply.PerformClick()
+                                       End Sub)
+        Harness.Answer("Yes")
+        Harness.Run(Sub() OpenModal(New UsersForm))
+
+        Dim ds As New SystemDataSet
+        Call New UserGroupsTableAdapter().Fill(ds.UserGroups)
+        Dim vl_Group As String = Trim(ds.UserGroups.First(Function(r) Trim(r.c_usergroupid) = "002").c_options)
+        Assert.Equal("YYYNNYY", Mid(vl_Group, 1, 7))
+        Assert.Equal(250, vl_Group.Length)
+        Call New UsersTableAdapter().FillByUserID(ds.Users, "002")
+        Assert.Equal("Y", Mid(Trim(ds.Users(0).c_warehouse), 1, 1))
+        Assert.Equal("N", Trim(ds.Users(0).c_logon))
+
+        ' the next start: trial, EULA, seat, logon as the new user, warehouse, main menu
+        Harness.OnForm(Of SysStartUp)(Sub(f)
+                                          Harness.WaitUntil(Function() f.CmdContinue.Enabled)
+                                          f.CmdContinue.PerformClick()
+                                      End Sub)
+        Harness.OnForm(Of EULA)(Sub(f)
+                                    ClickCheck(f.iAgreeCheck)
+                                    f.CmdApply.PerformClick()
+                                End Sub)
+        Harness.OnForm(Of AssignLic)(Sub(f) f.CmdApply.PerformClick())
+        Harness.OnForm(Of SysLogon)(Sub(f)
+                                        f.C_usernameTextBox.Text = "Clerk"
+                                        f.C_passwordTextBox.Text = "clerk2"
+                                        f.CmdApply.PerformClick()
+                                    End Sub)
+        Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
+        Dim vl_Info As String = Nothing
+        Dim vl_Enabled As New Dictionary(Of String, Boolean)
+        Harness.Run(Sub()
+                        Dim m As New MainMenu
+                        m.Show()
+                        vl_Info = m.MainInfo.Text
+                        vl_Enabled("UserGroups") = m.MunSysSecurityUserGroups.Enabled
+                        vl_Enabled("Users") = m.MunSysSecurityUsers.Enabled
+                        vl_Enabled("Warehouse") = m.MunSysWarehouse.Enabled
+                        vl_Enabled("LookUpMisc") = m.MunSysLookUpMisc1.Enabled
+                        vl_Enabled("LookUpTerr") = m.MunSysLookUpTerr.Enabled
+                        m.Close()
+                    End Sub, 60)
+        Assert.Contains("002 Counter Clerk", vl_Info)
+        Assert.True(vl_Enabled("UserGroups"))
+        Assert.True(vl_Enabled("Users"))
+        Assert.False(vl_Enabled("Warehouse"))
+        Assert.False(vl_Enabled("LookUpMisc"))
+        Assert.True(vl_Enabled("LookUpTerr"))
     End Sub
 End Class
