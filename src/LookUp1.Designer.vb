@@ -117,7 +117,6 @@ Partial Class LookUp1
         '
         Me.LookUp1BindingSource.DataMember = "LookUp1"
         Me.LookUp1BindingSource.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSource.Sort = "c_typeid, c_selname"
         '
         'SystemDataSet
         '

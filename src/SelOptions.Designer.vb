@@ -135,7 +135,6 @@ Partial Class SelOptions
         '
         Me.SelOptionsBindingSource.DataMember = "SelOptions"
         Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSource.Sort = "c_typeid, c_selname"
         '
         'SystemDataSet
         '

@@ -28,12 +28,14 @@ Public Class SystemSetupTests
         Return CType(bs.Current, DataRowView)
     End Function
 
-    ''' <summary>What a user types into the grid's new row: the binding source's new row, left for Save All to commit.</summary>
-    Private Shared Sub NewGridRow(ByVal bs As BindingSource, ByVal ParamArray values() As Object)
-        Dim vl_Row As DataRowView = CType(bs.AddNew(), DataRowView)
-        For i As Integer = 0 To values.Length - 1 Step 2
-            vl_Row(CStr(values(i))) = values(i + 1)
-        Next
+    ''' <summary>
+    ''' Closes Warehouse Setup without validating: under Mono the bound boxes refuse validation (and
+    ''' so cancel Close), and the last-close-date box, which has the focus, shows its note on each try.
+    ''' </summary>
+    Private Shared Sub CloseWarehouse(ByVal f As Warehouse)
+        f.C_lstcldateDateTimePicker.CausesValidation = False
+        AddHandler f.FormClosing, Sub(s, e) e.Cancel = False
+        f.Close()
     End Sub
 
     Private Shared Function Trimmed(ByVal value As Object) As String
@@ -52,12 +54,7 @@ Public Class SystemSetupTests
                                          f.C_companyTextBox.DataBindings("Text").WriteValue()
                                          f.CmdApply.PerformClick()
                                          f.CmdSaveAll.PerformClick()
-                                         ' after the refill Mono's bindings refuse to validate the emptied boxes and so
-                                         ' cancel Close; the last-close-date box, which has the focus, shows its note on
-                                         ' each try: the window is closed without validating
-                                         f.C_lstcldateDateTimePicker.CausesValidation = False
-                                         AddHandler f.FormClosing, Sub(s, e) e.Cancel = False
-                                         f.Close()
+                                         CloseWarehouse(f)
                                      End Sub)
         Harness.Answer("Yes")
         Harness.Answer("OK")
@@ -230,5 +227,107 @@ Public Class SystemSetupTests
         Assert.False(vl_Enabled("Warehouse"))
         Assert.False(vl_Enabled("LookUpMisc"))
         Assert.True(vl_Enabled("LookUpTerr"))
+    End Sub
+
+    ''' <summary>Through a table screen as its menu item opens it: Add new, the row's fields, Save All (Yes), Cancel.</summary>
+    Private Shared Sub AddThroughScreen(Of T As Form)(ByVal create As Func(Of T), ByVal bs As Func(Of T, BindingSource), ByVal ParamArray values() As Object)
+        AddThroughScreen(create, bs, 0, values)
+    End Sub
+
+    ''' <summary>The same, when the save answers with okAnswers messages.</summary>
+    Private Shared Sub AddThroughScreen(Of T As Form)(ByVal create As Func(Of T), ByVal bs As Func(Of T, BindingSource), ByVal okAnswers As Integer, ByVal ParamArray values() As Object)
+        Harness.OnForm(Of T)(Sub(f)
+                                 Dim vl_Row As DataRowView = AddGridRow(CType(f.Controls.OfType(Of BindingNavigator)().First().AddNewItem, ToolStripButton), bs(f))
+                                 For i As Integer = 0 To values.Length - 1 Step 2
+                                     vl_Row(CStr(values(i))) = values(i + 1)
+                                 Next
+                                 CType(f.Controls.OfType(Of BindingNavigator)().First().Items("CmdSaveAll"), ToolStripButton).PerformClick()
+                                 f.Close()
+                             End Sub)
+        Harness.Answer("Yes")
+        For i As Integer = 1 To okAnswers
+            Harness.Answer("OK")
+        Next
+        Harness.Run(Sub() OpenModal(create()))
+    End Sub
+
+    Private Shared Function Stored(ByVal table As DataTable, ByVal keyColumn As String, ByVal key As String, ByVal column As String) As String
+        Dim vl_Row As DataRow = table.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Trim(CStr(r(keyColumn))) = key)
+        If vl_Row Is Nothing Then Return Nothing
+        Return Trimmed(vl_Row(column))
+    End Function
+
+    <Fact>
+    Public Sub EachLookupTableGetsARowThatTheScreensUsingItOffer()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddThroughScreen(Function() New SelOptions, Function(f) f.SelOptionsBindingSource,
+                         "c_keyid", "02001", "c_typeid", "02", "c_codeid", "001", "c_level", "2", "c_selname", "Canada", "c_active", True)
+        AddThroughScreen(Function() New LookUp1, Function(f) f.LookUp1BindingSource,
+                         "c_keyid", "03001", "c_typeid", "03", "c_level", "2", "c_selname", "Truck", "c_active", True)
+        AddThroughScreen(Function() New LookUp2, Function(f) f.LookUp2BindingSource,
+                         "c_keyid", "03T01", "c_typeid", "03", "c_codeid", "T01", "c_level", "2", "c_selname", "North", "c_salesman", "Pat", "c_active", True)
+        AddThroughScreen(Function() New LookUp3, Function(f) f.LookUp2BindingSource,
+                         "c_keyid", "04R01", "c_typeid", "04", "c_codeid5", "R0001", "c_level", "2", "c_selname", "Route One", "c_active", True)
+        AddThroughScreen(Function() New States, Function(f) f.LookUp2BindingSource,
+                         "c_keyid", "ST001", "c_codeid", "OH", "c_typeid", "06", "c_level", "2", "c_selname", "Ohio", "c_active", True)
+        AddThroughScreen(Function() New Terms, Function(f) f.TermsBindingSource,
+                         "c_keyid", "01N30", "c_codeid", "N30", "c_typeid", "01", "c_level", "2", "c_selname", "N30 Net 30 Days", "c_netdays", 30, "c_active", True)
+        AddThroughScreen(Function() New ZipCode, Function(f) f.ZipcodeBindingSource,
+                         "c_zipcode", "44101", "c_city", "Cleveland", "c_state", "OH", "c_taxcode", "T01", "c_active", True)
+        AddThroughScreen(Function() New TaxCode, Function(f) f.TaxCodesBindingSource,
+                         "c_codeid", "T01", "c_strate", 5.75D, "c_ctrate", 2.25D, "c_cyrate", 0D, "c_active", True)
+
+        Dim ds As New SystemDataSet
+        Call New LookUp1TableAdapter().Fill(ds.LookUp1)
+        Assert.Equal("Truck", Stored(ds.LookUp1, "c_keyid", "03001", "c_selname"))
+        ' the level each LookUp2 screen shows: territories 1, routes 2, states 3 (left out of the period work)
+        Call New LookUp2TableAdapter().FillByLevelID(ds.LookUp2, "1")
+        Assert.Equal("Pat", Stored(ds.LookUp2, "c_keyid", "03T01", "c_salesman"))
+        Call New LookUp2TableAdapter().FillByLevelID(ds.LookUp2, "2")
+        Assert.Equal("R0001", Stored(ds.LookUp2, "c_keyid", "04R01", "c_codeid5"))
+        Call New LookUp2TableAdapter().FillByNotStates(ds.LookUp2, "3")
+        Assert.Null(Stored(ds.LookUp2, "c_keyid", "ST001", "c_selname"))
+        Call New LookUp2TableAdapter().FillByLevelID(ds.LookUp2, "3")
+        Assert.Equal("Ohio", Stored(ds.LookUp2, "c_keyid", "ST001", "c_selname"))
+        Call New TermsTableAdapter().Fill(ds.Terms)
+        Assert.Equal("30", Stored(ds.Terms, "c_keyid", "01N30", "c_netdays"))
+        Call New ZipcodeTableAdapter().Fill(ds.Zipcode)
+        Assert.Equal("Cleveland", Stored(ds.Zipcode, "c_zipcode", "44101", "c_city"))
+        Call New TaxCodesTableAdapter().Fill(ds.TaxCodes)
+        Assert.Equal("5.75", CDec(Stored(ds.TaxCodes, "c_codeid", "T01", "c_strate")).ToString("0.00"))
+
+        ' Warehouse Setup offers the new country
+        Dim vl_Countries As New List(Of String)
+        Harness.OnForm(Of Warehouse)(Sub(f)
+                                         For Each r As DataRowView In f.SelOptionsSourceCountry
+                                             vl_Countries.Add(Trim(CStr(r("c_selname"))))
+                                         Next
+                                         CloseWarehouse(f)
+                                     End Sub)
+        Harness.Run(Sub() OpenModal(New Warehouse))
+        Assert.Contains("Canada", vl_Countries)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyOrDuplicateKeyIsRefusedWithTheCodesMessage()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddThroughScreen(Function() New TaxCode, Function(f) f.TaxCodesBindingSource, "c_codeid", "T01", "c_strate", 5D, "c_active", True)
+
+        ' empty key
+        AddThroughScreen(Function() New TaxCode, Function(f) f.TaxCodesBindingSource, 2, "c_strate", 6D, "c_active", True)
+        Assert.Contains(Harness.Messages, Function(m) m.Contains("c_codeid") AndAlso m.Contains("null"))
+        Assert.Contains(Harness.Messages, Function(m) m.StartsWith("All Session changes may have been lost"))
+
+        ' duplicate key
+        AddThroughScreen(Function() New TaxCode, Function(f) f.TaxCodesBindingSource, 2, "c_codeid", "T01", "c_strate", 7D, "c_active", True)
+        Assert.Contains(Harness.Messages, Function(m) m.Contains("T01"))
+        Assert.Contains(Harness.Messages, Function(m) m.StartsWith("All Session changes may have been lost"))
+
+        Dim ds As New SystemDataSet
+        Call New TaxCodesTableAdapter().Fill(ds.TaxCodes)
+        Assert.Equal(1, ds.TaxCodes.Count)
+        Assert.Equal(5D, ds.TaxCodes(0).c_strate)
     End Sub
 End Class
