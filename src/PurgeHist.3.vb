@@ -21,7 +21,7 @@ Partial Public Class PurgeHist
         End If
 
         'Initialize Variable
-        m_PurgeDateTimePicker.Text = Date.Now.AddDays(-1825)
+        m_PurgeDateTimePicker.Value = Date.Now.AddDays(-1825)
 
         m_CheckDel1.CheckState = CheckState.Unchecked
         m_CheckDel2.CheckState = CheckState.Unchecked

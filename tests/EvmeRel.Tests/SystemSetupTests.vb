@@ -330,4 +330,129 @@ Public Class SystemSetupTests
         Assert.Equal(1, ds.TaxCodes.Count)
         Assert.Equal(5D, ds.TaxCodes(0).c_strate)
     End Sub
+
+    <Fact>
+    Public Sub SystemStatusShowsThisDatabasesCounts()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Dim od As New OrdersDataSet
+        For Each o In {New With {.No = "00000001", .Stat = "O", .Amt = 100.5D}, New With {.No = "00000002", .Stat = "O", .Amt = 20D},
+                       New With {.No = "00000003", .Stat = "C", .Amt = 999D}}
+            Dim r = od.Master.NewMasterRow()
+            r.c_invno = o.No
+            r.c_warehouse = "001"
+            r.c_statcode = o.Stat
+            r.c_subtotal = o.Amt
+            od.Master.AddMasterRow(r)
+        Next
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Update(od.Master)
+
+        ' Utility > System Status: modeless, in open-window slot 17
+        Dim vl_Qty, vl_Value As String
+        Dim vl_Users, vl_Warehouses, vl_Seats As Integer
+        Dim vl_Slot As Boolean
+        Harness.Run(Sub()
+                        DeclareSystemVar.v_OpenFormsL(17) = True
+                        Dim frm As New SysStatus
+                        frm.TopLevel = True
+                        frm.Show()
+                        vl_Qty = frm.m_TotOpenQty.Text
+                        vl_Value = frm.m_TotOpenValue.Text
+                        vl_Users = frm.UsersBindingSource.Count
+                        vl_Warehouses = frm.WarehouseBindingSource.Count
+                        vl_Seats = frm.UserLicenseBindingSource.Count
+                        frm.Close()
+                        vl_Slot = DeclareSystemVar.v_OpenFormsL(17)
+                    End Sub)
+        Assert.Equal("2", vl_Qty)
+        Assert.Equal((120.5D).ToString("N2"), vl_Value)
+        Assert.Equal(1, vl_Users)
+        Assert.Equal(1, vl_Warehouses)
+        Assert.Equal(1, vl_Seats)
+        Assert.False(vl_Slot)
+    End Sub
+
+    <Fact>
+    Public Sub PurgeHistoryWithADateRemovesOnlyTheOlderRows()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Dim gd As New GeneralDataSet
+        For Each o In {New With {.Id = "R1", .Dte = #1/15/2018#}, New With {.Id = "R2", .Dte = Date.Today.AddDays(-10)}}
+            Dim r = gd.apRegister.NewapRegisterRow()
+            r.c_cashid = o.Id
+            r.c_vendno = "V00001"
+            r.c_trandate = o.Dte
+            r.c_trantype = "C"
+            r.c_cleared = True
+            r.c_debit = 10D
+            gd.apRegister.AddapRegisterRow(r)
+        Next
+        Call New GeneralDataSetTableAdapters.apRegisterTableAdapter().Update(gd.apRegister)
+
+        ' Utility > Purge History: AP check register, cleared and older than 2020-01-01
+        Harness.OnForm(Of PurgeHist)(Sub(f)
+                                         f.m_PurgeDateTimePicker.Value = #1/1/2020#
+                                         f.m_CheckDel12.CheckState = CheckState.Checked
+                                         f.CmdReset.PerformClick()
+                                         Harness.WaitUntil(Function() f.m_Working.Text = "Done....", 60)
+                                         f.CmdSaveAll.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Harness.Answer("Yes")
+        Harness.Expect(Of GLUpdates)()
+        Harness.Input("na")
+        Harness.Answer("Yes")
+        Harness.Run(Sub() OpenModal(New PurgeHist), 90)
+
+        Call New GeneralDataSetTableAdapters.apRegisterTableAdapter().Fill(gd.apRegister)
+        Assert.Equal("R2", String.Join(",", gd.apRegister.Select(Function(r) Trim(r.c_cashid))))
+    End Sub
+
+    <Fact>
+    Public Sub ClearingOrphansRemovesDetailsWithoutAMaster()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Dim cd As New CustomerDataSet
+        Dim b = cd.Billing.NewBillingRow()
+        b.c_custno = "C00001"
+        cd.Billing.AddBillingRow(b)
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Update(cd.Billing)
+        Dim od As New OrdersDataSet
+        Dim m = od.Master.NewMasterRow()
+        m.c_invno = "00000001"
+        m.c_custno = "C00001"
+        m.c_warehouse = "001"
+        od.Master.AddMasterRow(m)
+        For Each o In {New With {.Id = "D1", .Inv = "00000001"}, New With {.Id = "D2", .Inv = "00000099"}}
+            Dim d = od.Details.NewDetailsRow()
+            d.c_keyid = o.Id
+            d.c_invno = o.Inv
+            od.Details.AddDetailsRow(d)
+        Next
+        Dim ta As New OrdersDataSetTableAdapters.TableAdapterManager With {
+            .MasterTableAdapter = New OrdersDataSetTableAdapters.MasterTableAdapter(),
+            .DetailsTableAdapter = New OrdersDataSetTableAdapters.DetailsTableAdapter()}
+        ta.UpdateAll(od)
+
+        ' Utility > Clear Orphan Records
+        Dim vl_Found As String = Nothing
+        Harness.OnForm(Of OrphonRec)(Sub(f)
+                                         f.CmdReset.PerformClick()
+                                         Harness.WaitUntil(Function() f.m_Working.Text.StartsWith("Done"), 60)
+                                         vl_Found = f.m_Working.Text
+                                         f.CmdSaveAll.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Harness.Answer("Yes")
+        Harness.Expect(Of GLUpdates)()
+        Harness.Input("na")
+        Harness.Answer("Yes")
+        Harness.Run(Sub() OpenModal(New OrphonRec), 90)
+        Assert.Equal("Done.... 1 orphan records found", vl_Found)
+
+        Call New OrdersDataSetTableAdapters.DetailsTableAdapter().Fill(od.Details)
+        Assert.Equal("D1", String.Join(",", od.Details.Select(Function(r) Trim(r.c_keyid))))
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Fill(od.Master)
+        Assert.Equal(1, od.Master.Count)
+    End Sub
 End Class
