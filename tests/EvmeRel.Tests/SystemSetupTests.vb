@@ -455,4 +455,45 @@ Public Class SystemSetupTests
         Call New OrdersDataSetTableAdapters.MasterTableAdapter().Fill(od.Master)
         Assert.Equal(1, od.Master.Count)
     End Sub
+
+    <Fact>
+    Public Sub NewStartupDeletesTheBusinessRecordsAndKeepsTheSystemSetup()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Dim cd As New CustomerDataSet
+        Dim b = cd.Billing.NewBillingRow()
+        b.c_custno = "C00001"
+        cd.Billing.AddBillingRow(b)
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Update(cd.Billing)
+        Dim od As New OrdersDataSet
+        Dim m = od.Master.NewMasterRow()
+        m.c_invno = "00000001"
+        m.c_custno = "C00001"
+        od.Master.AddMasterRow(m)
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Update(od.Master)
+
+        ' Utility > Admin Utility > New Startup: a wrong password first, then the right one
+        Harness.OnForm(Of DelStartUp)(Sub(f)
+                                          f.CmdApply.PerformClick()
+                                          f.CmdApply.PerformClick()
+                                      End Sub)
+        Harness.Expect(Of GLUpdates)()
+        Harness.Input("wrong")
+        Harness.Answer("OK")
+        Harness.Expect(Of GLUpdates)()
+        Harness.Input("na")
+        Harness.Answer("Yes")
+        Harness.Run(Sub() OpenModal(New DelStartUp), 60)
+        Assert.Contains(Harness.Messages, Function(t) t.StartsWith("Invalid Password"))
+
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Fill(cd.Billing)
+        Assert.Equal(0, cd.Billing.Count)
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Fill(od.Master)
+        Assert.Equal(0, od.Master.Count)
+        Dim ds As New SystemDataSet
+        Call New UsersTableAdapter().Fill(ds.Users)
+        Assert.Equal(1, ds.Users.Count)
+        Call New WarehouseTableAdapter().Fill(ds.Warehouse)
+        Assert.Equal(1, ds.Warehouse.Count)
+    End Sub
 End Class
