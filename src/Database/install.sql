@@ -33,6 +33,29 @@ VALUES ('003', 'Call Group C', 'Field C0', 'Field C1', 'Field C2', 'Field C3', '
 INSERT INTO [dbo].[SalesCall] ([c_codeid], [c_descrip], [c_funct0], [c_funct1], [c_funct2], [c_funct3], [c_funct4], [c_funct5], [c_funct6], [c_funct7], [c_funct8], [c_funct9])
 VALUES ('004', 'Call Group D', 'Field D0', 'Field D1', 'Field D2', 'Field D3', 'Field D4', 'Field D5', 'Field D6', 'Field D7', 'Field D8', 'Field D9');
 
+-- SelOptions: the lists Warehouse Setup's combos offer (and its Add sets to their first entry): form styles
+-- (type 01, the names its checks compare) and countries (type 02, the ones the date helpers know).
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('01001', '01', '001', 'Style I', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('01002', '01', '002', 'Style II', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('01003', '01', '003', 'Style III', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('02001', '02', '001', 'United States', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('02002', '02', '002', 'Canada', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('02003', '02', '003', 'Australia', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('02004', '02', '004', 'United Kingdom', '', '2', 1);
+
 -- ===== akSystemDataSet =====
 
 -- SysID 0000 as delivered before the first trial run.

@@ -262,7 +262,7 @@ Public Class SystemSetupTests
         TestDatabase.Fresh()
         Session.LogOn()
         AddThroughScreen(Function() New SelOptions, Function(f) f.SelOptionsBindingSource,
-                         "c_keyid", "02001", "c_typeid", "02", "c_codeid", "001", "c_level", "2", "c_selname", "Canada", "c_active", True)
+                         "c_keyid", "02005", "c_typeid", "02", "c_codeid", "005", "c_level", "2", "c_selname", "Ireland", "c_active", True)
         AddThroughScreen(Function() New LookUp1, Function(f) f.LookUp1BindingSource,
                          "c_keyid", "03001", "c_typeid", "03", "c_level", "2", "c_selname", "Truck", "c_active", True)
         AddThroughScreen(Function() New LookUp2, Function(f) f.LookUp2BindingSource,
@@ -306,7 +306,7 @@ Public Class SystemSetupTests
                                          CloseWarehouse(f)
                                      End Sub)
         Harness.Run(Sub() OpenModal(New Warehouse))
-        Assert.Contains("Canada", vl_Countries)
+        Assert.Contains("Ireland", vl_Countries)
     End Sub
 
     <Fact>
