@@ -56,6 +56,288 @@ VALUES ('02003', '02', '003', 'Australia', '', '2', 1);
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
 VALUES ('02004', '02', '004', 'United Kingdom', '', '2', 1);
 
+-- MnuOptions: the menu access options a user group's option string holds, one Y/N at position c_storeid,
+-- named after the menu items the main menu switches off with them (MainMenu.2.vb SysSetMenu), or after
+-- the screens that read them; User Groups > Menu Options lists them.
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (1, 'User Groups', 'User Groups', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (2, 'Users', 'Users', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (3, 'Catalog', 'Catalog', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (4, 'Warehouse Setup', 'Warehouse Setup', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (5, 'Misc LookUp', 'Misc LookUp', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (6, 'Depart/Terr/Salesman', 'Depart/Terr/Salesman', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (7, 'Route/Location', 'Route/Location', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (8, 'Terms', 'Terms, Widths and Matrix', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (9, 'Zip Codes', 'Zip Codes', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (10, 'State Abbreviations', 'State Abbreviations', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (11, 'Sales Tax Codes', 'Sales Tax Codes', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (12, 'United Inches Chart', 'United Inches Chart, Form Letters Setup', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (13, 'Chop Matrix Chart', 'Chop Matrix Chart', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (14, 'Vendor File', 'Vendor File', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (15, 'Customer File (Global)', 'Customer File (Global), Customer File (Single)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (17, 'Option 17', 'Used by: Payment', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (19, 'Discount Class', 'Discount Class', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (20, 'Global Discounts', 'Global Discounts, Export Discount Structures, Export Billing Accounts, Export ShipTo Accounts', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (21, 'OnSale Discounts', 'OnSale Discounts', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (23, 'System Headers', 'System Headers', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (24, 'Inventory File (Home)', 'Inventory File (Home), Inventory (Single), Inventory File (Global), Quick Inventory (Home), Quick...', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (25, 'Quick Inventory (Home)', 'Quick Inventory (Home)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (26, 'Option 26', 'Used by: Inventory', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (27, 'Option 27', 'Used by: Inventory', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (28, 'Option 28', 'Used by: Inventory', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (30, 'Order Entry (Home-Warehouse)', 'Order Entry (Home-Warehouse), Confirm Orders (Single), Confirm Orders (Batch), Batch Order Remova...', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (31, 'Post Shipments', 'Post Shipments', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (32, 'Option 32', 'Used by: EditOrders, OrderEntry, OrderEntry2, OrderEntry3, ShipOrders', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (33, 'Option 33', 'Used by: OrderEntry, OrderEntry2, OrderEntry3', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (34, 'Batch Order Removal', 'Batch Order Removal', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (35, 'Option 35', 'Used by: OrderEntry, OrderEntry2, OrderEntry3', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (36, 'Option 36', 'Used by: Inventory, OrdLineItems, OrderEntry, OrderEntry2, OrderEntry3', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (37, 'Post Payments (Global)', 'Post Payments (Global), Post Payments (Single)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (38, 'Apply Open Credits', 'Apply Open Credits', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (40, 'Option 40', 'Used by: OrderEntry, OrderEntry2, OrderEntry3', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (41, 'Option 41', 'Used by: EditOrders, OrderEntry, OrderEntry2, OrderEntry3, ShipOrders', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (42, 'Host-WIP', 'Host-WIP', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (43, 'Remote-WIP', 'Remote-WIP', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (44, 'View Auto Passwords', 'View Auto Passwords', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (45, 'PO-Order Entry (Home)', 'PO-Order Entry (Home), PO-History, PO-Order Entry (Global)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (46, 'Option 46', 'Used by: PoOrderEntry', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (47, 'Open Items', 'Open Items', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (48, 'Transfers', 'Transfers', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (49, 'Transfers IN', 'Transfers IN', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (50, 'Transfers OUT', 'Transfers OUT', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (51, 'Option 51', 'Used by: PoOrderEntry', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (52, 'Option 52', 'Used by: PoOrderEntry', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (53, 'Void Payments', 'Void Payments, UnDo Payment Application', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (55, 'OnHand Inquiry (Global)', 'OnHand Inquiry (Global), OnHand Inquiry (Home), OnHand Inquiry (Single), Onhand Inquiry (Single)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (56, 'Option 56', 'Used by: SalesCallFM', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (58, 'Journal (Post)', 'Journal (Post)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (59, 'Journal (History)', 'Journal (History)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (60, 'Approve To Pay', 'Approve To Pay, Business Status', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (61, 'Chart Of Accounts (GL)', 'Chart Of Accounts (GL), Business Status Accounts', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (62, 'System Passwords', 'System Passwords, New Startup', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (63, 'Payables', 'Payables, Payables (Credit)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (64, 'Post Manual Payments', 'Post Manual Payments, Process Payments', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (65, 'Check Register', 'Check Register', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (68, 'Close Period (GL)', 'Close Period (GL), Close Period (BS)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (69, 'System Status', 'System Status', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (70, 'Open Orders (Master)', 'Open Orders (Master)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (71, 'Open Orders (Items)', 'Open Orders (Items), Open Corner Samples', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (72, 'Sales Ledger (Master)', 'Sales Ledger (Master), Customer Sales Ledger, Sales By Type Sale, Period Sales, Calendar Sales', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (73, 'Sales Ledger (Items)', 'Sales Ledger (Items)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (74, 'Aging', 'Aging, Invoice Ledger, Invoice Print Queue, Global Invoice eMail, Global Statement eMail, Open Cr...', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (75, 'Statements', 'Statements', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (76, 'Payments', 'Payments', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (77, 'Open Credits', 'Open Credits', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (78, 'Usage', 'Usage', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (79, 'OnHand Value', 'OnHand Value', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (80, 'Sales', 'Sales, Sales (Export)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (81, 'ReOrder Point', 'ReOrder Point', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (82, 'Price List', 'Price List', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (83, 'Count Sheet', 'Count Sheet', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (84, 'Global Price Change', 'Global Price Change, Export Inventory, Export Discount Structures', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (85, 'AP-History', 'AP-History, Cash Requirements, Approve To Pay', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (86, 'AP-Payments', 'AP-Payments', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (87, 'Reset Account Balance', 'Reset Account Balance', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (88, 'Reset Inventory Allocation', 'Reset Inventory Allocation', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (89, 'Clear Orphan Records', 'Clear Orphan Records', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (90, 'Activate Custom Reports', 'Activate Custom Reports', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (91, 'Sales Tax Ledger', 'Sales Tax Ledger', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (92, 'Accounts List', 'Accounts List', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (93, 'Mailing Labels', 'Mailing Labels, Form Letters, Form Letters (Batch)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (94, 'Item Labels', 'Item Labels, ItemNo Labels', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (95, 'Purge History', 'Purge History', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (96, 'Print Queue', 'Print Queue, Track Order Status, Print Order Item Labels', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (97, 'Option 97', 'Used by: TrackOrders', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (98, 'Order Entry (Multi-Warehouse)', 'Order Entry (Multi-Warehouse)', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (99, 'Sales Call System', 'Sales Call System', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (100, 'Lost Sales', 'Lost Sales', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (101, 'Post Payments Queue', 'Post Payments Queue', 0);
+
+INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
+VALUES (102, 'Send Mass eMail', 'Send Mass eMail, Global Invoice eMail, Global Statement eMail', 0);
+
 -- ===== akSystemDataSet =====
 
 -- SysID 0000 as delivered before the first trial run.

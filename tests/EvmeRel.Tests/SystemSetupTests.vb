@@ -129,13 +129,6 @@ Public Class SystemSetupTests
     Public Sub NewUserWithGroupLogsOnAtTheNextStartAndSeesOnlyTheMenuItemsTheGroupAllows()
         TestDatabase.Fresh()
         Session.LogOn()
-        ' the menu options the group editor lists (data of this test)
-        Dim vl_Options As New SystemDataSet
-        For n As Short = 1 To 110
-            vl_Options.MnuOptions.AddMnuOptionsRow(n, "Option " & n, "", False)
-        Next
-        Call New MnuOptionsTableAdapter().Update(vl_Options.MnuOptions)
-
         ' System > Security > User Groups: group 002 may use everything but options 4 (warehouse setup) and 5 (misc lookup)
         Harness.OnForm(Of UserGroup)(Sub(f)
                                          Dim vl_Row As DataRowView = AddGridRow(f.BindingNavigatorAddNewItem, f.UserGroupsBindingSource)
@@ -147,6 +140,7 @@ Public Class SystemSetupTests
                                      End Sub)
         Harness.OnForm(Of MnuOptions)(Sub(f)
                                           Assert.Equal("002", f.SetHeader.Text)
+                                          Assert.Equal("Warehouse Setup", Trim(f.SystemDataSet.MnuOptions.First(Function(r) r.c_storeid = 4).c_option))
                                           For Each r As SystemDataSet.MnuOptionsRow In f.SystemDataSet.MnuOptions
                                               Assert.False(r.c_selected, "menu option " & r.c_storeid & " of " & DeclareSystemVar.v_PassVarC(0))
                                               r.c_selected = r.c_storeid <> 4 And r.c_storeid <> 5
