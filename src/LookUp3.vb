@@ -1,5 +1,5 @@
 ''' <summary>
-''' Level 2 rows of LookUp2: routes and locations (types 04 and 05), matched on their five-character code.
+''' Level 2 rows of LookUp2: routes (type 04), matched on their five-character code (c_codeid5).
 ''' </summary>
 Public Class LookUp3
 

@@ -42,7 +42,6 @@ Public Class UserGroup
     ''' leaves slot 0 as it was handed over.
     ''' </summary>
     Private Sub CmdMenuOptions_Click(sender As Object, e As EventArgs) Handles CmdMenuOptions.Click
-        Me.UserGroupsBindingSource.EndEdit()
         If Me.UserGroupsBindingSource.Current Is Nothing Then Exit Sub
         Dim dr As DataRow = CType(Me.UserGroupsBindingSource.Current, DataRowView).Row
         Dim vl_cOptions As String = ""

@@ -44,7 +44,6 @@ Public Class UsersForm
     ''' WareOptions reads the string from slot 0 and, on Apply, leaves the rebuilt string there.
     ''' </summary>
     Private Sub CmdWareOptions_Click(sender As Object, e As EventArgs) Handles CmdWareOptions.Click
-        Me.UsersBindingSource.EndEdit()
         If Me.UsersBindingSource.Current Is Nothing Then Exit Sub
         Dim dr As DataRow = CType(Me.UsersBindingSource.Current, DataRowView).Row
         Dim vl_cOptions As String = ""
