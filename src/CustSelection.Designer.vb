@@ -98,7 +98,6 @@ Partial Class CustSelection
         '
         Me.BillingBindingSource.DataMember = "Billing"
         Me.BillingBindingSource.DataSource = Me.CustomerDataSet
-        Me.BillingBindingSource.Sort = "c_company"
         '
         'BillingTableAdapter
         '

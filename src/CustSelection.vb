@@ -23,6 +23,7 @@ Public Class CustSelection
 
         p_ProGressBar(True, "Retrieving Customer List Data...", 2)
         BillingTableAdapter.FillByActive(CustomerDataSet.Billing, True)
+        BillingBindingSource.Sort = "c_company"
         p_ProGressBar(False, "Retrieving Customer List Data...", 0)
         v_WorkProGressBar.Hide()
 

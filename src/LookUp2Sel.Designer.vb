@@ -97,7 +97,6 @@ Partial Class LookUp2Sel
         '
         Me.LookUp2BindingSource.DataMember = "LookUp2"
         Me.LookUp2BindingSource.DataSource = Me.SystemDataSet
-        Me.LookUp2BindingSource.Sort = "c_selname"
         '
         'LookUp2TableAdapter
         '

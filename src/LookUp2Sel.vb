@@ -35,6 +35,7 @@ Public Class LookUp2Sel
         DataGridViewTextBoxColumn2.Visible = (vp_CodeColumn = "c_codeid5")
 
         LookUp2TableAdapter.FillByTypeID(SystemDataSet.LookUp2, vp_TypeID, "2", True)
+        LookUp2BindingSource.Sort = "c_selname"
 
         m_TypeIDFilter.Text = Trim(f_ReturnValuesC(5, 1))
         ' Nothing is picked until Select is clicked.

@@ -96,7 +96,6 @@ Partial Class LookUpCatalog
         '
         Me.CatalogBindingSource.DataMember = "Catalog"
         Me.CatalogBindingSource.DataSource = Me.SystemDataSet
-        Me.CatalogBindingSource.Sort = "c_keyid"
         '
         'CatalogTableAdapter
         '

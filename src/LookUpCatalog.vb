@@ -21,6 +21,7 @@ Public Class LookUpCatalog
         FormHeader.Text = "Catalog LookUp..."
 
         CatalogTableAdapter.Fill(SystemDataSet.Catalog)
+        CatalogBindingSource.Sort = "c_keyid"
 
         m_TypeIDFilter.Text = Trim(f_ReturnValuesC(11, 1))
         ' Nothing is picked until Select is clicked.

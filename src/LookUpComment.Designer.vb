@@ -94,7 +94,6 @@ Partial Class LookUpComment
         '
         Me.LookUp1BindingSource.DataMember = "LookUp1"
         Me.LookUp1BindingSource.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSource.Sort = "c_selname"
         '
         'LookUp1TableAdapter
         '

@@ -24,6 +24,7 @@ Public Class LookUpComment
         If vp_LookUpType = "Width/Height/Rabbet" Then vp_TypeID = "21"
 
         LookUp1TableAdapter.Fill(SystemDataSet.LookUp1)
+        LookUp1BindingSource.Sort = "c_selname"
 
         m_TypeIDFilter.Text = Trim(f_ReturnValuesC(5, 1))
         ' Nothing is picked until Select is clicked.

@@ -97,7 +97,6 @@ Partial Class LookUpCrdCard
         '
         Me.CreditCardBindingSource.DataMember = "CreditCard"
         Me.CreditCardBindingSource.DataSource = Me.CustomerDataSet
-        Me.CreditCardBindingSource.Sort = "c_cardname"
         '
         'CreditCardTableAdapter
         '

@@ -20,6 +20,7 @@ Public Class LookUpCrdCard
         FormHeader.Text = "Credit Cards - " & vp_CustNo
 
         CreditCardTableAdapter.FillByCustNo(CustomerDataSet.CreditCard, vp_CustNo)
+        CreditCardBindingSource.Sort = "c_cardname"
 
         m_TypeIDFilter.Text = ""
         ' Nothing is picked until Select is clicked.

@@ -98,7 +98,6 @@ Partial Class LookUpTaxCode
         '
         Me.TaxCodesBindingSource.DataMember = "TaxCodes"
         Me.TaxCodesBindingSource.DataSource = Me.SystemDataSet
-        Me.TaxCodesBindingSource.Sort = "c_codeid"
         '
         'TaxCodesTableAdapter
         '

@@ -18,6 +18,7 @@ Public Class LookUpTaxCode
         FormHeader.Text = vp_LookUpType & " LookUp..."
 
         TaxCodesTableAdapter.Fill(SystemDataSet.TaxCodes)
+        TaxCodesBindingSource.Sort = "c_codeid"
 
         m_TypeIDFilter.Text = Trim(f_ReturnValuesC(5, 1))
         ' Nothing is picked until Select is clicked.

@@ -98,7 +98,6 @@ Partial Class LookUpVendor
         '
         Me.VendorBindingSource.DataMember = "Vendor"
         Me.VendorBindingSource.DataSource = Me.InventoryDataSet
-        Me.VendorBindingSource.Sort = "c_company"
         '
         'VendorTableAdapter
         '

@@ -18,6 +18,7 @@ Public Class LookUpVendor
         FormHeader.Text = vp_LookUpType & " LookUp..."
 
         VendorTableAdapter.FillByActive(InventoryDataSet.Vendor, True)
+        VendorBindingSource.Sort = "c_company"
 
         m_TypeIDFilter.Text = Trim(f_ReturnValuesC(11, 1))
         ' Nothing is picked until Select is clicked.

@@ -100,7 +100,6 @@ Partial Class LookUpZipCode
         '
         Me.ZipcodeBindingSource.DataMember = "Zipcode"
         Me.ZipcodeBindingSource.DataSource = Me.SystemDataSet
-        Me.ZipcodeBindingSource.Sort = "c_zipcode"
         '
         'ZipcodeTableAdapter
         '

@@ -19,6 +19,7 @@ Public Class LookUpZipCode
         FormHeader.Text = vp_LookUpType & " LookUp..."
 
         ZipcodeTableAdapter.Fill(SystemDataSet.Zipcode)
+        ZipcodeBindingSource.Sort = "c_zipcode"
 
         m_TypeIDFilter.Text = Trim(f_ReturnValuesC(11, 1))
         ' Nothing is picked until Select is clicked.
