@@ -1228,7 +1228,7 @@ Partial Class ShipOrders
     '
     'C_userctTextBox
     '
-    Me.C_userctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_userct", True))
+    Me.C_userctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_userct", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_userctTextBox.Location = New System.Drawing.Point(450, 39)
     Me.C_userctTextBox.MaxLength = 3
     Me.C_userctTextBox.Name = "C_userctTextBox"
@@ -1240,7 +1240,7 @@ Partial Class ShipOrders
     '
     'C_dteconfirmDispyTextBox
     '
-    Me.C_dteconfirmDispyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+    Me.C_dteconfirmDispyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
     Me.C_dteconfirmDispyTextBox.Location = New System.Drawing.Point(639, 84)
     Me.C_dteconfirmDispyTextBox.Name = "C_dteconfirmDispyTextBox"
     Me.C_dteconfirmDispyTextBox.ReadOnly = True
@@ -1251,7 +1251,7 @@ Partial Class ShipOrders
     '
     'C_dteupdatedTextBox
     '
-    Me.C_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+    Me.C_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
     Me.C_dteupdatedTextBox.Location = New System.Drawing.Point(639, 63)
     Me.C_dteupdatedTextBox.Name = "C_dteupdatedTextBox"
     Me.C_dteupdatedTextBox.ReadOnly = True
@@ -1262,7 +1262,7 @@ Partial Class ShipOrders
     '
     'C_shipnoTextBox
     '
-    Me.C_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipno", True))
+    Me.C_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_shipnoTextBox.Location = New System.Drawing.Point(358, 39)
     Me.C_shipnoTextBox.MaxLength = 6
     Me.C_shipnoTextBox.Name = "C_shipnoTextBox"
@@ -1273,7 +1273,7 @@ Partial Class ShipOrders
     '
     'C_custnoTextBox
     '
-    Me.C_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_custno", True))
+    Me.C_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_custnoTextBox.Location = New System.Drawing.Point(225, 39)
     Me.C_custnoTextBox.MaxLength = 6
     Me.C_custnoTextBox.Name = "C_custnoTextBox"
@@ -1284,7 +1284,7 @@ Partial Class ShipOrders
     '
     'C_addressTextBox
     '
-    Me.C_addressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_address", True))
+    Me.C_addressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_address", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_addressTextBox.Location = New System.Drawing.Point(74, 84)
     Me.C_addressTextBox.MaxLength = 100
     Me.C_addressTextBox.Name = "C_addressTextBox"
@@ -1295,7 +1295,7 @@ Partial Class ShipOrders
     '
     'C_companyTextBox
     '
-    Me.C_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_company", True))
+    Me.C_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_companyTextBox.Location = New System.Drawing.Point(74, 63)
     Me.C_companyTextBox.MaxLength = 50
     Me.C_companyTextBox.Name = "C_companyTextBox"
@@ -1306,7 +1306,7 @@ Partial Class ShipOrders
     '
     'C_invnoTextBox
     '
-    Me.C_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_invno", True))
+    Me.C_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_invnoTextBox.Location = New System.Drawing.Point(84, 39)
     Me.C_invnoTextBox.MaxLength = 8
     Me.C_invnoTextBox.Name = "C_invnoTextBox"
@@ -1318,7 +1318,7 @@ Partial Class ShipOrders
     'C_dteaddedTextBox
     '
     Me.C_dteaddedTextBox.CausesValidation = False
-    Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+    Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
     Me.C_dteaddedTextBox.Location = New System.Drawing.Point(639, 41)
     Me.C_dteaddedTextBox.MaxLength = 20
     Me.C_dteaddedTextBox.Name = "C_dteaddedTextBox"
@@ -1330,7 +1330,7 @@ Partial Class ShipOrders
     '
     'C_totbalpluscolTextBox
     '
-    Me.C_totbalpluscolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totbalpluscol", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_totbalpluscolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totbalpluscol", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_totbalpluscolTextBox.Location = New System.Drawing.Point(668, 230)
     Me.C_totbalpluscolTextBox.MaxLength = 12
     Me.C_totbalpluscolTextBox.Name = "C_totbalpluscolTextBox"
@@ -1342,7 +1342,7 @@ Partial Class ShipOrders
     '
     'C_ibalTextBox
     '
-    Me.C_ibalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ibal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_ibalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ibal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_ibalTextBox.Location = New System.Drawing.Point(557, 230)
     Me.C_ibalTextBox.MaxLength = 12
     Me.C_ibalTextBox.Name = "C_ibalTextBox"
@@ -1353,7 +1353,7 @@ Partial Class ShipOrders
     '
     'C_cashdiscCheckBox
     '
-    Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_cashdisc", True))
+    Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cashdiscCheckBox.Location = New System.Drawing.Point(587, 262)
     Me.C_cashdiscCheckBox.Name = "C_cashdiscCheckBox"
     Me.C_cashdiscCheckBox.Size = New System.Drawing.Size(15, 20)
@@ -1363,7 +1363,7 @@ Partial Class ShipOrders
     '
     'C_discbalTextBox
     '
-    Me.C_discbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discbal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_discbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discbal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_discbalTextBox.Location = New System.Drawing.Point(668, 280)
     Me.C_discbalTextBox.MaxLength = 12
     Me.C_discbalTextBox.Name = "C_discbalTextBox"
@@ -1375,7 +1375,7 @@ Partial Class ShipOrders
     '
     'C_discamtTextBox
     '
-    Me.C_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_discamtTextBox.Location = New System.Drawing.Point(668, 259)
     Me.C_discamtTextBox.MaxLength = 12
     Me.C_discamtTextBox.Name = "C_discamtTextBox"
@@ -1387,7 +1387,7 @@ Partial Class ShipOrders
     '
     'C_colamtTextBox
     '
-    Me.C_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_colamtTextBox.Location = New System.Drawing.Point(668, 207)
     Me.C_colamtTextBox.MaxLength = 12
     Me.C_colamtTextBox.Name = "C_colamtTextBox"
@@ -1397,7 +1397,7 @@ Partial Class ShipOrders
     '
     'C_totsaleTextBox
     '
-    Me.C_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totsale", True))
+    Me.C_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_totsaleTextBox.Location = New System.Drawing.Point(668, 179)
     Me.C_totsaleTextBox.MaxLength = 12
     Me.C_totsaleTextBox.Name = "C_totsaleTextBox"
@@ -1409,7 +1409,7 @@ Partial Class ShipOrders
     '
     'C_shipamtTextBox
     '
-    Me.C_shipamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_shipamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_shipamtTextBox.Location = New System.Drawing.Point(668, 157)
     Me.C_shipamtTextBox.MaxLength = 12
     Me.C_shipamtTextBox.Name = "C_shipamtTextBox"
@@ -1421,7 +1421,7 @@ Partial Class ShipOrders
     '
     'C_shippingCheckBox
     '
-    Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_shipping", True))
+    Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_shippingCheckBox.Location = New System.Drawing.Point(585, 159)
     Me.C_shippingCheckBox.Name = "C_shippingCheckBox"
     Me.C_shippingCheckBox.Size = New System.Drawing.Size(15, 20)
@@ -1431,7 +1431,7 @@ Partial Class ShipOrders
     '
     'C_salestaxCheckBox
     '
-    Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_salestax", True))
+    Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_salestaxCheckBox.Location = New System.Drawing.Point(585, 138)
     Me.C_salestaxCheckBox.Name = "C_salestaxCheckBox"
     Me.C_salestaxCheckBox.Size = New System.Drawing.Size(15, 20)
@@ -1440,7 +1440,7 @@ Partial Class ShipOrders
     '
     'C_subtotalTextBox
     '
-    Me.C_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_subtotalTextBox.Location = New System.Drawing.Point(668, 114)
     Me.C_subtotalTextBox.MaxLength = 12
     Me.C_subtotalTextBox.Name = "C_subtotalTextBox"
@@ -1695,7 +1695,7 @@ Partial Class ShipOrders
     '
     'ShipC_subtotalTextBox
     '
-    Me.ShipC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_subtotalTextBox.Location = New System.Drawing.Point(247, 665)
     Me.ShipC_subtotalTextBox.MaxLength = 12
     Me.ShipC_subtotalTextBox.Name = "ShipC_subtotalTextBox"
@@ -1707,7 +1707,7 @@ Partial Class ShipOrders
     '
     'ShipC_totpriceTextBox
     '
-    Me.ShipC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_totpriceTextBox.Location = New System.Drawing.Point(164, 665)
     Me.ShipC_totpriceTextBox.MaxLength = 12
     Me.ShipC_totpriceTextBox.Name = "ShipC_totpriceTextBox"
@@ -1719,7 +1719,7 @@ Partial Class ShipOrders
     '
     'ShipC_funitpriceTextBox
     '
-    Me.ShipC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_funitpriceTextBox.Location = New System.Drawing.Point(83, 665)
     Me.ShipC_funitpriceTextBox.MaxLength = 12
     Me.ShipC_funitpriceTextBox.Name = "ShipC_funitpriceTextBox"
@@ -1731,7 +1731,7 @@ Partial Class ShipOrders
     '
     'ShipC_runitpriceTextBox
     '
-    Me.ShipC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_runitpriceTextBox.Location = New System.Drawing.Point(8, 665)
     Me.ShipC_runitpriceTextBox.MaxLength = 12
     Me.ShipC_runitpriceTextBox.Name = "ShipC_runitpriceTextBox"
@@ -1751,6 +1751,8 @@ Partial Class ShipOrders
     Me.TermsBindingSource.DataMember = "Terms"
     Me.TermsBindingSource.DataSource = Me.SystemDataSet
     Me.TermsBindingSource.Filter = "c_active = True and c_typeid = '01' and c_level = '2'"
+    CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit() ' Mono resolves and sorts the lists only of an initialized data set
+    CType(Me.TermsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
     Me.TermsBindingSource.Sort = "c_selname"
     '
     'TermsTableAdapter
@@ -1784,6 +1786,7 @@ Partial Class ShipOrders
     Me.LookUp1BindingSource.DataMember = "LookUp1"
     Me.LookUp1BindingSource.DataSource = Me.SystemDataSet
     Me.LookUp1BindingSource.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
+    CType(Me.LookUp1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
     Me.LookUp1BindingSource.Sort = "c_selname"
     '
     'LookUp1TableAdapter
@@ -1792,7 +1795,7 @@ Partial Class ShipOrders
     '
     'C_sltaxTextBox
     '
-    Me.C_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_sltaxTextBox.Location = New System.Drawing.Point(668, 134)
     Me.C_sltaxTextBox.MaxLength = 12
     Me.C_sltaxTextBox.Name = "C_sltaxTextBox"
@@ -1837,7 +1840,7 @@ Partial Class ShipOrders
     '
     'C_mapcodeTextBox
     '
-    Me.C_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_mapcode", True))
+    Me.C_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_mapcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_mapcodeTextBox.Location = New System.Drawing.Point(229, 177)
     Me.C_mapcodeTextBox.MaxLength = 10
     Me.C_mapcodeTextBox.Name = "C_mapcodeTextBox"
@@ -1847,7 +1850,7 @@ Partial Class ShipOrders
     'C_deptcodeTextBox
     '
     Me.C_deptcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_deptcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_deptcode", True))
+    Me.C_deptcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_deptcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_deptcodeTextBox.Location = New System.Drawing.Point(171, 177)
     Me.C_deptcodeTextBox.MaxLength = 3
     Me.C_deptcodeTextBox.Name = "C_deptcodeTextBox"
@@ -1858,7 +1861,7 @@ Partial Class ShipOrders
     'C_taxcodeTextBox
     '
     Me.C_taxcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxcode", True))
+    Me.C_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_taxcodeTextBox.Location = New System.Drawing.Point(104, 177)
     Me.C_taxcodeTextBox.MaxLength = 3
     Me.C_taxcodeTextBox.Name = "C_taxcodeTextBox"
@@ -1869,7 +1872,7 @@ Partial Class ShipOrders
     'C_terrcodeTextBox
     '
     Me.C_terrcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terrcode", True))
+    Me.C_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terrcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_terrcodeTextBox.Location = New System.Drawing.Point(34, 177)
     Me.C_terrcodeTextBox.MaxLength = 3
     Me.C_terrcodeTextBox.Name = "C_terrcodeTextBox"
@@ -1879,7 +1882,7 @@ Partial Class ShipOrders
     '
     'C_comt3TextBox
     '
-    Me.C_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt3", True))
+    Me.C_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_comt3TextBox.Location = New System.Drawing.Point(40, 245)
     Me.C_comt3TextBox.MaxLength = 65
     Me.C_comt3TextBox.Name = "C_comt3TextBox"
@@ -1888,7 +1891,7 @@ Partial Class ShipOrders
     '
     'C_comt2TextBox
     '
-    Me.C_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt2", True))
+    Me.C_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_comt2TextBox.Location = New System.Drawing.Point(40, 224)
     Me.C_comt2TextBox.MaxLength = 65
     Me.C_comt2TextBox.Name = "C_comt2TextBox"
@@ -1897,7 +1900,7 @@ Partial Class ShipOrders
     '
     'C_comt1TextBox
     '
-    Me.C_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt1", True))
+    Me.C_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_comt1TextBox.Location = New System.Drawing.Point(40, 203)
     Me.C_comt1TextBox.MaxLength = 65
     Me.C_comt1TextBox.Name = "C_comt1TextBox"
@@ -1907,7 +1910,7 @@ Partial Class ShipOrders
     'C_ponumTextBox
     '
     Me.C_ponumTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_ponumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ponum", True))
+    Me.C_ponumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ponum", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_ponumTextBox.Location = New System.Drawing.Point(415, 131)
     Me.C_ponumTextBox.MaxLength = 20
     Me.C_ponumTextBox.Name = "C_ponumTextBox"
@@ -1932,7 +1935,7 @@ Partial Class ShipOrders
     'C_routeTextBox
     '
     Me.C_routeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_routeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_route", True))
+    Me.C_routeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_route", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_routeTextBox.Location = New System.Drawing.Point(357, 131)
     Me.C_routeTextBox.MaxLength = 5
     Me.C_routeTextBox.Name = "C_routeTextBox"
@@ -1957,7 +1960,7 @@ Partial Class ShipOrders
     'C_dteconfirmDateTimePicker
     '
     Me.C_dteconfirmDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
-    Me.C_dteconfirmDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteconfirm", True))
+    Me.C_dteconfirmDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dteconfirmDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
     Me.C_dteconfirmDateTimePicker.Location = New System.Drawing.Point(8, 291)
     Me.C_dteconfirmDateTimePicker.Name = "C_dteconfirmDateTimePicker"
@@ -1968,7 +1971,7 @@ Partial Class ShipOrders
     'C_dteshipDateTimePicker
     '
     Me.C_dteshipDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
-    Me.C_dteshipDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteship", True))
+    Me.C_dteshipDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dteshipDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
     Me.C_dteshipDateTimePicker.Location = New System.Drawing.Point(268, 292)
     Me.C_dteshipDateTimePicker.Name = "C_dteshipDateTimePicker"
@@ -1978,7 +1981,7 @@ Partial Class ShipOrders
     '
     'C_typeorderTextBox
     '
-    Me.C_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_typeorder", True))
+    Me.C_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_typeorderTextBox.Location = New System.Drawing.Point(369, 4)
     Me.C_typeorderTextBox.Name = "C_typeorderTextBox"
     Me.C_typeorderTextBox.ReadOnly = True
@@ -1988,7 +1991,7 @@ Partial Class ShipOrders
     '
     'C_statcodeTextBox
     '
-    Me.C_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_statcode", True))
+    Me.C_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_statcodeTextBox.Location = New System.Drawing.Point(359, 4)
     Me.C_statcodeTextBox.Name = "C_statcodeTextBox"
     Me.C_statcodeTextBox.ReadOnly = True
@@ -2027,7 +2030,7 @@ Partial Class ShipOrders
     '
     'C_userspTextBox
     '
-    Me.C_userspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usersp", True))
+    Me.C_userspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usersp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_userspTextBox.Location = New System.Drawing.Point(381, 3)
     Me.C_userspTextBox.Name = "C_userspTextBox"
     Me.C_userspTextBox.ReadOnly = True
@@ -2037,7 +2040,7 @@ Partial Class ShipOrders
     '
     'C_usercfTextBox
     '
-    Me.C_usercfTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usercf", True))
+    Me.C_usercfTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usercf", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_usercfTextBox.Location = New System.Drawing.Point(392, 4)
     Me.C_usercfTextBox.Name = "C_usercfTextBox"
     Me.C_usercfTextBox.ReadOnly = True
@@ -2047,7 +2050,7 @@ Partial Class ShipOrders
     '
     'C_dteclosedTextBox
     '
-    Me.C_dteclosedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteclosed", True))
+    Me.C_dteclosedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteclosed", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dteclosedTextBox.Location = New System.Drawing.Point(401, 4)
     Me.C_dteclosedTextBox.Name = "C_dteclosedTextBox"
     Me.C_dteclosedTextBox.ReadOnly = True
@@ -2062,7 +2065,7 @@ Partial Class ShipOrders
     '
     'InvC_invnoTextBox
     '
-    Me.InvC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "c_invno", True))
+    Me.InvC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.InvC_invnoTextBox.Location = New System.Drawing.Point(412, 4)
     Me.InvC_invnoTextBox.Name = "InvC_invnoTextBox"
     Me.InvC_invnoTextBox.ReadOnly = True
@@ -2108,7 +2111,7 @@ Partial Class ShipOrders
     '
     'BillingC_custnoTextBox
     '
-    Me.BillingC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_custno", True))
+    Me.BillingC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_custnoTextBox.Location = New System.Drawing.Point(423, 4)
     Me.BillingC_custnoTextBox.Name = "BillingC_custnoTextBox"
     Me.BillingC_custnoTextBox.ReadOnly = True
@@ -2123,7 +2126,7 @@ Partial Class ShipOrders
     '
     'ShipToC_shipnoTextBox
     '
-    Me.ShipToC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipno", True))
+    Me.ShipToC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_shipnoTextBox.Location = New System.Drawing.Point(436, 4)
     Me.ShipToC_shipnoTextBox.Name = "ShipToC_shipnoTextBox"
     Me.ShipToC_shipnoTextBox.ReadOnly = True
@@ -2174,7 +2177,7 @@ Partial Class ShipOrders
     '
     'DetailC_keyidTextBox
     '
-    Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True))
+    Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(473, 4)
     Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
     Me.DetailC_keyidTextBox.ReadOnly = True
@@ -2184,7 +2187,7 @@ Partial Class ShipOrders
     '
     'DetailC_invtkeyidTextBox
     '
-    Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True))
+    Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(555, 158)
     Me.DetailC_invtkeyidTextBox.MaxLength = 30
     Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
@@ -2195,7 +2198,7 @@ Partial Class ShipOrders
     '
     'DetailC_invnoTextBox
     '
-    Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True))
+    Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(535, 158)
     Me.DetailC_invnoTextBox.Name = "DetailC_invnoTextBox"
     Me.DetailC_invnoTextBox.ReadOnly = True
@@ -2205,7 +2208,7 @@ Partial Class ShipOrders
     '
     'DetailC_dteshipTextBox
     '
-    Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True))
+    Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(484, 5)
     Me.DetailC_dteshipTextBox.MaxLength = 50
     Me.DetailC_dteshipTextBox.Name = "DetailC_dteshipTextBox"
@@ -2216,7 +2219,7 @@ Partial Class ShipOrders
     '
     'DetailC_aloc3TextBox
     '
-    Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True))
+    Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(495, 4)
     Me.DetailC_aloc3TextBox.MaxLength = 12
     Me.DetailC_aloc3TextBox.Name = "DetailC_aloc3TextBox"
@@ -2227,7 +2230,7 @@ Partial Class ShipOrders
     '
     'DetailC_locationTextBox
     '
-    Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True))
+    Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_locationTextBox.Location = New System.Drawing.Point(530, 127)
     Me.DetailC_locationTextBox.MaxLength = 5
     Me.DetailC_locationTextBox.Name = "DetailC_locationTextBox"
@@ -2238,7 +2241,7 @@ Partial Class ShipOrders
     '
     'DetailC_costTextBox
     '
-    Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True))
+    Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_costTextBox.Location = New System.Drawing.Point(507, 4)
     Me.DetailC_costTextBox.MaxLength = 12
     Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
@@ -2249,7 +2252,7 @@ Partial Class ShipOrders
     '
     'DetailC_taxableTextBox
     '
-    Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True))
+    Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(519, 3)
     Me.DetailC_taxableTextBox.MaxLength = 12
     Me.DetailC_taxableTextBox.Name = "DetailC_taxableTextBox"
@@ -2260,7 +2263,7 @@ Partial Class ShipOrders
     '
     'DetailC_statcodeTextBox
     '
-    Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True))
+    Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(529, 3)
     Me.DetailC_statcodeTextBox.MaxLength = 1
     Me.DetailC_statcodeTextBox.Name = "DetailC_statcodeTextBox"
@@ -2271,7 +2274,7 @@ Partial Class ShipOrders
     '
     'C_sttaxTextBox
     '
-    Me.C_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sttax", True))
+    Me.C_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_sttaxTextBox.Location = New System.Drawing.Point(541, 4)
     Me.C_sttaxTextBox.Name = "C_sttaxTextBox"
     Me.C_sttaxTextBox.ReadOnly = True
@@ -2281,7 +2284,7 @@ Partial Class ShipOrders
     '
     'C_cttaxTextBox
     '
-    Me.C_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cttax", True))
+    Me.C_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cttaxTextBox.Location = New System.Drawing.Point(551, 4)
     Me.C_cttaxTextBox.Name = "C_cttaxTextBox"
     Me.C_cttaxTextBox.ReadOnly = True
@@ -2291,7 +2294,7 @@ Partial Class ShipOrders
     '
     'C_cytaxTextBox
     '
-    Me.C_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cytax", True))
+    Me.C_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cytaxTextBox.Location = New System.Drawing.Point(562, 4)
     Me.C_cytaxTextBox.Name = "C_cytaxTextBox"
     Me.C_cytaxTextBox.ReadOnly = True
@@ -2301,7 +2304,7 @@ Partial Class ShipOrders
     '
     'C_taxableTextBox
     '
-    Me.C_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxable", True))
+    Me.C_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_taxableTextBox.Location = New System.Drawing.Point(573, 5)
     Me.C_taxableTextBox.Name = "C_taxableTextBox"
     Me.C_taxableTextBox.ReadOnly = True
@@ -2311,7 +2314,7 @@ Partial Class ShipOrders
     '
     'C_wholesaleTextBox
     '
-    Me.C_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_wholesale", True))
+    Me.C_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_wholesaleTextBox.Location = New System.Drawing.Point(581, 5)
     Me.C_wholesaleTextBox.Name = "C_wholesaleTextBox"
     Me.C_wholesaleTextBox.ReadOnly = True
@@ -2321,7 +2324,7 @@ Partial Class ShipOrders
     '
     'C_costTextBox
     '
-    Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cost", True))
+    Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_costTextBox.Location = New System.Drawing.Point(592, 5)
     Me.C_costTextBox.Name = "C_costTextBox"
     Me.C_costTextBox.ReadOnly = True
@@ -2331,7 +2334,7 @@ Partial Class ShipOrders
     '
     'C_discdaysTextBox
     '
-    Me.C_discdaysTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discdays", True))
+    Me.C_discdaysTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discdays", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_discdaysTextBox.Location = New System.Drawing.Point(601, 5)
     Me.C_discdaysTextBox.Name = "C_discdaysTextBox"
     Me.C_discdaysTextBox.ReadOnly = True
@@ -2346,7 +2349,7 @@ Partial Class ShipOrders
     '
     'HistC_keyidTextBox
     '
-    Me.HistC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HistoryBindingSource, "c_keyid", True))
+    Me.HistC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HistoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.HistC_keyidTextBox.Location = New System.Drawing.Point(636, 6)
     Me.HistC_keyidTextBox.Name = "HistC_keyidTextBox"
     Me.HistC_keyidTextBox.ReadOnly = True
@@ -2366,7 +2369,7 @@ Partial Class ShipOrders
     '
     'C_warehouseTextBox
     '
-    Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_warehouse", True))
+    Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_warehouseTextBox.Location = New System.Drawing.Point(525, 39)
     Me.C_warehouseTextBox.Name = "C_warehouseTextBox"
     Me.C_warehouseTextBox.ReadOnly = True
@@ -2377,7 +2380,7 @@ Partial Class ShipOrders
     '
     'C_dterequireDateTimePicker
     '
-    Me.C_dterequireDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dterequire", True))
+    Me.C_dterequireDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dterequireDateTimePicker.Location = New System.Drawing.Point(743, 5)
     Me.C_dterequireDateTimePicker.Name = "C_dterequireDateTimePicker"
     Me.C_dterequireDateTimePicker.Size = New System.Drawing.Size(10, 21)
@@ -2386,7 +2389,7 @@ Partial Class ShipOrders
     '
     'C_dtedueTextBox
     '
-    Me.C_dtedueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dtedue", True))
+    Me.C_dtedueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dtedue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dtedueTextBox.Location = New System.Drawing.Point(755, 4)
     Me.C_dtedueTextBox.Name = "C_dtedueTextBox"
     Me.C_dtedueTextBox.ReadOnly = True
@@ -2396,7 +2399,7 @@ Partial Class ShipOrders
     '
     'C_cardidTextBox
     '
-    Me.C_cardidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cardid", True))
+    Me.C_cardidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cardid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cardidTextBox.Location = New System.Drawing.Point(765, 3)
     Me.C_cardidTextBox.Name = "C_cardidTextBox"
     Me.C_cardidTextBox.ReadOnly = True
@@ -2406,7 +2409,7 @@ Partial Class ShipOrders
     '
     'C_useredTextBox
     '
-    Me.C_useredTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usered", True))
+    Me.C_useredTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usered", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_useredTextBox.Location = New System.Drawing.Point(775, 4)
     Me.C_useredTextBox.Name = "C_useredTextBox"
     Me.C_useredTextBox.ReadOnly = True
@@ -2416,7 +2419,7 @@ Partial Class ShipOrders
     '
     'C_taxitemCheckBox
     '
-    Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_taxitem", True))
+    Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_taxitemCheckBox.Location = New System.Drawing.Point(326, 181)
     Me.C_taxitemCheckBox.Name = "C_taxitemCheckBox"
     Me.C_taxitemCheckBox.Size = New System.Drawing.Size(150, 20)
@@ -2427,7 +2430,7 @@ Partial Class ShipOrders
     '
     'C_inhouseCheckBox
     '
-    Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_inhouse", True))
+    Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_inhouseCheckBox.Location = New System.Drawing.Point(793, 44)
     Me.C_inhouseCheckBox.Name = "C_inhouseCheckBox"
     Me.C_inhouseCheckBox.Size = New System.Drawing.Size(12, 12)
@@ -2437,7 +2440,7 @@ Partial Class ShipOrders
     '
     'DetailC_warehouseTextBox
     '
-    Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True))
+    Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(785, 6)
     Me.DetailC_warehouseTextBox.Name = "DetailC_warehouseTextBox"
     Me.DetailC_warehouseTextBox.ReadOnly = True
@@ -2447,7 +2450,7 @@ Partial Class ShipOrders
     '
     'DetailC_itemnoTextBox
     '
-    Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True))
+    Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(794, 7)
     Me.DetailC_itemnoTextBox.Name = "DetailC_itemnoTextBox"
     Me.DetailC_itemnoTextBox.ReadOnly = True
@@ -2457,7 +2460,7 @@ Partial Class ShipOrders
     '
     'DetailC_descripTextBox
     '
-    Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True))
+    Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_descripTextBox.Location = New System.Drawing.Point(804, 6)
     Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
     Me.DetailC_descripTextBox.ReadOnly = True
@@ -2467,7 +2470,7 @@ Partial Class ShipOrders
     '
     'DetailC_qtyordTextBox
     '
-    Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True))
+    Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(826, 6)
     Me.DetailC_qtyordTextBox.Name = "DetailC_qtyordTextBox"
     Me.DetailC_qtyordTextBox.ReadOnly = True
@@ -2477,7 +2480,7 @@ Partial Class ShipOrders
     '
     'DetailC_chopsizeTextBox
     '
-    Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True))
+    Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(837, 6)
     Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
     Me.DetailC_chopsizeTextBox.ReadOnly = True
@@ -2487,7 +2490,7 @@ Partial Class ShipOrders
     '
     'DetailC_footage2TextBox
     '
-    Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True))
+    Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(815, 6)
     Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
     Me.DetailC_footage2TextBox.ReadOnly = True
@@ -2497,7 +2500,7 @@ Partial Class ShipOrders
     '
     'DetailC_uomTextBox
     '
-    Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True))
+    Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_uomTextBox.Location = New System.Drawing.Point(777, 61)
     Me.DetailC_uomTextBox.Name = "DetailC_uomTextBox"
     Me.DetailC_uomTextBox.ReadOnly = True
@@ -2507,7 +2510,7 @@ Partial Class ShipOrders
     '
     'DetailC_classTextBox
     '
-    Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True))
+    Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_classTextBox.Location = New System.Drawing.Point(786, 61)
     Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
     Me.DetailC_classTextBox.ReadOnly = True
@@ -2517,7 +2520,7 @@ Partial Class ShipOrders
     '
     'DetailC_typeTextBox
     '
-    Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True))
+    Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_typeTextBox.Location = New System.Drawing.Point(796, 61)
     Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
     Me.DetailC_typeTextBox.ReadOnly = True
@@ -2527,7 +2530,7 @@ Partial Class ShipOrders
     '
     'DetailC_typesaleTextBox
     '
-    Me.DetailC_typesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True))
+    Me.DetailC_typesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_typesaleTextBox.Location = New System.Drawing.Point(809, 38)
     Me.DetailC_typesaleTextBox.Name = "DetailC_typesaleTextBox"
     Me.DetailC_typesaleTextBox.ReadOnly = True
@@ -2537,7 +2540,7 @@ Partial Class ShipOrders
     '
     'DetailC_comt1TextBox
     '
-    Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True))
+    Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(819, 37)
     Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
     Me.DetailC_comt1TextBox.ReadOnly = True
@@ -2547,7 +2550,7 @@ Partial Class ShipOrders
     '
     'DetailC_shipfromTextBox
     '
-    Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True))
+    Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(829, 38)
     Me.DetailC_shipfromTextBox.Name = "DetailC_shipfromTextBox"
     Me.DetailC_shipfromTextBox.ReadOnly = True
@@ -2557,7 +2560,7 @@ Partial Class ShipOrders
     '
     'DetailC_qtyshipTextBox
     '
-    Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True))
+    Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(838, 36)
     Me.DetailC_qtyshipTextBox.Name = "DetailC_qtyshipTextBox"
     Me.DetailC_qtyshipTextBox.ReadOnly = True
@@ -2567,7 +2570,7 @@ Partial Class ShipOrders
     '
     'DetailC_qtybackTextBox
     '
-    Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True))
+    Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(849, 36)
     Me.DetailC_qtybackTextBox.Name = "DetailC_qtybackTextBox"
     Me.DetailC_qtybackTextBox.ReadOnly = True
@@ -2577,7 +2580,7 @@ Partial Class ShipOrders
     '
     'DetailC_discid6TextBox
     '
-    Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True))
+    Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(858, 35)
     Me.DetailC_discid6TextBox.Name = "DetailC_discid6TextBox"
     Me.DetailC_discid6TextBox.ReadOnly = True
@@ -2587,7 +2590,7 @@ Partial Class ShipOrders
     '
     'DetailC_aloc2TextBox
     '
-    Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True))
+    Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(871, 35)
     Me.DetailC_aloc2TextBox.Name = "DetailC_aloc2TextBox"
     Me.DetailC_aloc2TextBox.ReadOnly = True
@@ -2615,7 +2618,7 @@ Partial Class ShipOrders
     '
     'ShipToC_mdvendorTextBox
     '
-    Me.ShipToC_mdvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mdvendor", True))
+    Me.ShipToC_mdvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mdvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_mdvendorTextBox.Location = New System.Drawing.Point(626, 5)
     Me.ShipToC_mdvendorTextBox.Name = "ShipToC_mdvendorTextBox"
     Me.ShipToC_mdvendorTextBox.ReadOnly = True
@@ -2625,7 +2628,7 @@ Partial Class ShipOrders
     '
     'ShipToC_glvendorTextBox
     '
-    Me.ShipToC_glvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_glvendor", True))
+    Me.ShipToC_glvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_glvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_glvendorTextBox.Location = New System.Drawing.Point(613, 4)
     Me.ShipToC_glvendorTextBox.Name = "ShipToC_glvendorTextBox"
     Me.ShipToC_glvendorTextBox.ReadOnly = True
@@ -2635,7 +2638,7 @@ Partial Class ShipOrders
     '
     'ShipToC_mbvendorTextBox
     '
-    Me.ShipToC_mbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mbvendor", True))
+    Me.ShipToC_mbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_mbvendorTextBox.Location = New System.Drawing.Point(462, 5)
     Me.ShipToC_mbvendorTextBox.Name = "ShipToC_mbvendorTextBox"
     Me.ShipToC_mbvendorTextBox.ReadOnly = True
@@ -2645,7 +2648,7 @@ Partial Class ShipOrders
     '
     'ShipToC_fbvendorTextBox
     '
-    Me.ShipToC_fbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_fbvendor", True))
+    Me.ShipToC_fbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_fbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_fbvendorTextBox.Location = New System.Drawing.Point(449, 5)
     Me.ShipToC_fbvendorTextBox.Name = "ShipToC_fbvendorTextBox"
     Me.ShipToC_fbvendorTextBox.ReadOnly = True
@@ -2655,7 +2658,7 @@ Partial Class ShipOrders
     '
     'BillingC_taxitemCheckBox
     '
-    Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_taxitem", True))
+    Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_taxitemCheckBox.Location = New System.Drawing.Point(551, 127)
     Me.BillingC_taxitemCheckBox.Name = "BillingC_taxitemCheckBox"
     Me.BillingC_taxitemCheckBox.Size = New System.Drawing.Size(12, 12)
@@ -2665,7 +2668,7 @@ Partial Class ShipOrders
     '
     'C_addonTextBox
     '
-    Me.C_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_addon", True))
+    Me.C_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_addonTextBox.Location = New System.Drawing.Point(348, 4)
     Me.C_addonTextBox.MaxLength = 1
     Me.C_addonTextBox.Name = "C_addonTextBox"
@@ -2676,7 +2679,7 @@ Partial Class ShipOrders
     '
     'BillingC_discclassTextBox
     '
-    Me.BillingC_discclassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_discclass", True))
+    Me.BillingC_discclassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_discclass", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_discclassTextBox.Location = New System.Drawing.Point(811, 62)
     Me.BillingC_discclassTextBox.Name = "BillingC_discclassTextBox"
     Me.BillingC_discclassTextBox.ReadOnly = True
@@ -2686,7 +2689,7 @@ Partial Class ShipOrders
     '
     'C_convquoteCheckBox
     '
-    Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_convquote", True))
+    Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_convquoteCheckBox.Location = New System.Drawing.Point(326, 158)
     Me.C_convquoteCheckBox.Name = "C_convquoteCheckBox"
     Me.C_convquoteCheckBox.Size = New System.Drawing.Size(170, 20)
@@ -2715,7 +2718,7 @@ Partial Class ShipOrders
     '
     'ItemC_keyidTextBox
     '
-    Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True))
+    Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_keyidTextBox.Location = New System.Drawing.Point(827, 63)
     Me.ItemC_keyidTextBox.Name = "ItemC_keyidTextBox"
     Me.ItemC_keyidTextBox.ReadOnly = True
@@ -2725,7 +2728,7 @@ Partial Class ShipOrders
     '
     'ItemC_alocTextBox
     '
-    Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True))
+    Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_alocTextBox.Location = New System.Drawing.Point(839, 63)
     Me.ItemC_alocTextBox.Name = "ItemC_alocTextBox"
     Me.ItemC_alocTextBox.ReadOnly = True
@@ -2735,7 +2738,7 @@ Partial Class ShipOrders
     '
     'ItemC_onhandTextBox
     '
-    Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True))
+    Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_onhandTextBox.Location = New System.Drawing.Point(850, 64)
     Me.ItemC_onhandTextBox.Name = "ItemC_onhandTextBox"
     Me.ItemC_onhandTextBox.ReadOnly = True
@@ -2745,7 +2748,7 @@ Partial Class ShipOrders
     '
     'ItemC_wasteTextBox
     '
-    Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True))
+    Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_wasteTextBox.Location = New System.Drawing.Point(863, 64)
     Me.ItemC_wasteTextBox.Name = "ItemC_wasteTextBox"
     Me.ItemC_wasteTextBox.ReadOnly = True
@@ -2953,7 +2956,7 @@ Partial Class ShipOrders
     '
     'C_ups1TextBox
     '
-    Me.C_ups1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_ups1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_ups1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
     Me.C_ups1TextBox.Location = New System.Drawing.Point(100, 30)
     Me.C_ups1TextBox.Name = "C_ups1TextBox"
@@ -2997,7 +3000,7 @@ Partial Class ShipOrders
     '
     'C_ups2TextBox
     '
-    Me.C_ups2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_ups2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_ups2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
     Me.C_ups2TextBox.Location = New System.Drawing.Point(100, 58)
     Me.C_ups2TextBox.Name = "C_ups2TextBox"
@@ -3041,7 +3044,7 @@ Partial Class ShipOrders
     '
     'C_ups3TextBox
     '
-    Me.C_ups3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_ups3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_ups3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
     Me.C_ups3TextBox.Location = New System.Drawing.Point(100, 86)
     Me.C_ups3TextBox.Name = "C_ups3TextBox"
@@ -3085,7 +3088,7 @@ Partial Class ShipOrders
     '
     'C_ups4TextBox
     '
-    Me.C_ups4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_ups4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_ups4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
     Me.C_ups4TextBox.Location = New System.Drawing.Point(100, 114)
     Me.C_ups4TextBox.Name = "C_ups4TextBox"
@@ -3130,7 +3133,7 @@ Partial Class ShipOrders
     '
     'C_ups5TextBox
     '
-    Me.C_ups5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_ups5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_ups5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
     Me.C_ups5TextBox.Location = New System.Drawing.Point(100, 142)
     Me.C_ups5TextBox.Name = "C_ups5TextBox"
@@ -3338,7 +3341,7 @@ Partial Class ShipOrders
     '
     'ItemC_altdisc4CheckBox
     '
-    Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True))
+    Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc4CheckBox.TabStop = False
     Me.ItemC_altdisc4CheckBox.Location = New System.Drawing.Point(180, 310)
     Me.ItemC_altdisc4CheckBox.Name = "ItemC_altdisc4CheckBox"
@@ -3348,7 +3351,7 @@ Partial Class ShipOrders
     '
     'ItemC_altdisc3CheckBox
     '
-    Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True))
+    Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc3CheckBox.TabStop = False
     Me.ItemC_altdisc3CheckBox.Location = New System.Drawing.Point(191, 310)
     Me.ItemC_altdisc3CheckBox.Name = "ItemC_altdisc3CheckBox"
@@ -3358,7 +3361,7 @@ Partial Class ShipOrders
     '
     'ItemC_altdisc2CheckBox
     '
-    Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True))
+    Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc2CheckBox.TabStop = False
     Me.ItemC_altdisc2CheckBox.Location = New System.Drawing.Point(202, 310)
     Me.ItemC_altdisc2CheckBox.Name = "ItemC_altdisc2CheckBox"
@@ -3368,7 +3371,7 @@ Partial Class ShipOrders
     '
     'ItemC_altdisc1CheckBox
     '
-    Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True))
+    Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc1CheckBox.TabStop = False
     Me.ItemC_altdisc1CheckBox.Location = New System.Drawing.Point(213, 310)
     Me.ItemC_altdisc1CheckBox.Name = "ItemC_altdisc1CheckBox"
@@ -3378,7 +3381,7 @@ Partial Class ShipOrders
     '
     'ItemC_altuom3TextBox
     '
-    Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True))
+    Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altuom3TextBox.ReadOnly = True
     Me.ItemC_altuom3TextBox.TabStop = False
     Me.ItemC_altuom3TextBox.Location = New System.Drawing.Point(224, 310)
@@ -3388,7 +3391,7 @@ Partial Class ShipOrders
     '
     'ItemC_altuom2TextBox
     '
-    Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True))
+    Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altuom2TextBox.ReadOnly = True
     Me.ItemC_altuom2TextBox.TabStop = False
     Me.ItemC_altuom2TextBox.Location = New System.Drawing.Point(235, 310)
@@ -3398,7 +3401,7 @@ Partial Class ShipOrders
     '
     'ItemC_altuom1TextBox
     '
-    Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True))
+    Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altuom1TextBox.ReadOnly = True
     Me.ItemC_altuom1TextBox.TabStop = False
     Me.ItemC_altuom1TextBox.Location = New System.Drawing.Point(246, 310)
@@ -3408,7 +3411,7 @@ Partial Class ShipOrders
     '
     'ItemC_uomTextBox
     '
-    Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True))
+    Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_uomTextBox.ReadOnly = True
     Me.ItemC_uomTextBox.TabStop = False
     Me.ItemC_uomTextBox.Location = New System.Drawing.Point(257, 310)
@@ -3418,7 +3421,7 @@ Partial Class ShipOrders
     '
     'ItemC_avgboxTextBox
     '
-    Me.ItemC_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_avgboxTextBox.ReadOnly = True
     Me.ItemC_avgboxTextBox.TabStop = False
     Me.ItemC_avgboxTextBox.Location = New System.Drawing.Point(268, 310)
@@ -3428,7 +3431,7 @@ Partial Class ShipOrders
     '
     'ItemC_dtepoetaTextBox
     '
-    Me.ItemC_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True))
+    Me.ItemC_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dtepoetaTextBox.ReadOnly = True
     Me.ItemC_dtepoetaTextBox.TabStop = False
     Me.ItemC_dtepoetaTextBox.Location = New System.Drawing.Point(279, 310)
@@ -3438,7 +3441,7 @@ Partial Class ShipOrders
     '
     'ItemC_onorderTextBox
     '
-    Me.ItemC_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_onorderTextBox.ReadOnly = True
     Me.ItemC_onorderTextBox.TabStop = False
     Me.ItemC_onorderTextBox.Location = New System.Drawing.Point(290, 310)
@@ -3448,7 +3451,7 @@ Partial Class ShipOrders
     '
     'ItemC_altqty2TextBox
     '
-    Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True))
+    Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty2TextBox.ReadOnly = True
     Me.ItemC_altqty2TextBox.TabStop = False
     Me.ItemC_altqty2TextBox.Location = New System.Drawing.Point(301, 310)
@@ -3458,7 +3461,7 @@ Partial Class ShipOrders
     '
     'ItemC_altqty1TextBox
     '
-    Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True))
+    Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty1TextBox.ReadOnly = True
     Me.ItemC_altqty1TextBox.TabStop = False
     Me.ItemC_altqty1TextBox.Location = New System.Drawing.Point(312, 310)
@@ -3468,7 +3471,7 @@ Partial Class ShipOrders
     '
     'ItemC_price5TextBox
     '
-    Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price5TextBox.ReadOnly = True
     Me.ItemC_price5TextBox.TabStop = False
     Me.ItemC_price5TextBox.Location = New System.Drawing.Point(323, 310)
@@ -3478,7 +3481,7 @@ Partial Class ShipOrders
     '
     'ItemC_price3TextBox
     '
-    Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price3TextBox.ReadOnly = True
     Me.ItemC_price3TextBox.TabStop = False
     Me.ItemC_price3TextBox.Location = New System.Drawing.Point(334, 310)
@@ -3488,7 +3491,7 @@ Partial Class ShipOrders
     '
     'ItemC_price2TextBox
     '
-    Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price2TextBox.ReadOnly = True
     Me.ItemC_price2TextBox.TabStop = False
     Me.ItemC_price2TextBox.Location = New System.Drawing.Point(345, 310)
@@ -3498,7 +3501,7 @@ Partial Class ShipOrders
     '
     'ItemC_price1TextBox
     '
-    Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price1TextBox.ReadOnly = True
     Me.ItemC_price1TextBox.TabStop = False
     Me.ItemC_price1TextBox.Location = New System.Drawing.Point(356, 310)
@@ -3508,7 +3511,7 @@ Partial Class ShipOrders
     '
     'ItemC_discontinuedCheckBox
     '
-    Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True))
+    Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_discontinuedCheckBox.TabStop = False
     Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(367, 310)
     Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
@@ -3518,7 +3521,7 @@ Partial Class ShipOrders
     '
     'ItemC_altqty4TextBox
     '
-    Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True))
+    Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty4TextBox.ReadOnly = True
     Me.ItemC_altqty4TextBox.TabStop = False
     Me.ItemC_altqty4TextBox.Location = New System.Drawing.Point(378, 310)
@@ -3528,7 +3531,7 @@ Partial Class ShipOrders
     '
     'ItemC_altqty3TextBox
     '
-    Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True))
+    Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty3TextBox.ReadOnly = True
     Me.ItemC_altqty3TextBox.TabStop = False
     Me.ItemC_altqty3TextBox.Location = New System.Drawing.Point(389, 310)
@@ -3538,7 +3541,7 @@ Partial Class ShipOrders
     '
     'ItemC_altprice4TextBox
     '
-    Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice4TextBox.ReadOnly = True
     Me.ItemC_altprice4TextBox.TabStop = False
     Me.ItemC_altprice4TextBox.Location = New System.Drawing.Point(400, 310)
@@ -3548,7 +3551,7 @@ Partial Class ShipOrders
     '
     'ItemC_altprice3TextBox
     '
-    Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice3TextBox.ReadOnly = True
     Me.ItemC_altprice3TextBox.TabStop = False
     Me.ItemC_altprice3TextBox.Location = New System.Drawing.Point(411, 310)
@@ -3558,7 +3561,7 @@ Partial Class ShipOrders
     '
     'ItemC_altprice2TextBox
     '
-    Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice2TextBox.ReadOnly = True
     Me.ItemC_altprice2TextBox.TabStop = False
     Me.ItemC_altprice2TextBox.Location = New System.Drawing.Point(422, 310)
@@ -3568,7 +3571,7 @@ Partial Class ShipOrders
     '
     'ItemC_altprice1TextBox
     '
-    Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice1TextBox.ReadOnly = True
     Me.ItemC_altprice1TextBox.TabStop = False
     Me.ItemC_altprice1TextBox.Location = New System.Drawing.Point(433, 310)
@@ -3578,7 +3581,7 @@ Partial Class ShipOrders
     '
     'ItemC_price4TextBox
     '
-    Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price4TextBox.ReadOnly = True
     Me.ItemC_price4TextBox.TabStop = False
     Me.ItemC_price4TextBox.Location = New System.Drawing.Point(444, 310)
@@ -3588,7 +3591,7 @@ Partial Class ShipOrders
     '
     'ItemC_qty2TextBox
     '
-    Me.ItemC_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True))
+    Me.ItemC_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty2TextBox.ReadOnly = True
     Me.ItemC_qty2TextBox.TabStop = False
     Me.ItemC_qty2TextBox.Location = New System.Drawing.Point(455, 310)
@@ -3598,7 +3601,7 @@ Partial Class ShipOrders
     '
     'ItemC_qty4TextBox
     '
-    Me.ItemC_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True))
+    Me.ItemC_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty4TextBox.ReadOnly = True
     Me.ItemC_qty4TextBox.TabStop = False
     Me.ItemC_qty4TextBox.Location = New System.Drawing.Point(466, 310)
@@ -3608,7 +3611,7 @@ Partial Class ShipOrders
     '
     'ItemC_qty3TextBox
     '
-    Me.ItemC_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True))
+    Me.ItemC_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty3TextBox.ReadOnly = True
     Me.ItemC_qty3TextBox.TabStop = False
     Me.ItemC_qty3TextBox.Location = New System.Drawing.Point(477, 310)
@@ -3618,7 +3621,7 @@ Partial Class ShipOrders
     '
     'ItemC_qty1TextBox
     '
-    Me.ItemC_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True))
+    Me.ItemC_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty1TextBox.ReadOnly = True
     Me.ItemC_qty1TextBox.TabStop = False
     Me.ItemC_qty1TextBox.Location = New System.Drawing.Point(488, 310)
@@ -3628,7 +3631,7 @@ Partial Class ShipOrders
     '
     'ItemC_costTextBox
     '
-    Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_costTextBox.ReadOnly = True
     Me.ItemC_costTextBox.TabStop = False
     Me.ItemC_costTextBox.Location = New System.Drawing.Point(499, 310)
@@ -3638,7 +3641,7 @@ Partial Class ShipOrders
     '
     'ItemC_popcodeTextBox
     '
-    Me.ItemC_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True))
+    Me.ItemC_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_popcodeTextBox.ReadOnly = True
     Me.ItemC_popcodeTextBox.TabStop = False
     Me.ItemC_popcodeTextBox.Location = New System.Drawing.Point(510, 310)
@@ -3648,7 +3651,7 @@ Partial Class ShipOrders
     '
     'ItemC_taxableCheckBox
     '
-    Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True))
+    Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_taxableCheckBox.TabStop = False
     Me.ItemC_taxableCheckBox.Location = New System.Drawing.Point(521, 310)
     Me.ItemC_taxableCheckBox.Name = "ItemC_taxableCheckBox"
@@ -3658,7 +3661,7 @@ Partial Class ShipOrders
     '
     'ItemC_classTextBox
     '
-    Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True))
+    Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_classTextBox.ReadOnly = True
     Me.ItemC_classTextBox.TabStop = False
     Me.ItemC_classTextBox.Location = New System.Drawing.Point(532, 310)
@@ -3668,7 +3671,7 @@ Partial Class ShipOrders
     '
     'ItemC_locationTextBox
     '
-    Me.ItemC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True))
+    Me.ItemC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_locationTextBox.ReadOnly = True
     Me.ItemC_locationTextBox.TabStop = False
     Me.ItemC_locationTextBox.Location = New System.Drawing.Point(543, 310)
@@ -3678,7 +3681,7 @@ Partial Class ShipOrders
     '
     'ItemC_costshpTextBox
     '
-    Me.ItemC_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_costshpTextBox.ReadOnly = True
     Me.ItemC_costshpTextBox.TabStop = False
     Me.ItemC_costshpTextBox.Location = New System.Drawing.Point(554, 310)
@@ -3688,7 +3691,7 @@ Partial Class ShipOrders
     '
     'ItemC_altvnd3TextBox
     '
-    Me.ItemC_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True))
+    Me.ItemC_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altvnd3TextBox.ReadOnly = True
     Me.ItemC_altvnd3TextBox.TabStop = False
     Me.ItemC_altvnd3TextBox.Location = New System.Drawing.Point(565, 310)
@@ -3698,7 +3701,7 @@ Partial Class ShipOrders
     '
     'ItemC_altvnd2TextBox
     '
-    Me.ItemC_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True))
+    Me.ItemC_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altvnd2TextBox.ReadOnly = True
     Me.ItemC_altvnd2TextBox.TabStop = False
     Me.ItemC_altvnd2TextBox.Location = New System.Drawing.Point(576, 310)
@@ -3708,7 +3711,7 @@ Partial Class ShipOrders
     '
     'ItemC_altvnd1TextBox
     '
-    Me.ItemC_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True))
+    Me.ItemC_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altvnd1TextBox.ReadOnly = True
     Me.ItemC_altvnd1TextBox.TabStop = False
     Me.ItemC_altvnd1TextBox.Location = New System.Drawing.Point(587, 310)
@@ -3718,7 +3721,7 @@ Partial Class ShipOrders
     '
     'ItemC_frmtypeTextBox
     '
-    Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True))
+    Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_frmtypeTextBox.ReadOnly = True
     Me.ItemC_frmtypeTextBox.TabStop = False
     Me.ItemC_frmtypeTextBox.Location = New System.Drawing.Point(598, 310)
@@ -3728,7 +3731,7 @@ Partial Class ShipOrders
     '
     'ItemC_disc5TextBox
     '
-    Me.ItemC_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc5TextBox.ReadOnly = True
     Me.ItemC_disc5TextBox.TabStop = False
     Me.ItemC_disc5TextBox.Location = New System.Drawing.Point(609, 310)
@@ -3738,7 +3741,7 @@ Partial Class ShipOrders
     '
     'ItemC_disc4TextBox
     '
-    Me.ItemC_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc4TextBox.ReadOnly = True
     Me.ItemC_disc4TextBox.TabStop = False
     Me.ItemC_disc4TextBox.Location = New System.Drawing.Point(620, 310)
@@ -3748,7 +3751,7 @@ Partial Class ShipOrders
     '
     'ItemC_disc3TextBox
     '
-    Me.ItemC_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc3TextBox.ReadOnly = True
     Me.ItemC_disc3TextBox.TabStop = False
     Me.ItemC_disc3TextBox.Location = New System.Drawing.Point(631, 310)
@@ -3758,7 +3761,7 @@ Partial Class ShipOrders
     '
     'ItemC_disc2TextBox
     '
-    Me.ItemC_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc2TextBox.ReadOnly = True
     Me.ItemC_disc2TextBox.TabStop = False
     Me.ItemC_disc2TextBox.Location = New System.Drawing.Point(642, 310)
@@ -3768,7 +3771,7 @@ Partial Class ShipOrders
     '
     'ItemC_disc1TextBox
     '
-    Me.ItemC_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ItemC_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc1TextBox.ReadOnly = True
     Me.ItemC_disc1TextBox.TabStop = False
     Me.ItemC_disc1TextBox.Location = New System.Drawing.Point(653, 310)
@@ -3778,7 +3781,7 @@ Partial Class ShipOrders
     '
     'ItemC_qty5TextBox
     '
-    Me.ItemC_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True))
+    Me.ItemC_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty5TextBox.ReadOnly = True
     Me.ItemC_qty5TextBox.TabStop = False
     Me.ItemC_qty5TextBox.Location = New System.Drawing.Point(664, 310)
@@ -3788,7 +3791,7 @@ Partial Class ShipOrders
     '
     'ItemC_mcrabbetTextBox
     '
-    Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True))
+    Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_mcrabbetTextBox.ReadOnly = True
     Me.ItemC_mcrabbetTextBox.TabStop = False
     Me.ItemC_mcrabbetTextBox.Location = New System.Drawing.Point(675, 310)
@@ -3798,7 +3801,7 @@ Partial Class ShipOrders
     '
     'ItemC_mcheightTextBox
     '
-    Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True))
+    Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_mcheightTextBox.ReadOnly = True
     Me.ItemC_mcheightTextBox.TabStop = False
     Me.ItemC_mcheightTextBox.Location = New System.Drawing.Point(686, 310)
@@ -3808,7 +3811,7 @@ Partial Class ShipOrders
     '
     'ItemC_mcwidthTextBox
     '
-    Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True))
+    Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_mcwidthTextBox.ReadOnly = True
     Me.ItemC_mcwidthTextBox.TabStop = False
     Me.ItemC_mcwidthTextBox.Location = New System.Drawing.Point(697, 310)
@@ -3818,7 +3821,7 @@ Partial Class ShipOrders
     '
     'ItemC_colorTextBox
     '
-    Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True))
+    Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_colorTextBox.ReadOnly = True
     Me.ItemC_colorTextBox.TabStop = False
     Me.ItemC_colorTextBox.Location = New System.Drawing.Point(708, 310)
@@ -3828,7 +3831,7 @@ Partial Class ShipOrders
     '
     'ItemC_typeTextBox
     '
-    Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True))
+    Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_typeTextBox.ReadOnly = True
     Me.ItemC_typeTextBox.TabStop = False
     Me.ItemC_typeTextBox.Location = New System.Drawing.Point(719, 310)
@@ -3838,7 +3841,7 @@ Partial Class ShipOrders
     '
     'ItemC_iwidthTextBox
     '
-    Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True))
+    Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_iwidthTextBox.ReadOnly = True
     Me.ItemC_iwidthTextBox.TabStop = False
     Me.ItemC_iwidthTextBox.Location = New System.Drawing.Point(730, 310)
@@ -3848,7 +3851,7 @@ Partial Class ShipOrders
     '
     'ItemC_dteprcchgTextBox
     '
-    Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True))
+    Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dteprcchgTextBox.ReadOnly = True
     Me.ItemC_dteprcchgTextBox.TabStop = False
     Me.ItemC_dteprcchgTextBox.Location = New System.Drawing.Point(741, 310)
@@ -3858,7 +3861,7 @@ Partial Class ShipOrders
     '
     'ItemC_altitemsTextBox
     '
-    Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True))
+    Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altitemsTextBox.ReadOnly = True
     Me.ItemC_altitemsTextBox.TabStop = False
     Me.ItemC_altitemsTextBox.Location = New System.Drawing.Point(752, 310)
@@ -3868,7 +3871,7 @@ Partial Class ShipOrders
     '
     'ItemC_auxitemnoTextBox
     '
-    Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True))
+    Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_auxitemnoTextBox.ReadOnly = True
     Me.ItemC_auxitemnoTextBox.TabStop = False
     Me.ItemC_auxitemnoTextBox.Location = New System.Drawing.Point(763, 310)
@@ -3878,7 +3881,7 @@ Partial Class ShipOrders
     '
     'ItemC_vpartnoTextBox
     '
-    Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True))
+    Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_vpartnoTextBox.ReadOnly = True
     Me.ItemC_vpartnoTextBox.TabStop = False
     Me.ItemC_vpartnoTextBox.Location = New System.Drawing.Point(774, 310)
@@ -3888,7 +3891,7 @@ Partial Class ShipOrders
     '
     'ItemC_catalogTextBox
     '
-    Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True))
+    Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_catalogTextBox.ReadOnly = True
     Me.ItemC_catalogTextBox.TabStop = False
     Me.ItemC_catalogTextBox.Location = New System.Drawing.Point(785, 310)
@@ -3898,7 +3901,7 @@ Partial Class ShipOrders
     '
     'ItemC_vendnoTextBox
     '
-    Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True))
+    Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_vendnoTextBox.ReadOnly = True
     Me.ItemC_vendnoTextBox.TabStop = False
     Me.ItemC_vendnoTextBox.Location = New System.Drawing.Point(796, 310)
@@ -3908,7 +3911,7 @@ Partial Class ShipOrders
     '
     'ItemC_descripTextBox
     '
-    Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True))
+    Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_descripTextBox.ReadOnly = True
     Me.ItemC_descripTextBox.TabStop = False
     Me.ItemC_descripTextBox.Location = New System.Drawing.Point(807, 310)
@@ -3918,7 +3921,7 @@ Partial Class ShipOrders
     '
     'ItemC_itemnoTextBox
     '
-    Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True))
+    Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_itemnoTextBox.ReadOnly = True
     Me.ItemC_itemnoTextBox.TabStop = False
     Me.ItemC_itemnoTextBox.Location = New System.Drawing.Point(818, 310)
@@ -3928,7 +3931,7 @@ Partial Class ShipOrders
     '
     'ItemC_dteupdatedTextBox
     '
-    Me.ItemC_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True))
+    Me.ItemC_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dteupdatedTextBox.ReadOnly = True
     Me.ItemC_dteupdatedTextBox.TabStop = False
     Me.ItemC_dteupdatedTextBox.Location = New System.Drawing.Point(829, 310)
@@ -3938,7 +3941,7 @@ Partial Class ShipOrders
     '
     'ItemC_dteaddedTextBox
     '
-    Me.ItemC_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True))
+    Me.ItemC_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dteaddedTextBox.ReadOnly = True
     Me.ItemC_dteaddedTextBox.TabStop = False
     Me.ItemC_dteaddedTextBox.Location = New System.Drawing.Point(840, 310)
@@ -3948,7 +3951,7 @@ Partial Class ShipOrders
     '
     'ItemC_warehouseTextBox
     '
-    Me.ItemC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True))
+    Me.ItemC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_warehouseTextBox.ReadOnly = True
     Me.ItemC_warehouseTextBox.TabStop = False
     Me.ItemC_warehouseTextBox.Location = New System.Drawing.Point(851, 310)
@@ -3958,7 +3961,7 @@ Partial Class ShipOrders
     '
     'ItemC_nonstockCheckBox
     '
-    Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True))
+    Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_nonstockCheckBox.TabStop = False
     Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(862, 310)
     Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
@@ -3968,7 +3971,7 @@ Partial Class ShipOrders
     '
     'ItemC_misc05TextBox
     '
-    Me.ItemC_misc05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc05", True))
+    Me.ItemC_misc05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_misc05TextBox.ReadOnly = True
     Me.ItemC_misc05TextBox.TabStop = False
     Me.ItemC_misc05TextBox.Location = New System.Drawing.Point(873, 310)
@@ -3996,7 +3999,7 @@ Partial Class ShipOrders
     '
     'ShipToC_mobilephoneTextBox
     '
-    Me.ShipToC_mobilephoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mobilephone", True))
+    Me.ShipToC_mobilephoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mobilephone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_mobilephoneTextBox.Location = New System.Drawing.Point(98, 30)
     Me.ShipToC_mobilephoneTextBox.Name = "ShipToC_mobilephoneTextBox"
     Me.ShipToC_mobilephoneTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4013,7 +4016,7 @@ Partial Class ShipOrders
     '
     'ShipToC_locfaxphoneTextBox
     '
-    Me.ShipToC_locfaxphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locfaxphone", True))
+    Me.ShipToC_locfaxphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locfaxphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_locfaxphoneTextBox.Location = New System.Drawing.Point(98, 56)
     Me.ShipToC_locfaxphoneTextBox.Name = "ShipToC_locfaxphoneTextBox"
     Me.ShipToC_locfaxphoneTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4030,7 +4033,7 @@ Partial Class ShipOrders
     '
     'ShipToC_tolphoneTextBox
     '
-    Me.ShipToC_tolphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_tolphone", True))
+    Me.ShipToC_tolphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_tolphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_tolphoneTextBox.Location = New System.Drawing.Point(98, 82)
     Me.ShipToC_tolphoneTextBox.Name = "ShipToC_tolphoneTextBox"
     Me.ShipToC_tolphoneTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4047,7 +4050,7 @@ Partial Class ShipOrders
     '
     'ShipToC_locphoneTextBox
     '
-    Me.ShipToC_locphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locphone", True))
+    Me.ShipToC_locphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_locphoneTextBox.Location = New System.Drawing.Point(98, 108)
     Me.ShipToC_locphoneTextBox.Name = "ShipToC_locphoneTextBox"
     Me.ShipToC_locphoneTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4064,7 +4067,7 @@ Partial Class ShipOrders
     '
     'ShipToC_zipTextBox
     '
-    Me.ShipToC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_zip", True))
+    Me.ShipToC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_zip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_zipTextBox.Location = New System.Drawing.Point(98, 134)
     Me.ShipToC_zipTextBox.Name = "ShipToC_zipTextBox"
     Me.ShipToC_zipTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4081,7 +4084,7 @@ Partial Class ShipOrders
     '
     'ShipToC_stateTextBox
     '
-    Me.ShipToC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_state", True))
+    Me.ShipToC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_state", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_stateTextBox.Location = New System.Drawing.Point(98, 160)
     Me.ShipToC_stateTextBox.Name = "ShipToC_stateTextBox"
     Me.ShipToC_stateTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4098,7 +4101,7 @@ Partial Class ShipOrders
     '
     'ShipToC_cityTextBox
     '
-    Me.ShipToC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_city", True))
+    Me.ShipToC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_city", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_cityTextBox.Location = New System.Drawing.Point(98, 186)
     Me.ShipToC_cityTextBox.Name = "ShipToC_cityTextBox"
     Me.ShipToC_cityTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4115,7 +4118,7 @@ Partial Class ShipOrders
     '
     'ShipToC_addr4TextBox
     '
-    Me.ShipToC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr4", True))
+    Me.ShipToC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_addr4TextBox.Location = New System.Drawing.Point(98, 212)
     Me.ShipToC_addr4TextBox.Name = "ShipToC_addr4TextBox"
     Me.ShipToC_addr4TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4132,7 +4135,7 @@ Partial Class ShipOrders
     '
     'ShipToC_addr3TextBox
     '
-    Me.ShipToC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr3", True))
+    Me.ShipToC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_addr3TextBox.Location = New System.Drawing.Point(98, 238)
     Me.ShipToC_addr3TextBox.Name = "ShipToC_addr3TextBox"
     Me.ShipToC_addr3TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4149,7 +4152,7 @@ Partial Class ShipOrders
     '
     'ShipToC_addr2TextBox
     '
-    Me.ShipToC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr2", True))
+    Me.ShipToC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_addr2TextBox.Location = New System.Drawing.Point(98, 264)
     Me.ShipToC_addr2TextBox.Name = "ShipToC_addr2TextBox"
     Me.ShipToC_addr2TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4166,7 +4169,7 @@ Partial Class ShipOrders
     '
     'ShipToC_addr1TextBox
     '
-    Me.ShipToC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr1", True))
+    Me.ShipToC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_addr1TextBox.Location = New System.Drawing.Point(398, 30)
     Me.ShipToC_addr1TextBox.Name = "ShipToC_addr1TextBox"
     Me.ShipToC_addr1TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4183,7 +4186,7 @@ Partial Class ShipOrders
     '
     'ShipToC_companyTextBox
     '
-    Me.ShipToC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_company", True))
+    Me.ShipToC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_companyTextBox.Location = New System.Drawing.Point(398, 56)
     Me.ShipToC_companyTextBox.Name = "ShipToC_companyTextBox"
     Me.ShipToC_companyTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4200,7 +4203,7 @@ Partial Class ShipOrders
     '
     'ShipToC_shipviaTextBox
     '
-    Me.ShipToC_shipviaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipvia", True))
+    Me.ShipToC_shipviaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_shipviaTextBox.Location = New System.Drawing.Point(398, 82)
     Me.ShipToC_shipviaTextBox.Name = "ShipToC_shipviaTextBox"
     Me.ShipToC_shipviaTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4217,7 +4220,7 @@ Partial Class ShipOrders
     '
     'ShipToC_taxcodeTextBox
     '
-    Me.ShipToC_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_taxcode", True))
+    Me.ShipToC_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_taxcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_taxcodeTextBox.Location = New System.Drawing.Point(398, 108)
     Me.ShipToC_taxcodeTextBox.Name = "ShipToC_taxcodeTextBox"
     Me.ShipToC_taxcodeTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4234,7 +4237,7 @@ Partial Class ShipOrders
     '
     'ShipToC_terrcodeTextBox
     '
-    Me.ShipToC_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_terrcode", True))
+    Me.ShipToC_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_terrcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_terrcodeTextBox.Location = New System.Drawing.Point(398, 134)
     Me.ShipToC_terrcodeTextBox.Name = "ShipToC_terrcodeTextBox"
     Me.ShipToC_terrcodeTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4251,7 +4254,7 @@ Partial Class ShipOrders
     '
     'ShipToC_route4TextBox
     '
-    Me.ShipToC_route4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route4", True))
+    Me.ShipToC_route4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_route4TextBox.Location = New System.Drawing.Point(398, 160)
     Me.ShipToC_route4TextBox.Name = "ShipToC_route4TextBox"
     Me.ShipToC_route4TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4268,7 +4271,7 @@ Partial Class ShipOrders
     '
     'ShipToC_route3TextBox
     '
-    Me.ShipToC_route3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route3", True))
+    Me.ShipToC_route3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_route3TextBox.Location = New System.Drawing.Point(398, 186)
     Me.ShipToC_route3TextBox.Name = "ShipToC_route3TextBox"
     Me.ShipToC_route3TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4285,7 +4288,7 @@ Partial Class ShipOrders
     '
     'ShipToC_route2TextBox
     '
-    Me.ShipToC_route2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route2", True))
+    Me.ShipToC_route2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_route2TextBox.Location = New System.Drawing.Point(398, 212)
     Me.ShipToC_route2TextBox.Name = "ShipToC_route2TextBox"
     Me.ShipToC_route2TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4302,7 +4305,7 @@ Partial Class ShipOrders
     '
     'ShipToC_route1TextBox
     '
-    Me.ShipToC_route1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route1", True))
+    Me.ShipToC_route1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_route1TextBox.Location = New System.Drawing.Point(398, 238)
     Me.ShipToC_route1TextBox.Name = "ShipToC_route1TextBox"
     Me.ShipToC_route1TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4319,7 +4322,7 @@ Partial Class ShipOrders
     '
     'ShipToC_route5TextBox
     '
-    Me.ShipToC_route5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route5", True))
+    Me.ShipToC_route5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_route5TextBox.Location = New System.Drawing.Point(398, 264)
     Me.ShipToC_route5TextBox.Name = "ShipToC_route5TextBox"
     Me.ShipToC_route5TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4336,7 +4339,7 @@ Partial Class ShipOrders
     '
     'ShipToC_mapcodeTextBox
     '
-    Me.ShipToC_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mapcode", True))
+    Me.ShipToC_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mapcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_mapcodeTextBox.Location = New System.Drawing.Point(698, 30)
     Me.ShipToC_mapcodeTextBox.Name = "ShipToC_mapcodeTextBox"
     Me.ShipToC_mapcodeTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4353,7 +4356,7 @@ Partial Class ShipOrders
     '
     'ShipToC_hotnotesTextBox
     '
-    Me.ShipToC_hotnotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_hotnotes", True))
+    Me.ShipToC_hotnotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_hotnotes", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_hotnotesTextBox.Location = New System.Drawing.Point(698, 56)
     Me.ShipToC_hotnotesTextBox.Name = "ShipToC_hotnotesTextBox"
     Me.ShipToC_hotnotesTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4370,7 +4373,7 @@ Partial Class ShipOrders
     '
     'ShipToC_comt3TextBox
     '
-    Me.ShipToC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt3", True))
+    Me.ShipToC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_comt3TextBox.Location = New System.Drawing.Point(698, 82)
     Me.ShipToC_comt3TextBox.Name = "ShipToC_comt3TextBox"
     Me.ShipToC_comt3TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4387,7 +4390,7 @@ Partial Class ShipOrders
     '
     'ShipToC_comt2TextBox
     '
-    Me.ShipToC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt2", True))
+    Me.ShipToC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_comt2TextBox.Location = New System.Drawing.Point(698, 108)
     Me.ShipToC_comt2TextBox.Name = "ShipToC_comt2TextBox"
     Me.ShipToC_comt2TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4404,7 +4407,7 @@ Partial Class ShipOrders
     '
     'ShipToC_comt1TextBox
     '
-    Me.ShipToC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt1", True))
+    Me.ShipToC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_comt1TextBox.Location = New System.Drawing.Point(698, 134)
     Me.ShipToC_comt1TextBox.Name = "ShipToC_comt1TextBox"
     Me.ShipToC_comt1TextBox.Size = New System.Drawing.Size(200, 21)
@@ -4421,7 +4424,7 @@ Partial Class ShipOrders
     '
     'ShipToC_contactTextBox
     '
-    Me.ShipToC_contactTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_contact", True))
+    Me.ShipToC_contactTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_contact", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_contactTextBox.Location = New System.Drawing.Point(698, 160)
     Me.ShipToC_contactTextBox.Name = "ShipToC_contactTextBox"
     Me.ShipToC_contactTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4447,7 +4450,7 @@ Partial Class ShipOrders
     '
     'BillingC_companyTextBox
     '
-    Me.BillingC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_company", True))
+    Me.BillingC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_companyTextBox.ReadOnly = True
     Me.BillingC_companyTextBox.TabStop = False
     Me.BillingC_companyTextBox.Location = New System.Drawing.Point(890, 58)
@@ -4457,7 +4460,7 @@ Partial Class ShipOrders
     '
     'BillingC_addr1TextBox
     '
-    Me.BillingC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr1", True))
+    Me.BillingC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_addr1TextBox.ReadOnly = True
     Me.BillingC_addr1TextBox.TabStop = False
     Me.BillingC_addr1TextBox.Location = New System.Drawing.Point(890, 81)
@@ -4467,7 +4470,7 @@ Partial Class ShipOrders
     '
     'BillingC_addr2TextBox
     '
-    Me.BillingC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr2", True))
+    Me.BillingC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_addr2TextBox.ReadOnly = True
     Me.BillingC_addr2TextBox.TabStop = False
     Me.BillingC_addr2TextBox.Location = New System.Drawing.Point(890, 104)
@@ -4477,7 +4480,7 @@ Partial Class ShipOrders
     '
     'BillingC_addr3TextBox
     '
-    Me.BillingC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr3", True))
+    Me.BillingC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_addr3TextBox.ReadOnly = True
     Me.BillingC_addr3TextBox.TabStop = False
     Me.BillingC_addr3TextBox.Location = New System.Drawing.Point(890, 127)
@@ -4487,7 +4490,7 @@ Partial Class ShipOrders
     '
     'BillingC_addr4TextBox
     '
-    Me.BillingC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr4", True))
+    Me.BillingC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_addr4TextBox.ReadOnly = True
     Me.BillingC_addr4TextBox.TabStop = False
     Me.BillingC_addr4TextBox.Location = New System.Drawing.Point(890, 150)
@@ -4497,7 +4500,7 @@ Partial Class ShipOrders
     '
     'BillingC_cityTextBox
     '
-    Me.BillingC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_city", True))
+    Me.BillingC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_city", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_cityTextBox.ReadOnly = True
     Me.BillingC_cityTextBox.TabStop = False
     Me.BillingC_cityTextBox.Location = New System.Drawing.Point(890, 173)
@@ -4507,7 +4510,7 @@ Partial Class ShipOrders
     '
     'BillingC_stateTextBox
     '
-    Me.BillingC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_state", True))
+    Me.BillingC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_state", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_stateTextBox.ReadOnly = True
     Me.BillingC_stateTextBox.TabStop = False
     Me.BillingC_stateTextBox.Location = New System.Drawing.Point(1044, 173)
@@ -4517,7 +4520,7 @@ Partial Class ShipOrders
     '
     'BillingC_zipTextBox
     '
-    Me.BillingC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_zip", True))
+    Me.BillingC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_zip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_zipTextBox.ReadOnly = True
     Me.BillingC_zipTextBox.TabStop = False
     Me.BillingC_zipTextBox.Location = New System.Drawing.Point(1084, 173)
@@ -4536,7 +4539,7 @@ Partial Class ShipOrders
     '
     'BillingC_termsTextBox
     '
-    Me.BillingC_termsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_terms", True))
+    Me.BillingC_termsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_termsTextBox.ReadOnly = True
     Me.BillingC_termsTextBox.TabStop = False
     Me.BillingC_termsTextBox.Location = New System.Drawing.Point(970, 199)
@@ -4555,7 +4558,7 @@ Partial Class ShipOrders
     '
     'BillingC_balanceTextBox
     '
-    Me.BillingC_balanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_balance", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.BillingC_balanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_balance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.BillingC_balanceTextBox.ReadOnly = True
     Me.BillingC_balanceTextBox.TabStop = False
     Me.BillingC_balanceTextBox.Location = New System.Drawing.Point(970, 222)
@@ -4574,7 +4577,7 @@ Partial Class ShipOrders
     '
     'BillingC_cbalanceTextBox
     '
-    Me.BillingC_cbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_cbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.BillingC_cbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_cbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.BillingC_cbalanceTextBox.ReadOnly = True
     Me.BillingC_cbalanceTextBox.TabStop = False
     Me.BillingC_cbalanceTextBox.Location = New System.Drawing.Point(970, 245)
@@ -4593,7 +4596,7 @@ Partial Class ShipOrders
     '
     'BillingC_pbalanceTextBox
     '
-    Me.BillingC_pbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_pbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.BillingC_pbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_pbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.BillingC_pbalanceTextBox.ReadOnly = True
     Me.BillingC_pbalanceTextBox.TabStop = False
     Me.BillingC_pbalanceTextBox.Location = New System.Drawing.Point(970, 268)
@@ -4612,7 +4615,7 @@ Partial Class ShipOrders
     '
     'BillingC_colamtTextBox
     '
-    Me.BillingC_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.BillingC_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.BillingC_colamtTextBox.ReadOnly = True
     Me.BillingC_colamtTextBox.TabStop = False
     Me.BillingC_colamtTextBox.Location = New System.Drawing.Point(970, 291)
@@ -4631,7 +4634,7 @@ Partial Class ShipOrders
     '
     'BillingC_noteTextBox
     '
-    Me.BillingC_noteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_note", True))
+    Me.BillingC_noteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_note", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_noteTextBox.ReadOnly = True
     Me.BillingC_noteTextBox.TabStop = False
     Me.BillingC_noteTextBox.Location = New System.Drawing.Point(970, 314)
@@ -4641,7 +4644,7 @@ Partial Class ShipOrders
     '
     'BillingC_crdalertCheckBox
     '
-    Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_crdalert", True))
+    Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_crdalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_crdalertCheckBox.AutoCheck = False
     Me.BillingC_crdalertCheckBox.TabStop = False
     Me.BillingC_crdalertCheckBox.Location = New System.Drawing.Point(890, 337)
@@ -4653,7 +4656,7 @@ Partial Class ShipOrders
     '
     'BillingC_lockalertCheckBox
     '
-    Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_lockalert", True))
+    Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_lockalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_lockalertCheckBox.AutoCheck = False
     Me.BillingC_lockalertCheckBox.TabStop = False
     Me.BillingC_lockalertCheckBox.Location = New System.Drawing.Point(1030, 337)
@@ -4665,7 +4668,7 @@ Partial Class ShipOrders
     '
     'BillingC_colnoticeCheckBox
     '
-    Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_colnotice", True))
+    Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_colnotice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_colnoticeCheckBox.AutoCheck = False
     Me.BillingC_colnoticeCheckBox.TabStop = False
     Me.BillingC_colnoticeCheckBox.Location = New System.Drawing.Point(890, 357)
@@ -4677,7 +4680,7 @@ Partial Class ShipOrders
     '
     'BillingC_salestaxCheckBox
     '
-    Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_salestax", True))
+    Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_salestaxCheckBox.AutoCheck = False
     Me.BillingC_salestaxCheckBox.TabStop = False
     Me.BillingC_salestaxCheckBox.Location = New System.Drawing.Point(1030, 357)
@@ -4817,7 +4820,7 @@ Partial Class ShipOrders
     '
     'C_orderfromTextBox
     '
-    Me.C_orderfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_orderfrom", True))
+    Me.C_orderfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_orderfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_orderfromTextBox.Location = New System.Drawing.Point(970, 605)
     Me.C_orderfromTextBox.Name = "C_orderfromTextBox"
     Me.C_orderfromTextBox.Size = New System.Drawing.Size(200, 21)
@@ -4834,7 +4837,7 @@ Partial Class ShipOrders
     '
     'C_closedTextBox
     '
-    Me.C_closedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_closed", True))
+    Me.C_closedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_closed", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_closedTextBox.ReadOnly = True
     Me.C_closedTextBox.TabStop = False
     Me.C_closedTextBox.Location = New System.Drawing.Point(970, 628)
@@ -4914,7 +4917,7 @@ Partial Class ShipOrders
     '
     'DetailC_spare4TextBox
     '
-    Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare4", True))
+    Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_spare4TextBox.ReadOnly = True
     Me.DetailC_spare4TextBox.TabStop = False
     Me.DetailC_spare4TextBox.Location = New System.Drawing.Point(890, 756)
@@ -4924,7 +4927,7 @@ Partial Class ShipOrders
     '
     'DetailC_spare3TextBox
     '
-    Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare3", True))
+    Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_spare3TextBox.ReadOnly = True
     Me.DetailC_spare3TextBox.TabStop = False
     Me.DetailC_spare3TextBox.Location = New System.Drawing.Point(901, 756)
@@ -4934,7 +4937,7 @@ Partial Class ShipOrders
     '
     'DetailC_spare2CheckBox
     '
-    Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True))
+    Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_spare2CheckBox.TabStop = False
     Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(912, 756)
     Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
@@ -4944,7 +4947,7 @@ Partial Class ShipOrders
     '
     'DetailC_spare1TextBox
     '
-    Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare1", True))
+    Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_spare1TextBox.ReadOnly = True
     Me.DetailC_spare1TextBox.TabStop = False
     Me.DetailC_spare1TextBox.Location = New System.Drawing.Point(923, 756)
@@ -4954,7 +4957,7 @@ Partial Class ShipOrders
     '
     'DetailC_done2CheckBox
     '
-    Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True))
+    Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_done2CheckBox.TabStop = False
     Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(934, 756)
     Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
@@ -4964,7 +4967,7 @@ Partial Class ShipOrders
     '
     'DetailC_discid5CheckBox
     '
-    Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True))
+    Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discid5CheckBox.TabStop = False
     Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(945, 756)
     Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
@@ -4974,7 +4977,7 @@ Partial Class ShipOrders
     '
     'DetailC_altidTextBox
     '
-    Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altid", True))
+    Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_altidTextBox.ReadOnly = True
     Me.DetailC_altidTextBox.TabStop = False
     Me.DetailC_altidTextBox.Location = New System.Drawing.Point(956, 756)
@@ -4984,7 +4987,7 @@ Partial Class ShipOrders
     '
     'DetailC_addonTextBox
     '
-    Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_addon", True))
+    Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_addonTextBox.ReadOnly = True
     Me.DetailC_addonTextBox.TabStop = False
     Me.DetailC_addonTextBox.Location = New System.Drawing.Point(967, 756)
@@ -4994,7 +4997,7 @@ Partial Class ShipOrders
     '
     'DetailC_doneCheckBox
     '
-    Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True))
+    Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_doneCheckBox.TabStop = False
     Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(978, 756)
     Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
@@ -5004,7 +5007,7 @@ Partial Class ShipOrders
     '
     'DetailC_itemkeyTextBox
     '
-    Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemkey", True))
+    Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_itemkeyTextBox.ReadOnly = True
     Me.DetailC_itemkeyTextBox.TabStop = False
     Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(989, 756)
@@ -5014,7 +5017,7 @@ Partial Class ShipOrders
     '
     'DetailC_sortkeyTextBox
     '
-    Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sortkey", True))
+    Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sortkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_sortkeyTextBox.ReadOnly = True
     Me.DetailC_sortkeyTextBox.TabStop = False
     Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(1000, 756)
@@ -5024,7 +5027,7 @@ Partial Class ShipOrders
     '
     'DetailC_sortlockCheckBox
     '
-    Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True))
+    Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_sortlockCheckBox.TabStop = False
     Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(1011, 756)
     Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
@@ -5034,7 +5037,7 @@ Partial Class ShipOrders
     '
     'DetailC_discid4TextBox
     '
-    Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid4", True))
+    Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discid4TextBox.ReadOnly = True
     Me.DetailC_discid4TextBox.TabStop = False
     Me.DetailC_discid4TextBox.Location = New System.Drawing.Point(1022, 756)
@@ -5044,7 +5047,7 @@ Partial Class ShipOrders
     '
     'DetailC_discid1TextBox
     '
-    Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid1", True))
+    Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discid1TextBox.ReadOnly = True
     Me.DetailC_discid1TextBox.TabStop = False
     Me.DetailC_discid1TextBox.Location = New System.Drawing.Point(1033, 756)
@@ -5054,7 +5057,7 @@ Partial Class ShipOrders
     '
     'DetailC_shipCheckBox
     '
-    Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True))
+    Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_shipCheckBox.TabStop = False
     Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(1044, 756)
     Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
@@ -5064,7 +5067,7 @@ Partial Class ShipOrders
     '
     'DetailC_alocTextBox
     '
-    Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc", True))
+    Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_alocTextBox.ReadOnly = True
     Me.DetailC_alocTextBox.TabStop = False
     Me.DetailC_alocTextBox.Location = New System.Drawing.Point(1055, 756)
@@ -5074,7 +5077,7 @@ Partial Class ShipOrders
     '
     'DetailC_shipnoTextBox
     '
-    Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipno", True))
+    Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_shipnoTextBox.ReadOnly = True
     Me.DetailC_shipnoTextBox.TabStop = False
     Me.DetailC_shipnoTextBox.Location = New System.Drawing.Point(1066, 756)
@@ -5084,7 +5087,7 @@ Partial Class ShipOrders
     '
     'DetailC_custnoTextBox
     '
-    Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_custno", True))
+    Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_custnoTextBox.ReadOnly = True
     Me.DetailC_custnoTextBox.TabStop = False
     Me.DetailC_custnoTextBox.Location = New System.Drawing.Point(1077, 756)
@@ -5094,7 +5097,7 @@ Partial Class ShipOrders
     '
     'DetailC_dterequireTextBox
     '
-    Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dterequire", True))
+    Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_dterequireTextBox.ReadOnly = True
     Me.DetailC_dterequireTextBox.TabStop = False
     Me.DetailC_dterequireTextBox.Location = New System.Drawing.Point(1088, 756)
@@ -5104,7 +5107,7 @@ Partial Class ShipOrders
     '
     'DetailC_cytaxTextBox
     '
-    Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cytax", True))
+    Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_cytaxTextBox.ReadOnly = True
     Me.DetailC_cytaxTextBox.TabStop = False
     Me.DetailC_cytaxTextBox.Location = New System.Drawing.Point(1099, 756)
@@ -5114,7 +5117,7 @@ Partial Class ShipOrders
     '
     'DetailC_cttaxTextBox
     '
-    Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cttax", True))
+    Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_cttaxTextBox.ReadOnly = True
     Me.DetailC_cttaxTextBox.TabStop = False
     Me.DetailC_cttaxTextBox.Location = New System.Drawing.Point(1110, 756)
@@ -5124,7 +5127,7 @@ Partial Class ShipOrders
     '
     'DetailC_sttaxTextBox
     '
-    Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sttax", True))
+    Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_sttaxTextBox.ReadOnly = True
     Me.DetailC_sttaxTextBox.TabStop = False
     Me.DetailC_sttaxTextBox.Location = New System.Drawing.Point(1121, 756)
@@ -5134,7 +5137,7 @@ Partial Class ShipOrders
     '
     'DetailC_typeorderTextBox
     '
-    Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typeorder", True))
+    Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_typeorderTextBox.ReadOnly = True
     Me.DetailC_typeorderTextBox.TabStop = False
     Me.DetailC_typeorderTextBox.Location = New System.Drawing.Point(1132, 756)
@@ -5144,7 +5147,7 @@ Partial Class ShipOrders
     '
     'DetailC_discamtTextBox
     '
-    Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discamt", True))
+    Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discamtTextBox.ReadOnly = True
     Me.DetailC_discamtTextBox.TabStop = False
     Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(1143, 756)
@@ -5154,7 +5157,7 @@ Partial Class ShipOrders
     '
     'DetailC_discid2TextBox
     '
-    Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid2", True))
+    Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discid2TextBox.ReadOnly = True
     Me.DetailC_discid2TextBox.TabStop = False
     Me.DetailC_discid2TextBox.Location = New System.Drawing.Point(1154, 756)
@@ -5164,7 +5167,7 @@ Partial Class ShipOrders
     '
     'DetailC_discid3TextBox
     '
-    Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid3", True))
+    Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discid3TextBox.ReadOnly = True
     Me.DetailC_discid3TextBox.TabStop = False
     Me.DetailC_discid3TextBox.Location = New System.Drawing.Point(1165, 756)
@@ -5174,7 +5177,7 @@ Partial Class ShipOrders
     '
     'DetailC_altqtyTextBox
     '
-    Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altqty", True))
+    Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_altqtyTextBox.ReadOnly = True
     Me.DetailC_altqtyTextBox.TabStop = False
     Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(890, 780)
@@ -5184,7 +5187,7 @@ Partial Class ShipOrders
     '
     'DetailC_wholesaleTextBox
     '
-    Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_wholesale", True))
+    Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_wholesaleTextBox.ReadOnly = True
     Me.DetailC_wholesaleTextBox.TabStop = False
     Me.DetailC_wholesaleTextBox.Location = New System.Drawing.Point(901, 780)
@@ -5194,7 +5197,7 @@ Partial Class ShipOrders
     '
     'DetailC_usageTextBox
     '
-    Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_usage", True))
+    Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_usage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_usageTextBox.ReadOnly = True
     Me.DetailC_usageTextBox.TabStop = False
     Me.DetailC_usageTextBox.Location = New System.Drawing.Point(912, 780)
@@ -5204,7 +5207,7 @@ Partial Class ShipOrders
     '
     'DetailC_totsaleTextBox
     '
-    Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totsale", True))
+    Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_totsaleTextBox.ReadOnly = True
     Me.DetailC_totsaleTextBox.TabStop = False
     Me.DetailC_totsaleTextBox.Location = New System.Drawing.Point(923, 780)
@@ -5214,7 +5217,7 @@ Partial Class ShipOrders
     '
     'DetailC_sltaxTextBox
     '
-    Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sltax", True))
+    Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_sltaxTextBox.ReadOnly = True
     Me.DetailC_sltaxTextBox.TabStop = False
     Me.DetailC_sltaxTextBox.Location = New System.Drawing.Point(934, 780)
@@ -5224,7 +5227,7 @@ Partial Class ShipOrders
     '
     'DetailC_salestaxCheckBox
     '
-    Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True))
+    Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_salestaxCheckBox.TabStop = False
     Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(945, 780)
     Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
@@ -5234,7 +5237,7 @@ Partial Class ShipOrders
     '
     'DetailC_subtotalTextBox
     '
-    Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True))
+    Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_subtotalTextBox.ReadOnly = True
     Me.DetailC_subtotalTextBox.TabStop = False
     Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(956, 780)
@@ -5244,7 +5247,7 @@ Partial Class ShipOrders
     '
     'DetailC_totpriceTextBox
     '
-    Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True))
+    Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_totpriceTextBox.ReadOnly = True
     Me.DetailC_totpriceTextBox.TabStop = False
     Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(967, 780)
@@ -5254,7 +5257,7 @@ Partial Class ShipOrders
     '
     'DetailC_discTextBox
     '
-    Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_disc", True))
+    Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discTextBox.ReadOnly = True
     Me.DetailC_discTextBox.TabStop = False
     Me.DetailC_discTextBox.Location = New System.Drawing.Point(978, 780)
@@ -5264,7 +5267,7 @@ Partial Class ShipOrders
     '
     'DetailC_funitpriceTextBox
     '
-    Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True))
+    Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_funitpriceTextBox.ReadOnly = True
     Me.DetailC_funitpriceTextBox.TabStop = False
     Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(989, 780)
@@ -5274,7 +5277,7 @@ Partial Class ShipOrders
     '
     'DetailC_runitpriceTextBox
     '
-    Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True))
+    Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_runitpriceTextBox.ReadOnly = True
     Me.DetailC_runitpriceTextBox.TabStop = False
     Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(1000, 780)
@@ -5284,7 +5287,7 @@ Partial Class ShipOrders
     '
     'DetailC_footageTextBox
     '
-    Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage", True))
+    Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_footageTextBox.ReadOnly = True
     Me.DetailC_footageTextBox.TabStop = False
     Me.DetailC_footageTextBox.Location = New System.Drawing.Point(1011, 780)
@@ -5294,7 +5297,7 @@ Partial Class ShipOrders
     '
     'DetailC_outsidecutCheckBox
     '
-    Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True))
+    Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_outsidecutCheckBox.TabStop = False
     Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(1022, 780)
     Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
@@ -5304,7 +5307,7 @@ Partial Class ShipOrders
     '
     'DetailC_right3TextBox
     '
-    Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right3", True))
+    Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_right3TextBox.ReadOnly = True
     Me.DetailC_right3TextBox.TabStop = False
     Me.DetailC_right3TextBox.Location = New System.Drawing.Point(1033, 780)
@@ -5314,7 +5317,7 @@ Partial Class ShipOrders
     '
     'DetailC_right2TextBox
     '
-    Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right2", True))
+    Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_right2TextBox.ReadOnly = True
     Me.DetailC_right2TextBox.TabStop = False
     Me.DetailC_right2TextBox.Location = New System.Drawing.Point(1044, 780)
@@ -5324,7 +5327,7 @@ Partial Class ShipOrders
     '
     'DetailC_right1TextBox
     '
-    Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right1", True))
+    Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_right1TextBox.ReadOnly = True
     Me.DetailC_right1TextBox.TabStop = False
     Me.DetailC_right1TextBox.Location = New System.Drawing.Point(1055, 780)
@@ -5334,7 +5337,7 @@ Partial Class ShipOrders
     '
     'DetailC_left3TextBox
     '
-    Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left3", True))
+    Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_left3TextBox.ReadOnly = True
     Me.DetailC_left3TextBox.TabStop = False
     Me.DetailC_left3TextBox.Location = New System.Drawing.Point(1066, 780)
@@ -5344,7 +5347,7 @@ Partial Class ShipOrders
     '
     'DetailC_left2TextBox
     '
-    Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left2", True))
+    Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_left2TextBox.ReadOnly = True
     Me.DetailC_left2TextBox.TabStop = False
     Me.DetailC_left2TextBox.Location = New System.Drawing.Point(1077, 780)
@@ -5354,7 +5357,7 @@ Partial Class ShipOrders
     '
     'DetailC_left1TextBox
     '
-    Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left1", True))
+    Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_left1TextBox.ReadOnly = True
     Me.DetailC_left1TextBox.TabStop = False
     Me.DetailC_left1TextBox.Location = New System.Drawing.Point(1088, 780)
@@ -5364,7 +5367,7 @@ Partial Class ShipOrders
     '
     'DetailC_discdepTextBox
     '
-    Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discdep", True))
+    Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discdep", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discdepTextBox.ReadOnly = True
     Me.DetailC_discdepTextBox.TabStop = False
     Me.DetailC_discdepTextBox.Location = New System.Drawing.Point(1099, 780)
@@ -5374,7 +5377,7 @@ Partial Class ShipOrders
     '
     'DetailC_discountonCheckBox
     '
-    Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True))
+    Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discountonCheckBox.TabStop = False
     Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(1110, 780)
     Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
@@ -5384,7 +5387,7 @@ Partial Class ShipOrders
     '
     'DetailC_aqty5TextBox
     '
-    Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty5", True))
+    Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aqty5TextBox.ReadOnly = True
     Me.DetailC_aqty5TextBox.TabStop = False
     Me.DetailC_aqty5TextBox.Location = New System.Drawing.Point(1121, 780)
@@ -5394,7 +5397,7 @@ Partial Class ShipOrders
     '
     'DetailC_aqty4TextBox
     '
-    Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty4", True))
+    Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aqty4TextBox.ReadOnly = True
     Me.DetailC_aqty4TextBox.TabStop = False
     Me.DetailC_aqty4TextBox.Location = New System.Drawing.Point(1132, 780)
@@ -5404,7 +5407,7 @@ Partial Class ShipOrders
     '
     'DetailC_aqty3TextBox
     '
-    Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty3", True))
+    Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aqty3TextBox.ReadOnly = True
     Me.DetailC_aqty3TextBox.TabStop = False
     Me.DetailC_aqty3TextBox.Location = New System.Drawing.Point(1143, 780)
@@ -5414,7 +5417,7 @@ Partial Class ShipOrders
     '
     'DetailC_aqty2TextBox
     '
-    Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty2", True))
+    Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aqty2TextBox.ReadOnly = True
     Me.DetailC_aqty2TextBox.TabStop = False
     Me.DetailC_aqty2TextBox.Location = New System.Drawing.Point(1154, 780)
@@ -5424,7 +5427,7 @@ Partial Class ShipOrders
     '
     'DetailC_aqty1TextBox
     '
-    Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty1", True))
+    Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aqty1TextBox.ReadOnly = True
     Me.DetailC_aqty1TextBox.TabStop = False
     Me.DetailC_aqty1TextBox.Location = New System.Drawing.Point(1165, 780)
@@ -5434,7 +5437,7 @@ Partial Class ShipOrders
     '
     'DetailC_aprice5TextBox
     '
-    Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice5", True))
+    Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aprice5TextBox.ReadOnly = True
     Me.DetailC_aprice5TextBox.TabStop = False
     Me.DetailC_aprice5TextBox.Location = New System.Drawing.Point(890, 804)
@@ -5444,7 +5447,7 @@ Partial Class ShipOrders
     '
     'DetailC_aprice4TextBox
     '
-    Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice4", True))
+    Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aprice4TextBox.ReadOnly = True
     Me.DetailC_aprice4TextBox.TabStop = False
     Me.DetailC_aprice4TextBox.Location = New System.Drawing.Point(901, 804)
@@ -5454,7 +5457,7 @@ Partial Class ShipOrders
     '
     'DetailC_aprice3TextBox
     '
-    Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice3", True))
+    Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aprice3TextBox.ReadOnly = True
     Me.DetailC_aprice3TextBox.TabStop = False
     Me.DetailC_aprice3TextBox.Location = New System.Drawing.Point(912, 804)
@@ -5464,7 +5467,7 @@ Partial Class ShipOrders
     '
     'DetailC_aprice2TextBox
     '
-    Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice2", True))
+    Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aprice2TextBox.ReadOnly = True
     Me.DetailC_aprice2TextBox.TabStop = False
     Me.DetailC_aprice2TextBox.Location = New System.Drawing.Point(923, 804)
@@ -5474,7 +5477,7 @@ Partial Class ShipOrders
     '
     'DetailC_aprice1TextBox
     '
-    Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice1", True))
+    Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aprice1TextBox.ReadOnly = True
     Me.DetailC_aprice1TextBox.TabStop = False
     Me.DetailC_aprice1TextBox.Location = New System.Drawing.Point(934, 804)
@@ -5484,7 +5487,7 @@ Partial Class ShipOrders
     '
     'DetailC_comt3TextBox
     '
-    Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt3", True))
+    Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_comt3TextBox.ReadOnly = True
     Me.DetailC_comt3TextBox.TabStop = False
     Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(945, 804)
@@ -5494,7 +5497,7 @@ Partial Class ShipOrders
     '
     'DetailC_comt2TextBox
     '
-    Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt2", True))
+    Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_comt2TextBox.ReadOnly = True
     Me.DetailC_comt2TextBox.TabStop = False
     Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(956, 804)

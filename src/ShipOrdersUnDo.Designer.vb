@@ -895,7 +895,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_userctTextBox
     '
-    Me.C_userctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_userct", True))
+    Me.C_userctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_userct", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_userctTextBox.Location = New System.Drawing.Point(450, 39)
     Me.C_userctTextBox.MaxLength = 3
     Me.C_userctTextBox.Name = "C_userctTextBox"
@@ -907,7 +907,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_dteconfirmDispyTextBox
     '
-    Me.C_dteconfirmDispyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+    Me.C_dteconfirmDispyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
     Me.C_dteconfirmDispyTextBox.Location = New System.Drawing.Point(639, 84)
     Me.C_dteconfirmDispyTextBox.Name = "C_dteconfirmDispyTextBox"
     Me.C_dteconfirmDispyTextBox.ReadOnly = True
@@ -918,7 +918,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_dteupdatedTextBox
     '
-    Me.C_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+    Me.C_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
     Me.C_dteupdatedTextBox.Location = New System.Drawing.Point(639, 63)
     Me.C_dteupdatedTextBox.Name = "C_dteupdatedTextBox"
     Me.C_dteupdatedTextBox.ReadOnly = True
@@ -929,7 +929,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_shipnoTextBox
     '
-    Me.C_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipno", True))
+    Me.C_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_shipnoTextBox.Location = New System.Drawing.Point(358, 39)
     Me.C_shipnoTextBox.MaxLength = 6
     Me.C_shipnoTextBox.Name = "C_shipnoTextBox"
@@ -940,7 +940,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_custnoTextBox
     '
-    Me.C_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_custno", True))
+    Me.C_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_custnoTextBox.Location = New System.Drawing.Point(225, 39)
     Me.C_custnoTextBox.MaxLength = 6
     Me.C_custnoTextBox.Name = "C_custnoTextBox"
@@ -951,7 +951,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_addressTextBox
     '
-    Me.C_addressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_address", True))
+    Me.C_addressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_address", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_addressTextBox.Location = New System.Drawing.Point(74, 84)
     Me.C_addressTextBox.MaxLength = 100
     Me.C_addressTextBox.Name = "C_addressTextBox"
@@ -962,7 +962,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_companyTextBox
     '
-    Me.C_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_company", True))
+    Me.C_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_companyTextBox.Location = New System.Drawing.Point(74, 63)
     Me.C_companyTextBox.MaxLength = 50
     Me.C_companyTextBox.Name = "C_companyTextBox"
@@ -973,7 +973,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_invnoTextBox
     '
-    Me.C_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_invno", True))
+    Me.C_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_invnoTextBox.Location = New System.Drawing.Point(84, 39)
     Me.C_invnoTextBox.MaxLength = 8
     Me.C_invnoTextBox.Name = "C_invnoTextBox"
@@ -985,7 +985,7 @@ Partial Class ShipOrdersUnDo
     'C_dteaddedTextBox
     '
     Me.C_dteaddedTextBox.CausesValidation = False
-    Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+    Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
     Me.C_dteaddedTextBox.Location = New System.Drawing.Point(639, 41)
     Me.C_dteaddedTextBox.MaxLength = 20
     Me.C_dteaddedTextBox.Name = "C_dteaddedTextBox"
@@ -997,7 +997,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_totbalpluscolTextBox
     '
-    Me.C_totbalpluscolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totbalpluscol", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_totbalpluscolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totbalpluscol", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_totbalpluscolTextBox.Location = New System.Drawing.Point(668, 230)
     Me.C_totbalpluscolTextBox.MaxLength = 12
     Me.C_totbalpluscolTextBox.Name = "C_totbalpluscolTextBox"
@@ -1009,7 +1009,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_ibalTextBox
     '
-    Me.C_ibalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ibal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_ibalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ibal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_ibalTextBox.Location = New System.Drawing.Point(557, 230)
     Me.C_ibalTextBox.MaxLength = 12
     Me.C_ibalTextBox.Name = "C_ibalTextBox"
@@ -1020,7 +1020,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_cashdiscCheckBox
     '
-    Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_cashdisc", True))
+    Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cashdiscCheckBox.Location = New System.Drawing.Point(587, 262)
     Me.C_cashdiscCheckBox.Name = "C_cashdiscCheckBox"
     Me.C_cashdiscCheckBox.Size = New System.Drawing.Size(15, 20)
@@ -1030,7 +1030,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_discbalTextBox
     '
-    Me.C_discbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discbal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_discbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discbal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_discbalTextBox.Location = New System.Drawing.Point(668, 280)
     Me.C_discbalTextBox.MaxLength = 12
     Me.C_discbalTextBox.Name = "C_discbalTextBox"
@@ -1042,7 +1042,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_discamtTextBox
     '
-    Me.C_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_discamtTextBox.Location = New System.Drawing.Point(668, 259)
     Me.C_discamtTextBox.MaxLength = 12
     Me.C_discamtTextBox.Name = "C_discamtTextBox"
@@ -1054,7 +1054,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_colamtTextBox
     '
-    Me.C_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_colamtTextBox.Location = New System.Drawing.Point(668, 207)
     Me.C_colamtTextBox.MaxLength = 12
     Me.C_colamtTextBox.Name = "C_colamtTextBox"
@@ -1064,7 +1064,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_totsaleTextBox
     '
-    Me.C_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totsale", True))
+    Me.C_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_totsaleTextBox.Location = New System.Drawing.Point(668, 179)
     Me.C_totsaleTextBox.MaxLength = 12
     Me.C_totsaleTextBox.Name = "C_totsaleTextBox"
@@ -1076,7 +1076,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_shipamtTextBox
     '
-    Me.C_shipamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_shipamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_shipamtTextBox.Location = New System.Drawing.Point(668, 157)
     Me.C_shipamtTextBox.MaxLength = 12
     Me.C_shipamtTextBox.Name = "C_shipamtTextBox"
@@ -1088,7 +1088,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_shippingCheckBox
     '
-    Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_shipping", True))
+    Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_shippingCheckBox.Location = New System.Drawing.Point(585, 159)
     Me.C_shippingCheckBox.Name = "C_shippingCheckBox"
     Me.C_shippingCheckBox.Size = New System.Drawing.Size(15, 20)
@@ -1098,7 +1098,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_salestaxCheckBox
     '
-    Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_salestax", True))
+    Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_salestaxCheckBox.Location = New System.Drawing.Point(585, 138)
     Me.C_salestaxCheckBox.Name = "C_salestaxCheckBox"
     Me.C_salestaxCheckBox.Size = New System.Drawing.Size(15, 20)
@@ -1107,7 +1107,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_subtotalTextBox
     '
-    Me.C_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_subtotalTextBox.Location = New System.Drawing.Point(668, 114)
     Me.C_subtotalTextBox.MaxLength = 12
     Me.C_subtotalTextBox.Name = "C_subtotalTextBox"
@@ -1362,7 +1362,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipC_subtotalTextBox
     '
-    Me.ShipC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_subtotalTextBox.Location = New System.Drawing.Point(247, 665)
     Me.ShipC_subtotalTextBox.MaxLength = 12
     Me.ShipC_subtotalTextBox.Name = "ShipC_subtotalTextBox"
@@ -1374,7 +1374,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipC_totpriceTextBox
     '
-    Me.ShipC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_totpriceTextBox.Location = New System.Drawing.Point(164, 665)
     Me.ShipC_totpriceTextBox.MaxLength = 12
     Me.ShipC_totpriceTextBox.Name = "ShipC_totpriceTextBox"
@@ -1386,7 +1386,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipC_funitpriceTextBox
     '
-    Me.ShipC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_funitpriceTextBox.Location = New System.Drawing.Point(83, 665)
     Me.ShipC_funitpriceTextBox.MaxLength = 12
     Me.ShipC_funitpriceTextBox.Name = "ShipC_funitpriceTextBox"
@@ -1398,7 +1398,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipC_runitpriceTextBox
     '
-    Me.ShipC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.ShipC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ShipC_runitpriceTextBox.Location = New System.Drawing.Point(8, 665)
     Me.ShipC_runitpriceTextBox.MaxLength = 12
     Me.ShipC_runitpriceTextBox.Name = "ShipC_runitpriceTextBox"
@@ -1418,6 +1418,8 @@ Partial Class ShipOrdersUnDo
     Me.TermsBindingSource.DataMember = "Terms"
     Me.TermsBindingSource.DataSource = Me.SystemDataSet
     Me.TermsBindingSource.Filter = "c_active = True and c_typeid = '01' and c_level = '2'"
+    CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit() ' Mono resolves and sorts the lists only of an initialized data set
+    CType(Me.TermsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
     Me.TermsBindingSource.Sort = "c_selname"
     '
     'TermsTableAdapter
@@ -1451,6 +1453,7 @@ Partial Class ShipOrdersUnDo
     Me.LookUp1BindingSource.DataMember = "LookUp1"
     Me.LookUp1BindingSource.DataSource = Me.SystemDataSet
     Me.LookUp1BindingSource.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
+    CType(Me.LookUp1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
     Me.LookUp1BindingSource.Sort = "c_selname"
     '
     'LookUp1TableAdapter
@@ -1459,7 +1462,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_sltaxTextBox
     '
-    Me.C_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+    Me.C_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.C_sltaxTextBox.Location = New System.Drawing.Point(668, 134)
     Me.C_sltaxTextBox.MaxLength = 12
     Me.C_sltaxTextBox.Name = "C_sltaxTextBox"
@@ -1504,7 +1507,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_mapcodeTextBox
     '
-    Me.C_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_mapcode", True))
+    Me.C_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_mapcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_mapcodeTextBox.Location = New System.Drawing.Point(229, 177)
     Me.C_mapcodeTextBox.MaxLength = 10
     Me.C_mapcodeTextBox.Name = "C_mapcodeTextBox"
@@ -1514,7 +1517,7 @@ Partial Class ShipOrdersUnDo
     'C_deptcodeTextBox
     '
     Me.C_deptcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_deptcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_deptcode", True))
+    Me.C_deptcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_deptcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_deptcodeTextBox.Location = New System.Drawing.Point(171, 177)
     Me.C_deptcodeTextBox.MaxLength = 3
     Me.C_deptcodeTextBox.Name = "C_deptcodeTextBox"
@@ -1525,7 +1528,7 @@ Partial Class ShipOrdersUnDo
     'C_taxcodeTextBox
     '
     Me.C_taxcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxcode", True))
+    Me.C_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_taxcodeTextBox.Location = New System.Drawing.Point(104, 177)
     Me.C_taxcodeTextBox.MaxLength = 3
     Me.C_taxcodeTextBox.Name = "C_taxcodeTextBox"
@@ -1536,7 +1539,7 @@ Partial Class ShipOrdersUnDo
     'C_terrcodeTextBox
     '
     Me.C_terrcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terrcode", True))
+    Me.C_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terrcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_terrcodeTextBox.Location = New System.Drawing.Point(34, 177)
     Me.C_terrcodeTextBox.MaxLength = 3
     Me.C_terrcodeTextBox.Name = "C_terrcodeTextBox"
@@ -1546,7 +1549,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_comt3TextBox
     '
-    Me.C_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt3", True))
+    Me.C_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_comt3TextBox.Location = New System.Drawing.Point(40, 245)
     Me.C_comt3TextBox.MaxLength = 65
     Me.C_comt3TextBox.Name = "C_comt3TextBox"
@@ -1555,7 +1558,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_comt2TextBox
     '
-    Me.C_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt2", True))
+    Me.C_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_comt2TextBox.Location = New System.Drawing.Point(40, 224)
     Me.C_comt2TextBox.MaxLength = 65
     Me.C_comt2TextBox.Name = "C_comt2TextBox"
@@ -1564,7 +1567,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_comt1TextBox
     '
-    Me.C_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt1", True))
+    Me.C_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_comt1TextBox.Location = New System.Drawing.Point(40, 203)
     Me.C_comt1TextBox.MaxLength = 65
     Me.C_comt1TextBox.Name = "C_comt1TextBox"
@@ -1574,7 +1577,7 @@ Partial Class ShipOrdersUnDo
     'C_ponumTextBox
     '
     Me.C_ponumTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_ponumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ponum", True))
+    Me.C_ponumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ponum", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_ponumTextBox.Location = New System.Drawing.Point(415, 131)
     Me.C_ponumTextBox.MaxLength = 20
     Me.C_ponumTextBox.Name = "C_ponumTextBox"
@@ -1599,7 +1602,7 @@ Partial Class ShipOrdersUnDo
     'C_routeTextBox
     '
     Me.C_routeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-    Me.C_routeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_route", True))
+    Me.C_routeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_route", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_routeTextBox.Location = New System.Drawing.Point(357, 131)
     Me.C_routeTextBox.MaxLength = 5
     Me.C_routeTextBox.Name = "C_routeTextBox"
@@ -1624,7 +1627,7 @@ Partial Class ShipOrdersUnDo
     'C_dteconfirmDateTimePicker
     '
     Me.C_dteconfirmDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
-    Me.C_dteconfirmDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteconfirm", True))
+    Me.C_dteconfirmDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dteconfirmDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
     Me.C_dteconfirmDateTimePicker.Location = New System.Drawing.Point(8, 291)
     Me.C_dteconfirmDateTimePicker.Name = "C_dteconfirmDateTimePicker"
@@ -1635,7 +1638,7 @@ Partial Class ShipOrdersUnDo
     'C_dteshipDateTimePicker
     '
     Me.C_dteshipDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
-    Me.C_dteshipDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteship", True))
+    Me.C_dteshipDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dteshipDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
     Me.C_dteshipDateTimePicker.Location = New System.Drawing.Point(268, 292)
     Me.C_dteshipDateTimePicker.Name = "C_dteshipDateTimePicker"
@@ -1645,7 +1648,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_typeorderTextBox
     '
-    Me.C_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_typeorder", True))
+    Me.C_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_typeorderTextBox.Location = New System.Drawing.Point(369, 4)
     Me.C_typeorderTextBox.Name = "C_typeorderTextBox"
     Me.C_typeorderTextBox.ReadOnly = True
@@ -1655,7 +1658,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_statcodeTextBox
     '
-    Me.C_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_statcode", True))
+    Me.C_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_statcodeTextBox.Location = New System.Drawing.Point(359, 4)
     Me.C_statcodeTextBox.Name = "C_statcodeTextBox"
     Me.C_statcodeTextBox.ReadOnly = True
@@ -1694,7 +1697,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_userspTextBox
     '
-    Me.C_userspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usersp", True))
+    Me.C_userspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usersp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_userspTextBox.Location = New System.Drawing.Point(381, 3)
     Me.C_userspTextBox.Name = "C_userspTextBox"
     Me.C_userspTextBox.ReadOnly = True
@@ -1704,7 +1707,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_usercfTextBox
     '
-    Me.C_usercfTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usercf", True))
+    Me.C_usercfTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usercf", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_usercfTextBox.Location = New System.Drawing.Point(392, 4)
     Me.C_usercfTextBox.Name = "C_usercfTextBox"
     Me.C_usercfTextBox.ReadOnly = True
@@ -1714,7 +1717,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_dteclosedTextBox
     '
-    Me.C_dteclosedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteclosed", True))
+    Me.C_dteclosedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteclosed", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dteclosedTextBox.Location = New System.Drawing.Point(401, 4)
     Me.C_dteclosedTextBox.Name = "C_dteclosedTextBox"
     Me.C_dteclosedTextBox.ReadOnly = True
@@ -1729,7 +1732,7 @@ Partial Class ShipOrdersUnDo
     '
     'InvC_invnoTextBox
     '
-    Me.InvC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "c_invno", True))
+    Me.InvC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.InvC_invnoTextBox.Location = New System.Drawing.Point(412, 4)
     Me.InvC_invnoTextBox.Name = "InvC_invnoTextBox"
     Me.InvC_invnoTextBox.ReadOnly = True
@@ -1775,7 +1778,7 @@ Partial Class ShipOrdersUnDo
     '
     'BillingC_custnoTextBox
     '
-    Me.BillingC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_custno", True))
+    Me.BillingC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_custnoTextBox.Location = New System.Drawing.Point(423, 4)
     Me.BillingC_custnoTextBox.Name = "BillingC_custnoTextBox"
     Me.BillingC_custnoTextBox.ReadOnly = True
@@ -1790,7 +1793,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipToC_shipnoTextBox
     '
-    Me.ShipToC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipno", True))
+    Me.ShipToC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_shipnoTextBox.Location = New System.Drawing.Point(436, 4)
     Me.ShipToC_shipnoTextBox.Name = "ShipToC_shipnoTextBox"
     Me.ShipToC_shipnoTextBox.ReadOnly = True
@@ -1840,7 +1843,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_keyidTextBox
     '
-    Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True))
+    Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(473, 4)
     Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
     Me.DetailC_keyidTextBox.ReadOnly = True
@@ -1850,7 +1853,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_invtkeyidTextBox
     '
-    Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True))
+    Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(555, 158)
     Me.DetailC_invtkeyidTextBox.MaxLength = 30
     Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
@@ -1861,7 +1864,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_invnoTextBox
     '
-    Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True))
+    Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(535, 158)
     Me.DetailC_invnoTextBox.Name = "DetailC_invnoTextBox"
     Me.DetailC_invnoTextBox.ReadOnly = True
@@ -1871,7 +1874,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_dteshipTextBox
     '
-    Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True))
+    Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(484, 5)
     Me.DetailC_dteshipTextBox.MaxLength = 50
     Me.DetailC_dteshipTextBox.Name = "DetailC_dteshipTextBox"
@@ -1882,7 +1885,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_aloc3TextBox
     '
-    Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True))
+    Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(495, 4)
     Me.DetailC_aloc3TextBox.MaxLength = 12
     Me.DetailC_aloc3TextBox.Name = "DetailC_aloc3TextBox"
@@ -1893,7 +1896,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_locationTextBox
     '
-    Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True))
+    Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_locationTextBox.Location = New System.Drawing.Point(530, 127)
     Me.DetailC_locationTextBox.MaxLength = 5
     Me.DetailC_locationTextBox.Name = "DetailC_locationTextBox"
@@ -1904,7 +1907,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_costTextBox
     '
-    Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True))
+    Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_costTextBox.Location = New System.Drawing.Point(507, 4)
     Me.DetailC_costTextBox.MaxLength = 12
     Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
@@ -1915,7 +1918,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_taxableTextBox
     '
-    Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True))
+    Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(519, 3)
     Me.DetailC_taxableTextBox.MaxLength = 12
     Me.DetailC_taxableTextBox.Name = "DetailC_taxableTextBox"
@@ -1926,7 +1929,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_statcodeTextBox
     '
-    Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True))
+    Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(529, 3)
     Me.DetailC_statcodeTextBox.MaxLength = 1
     Me.DetailC_statcodeTextBox.Name = "DetailC_statcodeTextBox"
@@ -1937,7 +1940,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_sttaxTextBox
     '
-    Me.C_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sttax", True))
+    Me.C_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_sttaxTextBox.Location = New System.Drawing.Point(541, 4)
     Me.C_sttaxTextBox.Name = "C_sttaxTextBox"
     Me.C_sttaxTextBox.ReadOnly = True
@@ -1947,7 +1950,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_cttaxTextBox
     '
-    Me.C_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cttax", True))
+    Me.C_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cttaxTextBox.Location = New System.Drawing.Point(551, 4)
     Me.C_cttaxTextBox.Name = "C_cttaxTextBox"
     Me.C_cttaxTextBox.ReadOnly = True
@@ -1957,7 +1960,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_cytaxTextBox
     '
-    Me.C_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cytax", True))
+    Me.C_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cytaxTextBox.Location = New System.Drawing.Point(562, 4)
     Me.C_cytaxTextBox.Name = "C_cytaxTextBox"
     Me.C_cytaxTextBox.ReadOnly = True
@@ -1967,7 +1970,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_taxableTextBox
     '
-    Me.C_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxable", True))
+    Me.C_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_taxableTextBox.Location = New System.Drawing.Point(573, 5)
     Me.C_taxableTextBox.Name = "C_taxableTextBox"
     Me.C_taxableTextBox.ReadOnly = True
@@ -1977,7 +1980,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_wholesaleTextBox
     '
-    Me.C_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_wholesale", True))
+    Me.C_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_wholesaleTextBox.Location = New System.Drawing.Point(581, 5)
     Me.C_wholesaleTextBox.Name = "C_wholesaleTextBox"
     Me.C_wholesaleTextBox.ReadOnly = True
@@ -1987,7 +1990,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_costTextBox
     '
-    Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cost", True))
+    Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_costTextBox.Location = New System.Drawing.Point(592, 5)
     Me.C_costTextBox.Name = "C_costTextBox"
     Me.C_costTextBox.ReadOnly = True
@@ -1997,7 +2000,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_discdaysTextBox
     '
-    Me.C_discdaysTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discdays", True))
+    Me.C_discdaysTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discdays", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_discdaysTextBox.Location = New System.Drawing.Point(601, 5)
     Me.C_discdaysTextBox.Name = "C_discdaysTextBox"
     Me.C_discdaysTextBox.ReadOnly = True
@@ -2012,7 +2015,7 @@ Partial Class ShipOrdersUnDo
     '
     'HistC_keyidTextBox
     '
-    Me.HistC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HistoryBindingSource, "c_keyid", True))
+    Me.HistC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HistoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.HistC_keyidTextBox.Location = New System.Drawing.Point(636, 6)
     Me.HistC_keyidTextBox.Name = "HistC_keyidTextBox"
     Me.HistC_keyidTextBox.ReadOnly = True
@@ -2032,7 +2035,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_warehouseTextBox
     '
-    Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_warehouse", True))
+    Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_warehouseTextBox.Location = New System.Drawing.Point(525, 39)
     Me.C_warehouseTextBox.Name = "C_warehouseTextBox"
     Me.C_warehouseTextBox.ReadOnly = True
@@ -2043,7 +2046,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_dterequireDateTimePicker
     '
-    Me.C_dterequireDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dterequire", True))
+    Me.C_dterequireDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dterequireDateTimePicker.Location = New System.Drawing.Point(743, 5)
     Me.C_dterequireDateTimePicker.Name = "C_dterequireDateTimePicker"
     Me.C_dterequireDateTimePicker.Size = New System.Drawing.Size(10, 21)
@@ -2052,7 +2055,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_dtedueTextBox
     '
-    Me.C_dtedueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dtedue", True))
+    Me.C_dtedueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dtedue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_dtedueTextBox.Location = New System.Drawing.Point(755, 4)
     Me.C_dtedueTextBox.Name = "C_dtedueTextBox"
     Me.C_dtedueTextBox.ReadOnly = True
@@ -2062,7 +2065,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_cardidTextBox
     '
-    Me.C_cardidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cardid", True))
+    Me.C_cardidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cardid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_cardidTextBox.Location = New System.Drawing.Point(765, 3)
     Me.C_cardidTextBox.Name = "C_cardidTextBox"
     Me.C_cardidTextBox.ReadOnly = True
@@ -2072,7 +2075,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_useredTextBox
     '
-    Me.C_useredTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usered", True))
+    Me.C_useredTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usered", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_useredTextBox.Location = New System.Drawing.Point(775, 4)
     Me.C_useredTextBox.Name = "C_useredTextBox"
     Me.C_useredTextBox.ReadOnly = True
@@ -2082,7 +2085,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_taxitemCheckBox
     '
-    Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_taxitem", True))
+    Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_taxitemCheckBox.Location = New System.Drawing.Point(326, 181)
     Me.C_taxitemCheckBox.Name = "C_taxitemCheckBox"
     Me.C_taxitemCheckBox.Size = New System.Drawing.Size(150, 20)
@@ -2093,7 +2096,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_inhouseCheckBox
     '
-    Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_inhouse", True))
+    Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_inhouseCheckBox.Location = New System.Drawing.Point(793, 44)
     Me.C_inhouseCheckBox.Name = "C_inhouseCheckBox"
     Me.C_inhouseCheckBox.Size = New System.Drawing.Size(12, 12)
@@ -2103,7 +2106,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_warehouseTextBox
     '
-    Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True))
+    Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(785, 6)
     Me.DetailC_warehouseTextBox.Name = "DetailC_warehouseTextBox"
     Me.DetailC_warehouseTextBox.ReadOnly = True
@@ -2113,7 +2116,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_itemnoTextBox
     '
-    Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True))
+    Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(794, 7)
     Me.DetailC_itemnoTextBox.Name = "DetailC_itemnoTextBox"
     Me.DetailC_itemnoTextBox.ReadOnly = True
@@ -2123,7 +2126,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_descripTextBox
     '
-    Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True))
+    Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_descripTextBox.Location = New System.Drawing.Point(804, 6)
     Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
     Me.DetailC_descripTextBox.ReadOnly = True
@@ -2133,7 +2136,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_qtyordTextBox
     '
-    Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True))
+    Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(826, 6)
     Me.DetailC_qtyordTextBox.Name = "DetailC_qtyordTextBox"
     Me.DetailC_qtyordTextBox.ReadOnly = True
@@ -2143,7 +2146,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_chopsizeTextBox
     '
-    Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True))
+    Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(837, 6)
     Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
     Me.DetailC_chopsizeTextBox.ReadOnly = True
@@ -2153,7 +2156,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_footage2TextBox
     '
-    Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True))
+    Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(815, 6)
     Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
     Me.DetailC_footage2TextBox.ReadOnly = True
@@ -2163,7 +2166,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_uomTextBox
     '
-    Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True))
+    Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_uomTextBox.Location = New System.Drawing.Point(777, 61)
     Me.DetailC_uomTextBox.Name = "DetailC_uomTextBox"
     Me.DetailC_uomTextBox.ReadOnly = True
@@ -2173,7 +2176,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_classTextBox
     '
-    Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True))
+    Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_classTextBox.Location = New System.Drawing.Point(786, 61)
     Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
     Me.DetailC_classTextBox.ReadOnly = True
@@ -2183,7 +2186,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_typeTextBox
     '
-    Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True))
+    Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_typeTextBox.Location = New System.Drawing.Point(796, 61)
     Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
     Me.DetailC_typeTextBox.ReadOnly = True
@@ -2193,7 +2196,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_typesaleTextBox
     '
-    Me.DetailC_typesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True))
+    Me.DetailC_typesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_typesaleTextBox.Location = New System.Drawing.Point(809, 38)
     Me.DetailC_typesaleTextBox.Name = "DetailC_typesaleTextBox"
     Me.DetailC_typesaleTextBox.ReadOnly = True
@@ -2203,7 +2206,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_comt1TextBox
     '
-    Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True))
+    Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(819, 37)
     Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
     Me.DetailC_comt1TextBox.ReadOnly = True
@@ -2213,7 +2216,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_shipfromTextBox
     '
-    Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True))
+    Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(829, 38)
     Me.DetailC_shipfromTextBox.Name = "DetailC_shipfromTextBox"
     Me.DetailC_shipfromTextBox.ReadOnly = True
@@ -2223,7 +2226,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_qtyshipTextBox
     '
-    Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True))
+    Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(838, 36)
     Me.DetailC_qtyshipTextBox.Name = "DetailC_qtyshipTextBox"
     Me.DetailC_qtyshipTextBox.ReadOnly = True
@@ -2233,7 +2236,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_qtybackTextBox
     '
-    Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True))
+    Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(849, 36)
     Me.DetailC_qtybackTextBox.Name = "DetailC_qtybackTextBox"
     Me.DetailC_qtybackTextBox.ReadOnly = True
@@ -2243,7 +2246,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_discid6TextBox
     '
-    Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True))
+    Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(858, 35)
     Me.DetailC_discid6TextBox.Name = "DetailC_discid6TextBox"
     Me.DetailC_discid6TextBox.ReadOnly = True
@@ -2253,7 +2256,7 @@ Partial Class ShipOrdersUnDo
     '
     'DetailC_aloc2TextBox
     '
-    Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True))
+    Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(871, 35)
     Me.DetailC_aloc2TextBox.Name = "DetailC_aloc2TextBox"
     Me.DetailC_aloc2TextBox.ReadOnly = True
@@ -2281,7 +2284,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipToC_mdvendorTextBox
     '
-    Me.ShipToC_mdvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mdvendor", True))
+    Me.ShipToC_mdvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mdvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_mdvendorTextBox.Location = New System.Drawing.Point(626, 5)
     Me.ShipToC_mdvendorTextBox.Name = "ShipToC_mdvendorTextBox"
     Me.ShipToC_mdvendorTextBox.ReadOnly = True
@@ -2291,7 +2294,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipToC_glvendorTextBox
     '
-    Me.ShipToC_glvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_glvendor", True))
+    Me.ShipToC_glvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_glvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_glvendorTextBox.Location = New System.Drawing.Point(613, 4)
     Me.ShipToC_glvendorTextBox.Name = "ShipToC_glvendorTextBox"
     Me.ShipToC_glvendorTextBox.ReadOnly = True
@@ -2301,7 +2304,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipToC_mbvendorTextBox
     '
-    Me.ShipToC_mbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mbvendor", True))
+    Me.ShipToC_mbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_mbvendorTextBox.Location = New System.Drawing.Point(462, 5)
     Me.ShipToC_mbvendorTextBox.Name = "ShipToC_mbvendorTextBox"
     Me.ShipToC_mbvendorTextBox.ReadOnly = True
@@ -2311,7 +2314,7 @@ Partial Class ShipOrdersUnDo
     '
     'ShipToC_fbvendorTextBox
     '
-    Me.ShipToC_fbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_fbvendor", True))
+    Me.ShipToC_fbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_fbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ShipToC_fbvendorTextBox.Location = New System.Drawing.Point(449, 5)
     Me.ShipToC_fbvendorTextBox.Name = "ShipToC_fbvendorTextBox"
     Me.ShipToC_fbvendorTextBox.ReadOnly = True
@@ -2321,7 +2324,7 @@ Partial Class ShipOrdersUnDo
     '
     'BillingC_taxitemCheckBox
     '
-    Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_taxitem", True))
+    Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_taxitemCheckBox.Location = New System.Drawing.Point(551, 127)
     Me.BillingC_taxitemCheckBox.Name = "BillingC_taxitemCheckBox"
     Me.BillingC_taxitemCheckBox.Size = New System.Drawing.Size(12, 12)
@@ -2331,7 +2334,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_addonTextBox
     '
-    Me.C_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_addon", True))
+    Me.C_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_addonTextBox.Location = New System.Drawing.Point(348, 4)
     Me.C_addonTextBox.MaxLength = 1
     Me.C_addonTextBox.Name = "C_addonTextBox"
@@ -2342,7 +2345,7 @@ Partial Class ShipOrdersUnDo
     '
     'BillingC_discclassTextBox
     '
-    Me.BillingC_discclassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_discclass", True))
+    Me.BillingC_discclassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_discclass", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.BillingC_discclassTextBox.Location = New System.Drawing.Point(811, 62)
     Me.BillingC_discclassTextBox.Name = "BillingC_discclassTextBox"
     Me.BillingC_discclassTextBox.ReadOnly = True
@@ -2352,7 +2355,7 @@ Partial Class ShipOrdersUnDo
     '
     'C_convquoteCheckBox
     '
-    Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_convquote", True))
+    Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.C_convquoteCheckBox.Location = New System.Drawing.Point(326, 158)
     Me.C_convquoteCheckBox.Name = "C_convquoteCheckBox"
     Me.C_convquoteCheckBox.Size = New System.Drawing.Size(170, 20)
@@ -2381,7 +2384,7 @@ Partial Class ShipOrdersUnDo
     '
     'ItemC_keyidTextBox
     '
-    Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True))
+    Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_keyidTextBox.Location = New System.Drawing.Point(827, 63)
     Me.ItemC_keyidTextBox.Name = "ItemC_keyidTextBox"
     Me.ItemC_keyidTextBox.ReadOnly = True
@@ -2391,7 +2394,7 @@ Partial Class ShipOrdersUnDo
     '
     'ItemC_alocTextBox
     '
-    Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True))
+    Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_alocTextBox.Location = New System.Drawing.Point(839, 63)
     Me.ItemC_alocTextBox.Name = "ItemC_alocTextBox"
     Me.ItemC_alocTextBox.ReadOnly = True
@@ -2401,7 +2404,7 @@ Partial Class ShipOrdersUnDo
     '
     'ItemC_onhandTextBox
     '
-    Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True))
+    Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_onhandTextBox.Location = New System.Drawing.Point(850, 64)
     Me.ItemC_onhandTextBox.Name = "ItemC_onhandTextBox"
     Me.ItemC_onhandTextBox.ReadOnly = True
@@ -2411,7 +2414,7 @@ Partial Class ShipOrdersUnDo
     '
     'ItemC_wasteTextBox
     '
-    Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True))
+    Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_wasteTextBox.Location = New System.Drawing.Point(863, 64)
     Me.ItemC_wasteTextBox.Name = "ItemC_wasteTextBox"
     Me.ItemC_wasteTextBox.ReadOnly = True

@@ -1,0 +1,178 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Confirming, shipping, un-posting, removing, printing and tracking orders (issue 13). Orders are
+''' made through the OrdersDataSet adapters as the entry screens save them (a work order "W", open
+''' "O", with its lines); the screens are opened the way their menu handlers open them.
+''' </summary>
+Public Class ShipOrdersTests
+
+    ' ---------- session and data ----------
+
+    ''' <summary>A fresh database, logged on to warehouse 001, the last close at the end of last month.</summary>
+    Private Shared Sub Prepare()
+        TestDatabase.Fresh()
+        Dim vl_FirstOfMonth As New Date(Date.Today.Year, Date.Today.Month, 1)
+        Exec("UPDATE Warehouse SET c_lstcldate = @p0", vl_FirstOfMonth.AddDays(-1))
+        Session.LogOn()
+        v_UserSelName = "001 Administrator"
+        v_UserDefaults = Trim(Scalar("SELECT c_defaults FROM Users WHERE c_userid = '001'"))
+        v_DataSetCloneCustList = New CustomerDataSet().Clone
+        v_DataSetCloneInvtList = New InventoryDataSet().Clone
+        For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
+    End Sub
+
+    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Dim vl_Cmd As New SqlCommand(sql, vl_Con)
+            For i As Integer = 0 To values.Length - 1
+                vl_Cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            vl_Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Dim vl_Cmd As New SqlCommand(sql, vl_Con)
+            For i As Integer = 0 To values.Length - 1
+                vl_Cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return vl_Cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Empty columns get the value an entry screen leaves in them ("", 0, False, today).</summary>
+    Private Shared Sub Defaults(ByVal row As DataRow)
+        For Each c As DataColumn In row.Table.Columns
+            If Not IsDBNull(row(c)) Then Continue For
+            If c.DataType Is GetType(String) Then
+                row(c) = ""
+            ElseIf c.DataType Is GetType(Boolean) Then
+                row(c) = False
+            ElseIf c.DataType Is GetType(Date) Then
+                row(c) = Date.Today
+            Else
+                row(c) = 0
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A billing account with one ship-to and a stocked item in warehouse 001, and the terms and ship-via
+    ''' codes its orders carry (as the Terms and LookUp1 screens save them).
+    ''' </summary>
+    Private Shared Sub AddCustomerAndItem()
+        Exec("INSERT INTO Terms (c_keyid, c_codeid, c_selname, c_active, c_typeid, c_level, c_netdays, c_cashdays, c_cashdisc, c_iscashdisc, c_isbillon, c_iscardon, c_ispasswordon, c_isfeeon, c_feerate, c_flatfee) " &
+             "VALUES (@p0, @p1, @p2, 1, '01', '2', 30, 0, 0, 0, 1, 0, 0, 0, 0, 0)", "000001", "001", "Net 30")
+        Exec("INSERT INTO LookUp1 (c_keyid, c_typeid, c_level, c_selname, c_active) VALUES (@p0, '03', '2', @p1, 1)", "000001", "Our Truck")
+        Dim vl_Cust As New CustomerDataSet
+        Dim vl_Bill = vl_Cust.Billing.NewRow()
+        vl_Bill("c_custno") = "100001" : vl_Bill("c_company") = "Acme Frames" : vl_Bill("c_selname") = "100001 Acme Frames"
+        vl_Bill("c_active") = True : vl_Bill("c_terms") = "Net 30"
+        Defaults(vl_Bill)
+        vl_Cust.Billing.Rows.Add(vl_Bill)
+        Dim vl_Ship = vl_Cust.ShipTo.NewRow()
+        vl_Ship("c_shipno") = "200001" : vl_Ship("c_custno") = "100001" : vl_Ship("c_company") = "Acme Frames"
+        vl_Ship("c_selname") = "100001001 Acme Frames" : vl_Ship("c_active") = True
+        Defaults(vl_Ship)
+        vl_Cust.ShipTo.Rows.Add(vl_Ship)
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Update(vl_Cust.Billing)
+        Call New CustomerDataSetTableAdapters.ShipToTableAdapter().Update(vl_Cust.ShipTo)
+        Dim vl_Invt As New InventoryDataSet
+        Dim vl_Item = vl_Invt.Inventory.NewRow()
+        vl_Item("c_keyid") = "001MOULD1" : vl_Item("c_warehouse") = "001" : vl_Item("c_itemno") = "MOULD1"
+        vl_Item("c_descrip") = "Oak moulding" : vl_Item("c_uom") = "FT" : vl_Item("c_class") = "Moulding" : vl_Item("c_active") = True
+        vl_Item("c_onhand") = 100 : vl_Item("c_price1") = 5
+        Defaults(vl_Item)
+        vl_Invt.Inventory.Rows.Add(vl_Item)
+        Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Update(vl_Invt.Inventory)
+    End Sub
+
+    ''' <summary>An open work order of one line (qty x 5.00), as order entry saves it.</summary>
+    Private Shared Sub AddOrder(ByVal invNo As String, ByVal qty As Decimal, Optional ByVal typeOrder As String = "W", Optional ByVal added As Date = Nothing)
+        If added = Nothing Then added = Date.Today
+        Dim vl_Ords As New OrdersDataSet
+        Dim vl_Total As Decimal = qty * 5D
+        Dim vl_Mast = vl_Ords.Master.NewRow()
+        vl_Mast("c_invno") = invNo : vl_Mast("c_warehouse") = "001" : vl_Mast("c_custno") = "100001" : vl_Mast("c_shipno") = "200001"
+        vl_Mast("c_company") = "Acme Frames" : vl_Mast("c_terms") = "Net 30" : vl_Mast("c_shipvia") = "Our Truck" : vl_Mast("c_typeorder") = typeOrder : vl_Mast("c_statcode") = "O"
+        vl_Mast("c_subtotal") = vl_Total : vl_Mast("c_totsale") = vl_Total : vl_Mast("c_ibal") = vl_Total : vl_Mast("c_totbalpluscol") = vl_Total
+        vl_Mast("c_dteadded") = added : vl_Mast("c_dteupdated") = added : vl_Mast("c_dterequire") = added
+        vl_Mast("c_dteconfirm") = Date.Now : vl_Mast("c_dteship") = Date.Now : vl_Mast("c_dtedue") = added.AddDays(30)
+        vl_Mast("c_userct") = "001" : vl_Mast("c_orderfrom") = "Phone"
+        Defaults(vl_Mast)
+        vl_Ords.Master.Rows.Add(vl_Mast)
+        Dim vl_Line = vl_Ords.Details.NewRow()
+        vl_Line("c_keyid") = invNo & "0001" : vl_Line("c_invno") = invNo : vl_Line("c_warehouse") = "001"
+        vl_Line("c_custno") = "100001" : vl_Line("c_shipno") = "200001" : vl_Line("c_itemno") = "MOULD1"
+        vl_Line("c_invtkeyid") = "001MOULD1" : vl_Line("c_descrip") = "Oak moulding" : vl_Line("c_uom") = "FT" : vl_Line("c_class") = "Moulding"
+        vl_Line("c_qtyord") = qty : vl_Line("c_qtyship") = qty : vl_Line("c_aloc") = qty : vl_Line("c_ship") = True
+        vl_Line("c_runitprice") = 5D : vl_Line("c_funitprice") = 5D : vl_Line("c_totprice") = vl_Total
+        vl_Line("c_subtotal") = vl_Total : vl_Line("c_totsale") = vl_Total
+        vl_Line("c_typeorder") = typeOrder : vl_Line("c_statcode") = "O" : vl_Line("c_typesale") = "Stock"
+        vl_Line("c_dterequire") = added : vl_Line("c_sortkey") = "0001"
+        Defaults(vl_Line)
+        vl_Ords.Details.Rows.Add(vl_Line)
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Update(vl_Ords.Master)
+        Call New OrdersDataSetTableAdapters.DetailsTableAdapter().Update(vl_Ords.Details)
+    End Sub
+
+    ''' <summary>Opens ShipOrders as MunTranConfirm_Click ("C") or MunTranShipments_Click ("P") does.</summary>
+    Private Shared Function OpenShipOrders(ByVal doWhat As String) As ShipOrders
+        v_OpenFormsL(2) = True
+        Dim xForm As New ShipOrders
+        xForm.ReceiveVars(doWhat)
+        xForm.TopLevel = True
+        xForm.Show()
+        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 20)
+        Return xForm
+    End Function
+
+    ''' <summary>Types the order number into the order panel and searches, as the user does.</summary>
+    Private Shared Sub FetchOrder(ByVal xForm As ShipOrders, ByVal invNo As String)
+        xForm.m_GetNextPanelOrdNo.Focus()
+        xForm.m_GetNextPanelOrdNo.Text = invNo
+        xForm.ValidateChildren()
+        Harness.WaitUntil(Function() xForm.m_GetNextSearch.Enabled)
+        xForm.m_GetNextSearch.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Picks the order's terms and ship-via in their lists. Under Mono a list does not show a stored
+    ''' code that the database returns blank-padded (nchar), so the user picks it again.
+    ''' </summary>
+    Private Shared Sub PickTermsAndShipVia(ByVal xForm As Form)
+        CType(xForm.Controls.Find("C_termsComboBox", True)(0), ComboBox).SelectedIndex = 0
+        CType(xForm.Controls.Find("C_shipviaComboBox", True)(0), ComboBox).SelectedIndex = 0
+    End Sub
+
+    ' ---------- jobs ----------
+
+    <Fact>
+    Public Sub ConfirmOrder_SetsTypeConfirmed()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000101", 4)
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Run(Sub()
+                        Dim xForm = OpenShipOrders("C")
+                        FetchOrder(xForm, "101")
+                        Harness.WaitUntil(Function() xForm.C_invnoTextBox.Text = "00000101" AndAlso xForm.CmdCancelEdit.Enabled, 20)
+                        PickTermsAndShipVia(xForm)
+                        xForm.m_PrintCheckBox.Checked = False
+                        xForm.C_dteconfirmDateTimePicker.Value = Date.Now
+                        xForm.CmdApply.PerformClick()
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 30)
+                    End Sub, 90)
+        Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000101")))
+        Assert.Equal("O", Trim(Scalar("SELECT c_statcode FROM Master WHERE c_invno = @p0", "00000101")))
+    End Sub
+
+End Class
