@@ -815,6 +815,8 @@ Public Class GLUpdates
                     ' that key.
                     JournalBindingSource.AddNew()
                     C_keyidTextBox.Text = cTrnNoS
+                    ' Mono's EndEdit does not pull a bound control's value into the row; WriteValue does it.
+                    C_keyidTextBox.DataBindings("Text").WriteValue()
                     JournalBindingSource.EndEdit()
 
                     'Fill In The System Focus Values

@@ -9,11 +9,14 @@ Public Class ShipOrdersTests
 
     ' ---------- session and data ----------
 
-    ''' <summary>A fresh database, logged on to warehouse 001, the last close at the end of last month.</summary>
-    Private Shared Sub Prepare()
+    ''' <summary>
+    ''' A fresh database, logged on to warehouse 001, the last close at the end of last month; with
+    ''' fullJournal the warehouse keeps the full journal (c_holdsys, read as warehouse option 12).
+    ''' </summary>
+    Private Shared Sub Prepare(Optional ByVal fullJournal As Boolean = False)
         TestDatabase.Fresh()
         Dim vl_FirstOfMonth As New Date(Date.Today.Year, Date.Today.Month, 1)
-        Exec("UPDATE Warehouse SET c_lstcldate = @p0", vl_FirstOfMonth.AddDays(-1))
+        Exec("UPDATE Warehouse SET c_lstcldate = @p0, c_holdsys = @p1", vl_FirstOfMonth.AddDays(-1), fullJournal)
         Session.LogOn()
         v_UserSelName = "001 Administrator"
         v_UserDefaults = Trim(Scalar("SELECT c_defaults FROM Users WHERE c_userid = '001'"))
@@ -173,6 +176,40 @@ Public Class ShipOrdersTests
                     End Sub, 90)
         Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000101")))
         Assert.Equal("O", Trim(Scalar("SELECT c_statcode FROM Master WHERE c_invno = @p0", "00000101")))
+    End Sub
+
+    ''' <summary>Posts the order's shipment as the user does in Post Shipments; prints and payment left off.</summary>
+    Private Shared Sub PostShipment(ByVal invNo As String)
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Run(Sub()
+                        Dim xForm = OpenShipOrders("P")
+                        FetchOrder(xForm, invNo)
+                        Harness.WaitUntil(Function() xForm.C_invnoTextBox.Text = invNo AndAlso xForm.CmdCancelEdit.Enabled, 20)
+                        PickTermsAndShipVia(xForm)
+                        xForm.m_PrintCheckBox.Checked = False
+                        xForm.m_PostPaymentCheckBox.Checked = False
+                        xForm.C_dteshipDateTimePicker.Value = Date.Now
+                        xForm.CmdApply.PerformClick()
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 30)
+                    End Sub, 90)
+    End Sub
+
+    <Fact>
+    Public Sub PostShipment_InvoicesTheOrder()
+        Prepare(True)
+        AddCustomerAndItem()
+        AddOrder("00000102", 4)
+        PostShipment("00000102")
+        Assert.Equal("S", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000102")))
+        Assert.Equal("P", Trim(Scalar("SELECT c_statcode FROM Master WHERE c_invno = @p0", "00000102")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Invoice WHERE c_invno = @p0", "00000102")))
+        Assert.Equal(20D, CDec(Scalar("SELECT c_balance FROM Billing WHERE c_custno = '100001'")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM History WHERE c_invno = @p0", "00000102")))
+        Assert.True(CInt(Scalar("SELECT COUNT(*) FROM Journal")) > 0)
     End Sub
 
 End Class
