@@ -212,4 +212,38 @@ Public Class ShipOrdersTests
         Assert.True(CInt(Scalar("SELECT COUNT(*) FROM Journal")) > 0)
     End Sub
 
+    <Fact>
+    Public Sub UnPostShipment_ReturnsTheOrderToOpen()
+        Prepare(True)
+        AddCustomerAndItem()
+        AddOrder("00000103", 4)
+        PostShipment("00000103")
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Run(Sub()
+                        ' As MunTranShipmentsUnDo_Click opens it.
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New ShipOrdersUnDo
+                        xForm.ReceiveVars("P")
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 20)
+                        xForm.m_GetNextPanelOrdNo.Focus()
+                        xForm.m_GetNextPanelOrdNo.Text = "103"
+                        xForm.ValidateChildren()
+                        Harness.WaitUntil(Function() xForm.m_GetNextSearch.Enabled)
+                        xForm.m_GetNextSearch.PerformClick()
+                        Harness.WaitUntil(Function() xForm.C_invnoTextBox.Text = "00000103" AndAlso xForm.CmdCancelEdit.Enabled, 20)
+                        PickTermsAndShipVia(xForm)
+                        xForm.CmdApply.PerformClick()
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 30)
+                    End Sub, 90)
+        Assert.Equal("W", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000103")))
+        Assert.Equal("O", Trim(Scalar("SELECT c_statcode FROM Master WHERE c_invno = @p0", "00000103")))
+        Assert.Equal(0D, CDec(Scalar("SELECT c_balance FROM Billing WHERE c_custno = '100001'")))
+    End Sub
+
 End Class
