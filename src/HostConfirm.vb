@@ -134,10 +134,10 @@ Partial Public Class HostConfirm
         CmdSaveAll.Enabled = False
 
         ' The default filter window on c_dterequire runs from 15 days back to 5 days ahead. The
-        ' Date values are converted to text because Option Strict is Off.
-        m_From_DateTimePicker.Text = Date.Now.AddDays(-15)
-        m_To_DateTimePicker.Text = Date.Now.AddDays(5)
-        m_ConfirmDateTimePicker.Text = Date.Now()
+        ' Date values go to Value (Mono's picker parses Text only in its own display format).
+        m_From_DateTimePicker.Value = Date.Now.AddDays(-15)
+        m_To_DateTimePicker.Value = Date.Now.AddDays(5)
+        m_ConfirmDateTimePicker.Value = Date.Now()
         m_TotConfirmed.Text = "0"
         m_OrderNoRadio.Checked = True
 

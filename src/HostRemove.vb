@@ -96,9 +96,9 @@ Public Class HostRemove
 
         ' The default range runs from 90 days ago to 30 days ago and is matched against
         ' c_dterequire by SetFilter.
-        m_From_DateTimePicker.Text = Date.Now.AddDays(-90)
-        m_To_DateTimePicker.Text = Date.Now.AddDays(-30)
-        m_ConfirmDateTimePicker.Text = Date.Now
+        m_From_DateTimePicker.Value = Date.Now.AddDays(-90)
+        m_To_DateTimePicker.Value = Date.Now.AddDays(-30)
+        m_ConfirmDateTimePicker.Value = Date.Now
         m_TotConfirmed.Text = "0"
         ' Index 0 maps to type "W" in SetFilter; the change event this raises is ignored because
         ' vp_HasLoaded is still False.

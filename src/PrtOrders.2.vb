@@ -15,6 +15,7 @@ Partial Public Class PrtOrders
         Dim ord As DataTable
         ' Binds the list box straight to the shared v_cPrtOrderNumCodes collection, so whatever
         ' order numbers the caller put there are listed as-is.
+        v_cPrtOrderNumCodes(50) = "" ' the callers clear slots 0-49 only; Mono's list box takes no Nothing item
         OrdNumListBox.DataSource = v_cPrtOrderNumCodes
         m_Working.Text = ""
         FormHeader.Text = "Print Batch Orders"

@@ -43,8 +43,8 @@ Public Class TrackOrders
         m_OrderNoRadio.Checked = True
         ' The From date is a query parameter in LoadAllData, so history older than 120 days
         ' appears only after changing From and pressing Refresh.
-        m_From_DateTimePicker.Text = Date.Now.AddDays(-120)
-        m_To_DateTimePicker.Text = Date.Now.AddDays(10)
+        m_From_DateTimePicker.Value = Date.Now.AddDays(-120)
+        m_To_DateTimePicker.Value = Date.Now.AddDays(10)
         LoadAllData()
         SetFilter()
         ' GetChar is 1-based. An N at position 97 of v_UsersOptions disables the combo, which
