@@ -1,0 +1,45 @@
+''' <summary>
+''' Host work in process: lists the open lines of this warehouse not yet done (order and kit lines in one read-only grid), and
+''' prints the route manifest (R) or pull load sheet (P) through PrintWIP for the chosen sort, search prefix, order types and ship
+''' dates. The window uses open-window slot 5, freed when it closes.
+''' </summary>
+Public Class HostWIP
+
+    Private Sub HostWIP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        m_FromDateTimePicker.Value = Date.Today.AddMonths(-1)
+        m_ToDateTimePicker.Value = Date.Today.AddMonths(1)
+        Try
+            Me.DetailsTableAdapter.FillByWIP1(Me.OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False)
+            Me.DetailKitTableAdapter.FillByWIP1(Me.OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False)
+            Dim orderTable3 As System.Data.DataTable = Me.OrdersDataSet.DetailKit
+            Me.OrdersDataSet.Details.Merge(orderTable3)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub CmdPrint_Click(sender As Object, e As EventArgs) Handles CmdPrint.Click
+        Dim cReportType As String = "R"
+        If m_PullRadio.Checked Then cReportType = "P"
+        Dim cSortKey As String = m_SortByComboBox.Text
+        Dim cFilterKey As String = m_FilterTextBox.Text
+        Dim cTypeOrder As String = m_TypeOrderComboBox.Text
+        Dim cFromDate As Date = m_FromDateTimePicker.Value
+        Dim cToDate As Date = m_ToDateTimePicker.Value
+        Dim cRouteChk As String = ""
+        Dim cKeyID As String = ""
+        Using PrintForm As New PrintWIP
+            PrintForm.ReceiveVars(cReportType, cSortKey, cFilterKey, cTypeOrder, cFromDate, cToDate, cRouteChk, cKeyID)
+            PrintForm.TopLevel = True
+            PrintForm.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub CmdCancelEdit_Click(sender As Object, e As EventArgs) Handles CmdCancelEdit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub All_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        v_OpenFormsL(5) = False
+    End Sub
+End Class

@@ -1,0 +1,349 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UserSelOptions
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.CmdCancelEdit = New System.Windows.Forms.Button()
+        Me.SelOptionsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn7 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.SelOptionsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SystemDataSet = New EvmeRel.SystemDataSet()
+        Me.FormHeader = New System.Windows.Forms.Label()
+        Me.BaseBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.CmdMoveFirstRec = New System.Windows.Forms.ToolStripButton()
+        Me.CmdMovePrvRec = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdMoveNextRec = New System.Windows.Forms.ToolStripButton()
+        Me.CmdMoveLastRec = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdAddNewRec = New System.Windows.Forms.ToolStripButton()
+        Me.CmdDeleteRec = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdSaveAll = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SelOptionsTableAdapter = New EvmeRel.SystemDataSetTableAdapters.SelOptionsTableAdapter()
+        Me.TableAdapterManager = New EvmeRel.SystemDataSetTableAdapters.TableAdapterManager()
+        CType(Me.SelOptionsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SelOptionsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BaseBindingNavigator.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'CmdCancelEdit
+        '
+        Me.CmdCancelEdit.Location = New System.Drawing.Point(475, 267)
+        Me.CmdCancelEdit.Name = "CmdCancelEdit"
+        Me.CmdCancelEdit.Size = New System.Drawing.Size(75, 23)
+        Me.CmdCancelEdit.TabIndex = 28
+        Me.CmdCancelEdit.Text = "Cancel"
+        Me.CmdCancelEdit.UseVisualStyleBackColor = True
+        '
+        'SelOptionsDataGridView
+        '
+        Me.SelOptionsDataGridView.AllowUserToAddRows = False
+        Me.SelOptionsDataGridView.AllowUserToDeleteRows = False
+        Me.SelOptionsDataGridView.AutoGenerateColumns = False
+        Me.SelOptionsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.SelOptionsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewCheckBoxColumn7})
+        Me.SelOptionsDataGridView.DataSource = Me.SelOptionsBindingSource
+        Me.SelOptionsDataGridView.Location = New System.Drawing.Point(5, 40)
+        Me.SelOptionsDataGridView.MultiSelect = False
+        Me.SelOptionsDataGridView.Name = "SelOptionsDataGridView"
+        Me.SelOptionsDataGridView.RowHeadersWidth = 20
+        Me.SelOptionsDataGridView.Size = New System.Drawing.Size(550, 215)
+        Me.SelOptionsDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "c_keyid"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Key"
+        Me.DataGridViewTextBoxColumn1.MaxInputLength = 6
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.Width = 60
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "c_typeid"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Type"
+        Me.DataGridViewTextBoxColumn2.MaxInputLength = 2
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.Width = 40
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "c_codeid"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Code"
+        Me.DataGridViewTextBoxColumn3.MaxInputLength = 3
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.Width = 40
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "c_selname"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Name"
+        Me.DataGridViewTextBoxColumn4.MaxInputLength = 55
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.Width = 180
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "c_option"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Option"
+        Me.DataGridViewTextBoxColumn5.MaxInputLength = 50
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.Width = 100
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "c_level"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Level"
+        Me.DataGridViewTextBoxColumn6.MaxInputLength = 1
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.Width = 40
+        '
+        'DataGridViewCheckBoxColumn7
+        '
+        Me.DataGridViewCheckBoxColumn7.DataPropertyName = "c_active"
+        Me.DataGridViewCheckBoxColumn7.HeaderText = "Active"
+        Me.DataGridViewCheckBoxColumn7.Name = "DataGridViewCheckBoxColumn7"
+        Me.DataGridViewCheckBoxColumn7.Width = 45
+        '
+        'SelOptionsBindingSource
+        '
+        Me.SelOptionsBindingSource.DataMember = "SelOptions"
+        Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSource.Filter = "c_typeid = '05' or c_typeid = '06'"
+        Me.SelOptionsBindingSource.Sort = "c_typeid, c_codeid"
+        '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FormHeader
+        '
+        Me.FormHeader.AutoSize = True
+        Me.FormHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormHeader.Location = New System.Drawing.Point(21, 4)
+        Me.FormHeader.Name = "FormHeader"
+        Me.FormHeader.Size = New System.Drawing.Size(143, 16)
+        Me.FormHeader.TabIndex = 31
+        Me.FormHeader.Text = "Widths and Matrix"
+        '
+        'BaseBindingNavigator
+        '
+        Me.BaseBindingNavigator.AddNewItem = Me.CmdAddNewRec
+        Me.BaseBindingNavigator.BindingSource = Me.SelOptionsBindingSource
+        Me.BaseBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.BaseBindingNavigator.DeleteItem = Me.CmdDeleteRec
+        Me.BaseBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdMoveFirstRec, Me.CmdMovePrvRec, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.CmdMoveNextRec, Me.CmdMoveLastRec, Me.BindingNavigatorSeparator2, Me.CmdAddNewRec, Me.CmdDeleteRec, Me.ToolStripSeparator2, Me.CmdSaveAll, Me.ToolStripSeparator1})
+        Me.BaseBindingNavigator.Location = New System.Drawing.Point(0, 305)
+        Me.BaseBindingNavigator.MoveFirstItem = Me.CmdMoveFirstRec
+        Me.BaseBindingNavigator.MoveLastItem = Me.CmdMoveLastRec
+        Me.BaseBindingNavigator.MoveNextItem = Me.CmdMoveNextRec
+        Me.BaseBindingNavigator.MovePreviousItem = Me.CmdMovePrvRec
+        Me.BaseBindingNavigator.Name = "BaseBindingNavigator"
+        Me.BaseBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BaseBindingNavigator.Size = New System.Drawing.Size(560, 25)
+        Me.BaseBindingNavigator.TabIndex = 32
+        Me.BaseBindingNavigator.Text = "BindingNavigator1"
+        '
+        'CmdMoveFirstRec
+        '
+        Me.CmdMoveFirstRec.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdMoveFirstRec.Name = "CmdMoveFirstRec"
+        Me.CmdMoveFirstRec.Size = New System.Drawing.Size(30, 22)
+        Me.CmdMoveFirstRec.Text = "<<"
+        '
+        'CmdMovePrvRec
+        '
+        Me.CmdMovePrvRec.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdMovePrvRec.Name = "CmdMovePrvRec"
+        Me.CmdMovePrvRec.Size = New System.Drawing.Size(30, 22)
+        Me.CmdMovePrvRec.Text = "<"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdMoveNextRec
+        '
+        Me.CmdMoveNextRec.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdMoveNextRec.Name = "CmdMoveNextRec"
+        Me.CmdMoveNextRec.Size = New System.Drawing.Size(30, 22)
+        Me.CmdMoveNextRec.Text = ">"
+        '
+        'CmdMoveLastRec
+        '
+        Me.CmdMoveLastRec.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdMoveLastRec.Name = "CmdMoveLastRec"
+        Me.CmdMoveLastRec.Size = New System.Drawing.Size(30, 22)
+        Me.CmdMoveLastRec.Text = ">>"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdAddNewRec
+        '
+        Me.CmdAddNewRec.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdAddNewRec.Name = "CmdAddNewRec"
+        Me.CmdAddNewRec.Size = New System.Drawing.Size(30, 22)
+        Me.CmdAddNewRec.Text = "Add"
+        '
+        'CmdDeleteRec
+        '
+        Me.CmdDeleteRec.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdDeleteRec.Name = "CmdDeleteRec"
+        Me.CmdDeleteRec.Size = New System.Drawing.Size(30, 22)
+        Me.CmdDeleteRec.Text = "Delete"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdSaveAll
+        '
+        Me.CmdSaveAll.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.CmdSaveAll.Name = "CmdSaveAll"
+        Me.CmdSaveAll.Size = New System.Drawing.Size(60, 22)
+        Me.CmdSaveAll.Text = "Save All"
+        Me.CmdSaveAll.ToolTipText = "Save all changes back to Data Store"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'SelOptionsTableAdapter
+        '
+        Me.SelOptionsTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.CatalogTableAdapter = Nothing
+        Me.TableAdapterManager.ChopMatrixTableAdapter = Nothing
+        Me.TableAdapterManager.LookUp1TableAdapter = Nothing
+        Me.TableAdapterManager.LookUp2TableAdapter = Nothing
+        Me.TableAdapterManager.MnuOptionsTableAdapter = Nothing
+        Me.TableAdapterManager.SalesCallTableAdapter = Nothing
+        Me.TableAdapterManager.SelOptionsTableAdapter = Me.SelOptionsTableAdapter
+        Me.TableAdapterManager.TaxCodesTableAdapter = Nothing
+        Me.TableAdapterManager.TermsTableAdapter = Nothing
+        Me.TableAdapterManager.UnitInchesTableAdapter = Nothing
+        Me.TableAdapterManager.UserGroupsTableAdapter = Nothing
+        Me.TableAdapterManager.UserLicenseTableAdapter = Nothing
+        Me.TableAdapterManager.UsersTableAdapter = Nothing
+        Me.TableAdapterManager.WarehouseTableAdapter = Nothing
+        Me.TableAdapterManager.ZipcodeTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.SystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'UserSelOptions
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(560, 330)
+        Me.Controls.Add(Me.BaseBindingNavigator)
+        Me.Controls.Add(Me.FormHeader)
+        Me.Controls.Add(Me.CmdCancelEdit)
+        Me.Controls.Add(Me.SelOptionsDataGridView)
+        Me.MaximizeBox = False
+        Me.Name = "UserSelOptions"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Widths and Matrix Options"
+        CType(Me.SelOptionsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SelOptionsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BaseBindingNavigator.ResumeLayout(False)
+        Me.BaseBindingNavigator.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents CmdMoveFirstRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMovePrvRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMoveLastRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdDeleteRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SystemDataSet As EvmeRel.SystemDataSet
+    Friend WithEvents SelOptionsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SelOptionsTableAdapter As EvmeRel.SystemDataSetTableAdapters.SelOptionsTableAdapter
+    Friend WithEvents TableAdapterManager As EvmeRel.SystemDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents SelOptionsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn7 As System.Windows.Forms.DataGridViewCheckBoxColumn
+End Class
