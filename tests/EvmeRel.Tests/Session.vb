@@ -1,0 +1,22 @@
+Imports EvmeRel
+
+''' <summary>
+''' The session state the start leaves behind (logon as Administrator, group 001's options, then
+''' AssignComp.SetupSystemVars for warehouse 001), for tests that open a screen directly.
+''' </summary>
+Public Module Session
+
+    Public Sub SetUp()
+        v_cUserName = "Administrator"
+        Dim vl_Sys As New SystemDataSet
+        Dim vl_Groups As New SystemDataSetTableAdapters.UserGroupsTableAdapter
+        vl_Groups.Fill(vl_Sys.UserGroups)
+        v_UsersOptions = vl_Sys.UserGroups(0).c_options
+        Using f As New AssignComp
+            f.WarehouseTableAdapter.Fill(f.SystemDataSet.Warehouse)
+            v_CompNo = f.SystemDataSet.Warehouse(0).c_selname
+            f.SetupSystemVars()
+        End Using
+    End Sub
+
+End Module
