@@ -1061,7 +1061,7 @@ Partial Class Inventory
         '
         'C_iwidthComboBox
         '
-        Me.C_iwidthComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True))
+        Me.C_iwidthComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_iwidthComboBox.DataSource = Me.SelOptionsBindingSourceWidth
         Me.C_iwidthComboBox.DisplayMember = "c_selname"
         Me.C_iwidthComboBox.ValueMember = "c_selname"
@@ -1073,7 +1073,7 @@ Partial Class Inventory
         '
         'C_typeComboBox
         '
-        Me.C_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True))
+        Me.C_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_typeComboBox.DataSource = Me.SelOptionsBindingSourceType
         Me.C_typeComboBox.DisplayMember = "c_selname"
         Me.C_typeComboBox.ValueMember = "c_selname"
@@ -1085,7 +1085,7 @@ Partial Class Inventory
         '
         'C_locationTextBox
         '
-        Me.C_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True))
+        Me.C_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_locationTextBox.MaxLength = 50
         Me.C_locationTextBox.Location = New System.Drawing.Point(600, 8)
         Me.C_locationTextBox.Name = "C_locationTextBox"
@@ -1094,7 +1094,7 @@ Partial Class Inventory
         '
         'C_taxableCheckBox
         '
-        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True))
+        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxableCheckBox.AutoSize = True
         Me.C_taxableCheckBox.Location = New System.Drawing.Point(5, 36)
         Me.C_taxableCheckBox.Name = "C_taxableCheckBox"
@@ -1103,7 +1103,7 @@ Partial Class Inventory
         '
         'C_nonstockCheckBox
         '
-        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True))
+        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_nonstockCheckBox.AutoSize = True
         Me.C_nonstockCheckBox.Location = New System.Drawing.Point(255, 36)
         Me.C_nonstockCheckBox.Name = "C_nonstockCheckBox"
@@ -1112,7 +1112,7 @@ Partial Class Inventory
         '
         'C_type2TextBox
         '
-        Me.C_type2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type2", True))
+        Me.C_type2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_type2TextBox.MaxLength = 50
         Me.C_type2TextBox.Location = New System.Drawing.Point(600, 34)
         Me.C_type2TextBox.Name = "C_type2TextBox"
@@ -1121,7 +1121,7 @@ Partial Class Inventory
         '
         'C_catalogTextBox
         '
-        Me.C_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True))
+        Me.C_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_catalogTextBox.MaxLength = 50
         Me.C_catalogTextBox.Location = New System.Drawing.Point(100, 60)
         Me.C_catalogTextBox.Name = "C_catalogTextBox"
@@ -1130,7 +1130,7 @@ Partial Class Inventory
         '
         'C_vendnoTextBox
         '
-        Me.C_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True))
+        Me.C_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_vendnoTextBox.MaxLength = 6
         Me.C_vendnoTextBox.Location = New System.Drawing.Point(350, 60)
         Me.C_vendnoTextBox.Name = "C_vendnoTextBox"
@@ -1139,7 +1139,7 @@ Partial Class Inventory
         '
         'C_vpartnoTextBox
         '
-        Me.C_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True))
+        Me.C_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_vpartnoTextBox.MaxLength = 50
         Me.C_vpartnoTextBox.Location = New System.Drawing.Point(600, 60)
         Me.C_vpartnoTextBox.Name = "C_vpartnoTextBox"
@@ -1148,7 +1148,7 @@ Partial Class Inventory
         '
         'C_auxitemnoTextBox
         '
-        Me.C_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True))
+        Me.C_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_auxitemnoTextBox.MaxLength = 50
         Me.C_auxitemnoTextBox.Location = New System.Drawing.Point(100, 86)
         Me.C_auxitemnoTextBox.Name = "C_auxitemnoTextBox"
@@ -1157,7 +1157,7 @@ Partial Class Inventory
         '
         'C_price2TextBox
         '
-        Me.C_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price2TextBox.Location = New System.Drawing.Point(350, 86)
         Me.C_price2TextBox.Name = "C_price2TextBox"
         Me.C_price2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1165,7 +1165,7 @@ Partial Class Inventory
         '
         'C_price1TextBox
         '
-        Me.C_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price1TextBox.Location = New System.Drawing.Point(600, 86)
         Me.C_price1TextBox.Name = "C_price1TextBox"
         Me.C_price1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1173,7 +1173,7 @@ Partial Class Inventory
         '
         'C_price4TextBox
         '
-        Me.C_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price4TextBox.Location = New System.Drawing.Point(100, 112)
         Me.C_price4TextBox.Name = "C_price4TextBox"
         Me.C_price4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1181,7 +1181,7 @@ Partial Class Inventory
         '
         'C_price3TextBox
         '
-        Me.C_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price3TextBox.Location = New System.Drawing.Point(350, 112)
         Me.C_price3TextBox.Name = "C_price3TextBox"
         Me.C_price3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1189,7 +1189,7 @@ Partial Class Inventory
         '
         'C_price5TextBox
         '
-        Me.C_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price5TextBox.Location = New System.Drawing.Point(600, 112)
         Me.C_price5TextBox.Name = "C_price5TextBox"
         Me.C_price5TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1197,7 +1197,7 @@ Partial Class Inventory
         '
         'C_altprice1TextBox
         '
-        Me.C_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice1TextBox.Location = New System.Drawing.Point(100, 138)
         Me.C_altprice1TextBox.Name = "C_altprice1TextBox"
         Me.C_altprice1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1205,7 +1205,7 @@ Partial Class Inventory
         '
         'C_altprice3TextBox
         '
-        Me.C_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice3TextBox.Location = New System.Drawing.Point(350, 138)
         Me.C_altprice3TextBox.Name = "C_altprice3TextBox"
         Me.C_altprice3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1213,7 +1213,7 @@ Partial Class Inventory
         '
         'C_altprice2TextBox
         '
-        Me.C_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice2TextBox.Location = New System.Drawing.Point(600, 138)
         Me.C_altprice2TextBox.Name = "C_altprice2TextBox"
         Me.C_altprice2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1221,7 +1221,7 @@ Partial Class Inventory
         '
         'C_altprice4TextBox
         '
-        Me.C_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice4TextBox.Location = New System.Drawing.Point(100, 164)
         Me.C_altprice4TextBox.Name = "C_altprice4TextBox"
         Me.C_altprice4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1229,7 +1229,7 @@ Partial Class Inventory
         '
         'C_uomComboBox
         '
-        Me.C_uomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True))
+        Me.C_uomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_uomComboBox.DataSource = Me.LookUp1BindingSourceUOM
         Me.C_uomComboBox.DisplayMember = "c_selname"
         Me.C_uomComboBox.ValueMember = "c_selname"
@@ -1241,7 +1241,7 @@ Partial Class Inventory
         '
         'C_altuom1ComboBox
         '
-        Me.C_altuom1ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True))
+        Me.C_altuom1ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altuom1ComboBox.DataSource = Me.LookUp1BindingSourceUOM1
         Me.C_altuom1ComboBox.DisplayMember = "c_selname"
         Me.C_altuom1ComboBox.ValueMember = "c_selname"
@@ -1253,7 +1253,7 @@ Partial Class Inventory
         '
         'C_altuom2ComboBox
         '
-        Me.C_altuom2ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True))
+        Me.C_altuom2ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altuom2ComboBox.DataSource = Me.LookUp1BindingSourceUOM2
         Me.C_altuom2ComboBox.DisplayMember = "c_selname"
         Me.C_altuom2ComboBox.ValueMember = "c_selname"
@@ -1265,7 +1265,7 @@ Partial Class Inventory
         '
         'C_altuom3ComboBox
         '
-        Me.C_altuom3ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True))
+        Me.C_altuom3ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altuom3ComboBox.DataSource = Me.LookUp1BindingSourceUOM3
         Me.C_altuom3ComboBox.DisplayMember = "c_selname"
         Me.C_altuom3ComboBox.ValueMember = "c_selname"
@@ -1277,7 +1277,7 @@ Partial Class Inventory
         '
         'C_altqty1TextBox
         '
-        Me.C_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True))
+        Me.C_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty1TextBox.Location = New System.Drawing.Point(600, 190)
         Me.C_altqty1TextBox.Name = "C_altqty1TextBox"
         Me.C_altqty1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1285,7 +1285,7 @@ Partial Class Inventory
         '
         'C_altqty4TextBox
         '
-        Me.C_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True))
+        Me.C_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty4TextBox.Location = New System.Drawing.Point(100, 216)
         Me.C_altqty4TextBox.Name = "C_altqty4TextBox"
         Me.C_altqty4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1293,7 +1293,7 @@ Partial Class Inventory
         '
         'C_altqty3TextBox
         '
-        Me.C_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True))
+        Me.C_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty3TextBox.Location = New System.Drawing.Point(350, 216)
         Me.C_altqty3TextBox.Name = "C_altqty3TextBox"
         Me.C_altqty3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1301,7 +1301,7 @@ Partial Class Inventory
         '
         'C_altqty2TextBox
         '
-        Me.C_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True))
+        Me.C_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty2TextBox.Location = New System.Drawing.Point(600, 216)
         Me.C_altqty2TextBox.Name = "C_altqty2TextBox"
         Me.C_altqty2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1309,7 +1309,7 @@ Partial Class Inventory
         '
         'C_altdisc2CheckBox
         '
-        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True))
+        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc2CheckBox.AutoSize = True
         Me.C_altdisc2CheckBox.Location = New System.Drawing.Point(5, 244)
         Me.C_altdisc2CheckBox.Name = "C_altdisc2CheckBox"
@@ -1318,7 +1318,7 @@ Partial Class Inventory
         '
         'C_altdisc1CheckBox
         '
-        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True))
+        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc1CheckBox.AutoSize = True
         Me.C_altdisc1CheckBox.Location = New System.Drawing.Point(255, 244)
         Me.C_altdisc1CheckBox.Name = "C_altdisc1CheckBox"
@@ -1327,7 +1327,7 @@ Partial Class Inventory
         '
         'C_altdisc4CheckBox
         '
-        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True))
+        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc4CheckBox.AutoSize = True
         Me.C_altdisc4CheckBox.Location = New System.Drawing.Point(505, 244)
         Me.C_altdisc4CheckBox.Name = "C_altdisc4CheckBox"
@@ -1336,7 +1336,7 @@ Partial Class Inventory
         '
         'C_altdisc3CheckBox
         '
-        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True))
+        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc3CheckBox.AutoSize = True
         Me.C_altdisc3CheckBox.Location = New System.Drawing.Point(5, 270)
         Me.C_altdisc3CheckBox.Name = "C_altdisc3CheckBox"
@@ -1395,7 +1395,7 @@ Partial Class Inventory
         '
         'C_activeCheckBox
         '
-        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_active", True))
+        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_active", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_activeCheckBox.AutoSize = True
         Me.C_activeCheckBox.Location = New System.Drawing.Point(505, 322)
         Me.C_activeCheckBox.Name = "C_activeCheckBox"
@@ -1404,7 +1404,7 @@ Partial Class Inventory
         '
         'C_dteprcchgTextBox
         '
-        Me.C_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True))
+        Me.C_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteprcchgTextBox.Location = New System.Drawing.Point(100, 346)
         Me.C_dteprcchgTextBox.Name = "C_dteprcchgTextBox"
         Me.C_dteprcchgTextBox.Size = New System.Drawing.Size(120, 20)
@@ -1412,7 +1412,7 @@ Partial Class Inventory
         '
         'C_altitemsTextBox
         '
-        Me.C_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True))
+        Me.C_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altitemsTextBox.MaxLength = 250
         Me.C_altitemsTextBox.Location = New System.Drawing.Point(100, 8)
         Me.C_altitemsTextBox.Name = "C_altitemsTextBox"
@@ -1421,7 +1421,7 @@ Partial Class Inventory
         '
         'C_wasteTextBox
         '
-        Me.C_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_wasteTextBox.Location = New System.Drawing.Point(350, 8)
         Me.C_wasteTextBox.Name = "C_wasteTextBox"
         Me.C_wasteTextBox.Size = New System.Drawing.Size(120, 20)
@@ -1429,7 +1429,7 @@ Partial Class Inventory
         '
         'C_colorComboBox
         '
-        Me.C_colorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True))
+        Me.C_colorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_colorComboBox.DataSource = Me.LookUp1BindingSourceColor
         Me.C_colorComboBox.DisplayMember = "c_selname"
         Me.C_colorComboBox.ValueMember = "c_selname"
@@ -1441,7 +1441,7 @@ Partial Class Inventory
         '
         'C_websiteCheckBox
         '
-        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_website", True))
+        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_website", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_websiteCheckBox.AutoSize = True
         Me.C_websiteCheckBox.Location = New System.Drawing.Point(5, 36)
         Me.C_websiteCheckBox.Name = "C_websiteCheckBox"
@@ -1450,7 +1450,7 @@ Partial Class Inventory
         '
         'C_webtypeComboBox
         '
-        Me.C_webtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webtype", True))
+        Me.C_webtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_webtypeComboBox.DataSource = Me.LookUp1BindingSourceWebType
         Me.C_webtypeComboBox.DisplayMember = "c_selname"
         Me.C_webtypeComboBox.ValueMember = "c_selname"
@@ -1462,7 +1462,7 @@ Partial Class Inventory
         '
         'C_webimageTextBox
         '
-        Me.C_webimageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webimage", True))
+        Me.C_webimageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webimage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_webimageTextBox.MaxLength = 50
         Me.C_webimageTextBox.Location = New System.Drawing.Point(600, 34)
         Me.C_webimageTextBox.Name = "C_webimageTextBox"
@@ -1471,7 +1471,7 @@ Partial Class Inventory
         '
         'C_lstsyncTextBox
         '
-        Me.C_lstsyncTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lstsync", True))
+        Me.C_lstsyncTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lstsync", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_lstsyncTextBox.Location = New System.Drawing.Point(100, 60)
         Me.C_lstsyncTextBox.Name = "C_lstsyncTextBox"
         Me.C_lstsyncTextBox.Size = New System.Drawing.Size(120, 20)
@@ -1479,7 +1479,7 @@ Partial Class Inventory
         '
         'C_avgboxTextBox
         '
-        Me.C_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_avgboxTextBox.Location = New System.Drawing.Point(350, 60)
         Me.C_avgboxTextBox.Name = "C_avgboxTextBox"
         Me.C_avgboxTextBox.Size = New System.Drawing.Size(120, 20)
@@ -1487,7 +1487,7 @@ Partial Class Inventory
         '
         'C_prev12TextBox
         '
-        Me.C_prev12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev12", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev12", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev12TextBox.Location = New System.Drawing.Point(100, 8)
         Me.C_prev12TextBox.Name = "C_prev12TextBox"
         Me.C_prev12TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1495,7 +1495,7 @@ Partial Class Inventory
         '
         'C_prev11TextBox
         '
-        Me.C_prev11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev11", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev11TextBox.Location = New System.Drawing.Point(350, 8)
         Me.C_prev11TextBox.Name = "C_prev11TextBox"
         Me.C_prev11TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1503,7 +1503,7 @@ Partial Class Inventory
         '
         'C_prev10TextBox
         '
-        Me.C_prev10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev10", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev10TextBox.Location = New System.Drawing.Point(600, 8)
         Me.C_prev10TextBox.Name = "C_prev10TextBox"
         Me.C_prev10TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1511,7 +1511,7 @@ Partial Class Inventory
         '
         'C_prev09TextBox
         '
-        Me.C_prev09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev09", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev09", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev09TextBox.Location = New System.Drawing.Point(100, 34)
         Me.C_prev09TextBox.Name = "C_prev09TextBox"
         Me.C_prev09TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1519,7 +1519,7 @@ Partial Class Inventory
         '
         'C_prev08TextBox
         '
-        Me.C_prev08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev08", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev08", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev08TextBox.Location = New System.Drawing.Point(350, 34)
         Me.C_prev08TextBox.Name = "C_prev08TextBox"
         Me.C_prev08TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1527,7 +1527,7 @@ Partial Class Inventory
         '
         'C_prev07TextBox
         '
-        Me.C_prev07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev07", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev07", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev07TextBox.Location = New System.Drawing.Point(600, 34)
         Me.C_prev07TextBox.Name = "C_prev07TextBox"
         Me.C_prev07TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1535,7 +1535,7 @@ Partial Class Inventory
         '
         'C_prev06TextBox
         '
-        Me.C_prev06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev06", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev06", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev06TextBox.Location = New System.Drawing.Point(100, 60)
         Me.C_prev06TextBox.Name = "C_prev06TextBox"
         Me.C_prev06TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1543,7 +1543,7 @@ Partial Class Inventory
         '
         'C_prev05TextBox
         '
-        Me.C_prev05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev05", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev05TextBox.Location = New System.Drawing.Point(350, 60)
         Me.C_prev05TextBox.Name = "C_prev05TextBox"
         Me.C_prev05TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1551,7 +1551,7 @@ Partial Class Inventory
         '
         'C_prev04TextBox
         '
-        Me.C_prev04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev04", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev04TextBox.Location = New System.Drawing.Point(600, 60)
         Me.C_prev04TextBox.Name = "C_prev04TextBox"
         Me.C_prev04TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1559,7 +1559,7 @@ Partial Class Inventory
         '
         'C_prev03TextBox
         '
-        Me.C_prev03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev03", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev03TextBox.Location = New System.Drawing.Point(100, 86)
         Me.C_prev03TextBox.Name = "C_prev03TextBox"
         Me.C_prev03TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1567,7 +1567,7 @@ Partial Class Inventory
         '
         'C_prev02TextBox
         '
-        Me.C_prev02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev02", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev02TextBox.Location = New System.Drawing.Point(350, 86)
         Me.C_prev02TextBox.Name = "C_prev02TextBox"
         Me.C_prev02TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1575,7 +1575,7 @@ Partial Class Inventory
         '
         'C_prev01TextBox
         '
-        Me.C_prev01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev01", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prev01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prev01TextBox.Location = New System.Drawing.Point(600, 86)
         Me.C_prev01TextBox.Name = "C_prev01TextBox"
         Me.C_prev01TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1590,7 +1590,7 @@ Partial Class Inventory
         '
         'C_last12TextBox
         '
-        Me.C_last12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last12", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last12", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last12TextBox.Location = New System.Drawing.Point(350, 112)
         Me.C_last12TextBox.Name = "C_last12TextBox"
         Me.C_last12TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1598,7 +1598,7 @@ Partial Class Inventory
         '
         'C_last11TextBox
         '
-        Me.C_last11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last11", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last11TextBox.Location = New System.Drawing.Point(600, 112)
         Me.C_last11TextBox.Name = "C_last11TextBox"
         Me.C_last11TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1606,7 +1606,7 @@ Partial Class Inventory
         '
         'C_last10TextBox
         '
-        Me.C_last10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last10", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last10TextBox.Location = New System.Drawing.Point(100, 138)
         Me.C_last10TextBox.Name = "C_last10TextBox"
         Me.C_last10TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1614,7 +1614,7 @@ Partial Class Inventory
         '
         'C_last09TextBox
         '
-        Me.C_last09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last09", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last09", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last09TextBox.Location = New System.Drawing.Point(350, 138)
         Me.C_last09TextBox.Name = "C_last09TextBox"
         Me.C_last09TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1622,7 +1622,7 @@ Partial Class Inventory
         '
         'C_last08TextBox
         '
-        Me.C_last08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last08", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last08", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last08TextBox.Location = New System.Drawing.Point(600, 138)
         Me.C_last08TextBox.Name = "C_last08TextBox"
         Me.C_last08TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1630,7 +1630,7 @@ Partial Class Inventory
         '
         'C_last07TextBox
         '
-        Me.C_last07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last07", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last07", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last07TextBox.Location = New System.Drawing.Point(100, 164)
         Me.C_last07TextBox.Name = "C_last07TextBox"
         Me.C_last07TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1638,7 +1638,7 @@ Partial Class Inventory
         '
         'C_last06TextBox
         '
-        Me.C_last06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last06", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last06", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last06TextBox.Location = New System.Drawing.Point(350, 164)
         Me.C_last06TextBox.Name = "C_last06TextBox"
         Me.C_last06TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1646,7 +1646,7 @@ Partial Class Inventory
         '
         'C_last05TextBox
         '
-        Me.C_last05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last05", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last05TextBox.Location = New System.Drawing.Point(600, 164)
         Me.C_last05TextBox.Name = "C_last05TextBox"
         Me.C_last05TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1654,7 +1654,7 @@ Partial Class Inventory
         '
         'C_last04TextBox
         '
-        Me.C_last04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last04", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last04TextBox.Location = New System.Drawing.Point(100, 190)
         Me.C_last04TextBox.Name = "C_last04TextBox"
         Me.C_last04TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1662,7 +1662,7 @@ Partial Class Inventory
         '
         'C_last03TextBox
         '
-        Me.C_last03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last03", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last03TextBox.Location = New System.Drawing.Point(350, 190)
         Me.C_last03TextBox.Name = "C_last03TextBox"
         Me.C_last03TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1670,7 +1670,7 @@ Partial Class Inventory
         '
         'C_last02TextBox
         '
-        Me.C_last02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last02", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last02TextBox.Location = New System.Drawing.Point(600, 190)
         Me.C_last02TextBox.Name = "C_last02TextBox"
         Me.C_last02TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1678,7 +1678,7 @@ Partial Class Inventory
         '
         'C_last01TextBox
         '
-        Me.C_last01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last01", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_last01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_last01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_last01TextBox.Location = New System.Drawing.Point(100, 216)
         Me.C_last01TextBox.Name = "C_last01TextBox"
         Me.C_last01TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1700,7 +1700,7 @@ Partial Class Inventory
         '
         'C_curt12TextBox
         '
-        Me.C_curt12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt12", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt12", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt12TextBox.Location = New System.Drawing.Point(100, 242)
         Me.C_curt12TextBox.Name = "C_curt12TextBox"
         Me.C_curt12TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1708,7 +1708,7 @@ Partial Class Inventory
         '
         'C_curt11TextBox
         '
-        Me.C_curt11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt11", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt11TextBox.Location = New System.Drawing.Point(350, 242)
         Me.C_curt11TextBox.Name = "C_curt11TextBox"
         Me.C_curt11TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1716,7 +1716,7 @@ Partial Class Inventory
         '
         'C_curt10TextBox
         '
-        Me.C_curt10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt10", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt10TextBox.Location = New System.Drawing.Point(600, 242)
         Me.C_curt10TextBox.Name = "C_curt10TextBox"
         Me.C_curt10TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1724,7 +1724,7 @@ Partial Class Inventory
         '
         'C_curt08TextBox
         '
-        Me.C_curt08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt08", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt08", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt08TextBox.Location = New System.Drawing.Point(100, 268)
         Me.C_curt08TextBox.Name = "C_curt08TextBox"
         Me.C_curt08TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1732,7 +1732,7 @@ Partial Class Inventory
         '
         'C_curt07TextBox
         '
-        Me.C_curt07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt07", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt07", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt07TextBox.Location = New System.Drawing.Point(350, 268)
         Me.C_curt07TextBox.Name = "C_curt07TextBox"
         Me.C_curt07TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1740,7 +1740,7 @@ Partial Class Inventory
         '
         'C_curt06TextBox
         '
-        Me.C_curt06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt06", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt06", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt06TextBox.Location = New System.Drawing.Point(600, 268)
         Me.C_curt06TextBox.Name = "C_curt06TextBox"
         Me.C_curt06TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1748,7 +1748,7 @@ Partial Class Inventory
         '
         'C_curt05TextBox
         '
-        Me.C_curt05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt05", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt05TextBox.Location = New System.Drawing.Point(100, 294)
         Me.C_curt05TextBox.Name = "C_curt05TextBox"
         Me.C_curt05TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1756,7 +1756,7 @@ Partial Class Inventory
         '
         'C_curt04TextBox
         '
-        Me.C_curt04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt04", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt04TextBox.Location = New System.Drawing.Point(350, 294)
         Me.C_curt04TextBox.Name = "C_curt04TextBox"
         Me.C_curt04TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1764,7 +1764,7 @@ Partial Class Inventory
         '
         'C_curt03TextBox
         '
-        Me.C_curt03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt03", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt03TextBox.Location = New System.Drawing.Point(600, 294)
         Me.C_curt03TextBox.Name = "C_curt03TextBox"
         Me.C_curt03TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1772,7 +1772,7 @@ Partial Class Inventory
         '
         'C_curt02TextBox
         '
-        Me.C_curt02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt02", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt02TextBox.Location = New System.Drawing.Point(100, 320)
         Me.C_curt02TextBox.Name = "C_curt02TextBox"
         Me.C_curt02TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1780,7 +1780,7 @@ Partial Class Inventory
         '
         'C_curt09TextBox
         '
-        Me.C_curt09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt09", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt09", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt09TextBox.Location = New System.Drawing.Point(350, 320)
         Me.C_curt09TextBox.Name = "C_curt09TextBox"
         Me.C_curt09TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1788,7 +1788,7 @@ Partial Class Inventory
         '
         'C_curt01TextBox
         '
-        Me.C_curt01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt01", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt01TextBox.Location = New System.Drawing.Point(600, 320)
         Me.C_curt01TextBox.Name = "C_curt01TextBox"
         Me.C_curt01TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1796,7 +1796,7 @@ Partial Class Inventory
         '
         'C_lastq12TextBox
         '
-        Me.C_lastq12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq12", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq12", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq12TextBox.Location = New System.Drawing.Point(100, 346)
         Me.C_lastq12TextBox.Name = "C_lastq12TextBox"
         Me.C_lastq12TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1804,7 +1804,7 @@ Partial Class Inventory
         '
         'C_lastq11TextBox
         '
-        Me.C_lastq11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq11", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq11TextBox.Location = New System.Drawing.Point(350, 346)
         Me.C_lastq11TextBox.Name = "C_lastq11TextBox"
         Me.C_lastq11TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1812,7 +1812,7 @@ Partial Class Inventory
         '
         'C_lastq10TextBox
         '
-        Me.C_lastq10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq10", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq10TextBox.Location = New System.Drawing.Point(600, 346)
         Me.C_lastq10TextBox.Name = "C_lastq10TextBox"
         Me.C_lastq10TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1820,7 +1820,7 @@ Partial Class Inventory
         '
         'C_lastq09TextBox
         '
-        Me.C_lastq09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq09", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq09", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq09TextBox.Location = New System.Drawing.Point(100, 372)
         Me.C_lastq09TextBox.Name = "C_lastq09TextBox"
         Me.C_lastq09TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1828,7 +1828,7 @@ Partial Class Inventory
         '
         'C_lastq08TextBox
         '
-        Me.C_lastq08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq08", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq08", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq08TextBox.Location = New System.Drawing.Point(350, 372)
         Me.C_lastq08TextBox.Name = "C_lastq08TextBox"
         Me.C_lastq08TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1836,7 +1836,7 @@ Partial Class Inventory
         '
         'C_lastq07TextBox
         '
-        Me.C_lastq07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq07", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq07", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq07TextBox.Location = New System.Drawing.Point(600, 372)
         Me.C_lastq07TextBox.Name = "C_lastq07TextBox"
         Me.C_lastq07TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1844,7 +1844,7 @@ Partial Class Inventory
         '
         'C_lastq06TextBox
         '
-        Me.C_lastq06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq06", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq06", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq06TextBox.Location = New System.Drawing.Point(100, 398)
         Me.C_lastq06TextBox.Name = "C_lastq06TextBox"
         Me.C_lastq06TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1852,7 +1852,7 @@ Partial Class Inventory
         '
         'C_lastq05TextBox
         '
-        Me.C_lastq05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq05", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq05TextBox.Location = New System.Drawing.Point(350, 398)
         Me.C_lastq05TextBox.Name = "C_lastq05TextBox"
         Me.C_lastq05TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1860,7 +1860,7 @@ Partial Class Inventory
         '
         'C_lastq04TextBox
         '
-        Me.C_lastq04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq04", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq04TextBox.Location = New System.Drawing.Point(600, 398)
         Me.C_lastq04TextBox.Name = "C_lastq04TextBox"
         Me.C_lastq04TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1868,7 +1868,7 @@ Partial Class Inventory
         '
         'C_lastq03TextBox
         '
-        Me.C_lastq03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq03", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq03TextBox.Location = New System.Drawing.Point(100, 424)
         Me.C_lastq03TextBox.Name = "C_lastq03TextBox"
         Me.C_lastq03TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1876,7 +1876,7 @@ Partial Class Inventory
         '
         'C_lastq02TextBox
         '
-        Me.C_lastq02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq02", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq02TextBox.Location = New System.Drawing.Point(350, 424)
         Me.C_lastq02TextBox.Name = "C_lastq02TextBox"
         Me.C_lastq02TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1884,7 +1884,7 @@ Partial Class Inventory
         '
         'C_lastq01TextBox
         '
-        Me.C_lastq01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq01", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_lastq01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lastq01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_lastq01TextBox.Location = New System.Drawing.Point(600, 424)
         Me.C_lastq01TextBox.Name = "C_lastq01TextBox"
         Me.C_lastq01TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1892,7 +1892,7 @@ Partial Class Inventory
         '
         'C_curtq12TextBox
         '
-        Me.C_curtq12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq12", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq12", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq12TextBox.Location = New System.Drawing.Point(100, 450)
         Me.C_curtq12TextBox.Name = "C_curtq12TextBox"
         Me.C_curtq12TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1900,7 +1900,7 @@ Partial Class Inventory
         '
         'C_curtq11TextBox
         '
-        Me.C_curtq11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq11", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq11TextBox.Location = New System.Drawing.Point(350, 450)
         Me.C_curtq11TextBox.Name = "C_curtq11TextBox"
         Me.C_curtq11TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1908,7 +1908,7 @@ Partial Class Inventory
         '
         'C_curtq10TextBox
         '
-        Me.C_curtq10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq10", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq10TextBox.Location = New System.Drawing.Point(600, 450)
         Me.C_curtq10TextBox.Name = "C_curtq10TextBox"
         Me.C_curtq10TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1916,7 +1916,7 @@ Partial Class Inventory
         '
         'C_curtq08TextBox
         '
-        Me.C_curtq08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq08", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq08", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq08TextBox.Location = New System.Drawing.Point(100, 476)
         Me.C_curtq08TextBox.Name = "C_curtq08TextBox"
         Me.C_curtq08TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1924,7 +1924,7 @@ Partial Class Inventory
         '
         'C_curtq07TextBox
         '
-        Me.C_curtq07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq07", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq07", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq07TextBox.Location = New System.Drawing.Point(350, 476)
         Me.C_curtq07TextBox.Name = "C_curtq07TextBox"
         Me.C_curtq07TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1932,7 +1932,7 @@ Partial Class Inventory
         '
         'C_curtq06TextBox
         '
-        Me.C_curtq06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq06", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq06", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq06TextBox.Location = New System.Drawing.Point(600, 476)
         Me.C_curtq06TextBox.Name = "C_curtq06TextBox"
         Me.C_curtq06TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1940,7 +1940,7 @@ Partial Class Inventory
         '
         'C_curtq05TextBox
         '
-        Me.C_curtq05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq05", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq05TextBox.Location = New System.Drawing.Point(100, 502)
         Me.C_curtq05TextBox.Name = "C_curtq05TextBox"
         Me.C_curtq05TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1948,7 +1948,7 @@ Partial Class Inventory
         '
         'C_curtq04TextBox
         '
-        Me.C_curtq04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq04", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq04TextBox.Location = New System.Drawing.Point(350, 502)
         Me.C_curtq04TextBox.Name = "C_curtq04TextBox"
         Me.C_curtq04TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1956,7 +1956,7 @@ Partial Class Inventory
         '
         'C_curtq03TextBox
         '
-        Me.C_curtq03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq03", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq03TextBox.Location = New System.Drawing.Point(600, 502)
         Me.C_curtq03TextBox.Name = "C_curtq03TextBox"
         Me.C_curtq03TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1964,7 +1964,7 @@ Partial Class Inventory
         '
         'C_curtq02TextBox
         '
-        Me.C_curtq02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq02", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq02TextBox.Location = New System.Drawing.Point(100, 528)
         Me.C_curtq02TextBox.Name = "C_curtq02TextBox"
         Me.C_curtq02TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1972,7 +1972,7 @@ Partial Class Inventory
         '
         'C_curtq09TextBox
         '
-        Me.C_curtq09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq09", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq09", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq09TextBox.Location = New System.Drawing.Point(350, 528)
         Me.C_curtq09TextBox.Name = "C_curtq09TextBox"
         Me.C_curtq09TextBox.Size = New System.Drawing.Size(120, 20)
@@ -1980,7 +1980,7 @@ Partial Class Inventory
         '
         'C_curtq01TextBox
         '
-        Me.C_curtq01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq01", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq01TextBox.Location = New System.Drawing.Point(600, 528)
         Me.C_curtq01TextBox.Name = "C_curtq01TextBox"
         Me.C_curtq01TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2002,7 +2002,7 @@ Partial Class Inventory
         '
         'C_qty5TextBox
         '
-        Me.C_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True))
+        Me.C_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_qty5TextBox.Location = New System.Drawing.Point(600, 60)
         Me.C_qty5TextBox.Name = "C_qty5TextBox"
         Me.C_qty5TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2010,7 +2010,7 @@ Partial Class Inventory
         '
         'C_qty4TextBox
         '
-        Me.C_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True))
+        Me.C_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_qty4TextBox.Location = New System.Drawing.Point(100, 86)
         Me.C_qty4TextBox.Name = "C_qty4TextBox"
         Me.C_qty4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2018,7 +2018,7 @@ Partial Class Inventory
         '
         'C_qty3TextBox
         '
-        Me.C_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True))
+        Me.C_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_qty3TextBox.Location = New System.Drawing.Point(350, 86)
         Me.C_qty3TextBox.Name = "C_qty3TextBox"
         Me.C_qty3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2026,7 +2026,7 @@ Partial Class Inventory
         '
         'C_qty2TextBox
         '
-        Me.C_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True))
+        Me.C_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_qty2TextBox.Location = New System.Drawing.Point(600, 86)
         Me.C_qty2TextBox.Name = "C_qty2TextBox"
         Me.C_qty2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2034,7 +2034,7 @@ Partial Class Inventory
         '
         'C_qty1TextBox
         '
-        Me.C_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True))
+        Me.C_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_qty1TextBox.Location = New System.Drawing.Point(100, 112)
         Me.C_qty1TextBox.Name = "C_qty1TextBox"
         Me.C_qty1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2042,7 +2042,7 @@ Partial Class Inventory
         '
         'C_disc5TextBox
         '
-        Me.C_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_disc5TextBox.Location = New System.Drawing.Point(350, 112)
         Me.C_disc5TextBox.Name = "C_disc5TextBox"
         Me.C_disc5TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2050,7 +2050,7 @@ Partial Class Inventory
         '
         'C_disc4TextBox
         '
-        Me.C_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_disc4TextBox.Location = New System.Drawing.Point(600, 112)
         Me.C_disc4TextBox.Name = "C_disc4TextBox"
         Me.C_disc4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2058,7 +2058,7 @@ Partial Class Inventory
         '
         'C_disc3TextBox
         '
-        Me.C_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_disc3TextBox.Location = New System.Drawing.Point(100, 138)
         Me.C_disc3TextBox.Name = "C_disc3TextBox"
         Me.C_disc3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2066,7 +2066,7 @@ Partial Class Inventory
         '
         'C_disc2TextBox
         '
-        Me.C_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_disc2TextBox.Location = New System.Drawing.Point(350, 138)
         Me.C_disc2TextBox.Name = "C_disc2TextBox"
         Me.C_disc2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2074,7 +2074,7 @@ Partial Class Inventory
         '
         'C_disc1TextBox
         '
-        Me.C_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_disc1TextBox.Location = New System.Drawing.Point(600, 138)
         Me.C_disc1TextBox.Name = "C_disc1TextBox"
         Me.C_disc1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2091,7 +2091,7 @@ Partial Class Inventory
         '
         'C_dtepoetaTextBox
         '
-        Me.C_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True))
+        Me.C_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dtepoetaTextBox.Location = New System.Drawing.Point(350, 346)
         Me.C_dtepoetaTextBox.Name = "C_dtepoetaTextBox"
         Me.C_dtepoetaTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2099,7 +2099,7 @@ Partial Class Inventory
         '
         'C_pointlockCheckBox
         '
-        Me.C_pointlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_pointlock", True))
+        Me.C_pointlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_pointlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_pointlockCheckBox.AutoSize = True
         Me.C_pointlockCheckBox.Location = New System.Drawing.Point(505, 348)
         Me.C_pointlockCheckBox.Name = "C_pointlockCheckBox"
@@ -2108,7 +2108,7 @@ Partial Class Inventory
         '
         'C_alocTextBox
         '
-        Me.C_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_alocTextBox.Location = New System.Drawing.Point(100, 372)
         Me.C_alocTextBox.Name = "C_alocTextBox"
         Me.C_alocTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2116,7 +2116,7 @@ Partial Class Inventory
         '
         'C_onhandTextBox
         '
-        Me.C_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_onhandTextBox.Location = New System.Drawing.Point(350, 372)
         Me.C_onhandTextBox.Name = "C_onhandTextBox"
         Me.C_onhandTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2124,7 +2124,7 @@ Partial Class Inventory
         '
         'C_onorderTextBox
         '
-        Me.C_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_onorderTextBox.Location = New System.Drawing.Point(600, 372)
         Me.C_onorderTextBox.Name = "C_onorderTextBox"
         Me.C_onorderTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2132,7 +2132,7 @@ Partial Class Inventory
         '
         'C_reorderTextBox
         '
-        Me.C_reorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_reorder", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_reorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_reorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_reorderTextBox.Location = New System.Drawing.Point(100, 398)
         Me.C_reorderTextBox.Name = "C_reorderTextBox"
         Me.C_reorderTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2140,7 +2140,7 @@ Partial Class Inventory
         '
         'C_dtelstpoTextBox
         '
-        Me.C_dtelstpoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtelstpo", True))
+        Me.C_dtelstpoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtelstpo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dtelstpoTextBox.Location = New System.Drawing.Point(350, 398)
         Me.C_dtelstpoTextBox.Name = "C_dtelstpoTextBox"
         Me.C_dtelstpoTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2148,7 +2148,7 @@ Partial Class Inventory
         '
         'C_costTextBox
         '
-        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_costTextBox.Location = New System.Drawing.Point(600, 398)
         Me.C_costTextBox.Name = "C_costTextBox"
         Me.C_costTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2156,7 +2156,7 @@ Partial Class Inventory
         '
         'C_eoqTextBox
         '
-        Me.C_eoqTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_eoq", True))
+        Me.C_eoqTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_eoq", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_eoqTextBox.Location = New System.Drawing.Point(100, 424)
         Me.C_eoqTextBox.Name = "C_eoqTextBox"
         Me.C_eoqTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2194,7 +2194,7 @@ Partial Class Inventory
         '
         'C_altvnd2TextBox
         '
-        Me.C_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True))
+        Me.C_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altvnd2TextBox.MaxLength = 50
         Me.C_altvnd2TextBox.Location = New System.Drawing.Point(100, 8)
         Me.C_altvnd2TextBox.Name = "C_altvnd2TextBox"
@@ -2203,7 +2203,7 @@ Partial Class Inventory
         '
         'C_altvnd1TextBox
         '
-        Me.C_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True))
+        Me.C_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altvnd1TextBox.MaxLength = 50
         Me.C_altvnd1TextBox.Location = New System.Drawing.Point(350, 8)
         Me.C_altvnd1TextBox.Name = "C_altvnd1TextBox"
@@ -2212,7 +2212,7 @@ Partial Class Inventory
         '
         'C_altvnd3TextBox
         '
-        Me.C_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True))
+        Me.C_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altvnd3TextBox.MaxLength = 50
         Me.C_altvnd3TextBox.Location = New System.Drawing.Point(600, 8)
         Me.C_altvnd3TextBox.Name = "C_altvnd3TextBox"
@@ -2221,7 +2221,7 @@ Partial Class Inventory
         '
         'C_altvpn2TextBox
         '
-        Me.C_altvpn2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn2", True))
+        Me.C_altvpn2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altvpn2TextBox.MaxLength = 50
         Me.C_altvpn2TextBox.Location = New System.Drawing.Point(100, 34)
         Me.C_altvpn2TextBox.Name = "C_altvpn2TextBox"
@@ -2230,7 +2230,7 @@ Partial Class Inventory
         '
         'C_altvpn3TextBox
         '
-        Me.C_altvpn3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn3", True))
+        Me.C_altvpn3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altvpn3TextBox.MaxLength = 50
         Me.C_altvpn3TextBox.Location = New System.Drawing.Point(350, 34)
         Me.C_altvpn3TextBox.Name = "C_altvpn3TextBox"
@@ -2239,7 +2239,7 @@ Partial Class Inventory
         '
         'C_altvpn1TextBox
         '
-        Me.C_altvpn1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn1", True))
+        Me.C_altvpn1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altvpn1TextBox.MaxLength = 50
         Me.C_altvpn1TextBox.Location = New System.Drawing.Point(600, 34)
         Me.C_altvpn1TextBox.Name = "C_altvpn1TextBox"
@@ -2248,7 +2248,7 @@ Partial Class Inventory
         '
         'C_notesTextBox
         '
-        Me.C_notesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_notes", True))
+        Me.C_notesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_notes", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_notesTextBox.Location = New System.Drawing.Point(100, 60)
         Me.C_notesTextBox.Name = "C_notesTextBox"
         Me.C_notesTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2256,7 +2256,7 @@ Partial Class Inventory
         '
         'C_altcost3TextBox
         '
-        Me.C_altcost3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altcost3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altcost3TextBox.Location = New System.Drawing.Point(350, 60)
         Me.C_altcost3TextBox.Name = "C_altcost3TextBox"
         Me.C_altcost3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2264,7 +2264,7 @@ Partial Class Inventory
         '
         'C_altcost2TextBox
         '
-        Me.C_altcost2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altcost2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altcost2TextBox.Location = New System.Drawing.Point(600, 60)
         Me.C_altcost2TextBox.Name = "C_altcost2TextBox"
         Me.C_altcost2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2272,7 +2272,7 @@ Partial Class Inventory
         '
         'C_altcost1TextBox
         '
-        Me.C_altcost1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altcost1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altcost1TextBox.Location = New System.Drawing.Point(100, 86)
         Me.C_altcost1TextBox.Name = "C_altcost1TextBox"
         Me.C_altcost1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2310,7 +2310,7 @@ Partial Class Inventory
         '
         'C_frmtypeComboBox
         '
-        Me.C_frmtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True))
+        Me.C_frmtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_frmtypeComboBox.DataSource = Me.SelOptionsBindingSourceMatrix
         Me.C_frmtypeComboBox.DisplayMember = "c_selname"
         Me.C_frmtypeComboBox.ValueMember = "c_codeid"
@@ -2344,7 +2344,7 @@ Partial Class Inventory
         '
         'C_mcrabbetTextBox
         '
-        Me.C_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True))
+        Me.C_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_mcrabbetTextBox.MaxLength = 50
         Me.C_mcrabbetTextBox.Location = New System.Drawing.Point(350, 164)
         Me.C_mcrabbetTextBox.Name = "C_mcrabbetTextBox"
@@ -2353,7 +2353,7 @@ Partial Class Inventory
         '
         'C_mcheightTextBox
         '
-        Me.C_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True))
+        Me.C_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_mcheightTextBox.MaxLength = 50
         Me.C_mcheightTextBox.Location = New System.Drawing.Point(600, 164)
         Me.C_mcheightTextBox.Name = "C_mcheightTextBox"
@@ -2362,7 +2362,7 @@ Partial Class Inventory
         '
         'C_mcwidthTextBox
         '
-        Me.C_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True))
+        Me.C_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_mcwidthTextBox.MaxLength = 50
         Me.C_mcwidthTextBox.Location = New System.Drawing.Point(100, 190)
         Me.C_mcwidthTextBox.Name = "C_mcwidthTextBox"
@@ -2371,7 +2371,7 @@ Partial Class Inventory
         '
         'C_misc05TextBox
         '
-        Me.C_misc05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc05", True))
+        Me.C_misc05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_misc05TextBox.MaxLength = 50
         Me.C_misc05TextBox.Location = New System.Drawing.Point(350, 190)
         Me.C_misc05TextBox.Name = "C_misc05TextBox"
@@ -2380,7 +2380,7 @@ Partial Class Inventory
         '
         'C_misc04TextBox
         '
-        Me.C_misc04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc04", True))
+        Me.C_misc04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_misc04TextBox.MaxLength = 50
         Me.C_misc04TextBox.Location = New System.Drawing.Point(600, 190)
         Me.C_misc04TextBox.Name = "C_misc04TextBox"
@@ -2389,7 +2389,7 @@ Partial Class Inventory
         '
         'C_misc03TextBox
         '
-        Me.C_misc03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc03", True))
+        Me.C_misc03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_misc03TextBox.MaxLength = 50
         Me.C_misc03TextBox.Location = New System.Drawing.Point(100, 216)
         Me.C_misc03TextBox.Name = "C_misc03TextBox"
@@ -2398,7 +2398,7 @@ Partial Class Inventory
         '
         'C_misc02TextBox
         '
-        Me.C_misc02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc02", True))
+        Me.C_misc02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_misc02TextBox.MaxLength = 50
         Me.C_misc02TextBox.Location = New System.Drawing.Point(350, 216)
         Me.C_misc02TextBox.Name = "C_misc02TextBox"
@@ -2407,7 +2407,7 @@ Partial Class Inventory
         '
         'C_misc01TextBox
         '
-        Me.C_misc01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc01", True))
+        Me.C_misc01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_misc01TextBox.MaxLength = 50
         Me.C_misc01TextBox.Location = New System.Drawing.Point(600, 216)
         Me.C_misc01TextBox.Name = "C_misc01TextBox"
@@ -2416,7 +2416,7 @@ Partial Class Inventory
         '
         'C_ml3TextBox
         '
-        Me.C_ml3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml3", True))
+        Me.C_ml3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ml3TextBox.Location = New System.Drawing.Point(100, 242)
         Me.C_ml3TextBox.Name = "C_ml3TextBox"
         Me.C_ml3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2424,7 +2424,7 @@ Partial Class Inventory
         '
         'C_ml2TextBox
         '
-        Me.C_ml2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml2", True))
+        Me.C_ml2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ml2TextBox.Location = New System.Drawing.Point(350, 242)
         Me.C_ml2TextBox.Name = "C_ml2TextBox"
         Me.C_ml2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2432,7 +2432,7 @@ Partial Class Inventory
         '
         'C_ml1TextBox
         '
-        Me.C_ml1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml1", True))
+        Me.C_ml1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ml1TextBox.Location = New System.Drawing.Point(600, 242)
         Me.C_ml1TextBox.Name = "C_ml1TextBox"
         Me.C_ml1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2589,7 +2589,7 @@ Partial Class Inventory
         '
         'C_AdjustvaronhandTextBox
         '
-        Me.C_AdjustvaronhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_varonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_AdjustvaronhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_varonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_AdjustvaronhandTextBox.Location = New System.Drawing.Point(600, 210)
         Me.C_AdjustvaronhandTextBox.Name = "C_AdjustvaronhandTextBox"
         Me.C_AdjustvaronhandTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2597,7 +2597,7 @@ Partial Class Inventory
         '
         'C_AdjustnewonhandTextBox
         '
-        Me.C_AdjustnewonhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_newonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_AdjustnewonhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_newonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_AdjustnewonhandTextBox.Location = New System.Drawing.Point(100, 236)
         Me.C_AdjustnewonhandTextBox.Name = "C_AdjustnewonhandTextBox"
         Me.C_AdjustnewonhandTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2605,7 +2605,7 @@ Partial Class Inventory
         '
         'C_AdjustoldonhandTextBox
         '
-        Me.C_AdjustoldonhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_oldonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_AdjustoldonhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_oldonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_AdjustoldonhandTextBox.Location = New System.Drawing.Point(350, 236)
         Me.C_AdjustoldonhandTextBox.Name = "C_AdjustoldonhandTextBox"
         Me.C_AdjustoldonhandTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2613,7 +2613,7 @@ Partial Class Inventory
         '
         'C_AdjustpostdteTextBox
         '
-        Me.C_AdjustpostdteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_postdte", True))
+        Me.C_AdjustpostdteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_postdte", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustpostdteTextBox.Location = New System.Drawing.Point(600, 236)
         Me.C_AdjustpostdteTextBox.Name = "C_AdjustpostdteTextBox"
         Me.C_AdjustpostdteTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2621,7 +2621,7 @@ Partial Class Inventory
         '
         'C_AdjustwarehouseTextBox
         '
-        Me.C_AdjustwarehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_warehouse", True))
+        Me.C_AdjustwarehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustwarehouseTextBox.MaxLength = 3
         Me.C_AdjustwarehouseTextBox.Location = New System.Drawing.Point(100, 262)
         Me.C_AdjustwarehouseTextBox.Name = "C_AdjustwarehouseTextBox"
@@ -2630,7 +2630,7 @@ Partial Class Inventory
         '
         'C_AdjustitemnoTextBox
         '
-        Me.C_AdjustitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_itemno", True))
+        Me.C_AdjustitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustitemnoTextBox.MaxLength = 15
         Me.C_AdjustitemnoTextBox.Location = New System.Drawing.Point(350, 262)
         Me.C_AdjustitemnoTextBox.Name = "C_AdjustitemnoTextBox"
@@ -2639,7 +2639,7 @@ Partial Class Inventory
         '
         'C_AdjustkeyidTextBox
         '
-        Me.C_AdjustkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_keyid", True))
+        Me.C_AdjustkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustkeyidTextBox.MaxLength = 30
         Me.C_AdjustkeyidTextBox.Location = New System.Drawing.Point(600, 262)
         Me.C_AdjustkeyidTextBox.Name = "C_AdjustkeyidTextBox"
@@ -2648,7 +2648,7 @@ Partial Class Inventory
         '
         'C_AdjustuseridTextBox
         '
-        Me.C_AdjustuseridTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_userid", True))
+        Me.C_AdjustuseridTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_userid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustuseridTextBox.MaxLength = 3
         Me.C_AdjustuseridTextBox.Location = New System.Drawing.Point(100, 288)
         Me.C_AdjustuseridTextBox.Name = "C_AdjustuseridTextBox"
@@ -2657,7 +2657,7 @@ Partial Class Inventory
         '
         'C_AdjustnoteTextBox
         '
-        Me.C_AdjustnoteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_note", True))
+        Me.C_AdjustnoteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_note", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustnoteTextBox.Location = New System.Drawing.Point(350, 288)
         Me.C_AdjustnoteTextBox.Name = "C_AdjustnoteTextBox"
         Me.C_AdjustnoteTextBox.Size = New System.Drawing.Size(120, 20)
@@ -2672,7 +2672,7 @@ Partial Class Inventory
         '
         'C_discontinuedCheckBox
         '
-        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True))
+        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_discontinuedCheckBox.AutoSize = True
         Me.C_discontinuedCheckBox.Location = New System.Drawing.Point(505, 426)
         Me.C_discontinuedCheckBox.Name = "C_discontinuedCheckBox"
@@ -2681,7 +2681,7 @@ Partial Class Inventory
         '
         'C_popcodeTextBox
         '
-        Me.C_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True))
+        Me.C_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_popcodeTextBox.MaxLength = 50
         Me.C_popcodeTextBox.Location = New System.Drawing.Point(600, 320)
         Me.C_popcodeTextBox.Name = "C_popcodeTextBox"
@@ -2690,7 +2690,7 @@ Partial Class Inventory
         '
         'C_curtq13TextBox
         '
-        Me.C_curtq13TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq13", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curtq13TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curtq13", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curtq13TextBox.Location = New System.Drawing.Point(100, 580)
         Me.C_curtq13TextBox.Name = "C_curtq13TextBox"
         Me.C_curtq13TextBox.Size = New System.Drawing.Size(120, 20)
@@ -2698,7 +2698,7 @@ Partial Class Inventory
         '
         'C_curt13TextBox
         '
-        Me.C_curt13TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt13", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_curt13TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_curt13", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_curt13TextBox.Location = New System.Drawing.Point(350, 580)
         Me.C_curt13TextBox.Name = "C_curt13TextBox"
         Me.C_curt13TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3105,7 +3105,7 @@ Partial Class Inventory
         '
         'DetailC_footage2TextBox
         '
-        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(100, 210)
         Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
         Me.DetailC_footage2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3113,7 +3113,7 @@ Partial Class Inventory
         '
         'DetailC_footageTextBox
         '
-        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_footageTextBox.Location = New System.Drawing.Point(350, 210)
         Me.DetailC_footageTextBox.Name = "DetailC_footageTextBox"
         Me.DetailC_footageTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3121,7 +3121,7 @@ Partial Class Inventory
         '
         'DetailC_comt3TextBox
         '
-        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_comt3", True))
+        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt3TextBox.MaxLength = 65
         Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(600, 210)
         Me.DetailC_comt3TextBox.Name = "DetailC_comt3TextBox"
@@ -3130,7 +3130,7 @@ Partial Class Inventory
         '
         'DetailC_comt2TextBox
         '
-        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_comt2", True))
+        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt2TextBox.MaxLength = 65
         Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(100, 236)
         Me.DetailC_comt2TextBox.Name = "DetailC_comt2TextBox"
@@ -3139,7 +3139,7 @@ Partial Class Inventory
         '
         'DetailC_comt1TextBox
         '
-        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_comt1", True))
+        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt1TextBox.MaxLength = 65
         Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(350, 236)
         Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
@@ -3175,7 +3175,7 @@ Partial Class Inventory
         '
         'DetailC_subtotalTextBox
         '
-        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(600, 262)
         Me.DetailC_subtotalTextBox.Name = "DetailC_subtotalTextBox"
         Me.DetailC_subtotalTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3183,7 +3183,7 @@ Partial Class Inventory
         '
         'DetailC_totpriceTextBox
         '
-        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(100, 288)
         Me.DetailC_totpriceTextBox.Name = "DetailC_totpriceTextBox"
         Me.DetailC_totpriceTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3191,7 +3191,7 @@ Partial Class Inventory
         '
         'DetailC_discTextBox
         '
-        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_discTextBox.Location = New System.Drawing.Point(350, 288)
         Me.DetailC_discTextBox.Name = "DetailC_discTextBox"
         Me.DetailC_discTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3199,7 +3199,7 @@ Partial Class Inventory
         '
         'DetailC_funitpriceTextBox
         '
-        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(600, 288)
         Me.DetailC_funitpriceTextBox.Name = "DetailC_funitpriceTextBox"
         Me.DetailC_funitpriceTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3207,7 +3207,7 @@ Partial Class Inventory
         '
         'DetailC_runitpriceTextBox
         '
-        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(100, 314)
         Me.DetailC_runitpriceTextBox.Name = "DetailC_runitpriceTextBox"
         Me.DetailC_runitpriceTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3215,7 +3215,7 @@ Partial Class Inventory
         '
         'DetailC_qtyordTextBox
         '
-        Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(350, 314)
         Me.DetailC_qtyordTextBox.Name = "DetailC_qtyordTextBox"
         Me.DetailC_qtyordTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3223,7 +3223,7 @@ Partial Class Inventory
         '
         'DetailC_uomTextBox
         '
-        Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_uom", True))
+        Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_uomTextBox.MaxLength = 30
         Me.DetailC_uomTextBox.Location = New System.Drawing.Point(600, 314)
         Me.DetailC_uomTextBox.Name = "DetailC_uomTextBox"
@@ -3232,7 +3232,7 @@ Partial Class Inventory
         '
         'DetailC_keyidTextBox
         '
-        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_keyid", True))
+        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_keyidTextBox.MaxLength = 12
         Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(100, 340)
         Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
@@ -3241,7 +3241,7 @@ Partial Class Inventory
         '
         'DetailC_outsidecutCheckBox
         '
-        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BomKitBindingSource, "c_outsidecut", True))
+        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BomKitBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_outsidecutCheckBox.AutoSize = True
         Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(255, 342)
         Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
@@ -3250,7 +3250,7 @@ Partial Class Inventory
         '
         'DetailC_chopsizeTextBox
         '
-        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_chopsize", True))
+        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_chopsizeTextBox.MaxLength = 25
         Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(600, 340)
         Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
@@ -3259,7 +3259,7 @@ Partial Class Inventory
         '
         'DetailC_discamtTextBox
         '
-        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(100, 366)
         Me.DetailC_discamtTextBox.Name = "DetailC_discamtTextBox"
         Me.DetailC_discamtTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3267,7 +3267,7 @@ Partial Class Inventory
         '
         'DetailC_invtkeyidTextBox
         '
-        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_invtkeyid", True))
+        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_invtkeyidTextBox.MaxLength = 30
         Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(350, 366)
         Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
@@ -3276,7 +3276,7 @@ Partial Class Inventory
         '
         'DetailC_itemkeyTextBox
         '
-        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_itemkey", True))
+        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_itemkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_itemkeyTextBox.MaxLength = 15
         Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(600, 366)
         Me.DetailC_itemkeyTextBox.Name = "DetailC_itemkeyTextBox"
@@ -3285,7 +3285,7 @@ Partial Class Inventory
         '
         'DetailC_sortkeyTextBox
         '
-        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_sortkey", True))
+        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_sortkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortkeyTextBox.MaxLength = 35
         Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(100, 392)
         Me.DetailC_sortkeyTextBox.Name = "DetailC_sortkeyTextBox"
@@ -3294,7 +3294,7 @@ Partial Class Inventory
         '
         'DetailC_sortlockCheckBox
         '
-        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BomKitBindingSource, "c_sortlock", True))
+        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BomKitBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortlockCheckBox.AutoSize = True
         Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(255, 394)
         Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
@@ -3303,7 +3303,7 @@ Partial Class Inventory
         '
         'DetailC_altidTextBox
         '
-        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_altid", True))
+        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_altid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_altidTextBox.MaxLength = 1
         Me.DetailC_altidTextBox.Location = New System.Drawing.Point(600, 392)
         Me.DetailC_altidTextBox.Name = "DetailC_altidTextBox"
@@ -3312,7 +3312,7 @@ Partial Class Inventory
         '
         'DetailC_altqtyTextBox
         '
-        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(100, 418)
         Me.DetailC_altqtyTextBox.Name = "DetailC_altqtyTextBox"
         Me.DetailC_altqtyTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3320,7 +3320,7 @@ Partial Class Inventory
         '
         'DetailC_right3TextBox
         '
-        Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_right3", True))
+        Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_right3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_right3TextBox.Location = New System.Drawing.Point(350, 418)
         Me.DetailC_right3TextBox.Name = "DetailC_right3TextBox"
         Me.DetailC_right3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3328,7 +3328,7 @@ Partial Class Inventory
         '
         'DetailC_costTextBox
         '
-        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_costTextBox.Location = New System.Drawing.Point(600, 418)
         Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
         Me.DetailC_costTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3336,7 +3336,7 @@ Partial Class Inventory
         '
         'DetailC_typeTextBox
         '
-        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_type", True))
+        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typeTextBox.MaxLength = 30
         Me.DetailC_typeTextBox.Location = New System.Drawing.Point(100, 444)
         Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
@@ -3345,7 +3345,7 @@ Partial Class Inventory
         '
         'DetailC_right2TextBox
         '
-        Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_right2", True))
+        Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_right2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_right2TextBox.Location = New System.Drawing.Point(350, 444)
         Me.DetailC_right2TextBox.Name = "DetailC_right2TextBox"
         Me.DetailC_right2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3353,7 +3353,7 @@ Partial Class Inventory
         '
         'DetailC_right1TextBox
         '
-        Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_right1", True))
+        Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_right1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_right1TextBox.Location = New System.Drawing.Point(600, 444)
         Me.DetailC_right1TextBox.Name = "DetailC_right1TextBox"
         Me.DetailC_right1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3361,7 +3361,7 @@ Partial Class Inventory
         '
         'DetailC_left3TextBox
         '
-        Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_left3", True))
+        Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_left3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_left3TextBox.Location = New System.Drawing.Point(100, 470)
         Me.DetailC_left3TextBox.Name = "DetailC_left3TextBox"
         Me.DetailC_left3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3369,7 +3369,7 @@ Partial Class Inventory
         '
         'DetailC_left2TextBox
         '
-        Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_left2", True))
+        Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_left2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_left2TextBox.Location = New System.Drawing.Point(350, 470)
         Me.DetailC_left2TextBox.Name = "DetailC_left2TextBox"
         Me.DetailC_left2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3377,7 +3377,7 @@ Partial Class Inventory
         '
         'DetailC_left1TextBox
         '
-        Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_left1", True))
+        Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_left1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_left1TextBox.Location = New System.Drawing.Point(600, 470)
         Me.DetailC_left1TextBox.Name = "DetailC_left1TextBox"
         Me.DetailC_left1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3385,7 +3385,7 @@ Partial Class Inventory
         '
         'DetailC_classTextBox
         '
-        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_class", True))
+        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_classTextBox.MaxLength = 30
         Me.DetailC_classTextBox.Location = New System.Drawing.Point(100, 496)
         Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
@@ -3394,7 +3394,7 @@ Partial Class Inventory
         '
         'DetailC_typesaleComboBox
         '
-        Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_typesale", True))
+        Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typesaleComboBox.DataSource = Me.SelOptionsBindingSourceKit
         Me.DetailC_typesaleComboBox.DisplayMember = "c_selname"
         Me.DetailC_typesaleComboBox.ValueMember = "c_selname"
@@ -3406,7 +3406,7 @@ Partial Class Inventory
         '
         'DetailC_descripTextBox
         '
-        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_descrip", True))
+        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_descripTextBox.MaxLength = 50
         Me.DetailC_descripTextBox.Location = New System.Drawing.Point(600, 496)
         Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
@@ -3415,7 +3415,7 @@ Partial Class Inventory
         '
         'DetailC_itemnoTextBox
         '
-        Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_itemno", True))
+        Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BomKitBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_itemnoTextBox.MaxLength = 15
         Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(100, 522)
         Me.DetailC_itemnoTextBox.Name = "DetailC_itemnoTextBox"
@@ -3608,7 +3608,7 @@ Partial Class Inventory
         '
         'ItemC_nonstockCheckBox
         '
-        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSourceKit, "c_nonstock", True))
+        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSourceKit, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_nonstockCheckBox.AutoSize = True
         Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(5, 212)
         Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
@@ -3617,7 +3617,7 @@ Partial Class Inventory
         '
         'ItemC_mcrabbetTextBox
         '
-        Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_mcrabbet", True))
+        Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcrabbetTextBox.MaxLength = 50
         Me.ItemC_mcrabbetTextBox.Location = New System.Drawing.Point(350, 210)
         Me.ItemC_mcrabbetTextBox.Name = "ItemC_mcrabbetTextBox"
@@ -3626,7 +3626,7 @@ Partial Class Inventory
         '
         'ItemC_mcheightTextBox
         '
-        Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_mcheight", True))
+        Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcheightTextBox.MaxLength = 50
         Me.ItemC_mcheightTextBox.Location = New System.Drawing.Point(600, 210)
         Me.ItemC_mcheightTextBox.Name = "ItemC_mcheightTextBox"
@@ -3635,7 +3635,7 @@ Partial Class Inventory
         '
         'ItemC_mcwidthTextBox
         '
-        Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_mcwidth", True))
+        Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcwidthTextBox.MaxLength = 50
         Me.ItemC_mcwidthTextBox.Location = New System.Drawing.Point(100, 236)
         Me.ItemC_mcwidthTextBox.Name = "ItemC_mcwidthTextBox"
@@ -3644,7 +3644,7 @@ Partial Class Inventory
         '
         'ItemC_costTextBox
         '
-        Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_costTextBox.Location = New System.Drawing.Point(350, 236)
         Me.ItemC_costTextBox.Name = "ItemC_costTextBox"
         Me.ItemC_costTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3652,7 +3652,7 @@ Partial Class Inventory
         '
         'ItemC_frmtypeTextBox
         '
-        Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_frmtype", True))
+        Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_frmtypeTextBox.MaxLength = 50
         Me.ItemC_frmtypeTextBox.Location = New System.Drawing.Point(600, 236)
         Me.ItemC_frmtypeTextBox.Name = "ItemC_frmtypeTextBox"
@@ -3661,7 +3661,7 @@ Partial Class Inventory
         '
         'ItemC_colorTextBox
         '
-        Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_color", True))
+        Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_colorTextBox.MaxLength = 50
         Me.ItemC_colorTextBox.Location = New System.Drawing.Point(100, 262)
         Me.ItemC_colorTextBox.Name = "ItemC_colorTextBox"
@@ -3670,7 +3670,7 @@ Partial Class Inventory
         '
         'ItemC_classTextBox
         '
-        Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_class", True))
+        Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_classTextBox.MaxLength = 50
         Me.ItemC_classTextBox.Location = New System.Drawing.Point(350, 262)
         Me.ItemC_classTextBox.Name = "ItemC_classTextBox"
@@ -3679,7 +3679,7 @@ Partial Class Inventory
         '
         'ItemC_typeTextBox
         '
-        Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_type", True))
+        Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_typeTextBox.MaxLength = 50
         Me.ItemC_typeTextBox.Location = New System.Drawing.Point(600, 262)
         Me.ItemC_typeTextBox.Name = "ItemC_typeTextBox"
@@ -3688,7 +3688,7 @@ Partial Class Inventory
         '
         'ItemC_iwidthTextBox
         '
-        Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_iwidth", True))
+        Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_iwidthTextBox.MaxLength = 50
         Me.ItemC_iwidthTextBox.Location = New System.Drawing.Point(100, 288)
         Me.ItemC_iwidthTextBox.Name = "ItemC_iwidthTextBox"
@@ -3697,7 +3697,7 @@ Partial Class Inventory
         '
         'ItemC_dteprcchgTextBox
         '
-        Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_dteprcchg", True))
+        Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_dteprcchg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dteprcchgTextBox.Location = New System.Drawing.Point(350, 288)
         Me.ItemC_dteprcchgTextBox.Name = "ItemC_dteprcchgTextBox"
         Me.ItemC_dteprcchgTextBox.Size = New System.Drawing.Size(120, 20)
@@ -3705,7 +3705,7 @@ Partial Class Inventory
         '
         'ItemC_altitemsTextBox
         '
-        Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altitems", True))
+        Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altitems", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altitemsTextBox.MaxLength = 250
         Me.ItemC_altitemsTextBox.Location = New System.Drawing.Point(600, 288)
         Me.ItemC_altitemsTextBox.Name = "ItemC_altitemsTextBox"
@@ -3714,7 +3714,7 @@ Partial Class Inventory
         '
         'ItemC_auxitemnoTextBox
         '
-        Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_auxitemno", True))
+        Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_auxitemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_auxitemnoTextBox.MaxLength = 50
         Me.ItemC_auxitemnoTextBox.Location = New System.Drawing.Point(100, 314)
         Me.ItemC_auxitemnoTextBox.Name = "ItemC_auxitemnoTextBox"
@@ -3723,7 +3723,7 @@ Partial Class Inventory
         '
         'ItemC_keyidTextBox
         '
-        Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_keyid", True))
+        Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_keyidTextBox.MaxLength = 30
         Me.ItemC_keyidTextBox.Location = New System.Drawing.Point(350, 314)
         Me.ItemC_keyidTextBox.Name = "ItemC_keyidTextBox"
@@ -3732,7 +3732,7 @@ Partial Class Inventory
         '
         'ItemC_vpartnoTextBox
         '
-        Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_vpartno", True))
+        Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_vpartno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_vpartnoTextBox.MaxLength = 50
         Me.ItemC_vpartnoTextBox.Location = New System.Drawing.Point(600, 314)
         Me.ItemC_vpartnoTextBox.Name = "ItemC_vpartnoTextBox"
@@ -3741,7 +3741,7 @@ Partial Class Inventory
         '
         'ItemC_catalogTextBox
         '
-        Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_catalog", True))
+        Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_catalog", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_catalogTextBox.MaxLength = 50
         Me.ItemC_catalogTextBox.Location = New System.Drawing.Point(100, 340)
         Me.ItemC_catalogTextBox.Name = "ItemC_catalogTextBox"
@@ -3750,7 +3750,7 @@ Partial Class Inventory
         '
         'ItemC_vendnoTextBox
         '
-        Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_vendno", True))
+        Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_vendno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_vendnoTextBox.MaxLength = 6
         Me.ItemC_vendnoTextBox.Location = New System.Drawing.Point(350, 340)
         Me.ItemC_vendnoTextBox.Name = "ItemC_vendnoTextBox"
@@ -3759,7 +3759,7 @@ Partial Class Inventory
         '
         'ItemC_descripTextBox
         '
-        Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_descrip", True))
+        Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_descripTextBox.MaxLength = 100
         Me.ItemC_descripTextBox.Location = New System.Drawing.Point(600, 340)
         Me.ItemC_descripTextBox.Name = "ItemC_descripTextBox"
@@ -3768,7 +3768,7 @@ Partial Class Inventory
         '
         'ItemC_itemnoTextBox
         '
-        Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_itemno", True))
+        Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_itemnoTextBox.MaxLength = 15
         Me.ItemC_itemnoTextBox.Location = New System.Drawing.Point(100, 366)
         Me.ItemC_itemnoTextBox.Name = "ItemC_itemnoTextBox"
@@ -3826,7 +3826,7 @@ Partial Class Inventory
         '
         'ItemC_altuom3TextBox
         '
-        Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altuom3", True))
+        Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altuom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom3TextBox.MaxLength = 50
         Me.ItemC_altuom3TextBox.Location = New System.Drawing.Point(350, 418)
         Me.ItemC_altuom3TextBox.Name = "ItemC_altuom3TextBox"
@@ -3835,7 +3835,7 @@ Partial Class Inventory
         '
         'ItemC_altuom2TextBox
         '
-        Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altuom2", True))
+        Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altuom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom2TextBox.MaxLength = 50
         Me.ItemC_altuom2TextBox.Location = New System.Drawing.Point(600, 418)
         Me.ItemC_altuom2TextBox.Name = "ItemC_altuom2TextBox"
@@ -3844,7 +3844,7 @@ Partial Class Inventory
         '
         'ItemC_altuom1TextBox
         '
-        Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altuom1", True))
+        Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altuom1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom1TextBox.MaxLength = 50
         Me.ItemC_altuom1TextBox.Location = New System.Drawing.Point(100, 444)
         Me.ItemC_altuom1TextBox.Name = "ItemC_altuom1TextBox"
@@ -3853,7 +3853,7 @@ Partial Class Inventory
         '
         'ItemC_uomTextBox
         '
-        Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_uom", True))
+        Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_uomTextBox.MaxLength = 50
         Me.ItemC_uomTextBox.Location = New System.Drawing.Point(350, 444)
         Me.ItemC_uomTextBox.Name = "ItemC_uomTextBox"
@@ -3862,7 +3862,7 @@ Partial Class Inventory
         '
         'ItemC_altqty2TextBox
         '
-        Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty2", True))
+        Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty2TextBox.Location = New System.Drawing.Point(600, 444)
         Me.ItemC_altqty2TextBox.Name = "ItemC_altqty2TextBox"
         Me.ItemC_altqty2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3870,7 +3870,7 @@ Partial Class Inventory
         '
         'ItemC_altqty1TextBox
         '
-        Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty1", True))
+        Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty1TextBox.Location = New System.Drawing.Point(100, 470)
         Me.ItemC_altqty1TextBox.Name = "ItemC_altqty1TextBox"
         Me.ItemC_altqty1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3878,7 +3878,7 @@ Partial Class Inventory
         '
         'ItemC_price5TextBox
         '
-        Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_price5TextBox.Location = New System.Drawing.Point(350, 470)
         Me.ItemC_price5TextBox.Name = "ItemC_price5TextBox"
         Me.ItemC_price5TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3886,7 +3886,7 @@ Partial Class Inventory
         '
         'ItemC_price3TextBox
         '
-        Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_price3TextBox.Location = New System.Drawing.Point(600, 470)
         Me.ItemC_price3TextBox.Name = "ItemC_price3TextBox"
         Me.ItemC_price3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3894,7 +3894,7 @@ Partial Class Inventory
         '
         'ItemC_price2TextBox
         '
-        Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_price2TextBox.Location = New System.Drawing.Point(100, 496)
         Me.ItemC_price2TextBox.Name = "ItemC_price2TextBox"
         Me.ItemC_price2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3902,7 +3902,7 @@ Partial Class Inventory
         '
         'ItemC_price1TextBox
         '
-        Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_price1TextBox.Location = New System.Drawing.Point(350, 496)
         Me.ItemC_price1TextBox.Name = "ItemC_price1TextBox"
         Me.ItemC_price1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3910,7 +3910,7 @@ Partial Class Inventory
         '
         'ItemC_discontinuedCheckBox
         '
-        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSourceKit, "c_discontinued", True))
+        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSourceKit, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_discontinuedCheckBox.AutoSize = True
         Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(505, 498)
         Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
@@ -3919,7 +3919,7 @@ Partial Class Inventory
         '
         'ItemC_altqty4TextBox
         '
-        Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty4", True))
+        Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty4TextBox.Location = New System.Drawing.Point(100, 522)
         Me.ItemC_altqty4TextBox.Name = "ItemC_altqty4TextBox"
         Me.ItemC_altqty4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3927,7 +3927,7 @@ Partial Class Inventory
         '
         'ItemC_altqty3TextBox
         '
-        Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty3", True))
+        Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty3TextBox.Location = New System.Drawing.Point(350, 522)
         Me.ItemC_altqty3TextBox.Name = "ItemC_altqty3TextBox"
         Me.ItemC_altqty3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3935,7 +3935,7 @@ Partial Class Inventory
         '
         'ItemC_altprice4TextBox
         '
-        Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_altprice4TextBox.Location = New System.Drawing.Point(600, 522)
         Me.ItemC_altprice4TextBox.Name = "ItemC_altprice4TextBox"
         Me.ItemC_altprice4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3943,7 +3943,7 @@ Partial Class Inventory
         '
         'ItemC_altprice3TextBox
         '
-        Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_altprice3TextBox.Location = New System.Drawing.Point(100, 548)
         Me.ItemC_altprice3TextBox.Name = "ItemC_altprice3TextBox"
         Me.ItemC_altprice3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3951,7 +3951,7 @@ Partial Class Inventory
         '
         'ItemC_altprice2TextBox
         '
-        Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_altprice2TextBox.Location = New System.Drawing.Point(350, 548)
         Me.ItemC_altprice2TextBox.Name = "ItemC_altprice2TextBox"
         Me.ItemC_altprice2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3959,7 +3959,7 @@ Partial Class Inventory
         '
         'ItemC_altprice1TextBox
         '
-        Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_altprice1TextBox.Location = New System.Drawing.Point(600, 548)
         Me.ItemC_altprice1TextBox.Name = "ItemC_altprice1TextBox"
         Me.ItemC_altprice1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -3967,7 +3967,7 @@ Partial Class Inventory
         '
         'ItemC_price4TextBox
         '
-        Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSourceKit, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.ItemC_price4TextBox.Location = New System.Drawing.Point(100, 574)
         Me.ItemC_price4TextBox.Name = "ItemC_price4TextBox"
         Me.ItemC_price4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -4151,7 +4151,7 @@ Partial Class Inventory
         '
         'C_pouomComboBox
         '
-        Me.C_pouomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_pouom", True))
+        Me.C_pouomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_pouom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_pouomComboBox.DataSource = Me.LookUp1BindingSourceUOMpo
         Me.C_pouomComboBox.DisplayMember = "c_selname"
         Me.C_pouomComboBox.ValueMember = "c_selname"
@@ -4163,7 +4163,7 @@ Partial Class Inventory
         '
         'C_poaltqtyTextBox
         '
-        Me.C_poaltqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_poaltqty", True))
+        Me.C_poaltqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_poaltqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_poaltqtyTextBox.Location = New System.Drawing.Point(350, 450)
         Me.C_poaltqtyTextBox.Name = "C_poaltqtyTextBox"
         Me.C_poaltqtyTextBox.Size = New System.Drawing.Size(120, 20)
@@ -4171,7 +4171,7 @@ Partial Class Inventory
         '
         'C_spare4TextBox
         '
-        Me.C_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_spare4", True))
+        Me.C_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_spare4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_spare4TextBox.Location = New System.Drawing.Point(100, 346)
         Me.C_spare4TextBox.Name = "C_spare4TextBox"
         Me.C_spare4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -4179,7 +4179,7 @@ Partial Class Inventory
         '
         'C_spare3CheckBox
         '
-        Me.C_spare3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_spare3", True))
+        Me.C_spare3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_spare3CheckBox.AutoSize = True
         Me.C_spare3CheckBox.Location = New System.Drawing.Point(255, 348)
         Me.C_spare3CheckBox.Name = "C_spare3CheckBox"
@@ -4188,7 +4188,7 @@ Partial Class Inventory
         '
         'C_spare2TextBox
         '
-        Me.C_spare2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_spare2", True))
+        Me.C_spare2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_spare2TextBox.MaxLength = 50
         Me.C_spare2TextBox.Location = New System.Drawing.Point(600, 346)
         Me.C_spare2TextBox.Name = "C_spare2TextBox"
@@ -4197,7 +4197,7 @@ Partial Class Inventory
         '
         'C_spare1TextBox
         '
-        Me.C_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_spare1TextBox.Location = New System.Drawing.Point(100, 372)
         Me.C_spare1TextBox.Name = "C_spare1TextBox"
         Me.C_spare1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5048,7 +5048,7 @@ Partial Class Inventory
         '
         'C_dteupdatedTextbox
         '
-        Me.C_dteupdatedTextbox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True))
+        Me.C_dteupdatedTextbox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteupdatedTextbox.Location = New System.Drawing.Point(600, 450)
         Me.C_dteupdatedTextbox.Name = "C_dteupdatedTextbox"
         Me.C_dteupdatedTextbox.Size = New System.Drawing.Size(120, 20)
@@ -5056,7 +5056,7 @@ Partial Class Inventory
         '
         'C_dteaddedTextBox
         '
-        Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True))
+        Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteaddedTextBox.Location = New System.Drawing.Point(100, 476)
         Me.C_dteaddedTextBox.Name = "C_dteaddedTextBox"
         Me.C_dteaddedTextBox.Size = New System.Drawing.Size(120, 20)
@@ -5064,7 +5064,7 @@ Partial Class Inventory
         '
         'C_itemnoTextBox
         '
-        Me.C_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True))
+        Me.C_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_itemnoTextBox.MaxLength = 15
         Me.C_itemnoTextBox.Location = New System.Drawing.Point(707, 31)
         Me.C_itemnoTextBox.Name = "C_itemnoTextBox"
@@ -5073,7 +5073,7 @@ Partial Class Inventory
         '
         'C_warehouseTextBox
         '
-        Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True))
+        Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_warehouseTextBox.MaxLength = 3
         Me.C_warehouseTextBox.Location = New System.Drawing.Point(902, 31)
         Me.C_warehouseTextBox.Name = "C_warehouseTextBox"
@@ -5099,7 +5099,7 @@ Partial Class Inventory
         '
         'C_descripTextBox
         '
-        Me.C_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True))
+        Me.C_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_descripTextBox.MaxLength = 100
         Me.C_descripTextBox.Location = New System.Drawing.Point(512, 57)
         Me.C_descripTextBox.Name = "C_descripTextBox"
@@ -5108,7 +5108,7 @@ Partial Class Inventory
         '
         'C_keyidTextBox
         '
-        Me.C_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True))
+        Me.C_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_keyidTextBox.MaxLength = 30
         Me.C_keyidTextBox.Location = New System.Drawing.Point(707, 57)
         Me.C_keyidTextBox.Name = "C_keyidTextBox"
@@ -5117,7 +5117,7 @@ Partial Class Inventory
         '
         'C_classComboBox
         '
-        Me.C_classComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True))
+        Me.C_classComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_classComboBox.Items.AddRange(New Object() {"Standard Unit", "Moulding"})
         Me.C_classComboBox.FormattingEnabled = True
         Me.C_classComboBox.Location = New System.Drawing.Point(350, 476)
@@ -5127,7 +5127,7 @@ Partial Class Inventory
         '
         'C_prevq04TextBox
         '
-        Me.C_prevq04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq04", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq04TextBox.Location = New System.Drawing.Point(600, 580)
         Me.C_prevq04TextBox.Name = "C_prevq04TextBox"
         Me.C_prevq04TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5135,7 +5135,7 @@ Partial Class Inventory
         '
         'C_prevq02TextBox
         '
-        Me.C_prevq02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq02", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq02TextBox.Location = New System.Drawing.Point(100, 606)
         Me.C_prevq02TextBox.Name = "C_prevq02TextBox"
         Me.C_prevq02TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5143,7 +5143,7 @@ Partial Class Inventory
         '
         'C_prevq03TextBox
         '
-        Me.C_prevq03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq03", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq03TextBox.Location = New System.Drawing.Point(350, 606)
         Me.C_prevq03TextBox.Name = "C_prevq03TextBox"
         Me.C_prevq03TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5151,7 +5151,7 @@ Partial Class Inventory
         '
         'C_prevq01TextBox
         '
-        Me.C_prevq01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq01", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq01TextBox.Location = New System.Drawing.Point(600, 606)
         Me.C_prevq01TextBox.Name = "C_prevq01TextBox"
         Me.C_prevq01TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5159,7 +5159,7 @@ Partial Class Inventory
         '
         'C_prevq06TextBox
         '
-        Me.C_prevq06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq06", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq06TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq06", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq06TextBox.Location = New System.Drawing.Point(100, 632)
         Me.C_prevq06TextBox.Name = "C_prevq06TextBox"
         Me.C_prevq06TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5167,7 +5167,7 @@ Partial Class Inventory
         '
         'C_prevq05TextBox
         '
-        Me.C_prevq05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq05", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq05TextBox.Location = New System.Drawing.Point(350, 632)
         Me.C_prevq05TextBox.Name = "C_prevq05TextBox"
         Me.C_prevq05TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5175,7 +5175,7 @@ Partial Class Inventory
         '
         'C_prevq11TextBox
         '
-        Me.C_prevq11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq11", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq11", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq11TextBox.Location = New System.Drawing.Point(600, 632)
         Me.C_prevq11TextBox.Name = "C_prevq11TextBox"
         Me.C_prevq11TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5183,7 +5183,7 @@ Partial Class Inventory
         '
         'C_prevq10TextBox
         '
-        Me.C_prevq10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq10", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq10TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq10", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq10TextBox.Location = New System.Drawing.Point(100, 658)
         Me.C_prevq10TextBox.Name = "C_prevq10TextBox"
         Me.C_prevq10TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5191,7 +5191,7 @@ Partial Class Inventory
         '
         'C_prevq09TextBox
         '
-        Me.C_prevq09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq09", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq09TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq09", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq09TextBox.Location = New System.Drawing.Point(350, 658)
         Me.C_prevq09TextBox.Name = "C_prevq09TextBox"
         Me.C_prevq09TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5199,7 +5199,7 @@ Partial Class Inventory
         '
         'C_prevq08TextBox
         '
-        Me.C_prevq08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq08", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq08TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq08", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq08TextBox.Location = New System.Drawing.Point(600, 658)
         Me.C_prevq08TextBox.Name = "C_prevq08TextBox"
         Me.C_prevq08TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5207,7 +5207,7 @@ Partial Class Inventory
         '
         'C_prevq07TextBox
         '
-        Me.C_prevq07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq07", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq07TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq07", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq07TextBox.Location = New System.Drawing.Point(100, 684)
         Me.C_prevq07TextBox.Name = "C_prevq07TextBox"
         Me.C_prevq07TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5215,7 +5215,7 @@ Partial Class Inventory
         '
         'C_prevq12TextBox
         '
-        Me.C_prevq12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq12", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_prevq12TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prevq12", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_prevq12TextBox.Location = New System.Drawing.Point(350, 684)
         Me.C_prevq12TextBox.Name = "C_prevq12TextBox"
         Me.C_prevq12TextBox.Size = New System.Drawing.Size(120, 20)
@@ -5223,7 +5223,7 @@ Partial Class Inventory
         '
         'C_costshpTextBox
         '
-        Me.C_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_costshpTextBox.Location = New System.Drawing.Point(600, 476)
         Me.C_costshpTextBox.Name = "C_costshpTextBox"
         Me.C_costshpTextBox.Size = New System.Drawing.Size(120, 20)

@@ -272,7 +272,7 @@ Partial Class QuickInvt
         '
         'C_frmtypeComboBox
         '
-        Me.C_frmtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True))
+        Me.C_frmtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_frmtypeComboBox.DataSource = Me.SelOptionsBindingSourceMatrix
         Me.C_frmtypeComboBox.DisplayMember = "c_selname"
         Me.C_frmtypeComboBox.ValueMember = "c_codeid"
@@ -293,7 +293,7 @@ Partial Class QuickInvt
         '
         'C_colorComboBox
         '
-        Me.C_colorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True))
+        Me.C_colorComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_colorComboBox.DataSource = Me.LookUp1BindingSourceColor
         Me.C_colorComboBox.DisplayMember = "c_selname"
         Me.C_colorComboBox.ValueMember = "c_selname"
@@ -305,7 +305,7 @@ Partial Class QuickInvt
         '
         'C_altitemsTextBox
         '
-        Me.C_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True))
+        Me.C_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altitemsTextBox.MaxLength = 250
         Me.C_altitemsTextBox.Location = New System.Drawing.Point(415, 56)
         Me.C_altitemsTextBox.Name = "C_altitemsTextBox"
@@ -314,7 +314,7 @@ Partial Class QuickInvt
         '
         'C_auxitemnoTextBox
         '
-        Me.C_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True))
+        Me.C_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_auxitemnoTextBox.MaxLength = 50
         Me.C_auxitemnoTextBox.Location = New System.Drawing.Point(605, 56)
         Me.C_auxitemnoTextBox.Name = "C_auxitemnoTextBox"
@@ -323,7 +323,7 @@ Partial Class QuickInvt
         '
         'C_vpartnoTextBox
         '
-        Me.C_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True))
+        Me.C_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_vpartnoTextBox.MaxLength = 50
         Me.C_vpartnoTextBox.Location = New System.Drawing.Point(795, 56)
         Me.C_vpartnoTextBox.Name = "C_vpartnoTextBox"
@@ -332,7 +332,7 @@ Partial Class QuickInvt
         '
         'C_catalogTextBox
         '
-        Me.C_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True))
+        Me.C_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_catalogTextBox.MaxLength = 50
         Me.C_catalogTextBox.Location = New System.Drawing.Point(415, 82)
         Me.C_catalogTextBox.Name = "C_catalogTextBox"
@@ -341,7 +341,7 @@ Partial Class QuickInvt
         '
         'C_vendnoTextBox
         '
-        Me.C_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True))
+        Me.C_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_vendnoTextBox.MaxLength = 6
         Me.C_vendnoTextBox.Location = New System.Drawing.Point(605, 82)
         Me.C_vendnoTextBox.Name = "C_vendnoTextBox"
@@ -350,7 +350,7 @@ Partial Class QuickInvt
         '
         'C_type2TextBox
         '
-        Me.C_type2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type2", True))
+        Me.C_type2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_type2TextBox.MaxLength = 50
         Me.C_type2TextBox.Location = New System.Drawing.Point(795, 82)
         Me.C_type2TextBox.Name = "C_type2TextBox"
@@ -359,7 +359,7 @@ Partial Class QuickInvt
         '
         'C_nonstockCheckBox
         '
-        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True))
+        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_nonstockCheckBox.AutoSize = True
         Me.C_nonstockCheckBox.Location = New System.Drawing.Point(320, 110)
         Me.C_nonstockCheckBox.Name = "C_nonstockCheckBox"
@@ -368,7 +368,7 @@ Partial Class QuickInvt
         '
         'C_taxableCheckBox
         '
-        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True))
+        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxableCheckBox.AutoSize = True
         Me.C_taxableCheckBox.Location = New System.Drawing.Point(510, 110)
         Me.C_taxableCheckBox.Name = "C_taxableCheckBox"
@@ -377,7 +377,7 @@ Partial Class QuickInvt
         '
         'C_locationTextBox
         '
-        Me.C_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True))
+        Me.C_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_locationTextBox.MaxLength = 50
         Me.C_locationTextBox.Location = New System.Drawing.Point(795, 108)
         Me.C_locationTextBox.Name = "C_locationTextBox"
@@ -386,7 +386,7 @@ Partial Class QuickInvt
         '
         'C_typeComboBox
         '
-        Me.C_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True))
+        Me.C_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_typeComboBox.DataSource = Me.SelOptionsBindingSourceType
         Me.C_typeComboBox.DisplayMember = "c_selname"
         Me.C_typeComboBox.ValueMember = "c_selname"
@@ -398,7 +398,7 @@ Partial Class QuickInvt
         '
         'C_iwidthComboBox
         '
-        Me.C_iwidthComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True))
+        Me.C_iwidthComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_iwidthComboBox.DataSource = Me.SelOptionsBindingSourceWidth
         Me.C_iwidthComboBox.DisplayMember = "c_selname"
         Me.C_iwidthComboBox.ValueMember = "c_selname"
@@ -410,7 +410,7 @@ Partial Class QuickInvt
         '
         'C_classComboBox
         '
-        Me.C_classComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True))
+        Me.C_classComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_classComboBox.Items.AddRange(New Object() {"Standard Unit", "Moulding"})
         Me.C_classComboBox.FormattingEnabled = True
         Me.C_classComboBox.Location = New System.Drawing.Point(795, 134)
@@ -420,7 +420,7 @@ Partial Class QuickInvt
         '
         'C_descripTextBox
         '
-        Me.C_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True))
+        Me.C_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_descripTextBox.MaxLength = 100
         Me.C_descripTextBox.Location = New System.Drawing.Point(415, 160)
         Me.C_descripTextBox.Name = "C_descripTextBox"
@@ -429,7 +429,7 @@ Partial Class QuickInvt
         '
         'C_itemnoTextBox
         '
-        Me.C_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True))
+        Me.C_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_itemnoTextBox.MaxLength = 15
         Me.C_itemnoTextBox.Location = New System.Drawing.Point(605, 160)
         Me.C_itemnoTextBox.Name = "C_itemnoTextBox"
@@ -438,7 +438,7 @@ Partial Class QuickInvt
         '
         'C_dteupdatedTextbox
         '
-        Me.C_dteupdatedTextbox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True))
+        Me.C_dteupdatedTextbox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteupdatedTextbox.Location = New System.Drawing.Point(795, 160)
         Me.C_dteupdatedTextbox.Name = "C_dteupdatedTextbox"
         Me.C_dteupdatedTextbox.Size = New System.Drawing.Size(120, 20)
@@ -446,7 +446,7 @@ Partial Class QuickInvt
         '
         'C_dteaddedTextBox
         '
-        Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True))
+        Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteaddedTextBox.Location = New System.Drawing.Point(415, 186)
         Me.C_dteaddedTextBox.Name = "C_dteaddedTextBox"
         Me.C_dteaddedTextBox.Size = New System.Drawing.Size(120, 20)
@@ -454,7 +454,7 @@ Partial Class QuickInvt
         '
         'C_discontinuedCheckBox
         '
-        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True))
+        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_discontinuedCheckBox.AutoSize = True
         Me.C_discontinuedCheckBox.Location = New System.Drawing.Point(510, 188)
         Me.C_discontinuedCheckBox.Name = "C_discontinuedCheckBox"
@@ -463,7 +463,7 @@ Partial Class QuickInvt
         '
         'C_avgboxTextBox
         '
-        Me.C_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_avgboxTextBox.Location = New System.Drawing.Point(795, 186)
         Me.C_avgboxTextBox.Name = "C_avgboxTextBox"
         Me.C_avgboxTextBox.Size = New System.Drawing.Size(120, 20)
@@ -471,7 +471,7 @@ Partial Class QuickInvt
         '
         'C_webimageTextBox
         '
-        Me.C_webimageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webimage", True))
+        Me.C_webimageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webimage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_webimageTextBox.MaxLength = 50
         Me.C_webimageTextBox.Location = New System.Drawing.Point(415, 212)
         Me.C_webimageTextBox.Name = "C_webimageTextBox"
@@ -480,7 +480,7 @@ Partial Class QuickInvt
         '
         'C_webtypeComboBox
         '
-        Me.C_webtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webtype", True))
+        Me.C_webtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_webtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_webtypeComboBox.DataSource = Me.LookUp1BindingSourceWebType
         Me.C_webtypeComboBox.DisplayMember = "c_selname"
         Me.C_webtypeComboBox.ValueMember = "c_selname"
@@ -492,7 +492,7 @@ Partial Class QuickInvt
         '
         'C_websiteCheckBox
         '
-        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_website", True))
+        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_website", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_websiteCheckBox.AutoSize = True
         Me.C_websiteCheckBox.Location = New System.Drawing.Point(700, 214)
         Me.C_websiteCheckBox.Name = "C_websiteCheckBox"
@@ -501,7 +501,7 @@ Partial Class QuickInvt
         '
         'C_wasteTextBox
         '
-        Me.C_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_wasteTextBox.Location = New System.Drawing.Point(415, 238)
         Me.C_wasteTextBox.Name = "C_wasteTextBox"
         Me.C_wasteTextBox.Size = New System.Drawing.Size(120, 20)
@@ -509,7 +509,7 @@ Partial Class QuickInvt
         '
         'C_dteprcchgTextBox
         '
-        Me.C_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True))
+        Me.C_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteprcchgTextBox.Location = New System.Drawing.Point(605, 238)
         Me.C_dteprcchgTextBox.Name = "C_dteprcchgTextBox"
         Me.C_dteprcchgTextBox.Size = New System.Drawing.Size(120, 20)
@@ -567,7 +567,7 @@ Partial Class QuickInvt
         '
         'C_altdisc4CheckBox
         '
-        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True))
+        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc4CheckBox.AutoSize = True
         Me.C_altdisc4CheckBox.Location = New System.Drawing.Point(320, 318)
         Me.C_altdisc4CheckBox.Name = "C_altdisc4CheckBox"
@@ -576,7 +576,7 @@ Partial Class QuickInvt
         '
         'C_altdisc3CheckBox
         '
-        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True))
+        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc3CheckBox.AutoSize = True
         Me.C_altdisc3CheckBox.Location = New System.Drawing.Point(510, 318)
         Me.C_altdisc3CheckBox.Name = "C_altdisc3CheckBox"
@@ -585,7 +585,7 @@ Partial Class QuickInvt
         '
         'C_activeCheckBox
         '
-        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_active", True))
+        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_active", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_activeCheckBox.AutoSize = True
         Me.C_activeCheckBox.Location = New System.Drawing.Point(700, 318)
         Me.C_activeCheckBox.Name = "C_activeCheckBox"
@@ -594,7 +594,7 @@ Partial Class QuickInvt
         '
         'C_altdisc2CheckBox
         '
-        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True))
+        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc2CheckBox.AutoSize = True
         Me.C_altdisc2CheckBox.Location = New System.Drawing.Point(320, 344)
         Me.C_altdisc2CheckBox.Name = "C_altdisc2CheckBox"
@@ -603,7 +603,7 @@ Partial Class QuickInvt
         '
         'C_altdisc1CheckBox
         '
-        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True))
+        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc1CheckBox.AutoSize = True
         Me.C_altdisc1CheckBox.Location = New System.Drawing.Point(510, 344)
         Me.C_altdisc1CheckBox.Name = "C_altdisc1CheckBox"
@@ -612,7 +612,7 @@ Partial Class QuickInvt
         '
         'C_altqty4TextBox
         '
-        Me.C_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True))
+        Me.C_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty4TextBox.Location = New System.Drawing.Point(795, 342)
         Me.C_altqty4TextBox.Name = "C_altqty4TextBox"
         Me.C_altqty4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -620,7 +620,7 @@ Partial Class QuickInvt
         '
         'C_altqty3TextBox
         '
-        Me.C_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True))
+        Me.C_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty3TextBox.Location = New System.Drawing.Point(415, 368)
         Me.C_altqty3TextBox.Name = "C_altqty3TextBox"
         Me.C_altqty3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -628,7 +628,7 @@ Partial Class QuickInvt
         '
         'C_altqty2TextBox
         '
-        Me.C_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True))
+        Me.C_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty2TextBox.Location = New System.Drawing.Point(605, 368)
         Me.C_altqty2TextBox.Name = "C_altqty2TextBox"
         Me.C_altqty2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -636,7 +636,7 @@ Partial Class QuickInvt
         '
         'C_altqty1TextBox
         '
-        Me.C_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True))
+        Me.C_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altqty1TextBox.Location = New System.Drawing.Point(795, 368)
         Me.C_altqty1TextBox.Name = "C_altqty1TextBox"
         Me.C_altqty1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -644,7 +644,7 @@ Partial Class QuickInvt
         '
         'C_altuom3ComboBox
         '
-        Me.C_altuom3ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True))
+        Me.C_altuom3ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altuom3ComboBox.DataSource = Me.LookUp1BindingSourceUOM3
         Me.C_altuom3ComboBox.DisplayMember = "c_selname"
         Me.C_altuom3ComboBox.ValueMember = "c_selname"
@@ -656,7 +656,7 @@ Partial Class QuickInvt
         '
         'C_altuom2ComboBox
         '
-        Me.C_altuom2ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True))
+        Me.C_altuom2ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altuom2ComboBox.DataSource = Me.LookUp1BindingSourceUOM2
         Me.C_altuom2ComboBox.DisplayMember = "c_selname"
         Me.C_altuom2ComboBox.ValueMember = "c_selname"
@@ -668,7 +668,7 @@ Partial Class QuickInvt
         '
         'C_altuom1ComboBox
         '
-        Me.C_altuom1ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True))
+        Me.C_altuom1ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altuom1ComboBox.DataSource = Me.LookUp1BindingSourceUOM1
         Me.C_altuom1ComboBox.DisplayMember = "c_selname"
         Me.C_altuom1ComboBox.ValueMember = "c_selname"
@@ -680,7 +680,7 @@ Partial Class QuickInvt
         '
         'C_uomComboBox
         '
-        Me.C_uomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True))
+        Me.C_uomComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_uomComboBox.DataSource = Me.LookUp1BindingSourceUOM
         Me.C_uomComboBox.DisplayMember = "c_selname"
         Me.C_uomComboBox.ValueMember = "c_selname"
@@ -692,7 +692,7 @@ Partial Class QuickInvt
         '
         'C_altprice4TextBox
         '
-        Me.C_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice4TextBox.Location = New System.Drawing.Point(605, 420)
         Me.C_altprice4TextBox.Name = "C_altprice4TextBox"
         Me.C_altprice4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -700,7 +700,7 @@ Partial Class QuickInvt
         '
         'C_altprice3TextBox
         '
-        Me.C_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice3TextBox.Location = New System.Drawing.Point(795, 420)
         Me.C_altprice3TextBox.Name = "C_altprice3TextBox"
         Me.C_altprice3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -708,7 +708,7 @@ Partial Class QuickInvt
         '
         'C_altprice2TextBox
         '
-        Me.C_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice2TextBox.Location = New System.Drawing.Point(415, 446)
         Me.C_altprice2TextBox.Name = "C_altprice2TextBox"
         Me.C_altprice2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -716,7 +716,7 @@ Partial Class QuickInvt
         '
         'C_altprice1TextBox
         '
-        Me.C_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_altprice1TextBox.Location = New System.Drawing.Point(605, 446)
         Me.C_altprice1TextBox.Name = "C_altprice1TextBox"
         Me.C_altprice1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -724,7 +724,7 @@ Partial Class QuickInvt
         '
         'C_price5TextBox
         '
-        Me.C_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price5TextBox.Location = New System.Drawing.Point(795, 446)
         Me.C_price5TextBox.Name = "C_price5TextBox"
         Me.C_price5TextBox.Size = New System.Drawing.Size(120, 20)
@@ -732,7 +732,7 @@ Partial Class QuickInvt
         '
         'C_price4TextBox
         '
-        Me.C_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price4TextBox.Location = New System.Drawing.Point(415, 472)
         Me.C_price4TextBox.Name = "C_price4TextBox"
         Me.C_price4TextBox.Size = New System.Drawing.Size(120, 20)
@@ -740,7 +740,7 @@ Partial Class QuickInvt
         '
         'C_price3TextBox
         '
-        Me.C_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price3TextBox.Location = New System.Drawing.Point(605, 472)
         Me.C_price3TextBox.Name = "C_price3TextBox"
         Me.C_price3TextBox.Size = New System.Drawing.Size(120, 20)
@@ -748,7 +748,7 @@ Partial Class QuickInvt
         '
         'C_price2TextBox
         '
-        Me.C_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price2TextBox.Location = New System.Drawing.Point(795, 472)
         Me.C_price2TextBox.Name = "C_price2TextBox"
         Me.C_price2TextBox.Size = New System.Drawing.Size(120, 20)
@@ -756,7 +756,7 @@ Partial Class QuickInvt
         '
         'C_price1TextBox
         '
-        Me.C_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_price1TextBox.Location = New System.Drawing.Point(415, 498)
         Me.C_price1TextBox.Name = "C_price1TextBox"
         Me.C_price1TextBox.Size = New System.Drawing.Size(120, 20)
@@ -839,7 +839,7 @@ Partial Class QuickInvt
         '
         'C_costTextBox
         '
-        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.C_costTextBox.Location = New System.Drawing.Point(605, 498)
         Me.C_costTextBox.Name = "C_costTextBox"
         Me.C_costTextBox.Size = New System.Drawing.Size(120, 20)
@@ -1023,7 +1023,7 @@ Partial Class QuickInvt
         '
         'C_warehouseTextBox
         '
-        Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True))
+        Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_warehouseTextBox.MaxLength = 3
         Me.C_warehouseTextBox.Location = New System.Drawing.Point(605, 576)
         Me.C_warehouseTextBox.Name = "C_warehouseTextBox"
@@ -1040,7 +1040,7 @@ Partial Class QuickInvt
         '
         'C_keyidTextBox
         '
-        Me.C_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True))
+        Me.C_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_keyidTextBox.MaxLength = 30
         Me.C_keyidTextBox.Location = New System.Drawing.Point(415, 602)
         Me.C_keyidTextBox.Name = "C_keyidTextBox"
@@ -1049,7 +1049,7 @@ Partial Class QuickInvt
         '
         'C_lstsyncTextBox
         '
-        Me.C_lstsyncTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lstsync", True))
+        Me.C_lstsyncTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_lstsync", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_lstsyncTextBox.Location = New System.Drawing.Point(605, 602)
         Me.C_lstsyncTextBox.Name = "C_lstsyncTextBox"
         Me.C_lstsyncTextBox.Size = New System.Drawing.Size(120, 20)
@@ -1079,7 +1079,7 @@ Partial Class QuickInvt
         '
         'C_popcodeTextBox
         '
-        Me.C_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True))
+        Me.C_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_popcodeTextBox.MaxLength = 50
         Me.C_popcodeTextBox.Location = New System.Drawing.Point(795, 628)
         Me.C_popcodeTextBox.Name = "C_popcodeTextBox"
