@@ -1290,6 +1290,7 @@ Partial Class OrderEntry
         '
         Me.TermsBindingSource.DataMember = "Terms"
         Me.TermsBindingSource.DataSource = Me.SystemDataSet
+        Me.TermsBindingSource.Filter = "c_active = True and c_typeid = '01' and c_level = '2'"
         '
         'TermsTableAdapter
         '
@@ -1299,6 +1300,7 @@ Partial Class OrderEntry
         '
         Me.LookUp1BindingSource.DataMember = "LookUp1"
         Me.LookUp1BindingSource.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSource.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
         '
         'LookUp1TableAdapter
         '
@@ -1308,6 +1310,7 @@ Partial Class OrderEntry
         '
         Me.SelOptionsBindingSource.DataMember = "SelOptions"
         Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSource.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
         '
         'SelOptionsTableAdapter
         '
@@ -1356,6 +1359,7 @@ Partial Class OrderEntry
         '
         Me.PaymentTypeOptions.DataMember = "SelOptions"
         Me.PaymentTypeOptions.DataSource = Me.SystemDataSet
+        Me.PaymentTypeOptions.Filter = "c_active = True and c_typeid = '10' and c_level = '2'"
         '
         'DistributionBindingSource
         '
@@ -2029,7 +2033,7 @@ Partial Class OrderEntry
         'C_dteaddedTextBox
         '
         Me.C_dteaddedTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+        Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
         Me.C_dteaddedTextBox.Location = New System.Drawing.Point(98, 162)
         Me.C_dteaddedTextBox.Name = "C_dteaddedTextBox"
         Me.C_dteaddedTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2094,8 +2098,6 @@ Partial Class OrderEntry
         'm_FilterType
         '
         Me.m_FilterType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.m_FilterType.Items.AddRange(New Object() {"Work Orders", "Back Orders", "Confirmed", "Quotes", "Returns"})
-        Me.m_FilterType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.m_FilterType.Items.AddRange(New Object() {"All Types", "Work Orders", "Confirmed", "Back Orders", "Returns", "Quotes"})
         Me.m_FilterType.Location = New System.Drawing.Point(98, 188)
         Me.m_FilterType.Name = "m_FilterType"
@@ -2113,7 +2115,7 @@ Partial Class OrderEntry
         'C_custnoTextBox
         '
         Me.C_custnoTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.C_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_custno", True))
+        Me.C_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_custnoTextBox.Location = New System.Drawing.Point(330, 188)
         Me.C_custnoTextBox.Name = "C_custnoTextBox"
         Me.C_custnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2130,7 +2132,7 @@ Partial Class OrderEntry
         'C_warehouseTextBox
         '
         Me.C_warehouseTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_warehouse", True))
+        Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_warehouseTextBox.Location = New System.Drawing.Point(562, 188)
         Me.C_warehouseTextBox.Name = "C_warehouseTextBox"
         Me.C_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2146,7 +2148,7 @@ Partial Class OrderEntry
         '
         'C_addressTextBox
         '
-        Me.C_addressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_address", True))
+        Me.C_addressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_address", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_addressTextBox.Location = New System.Drawing.Point(794, 188)
         Me.C_addressTextBox.Name = "C_addressTextBox"
         Me.C_addressTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2162,7 +2164,7 @@ Partial Class OrderEntry
         '
         'C_companyTextBox
         '
-        Me.C_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_company", True))
+        Me.C_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_companyTextBox.Location = New System.Drawing.Point(98, 214)
         Me.C_companyTextBox.Name = "C_companyTextBox"
         Me.C_companyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2178,7 +2180,7 @@ Partial Class OrderEntry
         '
         'C_invnoTextBox
         '
-        Me.C_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_invno", True))
+        Me.C_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_invnoTextBox.Location = New System.Drawing.Point(330, 214)
         Me.C_invnoTextBox.Name = "C_invnoTextBox"
         Me.C_invnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2194,7 +2196,7 @@ Partial Class OrderEntry
         '
         'C_shipnoTextBox
         '
-        Me.C_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipno", True))
+        Me.C_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shipnoTextBox.Location = New System.Drawing.Point(562, 214)
         Me.C_shipnoTextBox.Name = "C_shipnoTextBox"
         Me.C_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2213,8 +2215,8 @@ Partial Class OrderEntry
         Me.C_termsComboBox.DataSource = Me.TermsBindingSource
         Me.C_termsComboBox.DisplayMember = "c_selname"
         Me.C_termsComboBox.ValueMember = "c_selname"
-        Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terms", True))
-        Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_terms", True))
+        Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_termsComboBox.Location = New System.Drawing.Point(794, 214)
         Me.C_termsComboBox.Name = "C_termsComboBox"
         Me.C_termsComboBox.Size = New System.Drawing.Size(132, 20)
@@ -2230,7 +2232,7 @@ Partial Class OrderEntry
         '
         'C_dterequireDateTimePicker
         '
-        Me.C_dterequireDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dterequire", True))
+        Me.C_dterequireDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dterequireDateTimePicker.Location = New System.Drawing.Point(98, 240)
         Me.C_dterequireDateTimePicker.Name = "C_dterequireDateTimePicker"
         Me.C_dterequireDateTimePicker.Size = New System.Drawing.Size(132, 20)
@@ -2247,7 +2249,7 @@ Partial Class OrderEntry
         'C_dteconfirmDispyTextBox
         '
         Me.C_dteconfirmDispyTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.C_dteconfirmDispyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+        Me.C_dteconfirmDispyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
         Me.C_dteconfirmDispyTextBox.Location = New System.Drawing.Point(330, 240)
         Me.C_dteconfirmDispyTextBox.Name = "C_dteconfirmDispyTextBox"
         Me.C_dteconfirmDispyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2264,7 +2266,7 @@ Partial Class OrderEntry
         'C_dteupdatedTextBox
         '
         Me.C_dteupdatedTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.C_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy hh:mm tt"))
+        Me.C_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
         Me.C_dteupdatedTextBox.Location = New System.Drawing.Point(562, 240)
         Me.C_dteupdatedTextBox.Name = "C_dteupdatedTextBox"
         Me.C_dteupdatedTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2281,7 +2283,7 @@ Partial Class OrderEntry
         'C_routeTextBox
         '
         Me.C_routeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.C_routeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_route", True))
+        Me.C_routeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_route", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_routeTextBox.Location = New System.Drawing.Point(794, 240)
         Me.C_routeTextBox.Name = "C_routeTextBox"
         Me.C_routeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2300,8 +2302,8 @@ Partial Class OrderEntry
         Me.C_shipviaComboBox.DataSource = Me.LookUp1BindingSource
         Me.C_shipviaComboBox.DisplayMember = "c_selname"
         Me.C_shipviaComboBox.ValueMember = "c_selname"
-        Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipvia", True))
-        Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_shipvia", True))
+        Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shipviaComboBox.Location = New System.Drawing.Point(98, 266)
         Me.C_shipviaComboBox.Name = "C_shipviaComboBox"
         Me.C_shipviaComboBox.Size = New System.Drawing.Size(132, 20)
@@ -2318,7 +2320,7 @@ Partial Class OrderEntry
         'C_ponumTextBox
         '
         Me.C_ponumTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.C_ponumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ponum", True))
+        Me.C_ponumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ponum", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ponumTextBox.Location = New System.Drawing.Point(330, 266)
         Me.C_ponumTextBox.Name = "C_ponumTextBox"
         Me.C_ponumTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2334,7 +2336,7 @@ Partial Class OrderEntry
         '
         'C_comt3TextBox
         '
-        Me.C_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt3", True))
+        Me.C_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_comt3TextBox.Location = New System.Drawing.Point(562, 266)
         Me.C_comt3TextBox.Name = "C_comt3TextBox"
         Me.C_comt3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -2350,7 +2352,7 @@ Partial Class OrderEntry
         '
         'C_comt2TextBox
         '
-        Me.C_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt2", True))
+        Me.C_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_comt2TextBox.Location = New System.Drawing.Point(794, 266)
         Me.C_comt2TextBox.Name = "C_comt2TextBox"
         Me.C_comt2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -2366,7 +2368,7 @@ Partial Class OrderEntry
         '
         'C_comt1TextBox
         '
-        Me.C_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt1", True))
+        Me.C_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_comt1TextBox.Location = New System.Drawing.Point(98, 292)
         Me.C_comt1TextBox.Name = "C_comt1TextBox"
         Me.C_comt1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -2382,7 +2384,7 @@ Partial Class OrderEntry
         '
         'C_mapcodeTextBox
         '
-        Me.C_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_mapcode", True))
+        Me.C_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_mapcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_mapcodeTextBox.Location = New System.Drawing.Point(330, 292)
         Me.C_mapcodeTextBox.Name = "C_mapcodeTextBox"
         Me.C_mapcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2400,7 +2402,7 @@ Partial Class OrderEntry
         '
         Me.C_deptcodeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_deptcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.C_deptcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_deptcode", True))
+        Me.C_deptcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_deptcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_deptcodeTextBox.Location = New System.Drawing.Point(562, 292)
         Me.C_deptcodeTextBox.Name = "C_deptcodeTextBox"
         Me.C_deptcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2418,7 +2420,7 @@ Partial Class OrderEntry
         '
         Me.C_taxcodeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_taxcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.C_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxcode", True))
+        Me.C_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxcodeTextBox.Location = New System.Drawing.Point(794, 292)
         Me.C_taxcodeTextBox.Name = "C_taxcodeTextBox"
         Me.C_taxcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2436,7 +2438,7 @@ Partial Class OrderEntry
         '
         Me.C_terrcodeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_terrcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.C_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terrcode", True))
+        Me.C_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terrcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_terrcodeTextBox.Location = New System.Drawing.Point(98, 318)
         Me.C_terrcodeTextBox.Name = "C_terrcodeTextBox"
         Me.C_terrcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2444,7 +2446,7 @@ Partial Class OrderEntry
         '
         'C_inhouseCheckBox
         '
-        Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_inhouse", True))
+        Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_inhouseCheckBox.Location = New System.Drawing.Point(238, 318)
         Me.C_inhouseCheckBox.Name = "C_inhouseCheckBox"
         Me.C_inhouseCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2463,7 +2465,7 @@ Partial Class OrderEntry
         'C_subtotalTextBox
         '
         Me.C_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_subtotalTextBox.Location = New System.Drawing.Point(562, 318)
         Me.C_subtotalTextBox.Name = "C_subtotalTextBox"
         Me.C_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2471,7 +2473,7 @@ Partial Class OrderEntry
         '
         'C_shippingCheckBox
         '
-        Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_shipping", True))
+        Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shippingCheckBox.Location = New System.Drawing.Point(702, 318)
         Me.C_shippingCheckBox.Name = "C_shippingCheckBox"
         Me.C_shippingCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2481,22 +2483,22 @@ Partial Class OrderEntry
         '
         'C_taxitemCheckBox
         '
-        Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_taxitem", True))
+        Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxitemCheckBox.Location = New System.Drawing.Point(6, 344)
         Me.C_taxitemCheckBox.Name = "C_taxitemCheckBox"
         Me.C_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_taxitemCheckBox.TabIndex = 30
-        Me.C_taxitemCheckBox.Text = "Force Item Sales Tax On"
+        Me.C_taxitemCheckBox.Text = "Taxitem"
         Me.C_taxitemCheckBox.UseVisualStyleBackColor = True
         '
         'C_salestaxCheckBox
         '
-        Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_salestax", True))
+        Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_salestaxCheckBox.Location = New System.Drawing.Point(238, 344)
         Me.C_salestaxCheckBox.Name = "C_salestaxCheckBox"
         Me.C_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_salestaxCheckBox.TabIndex = 31
-        Me.C_salestaxCheckBox.Text = "Sales Tax - On/Off"
+        Me.C_salestaxCheckBox.Text = "Salestax"
         Me.C_salestaxCheckBox.UseVisualStyleBackColor = True
         '
         'C_sltaxTextBoxLabel
@@ -2510,7 +2512,7 @@ Partial Class OrderEntry
         'C_sltaxTextBox
         '
         Me.C_sltaxTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_sltaxTextBox.Location = New System.Drawing.Point(562, 344)
         Me.C_sltaxTextBox.Name = "C_sltaxTextBox"
         Me.C_sltaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2527,7 +2529,7 @@ Partial Class OrderEntry
         'C_shipamtTextBox
         '
         Me.C_shipamtTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_shipamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_shipamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_shipamtTextBox.Location = New System.Drawing.Point(794, 344)
         Me.C_shipamtTextBox.Name = "C_shipamtTextBox"
         Me.C_shipamtTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2544,7 +2546,7 @@ Partial Class OrderEntry
         'C_totsaleTextBox
         '
         Me.C_totsaleTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totsale", True))
+        Me.C_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_totsaleTextBox.Location = New System.Drawing.Point(98, 370)
         Me.C_totsaleTextBox.Name = "C_totsaleTextBox"
         Me.C_totsaleTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2561,7 +2563,7 @@ Partial Class OrderEntry
         'C_colamtTextBox
         '
         Me.C_colamtTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_colamtTextBox.Location = New System.Drawing.Point(330, 370)
         Me.C_colamtTextBox.Name = "C_colamtTextBox"
         Me.C_colamtTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2569,7 +2571,7 @@ Partial Class OrderEntry
         '
         'C_cashdiscCheckBox
         '
-        Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_cashdisc", True))
+        Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_cashdiscCheckBox.Location = New System.Drawing.Point(470, 370)
         Me.C_cashdiscCheckBox.Name = "C_cashdiscCheckBox"
         Me.C_cashdiscCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2588,7 +2590,7 @@ Partial Class OrderEntry
         'C_discbalTextBox
         '
         Me.C_discbalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_discbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discbal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_discbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discbal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_discbalTextBox.Location = New System.Drawing.Point(794, 370)
         Me.C_discbalTextBox.Name = "C_discbalTextBox"
         Me.C_discbalTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2605,7 +2607,7 @@ Partial Class OrderEntry
         'C_discamtTextBox
         '
         Me.C_discamtTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_discamtTextBox.Location = New System.Drawing.Point(98, 396)
         Me.C_discamtTextBox.Name = "C_discamtTextBox"
         Me.C_discamtTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2621,7 +2623,7 @@ Partial Class OrderEntry
         '
         'C_ibalTextBox
         '
-        Me.C_ibalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ibal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_ibalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ibal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_ibalTextBox.Location = New System.Drawing.Point(330, 396)
         Me.C_ibalTextBox.Name = "C_ibalTextBox"
         Me.C_ibalTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2638,7 +2640,7 @@ Partial Class OrderEntry
         'C_totbalpluscolTextBox
         '
         Me.C_totbalpluscolTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_totbalpluscolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totbalpluscol", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_totbalpluscolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totbalpluscol", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_totbalpluscolTextBox.Location = New System.Drawing.Point(562, 396)
         Me.C_totbalpluscolTextBox.Name = "C_totbalpluscolTextBox"
         Me.C_totbalpluscolTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2646,12 +2648,12 @@ Partial Class OrderEntry
         '
         'C_convquoteCheckBox
         '
-        Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_convquote", True))
+        Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_convquoteCheckBox.Location = New System.Drawing.Point(702, 396)
         Me.C_convquoteCheckBox.Name = "C_convquoteCheckBox"
         Me.C_convquoteCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_convquoteCheckBox.TabIndex = 41
-        Me.C_convquoteCheckBox.Text = "Convert Quote To Work Order"
+        Me.C_convquoteCheckBox.Text = "Convquote"
         Me.C_convquoteCheckBox.UseVisualStyleBackColor = True
         '
         'C_cytaxTextBoxLabel
@@ -2664,7 +2666,7 @@ Partial Class OrderEntry
         '
         'C_cytaxTextBox
         '
-        Me.C_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cytax", True))
+        Me.C_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_cytaxTextBox.Location = New System.Drawing.Point(98, 422)
         Me.C_cytaxTextBox.Name = "C_cytaxTextBox"
         Me.C_cytaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2680,7 +2682,7 @@ Partial Class OrderEntry
         '
         'C_cttaxTextBox
         '
-        Me.C_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cttax", True))
+        Me.C_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_cttaxTextBox.Location = New System.Drawing.Point(330, 422)
         Me.C_cttaxTextBox.Name = "C_cttaxTextBox"
         Me.C_cttaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2696,7 +2698,7 @@ Partial Class OrderEntry
         '
         'C_sttaxTextBox
         '
-        Me.C_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sttax", True))
+        Me.C_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_sttaxTextBox.Location = New System.Drawing.Point(562, 422)
         Me.C_sttaxTextBox.Name = "C_sttaxTextBox"
         Me.C_sttaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2712,7 +2714,7 @@ Partial Class OrderEntry
         '
         'C_commamtTextBox
         '
-        Me.C_commamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_commamt", True))
+        Me.C_commamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_commamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_commamtTextBox.Location = New System.Drawing.Point(794, 422)
         Me.C_commamtTextBox.Name = "C_commamtTextBox"
         Me.C_commamtTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2728,7 +2730,7 @@ Partial Class OrderEntry
         '
         'C_commbaseTextBox
         '
-        Me.C_commbaseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_commbase", True))
+        Me.C_commbaseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_commbase", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_commbaseTextBox.Location = New System.Drawing.Point(98, 448)
         Me.C_commbaseTextBox.Name = "C_commbaseTextBox"
         Me.C_commbaseTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2744,7 +2746,7 @@ Partial Class OrderEntry
         '
         'C_costTextBox
         '
-        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cost", True))
+        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_costTextBox.Location = New System.Drawing.Point(330, 448)
         Me.C_costTextBox.Name = "C_costTextBox"
         Me.C_costTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2760,7 +2762,7 @@ Partial Class OrderEntry
         '
         'C_useredTextBox
         '
-        Me.C_useredTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usered", True))
+        Me.C_useredTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usered", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_useredTextBox.Location = New System.Drawing.Point(562, 448)
         Me.C_useredTextBox.Name = "C_useredTextBox"
         Me.C_useredTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2776,7 +2778,7 @@ Partial Class OrderEntry
         '
         'C_userspTextBox
         '
-        Me.C_userspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usersp", True))
+        Me.C_userspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usersp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_userspTextBox.Location = New System.Drawing.Point(794, 448)
         Me.C_userspTextBox.Name = "C_userspTextBox"
         Me.C_userspTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2792,7 +2794,7 @@ Partial Class OrderEntry
         '
         'C_usercfTextBox
         '
-        Me.C_usercfTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usercf", True))
+        Me.C_usercfTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usercf", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_usercfTextBox.Location = New System.Drawing.Point(98, 474)
         Me.C_usercfTextBox.Name = "C_usercfTextBox"
         Me.C_usercfTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2808,7 +2810,7 @@ Partial Class OrderEntry
         '
         'C_closedTextBox
         '
-        Me.C_closedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_closed", True))
+        Me.C_closedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_closed", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_closedTextBox.Location = New System.Drawing.Point(330, 474)
         Me.C_closedTextBox.Name = "C_closedTextBox"
         Me.C_closedTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2824,7 +2826,7 @@ Partial Class OrderEntry
         '
         'C_discdaysTextBox
         '
-        Me.C_discdaysTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discdays", True))
+        Me.C_discdaysTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discdays", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_discdaysTextBox.Location = New System.Drawing.Point(562, 474)
         Me.C_discdaysTextBox.Name = "C_discdaysTextBox"
         Me.C_discdaysTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2840,7 +2842,7 @@ Partial Class OrderEntry
         '
         'C_statcodeTextBox
         '
-        Me.C_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_statcode", True))
+        Me.C_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_statcodeTextBox.Location = New System.Drawing.Point(794, 474)
         Me.C_statcodeTextBox.Name = "C_statcodeTextBox"
         Me.C_statcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2856,7 +2858,7 @@ Partial Class OrderEntry
         '
         'C_typeorderTextBox
         '
-        Me.C_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_typeorder", True))
+        Me.C_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_typeorderTextBox.Location = New System.Drawing.Point(98, 500)
         Me.C_typeorderTextBox.Name = "C_typeorderTextBox"
         Me.C_typeorderTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2872,7 +2874,7 @@ Partial Class OrderEntry
         '
         'C_cardidTextBox
         '
-        Me.C_cardidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cardid", True))
+        Me.C_cardidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cardid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_cardidTextBox.Location = New System.Drawing.Point(330, 500)
         Me.C_cardidTextBox.Name = "C_cardidTextBox"
         Me.C_cardidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2888,7 +2890,7 @@ Partial Class OrderEntry
         '
         'C_addonTextBox
         '
-        Me.C_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_addon", True))
+        Me.C_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_addonTextBox.Location = New System.Drawing.Point(562, 500)
         Me.C_addonTextBox.Name = "C_addonTextBox"
         Me.C_addonTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2904,7 +2906,7 @@ Partial Class OrderEntry
         '
         'C_dteclosedTextBox
         '
-        Me.C_dteclosedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteclosed", True))
+        Me.C_dteclosedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteclosed", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteclosedTextBox.Location = New System.Drawing.Point(794, 500)
         Me.C_dteclosedTextBox.Name = "C_dteclosedTextBox"
         Me.C_dteclosedTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2920,7 +2922,7 @@ Partial Class OrderEntry
         '
         'C_wholesaleTextBox
         '
-        Me.C_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_wholesale", True))
+        Me.C_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_wholesaleTextBox.Location = New System.Drawing.Point(98, 526)
         Me.C_wholesaleTextBox.Name = "C_wholesaleTextBox"
         Me.C_wholesaleTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2936,7 +2938,7 @@ Partial Class OrderEntry
         '
         'C_taxableTextBox
         '
-        Me.C_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxable", True))
+        Me.C_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxableTextBox.Location = New System.Drawing.Point(330, 526)
         Me.C_taxableTextBox.Name = "C_taxableTextBox"
         Me.C_taxableTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2952,7 +2954,7 @@ Partial Class OrderEntry
         '
         'C_dtedueTextBox
         '
-        Me.C_dtedueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dtedue", True))
+        Me.C_dtedueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dtedue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dtedueTextBox.Location = New System.Drawing.Point(562, 526)
         Me.C_dtedueTextBox.Name = "C_dtedueTextBox"
         Me.C_dtedueTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2969,7 +2971,7 @@ Partial Class OrderEntry
         'C_userctTextBox
         '
         Me.C_userctTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.C_userctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_userct", True))
+        Me.C_userctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_userct", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_userctTextBox.Location = New System.Drawing.Point(794, 526)
         Me.C_userctTextBox.Name = "C_userctTextBox"
         Me.C_userctTextBox.Size = New System.Drawing.Size(132, 20)
@@ -2985,7 +2987,7 @@ Partial Class OrderEntry
         '
         'C_orderfromTextBox
         '
-        Me.C_orderfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_orderfrom", True))
+        Me.C_orderfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_orderfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_orderfromTextBox.Location = New System.Drawing.Point(98, 552)
         Me.C_orderfromTextBox.Name = "C_orderfromTextBox"
         Me.C_orderfromTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3009,7 +3011,7 @@ Partial Class OrderEntry
         '
         'DetailC_warehouseTextBox
         '
-        Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True))
+        Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(98, 162)
         Me.DetailC_warehouseTextBox.Name = "DetailC_warehouseTextBox"
         Me.DetailC_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3025,7 +3027,7 @@ Partial Class OrderEntry
         '
         'DetailC_invnoTextBox
         '
-        Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True))
+        Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(330, 162)
         Me.DetailC_invnoTextBox.Name = "DetailC_invnoTextBox"
         Me.DetailC_invnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3041,7 +3043,7 @@ Partial Class OrderEntry
         '
         'DetailC_keyidTextBox
         '
-        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True))
+        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(562, 162)
         Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
         Me.DetailC_keyidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3057,7 +3059,7 @@ Partial Class OrderEntry
         '
         'DetailC_shipnoTextBox
         '
-        Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipno", True))
+        Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_shipnoTextBox.Location = New System.Drawing.Point(794, 162)
         Me.DetailC_shipnoTextBox.Name = "DetailC_shipnoTextBox"
         Me.DetailC_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3073,7 +3075,7 @@ Partial Class OrderEntry
         '
         'DetailC_custnoTextBox
         '
-        Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_custno", True))
+        Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_custnoTextBox.Location = New System.Drawing.Point(98, 188)
         Me.DetailC_custnoTextBox.Name = "DetailC_custnoTextBox"
         Me.DetailC_custnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3085,7 +3087,7 @@ Partial Class OrderEntry
         Me.ItemDeleteCmd.Name = "ItemDeleteCmd"
         Me.ItemDeleteCmd.Size = New System.Drawing.Size(224, 22)
         Me.ItemDeleteCmd.TabIndex = 69
-        Me.ItemDeleteCmd.Text = "Item Delete"
+        Me.ItemDeleteCmd.Text = "Delete Item"
         Me.ItemDeleteCmd.UseVisualStyleBackColor = True
         '
         'ItemCancelCmd
@@ -3094,7 +3096,7 @@ Partial Class OrderEntry
         Me.ItemCancelCmd.Name = "ItemCancelCmd"
         Me.ItemCancelCmd.Size = New System.Drawing.Size(224, 22)
         Me.ItemCancelCmd.TabIndex = 70
-        Me.ItemCancelCmd.Text = "Item Cancel"
+        Me.ItemCancelCmd.Text = "Cancel Item"
         Me.ItemCancelCmd.UseVisualStyleBackColor = True
         '
         'ItemApplyCmd
@@ -3103,7 +3105,7 @@ Partial Class OrderEntry
         Me.ItemApplyCmd.Name = "ItemApplyCmd"
         Me.ItemApplyCmd.Size = New System.Drawing.Size(224, 22)
         Me.ItemApplyCmd.TabIndex = 71
-        Me.ItemApplyCmd.Text = "Item Apply"
+        Me.ItemApplyCmd.Text = "Apply Item"
         Me.ItemApplyCmd.UseVisualStyleBackColor = True
         '
         'ItemAddCmd
@@ -3112,7 +3114,7 @@ Partial Class OrderEntry
         Me.ItemAddCmd.Name = "ItemAddCmd"
         Me.ItemAddCmd.Size = New System.Drawing.Size(224, 22)
         Me.ItemAddCmd.TabIndex = 72
-        Me.ItemAddCmd.Text = "Item Add"
+        Me.ItemAddCmd.Text = "Add Item"
         Me.ItemAddCmd.UseVisualStyleBackColor = True
         '
         'DetailC_descripTextBoxLabel
@@ -3125,7 +3127,7 @@ Partial Class OrderEntry
         '
         'DetailC_descripTextBox
         '
-        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True))
+        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_descripTextBox.Location = New System.Drawing.Point(330, 214)
         Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
         Me.DetailC_descripTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3142,7 +3144,7 @@ Partial Class OrderEntry
         'DetailC_itemnoTextBox
         '
         Me.DetailC_itemnoTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True))
+        Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(562, 214)
         Me.DetailC_itemnoTextBox.Name = "DetailC_itemnoTextBox"
         Me.DetailC_itemnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3161,8 +3163,8 @@ Partial Class OrderEntry
         Me.DetailC_typesaleComboBox.DataSource = Me.SelOptionsBindingSource
         Me.DetailC_typesaleComboBox.DisplayMember = "c_selname"
         Me.DetailC_typesaleComboBox.ValueMember = "c_selname"
-        Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True))
-        Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DetailsBindingSource, "c_typesale", True))
+        Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typesaleComboBox.Location = New System.Drawing.Point(794, 214)
         Me.DetailC_typesaleComboBox.Name = "DetailC_typesaleComboBox"
         Me.DetailC_typesaleComboBox.Size = New System.Drawing.Size(132, 20)
@@ -3179,7 +3181,7 @@ Partial Class OrderEntry
         'DetailC_aprice3TextBox
         '
         Me.DetailC_aprice3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_aprice3TextBox.Location = New System.Drawing.Point(98, 240)
         Me.DetailC_aprice3TextBox.Name = "DetailC_aprice3TextBox"
         Me.DetailC_aprice3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3196,7 +3198,7 @@ Partial Class OrderEntry
         'DetailC_aprice2TextBox
         '
         Me.DetailC_aprice2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_aprice2TextBox.Location = New System.Drawing.Point(330, 240)
         Me.DetailC_aprice2TextBox.Name = "DetailC_aprice2TextBox"
         Me.DetailC_aprice2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3213,7 +3215,7 @@ Partial Class OrderEntry
         'DetailC_aprice1TextBox
         '
         Me.DetailC_aprice1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_aprice1TextBox.Location = New System.Drawing.Point(562, 240)
         Me.DetailC_aprice1TextBox.Name = "DetailC_aprice1TextBox"
         Me.DetailC_aprice1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3230,7 +3232,7 @@ Partial Class OrderEntry
         'DetailC_aprice5TextBox
         '
         Me.DetailC_aprice5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_aprice5TextBox.Location = New System.Drawing.Point(794, 240)
         Me.DetailC_aprice5TextBox.Name = "DetailC_aprice5TextBox"
         Me.DetailC_aprice5TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3247,7 +3249,7 @@ Partial Class OrderEntry
         'DetailC_aprice4TextBox
         '
         Me.DetailC_aprice4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_aprice4TextBox.Location = New System.Drawing.Point(98, 266)
         Me.DetailC_aprice4TextBox.Name = "DetailC_aprice4TextBox"
         Me.DetailC_aprice4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3264,7 +3266,7 @@ Partial Class OrderEntry
         'DetailC_aqty4TextBox
         '
         Me.DetailC_aqty4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_aqty4TextBox.Location = New System.Drawing.Point(330, 266)
         Me.DetailC_aqty4TextBox.Name = "DetailC_aqty4TextBox"
         Me.DetailC_aqty4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3281,7 +3283,7 @@ Partial Class OrderEntry
         'DetailC_aqty3TextBox
         '
         Me.DetailC_aqty3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_aqty3TextBox.Location = New System.Drawing.Point(562, 266)
         Me.DetailC_aqty3TextBox.Name = "DetailC_aqty3TextBox"
         Me.DetailC_aqty3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3298,7 +3300,7 @@ Partial Class OrderEntry
         'DetailC_aqty2TextBox
         '
         Me.DetailC_aqty2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_aqty2TextBox.Location = New System.Drawing.Point(794, 266)
         Me.DetailC_aqty2TextBox.Name = "DetailC_aqty2TextBox"
         Me.DetailC_aqty2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3315,7 +3317,7 @@ Partial Class OrderEntry
         'DetailC_aqty1TextBox
         '
         Me.DetailC_aqty1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_aqty1TextBox.Location = New System.Drawing.Point(98, 292)
         Me.DetailC_aqty1TextBox.Name = "DetailC_aqty1TextBox"
         Me.DetailC_aqty1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3332,7 +3334,7 @@ Partial Class OrderEntry
         'DetailC_aqty5TextBox
         '
         Me.DetailC_aqty5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_aqty5TextBox.Location = New System.Drawing.Point(330, 292)
         Me.DetailC_aqty5TextBox.Name = "DetailC_aqty5TextBox"
         Me.DetailC_aqty5TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3349,7 +3351,7 @@ Partial Class OrderEntry
         'DetailC_discdepTextBox
         '
         Me.DetailC_discdepTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discdep", True))
+        Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discdep", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discdepTextBox.Location = New System.Drawing.Point(562, 292)
         Me.DetailC_discdepTextBox.Name = "DetailC_discdepTextBox"
         Me.DetailC_discdepTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3365,7 +3367,7 @@ Partial Class OrderEntry
         '
         'DetailC_uomTextBox
         '
-        Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True))
+        Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_uomTextBox.Location = New System.Drawing.Point(794, 292)
         Me.DetailC_uomTextBox.Name = "DetailC_uomTextBox"
         Me.DetailC_uomTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3382,7 +3384,7 @@ Partial Class OrderEntry
         'DetailC_qtyordTextBox
         '
         Me.DetailC_qtyordTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True))
+        Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(98, 318)
         Me.DetailC_qtyordTextBox.Name = "DetailC_qtyordTextBox"
         Me.DetailC_qtyordTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3400,7 +3402,7 @@ Partial Class OrderEntry
         '
         Me.DetailC_right1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right1TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_right1TextBox.Location = New System.Drawing.Point(330, 318)
         Me.DetailC_right1TextBox.Name = "DetailC_right1TextBox"
         Me.DetailC_right1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3417,7 +3419,7 @@ Partial Class OrderEntry
         'DetailC_left3TextBox
         '
         Me.DetailC_left3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_left3TextBox.Location = New System.Drawing.Point(562, 318)
         Me.DetailC_left3TextBox.Name = "DetailC_left3TextBox"
         Me.DetailC_left3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3435,7 +3437,7 @@ Partial Class OrderEntry
         '
         Me.DetailC_left2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left2TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_left2TextBox.Location = New System.Drawing.Point(794, 318)
         Me.DetailC_left2TextBox.Name = "DetailC_left2TextBox"
         Me.DetailC_left2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3453,7 +3455,7 @@ Partial Class OrderEntry
         '
         Me.DetailC_left1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left1TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_left1TextBox.Location = New System.Drawing.Point(98, 344)
         Me.DetailC_left1TextBox.Name = "DetailC_left1TextBox"
         Me.DetailC_left1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3471,7 +3473,7 @@ Partial Class OrderEntry
         '
         Me.DetailC_right3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right3TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_right3TextBox.Location = New System.Drawing.Point(330, 344)
         Me.DetailC_right3TextBox.Name = "DetailC_right3TextBox"
         Me.DetailC_right3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3489,7 +3491,7 @@ Partial Class OrderEntry
         '
         Me.DetailC_right2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right2TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.DetailC_right2TextBox.Location = New System.Drawing.Point(562, 344)
         Me.DetailC_right2TextBox.Name = "DetailC_right2TextBox"
         Me.DetailC_right2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3506,7 +3508,7 @@ Partial Class OrderEntry
         'DetailC_chopsizeTextBox
         '
         Me.DetailC_chopsizeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True))
+        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(794, 344)
         Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
         Me.DetailC_chopsizeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3523,7 +3525,7 @@ Partial Class OrderEntry
         'DetailC_runitpriceTextBox
         '
         Me.DetailC_runitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(98, 370)
         Me.DetailC_runitpriceTextBox.Name = "DetailC_runitpriceTextBox"
         Me.DetailC_runitpriceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3540,7 +3542,7 @@ Partial Class OrderEntry
         'DetailC_funitpriceTextBox
         '
         Me.DetailC_funitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(330, 370)
         Me.DetailC_funitpriceTextBox.Name = "DetailC_funitpriceTextBox"
         Me.DetailC_funitpriceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3557,7 +3559,7 @@ Partial Class OrderEntry
         'DetailC_discTextBox
         '
         Me.DetailC_discTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N5"))
+        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.DetailC_discTextBox.Location = New System.Drawing.Point(562, 370)
         Me.DetailC_discTextBox.Name = "DetailC_discTextBox"
         Me.DetailC_discTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3574,7 +3576,7 @@ Partial Class OrderEntry
         'DetailC_totpriceTextBox
         '
         Me.DetailC_totpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(794, 370)
         Me.DetailC_totpriceTextBox.Name = "DetailC_totpriceTextBox"
         Me.DetailC_totpriceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3591,7 +3593,7 @@ Partial Class OrderEntry
         'DetailC_subtotalTextBox
         '
         Me.DetailC_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(98, 396)
         Me.DetailC_subtotalTextBox.Name = "DetailC_subtotalTextBox"
         Me.DetailC_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3608,7 +3610,7 @@ Partial Class OrderEntry
         'DetailC_sltaxTextBox
         '
         Me.DetailC_sltaxTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_sltaxTextBox.Location = New System.Drawing.Point(330, 396)
         Me.DetailC_sltaxTextBox.Name = "DetailC_sltaxTextBox"
         Me.DetailC_sltaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3616,7 +3618,7 @@ Partial Class OrderEntry
         '
         'DetailC_salestaxCheckBox
         '
-        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True))
+        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(470, 396)
         Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
         Me.DetailC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -3635,7 +3637,7 @@ Partial Class OrderEntry
         'DetailC_totsaleTextBox
         '
         Me.DetailC_totsaleTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_totsaleTextBox.Location = New System.Drawing.Point(794, 396)
         Me.DetailC_totsaleTextBox.Name = "DetailC_totsaleTextBox"
         Me.DetailC_totsaleTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3643,12 +3645,12 @@ Partial Class OrderEntry
         '
         'DetailC_outsidecutCheckBox
         '
-        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True))
+        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(6, 422)
         Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
         Me.DetailC_outsidecutCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_outsidecutCheckBox.TabIndex = 104
-        Me.DetailC_outsidecutCheckBox.Text = "OutSide Cut?"
+        Me.DetailC_outsidecutCheckBox.Text = "Outsidecut"
         Me.DetailC_outsidecutCheckBox.UseVisualStyleBackColor = True
         '
         'CmdComt3Detail
@@ -3657,7 +3659,7 @@ Partial Class OrderEntry
         Me.CmdComt3Detail.Name = "CmdComt3Detail"
         Me.CmdComt3Detail.Size = New System.Drawing.Size(224, 22)
         Me.CmdComt3Detail.TabIndex = 105
-        Me.CmdComt3Detail.Text = "....."
+        Me.CmdComt3Detail.Text = "Comt3 Detail"
         Me.CmdComt3Detail.UseVisualStyleBackColor = True
         '
         'CmdComt2Detail
@@ -3666,7 +3668,7 @@ Partial Class OrderEntry
         Me.CmdComt2Detail.Name = "CmdComt2Detail"
         Me.CmdComt2Detail.Size = New System.Drawing.Size(224, 22)
         Me.CmdComt2Detail.TabIndex = 106
-        Me.CmdComt2Detail.Text = "....."
+        Me.CmdComt2Detail.Text = "Comt2 Detail"
         Me.CmdComt2Detail.UseVisualStyleBackColor = True
         '
         'CmdComt1Detail
@@ -3675,7 +3677,7 @@ Partial Class OrderEntry
         Me.CmdComt1Detail.Name = "CmdComt1Detail"
         Me.CmdComt1Detail.Size = New System.Drawing.Size(224, 22)
         Me.CmdComt1Detail.TabIndex = 107
-        Me.CmdComt1Detail.Text = "....."
+        Me.CmdComt1Detail.Text = "Comt1 Detail"
         Me.CmdComt1Detail.UseVisualStyleBackColor = True
         '
         'DetailC_comt3TextBoxLabel
@@ -3688,7 +3690,7 @@ Partial Class OrderEntry
         '
         'DetailC_comt3TextBox
         '
-        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt3", True))
+        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(98, 448)
         Me.DetailC_comt3TextBox.Name = "DetailC_comt3TextBox"
         Me.DetailC_comt3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3704,7 +3706,7 @@ Partial Class OrderEntry
         '
         'DetailC_comt2TextBox
         '
-        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt2", True))
+        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(330, 448)
         Me.DetailC_comt2TextBox.Name = "DetailC_comt2TextBox"
         Me.DetailC_comt2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3720,7 +3722,7 @@ Partial Class OrderEntry
         '
         'DetailC_comt1TextBox
         '
-        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True))
+        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(562, 448)
         Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
         Me.DetailC_comt1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3728,12 +3730,12 @@ Partial Class OrderEntry
         '
         'DetailC_discountonCheckBox
         '
-        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True))
+        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(702, 448)
         Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
         Me.DetailC_discountonCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_discountonCheckBox.TabIndex = 111
-        Me.DetailC_discountonCheckBox.Text = "Discount Pricing On"
+        Me.DetailC_discountonCheckBox.Text = "Discounton"
         Me.DetailC_discountonCheckBox.UseVisualStyleBackColor = True
         '
         'DetailC_invtkeyidTextBoxLabel
@@ -3746,7 +3748,7 @@ Partial Class OrderEntry
         '
         'DetailC_invtkeyidTextBox
         '
-        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True))
+        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(98, 474)
         Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
         Me.DetailC_invtkeyidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3762,7 +3764,7 @@ Partial Class OrderEntry
         '
         'DetailC_shipfromTextBox
         '
-        Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True))
+        Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(330, 474)
         Me.DetailC_shipfromTextBox.Name = "DetailC_shipfromTextBox"
         Me.DetailC_shipfromTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3778,7 +3780,7 @@ Partial Class OrderEntry
         '
         'DetailC_qtyshipTextBox
         '
-        Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True))
+        Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(562, 474)
         Me.DetailC_qtyshipTextBox.Name = "DetailC_qtyshipTextBox"
         Me.DetailC_qtyshipTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3794,7 +3796,7 @@ Partial Class OrderEntry
         '
         'DetailC_qtybackTextBox
         '
-        Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True))
+        Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(794, 474)
         Me.DetailC_qtybackTextBox.Name = "DetailC_qtybackTextBox"
         Me.DetailC_qtybackTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3810,7 +3812,7 @@ Partial Class OrderEntry
         '
         'DetailC_aloc2TextBox
         '
-        Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True))
+        Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(98, 500)
         Me.DetailC_aloc2TextBox.Name = "DetailC_aloc2TextBox"
         Me.DetailC_aloc2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3826,7 +3828,7 @@ Partial Class OrderEntry
         '
         'DetailC_alocTextBox
         '
-        Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc", True))
+        Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_alocTextBox.Location = New System.Drawing.Point(330, 500)
         Me.DetailC_alocTextBox.Name = "DetailC_alocTextBox"
         Me.DetailC_alocTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3843,7 +3845,7 @@ Partial Class OrderEntry
         'DetailC_usageTextBox
         '
         Me.DetailC_usageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_usage", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_usage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_usageTextBox.Location = New System.Drawing.Point(562, 500)
         Me.DetailC_usageTextBox.Name = "DetailC_usageTextBox"
         Me.DetailC_usageTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3851,7 +3853,7 @@ Partial Class OrderEntry
         '
         'DetailC_shipCheckBox
         '
-        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True))
+        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(702, 500)
         Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
         Me.DetailC_shipCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -3870,7 +3872,7 @@ Partial Class OrderEntry
         'DetailC_footage2TextBox
         '
         Me.DetailC_footage2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True))
+        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(98, 526)
         Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
         Me.DetailC_footage2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -3887,7 +3889,7 @@ Partial Class OrderEntry
         'DetailC_footageTextBox
         '
         Me.DetailC_footageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.DetailC_footageTextBox.Location = New System.Drawing.Point(330, 526)
         Me.DetailC_footageTextBox.Name = "DetailC_footageTextBox"
         Me.DetailC_footageTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3903,7 +3905,7 @@ Partial Class OrderEntry
         '
         'DetailC_statcodeTextBox
         '
-        Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True))
+        Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(562, 526)
         Me.DetailC_statcodeTextBox.Name = "DetailC_statcodeTextBox"
         Me.DetailC_statcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3919,7 +3921,7 @@ Partial Class OrderEntry
         '
         'DetailC_typeorderTextBox
         '
-        Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typeorder", True))
+        Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typeorderTextBox.Location = New System.Drawing.Point(794, 526)
         Me.DetailC_typeorderTextBox.Name = "DetailC_typeorderTextBox"
         Me.DetailC_typeorderTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3935,7 +3937,7 @@ Partial Class OrderEntry
         '
         'DetailC_typeTextBox
         '
-        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True))
+        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typeTextBox.Location = New System.Drawing.Point(98, 552)
         Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
         Me.DetailC_typeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3951,7 +3953,7 @@ Partial Class OrderEntry
         '
         'DetailC_classTextBox
         '
-        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True))
+        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_classTextBox.Location = New System.Drawing.Point(330, 552)
         Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
         Me.DetailC_classTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3967,7 +3969,7 @@ Partial Class OrderEntry
         '
         'DetailC_sttaxTextBox
         '
-        Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sttax", True))
+        Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sttaxTextBox.Location = New System.Drawing.Point(562, 552)
         Me.DetailC_sttaxTextBox.Name = "DetailC_sttaxTextBox"
         Me.DetailC_sttaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3983,7 +3985,7 @@ Partial Class OrderEntry
         '
         'DetailC_cttaxTextBox
         '
-        Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cttax", True))
+        Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_cttaxTextBox.Location = New System.Drawing.Point(794, 552)
         Me.DetailC_cttaxTextBox.Name = "DetailC_cttaxTextBox"
         Me.DetailC_cttaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -3999,7 +4001,7 @@ Partial Class OrderEntry
         '
         'DetailC_cytaxTextBox
         '
-        Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cytax", True))
+        Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_cytaxTextBox.Location = New System.Drawing.Point(98, 578)
         Me.DetailC_cytaxTextBox.Name = "DetailC_cytaxTextBox"
         Me.DetailC_cytaxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4015,7 +4017,7 @@ Partial Class OrderEntry
         '
         'DetailC_taxableTextBox
         '
-        Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True))
+        Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(330, 578)
         Me.DetailC_taxableTextBox.Name = "DetailC_taxableTextBox"
         Me.DetailC_taxableTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4031,7 +4033,7 @@ Partial Class OrderEntry
         '
         'DetailC_wholesaleTextBox
         '
-        Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_wholesale", True))
+        Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_wholesaleTextBox.Location = New System.Drawing.Point(562, 578)
         Me.DetailC_wholesaleTextBox.Name = "DetailC_wholesaleTextBox"
         Me.DetailC_wholesaleTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4047,7 +4049,7 @@ Partial Class OrderEntry
         '
         'DetailC_dterequireTextBox
         '
-        Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dterequire", True))
+        Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_dterequireTextBox.Location = New System.Drawing.Point(794, 578)
         Me.DetailC_dterequireTextBox.Name = "DetailC_dterequireTextBox"
         Me.DetailC_dterequireTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4063,7 +4065,7 @@ Partial Class OrderEntry
         '
         'DetailC_costTextBox
         '
-        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True))
+        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_costTextBox.Location = New System.Drawing.Point(98, 604)
         Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
         Me.DetailC_costTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4079,7 +4081,7 @@ Partial Class OrderEntry
         '
         'DetailC_discid4TextBox
         '
-        Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid4", True))
+        Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid4TextBox.Location = New System.Drawing.Point(330, 604)
         Me.DetailC_discid4TextBox.Name = "DetailC_discid4TextBox"
         Me.DetailC_discid4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4095,7 +4097,7 @@ Partial Class OrderEntry
         '
         'DetailC_discid3TextBox
         '
-        Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid3", True))
+        Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid3TextBox.Location = New System.Drawing.Point(562, 604)
         Me.DetailC_discid3TextBox.Name = "DetailC_discid3TextBox"
         Me.DetailC_discid3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4111,7 +4113,7 @@ Partial Class OrderEntry
         '
         'DetailC_discid2TextBox
         '
-        Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid2", True))
+        Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid2TextBox.Location = New System.Drawing.Point(794, 604)
         Me.DetailC_discid2TextBox.Name = "DetailC_discid2TextBox"
         Me.DetailC_discid2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4127,7 +4129,7 @@ Partial Class OrderEntry
         '
         'DetailC_discid1TextBox
         '
-        Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid1", True))
+        Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid1TextBox.Location = New System.Drawing.Point(98, 630)
         Me.DetailC_discid1TextBox.Name = "DetailC_discid1TextBox"
         Me.DetailC_discid1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4135,7 +4137,7 @@ Partial Class OrderEntry
         '
         'DetailC_sortlockCheckBox
         '
-        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True))
+        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(238, 630)
         Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
         Me.DetailC_sortlockCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4153,7 +4155,7 @@ Partial Class OrderEntry
         '
         'DetailC_altqtyTextBox
         '
-        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altqty", True))
+        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(562, 630)
         Me.DetailC_altqtyTextBox.Name = "DetailC_altqtyTextBox"
         Me.DetailC_altqtyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4161,7 +4163,7 @@ Partial Class OrderEntry
         '
         'DetailC_doneCheckBox
         '
-        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True))
+        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(702, 630)
         Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
         Me.DetailC_doneCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4179,7 +4181,7 @@ Partial Class OrderEntry
         '
         'DetailC_itemkeyTextBox
         '
-        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemkey", True))
+        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(98, 656)
         Me.DetailC_itemkeyTextBox.Name = "DetailC_itemkeyTextBox"
         Me.DetailC_itemkeyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4195,7 +4197,7 @@ Partial Class OrderEntry
         '
         'DetailC_sortkeyTextBox
         '
-        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sortkey", True))
+        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sortkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(330, 656)
         Me.DetailC_sortkeyTextBox.Name = "DetailC_sortkeyTextBox"
         Me.DetailC_sortkeyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4211,7 +4213,7 @@ Partial Class OrderEntry
         '
         'DetailC_addonTextBox
         '
-        Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_addon", True))
+        Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_addonTextBox.Location = New System.Drawing.Point(562, 656)
         Me.DetailC_addonTextBox.Name = "DetailC_addonTextBox"
         Me.DetailC_addonTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4228,7 +4230,7 @@ Partial Class OrderEntry
         'DetailC_locationTextBox
         '
         Me.DetailC_locationTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True))
+        Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_locationTextBox.Location = New System.Drawing.Point(794, 656)
         Me.DetailC_locationTextBox.Name = "DetailC_locationTextBox"
         Me.DetailC_locationTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4260,7 +4262,7 @@ Partial Class OrderEntry
         '
         'DetailC_discamtTextBox
         '
-        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discamt", True))
+        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(330, 682)
         Me.DetailC_discamtTextBox.Name = "DetailC_discamtTextBox"
         Me.DetailC_discamtTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4272,7 +4274,7 @@ Partial Class OrderEntry
         Me.CmdItemUnit5.Name = "CmdItemUnit5"
         Me.CmdItemUnit5.Size = New System.Drawing.Size(224, 22)
         Me.CmdItemUnit5.TabIndex = 146
-        Me.CmdItemUnit5.Text = "Square"
+        Me.CmdItemUnit5.Text = "Item Unit5"
         Me.CmdItemUnit5.UseVisualStyleBackColor = True
         '
         'CmdItemUnit4
@@ -4281,7 +4283,7 @@ Partial Class OrderEntry
         Me.CmdItemUnit4.Name = "CmdItemUnit4"
         Me.CmdItemUnit4.Size = New System.Drawing.Size(224, 22)
         Me.CmdItemUnit4.TabIndex = 147
-        Me.CmdItemUnit4.Text = "Alt Three"
+        Me.CmdItemUnit4.Text = "Item Unit4"
         Me.CmdItemUnit4.UseVisualStyleBackColor = True
         '
         'CmdItemUnit3
@@ -4290,7 +4292,7 @@ Partial Class OrderEntry
         Me.CmdItemUnit3.Name = "CmdItemUnit3"
         Me.CmdItemUnit3.Size = New System.Drawing.Size(224, 22)
         Me.CmdItemUnit3.TabIndex = 148
-        Me.CmdItemUnit3.Text = "Alt Two"
+        Me.CmdItemUnit3.Text = "Item Unit3"
         Me.CmdItemUnit3.UseVisualStyleBackColor = True
         '
         'CmdItemUnit2
@@ -4299,7 +4301,7 @@ Partial Class OrderEntry
         Me.CmdItemUnit2.Name = "CmdItemUnit2"
         Me.CmdItemUnit2.Size = New System.Drawing.Size(224, 22)
         Me.CmdItemUnit2.TabIndex = 149
-        Me.CmdItemUnit2.Text = "Alt One"
+        Me.CmdItemUnit2.Text = "Item Unit2"
         Me.CmdItemUnit2.UseVisualStyleBackColor = True
         '
         'CmdItemUnit1
@@ -4308,7 +4310,7 @@ Partial Class OrderEntry
         Me.CmdItemUnit1.Name = "CmdItemUnit1"
         Me.CmdItemUnit1.Size = New System.Drawing.Size(224, 22)
         Me.CmdItemUnit1.TabIndex = 150
-        Me.CmdItemUnit1.Text = "Standard"
+        Me.CmdItemUnit1.Text = "Item Unit1"
         Me.CmdItemUnit1.UseVisualStyleBackColor = True
         '
         'DetailC_altidTextBoxLabel
@@ -4321,7 +4323,7 @@ Partial Class OrderEntry
         '
         'DetailC_altidTextBox
         '
-        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altid", True))
+        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_altidTextBox.Location = New System.Drawing.Point(794, 708)
         Me.DetailC_altidTextBox.Name = "DetailC_altidTextBox"
         Me.DetailC_altidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4337,7 +4339,7 @@ Partial Class OrderEntry
         '
         'DetailC_aloc3TextBox
         '
-        Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True))
+        Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(98, 734)
         Me.DetailC_aloc3TextBox.Name = "DetailC_aloc3TextBox"
         Me.DetailC_aloc3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4353,7 +4355,7 @@ Partial Class OrderEntry
         '
         'DetailC_discid6TextBox
         '
-        Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True))
+        Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(330, 734)
         Me.DetailC_discid6TextBox.Name = "DetailC_discid6TextBox"
         Me.DetailC_discid6TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4361,7 +4363,7 @@ Partial Class OrderEntry
         '
         'DetailC_discid5CheckBox
         '
-        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True))
+        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(470, 734)
         Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
         Me.DetailC_discid5CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4379,7 +4381,7 @@ Partial Class OrderEntry
         '
         'DetailC_dteshipTextBox
         '
-        Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True))
+        Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(794, 734)
         Me.DetailC_dteshipTextBox.Name = "DetailC_dteshipTextBox"
         Me.DetailC_dteshipTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4387,7 +4389,7 @@ Partial Class OrderEntry
         '
         'DetailC_spare2CheckBox
         '
-        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True))
+        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(6, 760)
         Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
         Me.DetailC_spare2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4405,7 +4407,7 @@ Partial Class OrderEntry
         '
         'DetailC_spare1TextBox
         '
-        Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare1", True))
+        Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare1TextBox.Location = New System.Drawing.Point(330, 760)
         Me.DetailC_spare1TextBox.Name = "DetailC_spare1TextBox"
         Me.DetailC_spare1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4413,7 +4415,7 @@ Partial Class OrderEntry
         '
         'DetailC_done2CheckBox
         '
-        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True))
+        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(470, 760)
         Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
         Me.DetailC_done2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4431,7 +4433,7 @@ Partial Class OrderEntry
         '
         'DetailC_spare4TextBox
         '
-        Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare4", True))
+        Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare4TextBox.Location = New System.Drawing.Point(794, 760)
         Me.DetailC_spare4TextBox.Name = "DetailC_spare4TextBox"
         Me.DetailC_spare4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4447,7 +4449,7 @@ Partial Class OrderEntry
         '
         'DetailC_spare3TextBox
         '
-        Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare3", True))
+        Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare3TextBox.Location = New System.Drawing.Point(98, 786)
         Me.DetailC_spare3TextBox.Name = "DetailC_spare3TextBox"
         Me.DetailC_spare3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -4673,7 +4675,7 @@ Partial Class OrderEntry
         '
         'CashC_cashidTextBox
         '
-        Me.CashC_cashidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cashid", True))
+        Me.CashC_cashidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cashid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_cashidTextBox.Location = New System.Drawing.Point(98, 6)
         Me.CashC_cashidTextBox.Name = "CashC_cashidTextBox"
         Me.CashC_cashidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4689,7 +4691,7 @@ Partial Class OrderEntry
         '
         'CashC_warehouseTextBox
         '
-        Me.CashC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_warehouse", True))
+        Me.CashC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_warehouseTextBox.Location = New System.Drawing.Point(330, 6)
         Me.CashC_warehouseTextBox.Name = "CashC_warehouseTextBox"
         Me.CashC_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4706,7 +4708,7 @@ Partial Class OrderEntry
         'CashC_refnoTextBox
         '
         Me.CashC_refnoTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.CashC_refnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_refno", True))
+        Me.CashC_refnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_refno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_refnoTextBox.Location = New System.Drawing.Point(562, 6)
         Me.CashC_refnoTextBox.Name = "CashC_refnoTextBox"
         Me.CashC_refnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4722,7 +4724,7 @@ Partial Class OrderEntry
         '
         'CashC_companyTextBox
         '
-        Me.CashC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_company", True))
+        Me.CashC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_companyTextBox.Location = New System.Drawing.Point(794, 6)
         Me.CashC_companyTextBox.Name = "CashC_companyTextBox"
         Me.CashC_companyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4738,7 +4740,7 @@ Partial Class OrderEntry
         '
         'CashC_custnoTextBox
         '
-        Me.CashC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_custno", True))
+        Me.CashC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_custnoTextBox.Location = New System.Drawing.Point(98, 32)
         Me.CashC_custnoTextBox.Name = "CashC_custnoTextBox"
         Me.CashC_custnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4756,7 +4758,7 @@ Partial Class OrderEntry
         '
         Me.CashC_dtepaidDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.CashC_dtepaidDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
-        Me.CashC_dtepaidDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PaymentBindingSource, "c_dtepaid", True))
+        Me.CashC_dtepaidDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PaymentBindingSource, "c_dtepaid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_dtepaidDateTimePicker.Location = New System.Drawing.Point(330, 32)
         Me.CashC_dtepaidDateTimePicker.Name = "CashC_dtepaidDateTimePicker"
         Me.CashC_dtepaidDateTimePicker.Size = New System.Drawing.Size(132, 20)
@@ -4773,7 +4775,7 @@ Partial Class OrderEntry
         'CashC_amtpaidTextBox
         '
         Me.CashC_amtpaidTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.CashC_amtpaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_amtpaid", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.CashC_amtpaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_amtpaid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.CashC_amtpaidTextBox.Location = New System.Drawing.Point(562, 32)
         Me.CashC_amtpaidTextBox.Name = "CashC_amtpaidTextBox"
         Me.CashC_amtpaidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4790,7 +4792,7 @@ Partial Class OrderEntry
         'CashC_openbalTextBox
         '
         Me.CashC_openbalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.CashC_openbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_openbal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.CashC_openbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_openbal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.CashC_openbalTextBox.Location = New System.Drawing.Point(794, 32)
         Me.CashC_openbalTextBox.Name = "CashC_openbalTextBox"
         Me.CashC_openbalTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4809,8 +4811,8 @@ Partial Class OrderEntry
         Me.CashC_typeComboBox.DataSource = Me.PaymentTypeOptions
         Me.CashC_typeComboBox.DisplayMember = "c_selname"
         Me.CashC_typeComboBox.ValueMember = "c_selname"
-        Me.CashC_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_type", True))
-        Me.CashC_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.PaymentBindingSource, "c_type", True))
+        Me.CashC_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CashC_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.PaymentBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_typeComboBox.Location = New System.Drawing.Point(98, 58)
         Me.CashC_typeComboBox.Name = "CashC_typeComboBox"
         Me.CashC_typeComboBox.Size = New System.Drawing.Size(132, 20)
@@ -4826,7 +4828,7 @@ Partial Class OrderEntry
         '
         'CashC_noteTextBox
         '
-        Me.CashC_noteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_note", True))
+        Me.CashC_noteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_note", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_noteTextBox.Location = New System.Drawing.Point(330, 58)
         Me.CashC_noteTextBox.Name = "CashC_noteTextBox"
         Me.CashC_noteTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4842,7 +4844,7 @@ Partial Class OrderEntry
         '
         'CashC_useridTextBox
         '
-        Me.CashC_useridTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_userid", True))
+        Me.CashC_useridTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_userid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_useridTextBox.Location = New System.Drawing.Point(562, 58)
         Me.CashC_useridTextBox.Name = "CashC_useridTextBox"
         Me.CashC_useridTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4858,7 +4860,7 @@ Partial Class OrderEntry
         '
         'CashC_arcodeTextBox
         '
-        Me.CashC_arcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_arcode", True))
+        Me.CashC_arcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_arcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_arcodeTextBox.Location = New System.Drawing.Point(794, 58)
         Me.CashC_arcodeTextBox.Name = "CashC_arcodeTextBox"
         Me.CashC_arcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4875,7 +4877,7 @@ Partial Class OrderEntry
         'CashC_batchTextBox
         '
         Me.CashC_batchTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.CashC_batchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_batch", True))
+        Me.CashC_batchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_batch", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_batchTextBox.Location = New System.Drawing.Point(98, 84)
         Me.CashC_batchTextBox.Name = "CashC_batchTextBox"
         Me.CashC_batchTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4891,7 +4893,7 @@ Partial Class OrderEntry
         '
         'CashC_cardvcodeTextBox
         '
-        Me.CashC_cardvcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardvcode", True))
+        Me.CashC_cardvcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardvcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_cardvcodeTextBox.Location = New System.Drawing.Point(330, 84)
         Me.CashC_cardvcodeTextBox.Name = "CashC_cardvcodeTextBox"
         Me.CashC_cardvcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4907,7 +4909,7 @@ Partial Class OrderEntry
         '
         'CashC_cardnumberTextBox
         '
-        Me.CashC_cardnumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardnumber", True))
+        Me.CashC_cardnumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardnumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_cardnumberTextBox.Location = New System.Drawing.Point(562, 84)
         Me.CashC_cardnumberTextBox.Name = "CashC_cardnumberTextBox"
         Me.CashC_cardnumberTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4923,7 +4925,7 @@ Partial Class OrderEntry
         '
         'CashC_cardnameTextBox
         '
-        Me.CashC_cardnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardname", True))
+        Me.CashC_cardnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardname", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_cardnameTextBox.Location = New System.Drawing.Point(794, 84)
         Me.CashC_cardnameTextBox.Name = "CashC_cardnameTextBox"
         Me.CashC_cardnameTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4939,7 +4941,7 @@ Partial Class OrderEntry
         '
         'CashC_cardexpdteTextBox
         '
-        Me.CashC_cardexpdteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardexpdte", True))
+        Me.CashC_cardexpdteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_cardexpdte", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_cardexpdteTextBox.Location = New System.Drawing.Point(98, 110)
         Me.CashC_cardexpdteTextBox.Name = "CashC_cardexpdteTextBox"
         Me.CashC_cardexpdteTextBox.Size = New System.Drawing.Size(132, 20)
@@ -4951,7 +4953,7 @@ Partial Class OrderEntry
         Me.CmdSchCrdCard.Name = "CmdSchCrdCard"
         Me.CmdSchCrdCard.Size = New System.Drawing.Size(224, 22)
         Me.CmdSchCrdCard.TabIndex = 191
-        Me.CmdSchCrdCard.Text = "....."
+        Me.CmdSchCrdCard.Text = "Sch Crd Card"
         Me.CmdSchCrdCard.UseVisualStyleBackColor = True
         '
         'CashCmdCancel
@@ -4960,7 +4962,7 @@ Partial Class OrderEntry
         Me.CashCmdCancel.Name = "CashCmdCancel"
         Me.CashCmdCancel.Size = New System.Drawing.Size(224, 22)
         Me.CashCmdCancel.TabIndex = 192
-        Me.CashCmdCancel.Text = "Cancel"
+        Me.CashCmdCancel.Text = "Cancel Payment"
         Me.CashCmdCancel.UseVisualStyleBackColor = True
         '
         'CashCmdApply
@@ -4969,7 +4971,7 @@ Partial Class OrderEntry
         Me.CashCmdApply.Name = "CashCmdApply"
         Me.CashCmdApply.Size = New System.Drawing.Size(224, 22)
         Me.CashCmdApply.TabIndex = 193
-        Me.CashCmdApply.Text = "Apply"
+        Me.CashCmdApply.Text = "Apply Payment"
         Me.CashCmdApply.UseVisualStyleBackColor = True
         '
         'Label99
@@ -5062,7 +5064,7 @@ Partial Class OrderEntry
         '
         'C_DistcashidTextBox
         '
-        Me.C_DistcashidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_cashid", True))
+        Me.C_DistcashidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_cashid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_DistcashidTextBox.Location = New System.Drawing.Point(562, 162)
         Me.C_DistcashidTextBox.Name = "C_DistcashidTextBox"
         Me.C_DistcashidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5078,7 +5080,7 @@ Partial Class OrderEntry
         '
         'C_DistkeyidTextBox
         '
-        Me.C_DistkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_keyid", True))
+        Me.C_DistkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_DistkeyidTextBox.Location = New System.Drawing.Point(794, 162)
         Me.C_DistkeyidTextBox.Name = "C_DistkeyidTextBox"
         Me.C_DistkeyidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5094,7 +5096,7 @@ Partial Class OrderEntry
         '
         'C_DistrefnoTextBox
         '
-        Me.C_DistrefnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_refno", True))
+        Me.C_DistrefnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_refno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_DistrefnoTextBox.Location = New System.Drawing.Point(98, 188)
         Me.C_DistrefnoTextBox.Name = "C_DistrefnoTextBox"
         Me.C_DistrefnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5110,7 +5112,7 @@ Partial Class OrderEntry
         '
         'C_DistcustnoTextBox
         '
-        Me.C_DistcustnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_custno", True))
+        Me.C_DistcustnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_DistcustnoTextBox.Location = New System.Drawing.Point(330, 188)
         Me.C_DistcustnoTextBox.Name = "C_DistcustnoTextBox"
         Me.C_DistcustnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5127,7 +5129,7 @@ Partial Class OrderEntry
         'C_DistamtpaidTextBox
         '
         Me.C_DistamtpaidTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_DistamtpaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_amtpaid", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_DistamtpaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_amtpaid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_DistamtpaidTextBox.Location = New System.Drawing.Point(562, 188)
         Me.C_DistamtpaidTextBox.Name = "C_DistamtpaidTextBox"
         Me.C_DistamtpaidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5143,7 +5145,7 @@ Partial Class OrderEntry
         '
         'C_DistdtepaidTextBox
         '
-        Me.C_DistdtepaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_dtepaid", True))
+        Me.C_DistdtepaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_dtepaid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_DistdtepaidTextBox.Location = New System.Drawing.Point(794, 188)
         Me.C_DistdtepaidTextBox.Name = "C_DistdtepaidTextBox"
         Me.C_DistdtepaidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5160,7 +5162,7 @@ Partial Class OrderEntry
         'C_DistdiscamtTextBox
         '
         Me.C_DistdiscamtTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.C_DistdiscamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.C_DistdiscamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.C_DistdiscamtTextBox.Location = New System.Drawing.Point(98, 214)
         Me.C_DistdiscamtTextBox.Name = "C_DistdiscamtTextBox"
         Me.C_DistdiscamtTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5204,7 +5206,7 @@ Partial Class OrderEntry
         Me.m_Pay6250CheckBox.Name = "m_Pay6250CheckBox"
         Me.m_Pay6250CheckBox.Size = New System.Drawing.Size(224, 22)
         Me.m_Pay6250CheckBox.TabIndex = 209
-        Me.m_Pay6250CheckBox.Text = "(Apply To 4250-Cash Over/Under)"
+        Me.m_Pay6250CheckBox.Text = "Pay6250"
         Me.m_Pay6250CheckBox.UseVisualStyleBackColor = True
         '
         'm_PayTopDiscBalLabel
@@ -5258,7 +5260,7 @@ Partial Class OrderEntry
         '
         'BillingC_custnoTextBox
         '
-        Me.BillingC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_custno", True))
+        Me.BillingC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_custnoTextBox.Location = New System.Drawing.Point(98, 318)
         Me.BillingC_custnoTextBox.Name = "BillingC_custnoTextBox"
         Me.BillingC_custnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5274,7 +5276,7 @@ Partial Class OrderEntry
         '
         'BillingC_zipTextBox
         '
-        Me.BillingC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_zip", True))
+        Me.BillingC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_zip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_zipTextBox.Location = New System.Drawing.Point(330, 318)
         Me.BillingC_zipTextBox.Name = "BillingC_zipTextBox"
         Me.BillingC_zipTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5290,7 +5292,7 @@ Partial Class OrderEntry
         '
         'BillingC_stateTextBox
         '
-        Me.BillingC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_state", True))
+        Me.BillingC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_state", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_stateTextBox.Location = New System.Drawing.Point(562, 318)
         Me.BillingC_stateTextBox.Name = "BillingC_stateTextBox"
         Me.BillingC_stateTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5306,7 +5308,7 @@ Partial Class OrderEntry
         '
         'BillingC_cityTextBox
         '
-        Me.BillingC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_city", True))
+        Me.BillingC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_city", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_cityTextBox.Location = New System.Drawing.Point(794, 318)
         Me.BillingC_cityTextBox.Name = "BillingC_cityTextBox"
         Me.BillingC_cityTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5322,7 +5324,7 @@ Partial Class OrderEntry
         '
         'BillingC_addr4TextBox
         '
-        Me.BillingC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr4", True))
+        Me.BillingC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_addr4TextBox.Location = New System.Drawing.Point(98, 344)
         Me.BillingC_addr4TextBox.Name = "BillingC_addr4TextBox"
         Me.BillingC_addr4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5338,7 +5340,7 @@ Partial Class OrderEntry
         '
         'BillingC_addr3TextBox
         '
-        Me.BillingC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr3", True))
+        Me.BillingC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_addr3TextBox.Location = New System.Drawing.Point(330, 344)
         Me.BillingC_addr3TextBox.Name = "BillingC_addr3TextBox"
         Me.BillingC_addr3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5354,7 +5356,7 @@ Partial Class OrderEntry
         '
         'BillingC_addr2TextBox
         '
-        Me.BillingC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr2", True))
+        Me.BillingC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_addr2TextBox.Location = New System.Drawing.Point(562, 344)
         Me.BillingC_addr2TextBox.Name = "BillingC_addr2TextBox"
         Me.BillingC_addr2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5370,7 +5372,7 @@ Partial Class OrderEntry
         '
         'BillingC_addr1TextBox
         '
-        Me.BillingC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr1", True))
+        Me.BillingC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_addr1TextBox.Location = New System.Drawing.Point(794, 344)
         Me.BillingC_addr1TextBox.Name = "BillingC_addr1TextBox"
         Me.BillingC_addr1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5386,7 +5388,7 @@ Partial Class OrderEntry
         '
         'BillingC_companyTextBox
         '
-        Me.BillingC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_company", True))
+        Me.BillingC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_companyTextBox.Location = New System.Drawing.Point(98, 370)
         Me.BillingC_companyTextBox.Name = "BillingC_companyTextBox"
         Me.BillingC_companyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5434,7 +5436,7 @@ Partial Class OrderEntry
         '
         'ShipToC_addr3TextBox
         '
-        Me.ShipToC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr3", True))
+        Me.ShipToC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_addr3TextBox.Location = New System.Drawing.Point(794, 370)
         Me.ShipToC_addr3TextBox.Name = "ShipToC_addr3TextBox"
         Me.ShipToC_addr3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5450,7 +5452,7 @@ Partial Class OrderEntry
         '
         'ShipToC_addr2TextBox
         '
-        Me.ShipToC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr2", True))
+        Me.ShipToC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_addr2TextBox.Location = New System.Drawing.Point(98, 396)
         Me.ShipToC_addr2TextBox.Name = "ShipToC_addr2TextBox"
         Me.ShipToC_addr2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5466,7 +5468,7 @@ Partial Class OrderEntry
         '
         'ShipToC_addr1TextBox
         '
-        Me.ShipToC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr1", True))
+        Me.ShipToC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_addr1TextBox.Location = New System.Drawing.Point(330, 396)
         Me.ShipToC_addr1TextBox.Name = "ShipToC_addr1TextBox"
         Me.ShipToC_addr1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5482,7 +5484,7 @@ Partial Class OrderEntry
         '
         'ShipToC_companyTextBox
         '
-        Me.ShipToC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_company", True))
+        Me.ShipToC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_companyTextBox.Location = New System.Drawing.Point(562, 396)
         Me.ShipToC_companyTextBox.Name = "ShipToC_companyTextBox"
         Me.ShipToC_companyTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5498,7 +5500,7 @@ Partial Class OrderEntry
         '
         'ShipToC_shipnoTextBox
         '
-        Me.ShipToC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipno", True))
+        Me.ShipToC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_shipnoTextBox.Location = New System.Drawing.Point(794, 396)
         Me.ShipToC_shipnoTextBox.Name = "ShipToC_shipnoTextBox"
         Me.ShipToC_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5514,7 +5516,7 @@ Partial Class OrderEntry
         '
         'ShipToC_addr4TextBox
         '
-        Me.ShipToC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr4", True))
+        Me.ShipToC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_addr4TextBox.Location = New System.Drawing.Point(98, 422)
         Me.ShipToC_addr4TextBox.Name = "ShipToC_addr4TextBox"
         Me.ShipToC_addr4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5530,7 +5532,7 @@ Partial Class OrderEntry
         '
         'ShipToC_cityTextBox
         '
-        Me.ShipToC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_city", True))
+        Me.ShipToC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_city", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_cityTextBox.Location = New System.Drawing.Point(330, 422)
         Me.ShipToC_cityTextBox.Name = "ShipToC_cityTextBox"
         Me.ShipToC_cityTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5546,7 +5548,7 @@ Partial Class OrderEntry
         '
         'ShipToC_stateTextBox
         '
-        Me.ShipToC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_state", True))
+        Me.ShipToC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_state", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_stateTextBox.Location = New System.Drawing.Point(562, 422)
         Me.ShipToC_stateTextBox.Name = "ShipToC_stateTextBox"
         Me.ShipToC_stateTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5562,7 +5564,7 @@ Partial Class OrderEntry
         '
         'ShipToC_zipTextBox
         '
-        Me.ShipToC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_zip", True))
+        Me.ShipToC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_zip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_zipTextBox.Location = New System.Drawing.Point(794, 422)
         Me.ShipToC_zipTextBox.Name = "ShipToC_zipTextBox"
         Me.ShipToC_zipTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5578,7 +5580,7 @@ Partial Class OrderEntry
         '
         'ShipToC_mobilephoneTextBox
         '
-        Me.ShipToC_mobilephoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mobilephone", True))
+        Me.ShipToC_mobilephoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mobilephone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_mobilephoneTextBox.Location = New System.Drawing.Point(98, 448)
         Me.ShipToC_mobilephoneTextBox.Name = "ShipToC_mobilephoneTextBox"
         Me.ShipToC_mobilephoneTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5594,7 +5596,7 @@ Partial Class OrderEntry
         '
         'ShipToC_locfaxphoneTextBox
         '
-        Me.ShipToC_locfaxphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locfaxphone", True))
+        Me.ShipToC_locfaxphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locfaxphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_locfaxphoneTextBox.Location = New System.Drawing.Point(330, 448)
         Me.ShipToC_locfaxphoneTextBox.Name = "ShipToC_locfaxphoneTextBox"
         Me.ShipToC_locfaxphoneTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5610,7 +5612,7 @@ Partial Class OrderEntry
         '
         'ShipToC_tolphoneTextBox
         '
-        Me.ShipToC_tolphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_tolphone", True))
+        Me.ShipToC_tolphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_tolphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_tolphoneTextBox.Location = New System.Drawing.Point(562, 448)
         Me.ShipToC_tolphoneTextBox.Name = "ShipToC_tolphoneTextBox"
         Me.ShipToC_tolphoneTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5626,7 +5628,7 @@ Partial Class OrderEntry
         '
         'ShipToC_locphoneTextBox
         '
-        Me.ShipToC_locphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locphone", True))
+        Me.ShipToC_locphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_locphoneTextBox.Location = New System.Drawing.Point(794, 448)
         Me.ShipToC_locphoneTextBox.Name = "ShipToC_locphoneTextBox"
         Me.ShipToC_locphoneTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5642,7 +5644,7 @@ Partial Class OrderEntry
         '
         'ShipToC_contactTextBox
         '
-        Me.ShipToC_contactTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_contact", True))
+        Me.ShipToC_contactTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_contact", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_contactTextBox.Location = New System.Drawing.Point(98, 474)
         Me.ShipToC_contactTextBox.Name = "ShipToC_contactTextBox"
         Me.ShipToC_contactTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5654,7 +5656,7 @@ Partial Class OrderEntry
         Me.CmdSetShipTo.Name = "CmdSetShipTo"
         Me.CmdSetShipTo.Size = New System.Drawing.Size(224, 22)
         Me.CmdSetShipTo.TabIndex = 239
-        Me.CmdSetShipTo.Text = "Set Ship To"
+        Me.CmdSetShipTo.Text = "Select Ship To"
         Me.CmdSetShipTo.UseVisualStyleBackColor = True
         '
         'BillingC_discclassTextBoxLabel
@@ -5667,7 +5669,7 @@ Partial Class OrderEntry
         '
         'BillingC_discclassTextBox
         '
-        Me.BillingC_discclassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_discclass", True))
+        Me.BillingC_discclassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_discclass", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_discclassTextBox.Location = New System.Drawing.Point(562, 474)
         Me.BillingC_discclassTextBox.Name = "BillingC_discclassTextBox"
         Me.BillingC_discclassTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5683,7 +5685,7 @@ Partial Class OrderEntry
         '
         'BillingC_termsTextBox
         '
-        Me.BillingC_termsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_terms", True))
+        Me.BillingC_termsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_termsTextBox.Location = New System.Drawing.Point(794, 474)
         Me.BillingC_termsTextBox.Name = "BillingC_termsTextBox"
         Me.BillingC_termsTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5691,7 +5693,7 @@ Partial Class OrderEntry
         '
         'BillingC_taxitemCheckBox
         '
-        Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_taxitem", True))
+        Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_taxitemCheckBox.Location = New System.Drawing.Point(6, 500)
         Me.BillingC_taxitemCheckBox.Name = "BillingC_taxitemCheckBox"
         Me.BillingC_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5701,7 +5703,7 @@ Partial Class OrderEntry
         '
         'BillingC_salestaxCheckBox
         '
-        Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_salestax", True))
+        Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_salestaxCheckBox.Location = New System.Drawing.Point(238, 500)
         Me.BillingC_salestaxCheckBox.Name = "BillingC_salestaxCheckBox"
         Me.BillingC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5719,7 +5721,7 @@ Partial Class OrderEntry
         '
         'BillingC_colamtTextBox
         '
-        Me.BillingC_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_colamt", True))
+        Me.BillingC_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_colamtTextBox.Location = New System.Drawing.Point(562, 500)
         Me.BillingC_colamtTextBox.Name = "BillingC_colamtTextBox"
         Me.BillingC_colamtTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5727,7 +5729,7 @@ Partial Class OrderEntry
         '
         'BillingC_colnoticeCheckBox
         '
-        Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_colnotice", True))
+        Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_colnotice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_colnoticeCheckBox.Location = New System.Drawing.Point(702, 500)
         Me.BillingC_colnoticeCheckBox.Name = "BillingC_colnoticeCheckBox"
         Me.BillingC_colnoticeCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5737,17 +5739,17 @@ Partial Class OrderEntry
         '
         'BillingC_lockalertCheckBox
         '
-        Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_lockalert", True))
+        Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_lockalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_lockalertCheckBox.Location = New System.Drawing.Point(6, 526)
         Me.BillingC_lockalertCheckBox.Name = "BillingC_lockalertCheckBox"
         Me.BillingC_lockalertCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.BillingC_lockalertCheckBox.TabIndex = 246
-        Me.BillingC_lockalertCheckBox.Text = "CheckBox1"
+        Me.BillingC_lockalertCheckBox.Text = "Lockalert"
         Me.BillingC_lockalertCheckBox.UseVisualStyleBackColor = True
         '
         'BillingC_crdalertCheckBox
         '
-        Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_crdalert", True))
+        Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_crdalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_crdalertCheckBox.Location = New System.Drawing.Point(238, 526)
         Me.BillingC_crdalertCheckBox.Name = "BillingC_crdalertCheckBox"
         Me.BillingC_crdalertCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5765,7 +5767,7 @@ Partial Class OrderEntry
         '
         'ShipToC_route3TextBox
         '
-        Me.ShipToC_route3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route3", True))
+        Me.ShipToC_route3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_route3TextBox.Location = New System.Drawing.Point(562, 526)
         Me.ShipToC_route3TextBox.Name = "ShipToC_route3TextBox"
         Me.ShipToC_route3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5781,7 +5783,7 @@ Partial Class OrderEntry
         '
         'ShipToC_route2TextBox
         '
-        Me.ShipToC_route2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route2", True))
+        Me.ShipToC_route2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_route2TextBox.Location = New System.Drawing.Point(794, 526)
         Me.ShipToC_route2TextBox.Name = "ShipToC_route2TextBox"
         Me.ShipToC_route2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5797,7 +5799,7 @@ Partial Class OrderEntry
         '
         'ShipToC_route1TextBox
         '
-        Me.ShipToC_route1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route1", True))
+        Me.ShipToC_route1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_route1TextBox.Location = New System.Drawing.Point(98, 552)
         Me.ShipToC_route1TextBox.Name = "ShipToC_route1TextBox"
         Me.ShipToC_route1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5813,7 +5815,7 @@ Partial Class OrderEntry
         '
         'ShipToC_route5TextBox
         '
-        Me.ShipToC_route5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route5", True))
+        Me.ShipToC_route5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_route5TextBox.Location = New System.Drawing.Point(330, 552)
         Me.ShipToC_route5TextBox.Name = "ShipToC_route5TextBox"
         Me.ShipToC_route5TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5829,7 +5831,7 @@ Partial Class OrderEntry
         '
         'ShipToC_route4TextBox
         '
-        Me.ShipToC_route4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route4", True))
+        Me.ShipToC_route4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_route4TextBox.Location = New System.Drawing.Point(562, 552)
         Me.ShipToC_route4TextBox.Name = "ShipToC_route4TextBox"
         Me.ShipToC_route4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -5845,7 +5847,7 @@ Partial Class OrderEntry
         '
         'ShipToC_shipviaTextBox
         '
-        Me.ShipToC_shipviaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipvia", True))
+        Me.ShipToC_shipviaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_shipviaTextBox.Location = New System.Drawing.Point(794, 552)
         Me.ShipToC_shipviaTextBox.Name = "ShipToC_shipviaTextBox"
         Me.ShipToC_shipviaTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5861,7 +5863,7 @@ Partial Class OrderEntry
         '
         'ShipToC_taxcodeTextBox
         '
-        Me.ShipToC_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_taxcode", True))
+        Me.ShipToC_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_taxcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_taxcodeTextBox.Location = New System.Drawing.Point(98, 578)
         Me.ShipToC_taxcodeTextBox.Name = "ShipToC_taxcodeTextBox"
         Me.ShipToC_taxcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5877,7 +5879,7 @@ Partial Class OrderEntry
         '
         'ShipToC_terrcodeTextBox
         '
-        Me.ShipToC_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_terrcode", True))
+        Me.ShipToC_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_terrcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_terrcodeTextBox.Location = New System.Drawing.Point(330, 578)
         Me.ShipToC_terrcodeTextBox.Name = "ShipToC_terrcodeTextBox"
         Me.ShipToC_terrcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5893,7 +5895,7 @@ Partial Class OrderEntry
         '
         'ShipToC_fbvendorTextBox
         '
-        Me.ShipToC_fbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_fbvendor", True))
+        Me.ShipToC_fbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_fbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_fbvendorTextBox.Location = New System.Drawing.Point(562, 578)
         Me.ShipToC_fbvendorTextBox.Name = "ShipToC_fbvendorTextBox"
         Me.ShipToC_fbvendorTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5909,7 +5911,7 @@ Partial Class OrderEntry
         '
         'ShipToC_mbvendorTextBox
         '
-        Me.ShipToC_mbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mbvendor", True))
+        Me.ShipToC_mbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_mbvendorTextBox.Location = New System.Drawing.Point(794, 578)
         Me.ShipToC_mbvendorTextBox.Name = "ShipToC_mbvendorTextBox"
         Me.ShipToC_mbvendorTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5925,7 +5927,7 @@ Partial Class OrderEntry
         '
         'ShipToC_glvendorTextBox
         '
-        Me.ShipToC_glvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_glvendor", True))
+        Me.ShipToC_glvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_glvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_glvendorTextBox.Location = New System.Drawing.Point(98, 604)
         Me.ShipToC_glvendorTextBox.Name = "ShipToC_glvendorTextBox"
         Me.ShipToC_glvendorTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5941,7 +5943,7 @@ Partial Class OrderEntry
         '
         'ShipToC_mdvendorTextBox
         '
-        Me.ShipToC_mdvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mdvendor", True))
+        Me.ShipToC_mdvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mdvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_mdvendorTextBox.Location = New System.Drawing.Point(330, 604)
         Me.ShipToC_mdvendorTextBox.Name = "ShipToC_mdvendorTextBox"
         Me.ShipToC_mdvendorTextBox.Size = New System.Drawing.Size(132, 20)
@@ -5953,7 +5955,7 @@ Partial Class OrderEntry
         Me.Comt1ShipToCmd.Name = "Comt1ShipToCmd"
         Me.Comt1ShipToCmd.Size = New System.Drawing.Size(224, 22)
         Me.Comt1ShipToCmd.TabIndex = 260
-        Me.Comt1ShipToCmd.Text = "....."
+        Me.Comt1ShipToCmd.Text = "Comt1 Ship To"
         Me.Comt1ShipToCmd.UseVisualStyleBackColor = True
         '
         'Comt3ShipToCmd
@@ -5962,7 +5964,7 @@ Partial Class OrderEntry
         Me.Comt3ShipToCmd.Name = "Comt3ShipToCmd"
         Me.Comt3ShipToCmd.Size = New System.Drawing.Size(224, 22)
         Me.Comt3ShipToCmd.TabIndex = 261
-        Me.Comt3ShipToCmd.Text = "....."
+        Me.Comt3ShipToCmd.Text = "Comt3 Ship To"
         Me.Comt3ShipToCmd.UseVisualStyleBackColor = True
         '
         'Comt2ShipToCmd
@@ -5971,7 +5973,7 @@ Partial Class OrderEntry
         Me.Comt2ShipToCmd.Name = "Comt2ShipToCmd"
         Me.Comt2ShipToCmd.Size = New System.Drawing.Size(224, 22)
         Me.Comt2ShipToCmd.TabIndex = 262
-        Me.Comt2ShipToCmd.Text = "....."
+        Me.Comt2ShipToCmd.Text = "Comt2 Ship To"
         Me.Comt2ShipToCmd.UseVisualStyleBackColor = True
         '
         'ShipToC_comt3TextBoxLabel
@@ -5984,7 +5986,7 @@ Partial Class OrderEntry
         '
         'ShipToC_comt3TextBox
         '
-        Me.ShipToC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt3", True))
+        Me.ShipToC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_comt3TextBox.Location = New System.Drawing.Point(330, 630)
         Me.ShipToC_comt3TextBox.Name = "ShipToC_comt3TextBox"
         Me.ShipToC_comt3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6000,7 +6002,7 @@ Partial Class OrderEntry
         '
         'ShipToC_comt2TextBox
         '
-        Me.ShipToC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt2", True))
+        Me.ShipToC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_comt2TextBox.Location = New System.Drawing.Point(562, 630)
         Me.ShipToC_comt2TextBox.Name = "ShipToC_comt2TextBox"
         Me.ShipToC_comt2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6016,7 +6018,7 @@ Partial Class OrderEntry
         '
         'ShipToC_comt1TextBox
         '
-        Me.ShipToC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt1", True))
+        Me.ShipToC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_comt1TextBox.Location = New System.Drawing.Point(794, 630)
         Me.ShipToC_comt1TextBox.Name = "ShipToC_comt1TextBox"
         Me.ShipToC_comt1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6032,7 +6034,7 @@ Partial Class OrderEntry
         '
         'ShipToC_hotnotesTextBox
         '
-        Me.ShipToC_hotnotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_hotnotes", True))
+        Me.ShipToC_hotnotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_hotnotes", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_hotnotesTextBox.Location = New System.Drawing.Point(98, 656)
         Me.ShipToC_hotnotesTextBox.Name = "ShipToC_hotnotesTextBox"
         Me.ShipToC_hotnotesTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6048,7 +6050,7 @@ Partial Class OrderEntry
         '
         'BillingC_noteTextBox
         '
-        Me.BillingC_noteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_note", True))
+        Me.BillingC_noteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_note", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_noteTextBox.Location = New System.Drawing.Point(330, 656)
         Me.BillingC_noteTextBox.Name = "BillingC_noteTextBox"
         Me.BillingC_noteTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6081,7 +6083,7 @@ Partial Class OrderEntry
         '
         'ShipToC_mapcodeTextBox
         '
-        Me.ShipToC_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mapcode", True))
+        Me.ShipToC_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mapcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_mapcodeTextBox.Location = New System.Drawing.Point(794, 656)
         Me.ShipToC_mapcodeTextBox.Name = "ShipToC_mapcodeTextBox"
         Me.ShipToC_mapcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6098,7 +6100,7 @@ Partial Class OrderEntry
         'BillingC_balanceTextBox
         '
         Me.BillingC_balanceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.BillingC_balanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_balance", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.BillingC_balanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_balance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.BillingC_balanceTextBox.Location = New System.Drawing.Point(98, 682)
         Me.BillingC_balanceTextBox.Name = "BillingC_balanceTextBox"
         Me.BillingC_balanceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6115,7 +6117,7 @@ Partial Class OrderEntry
         'BillingC_pbalanceTextBox
         '
         Me.BillingC_pbalanceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.BillingC_pbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_pbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.BillingC_pbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_pbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.BillingC_pbalanceTextBox.Location = New System.Drawing.Point(330, 682)
         Me.BillingC_pbalanceTextBox.Name = "BillingC_pbalanceTextBox"
         Me.BillingC_pbalanceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6132,7 +6134,7 @@ Partial Class OrderEntry
         'BillingC_cbalanceTextBox
         '
         Me.BillingC_cbalanceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.BillingC_cbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_cbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.BillingC_cbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_cbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.BillingC_cbalanceTextBox.Location = New System.Drawing.Point(562, 682)
         Me.BillingC_cbalanceTextBox.Name = "BillingC_cbalanceTextBox"
         Me.BillingC_cbalanceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6156,7 +6158,7 @@ Partial Class OrderEntry
         '
         'HistoryC_keyidTextBox
         '
-        Me.HistoryC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HistoryBindingSource, "c_keyid", True))
+        Me.HistoryC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HistoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.HistoryC_keyidTextBox.Location = New System.Drawing.Point(98, 708)
         Me.HistoryC_keyidTextBox.Name = "HistoryC_keyidTextBox"
         Me.HistoryC_keyidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6236,7 +6238,7 @@ Partial Class OrderEntry
         '
         'ShipToC_misc5WarehouseTextBox
         '
-        Me.ShipToC_misc5WarehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_misc5", True))
+        Me.ShipToC_misc5WarehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_misc5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ShipToC_misc5WarehouseTextBox.Location = New System.Drawing.Point(330, 734)
         Me.ShipToC_misc5WarehouseTextBox.Name = "ShipToC_misc5WarehouseTextBox"
         Me.ShipToC_misc5WarehouseTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6272,7 +6274,7 @@ Partial Class OrderEntry
         '
         Me.C_dteshipDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.C_dteshipDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
-        Me.C_dteshipDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteship", True))
+        Me.C_dteshipDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteshipDateTimePicker.Location = New System.Drawing.Point(98, 162)
         Me.C_dteshipDateTimePicker.Name = "C_dteshipDateTimePicker"
         Me.C_dteshipDateTimePicker.Size = New System.Drawing.Size(132, 20)
@@ -6290,7 +6292,7 @@ Partial Class OrderEntry
         '
         Me.C_dteconfirmDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.C_dteconfirmDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
-        Me.C_dteconfirmDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteconfirm", True))
+        Me.C_dteconfirmDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_dteconfirmDateTimePicker.Location = New System.Drawing.Point(330, 162)
         Me.C_dteconfirmDateTimePicker.Name = "C_dteconfirmDateTimePicker"
         Me.C_dteconfirmDateTimePicker.Size = New System.Drawing.Size(132, 20)
@@ -6315,7 +6317,7 @@ Partial Class OrderEntry
         'ShipC_runitpriceTextBox
         '
         Me.ShipC_runitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ShipC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ShipC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ShipC_runitpriceTextBox.Location = New System.Drawing.Point(794, 162)
         Me.ShipC_runitpriceTextBox.Name = "ShipC_runitpriceTextBox"
         Me.ShipC_runitpriceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6332,7 +6334,7 @@ Partial Class OrderEntry
         'ShipC_funitpriceTextBox
         '
         Me.ShipC_funitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ShipC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ShipC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ShipC_funitpriceTextBox.Location = New System.Drawing.Point(98, 188)
         Me.ShipC_funitpriceTextBox.Name = "ShipC_funitpriceTextBox"
         Me.ShipC_funitpriceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6349,7 +6351,7 @@ Partial Class OrderEntry
         'ShipC_subtotalTextBox
         '
         Me.ShipC_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ShipC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ShipC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ShipC_subtotalTextBox.Location = New System.Drawing.Point(330, 188)
         Me.ShipC_subtotalTextBox.Name = "ShipC_subtotalTextBox"
         Me.ShipC_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6366,7 +6368,7 @@ Partial Class OrderEntry
         'ShipC_totpriceTextBox
         '
         Me.ShipC_totpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ShipC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ShipC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ShipC_totpriceTextBox.Location = New System.Drawing.Point(562, 188)
         Me.ShipC_totpriceTextBox.Name = "ShipC_totpriceTextBox"
         Me.ShipC_totpriceTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6382,7 +6384,7 @@ Partial Class OrderEntry
         '
         'InvC_invnoTextBox
         '
-        Me.InvC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "c_invno", True))
+        Me.InvC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.InvC_invnoTextBox.Location = New System.Drawing.Point(794, 188)
         Me.InvC_invnoTextBox.Name = "InvC_invnoTextBox"
         Me.InvC_invnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6439,7 +6441,7 @@ Partial Class OrderEntry
         Me.m_WarehouseCheckBox.Name = "m_WarehouseCheckBox"
         Me.m_WarehouseCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.m_WarehouseCheckBox.TabIndex = 295
-        Me.m_WarehouseCheckBox.Text = "Warehouse (001 Only)"
+        Me.m_WarehouseCheckBox.Text = "Warehouse"
         Me.m_WarehouseCheckBox.UseVisualStyleBackColor = True
         '
         'm_CatalogRadio
@@ -6457,7 +6459,7 @@ Partial Class OrderEntry
         Me.m_AuxRadio.Name = "m_AuxRadio"
         Me.m_AuxRadio.Size = New System.Drawing.Size(224, 22)
         Me.m_AuxRadio.TabIndex = 297
-        Me.m_AuxRadio.Text = "Aux #"
+        Me.m_AuxRadio.Text = "Aux"
         Me.m_AuxRadio.UseVisualStyleBackColor = True
         '
         'm_VPNRadio
@@ -6475,7 +6477,7 @@ Partial Class OrderEntry
         Me.m_DescripRadio.Name = "m_DescripRadio"
         Me.m_DescripRadio.Size = New System.Drawing.Size(224, 22)
         Me.m_DescripRadio.TabIndex = 299
-        Me.m_DescripRadio.Text = "Description"
+        Me.m_DescripRadio.Text = "Descrip"
         Me.m_DescripRadio.UseVisualStyleBackColor = True
         '
         'm_ItemNoRadio
@@ -6484,7 +6486,7 @@ Partial Class OrderEntry
         Me.m_ItemNoRadio.Name = "m_ItemNoRadio"
         Me.m_ItemNoRadio.Size = New System.Drawing.Size(224, 22)
         Me.m_ItemNoRadio.TabIndex = 300
-        Me.m_ItemNoRadio.Text = "Item Number"
+        Me.m_ItemNoRadio.Text = "Item No"
         Me.m_ItemNoRadio.UseVisualStyleBackColor = True
         '
         'm_TypeIDFilterLabel
@@ -6513,7 +6515,7 @@ Partial Class OrderEntry
         '
         'ItemC_altitemsTextBox
         '
-        Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True))
+        Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altitemsTextBox.Location = New System.Drawing.Point(794, 188)
         Me.ItemC_altitemsTextBox.Name = "ItemC_altitemsTextBox"
         Me.ItemC_altitemsTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6529,7 +6531,7 @@ Partial Class OrderEntry
         '
         'ItemC_auxitemnoTextBox
         '
-        Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True))
+        Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_auxitemnoTextBox.Location = New System.Drawing.Point(98, 214)
         Me.ItemC_auxitemnoTextBox.Name = "ItemC_auxitemnoTextBox"
         Me.ItemC_auxitemnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6545,7 +6547,7 @@ Partial Class OrderEntry
         '
         'ItemC_vpartnoTextBox
         '
-        Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True))
+        Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_vpartnoTextBox.Location = New System.Drawing.Point(330, 214)
         Me.ItemC_vpartnoTextBox.Name = "ItemC_vpartnoTextBox"
         Me.ItemC_vpartnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6561,7 +6563,7 @@ Partial Class OrderEntry
         '
         'ItemC_catalogTextBox
         '
-        Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True))
+        Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_catalogTextBox.Location = New System.Drawing.Point(562, 214)
         Me.ItemC_catalogTextBox.Name = "ItemC_catalogTextBox"
         Me.ItemC_catalogTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6577,7 +6579,7 @@ Partial Class OrderEntry
         '
         'ItemC_vendnoTextBox
         '
-        Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True))
+        Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_vendnoTextBox.Location = New System.Drawing.Point(794, 214)
         Me.ItemC_vendnoTextBox.Name = "ItemC_vendnoTextBox"
         Me.ItemC_vendnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6593,7 +6595,7 @@ Partial Class OrderEntry
         '
         'ItemC_locationTextBox
         '
-        Me.ItemC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True))
+        Me.ItemC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_locationTextBox.Location = New System.Drawing.Point(98, 240)
         Me.ItemC_locationTextBox.Name = "ItemC_locationTextBox"
         Me.ItemC_locationTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6609,7 +6611,7 @@ Partial Class OrderEntry
         '
         'ItemC_descripTextBox
         '
-        Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True))
+        Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_descripTextBox.Location = New System.Drawing.Point(330, 240)
         Me.ItemC_descripTextBox.Name = "ItemC_descripTextBox"
         Me.ItemC_descripTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6625,7 +6627,7 @@ Partial Class OrderEntry
         '
         'ItemC_itemnoTextBox
         '
-        Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True))
+        Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_itemnoTextBox.Location = New System.Drawing.Point(562, 240)
         Me.ItemC_itemnoTextBox.Name = "ItemC_itemnoTextBox"
         Me.ItemC_itemnoTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6641,7 +6643,7 @@ Partial Class OrderEntry
         '
         'ItemC_dteupdatedTextBox
         '
-        Me.ItemC_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True))
+        Me.ItemC_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dteupdatedTextBox.Location = New System.Drawing.Point(794, 240)
         Me.ItemC_dteupdatedTextBox.Name = "ItemC_dteupdatedTextBox"
         Me.ItemC_dteupdatedTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6657,7 +6659,7 @@ Partial Class OrderEntry
         '
         'ItemC_dteaddedTextBox
         '
-        Me.ItemC_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True))
+        Me.ItemC_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dteaddedTextBox.Location = New System.Drawing.Point(98, 266)
         Me.ItemC_dteaddedTextBox.Name = "ItemC_dteaddedTextBox"
         Me.ItemC_dteaddedTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6674,7 +6676,7 @@ Partial Class OrderEntry
         'ItemC_avgboxTextBox
         '
         Me.ItemC_avgboxTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_avgboxTextBox.Location = New System.Drawing.Point(330, 266)
         Me.ItemC_avgboxTextBox.Name = "ItemC_avgboxTextBox"
         Me.ItemC_avgboxTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6690,7 +6692,7 @@ Partial Class OrderEntry
         '
         'ItemC_dteprcchgTextBox
         '
-        Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True))
+        Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dteprcchgTextBox.Location = New System.Drawing.Point(562, 266)
         Me.ItemC_dteprcchgTextBox.Name = "ItemC_dteprcchgTextBox"
         Me.ItemC_dteprcchgTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6707,7 +6709,7 @@ Partial Class OrderEntry
         'ItemC_dtepoetaTextBox
         '
         Me.ItemC_dtepoetaTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ItemC_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "MM/dd/yyyy"))
+        Me.ItemC_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy"))
         Me.ItemC_dtepoetaTextBox.Location = New System.Drawing.Point(794, 266)
         Me.ItemC_dtepoetaTextBox.Name = "ItemC_dtepoetaTextBox"
         Me.ItemC_dtepoetaTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6740,7 +6742,7 @@ Partial Class OrderEntry
         'ItemC_alocTextBox
         '
         Me.ItemC_alocTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True))
+        Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_alocTextBox.Location = New System.Drawing.Point(330, 292)
         Me.ItemC_alocTextBox.Name = "ItemC_alocTextBox"
         Me.ItemC_alocTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6757,7 +6759,7 @@ Partial Class OrderEntry
         'ItemC_onhandTextBox
         '
         Me.ItemC_onhandTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True))
+        Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_onhandTextBox.Location = New System.Drawing.Point(562, 292)
         Me.ItemC_onhandTextBox.Name = "ItemC_onhandTextBox"
         Me.ItemC_onhandTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6774,7 +6776,7 @@ Partial Class OrderEntry
         'ItemC_onorderTextBox
         '
         Me.ItemC_onorderTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_onorderTextBox.Location = New System.Drawing.Point(794, 292)
         Me.ItemC_onorderTextBox.Name = "ItemC_onorderTextBox"
         Me.ItemC_onorderTextBox.Size = New System.Drawing.Size(132, 20)
@@ -6791,7 +6793,7 @@ Partial Class OrderEntry
         'ItemC_altqty2TextBox
         '
         Me.ItemC_altqty2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.ItemC_altqty2TextBox.Location = New System.Drawing.Point(98, 318)
         Me.ItemC_altqty2TextBox.Name = "ItemC_altqty2TextBox"
         Me.ItemC_altqty2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6808,7 +6810,7 @@ Partial Class OrderEntry
         'ItemC_altqty1TextBox
         '
         Me.ItemC_altqty1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.ItemC_altqty1TextBox.Location = New System.Drawing.Point(330, 318)
         Me.ItemC_altqty1TextBox.Name = "ItemC_altqty1TextBox"
         Me.ItemC_altqty1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6825,7 +6827,7 @@ Partial Class OrderEntry
         'ItemC_price5TextBox
         '
         Me.ItemC_price5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_price5TextBox.Location = New System.Drawing.Point(562, 318)
         Me.ItemC_price5TextBox.Name = "ItemC_price5TextBox"
         Me.ItemC_price5TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6842,7 +6844,7 @@ Partial Class OrderEntry
         'ItemC_price3TextBox
         '
         Me.ItemC_price3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_price3TextBox.Location = New System.Drawing.Point(794, 318)
         Me.ItemC_price3TextBox.Name = "ItemC_price3TextBox"
         Me.ItemC_price3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6859,7 +6861,7 @@ Partial Class OrderEntry
         'ItemC_price2TextBox
         '
         Me.ItemC_price2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_price2TextBox.Location = New System.Drawing.Point(98, 344)
         Me.ItemC_price2TextBox.Name = "ItemC_price2TextBox"
         Me.ItemC_price2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6876,7 +6878,7 @@ Partial Class OrderEntry
         'ItemC_price1TextBox
         '
         Me.ItemC_price1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_price1TextBox.Location = New System.Drawing.Point(330, 344)
         Me.ItemC_price1TextBox.Name = "ItemC_price1TextBox"
         Me.ItemC_price1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6884,7 +6886,7 @@ Partial Class OrderEntry
         '
         'ItemC_discontinuedCheckBox
         '
-        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True))
+        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(470, 344)
         Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
         Me.ItemC_discontinuedCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6903,7 +6905,7 @@ Partial Class OrderEntry
         'ItemC_altqty4TextBox
         '
         Me.ItemC_altqty4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.ItemC_altqty4TextBox.Location = New System.Drawing.Point(794, 344)
         Me.ItemC_altqty4TextBox.Name = "ItemC_altqty4TextBox"
         Me.ItemC_altqty4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6920,7 +6922,7 @@ Partial Class OrderEntry
         'ItemC_altqty3TextBox
         '
         Me.ItemC_altqty3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N0"))
+        Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
         Me.ItemC_altqty3TextBox.Location = New System.Drawing.Point(98, 370)
         Me.ItemC_altqty3TextBox.Name = "ItemC_altqty3TextBox"
         Me.ItemC_altqty3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6937,7 +6939,7 @@ Partial Class OrderEntry
         'ItemC_altprice4TextBox
         '
         Me.ItemC_altprice4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_altprice4TextBox.Location = New System.Drawing.Point(330, 370)
         Me.ItemC_altprice4TextBox.Name = "ItemC_altprice4TextBox"
         Me.ItemC_altprice4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6954,7 +6956,7 @@ Partial Class OrderEntry
         'ItemC_altprice3TextBox
         '
         Me.ItemC_altprice3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_altprice3TextBox.Location = New System.Drawing.Point(562, 370)
         Me.ItemC_altprice3TextBox.Name = "ItemC_altprice3TextBox"
         Me.ItemC_altprice3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6971,7 +6973,7 @@ Partial Class OrderEntry
         'ItemC_altprice2TextBox
         '
         Me.ItemC_altprice2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_altprice2TextBox.Location = New System.Drawing.Point(794, 370)
         Me.ItemC_altprice2TextBox.Name = "ItemC_altprice2TextBox"
         Me.ItemC_altprice2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -6988,7 +6990,7 @@ Partial Class OrderEntry
         'ItemC_altprice1TextBox
         '
         Me.ItemC_altprice1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True))
+        Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altprice1TextBox.Location = New System.Drawing.Point(98, 396)
         Me.ItemC_altprice1TextBox.Name = "ItemC_altprice1TextBox"
         Me.ItemC_altprice1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7005,7 +7007,7 @@ Partial Class OrderEntry
         'ItemC_price4TextBox
         '
         Me.ItemC_price4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
+        Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
         Me.ItemC_price4TextBox.Location = New System.Drawing.Point(330, 396)
         Me.ItemC_price4TextBox.Name = "ItemC_price4TextBox"
         Me.ItemC_price4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7021,7 +7023,7 @@ Partial Class OrderEntry
         '
         'ItemC_popcodeTextBox
         '
-        Me.ItemC_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True))
+        Me.ItemC_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_popcodeTextBox.Location = New System.Drawing.Point(562, 396)
         Me.ItemC_popcodeTextBox.Name = "ItemC_popcodeTextBox"
         Me.ItemC_popcodeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7037,7 +7039,7 @@ Partial Class OrderEntry
         '
         'ItemC_colorTextBox
         '
-        Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True))
+        Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_colorTextBox.Location = New System.Drawing.Point(794, 396)
         Me.ItemC_colorTextBox.Name = "ItemC_colorTextBox"
         Me.ItemC_colorTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7045,7 +7047,7 @@ Partial Class OrderEntry
         '
         'ItemC_taxableCheckBox
         '
-        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True))
+        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_taxableCheckBox.Location = New System.Drawing.Point(6, 422)
         Me.ItemC_taxableCheckBox.Name = "ItemC_taxableCheckBox"
         Me.ItemC_taxableCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7063,7 +7065,7 @@ Partial Class OrderEntry
         '
         'ItemC_classTextBox
         '
-        Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True))
+        Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_classTextBox.Location = New System.Drawing.Point(330, 422)
         Me.ItemC_classTextBox.Name = "ItemC_classTextBox"
         Me.ItemC_classTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7079,7 +7081,7 @@ Partial Class OrderEntry
         '
         'ItemC_typeTextBox
         '
-        Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True))
+        Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_typeTextBox.Location = New System.Drawing.Point(562, 422)
         Me.ItemC_typeTextBox.Name = "ItemC_typeTextBox"
         Me.ItemC_typeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7096,7 +7098,7 @@ Partial Class OrderEntry
         'ItemC_iwidthTextBox
         '
         Me.ItemC_iwidthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True))
+        Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_iwidthTextBox.Location = New System.Drawing.Point(794, 422)
         Me.ItemC_iwidthTextBox.Name = "ItemC_iwidthTextBox"
         Me.ItemC_iwidthTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7112,7 +7114,7 @@ Partial Class OrderEntry
         '
         'ItemC_altuom3TextBox
         '
-        Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True))
+        Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom3TextBox.Location = New System.Drawing.Point(98, 448)
         Me.ItemC_altuom3TextBox.Name = "ItemC_altuom3TextBox"
         Me.ItemC_altuom3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7128,7 +7130,7 @@ Partial Class OrderEntry
         '
         'ItemC_altuom2TextBox
         '
-        Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True))
+        Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom2TextBox.Location = New System.Drawing.Point(330, 448)
         Me.ItemC_altuom2TextBox.Name = "ItemC_altuom2TextBox"
         Me.ItemC_altuom2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7144,7 +7146,7 @@ Partial Class OrderEntry
         '
         'ItemC_altuom1TextBox
         '
-        Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True))
+        Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom1TextBox.Location = New System.Drawing.Point(562, 448)
         Me.ItemC_altuom1TextBox.Name = "ItemC_altuom1TextBox"
         Me.ItemC_altuom1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7160,7 +7162,7 @@ Partial Class OrderEntry
         '
         'ItemC_costTextBox
         '
-        Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True))
+        Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_costTextBox.Location = New System.Drawing.Point(794, 448)
         Me.ItemC_costTextBox.Name = "ItemC_costTextBox"
         Me.ItemC_costTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7176,7 +7178,7 @@ Partial Class OrderEntry
         '
         'ItemC_uomTextBox
         '
-        Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True))
+        Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_uomTextBox.Location = New System.Drawing.Point(98, 474)
         Me.ItemC_uomTextBox.Name = "ItemC_uomTextBox"
         Me.ItemC_uomTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7184,7 +7186,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc4CheckBox
         '
-        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True))
+        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc4CheckBox.Location = New System.Drawing.Point(238, 474)
         Me.ItemC_altdisc4CheckBox.Name = "ItemC_altdisc4CheckBox"
         Me.ItemC_altdisc4CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7194,7 +7196,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc3CheckBox
         '
-        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True))
+        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc3CheckBox.Location = New System.Drawing.Point(470, 474)
         Me.ItemC_altdisc3CheckBox.Name = "ItemC_altdisc3CheckBox"
         Me.ItemC_altdisc3CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7204,7 +7206,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc2CheckBox
         '
-        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True))
+        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc2CheckBox.Location = New System.Drawing.Point(702, 474)
         Me.ItemC_altdisc2CheckBox.Name = "ItemC_altdisc2CheckBox"
         Me.ItemC_altdisc2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7214,7 +7216,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc1CheckBox
         '
-        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True))
+        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc1CheckBox.Location = New System.Drawing.Point(6, 500)
         Me.ItemC_altdisc1CheckBox.Name = "ItemC_altdisc1CheckBox"
         Me.ItemC_altdisc1CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7232,7 +7234,7 @@ Partial Class OrderEntry
         '
         'ItemC_mcrabbetTextBox
         '
-        Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True))
+        Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcrabbetTextBox.Location = New System.Drawing.Point(330, 500)
         Me.ItemC_mcrabbetTextBox.Name = "ItemC_mcrabbetTextBox"
         Me.ItemC_mcrabbetTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7248,7 +7250,7 @@ Partial Class OrderEntry
         '
         'ItemC_mcheightTextBox
         '
-        Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True))
+        Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcheightTextBox.Location = New System.Drawing.Point(562, 500)
         Me.ItemC_mcheightTextBox.Name = "ItemC_mcheightTextBox"
         Me.ItemC_mcheightTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7264,7 +7266,7 @@ Partial Class OrderEntry
         '
         'ItemC_mcwidthTextBox
         '
-        Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True))
+        Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcwidthTextBox.Location = New System.Drawing.Point(794, 500)
         Me.ItemC_mcwidthTextBox.Name = "ItemC_mcwidthTextBox"
         Me.ItemC_mcwidthTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7276,7 +7278,7 @@ Partial Class OrderEntry
         Me.CmdSetItem.Name = "CmdSetItem"
         Me.CmdSetItem.Size = New System.Drawing.Size(224, 22)
         Me.CmdSetItem.TabIndex = 351
-        Me.CmdSetItem.Text = "Set"
+        Me.CmdSetItem.Text = "Select Item"
         Me.CmdSetItem.UseVisualStyleBackColor = True
         '
         'ItemC_qty1TextBoxLabel
@@ -7289,7 +7291,7 @@ Partial Class OrderEntry
         '
         'ItemC_qty1TextBox
         '
-        Me.ItemC_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True))
+        Me.ItemC_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty1TextBox.Location = New System.Drawing.Point(330, 526)
         Me.ItemC_qty1TextBox.Name = "ItemC_qty1TextBox"
         Me.ItemC_qty1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7305,7 +7307,7 @@ Partial Class OrderEntry
         '
         'ItemC_qty3TextBox
         '
-        Me.ItemC_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True))
+        Me.ItemC_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty3TextBox.Location = New System.Drawing.Point(562, 526)
         Me.ItemC_qty3TextBox.Name = "ItemC_qty3TextBox"
         Me.ItemC_qty3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7321,7 +7323,7 @@ Partial Class OrderEntry
         '
         'ItemC_qty2TextBox
         '
-        Me.ItemC_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True))
+        Me.ItemC_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty2TextBox.Location = New System.Drawing.Point(794, 526)
         Me.ItemC_qty2TextBox.Name = "ItemC_qty2TextBox"
         Me.ItemC_qty2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7337,7 +7339,7 @@ Partial Class OrderEntry
         '
         'ItemC_qty4TextBox
         '
-        Me.ItemC_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True))
+        Me.ItemC_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty4TextBox.Location = New System.Drawing.Point(98, 552)
         Me.ItemC_qty4TextBox.Name = "ItemC_qty4TextBox"
         Me.ItemC_qty4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7353,7 +7355,7 @@ Partial Class OrderEntry
         '
         'ItemC_qty5TextBox
         '
-        Me.ItemC_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True))
+        Me.ItemC_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty5TextBox.Location = New System.Drawing.Point(330, 552)
         Me.ItemC_qty5TextBox.Name = "ItemC_qty5TextBox"
         Me.ItemC_qty5TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7369,7 +7371,7 @@ Partial Class OrderEntry
         '
         'ItemC_disc5TextBox
         '
-        Me.ItemC_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True))
+        Me.ItemC_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc5TextBox.Location = New System.Drawing.Point(562, 552)
         Me.ItemC_disc5TextBox.Name = "ItemC_disc5TextBox"
         Me.ItemC_disc5TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7385,7 +7387,7 @@ Partial Class OrderEntry
         '
         'ItemC_disc4TextBox
         '
-        Me.ItemC_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True))
+        Me.ItemC_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc4TextBox.Location = New System.Drawing.Point(794, 552)
         Me.ItemC_disc4TextBox.Name = "ItemC_disc4TextBox"
         Me.ItemC_disc4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7401,7 +7403,7 @@ Partial Class OrderEntry
         '
         'ItemC_disc3TextBox
         '
-        Me.ItemC_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True))
+        Me.ItemC_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc3TextBox.Location = New System.Drawing.Point(98, 578)
         Me.ItemC_disc3TextBox.Name = "ItemC_disc3TextBox"
         Me.ItemC_disc3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7417,7 +7419,7 @@ Partial Class OrderEntry
         '
         'ItemC_disc2TextBox
         '
-        Me.ItemC_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True))
+        Me.ItemC_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc2TextBox.Location = New System.Drawing.Point(330, 578)
         Me.ItemC_disc2TextBox.Name = "ItemC_disc2TextBox"
         Me.ItemC_disc2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7433,7 +7435,7 @@ Partial Class OrderEntry
         '
         'ItemC_disc1TextBox
         '
-        Me.ItemC_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True))
+        Me.ItemC_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc1TextBox.Location = New System.Drawing.Point(562, 578)
         Me.ItemC_disc1TextBox.Name = "ItemC_disc1TextBox"
         Me.ItemC_disc1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7441,7 +7443,7 @@ Partial Class OrderEntry
         '
         'ItemC_nonstockCheckBox
         '
-        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True))
+        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(702, 578)
         Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
         Me.ItemC_nonstockCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7459,7 +7461,7 @@ Partial Class OrderEntry
         '
         'ItemC_frmtypeTextBox
         '
-        Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True))
+        Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_frmtypeTextBox.Location = New System.Drawing.Point(98, 604)
         Me.ItemC_frmtypeTextBox.Name = "ItemC_frmtypeTextBox"
         Me.ItemC_frmtypeTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7475,7 +7477,7 @@ Partial Class OrderEntry
         '
         'ItemC_wasteTextBox
         '
-        Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True))
+        Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_wasteTextBox.Location = New System.Drawing.Point(330, 604)
         Me.ItemC_wasteTextBox.Name = "ItemC_wasteTextBox"
         Me.ItemC_wasteTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7491,7 +7493,7 @@ Partial Class OrderEntry
         '
         'ItemC_keyidTextBox
         '
-        Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True))
+        Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_keyidTextBox.Location = New System.Drawing.Point(562, 604)
         Me.ItemC_keyidTextBox.Name = "ItemC_keyidTextBox"
         Me.ItemC_keyidTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7507,7 +7509,7 @@ Partial Class OrderEntry
         '
         'ItemC_warehouseTextBox
         '
-        Me.ItemC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True))
+        Me.ItemC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_warehouseTextBox.Location = New System.Drawing.Point(794, 604)
         Me.ItemC_warehouseTextBox.Name = "ItemC_warehouseTextBox"
         Me.ItemC_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7523,7 +7525,7 @@ Partial Class OrderEntry
         '
         'ItemC_altvnd2TextBox
         '
-        Me.ItemC_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True))
+        Me.ItemC_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altvnd2TextBox.Location = New System.Drawing.Point(98, 630)
         Me.ItemC_altvnd2TextBox.Name = "ItemC_altvnd2TextBox"
         Me.ItemC_altvnd2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7539,7 +7541,7 @@ Partial Class OrderEntry
         '
         'ItemC_altvnd1TextBox
         '
-        Me.ItemC_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True))
+        Me.ItemC_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altvnd1TextBox.Location = New System.Drawing.Point(330, 630)
         Me.ItemC_altvnd1TextBox.Name = "ItemC_altvnd1TextBox"
         Me.ItemC_altvnd1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7555,7 +7557,7 @@ Partial Class OrderEntry
         '
         'ItemC_altvnd3TextBox
         '
-        Me.ItemC_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True))
+        Me.ItemC_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altvnd3TextBox.Location = New System.Drawing.Point(562, 630)
         Me.ItemC_altvnd3TextBox.Name = "ItemC_altvnd3TextBox"
         Me.ItemC_altvnd3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7571,7 +7573,7 @@ Partial Class OrderEntry
         '
         'ItemC_costshpTextBox
         '
-        Me.ItemC_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True))
+        Me.ItemC_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_costshpTextBox.Location = New System.Drawing.Point(794, 630)
         Me.ItemC_costshpTextBox.Name = "ItemC_costshpTextBox"
         Me.ItemC_costshpTextBox.Size = New System.Drawing.Size(132, 20)
@@ -7597,7 +7599,7 @@ Partial Class OrderEntry
         '
         'C_ups4TextBox
         '
-        Me.C_ups4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups4", True))
+        Me.C_ups4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ups4TextBox.Location = New System.Drawing.Point(98, 6)
         Me.C_ups4TextBox.Name = "C_ups4TextBox"
         Me.C_ups4TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7613,7 +7615,7 @@ Partial Class OrderEntry
         '
         'C_ups3TextBox
         '
-        Me.C_ups3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups3", True))
+        Me.C_ups3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ups3TextBox.Location = New System.Drawing.Point(330, 6)
         Me.C_ups3TextBox.Name = "C_ups3TextBox"
         Me.C_ups3TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7629,7 +7631,7 @@ Partial Class OrderEntry
         '
         'C_ups2TextBox
         '
-        Me.C_ups2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups2", True))
+        Me.C_ups2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ups2TextBox.Location = New System.Drawing.Point(562, 6)
         Me.C_ups2TextBox.Name = "C_ups2TextBox"
         Me.C_ups2TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7645,7 +7647,7 @@ Partial Class OrderEntry
         '
         'C_ups1TextBox
         '
-        Me.C_ups1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups1", True))
+        Me.C_ups1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ups1TextBox.Location = New System.Drawing.Point(794, 6)
         Me.C_ups1TextBox.Name = "C_ups1TextBox"
         Me.C_ups1TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7661,7 +7663,7 @@ Partial Class OrderEntry
         '
         'C_ups5TextBox
         '
-        Me.C_ups5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups5", True))
+        Me.C_ups5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_ups5TextBox.Location = New System.Drawing.Point(98, 32)
         Me.C_ups5TextBox.Name = "C_ups5TextBox"
         Me.C_ups5TextBox.Size = New System.Drawing.Size(132, 20)
@@ -7906,7 +7908,7 @@ Partial Class OrderEntry
         Me.CmdApply.Name = "CmdApply"
         Me.CmdApply.Size = New System.Drawing.Size(224, 22)
         Me.CmdApply.TabIndex = 400
-        Me.CmdApply.Text = "Un-Post"
+        Me.CmdApply.Text = "Apply"
         Me.CmdApply.UseVisualStyleBackColor = True
         '
         'CmdEdit
@@ -7976,7 +7978,7 @@ Partial Class OrderEntry
         Me.LinkShipLabels.Name = "LinkShipLabels"
         Me.LinkShipLabels.Size = New System.Drawing.Size(224, 22)
         Me.LinkShipLabels.TabIndex = 408
-        Me.LinkShipLabels.Text = "Link Ship Labels"
+        Me.LinkShipLabels.Text = "Ship Labels"
         '
         'm_SelCC_Link
         '
@@ -7984,7 +7986,7 @@ Partial Class OrderEntry
         Me.m_SelCC_Link.Name = "m_SelCC_Link"
         Me.m_SelCC_Link.Size = New System.Drawing.Size(224, 22)
         Me.m_SelCC_Link.TabIndex = 409
-        Me.m_SelCC_Link.Text = "Sel CC"
+        Me.m_SelCC_Link.Text = "Credit Card"
         '
         'm_DefaultRoutesCmd
         '
@@ -8001,7 +8003,7 @@ Partial Class OrderEntry
         Me.m_BackToTopLink.Name = "m_BackToTopLink"
         Me.m_BackToTopLink.Size = New System.Drawing.Size(224, 22)
         Me.m_BackToTopLink.TabIndex = 411
-        Me.m_BackToTopLink.Text = "Back-To-Top"
+        Me.m_BackToTopLink.Text = "Back To Top"
         '
         'TabControl1
         '
