@@ -1101,7 +1101,7 @@ Partial Class OrdItemSubKit
         'ItemC_altdisc4CheckBox
         '
         Me.ItemC_altdisc4CheckBox.AutoSize = True
-        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True))
+        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc4CheckBox.UseVisualStyleBackColor = True
         Me.ItemC_altdisc4CheckBox.Location = New System.Drawing.Point(615, 34)
         Me.ItemC_altdisc4CheckBox.Name = "ItemC_altdisc4CheckBox"
@@ -1112,7 +1112,7 @@ Partial Class OrdItemSubKit
         'ItemC_altdisc3CheckBox
         '
         Me.ItemC_altdisc3CheckBox.AutoSize = True
-        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True))
+        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc3CheckBox.UseVisualStyleBackColor = True
         Me.ItemC_altdisc3CheckBox.Location = New System.Drawing.Point(689, 34)
         Me.ItemC_altdisc3CheckBox.Name = "ItemC_altdisc3CheckBox"
@@ -1123,7 +1123,7 @@ Partial Class OrdItemSubKit
         'ItemC_altdisc2CheckBox
         '
         Me.ItemC_altdisc2CheckBox.AutoSize = True
-        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True))
+        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc2CheckBox.UseVisualStyleBackColor = True
         Me.ItemC_altdisc2CheckBox.Location = New System.Drawing.Point(763, 34)
         Me.ItemC_altdisc2CheckBox.Name = "ItemC_altdisc2CheckBox"
@@ -1134,7 +1134,7 @@ Partial Class OrdItemSubKit
         'ItemC_altdisc1CheckBox
         '
         Me.ItemC_altdisc1CheckBox.AutoSize = True
-        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True))
+        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc1CheckBox.UseVisualStyleBackColor = True
         Me.ItemC_altdisc1CheckBox.Location = New System.Drawing.Point(837, 34)
         Me.ItemC_altdisc1CheckBox.Name = "ItemC_altdisc1CheckBox"
@@ -1144,7 +1144,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altuom3TextBox
         '
-        Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True))
+        Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom3TextBox.Location = New System.Drawing.Point(911, 34)
         Me.ItemC_altuom3TextBox.Name = "ItemC_altuom3TextBox"
         Me.ItemC_altuom3TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1152,7 +1152,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altuom2TextBox
         '
-        Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True))
+        Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom2TextBox.Location = New System.Drawing.Point(615, 56)
         Me.ItemC_altuom2TextBox.Name = "ItemC_altuom2TextBox"
         Me.ItemC_altuom2TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1160,7 +1160,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altuom1TextBox
         '
-        Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True))
+        Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altuom1TextBox.Location = New System.Drawing.Point(689, 56)
         Me.ItemC_altuom1TextBox.Name = "ItemC_altuom1TextBox"
         Me.ItemC_altuom1TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1168,7 +1168,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_uomTextBox
         '
-        Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True))
+        Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_uomTextBox.Location = New System.Drawing.Point(763, 56)
         Me.ItemC_uomTextBox.Name = "ItemC_uomTextBox"
         Me.ItemC_uomTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1176,7 +1176,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_avgboxTextBox
         '
-        Me.ItemC_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True))
+        Me.ItemC_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_avgboxTextBox.Location = New System.Drawing.Point(837, 56)
         Me.ItemC_avgboxTextBox.Name = "ItemC_avgboxTextBox"
         Me.ItemC_avgboxTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1184,7 +1184,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_dtepoetaTextBox
         '
-        Me.ItemC_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True))
+        Me.ItemC_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dtepoetaTextBox.Location = New System.Drawing.Point(911, 56)
         Me.ItemC_dtepoetaTextBox.Name = "ItemC_dtepoetaTextBox"
         Me.ItemC_dtepoetaTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1192,7 +1192,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_alocTextBox
         '
-        Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True))
+        Me.ItemC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_alocTextBox.Location = New System.Drawing.Point(615, 78)
         Me.ItemC_alocTextBox.Name = "ItemC_alocTextBox"
         Me.ItemC_alocTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1200,7 +1200,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_onhandTextBox
         '
-        Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True))
+        Me.ItemC_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_onhandTextBox.Location = New System.Drawing.Point(689, 78)
         Me.ItemC_onhandTextBox.Name = "ItemC_onhandTextBox"
         Me.ItemC_onhandTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1208,7 +1208,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_onorderTextBox
         '
-        Me.ItemC_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True))
+        Me.ItemC_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_onorderTextBox.Location = New System.Drawing.Point(763, 78)
         Me.ItemC_onorderTextBox.Name = "ItemC_onorderTextBox"
         Me.ItemC_onorderTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1216,7 +1216,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altqty2TextBox
         '
-        Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True))
+        Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty2TextBox.Location = New System.Drawing.Point(837, 78)
         Me.ItemC_altqty2TextBox.Name = "ItemC_altqty2TextBox"
         Me.ItemC_altqty2TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1224,7 +1224,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altqty1TextBox
         '
-        Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True))
+        Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty1TextBox.Location = New System.Drawing.Point(911, 78)
         Me.ItemC_altqty1TextBox.Name = "ItemC_altqty1TextBox"
         Me.ItemC_altqty1TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1232,7 +1232,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_price5TextBox
         '
-        Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True))
+        Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_price5TextBox.Location = New System.Drawing.Point(615, 100)
         Me.ItemC_price5TextBox.Name = "ItemC_price5TextBox"
         Me.ItemC_price5TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1240,7 +1240,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_price3TextBox
         '
-        Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True))
+        Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_price3TextBox.Location = New System.Drawing.Point(689, 100)
         Me.ItemC_price3TextBox.Name = "ItemC_price3TextBox"
         Me.ItemC_price3TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1248,7 +1248,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_price2TextBox
         '
-        Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True))
+        Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_price2TextBox.Location = New System.Drawing.Point(763, 100)
         Me.ItemC_price2TextBox.Name = "ItemC_price2TextBox"
         Me.ItemC_price2TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1256,7 +1256,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_price1TextBox
         '
-        Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True))
+        Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_price1TextBox.Location = New System.Drawing.Point(837, 100)
         Me.ItemC_price1TextBox.Name = "ItemC_price1TextBox"
         Me.ItemC_price1TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1265,7 +1265,7 @@ Partial Class OrdItemSubKit
         'ItemC_discontinuedCheckBox
         '
         Me.ItemC_discontinuedCheckBox.AutoSize = True
-        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True))
+        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_discontinuedCheckBox.UseVisualStyleBackColor = True
         Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(911, 100)
         Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
@@ -1275,7 +1275,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altqty4TextBox
         '
-        Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True))
+        Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty4TextBox.Location = New System.Drawing.Point(615, 122)
         Me.ItemC_altqty4TextBox.Name = "ItemC_altqty4TextBox"
         Me.ItemC_altqty4TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1283,7 +1283,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altqty3TextBox
         '
-        Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True))
+        Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altqty3TextBox.Location = New System.Drawing.Point(689, 122)
         Me.ItemC_altqty3TextBox.Name = "ItemC_altqty3TextBox"
         Me.ItemC_altqty3TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1291,7 +1291,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altprice4TextBox
         '
-        Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True))
+        Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altprice4TextBox.Location = New System.Drawing.Point(763, 122)
         Me.ItemC_altprice4TextBox.Name = "ItemC_altprice4TextBox"
         Me.ItemC_altprice4TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1299,7 +1299,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altprice3TextBox
         '
-        Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True))
+        Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altprice3TextBox.Location = New System.Drawing.Point(837, 122)
         Me.ItemC_altprice3TextBox.Name = "ItemC_altprice3TextBox"
         Me.ItemC_altprice3TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1307,7 +1307,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altprice2TextBox
         '
-        Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True))
+        Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altprice2TextBox.Location = New System.Drawing.Point(911, 122)
         Me.ItemC_altprice2TextBox.Name = "ItemC_altprice2TextBox"
         Me.ItemC_altprice2TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1315,7 +1315,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altprice1TextBox
         '
-        Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True))
+        Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altprice1TextBox.Location = New System.Drawing.Point(615, 144)
         Me.ItemC_altprice1TextBox.Name = "ItemC_altprice1TextBox"
         Me.ItemC_altprice1TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1323,7 +1323,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_price4TextBox
         '
-        Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True))
+        Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_price4TextBox.Location = New System.Drawing.Point(689, 144)
         Me.ItemC_price4TextBox.Name = "ItemC_price4TextBox"
         Me.ItemC_price4TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1331,7 +1331,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_qty2TextBox
         '
-        Me.ItemC_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True))
+        Me.ItemC_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty2TextBox.Location = New System.Drawing.Point(763, 144)
         Me.ItemC_qty2TextBox.Name = "ItemC_qty2TextBox"
         Me.ItemC_qty2TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1339,7 +1339,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_qty4TextBox
         '
-        Me.ItemC_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True))
+        Me.ItemC_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty4TextBox.Location = New System.Drawing.Point(837, 144)
         Me.ItemC_qty4TextBox.Name = "ItemC_qty4TextBox"
         Me.ItemC_qty4TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1347,7 +1347,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_qty3TextBox
         '
-        Me.ItemC_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True))
+        Me.ItemC_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty3TextBox.Location = New System.Drawing.Point(911, 144)
         Me.ItemC_qty3TextBox.Name = "ItemC_qty3TextBox"
         Me.ItemC_qty3TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1355,7 +1355,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_qty1TextBox
         '
-        Me.ItemC_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True))
+        Me.ItemC_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty1TextBox.Location = New System.Drawing.Point(615, 166)
         Me.ItemC_qty1TextBox.Name = "ItemC_qty1TextBox"
         Me.ItemC_qty1TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1363,7 +1363,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_costTextBox
         '
-        Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True))
+        Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_costTextBox.Location = New System.Drawing.Point(689, 166)
         Me.ItemC_costTextBox.Name = "ItemC_costTextBox"
         Me.ItemC_costTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1371,7 +1371,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_popcodeTextBox
         '
-        Me.ItemC_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True))
+        Me.ItemC_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_popcodeTextBox.Location = New System.Drawing.Point(763, 166)
         Me.ItemC_popcodeTextBox.Name = "ItemC_popcodeTextBox"
         Me.ItemC_popcodeTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1380,7 +1380,7 @@ Partial Class OrdItemSubKit
         'ItemC_taxableCheckBox
         '
         Me.ItemC_taxableCheckBox.AutoSize = True
-        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True))
+        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_taxableCheckBox.UseVisualStyleBackColor = True
         Me.ItemC_taxableCheckBox.Location = New System.Drawing.Point(837, 166)
         Me.ItemC_taxableCheckBox.Name = "ItemC_taxableCheckBox"
@@ -1390,7 +1390,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_classTextBox
         '
-        Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True))
+        Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_classTextBox.Location = New System.Drawing.Point(911, 166)
         Me.ItemC_classTextBox.Name = "ItemC_classTextBox"
         Me.ItemC_classTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1398,7 +1398,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_locationTextBox
         '
-        Me.ItemC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True))
+        Me.ItemC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_locationTextBox.Location = New System.Drawing.Point(615, 188)
         Me.ItemC_locationTextBox.Name = "ItemC_locationTextBox"
         Me.ItemC_locationTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1406,7 +1406,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_costshpTextBox
         '
-        Me.ItemC_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True))
+        Me.ItemC_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_costshpTextBox.Location = New System.Drawing.Point(689, 188)
         Me.ItemC_costshpTextBox.Name = "ItemC_costshpTextBox"
         Me.ItemC_costshpTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1414,7 +1414,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altvnd3TextBox
         '
-        Me.ItemC_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True))
+        Me.ItemC_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altvnd3TextBox.Location = New System.Drawing.Point(763, 188)
         Me.ItemC_altvnd3TextBox.Name = "ItemC_altvnd3TextBox"
         Me.ItemC_altvnd3TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1422,7 +1422,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altvnd2TextBox
         '
-        Me.ItemC_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True))
+        Me.ItemC_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altvnd2TextBox.Location = New System.Drawing.Point(837, 188)
         Me.ItemC_altvnd2TextBox.Name = "ItemC_altvnd2TextBox"
         Me.ItemC_altvnd2TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1430,7 +1430,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altvnd1TextBox
         '
-        Me.ItemC_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True))
+        Me.ItemC_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altvnd1TextBox.Location = New System.Drawing.Point(911, 188)
         Me.ItemC_altvnd1TextBox.Name = "ItemC_altvnd1TextBox"
         Me.ItemC_altvnd1TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1438,7 +1438,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_keyidTextBox
         '
-        Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True))
+        Me.ItemC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_keyidTextBox.Location = New System.Drawing.Point(615, 210)
         Me.ItemC_keyidTextBox.Name = "ItemC_keyidTextBox"
         Me.ItemC_keyidTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1446,7 +1446,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_wasteTextBox
         '
-        Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True))
+        Me.ItemC_wasteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_waste", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_wasteTextBox.Location = New System.Drawing.Point(689, 210)
         Me.ItemC_wasteTextBox.Name = "ItemC_wasteTextBox"
         Me.ItemC_wasteTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1454,7 +1454,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_frmtypeTextBox
         '
-        Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True))
+        Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_frmtypeTextBox.Location = New System.Drawing.Point(763, 210)
         Me.ItemC_frmtypeTextBox.Name = "ItemC_frmtypeTextBox"
         Me.ItemC_frmtypeTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1462,7 +1462,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_disc5TextBox
         '
-        Me.ItemC_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True))
+        Me.ItemC_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc5TextBox.Location = New System.Drawing.Point(837, 210)
         Me.ItemC_disc5TextBox.Name = "ItemC_disc5TextBox"
         Me.ItemC_disc5TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1470,7 +1470,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_disc4TextBox
         '
-        Me.ItemC_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True))
+        Me.ItemC_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc4TextBox.Location = New System.Drawing.Point(911, 210)
         Me.ItemC_disc4TextBox.Name = "ItemC_disc4TextBox"
         Me.ItemC_disc4TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1478,7 +1478,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_disc3TextBox
         '
-        Me.ItemC_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True))
+        Me.ItemC_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc3TextBox.Location = New System.Drawing.Point(615, 232)
         Me.ItemC_disc3TextBox.Name = "ItemC_disc3TextBox"
         Me.ItemC_disc3TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1486,7 +1486,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_disc2TextBox
         '
-        Me.ItemC_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True))
+        Me.ItemC_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc2TextBox.Location = New System.Drawing.Point(689, 232)
         Me.ItemC_disc2TextBox.Name = "ItemC_disc2TextBox"
         Me.ItemC_disc2TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1494,7 +1494,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_disc1TextBox
         '
-        Me.ItemC_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True))
+        Me.ItemC_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_disc1TextBox.Location = New System.Drawing.Point(763, 232)
         Me.ItemC_disc1TextBox.Name = "ItemC_disc1TextBox"
         Me.ItemC_disc1TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1502,7 +1502,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_qty5TextBox
         '
-        Me.ItemC_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True))
+        Me.ItemC_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_qty5TextBox.Location = New System.Drawing.Point(837, 232)
         Me.ItemC_qty5TextBox.Name = "ItemC_qty5TextBox"
         Me.ItemC_qty5TextBox.Size = New System.Drawing.Size(70, 21)
@@ -1510,7 +1510,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_mcrabbetTextBox
         '
-        Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True))
+        Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcrabbetTextBox.Location = New System.Drawing.Point(911, 232)
         Me.ItemC_mcrabbetTextBox.Name = "ItemC_mcrabbetTextBox"
         Me.ItemC_mcrabbetTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1518,7 +1518,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_mcheightTextBox
         '
-        Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True))
+        Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcheightTextBox.Location = New System.Drawing.Point(615, 254)
         Me.ItemC_mcheightTextBox.Name = "ItemC_mcheightTextBox"
         Me.ItemC_mcheightTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1526,7 +1526,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_mcwidthTextBox
         '
-        Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True))
+        Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_mcwidthTextBox.Location = New System.Drawing.Point(689, 254)
         Me.ItemC_mcwidthTextBox.Name = "ItemC_mcwidthTextBox"
         Me.ItemC_mcwidthTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1534,7 +1534,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_colorTextBox
         '
-        Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True))
+        Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_colorTextBox.Location = New System.Drawing.Point(763, 254)
         Me.ItemC_colorTextBox.Name = "ItemC_colorTextBox"
         Me.ItemC_colorTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1542,7 +1542,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_typeTextBox
         '
-        Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True))
+        Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_typeTextBox.Location = New System.Drawing.Point(837, 254)
         Me.ItemC_typeTextBox.Name = "ItemC_typeTextBox"
         Me.ItemC_typeTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1550,7 +1550,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_iwidthTextBox
         '
-        Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True))
+        Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_iwidthTextBox.Location = New System.Drawing.Point(911, 254)
         Me.ItemC_iwidthTextBox.Name = "ItemC_iwidthTextBox"
         Me.ItemC_iwidthTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1558,7 +1558,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_dteprcchgTextBox
         '
-        Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True))
+        Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dteprcchgTextBox.Location = New System.Drawing.Point(615, 276)
         Me.ItemC_dteprcchgTextBox.Name = "ItemC_dteprcchgTextBox"
         Me.ItemC_dteprcchgTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1566,7 +1566,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_altitemsTextBox
         '
-        Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True))
+        Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altitemsTextBox.Location = New System.Drawing.Point(689, 276)
         Me.ItemC_altitemsTextBox.Name = "ItemC_altitemsTextBox"
         Me.ItemC_altitemsTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1574,7 +1574,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_auxitemnoTextBox
         '
-        Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True))
+        Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_auxitemnoTextBox.Location = New System.Drawing.Point(763, 276)
         Me.ItemC_auxitemnoTextBox.Name = "ItemC_auxitemnoTextBox"
         Me.ItemC_auxitemnoTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1582,7 +1582,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_vpartnoTextBox
         '
-        Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True))
+        Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_vpartnoTextBox.Location = New System.Drawing.Point(837, 276)
         Me.ItemC_vpartnoTextBox.Name = "ItemC_vpartnoTextBox"
         Me.ItemC_vpartnoTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1590,7 +1590,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_catalogTextBox
         '
-        Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True))
+        Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_catalogTextBox.Location = New System.Drawing.Point(911, 276)
         Me.ItemC_catalogTextBox.Name = "ItemC_catalogTextBox"
         Me.ItemC_catalogTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1598,7 +1598,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_vendnoTextBox
         '
-        Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True))
+        Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_vendnoTextBox.Location = New System.Drawing.Point(615, 298)
         Me.ItemC_vendnoTextBox.Name = "ItemC_vendnoTextBox"
         Me.ItemC_vendnoTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1606,7 +1606,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_descripTextBox
         '
-        Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True))
+        Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_descripTextBox.Location = New System.Drawing.Point(689, 298)
         Me.ItemC_descripTextBox.Name = "ItemC_descripTextBox"
         Me.ItemC_descripTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1614,7 +1614,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_itemnoTextBox
         '
-        Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True))
+        Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_itemnoTextBox.Location = New System.Drawing.Point(763, 298)
         Me.ItemC_itemnoTextBox.Name = "ItemC_itemnoTextBox"
         Me.ItemC_itemnoTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1622,7 +1622,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_dteupdatedTextBox
         '
-        Me.ItemC_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True))
+        Me.ItemC_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dteupdatedTextBox.Location = New System.Drawing.Point(837, 298)
         Me.ItemC_dteupdatedTextBox.Name = "ItemC_dteupdatedTextBox"
         Me.ItemC_dteupdatedTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1630,7 +1630,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_dteaddedTextBox
         '
-        Me.ItemC_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True))
+        Me.ItemC_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_dteaddedTextBox.Location = New System.Drawing.Point(911, 298)
         Me.ItemC_dteaddedTextBox.Name = "ItemC_dteaddedTextBox"
         Me.ItemC_dteaddedTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1638,7 +1638,7 @@ Partial Class OrdItemSubKit
         '
         'ItemC_warehouseTextBox
         '
-        Me.ItemC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True))
+        Me.ItemC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_warehouseTextBox.Location = New System.Drawing.Point(615, 320)
         Me.ItemC_warehouseTextBox.Name = "ItemC_warehouseTextBox"
         Me.ItemC_warehouseTextBox.Size = New System.Drawing.Size(70, 21)
@@ -1647,7 +1647,7 @@ Partial Class OrdItemSubKit
         'ItemC_nonstockCheckBox
         '
         Me.ItemC_nonstockCheckBox.AutoSize = True
-        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True))
+        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_nonstockCheckBox.UseVisualStyleBackColor = True
         Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(689, 320)
         Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
@@ -1657,7 +1657,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_keyidTextBox
         '
-        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_keyid", True))
+        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(4, 372)
         Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
         Me.DetailC_keyidTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1665,7 +1665,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_invtkeyidTextBox
         '
-        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_invtkeyid", True))
+        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(80, 372)
         Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
         Me.DetailC_invtkeyidTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1673,7 +1673,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_invnoTextBox
         '
-        Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_invno", True))
+        Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(156, 372)
         Me.DetailC_invnoTextBox.Name = "DetailC_invnoTextBox"
         Me.DetailC_invnoTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1681,7 +1681,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_dteshipTextBox
         '
-        Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_dteship", True))
+        Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(232, 372)
         Me.DetailC_dteshipTextBox.Name = "DetailC_dteshipTextBox"
         Me.DetailC_dteshipTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1689,7 +1689,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aloc3TextBox
         '
-        Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aloc3", True))
+        Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(308, 372)
         Me.DetailC_aloc3TextBox.Name = "DetailC_aloc3TextBox"
         Me.DetailC_aloc3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1697,7 +1697,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_costTextBox
         '
-        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_cost", True))
+        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_costTextBox.Location = New System.Drawing.Point(384, 372)
         Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
         Me.DetailC_costTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1705,7 +1705,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_taxableTextBox
         '
-        Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_taxable", True))
+        Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(460, 372)
         Me.DetailC_taxableTextBox.Name = "DetailC_taxableTextBox"
         Me.DetailC_taxableTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1713,7 +1713,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_statcodeTextBox
         '
-        Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_statcode", True))
+        Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(536, 372)
         Me.DetailC_statcodeTextBox.Name = "DetailC_statcodeTextBox"
         Me.DetailC_statcodeTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1721,7 +1721,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_warehouseTextBox
         '
-        Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_warehouse", True))
+        Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(612, 372)
         Me.DetailC_warehouseTextBox.Name = "DetailC_warehouseTextBox"
         Me.DetailC_warehouseTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1729,7 +1729,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_itemnoTextBox
         '
-        Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_itemno", True))
+        Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(688, 372)
         Me.DetailC_itemnoTextBox.Name = "DetailC_itemnoTextBox"
         Me.DetailC_itemnoTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1737,7 +1737,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_descripTextBox
         '
-        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_descrip", True))
+        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_descripTextBox.Location = New System.Drawing.Point(764, 372)
         Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
         Me.DetailC_descripTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1745,7 +1745,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_qtyordTextBox
         '
-        Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_qtyord", True))
+        Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(840, 372)
         Me.DetailC_qtyordTextBox.Name = "DetailC_qtyordTextBox"
         Me.DetailC_qtyordTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1753,7 +1753,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_chopsizeTextBox
         '
-        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_chopsize", True))
+        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(916, 372)
         Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
         Me.DetailC_chopsizeTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1761,7 +1761,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_footage2TextBox
         '
-        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_footage2", True))
+        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(4, 396)
         Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
         Me.DetailC_footage2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1769,7 +1769,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_uomTextBox
         '
-        Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_uom", True))
+        Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_uomTextBox.Location = New System.Drawing.Point(80, 396)
         Me.DetailC_uomTextBox.Name = "DetailC_uomTextBox"
         Me.DetailC_uomTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1777,7 +1777,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_classTextBox
         '
-        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_class", True))
+        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_classTextBox.Location = New System.Drawing.Point(156, 396)
         Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
         Me.DetailC_classTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1785,7 +1785,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_typeTextBox
         '
-        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_type", True))
+        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typeTextBox.Location = New System.Drawing.Point(232, 396)
         Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
         Me.DetailC_typeTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1793,7 +1793,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_typesaleTextBox
         '
-        Me.DetailC_typesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_typesale", True))
+        Me.DetailC_typesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typesaleTextBox.Location = New System.Drawing.Point(308, 396)
         Me.DetailC_typesaleTextBox.Name = "DetailC_typesaleTextBox"
         Me.DetailC_typesaleTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1801,7 +1801,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_comt1TextBox
         '
-        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_comt1", True))
+        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(384, 396)
         Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
         Me.DetailC_comt1TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1809,7 +1809,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_shipfromTextBox
         '
-        Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_shipfrom", True))
+        Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_shipfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(460, 396)
         Me.DetailC_shipfromTextBox.Name = "DetailC_shipfromTextBox"
         Me.DetailC_shipfromTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1817,7 +1817,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_qtyshipTextBox
         '
-        Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_qtyship", True))
+        Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_qtyship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(536, 396)
         Me.DetailC_qtyshipTextBox.Name = "DetailC_qtyshipTextBox"
         Me.DetailC_qtyshipTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1825,7 +1825,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_qtybackTextBox
         '
-        Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_qtyback", True))
+        Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_qtyback", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(612, 396)
         Me.DetailC_qtybackTextBox.Name = "DetailC_qtybackTextBox"
         Me.DetailC_qtybackTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1833,7 +1833,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discid6TextBox
         '
-        Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid6", True))
+        Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(688, 396)
         Me.DetailC_discid6TextBox.Name = "DetailC_discid6TextBox"
         Me.DetailC_discid6TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1841,7 +1841,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aloc2TextBox
         '
-        Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aloc2", True))
+        Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(764, 396)
         Me.DetailC_aloc2TextBox.Name = "DetailC_aloc2TextBox"
         Me.DetailC_aloc2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1849,7 +1849,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_spare4TextBox
         '
-        Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_spare4", True))
+        Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_spare4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare4TextBox.Location = New System.Drawing.Point(840, 396)
         Me.DetailC_spare4TextBox.Name = "DetailC_spare4TextBox"
         Me.DetailC_spare4TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1857,7 +1857,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_spare3TextBox
         '
-        Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_spare3", True))
+        Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare3TextBox.Location = New System.Drawing.Point(916, 396)
         Me.DetailC_spare3TextBox.Name = "DetailC_spare3TextBox"
         Me.DetailC_spare3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1866,7 +1866,7 @@ Partial Class OrdItemSubKit
         'DetailC_spare2CheckBox
         '
         Me.DetailC_spare2CheckBox.AutoSize = True
-        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_spare2", True))
+        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_spare2CheckBox.UseVisualStyleBackColor = True
         Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(4, 420)
         Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
@@ -1876,7 +1876,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_spare1TextBox
         '
-        Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_spare1", True))
+        Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare1TextBox.Location = New System.Drawing.Point(80, 420)
         Me.DetailC_spare1TextBox.Name = "DetailC_spare1TextBox"
         Me.DetailC_spare1TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1885,7 +1885,7 @@ Partial Class OrdItemSubKit
         'DetailC_done2CheckBox
         '
         Me.DetailC_done2CheckBox.AutoSize = True
-        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_done2", True))
+        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_done2CheckBox.UseVisualStyleBackColor = True
         Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(156, 420)
         Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
@@ -1896,7 +1896,7 @@ Partial Class OrdItemSubKit
         'DetailC_discid5CheckBox
         '
         Me.DetailC_discid5CheckBox.AutoSize = True
-        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_discid5", True))
+        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_discid5CheckBox.UseVisualStyleBackColor = True
         Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(232, 420)
         Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
@@ -1906,7 +1906,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_altidTextBox
         '
-        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_altid", True))
+        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_altid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_altidTextBox.Location = New System.Drawing.Point(308, 420)
         Me.DetailC_altidTextBox.Name = "DetailC_altidTextBox"
         Me.DetailC_altidTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1914,7 +1914,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_addonTextBox
         '
-        Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_addon", True))
+        Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_addonTextBox.Location = New System.Drawing.Point(384, 420)
         Me.DetailC_addonTextBox.Name = "DetailC_addonTextBox"
         Me.DetailC_addonTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1923,7 +1923,7 @@ Partial Class OrdItemSubKit
         'DetailC_doneCheckBox
         '
         Me.DetailC_doneCheckBox.AutoSize = True
-        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_done", True))
+        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_doneCheckBox.UseVisualStyleBackColor = True
         Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(460, 420)
         Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
@@ -1933,7 +1933,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_itemkeyTextBox
         '
-        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_itemkey", True))
+        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_itemkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(536, 420)
         Me.DetailC_itemkeyTextBox.Name = "DetailC_itemkeyTextBox"
         Me.DetailC_itemkeyTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1941,7 +1941,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_sortkeyTextBox
         '
-        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_sortkey", True))
+        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_sortkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(612, 420)
         Me.DetailC_sortkeyTextBox.Name = "DetailC_sortkeyTextBox"
         Me.DetailC_sortkeyTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1950,7 +1950,7 @@ Partial Class OrdItemSubKit
         'DetailC_sortlockCheckBox
         '
         Me.DetailC_sortlockCheckBox.AutoSize = True
-        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_sortlock", True))
+        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_sortlockCheckBox.UseVisualStyleBackColor = True
         Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(688, 420)
         Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
@@ -1960,7 +1960,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discid4TextBox
         '
-        Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid4", True))
+        Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid4TextBox.Location = New System.Drawing.Point(764, 420)
         Me.DetailC_discid4TextBox.Name = "DetailC_discid4TextBox"
         Me.DetailC_discid4TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1968,7 +1968,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discid1TextBox
         '
-        Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid1", True))
+        Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid1TextBox.Location = New System.Drawing.Point(840, 420)
         Me.DetailC_discid1TextBox.Name = "DetailC_discid1TextBox"
         Me.DetailC_discid1TextBox.Size = New System.Drawing.Size(72, 21)
@@ -1977,7 +1977,7 @@ Partial Class OrdItemSubKit
         'DetailC_shipCheckBox
         '
         Me.DetailC_shipCheckBox.AutoSize = True
-        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_ship", True))
+        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_shipCheckBox.UseVisualStyleBackColor = True
         Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(916, 420)
         Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
@@ -1987,7 +1987,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_alocTextBox
         '
-        Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aloc", True))
+        Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_alocTextBox.Location = New System.Drawing.Point(4, 444)
         Me.DetailC_alocTextBox.Name = "DetailC_alocTextBox"
         Me.DetailC_alocTextBox.Size = New System.Drawing.Size(72, 21)
@@ -1995,7 +1995,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_shipnoTextBox
         '
-        Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_shipno", True))
+        Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_shipnoTextBox.Location = New System.Drawing.Point(80, 444)
         Me.DetailC_shipnoTextBox.Name = "DetailC_shipnoTextBox"
         Me.DetailC_shipnoTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2003,7 +2003,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_custnoTextBox
         '
-        Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_custno", True))
+        Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_custnoTextBox.Location = New System.Drawing.Point(156, 444)
         Me.DetailC_custnoTextBox.Name = "DetailC_custnoTextBox"
         Me.DetailC_custnoTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2011,7 +2011,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_dterequireTextBox
         '
-        Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_dterequire", True))
+        Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_dterequireTextBox.Location = New System.Drawing.Point(232, 444)
         Me.DetailC_dterequireTextBox.Name = "DetailC_dterequireTextBox"
         Me.DetailC_dterequireTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2019,7 +2019,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_cytaxTextBox
         '
-        Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_cytax", True))
+        Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_cytaxTextBox.Location = New System.Drawing.Point(308, 444)
         Me.DetailC_cytaxTextBox.Name = "DetailC_cytaxTextBox"
         Me.DetailC_cytaxTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2027,7 +2027,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_cttaxTextBox
         '
-        Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_cttax", True))
+        Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_cttaxTextBox.Location = New System.Drawing.Point(384, 444)
         Me.DetailC_cttaxTextBox.Name = "DetailC_cttaxTextBox"
         Me.DetailC_cttaxTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2035,7 +2035,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_sttaxTextBox
         '
-        Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_sttax", True))
+        Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sttaxTextBox.Location = New System.Drawing.Point(460, 444)
         Me.DetailC_sttaxTextBox.Name = "DetailC_sttaxTextBox"
         Me.DetailC_sttaxTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2043,7 +2043,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_typeorderTextBox
         '
-        Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_typeorder", True))
+        Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typeorderTextBox.Location = New System.Drawing.Point(536, 444)
         Me.DetailC_typeorderTextBox.Name = "DetailC_typeorderTextBox"
         Me.DetailC_typeorderTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2051,7 +2051,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discamtTextBox
         '
-        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discamt", True))
+        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(612, 444)
         Me.DetailC_discamtTextBox.Name = "DetailC_discamtTextBox"
         Me.DetailC_discamtTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2059,7 +2059,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discid2TextBox
         '
-        Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid2", True))
+        Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid2TextBox.Location = New System.Drawing.Point(688, 444)
         Me.DetailC_discid2TextBox.Name = "DetailC_discid2TextBox"
         Me.DetailC_discid2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2067,7 +2067,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discid3TextBox
         '
-        Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid3", True))
+        Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discid3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid3TextBox.Location = New System.Drawing.Point(764, 444)
         Me.DetailC_discid3TextBox.Name = "DetailC_discid3TextBox"
         Me.DetailC_discid3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2075,7 +2075,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_altqtyTextBox
         '
-        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_altqty", True))
+        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(840, 444)
         Me.DetailC_altqtyTextBox.Name = "DetailC_altqtyTextBox"
         Me.DetailC_altqtyTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2083,7 +2083,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_wholesaleTextBox
         '
-        Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_wholesale", True))
+        Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_wholesaleTextBox.Location = New System.Drawing.Point(916, 444)
         Me.DetailC_wholesaleTextBox.Name = "DetailC_wholesaleTextBox"
         Me.DetailC_wholesaleTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2091,7 +2091,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_usageTextBox
         '
-        Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_usage", True))
+        Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_usage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_usageTextBox.Location = New System.Drawing.Point(4, 468)
         Me.DetailC_usageTextBox.Name = "DetailC_usageTextBox"
         Me.DetailC_usageTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2099,7 +2099,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_totsaleTextBox
         '
-        Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_totsale", True))
+        Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_totsaleTextBox.Location = New System.Drawing.Point(80, 468)
         Me.DetailC_totsaleTextBox.Name = "DetailC_totsaleTextBox"
         Me.DetailC_totsaleTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2107,7 +2107,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_sltaxTextBox
         '
-        Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_sltax", True))
+        Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sltaxTextBox.Location = New System.Drawing.Point(156, 468)
         Me.DetailC_sltaxTextBox.Name = "DetailC_sltaxTextBox"
         Me.DetailC_sltaxTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2116,7 +2116,7 @@ Partial Class OrdItemSubKit
         'DetailC_salestaxCheckBox
         '
         Me.DetailC_salestaxCheckBox.AutoSize = True
-        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_salestax", True))
+        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_salestaxCheckBox.UseVisualStyleBackColor = True
         Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(232, 468)
         Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
@@ -2126,7 +2126,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_subtotalTextBox
         '
-        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_subtotal", True))
+        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(308, 468)
         Me.DetailC_subtotalTextBox.Name = "DetailC_subtotalTextBox"
         Me.DetailC_subtotalTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2134,7 +2134,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_totpriceTextBox
         '
-        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_totprice", True))
+        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(384, 468)
         Me.DetailC_totpriceTextBox.Name = "DetailC_totpriceTextBox"
         Me.DetailC_totpriceTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2142,7 +2142,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discTextBox
         '
-        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_disc", True))
+        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discTextBox.Location = New System.Drawing.Point(460, 468)
         Me.DetailC_discTextBox.Name = "DetailC_discTextBox"
         Me.DetailC_discTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2150,7 +2150,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_funitpriceTextBox
         '
-        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_funitprice", True))
+        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(536, 468)
         Me.DetailC_funitpriceTextBox.Name = "DetailC_funitpriceTextBox"
         Me.DetailC_funitpriceTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2158,7 +2158,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_runitpriceTextBox
         '
-        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_runitprice", True))
+        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(612, 468)
         Me.DetailC_runitpriceTextBox.Name = "DetailC_runitpriceTextBox"
         Me.DetailC_runitpriceTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2166,7 +2166,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_footageTextBox
         '
-        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_footage", True))
+        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_footageTextBox.Location = New System.Drawing.Point(688, 468)
         Me.DetailC_footageTextBox.Name = "DetailC_footageTextBox"
         Me.DetailC_footageTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2175,7 +2175,7 @@ Partial Class OrdItemSubKit
         'DetailC_outsidecutCheckBox
         '
         Me.DetailC_outsidecutCheckBox.AutoSize = True
-        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_outsidecut", True))
+        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_outsidecutCheckBox.UseVisualStyleBackColor = True
         Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(764, 468)
         Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
@@ -2185,7 +2185,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_right3TextBox
         '
-        Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_right3", True))
+        Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_right3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_right3TextBox.Location = New System.Drawing.Point(840, 468)
         Me.DetailC_right3TextBox.Name = "DetailC_right3TextBox"
         Me.DetailC_right3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2193,7 +2193,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_right2TextBox
         '
-        Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_right2", True))
+        Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_right2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_right2TextBox.Location = New System.Drawing.Point(916, 468)
         Me.DetailC_right2TextBox.Name = "DetailC_right2TextBox"
         Me.DetailC_right2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2201,7 +2201,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_right1TextBox
         '
-        Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_right1", True))
+        Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_right1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_right1TextBox.Location = New System.Drawing.Point(4, 492)
         Me.DetailC_right1TextBox.Name = "DetailC_right1TextBox"
         Me.DetailC_right1TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2209,7 +2209,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_left3TextBox
         '
-        Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_left3", True))
+        Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_left3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_left3TextBox.Location = New System.Drawing.Point(80, 492)
         Me.DetailC_left3TextBox.Name = "DetailC_left3TextBox"
         Me.DetailC_left3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2217,7 +2217,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_left2TextBox
         '
-        Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_left2", True))
+        Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_left2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_left2TextBox.Location = New System.Drawing.Point(156, 492)
         Me.DetailC_left2TextBox.Name = "DetailC_left2TextBox"
         Me.DetailC_left2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2225,7 +2225,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_left1TextBox
         '
-        Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_left1", True))
+        Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_left1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_left1TextBox.Location = New System.Drawing.Point(232, 492)
         Me.DetailC_left1TextBox.Name = "DetailC_left1TextBox"
         Me.DetailC_left1TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2233,7 +2233,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_discdepTextBox
         '
-        Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discdep", True))
+        Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_discdep", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discdepTextBox.Location = New System.Drawing.Point(308, 492)
         Me.DetailC_discdepTextBox.Name = "DetailC_discdepTextBox"
         Me.DetailC_discdepTextBox.Size = New System.Drawing.Size(72, 21)
@@ -2242,7 +2242,7 @@ Partial Class OrdItemSubKit
         'DetailC_discountonCheckBox
         '
         Me.DetailC_discountonCheckBox.AutoSize = True
-        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailKitBindingSource, "c_discounton", True))
+        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailKitBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, True))
         Me.DetailC_discountonCheckBox.UseVisualStyleBackColor = True
         Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(384, 492)
         Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
@@ -2252,7 +2252,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aqty5TextBox
         '
-        Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty5", True))
+        Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aqty5TextBox.Location = New System.Drawing.Point(460, 492)
         Me.DetailC_aqty5TextBox.Name = "DetailC_aqty5TextBox"
         Me.DetailC_aqty5TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2260,7 +2260,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aqty4TextBox
         '
-        Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty4", True))
+        Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aqty4TextBox.Location = New System.Drawing.Point(536, 492)
         Me.DetailC_aqty4TextBox.Name = "DetailC_aqty4TextBox"
         Me.DetailC_aqty4TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2268,7 +2268,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aqty3TextBox
         '
-        Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty3", True))
+        Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aqty3TextBox.Location = New System.Drawing.Point(612, 492)
         Me.DetailC_aqty3TextBox.Name = "DetailC_aqty3TextBox"
         Me.DetailC_aqty3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2276,7 +2276,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aqty2TextBox
         '
-        Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty2", True))
+        Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aqty2TextBox.Location = New System.Drawing.Point(688, 492)
         Me.DetailC_aqty2TextBox.Name = "DetailC_aqty2TextBox"
         Me.DetailC_aqty2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2284,7 +2284,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aqty1TextBox
         '
-        Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty1", True))
+        Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aqty1TextBox.Location = New System.Drawing.Point(764, 492)
         Me.DetailC_aqty1TextBox.Name = "DetailC_aqty1TextBox"
         Me.DetailC_aqty1TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2292,7 +2292,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aprice5TextBox
         '
-        Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice5", True))
+        Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aprice5TextBox.Location = New System.Drawing.Point(840, 492)
         Me.DetailC_aprice5TextBox.Name = "DetailC_aprice5TextBox"
         Me.DetailC_aprice5TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2300,7 +2300,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aprice4TextBox
         '
-        Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice4", True))
+        Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aprice4TextBox.Location = New System.Drawing.Point(916, 492)
         Me.DetailC_aprice4TextBox.Name = "DetailC_aprice4TextBox"
         Me.DetailC_aprice4TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2308,7 +2308,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aprice3TextBox
         '
-        Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice3", True))
+        Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aprice3TextBox.Location = New System.Drawing.Point(4, 516)
         Me.DetailC_aprice3TextBox.Name = "DetailC_aprice3TextBox"
         Me.DetailC_aprice3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2316,7 +2316,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aprice2TextBox
         '
-        Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice2", True))
+        Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aprice2TextBox.Location = New System.Drawing.Point(80, 516)
         Me.DetailC_aprice2TextBox.Name = "DetailC_aprice2TextBox"
         Me.DetailC_aprice2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2324,7 +2324,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_aprice1TextBox
         '
-        Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice1", True))
+        Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_aprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_aprice1TextBox.Location = New System.Drawing.Point(156, 516)
         Me.DetailC_aprice1TextBox.Name = "DetailC_aprice1TextBox"
         Me.DetailC_aprice1TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2332,7 +2332,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_comt3TextBox
         '
-        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_comt3", True))
+        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(232, 516)
         Me.DetailC_comt3TextBox.Name = "DetailC_comt3TextBox"
         Me.DetailC_comt3TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2340,7 +2340,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_comt2TextBox
         '
-        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_comt2", True))
+        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(308, 516)
         Me.DetailC_comt2TextBox.Name = "DetailC_comt2TextBox"
         Me.DetailC_comt2TextBox.Size = New System.Drawing.Size(72, 21)
@@ -2348,7 +2348,7 @@ Partial Class OrdItemSubKit
         '
         'DetailC_locationTextBox
         '
-        Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_location", True))
+        Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailKitBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_locationTextBox.Location = New System.Drawing.Point(384, 516)
         Me.DetailC_locationTextBox.Name = "DetailC_locationTextBox"
         Me.DetailC_locationTextBox.Size = New System.Drawing.Size(72, 21)
