@@ -115,7 +115,11 @@ Public NotInheritable Class Harness
                             ' Windows the action left showing (shown without ShowDialog) are closed for the next
                             ' test; hidden ones (the shared progress bar) are kept.
                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(vl_Before).ToArray()
-                                If f.Visible Then f.Close()
+                                If f Is DeclareSystemVar.v_WorkProGressBar Then
+                                    f.Hide()
+                                ElseIf f.Visible Then
+                                    f.Close()
+                                End If
                             Next
                             vl_Done.Set()
                         End Try
@@ -173,7 +177,7 @@ Public NotInheritable Class Harness
             Dim vl_Open As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
             If vp_Failure IsNot Nothing Then
                 For Each f As Form In vl_Open.Reverse()
-                    If Not vp_Closing.Contains(f) AndAlso f.IsHandleCreated Then
+                    If Not vp_Closing.Contains(f) AndAlso f.IsHandleCreated AndAlso f IsNot DeclareSystemVar.v_WorkProGressBar Then
                         vp_Closing.Add(f)
                         f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
                     End If
