@@ -988,7 +988,7 @@ Partial Class Warehouse
         '
         'C_spare8CheckBox
         '
-        Me.C_spare8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_spare8", True))
+        Me.C_spare8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_spare8", True))
         Me.C_spare8CheckBox.Location = New System.Drawing.Point(642, 560)
         Me.C_spare8CheckBox.Name = "C_spare8CheckBox"
         Me.C_spare8CheckBox.Size = New System.Drawing.Size(20, 24)
@@ -998,7 +998,7 @@ Partial Class Warehouse
         '
         'C_spare7CheckBox
         '
-        Me.C_spare7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_spare7", True))
+        Me.C_spare7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_spare7", True))
         Me.C_spare7CheckBox.Location = New System.Drawing.Point(588, 509)
         Me.C_spare7CheckBox.Name = "C_spare7CheckBox"
         Me.C_spare7CheckBox.Size = New System.Drawing.Size(119, 24)
@@ -1145,7 +1145,7 @@ Partial Class Warehouse
         Me.C_prtshiplabCheckBox.AutoSize = True
         Me.C_prtshiplabCheckBox.Checked = True
         Me.C_prtshiplabCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_prtshiplabCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_prtshiplab", True))
+        Me.C_prtshiplabCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_prtshiplab", True))
         Me.C_prtshiplabCheckBox.Location = New System.Drawing.Point(394, 124)
         Me.C_prtshiplabCheckBox.Name = "C_prtshiplabCheckBox"
         Me.C_prtshiplabCheckBox.Size = New System.Drawing.Size(125, 17)
@@ -1573,7 +1573,7 @@ Partial Class Warehouse
         Me.C_prtchoplabCheckBox.AutoSize = True
         Me.C_prtchoplabCheckBox.Checked = True
         Me.C_prtchoplabCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_prtchoplabCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_prtchoplab", True))
+        Me.C_prtchoplabCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_prtchoplab", True))
         Me.C_prtchoplabCheckBox.Location = New System.Drawing.Point(394, 145)
         Me.C_prtchoplabCheckBox.Name = "C_prtchoplabCheckBox"
         Me.C_prtchoplabCheckBox.Size = New System.Drawing.Size(109, 17)
@@ -1586,7 +1586,7 @@ Partial Class Warehouse
         Me.C_defrouteCheckBox.AutoSize = True
         Me.C_defrouteCheckBox.Checked = True
         Me.C_defrouteCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_defrouteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_defroute", True))
+        Me.C_defrouteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_defroute", True))
         Me.C_defrouteCheckBox.Location = New System.Drawing.Point(394, 166)
         Me.C_defrouteCheckBox.Name = "C_defrouteCheckBox"
         Me.C_defrouteCheckBox.Size = New System.Drawing.Size(134, 17)
@@ -1599,7 +1599,7 @@ Partial Class Warehouse
         Me.C_sortlocCheckBox.AutoSize = True
         Me.C_sortlocCheckBox.Checked = True
         Me.C_sortlocCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_sortlocCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_sortloc", True))
+        Me.C_sortlocCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_sortloc", True))
         Me.C_sortlocCheckBox.Location = New System.Drawing.Point(394, 187)
         Me.C_sortlocCheckBox.Name = "C_sortlocCheckBox"
         Me.C_sortlocCheckBox.Size = New System.Drawing.Size(116, 17)
@@ -1612,7 +1612,7 @@ Partial Class Warehouse
         Me.C_addcustCheckBox.AutoSize = True
         Me.C_addcustCheckBox.Checked = True
         Me.C_addcustCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_addcustCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_addcust", True))
+        Me.C_addcustCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_addcust", True))
         Me.C_addcustCheckBox.Location = New System.Drawing.Point(394, 288)
         Me.C_addcustCheckBox.Name = "C_addcustCheckBox"
         Me.C_addcustCheckBox.Size = New System.Drawing.Size(125, 17)
@@ -1625,7 +1625,7 @@ Partial Class Warehouse
         Me.C_addvendCheckBox.AutoSize = True
         Me.C_addvendCheckBox.Checked = True
         Me.C_addvendCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_addvendCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_addvend", True))
+        Me.C_addvendCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_addvend", True))
         Me.C_addvendCheckBox.Location = New System.Drawing.Point(394, 308)
         Me.C_addvendCheckBox.Name = "C_addvendCheckBox"
         Me.C_addvendCheckBox.Size = New System.Drawing.Size(115, 17)
@@ -1638,7 +1638,7 @@ Partial Class Warehouse
         Me.C_hotnotesCheckBox.AutoSize = True
         Me.C_hotnotesCheckBox.Checked = True
         Me.C_hotnotesCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_hotnotesCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_hotnotes", True))
+        Me.C_hotnotesCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_hotnotes", True))
         Me.C_hotnotesCheckBox.Location = New System.Drawing.Point(394, 227)
         Me.C_hotnotesCheckBox.Name = "C_hotnotesCheckBox"
         Me.C_hotnotesCheckBox.Size = New System.Drawing.Size(107, 17)
@@ -1651,7 +1651,7 @@ Partial Class Warehouse
         Me.C_locfor5CheckBox.AutoSize = True
         Me.C_locfor5CheckBox.Checked = True
         Me.C_locfor5CheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_locfor5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_locfor5", True))
+        Me.C_locfor5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_locfor5", True))
         Me.C_locfor5CheckBox.Location = New System.Drawing.Point(394, 207)
         Me.C_locfor5CheckBox.Name = "C_locfor5CheckBox"
         Me.C_locfor5CheckBox.Size = New System.Drawing.Size(120, 17)
@@ -1664,7 +1664,7 @@ Partial Class Warehouse
         Me.C_hidecardCheckBox.AutoSize = True
         Me.C_hidecardCheckBox.Checked = True
         Me.C_hidecardCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_hidecardCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_hidecard", True))
+        Me.C_hidecardCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_hidecard", True))
         Me.C_hidecardCheckBox.Location = New System.Drawing.Point(394, 248)
         Me.C_hidecardCheckBox.Name = "C_hidecardCheckBox"
         Me.C_hidecardCheckBox.Size = New System.Drawing.Size(131, 17)
@@ -1677,7 +1677,7 @@ Partial Class Warehouse
         Me.C_bestdiscCheckBox.AutoSize = True
         Me.C_bestdiscCheckBox.Checked = True
         Me.C_bestdiscCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_bestdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_bestdisc", True))
+        Me.C_bestdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_bestdisc", True))
         Me.C_bestdiscCheckBox.Location = New System.Drawing.Point(394, 268)
         Me.C_bestdiscCheckBox.Name = "C_bestdiscCheckBox"
         Me.C_bestdiscCheckBox.Size = New System.Drawing.Size(120, 17)
@@ -1835,7 +1835,7 @@ Partial Class Warehouse
         '
         'C_woextraCheckBox
         '
-        Me.C_woextraCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_woextra", True))
+        Me.C_woextraCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_woextra", True))
         Me.C_woextraCheckBox.Location = New System.Drawing.Point(614, 399)
         Me.C_woextraCheckBox.Name = "C_woextraCheckBox"
         Me.C_woextraCheckBox.Size = New System.Drawing.Size(16, 24)
@@ -1865,7 +1865,7 @@ Partial Class Warehouse
         '
         'C_kitextraCheckBox
         '
-        Me.C_kitextraCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_kitextra", True))
+        Me.C_kitextraCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_kitextra", True))
         Me.C_kitextraCheckBox.Location = New System.Drawing.Point(614, 488)
         Me.C_kitextraCheckBox.Name = "C_kitextraCheckBox"
         Me.C_kitextraCheckBox.Size = New System.Drawing.Size(16, 24)
@@ -2000,7 +2000,7 @@ Partial Class Warehouse
         '
         Me.C_holdsysCheckBox.Checked = True
         Me.C_holdsysCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_holdsysCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_holdsys", True))
+        Me.C_holdsysCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_holdsys", True))
         Me.C_holdsysCheckBox.Location = New System.Drawing.Point(394, 104)
         Me.C_holdsysCheckBox.Name = "C_holdsysCheckBox"
         Me.C_holdsysCheckBox.Size = New System.Drawing.Size(125, 17)
@@ -2010,7 +2010,7 @@ Partial Class Warehouse
         '
         'C_isthist1CheckBox
         '
-        Me.C_isthist1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_isthist1", True))
+        Me.C_isthist1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_isthist1", True))
         Me.C_isthist1CheckBox.Location = New System.Drawing.Point(735, 506)
         Me.C_isthist1CheckBox.Name = "C_isthist1CheckBox"
         Me.C_isthist1CheckBox.Size = New System.Drawing.Size(137, 17)
@@ -2023,7 +2023,7 @@ Partial Class Warehouse
         '
         Me.C_activeCheckBox.Checked = True
         Me.C_activeCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.WarehouseBindingSource, "c_active", True))
+        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.WarehouseBindingSource, "c_active", True))
         Me.C_activeCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.C_activeCheckBox.Location = New System.Drawing.Point(719, 51)
         Me.C_activeCheckBox.Name = "C_activeCheckBox"

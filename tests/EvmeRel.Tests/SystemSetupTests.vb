@@ -29,12 +29,12 @@ Public Class SystemSetupTests
     End Function
 
     ''' <summary>
-    ''' Closes Warehouse Setup without validating: under Mono the bound boxes refuse validation (and
-    ''' so cancel Close), and the last-close-date box, which has the focus, shows its note on each try.
+    ''' Closes Warehouse Setup without the checks of the box that has the focus: under Mono the
+    ''' last-close-date note or the id check shows on the way out and cancels Close.
     ''' </summary>
     Private Shared Sub CloseWarehouse(ByVal f As Warehouse)
         f.C_lstcldateDateTimePicker.CausesValidation = False
-        AddHandler f.FormClosing, Sub(s, e) e.Cancel = False
+        f.C_sysidTextBox.CausesValidation = False
         f.Close()
     End Sub
 
@@ -47,11 +47,17 @@ Public Class SystemSetupTests
     Public Sub WarehouseSettingIsChangedAndSaved()
         TestDatabase.Fresh()
         Session.LogOn()
+        Dim ds As New SystemDataSet
+        Call New WarehouseTableAdapter().FillBySysID(ds.Warehouse, "001")
+        Dim vl_AddCust As Boolean = ds.Warehouse(0).c_addcust
         Harness.OnForm(Of Warehouse)(Sub(f)
+                                         Assert.Equal("Main Warehouse", Trim(f.C_companyTextBox.Text))
                                          f.CmdEdit.PerformClick()
                                          f.C_companyTextBox.Text = "Main Warehouse East"
                                          ' as the box's validation does when the user leaves it
                                          f.C_companyTextBox.DataBindings("Text").WriteValue()
+                                         ClickCheck(f.C_addcustCheckBox)
+                                         f.C_addcustCheckBox.DataBindings("Checked").WriteValue()
                                          f.CmdApply.PerformClick()
                                          f.CmdSaveAll.PerformClick()
                                          CloseWarehouse(f)
@@ -61,9 +67,9 @@ Public Class SystemSetupTests
         Harness.Run(Sub() OpenModal(New Warehouse))
         Assert.Contains(Harness.Messages, Function(m) m.StartsWith("You should make sure each user performs a Logoff"))
 
-        Dim ds As New SystemDataSet
         Call New WarehouseTableAdapter().FillBySysID(ds.Warehouse, "001")
         Assert.Equal("Main Warehouse East", Trim(ds.Warehouse(0).c_company))
+        Assert.Equal(Not vl_AddCust, ds.Warehouse(0).c_addcust)
         Assert.Equal("United States", Trim(ds.Warehouse(0).c_country))
     End Sub
 
