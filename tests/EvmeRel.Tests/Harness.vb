@@ -155,6 +155,9 @@ Public NotInheritable Class Harness
         Dim vl_Work As New BlockingCollection(Of Action)
         vp_Work = vl_Work
         vp_UiThread = New Thread(Sub()
+                                     ' An exception that leaves an event handler fails the test, where Mono
+                                     ' would otherwise end the application and close every window.
+                                     AddHandler Application.ThreadException, Sub(s, e) If vp_Failure Is Nothing Then vp_Failure = "Unhandled: " & e.Exception.ToString()
                                      For Each w As Action In vl_Work.GetConsumingEnumerable()
                                          w()
                                      Next
