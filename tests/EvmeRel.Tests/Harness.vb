@@ -115,7 +115,11 @@ Public NotInheritable Class Harness
                             ' Windows the action left showing (shown without ShowDialog) are closed for the next
                             ' test; hidden ones (the shared progress bar) are kept.
                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(vl_Before).ToArray()
-                                If f.Visible Then f.Close()
+                                If f Is DeclareSystemVar.v_WorkProGressBar Then
+                                    f.Hide()
+                                ElseIf f.Visible Then
+                                    f.Close()
+                                End If
                             Next
                             vl_Done.Set()
                         End Try
@@ -151,6 +155,9 @@ Public NotInheritable Class Harness
         Dim vl_Work As New BlockingCollection(Of Action)
         vp_Work = vl_Work
         vp_UiThread = New Thread(Sub()
+                                     ' An exception that leaves an event handler fails the test, where Mono
+                                     ' would otherwise end the application and close every window.
+                                     AddHandler Application.ThreadException, Sub(s, e) If vp_Failure Is Nothing Then vp_Failure = "Unhandled: " & e.Exception.ToString()
                                      For Each w As Action In vl_Work.GetConsumingEnumerable()
                                          w()
                                      Next
@@ -173,7 +180,7 @@ Public NotInheritable Class Harness
             Dim vl_Open As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
             If vp_Failure IsNot Nothing Then
                 For Each f As Form In vl_Open.Reverse()
-                    If Not vp_Closing.Contains(f) AndAlso f.IsHandleCreated Then
+                    If Not vp_Closing.Contains(f) AndAlso f.IsHandleCreated AndAlso f IsNot DeclareSystemVar.v_WorkProGressBar Then
                         vp_Closing.Add(f)
                         f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
                     End If
@@ -188,7 +195,7 @@ Public NotInheritable Class Harness
             SyncLock vp_Answers
                 If vp_Answers.Count > 0 Then vl_Next = vp_Answers.Peek().Key
             End SyncLock
-            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
+            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso Not vp_Ignored.Contains(x.GetType()) AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
             If vl_Top Is Nothing OrElse vp_Seen.Contains(vl_Top) Then Exit Sub
             ' An ignored dialog on top keeps the windows under it waiting (they are disabled meanwhile).
             If vp_Ignored.Contains(vl_Top.GetType()) Then Exit Sub
