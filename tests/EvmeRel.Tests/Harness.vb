@@ -195,7 +195,7 @@ Public NotInheritable Class Harness
             SyncLock vp_Answers
                 If vp_Answers.Count > 0 Then vl_Next = vp_Answers.Peek().Key
             End SyncLock
-            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso Not vp_Ignored.Contains(x.GetType()) AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
+            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
             If vl_Top Is Nothing OrElse vp_Seen.Contains(vl_Top) Then Exit Sub
             ' An ignored dialog on top keeps the windows under it waiting (they are disabled meanwhile).
             If vp_Ignored.Contains(vl_Top.GetType()) Then Exit Sub
