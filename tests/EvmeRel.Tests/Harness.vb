@@ -23,6 +23,7 @@ Public NotInheritable Class Harness
     Private Shared ReadOnly vp_Closing As New List(Of Form)
     Private Shared vp_Deadline As Date
     Private Shared vp_Failure As String
+    Private Shared vp_CloseAll As Boolean
     Private Shared ReadOnly vp_Ignored As New List(Of Type)
 
     ''' <summary>Texts of the message boxes shown during the last Run, in order.</summary>
@@ -66,6 +67,15 @@ Public NotInheritable Class Harness
     ''' </summary>
     Public Shared Sub Ignore(Of T As Form)()
         vp_Ignored.Add(GetType(T))
+    End Sub
+
+    ''' <summary>
+    ''' Until the next Run ends, every window no answer is queued for is closed as a user leaving
+    ''' it would: a message box by its Cancel, No or OK button, any other window (modal or not) by
+    ''' its close box. Windows records each.
+    ''' </summary>
+    Public Shared Sub CloseEverything()
+        vp_CloseAll = True
     End Sub
 
     ''' <summary>Clicks the button whose caption (without its '&amp;') is buttonText.</summary>
@@ -112,6 +122,7 @@ Public NotInheritable Class Harness
                         Finally
                             vl_Timer.Stop()
                             vl_Timer.Dispose()
+                            vp_CloseAll = False
                             ' Windows the action left showing (shown without ShowDialog) are closed for the next
                             ' test; hidden ones (the shared progress bar) are kept.
                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(vl_Before).ToArray()
@@ -195,7 +206,7 @@ Public NotInheritable Class Harness
             SyncLock vp_Answers
                 If vp_Answers.Count > 0 Then vl_Next = vp_Answers.Peek().Key
             End SyncLock
-            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
+            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x)) OrElse (vp_CloseAll AndAlso x IsNot DeclareSystemVar.v_WorkProGressBar)))
             If vl_Top Is Nothing OrElse vp_Seen.Contains(vl_Top) Then Exit Sub
             ' An ignored dialog on top keeps the windows under it waiting (they are disabled meanwhile).
             If vp_Ignored.Contains(vl_Top.GetType()) Then Exit Sub
@@ -207,6 +218,7 @@ Public NotInheritable Class Harness
             SyncLock vp_Answers
                 If vp_Answers.Count > 0 Then vl_Answer = vp_Answers.Dequeue().Value
             End SyncLock
+            If vl_Answer Is Nothing AndAlso vp_CloseAll Then vl_Answer = AddressOf CloseWindow
             If vl_Answer Is Nothing Then
                 vp_Failure = "No answer queued for window '" & vl_Top.Text & "'" & If(vl_Text Is Nothing, "", ": " & vl_Text)
                 Exit Sub
@@ -230,6 +242,20 @@ Public NotInheritable Class Harness
         If vl_Field Is Nothing Then Return f.Text
         Return CStr(vl_Field.GetValue(f))
     End Function
+
+    Private Shared Sub CloseWindow(ByVal f As Form)
+        If MessageText(f) Is Nothing Then
+            f.Close()
+            Exit Sub
+        End If
+        For Each vl_Caption As String In {"Cancel", "No", "OK"}
+            Dim vl_Button As Button = FindButton(f, vl_Caption)
+            If vl_Button IsNot Nothing Then
+                vl_Button.PerformClick()
+                Exit Sub
+            End If
+        Next
+    End Sub
 
     Private Shared Function FindButton(ByVal parent As Control, ByVal buttonText As String) As Button
         For Each c As Control In parent.Controls

@@ -4,11 +4,11 @@ Imports EvmeRel
 Public Class StartTests
 
     ''' <summary>A user's click on a check box: it toggles, then raises Click.</summary>
-    Private Shared Sub ClickCheck(ByVal box As CheckBox)
+    Friend Shared Sub ClickCheck(ByVal box As CheckBox)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
     End Sub
 
-    Private Shared Sub ContinueTrial(ByVal withEula As Boolean)
+    Friend Shared Sub ContinueTrial(ByVal withEula As Boolean)
         Harness.OnForm(Of SysStartUp)(Sub(f)
                                           Harness.WaitUntil(Function() f.CmdContinue.Enabled)
                                           Assert.Equal("14", Trim(f.m_DaysLeft.Text))
@@ -22,7 +22,7 @@ Public Class StartTests
         End If
     End Sub
 
-    Private Shared Sub LogOn(ByVal password As String)
+    Friend Shared Sub LogOn(ByVal password As String)
         Harness.OnForm(Of SysLogon)(Sub(f)
                                         f.C_usernameTextBox.Text = "Administrator"
                                         f.C_passwordTextBox.Text = password
