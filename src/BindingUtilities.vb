@@ -2,25 +2,51 @@
 ''' Lets a screen laid out for Windows keep its data bindings working under Mono, where the program
 ''' runs here. The screens fill a new row by writing the bound boxes and then call the
 ''' BindingSource's EndEdit, which on Windows pulls every box into the row; Mono's EndEdit pulls
-''' nothing, and it cannot show a Boolean column through a check box's CheckState. So each binding
-''' writes its box into the row as soon as the box changes, and a CheckState binding becomes a
-''' Checked binding. A check box shows an empty (new) row as ticked, so the Unchecked the screens
-''' write first on a new row is a change and reaches the row.
+''' nothing, so each binding writes its box into the row as soon as the box changes. Mono also
+''' cannot turn a Boolean column into a check box's CheckState or back, so those bindings convert
+''' as Windows does (an empty column shows as Indeterminate, so the Unchecked the screens write
+''' first on a new row is a change and reaches the row). A box emptied on its way to a new value
+''' leaves a number or date column empty (DBNull), as Windows does, instead of failing.
 ''' </summary>
 Module BindingUtilities
 
     Sub p_BindOnChange(ByVal cParent As Control)
         For Each cControl As Control In cParent.Controls
             For Each cBinding As Binding In cControl.DataBindings.Cast(Of Binding)().ToArray()
+                cBinding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
                 If cBinding.PropertyName = "CheckState" Then
-                    cControl.DataBindings.Remove(cBinding)
-                    cControl.DataBindings.Add(New Binding("Checked", cBinding.DataSource, cBinding.BindingMemberInfo.BindingMember, True, DataSourceUpdateMode.OnPropertyChanged, True))
+                    AddHandler cBinding.Format, AddressOf p_BooleanToCheckState
+                    AddHandler cBinding.Parse, AddressOf p_CheckStateToBoolean
                 Else
-                    cBinding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                    AddHandler cBinding.Parse, AddressOf p_BlankIsNull
                 End If
             Next
             p_BindOnChange(cControl)
         Next
+    End Sub
+
+    Private Sub p_BooleanToCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsDBNull(e.Value) OrElse e.Value Is Nothing Then
+            e.Value = CheckState.Indeterminate
+        ElseIf TypeOf e.Value Is Boolean Then
+            e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+        End If
+    End Sub
+
+    Private Sub p_CheckStateToBoolean(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is CheckState Then
+            If e.Value = CheckState.Indeterminate Then
+                e.Value = DBNull.Value
+            Else
+                e.Value = (e.Value = CheckState.Checked)
+            End If
+        End If
+    End Sub
+
+    Private Sub p_BlankIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso e.DesiredType IsNot GetType(String) AndAlso Trim(e.Value) = "" Then
+            e.Value = DBNull.Value
+        End If
     End Sub
 
 End Module
