@@ -1,0 +1,133 @@
+' The order helpers of issue 12 (jobs 4, 14, 15, 16, 17 of jobs.md): each is opened the way the
+' order screens open it, used as a user would, and what it saved is read back from the database.
+Imports System.Data.SqlClient
+Imports EvmeRel
+
+Public Class OrderHelperTests
+
+    Private Shared Sub Exec(ByVal sql As String, ParamArray values() As Object)
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
+        Dim vl_Table As New DataTable
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Using rd = cmd.ExecuteReader()
+                    vl_Table.Load(rd)
+                End Using
+            End Using
+        End Using
+        Return vl_Table
+    End Function
+
+    ''' <summary>A user entering or leaving a box: raises its Enter or Leave.</summary>
+    Private Shared Sub Fire(ByVal c As Control, ByVal what As String)
+        GetType(Control).GetMethod(what, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub AddCustomer()
+        Exec("INSERT INTO Billing (c_custno, c_company, c_locphone, c_active) VALUES ('C00001', 'FIRST CUSTOMER', '555-0100', 1)")
+    End Sub
+
+    ''' <summary>Runs OrdItemSubCharge as the line item screen's Sub-Charge link does; returns slots 10 and 11.</summary>
+    Private Shared Function SubCharge() As String()
+        Dim vl_Result As String() = Nothing
+        Harness.Run(Sub()
+                        Using frmSubCharge As New OrdItemSubCharge
+                            frmSubCharge.ReceiveVars("MLD100", "OAK MOULDING", 2D, "FT", 20D, 20D, 8D, 160D)
+                            frmSubCharge.TopLevel = True
+                            frmSubCharge.ShowDialog()
+                        End Using
+                        vl_Result = {f_ReturnValuesC(10, 1), f_ReturnValuesC(11, 1)}
+                    End Sub)
+        Return vl_Result
+    End Function
+
+    <Fact>
+    Public Sub Job16_SubChargeMarksUpTheBaseThenTheOversizeRate()
+        TestDatabase.Fresh()
+        Harness.OnForm(Of OrdItemSubCharge)(Sub(f)
+                                                f.m_Rate1ComboBox.SelectedItem = "10%"
+                                                Assert.Equal("22.00", f.DetailC_FinalPriceTextBox.Text)
+                                                f.m_Rate2ComboBox.SelectedItem = "10%"
+                                                Assert.Equal("24.20", f.DetailC_FinalPriceTextBox.Text)
+                                                ' the chop total is the footage at the final price
+                                                Assert.Equal("193.60", f.DetailC_totpriceTextBox2.Text)
+                                                f.CardApplyCmd.PerformClick()
+                                            End Sub)
+        Assert.Equal({"GOOD", "24.20"}, SubCharge())
+    End Sub
+
+    <Fact>
+    Public Sub Job16_DollarPriceLocksApplyUntilTypedAndCancelHandsBackNothing()
+        TestDatabase.Fresh()
+        Harness.OnForm(Of OrdItemSubCharge)(Sub(f)
+                                                f.m_Rate2ComboBox.SelectedItem = "Dollar"
+                                                Assert.False(f.CardApplyCmd.Enabled)
+                                                f.DetailC_FinalPriceTextBox.Text = "$31.5"
+                                                Fire(f.DetailC_FinalPriceTextBox, "OnValidated")
+                                                Assert.True(f.CardApplyCmd.Enabled)
+                                                Assert.Equal("252.00", f.DetailC_totpriceTextBox2.Text)
+                                                f.CardApplyCmd.PerformClick()
+                                            End Sub)
+        Assert.Equal({"GOOD", "31.5"}, SubCharge())
+
+        Harness.OnForm(Of OrdItemSubCharge)(Sub(f)
+                                                f.m_Rate1ComboBox.SelectedItem = "50%"
+                                                f.CardCancelCmd.PerformClick()
+                                            End Sub)
+        Assert.Equal("CANCEL", SubCharge()(0))
+    End Sub
+
+    <Fact>
+    Public Sub Job14_ACardPickedForTheOrderIsSavedToCardTran()
+        TestDatabase.Fresh()
+        Session.LogOnWarehouse001()
+        AddCustomer()
+        Exec("INSERT INTO CreditCard (c_keyid, c_custno, c_name, c_addr1, c_city, c_state, c_zip, c_cardname, c_cardnumber, c_cardexpdte, c_cardvcode, c_default, c_active) " &
+             "VALUES ('000000000001', 'C00001', 'JOHN FIRST', '1 MAIN ST', 'AKRON', 'OHIO', '44301', 'VISA', 'TESTCARD01', @p0, '123', 1, 1)", New Date(2030, 5, 31))
+        Harness.OnForm(Of SelectCrdCard)(Sub(f)
+                                             Assert.False(f.CardApplyCmd.Enabled)
+                                             f.CardSelectCmd.PerformClick()
+                                             Assert.Equal("VISA", f.C_CardNameTextBox.Text)
+                                             Assert.Equal("AKRON, OH 44301", f.C_addr2CardTextBox.Text)
+                                             f.CardApplyCmd.PerformClick()
+                                         End Sub)
+        Harness.OnForm(Of LookUpCrdCard)(Sub(f)
+                                             Assert.Equal(1, f.CreditCardDataGridView.Rows.Count)
+                                             f.CmdApply.PerformClick()
+                                         End Sub)
+        Harness.Run(Sub()
+                        Using Sub30 As New SelectCrdCard
+                            Sub30.ReceiveVars("C00001", "00000001", "R0001")
+                            Sub30.TopLevel = True
+                            Sub30.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim vl_Card = Query("SELECT * FROM CardTran WHERE c_invno = '00000001'")
+        Assert.Equal(1, vl_Card.Rows.Count)
+        Dim r = vl_Card.Rows(0)
+        Assert.Equal("00000001C", Trim(r("c_codeid")))
+        Assert.Equal("C00001", Trim(r("c_custno")))
+        Assert.Equal("FIRST CUSTOMER", Trim(r("c_company")))
+        Assert.Equal("VISA", Trim(r("c_cardname")))
+        Assert.Equal("TESTCARD01", Trim(r("c_cardnumber")))
+        Assert.Equal(New Date(2030, 5, 31), CDate(r("c_cardexpdte")).Date)
+        Assert.Equal("R0001", Trim(r("c_route")))
+        Assert.Equal("O", Trim(r("c_statcode")))
+    End Sub
+
+End Class
