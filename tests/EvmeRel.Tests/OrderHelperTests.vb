@@ -130,4 +130,76 @@ Public Class OrderHelperTests
         Assert.Equal("O", Trim(r("c_statcode")))
     End Sub
 
+
+    ''' <summary>A stock mat in warehouse 001 and the sale types line items offer (SelOptions "03").</summary>
+    Private Shared Sub AddKitData()
+        Exec("INSERT INTO Inventory (c_keyid, c_itemno, c_descrip, c_warehouse, c_active, c_type, c_class, c_uom, c_price1, c_price2, c_price3, c_price4, c_price5, c_cost, c_costshp, c_onhand, c_aloc, c_onorder, " &
+             "c_nonstock, c_altdisc1, c_altdisc2, c_altdisc3, c_altdisc4, c_pointlock, c_taxable, c_website, c_discontinued, c_spare3) " &
+             "VALUES ('001MAT100', 'MAT100', 'WHITE MAT', '001', 1, 'Mats', 'Stock', 'EA', 2.50, 2.50, 2.50, 2.50, 2.50, 1.00, 0, 10, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0)")
+        Dim n As Integer = 0
+        For Each t In {"Chop", "Length", "Join", "Box", "Split Box", "Units", "Square"}
+            n += 1
+            Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES (@p0, '03', @p1, @p2, '2', 1)", "00000" & n, "00" & n, t)
+        Next
+    End Sub
+
+    ''' <summary>Opens OrdItemSubKit as the order screens do for a Custom Frame line; returns slot 20 (the kit total).</summary>
+    Private Shared Function Kit() As String
+        Dim vl_Total As String = Nothing
+        Harness.Run(Sub()
+                        Using frm3 As New OrdItemSubKit()
+                            frm3.ReceiveVars("FRAME1", "CUSTOM FRAME", "00000001", "C00001", "S00001", "001")
+                            frm3.TopLevel = True : frm3.ShowDialog()
+                        End Using
+                        vl_Total = f_ReturnValuesC(20, 1)
+                    End Sub, 60)
+        Return vl_Total
+    End Function
+
+    <Fact>
+    Public Sub Job17_AKitComponentAddedThroughLineItemEntryIsSavedToDetailKit()
+        TestDatabase.Fresh()
+        Session.LogOnWarehouse001()
+        AddKitData()
+        Harness.OnForm(Of OrdItemSubKit)(Sub(f)
+                                             Harness.WaitUntil(Function() f.CmdAddItem.Enabled, 20)
+                                             f.CmdAddItem.PerformClick()
+                                             f.m_TypeIDFilter.Text = "MAT100"
+                                             Assert.Equal(1, f.SubInvtListDataGridView.Rows.Count)
+                                             ' End in the item list picks the current item
+                                             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SubInvtListDataGridView, {New KeyEventArgs(Keys.End)})
+                                             Assert.Equal("MAT100", f.ItemC_itemnoTextBox.Text)
+                                             Assert.Equal("10.00", f.m_AvailableTextBox.Text)
+                                             f.m_GetNewItemPanelCmdApply.PerformClick()
+                                             Assert.Equal("5.00", f.m_TotSaleTextBox.Text)
+                                             f.CmdSaveAll.PerformClick()
+                                         End Sub)
+        Harness.OnForm(Of OrdLineItems)(Sub(f)
+                                            Harness.WaitUntil(Function() f.DetailC_keyidTextBox.Text <> "")
+                                            Assert.Equal("00000001A001", f.DetailC_keyidTextBox.Text)
+                                            Fire(f.DetailC_typesaleComboBox, "OnLeave")
+                                            f.DetailC_qtyordTextBox.Text = "2.00"
+                                            Fire(f.DetailC_qtyordTextBox, "OnLeave")
+                                            Fire(f.DetailC_comt1TextBox, "OnEnter")
+                                            Assert.Equal("5.00", f.DetailC_subtotalTextBox.Text)
+                                            f.CmdApply.PerformClick()
+                                        End Sub)
+        ' the sale type's price goes through the discount step (OrderUpdates "Discounts")
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Answer("Yes")
+        Assert.Equal("5.00", Kit())
+        Assert.Contains(Harness.Messages, Function(m) m.StartsWith("This action will update all changed records"))
+
+        Dim vl_Kit = Query("SELECT * FROM DetailKit WHERE c_invno = '00000001'")
+        Assert.Equal(1, vl_Kit.Rows.Count)
+        Dim r = vl_Kit.Rows(0)
+        Assert.Equal("00000001A001", Trim(r("c_keyid")))
+        Assert.Equal("MAT100", Trim(r("c_itemno")))
+        Assert.Equal("FRAME1", Trim(r("c_itemkey")))
+        Assert.Equal("001MAT100", Trim(r("c_invtkeyid")))
+        Assert.Equal("C00001", Trim(r("c_custno")))
+        Assert.Equal(2D, CDec(r("c_qtyord")))
+        Assert.Equal(5D, CDec(r("c_subtotal")))
+    End Sub
+
 End Class
