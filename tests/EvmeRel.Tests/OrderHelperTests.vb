@@ -202,4 +202,77 @@ Public Class OrderHelperTests
         Assert.Equal(5D, CDec(r("c_subtotal")))
     End Sub
 
+
+    ''' <summary>Opens SetShipTo as the order screen's ship-to links do; returns slots 10 to 14.</summary>
+    Private Shared Function ShipTo(ByVal mode As Boolean) As String()
+        Dim vl_Result As String() = Nothing
+        Harness.Run(Sub()
+                        Using F_SettingsShipTo As New SetShipTo
+                            F_SettingsShipTo.ReceiveVars("00000001", mode, "S")
+                            F_SettingsShipTo.TopLevel = True
+                            F_SettingsShipTo.ShowDialog()
+                        End Using
+                        vl_Result = {f_ReturnValuesC(10, 1), f_ReturnValuesC(11, 1), f_ReturnValuesC(12, 1), f_ReturnValuesC(13, 1), f_ReturnValuesC(14, 1)}
+                    End Sub)
+        Return vl_Result
+    End Function
+
+    <Fact>
+    Public Sub Job15_AOneOffShipToIsSavedToPoShipToAndRemovedAgain()
+        TestDatabase.Fresh()
+        Session.LogOnWarehouse001()
+        Harness.OnForm(Of SetShipTo)(Sub(f)
+                                         Assert.False(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr1TextBox.Text = "ACME GALLERY"
+                                         f.ShipToC_addr2TextBox.Text = "12 SIDE ST"
+                                         Assert.False(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr3TextBox.Text = "AKRON, OH 44301"
+                                         Assert.True(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr4TextBox.Text = "DOCK 2"
+                                         f.ShipToCmdApply.PerformClick()
+                                     End Sub)
+        Assert.Equal({"A", "ACME GALLERY", "12 SIDE ST", "AKRON, OH 44301", "DOCK 2"}, ShipTo(True))
+        Dim vl_Addr = Query("SELECT * FROM poShipTo WHERE c_ponum = '00000001'")
+        Assert.Equal(1, vl_Addr.Rows.Count)
+        Assert.Equal("ACME GALLERY", Trim(vl_Addr.Rows(0)("c_addr1")))
+        Assert.Equal("AKRON, OH 44301", Trim(vl_Addr.Rows(0)("c_addr3")))
+        Assert.Equal("O", Trim(vl_Addr.Rows(0)("c_statcode")))
+        Assert.Equal("S", Trim(vl_Addr.Rows(0)("c_typeorder")))
+
+        ' opened again, the order's address is shown for editing
+        Harness.OnForm(Of SetShipTo)(Sub(f)
+                                         Assert.Equal("ACME GALLERY", f.ShipToC_addr1TextBox.Text)
+                                         f.ShipToC_addr1TextBox.Text = "ACME FRAMES"
+                                         f.ShipToCmdApply.PerformClick()
+                                     End Sub)
+        Assert.Equal("A", ShipTo(True)(0))
+        Assert.Equal("ACME FRAMES", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
+
+        ' the delete link (mode False) marks it deleted without showing it
+        Assert.Equal("D", ShipTo(False)(0))
+        Assert.Equal("D", Trim(Query("SELECT c_statcode FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Job15_AnEmptyNameOffersTBDAndAnEmptyStreetIsRefused()
+        TestDatabase.Fresh()
+        Session.LogOnWarehouse001()
+        Harness.OnForm(Of SetShipTo)(Sub(f)
+                                         f.ShipToC_addr1TextBox.Text = "ACME GALLERY"
+                                         Fire(f.ShipToC_addr2TextBox, "OnValidated")
+                                         Assert.False(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr1TextBox.Text = ""
+                                         Fire(f.ShipToC_addr1TextBox, "OnValidated")
+                                         Assert.Equal("TBD...", f.ShipToC_addr1TextBox.Text)
+                                         Assert.True(f.ShipToCmdApply.Enabled)
+                                         f.ShipToCmdApply.PerformClick()
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Assert.Equal({"A", "TBD...", "TBD", "", ""}, ShipTo(True))
+        Assert.Equal("Invalid Entry - You must enter at least one character for Street Address and City/State/Zip fields for a proper Address...", Harness.Messages(0))
+        Assert.Equal("Is this a TBD (To-Be-Determined)?", Harness.Messages(1))
+        Assert.Equal("TBD...", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
+    End Sub
+
 End Class
