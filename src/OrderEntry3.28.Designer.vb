@@ -62,14 +62,19 @@ Partial Class OrderEntry3
         Dim C_dtedueTextBoxLabel As System.Windows.Forms.Label
         Dim C_userctTextBoxLabel As System.Windows.Forms.Label
         Dim C_orderfromTextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_itemnoTextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_descripTextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_typesaleComboBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_uomTextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_qtyordTextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_comt1TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_comt2TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_comt3TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_warehouseTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_invnoTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_keyidTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_shipnoTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_custnoTextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_descripTextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_itemnoTextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_typesaleComboBoxLabel As System.Windows.Forms.Label
         Dim DetailC_aprice3TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_aprice2TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_aprice1TextBoxLabel As System.Windows.Forms.Label
@@ -81,14 +86,6 @@ Partial Class OrderEntry3
         Dim DetailC_aqty1TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_aqty5TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_discdepTextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_uomTextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_qtyordTextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_right1TextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_left3TextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_left2TextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_left1TextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_right3TextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_right2TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_chopsizeTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_runitpriceTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_funitpriceTextBoxLabel As System.Windows.Forms.Label
@@ -97,9 +94,6 @@ Partial Class OrderEntry3
         Dim DetailC_subtotalTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_sltaxTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_totsaleTextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_comt3TextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_comt2TextBoxLabel As System.Windows.Forms.Label
-        Dim DetailC_comt1TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_invtkeyidTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_shipfromTextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_qtyshipTextBoxLabel As System.Windows.Forms.Label
@@ -138,6 +132,12 @@ Partial Class OrderEntry3
         Dim DetailC_spare1TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_spare4TextBoxLabel As System.Windows.Forms.Label
         Dim DetailC_spare3TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_right1TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_left3TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_left2TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_left1TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_right3TextBoxLabel As System.Windows.Forms.Label
+        Dim DetailC_right2TextBoxLabel As System.Windows.Forms.Label
         Dim m_CutLeft3Label As System.Windows.Forms.Label
         Dim m_CutLeft2Label As System.Windows.Forms.Label
         Dim m_CutLeft1Label As System.Windows.Forms.Label
@@ -945,14 +945,19 @@ Partial Class OrderEntry3
         C_dtedueTextBoxLabel = New System.Windows.Forms.Label()
         C_userctTextBoxLabel = New System.Windows.Forms.Label()
         C_orderfromTextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_itemnoTextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_descripTextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_typesaleComboBoxLabel = New System.Windows.Forms.Label()
+        DetailC_uomTextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_qtyordTextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_comt1TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_comt2TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_comt3TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_warehouseTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_invnoTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_keyidTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_shipnoTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_custnoTextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_descripTextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_itemnoTextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_typesaleComboBoxLabel = New System.Windows.Forms.Label()
         DetailC_aprice3TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_aprice2TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_aprice1TextBoxLabel = New System.Windows.Forms.Label()
@@ -964,14 +969,6 @@ Partial Class OrderEntry3
         DetailC_aqty1TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_aqty5TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_discdepTextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_uomTextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_qtyordTextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_right1TextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_left3TextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_left2TextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_left1TextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_right3TextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_right2TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_chopsizeTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_runitpriceTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_funitpriceTextBoxLabel = New System.Windows.Forms.Label()
@@ -980,9 +977,6 @@ Partial Class OrderEntry3
         DetailC_subtotalTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_sltaxTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_totsaleTextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_comt3TextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_comt2TextBoxLabel = New System.Windows.Forms.Label()
-        DetailC_comt1TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_invtkeyidTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_shipfromTextBoxLabel = New System.Windows.Forms.Label()
         DetailC_qtyshipTextBoxLabel = New System.Windows.Forms.Label()
@@ -1021,6 +1015,12 @@ Partial Class OrderEntry3
         DetailC_spare1TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_spare4TextBoxLabel = New System.Windows.Forms.Label()
         DetailC_spare3TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_right1TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_left3TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_left2TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_left1TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_right3TextBoxLabel = New System.Windows.Forms.Label()
+        DetailC_right2TextBoxLabel = New System.Windows.Forms.Label()
         m_CutLeft3Label = New System.Windows.Forms.Label()
         m_CutLeft2Label = New System.Windows.Forms.Label()
         m_CutLeft1Label = New System.Windows.Forms.Label()
@@ -3193,142 +3193,10 @@ Partial Class OrderEntry3
         Me.DetailsDataGridView.Size = New System.Drawing.Size(962, 150)
         Me.DetailsDataGridView.TabIndex = 65
         '
-        'DetailC_warehouseTextBoxLabel
-        '
-        DetailC_warehouseTextBoxLabel.AutoSize = True
-        DetailC_warehouseTextBoxLabel.Location = New System.Drawing.Point(6, 165)
-        DetailC_warehouseTextBoxLabel.Name = "DetailC_warehouseTextBoxLabel"
-        DetailC_warehouseTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_warehouseTextBoxLabel.Text = "Whse"
-        '
-        'DetailC_warehouseTextBox
-        '
-        Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(98, 162)
-        Me.DetailC_warehouseTextBox.Name = "DetailC_warehouseTextBox"
-        Me.DetailC_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_warehouseTextBox.TabIndex = 66
-        '
-        'DetailC_invnoTextBoxLabel
-        '
-        DetailC_invnoTextBoxLabel.AutoSize = True
-        DetailC_invnoTextBoxLabel.Location = New System.Drawing.Point(238, 165)
-        DetailC_invnoTextBoxLabel.Name = "DetailC_invnoTextBoxLabel"
-        DetailC_invnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_invnoTextBoxLabel.Text = "Order No"
-        '
-        'DetailC_invnoTextBox
-        '
-        Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(330, 162)
-        Me.DetailC_invnoTextBox.Name = "DetailC_invnoTextBox"
-        Me.DetailC_invnoTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_invnoTextBox.TabIndex = 67
-        '
-        'DetailC_keyidTextBoxLabel
-        '
-        DetailC_keyidTextBoxLabel.AutoSize = True
-        DetailC_keyidTextBoxLabel.Location = New System.Drawing.Point(470, 165)
-        DetailC_keyidTextBoxLabel.Name = "DetailC_keyidTextBoxLabel"
-        DetailC_keyidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_keyidTextBoxLabel.Text = "Key"
-        '
-        'DetailC_keyidTextBox
-        '
-        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(562, 162)
-        Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
-        Me.DetailC_keyidTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_keyidTextBox.TabIndex = 68
-        '
-        'DetailC_shipnoTextBoxLabel
-        '
-        DetailC_shipnoTextBoxLabel.AutoSize = True
-        DetailC_shipnoTextBoxLabel.Location = New System.Drawing.Point(702, 165)
-        DetailC_shipnoTextBoxLabel.Name = "DetailC_shipnoTextBoxLabel"
-        DetailC_shipnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_shipnoTextBoxLabel.Text = "Ship No"
-        '
-        'DetailC_shipnoTextBox
-        '
-        Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_shipnoTextBox.Location = New System.Drawing.Point(794, 162)
-        Me.DetailC_shipnoTextBox.Name = "DetailC_shipnoTextBox"
-        Me.DetailC_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_shipnoTextBox.TabIndex = 69
-        '
-        'DetailC_custnoTextBoxLabel
-        '
-        DetailC_custnoTextBoxLabel.AutoSize = True
-        DetailC_custnoTextBoxLabel.Location = New System.Drawing.Point(6, 191)
-        DetailC_custnoTextBoxLabel.Name = "DetailC_custnoTextBoxLabel"
-        DetailC_custnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_custnoTextBoxLabel.Text = "Cust No"
-        '
-        'DetailC_custnoTextBox
-        '
-        Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_custnoTextBox.Location = New System.Drawing.Point(98, 188)
-        Me.DetailC_custnoTextBox.Name = "DetailC_custnoTextBox"
-        Me.DetailC_custnoTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_custnoTextBox.TabIndex = 70
-        '
-        'ItemDeleteCmd
-        '
-        Me.ItemDeleteCmd.Location = New System.Drawing.Point(238, 188)
-        Me.ItemDeleteCmd.Name = "ItemDeleteCmd"
-        Me.ItemDeleteCmd.Size = New System.Drawing.Size(224, 22)
-        Me.ItemDeleteCmd.TabIndex = 71
-        Me.ItemDeleteCmd.Text = "Delete Item"
-        Me.ItemDeleteCmd.UseVisualStyleBackColor = True
-        '
-        'ItemCancelCmd
-        '
-        Me.ItemCancelCmd.Location = New System.Drawing.Point(470, 188)
-        Me.ItemCancelCmd.Name = "ItemCancelCmd"
-        Me.ItemCancelCmd.Size = New System.Drawing.Size(224, 22)
-        Me.ItemCancelCmd.TabIndex = 72
-        Me.ItemCancelCmd.Text = "Cancel Item"
-        Me.ItemCancelCmd.UseVisualStyleBackColor = True
-        '
-        'ItemApplyCmd
-        '
-        Me.ItemApplyCmd.Location = New System.Drawing.Point(702, 188)
-        Me.ItemApplyCmd.Name = "ItemApplyCmd"
-        Me.ItemApplyCmd.Size = New System.Drawing.Size(224, 22)
-        Me.ItemApplyCmd.TabIndex = 73
-        Me.ItemApplyCmd.Text = "Apply Item"
-        Me.ItemApplyCmd.UseVisualStyleBackColor = True
-        '
-        'ItemAddCmd
-        '
-        Me.ItemAddCmd.Location = New System.Drawing.Point(6, 214)
-        Me.ItemAddCmd.Name = "ItemAddCmd"
-        Me.ItemAddCmd.Size = New System.Drawing.Size(224, 22)
-        Me.ItemAddCmd.TabIndex = 74
-        Me.ItemAddCmd.Text = "Add Item"
-        Me.ItemAddCmd.UseVisualStyleBackColor = True
-        '
-        'DetailC_descripTextBoxLabel
-        '
-        DetailC_descripTextBoxLabel.AutoSize = True
-        DetailC_descripTextBoxLabel.Location = New System.Drawing.Point(238, 217)
-        DetailC_descripTextBoxLabel.Name = "DetailC_descripTextBoxLabel"
-        DetailC_descripTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_descripTextBoxLabel.Text = "Description"
-        '
-        'DetailC_descripTextBox
-        '
-        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_descripTextBox.Location = New System.Drawing.Point(330, 214)
-        Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
-        Me.DetailC_descripTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_descripTextBox.TabIndex = 75
-        '
         'DetailC_itemnoTextBoxLabel
         '
         DetailC_itemnoTextBoxLabel.AutoSize = True
-        DetailC_itemnoTextBoxLabel.Location = New System.Drawing.Point(470, 217)
+        DetailC_itemnoTextBoxLabel.Location = New System.Drawing.Point(6, 165)
         DetailC_itemnoTextBoxLabel.Name = "DetailC_itemnoTextBoxLabel"
         DetailC_itemnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_itemnoTextBoxLabel.Text = "Item No"
@@ -3337,15 +3205,31 @@ Partial Class OrderEntry3
         '
         Me.DetailC_itemnoTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(562, 214)
+        Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(98, 162)
         Me.DetailC_itemnoTextBox.Name = "DetailC_itemnoTextBox"
         Me.DetailC_itemnoTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_itemnoTextBox.TabIndex = 76
+        Me.DetailC_itemnoTextBox.TabIndex = 66
+        '
+        'DetailC_descripTextBoxLabel
+        '
+        DetailC_descripTextBoxLabel.AutoSize = True
+        DetailC_descripTextBoxLabel.Location = New System.Drawing.Point(238, 165)
+        DetailC_descripTextBoxLabel.Name = "DetailC_descripTextBoxLabel"
+        DetailC_descripTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_descripTextBoxLabel.Text = "Description"
+        '
+        'DetailC_descripTextBox
+        '
+        Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_descripTextBox.Location = New System.Drawing.Point(330, 162)
+        Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
+        Me.DetailC_descripTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_descripTextBox.TabIndex = 67
         '
         'DetailC_typesaleComboBoxLabel
         '
         DetailC_typesaleComboBoxLabel.AutoSize = True
-        DetailC_typesaleComboBoxLabel.Location = New System.Drawing.Point(702, 217)
+        DetailC_typesaleComboBoxLabel.Location = New System.Drawing.Point(470, 165)
         DetailC_typesaleComboBoxLabel.Name = "DetailC_typesaleComboBoxLabel"
         DetailC_typesaleComboBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_typesaleComboBoxLabel.Text = "Type Sale"
@@ -3357,202 +3241,15 @@ Partial Class OrderEntry3
         Me.DetailC_typesaleComboBox.ValueMember = "c_selname"
         Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_typesaleComboBox.Location = New System.Drawing.Point(794, 214)
+        Me.DetailC_typesaleComboBox.Location = New System.Drawing.Point(562, 162)
         Me.DetailC_typesaleComboBox.Name = "DetailC_typesaleComboBox"
         Me.DetailC_typesaleComboBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_typesaleComboBox.TabIndex = 77
-        '
-        'DetailC_aprice3TextBoxLabel
-        '
-        DetailC_aprice3TextBoxLabel.AutoSize = True
-        DetailC_aprice3TextBoxLabel.Location = New System.Drawing.Point(6, 243)
-        DetailC_aprice3TextBoxLabel.Name = "DetailC_aprice3TextBoxLabel"
-        DetailC_aprice3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aprice3TextBoxLabel.Text = "Aprice3"
-        '
-        'DetailC_aprice3TextBox
-        '
-        Me.DetailC_aprice3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice3TextBox.Location = New System.Drawing.Point(98, 240)
-        Me.DetailC_aprice3TextBox.Name = "DetailC_aprice3TextBox"
-        Me.DetailC_aprice3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aprice3TextBox.TabIndex = 78
-        '
-        'DetailC_aprice2TextBoxLabel
-        '
-        DetailC_aprice2TextBoxLabel.AutoSize = True
-        DetailC_aprice2TextBoxLabel.Location = New System.Drawing.Point(238, 243)
-        DetailC_aprice2TextBoxLabel.Name = "DetailC_aprice2TextBoxLabel"
-        DetailC_aprice2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aprice2TextBoxLabel.Text = "Aprice2"
-        '
-        'DetailC_aprice2TextBox
-        '
-        Me.DetailC_aprice2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice2TextBox.Location = New System.Drawing.Point(330, 240)
-        Me.DetailC_aprice2TextBox.Name = "DetailC_aprice2TextBox"
-        Me.DetailC_aprice2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aprice2TextBox.TabIndex = 79
-        '
-        'DetailC_aprice1TextBoxLabel
-        '
-        DetailC_aprice1TextBoxLabel.AutoSize = True
-        DetailC_aprice1TextBoxLabel.Location = New System.Drawing.Point(470, 243)
-        DetailC_aprice1TextBoxLabel.Name = "DetailC_aprice1TextBoxLabel"
-        DetailC_aprice1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aprice1TextBoxLabel.Text = "Aprice1"
-        '
-        'DetailC_aprice1TextBox
-        '
-        Me.DetailC_aprice1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice1TextBox.Location = New System.Drawing.Point(562, 240)
-        Me.DetailC_aprice1TextBox.Name = "DetailC_aprice1TextBox"
-        Me.DetailC_aprice1TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aprice1TextBox.TabIndex = 80
-        '
-        'DetailC_aprice5TextBoxLabel
-        '
-        DetailC_aprice5TextBoxLabel.AutoSize = True
-        DetailC_aprice5TextBoxLabel.Location = New System.Drawing.Point(702, 243)
-        DetailC_aprice5TextBoxLabel.Name = "DetailC_aprice5TextBoxLabel"
-        DetailC_aprice5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aprice5TextBoxLabel.Text = "Aprice5"
-        '
-        'DetailC_aprice5TextBox
-        '
-        Me.DetailC_aprice5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice5TextBox.Location = New System.Drawing.Point(794, 240)
-        Me.DetailC_aprice5TextBox.Name = "DetailC_aprice5TextBox"
-        Me.DetailC_aprice5TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aprice5TextBox.TabIndex = 81
-        '
-        'DetailC_aprice4TextBoxLabel
-        '
-        DetailC_aprice4TextBoxLabel.AutoSize = True
-        DetailC_aprice4TextBoxLabel.Location = New System.Drawing.Point(6, 269)
-        DetailC_aprice4TextBoxLabel.Name = "DetailC_aprice4TextBoxLabel"
-        DetailC_aprice4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aprice4TextBoxLabel.Text = "Aprice4"
-        '
-        'DetailC_aprice4TextBox
-        '
-        Me.DetailC_aprice4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice4TextBox.Location = New System.Drawing.Point(98, 266)
-        Me.DetailC_aprice4TextBox.Name = "DetailC_aprice4TextBox"
-        Me.DetailC_aprice4TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aprice4TextBox.TabIndex = 82
-        '
-        'DetailC_aqty4TextBoxLabel
-        '
-        DetailC_aqty4TextBoxLabel.AutoSize = True
-        DetailC_aqty4TextBoxLabel.Location = New System.Drawing.Point(238, 269)
-        DetailC_aqty4TextBoxLabel.Name = "DetailC_aqty4TextBoxLabel"
-        DetailC_aqty4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aqty4TextBoxLabel.Text = "Aqty4"
-        '
-        'DetailC_aqty4TextBox
-        '
-        Me.DetailC_aqty4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty4TextBox.Location = New System.Drawing.Point(330, 266)
-        Me.DetailC_aqty4TextBox.Name = "DetailC_aqty4TextBox"
-        Me.DetailC_aqty4TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aqty4TextBox.TabIndex = 83
-        '
-        'DetailC_aqty3TextBoxLabel
-        '
-        DetailC_aqty3TextBoxLabel.AutoSize = True
-        DetailC_aqty3TextBoxLabel.Location = New System.Drawing.Point(470, 269)
-        DetailC_aqty3TextBoxLabel.Name = "DetailC_aqty3TextBoxLabel"
-        DetailC_aqty3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aqty3TextBoxLabel.Text = "Aqty3"
-        '
-        'DetailC_aqty3TextBox
-        '
-        Me.DetailC_aqty3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty3TextBox.Location = New System.Drawing.Point(562, 266)
-        Me.DetailC_aqty3TextBox.Name = "DetailC_aqty3TextBox"
-        Me.DetailC_aqty3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aqty3TextBox.TabIndex = 84
-        '
-        'DetailC_aqty2TextBoxLabel
-        '
-        DetailC_aqty2TextBoxLabel.AutoSize = True
-        DetailC_aqty2TextBoxLabel.Location = New System.Drawing.Point(702, 269)
-        DetailC_aqty2TextBoxLabel.Name = "DetailC_aqty2TextBoxLabel"
-        DetailC_aqty2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aqty2TextBoxLabel.Text = "Aqty2"
-        '
-        'DetailC_aqty2TextBox
-        '
-        Me.DetailC_aqty2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty2TextBox.Location = New System.Drawing.Point(794, 266)
-        Me.DetailC_aqty2TextBox.Name = "DetailC_aqty2TextBox"
-        Me.DetailC_aqty2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aqty2TextBox.TabIndex = 85
-        '
-        'DetailC_aqty1TextBoxLabel
-        '
-        DetailC_aqty1TextBoxLabel.AutoSize = True
-        DetailC_aqty1TextBoxLabel.Location = New System.Drawing.Point(6, 295)
-        DetailC_aqty1TextBoxLabel.Name = "DetailC_aqty1TextBoxLabel"
-        DetailC_aqty1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aqty1TextBoxLabel.Text = "Aqty1"
-        '
-        'DetailC_aqty1TextBox
-        '
-        Me.DetailC_aqty1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty1TextBox.Location = New System.Drawing.Point(98, 292)
-        Me.DetailC_aqty1TextBox.Name = "DetailC_aqty1TextBox"
-        Me.DetailC_aqty1TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aqty1TextBox.TabIndex = 86
-        '
-        'DetailC_aqty5TextBoxLabel
-        '
-        DetailC_aqty5TextBoxLabel.AutoSize = True
-        DetailC_aqty5TextBoxLabel.Location = New System.Drawing.Point(238, 295)
-        DetailC_aqty5TextBoxLabel.Name = "DetailC_aqty5TextBoxLabel"
-        DetailC_aqty5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aqty5TextBoxLabel.Text = "Aqty5"
-        '
-        'DetailC_aqty5TextBox
-        '
-        Me.DetailC_aqty5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty5TextBox.Location = New System.Drawing.Point(330, 292)
-        Me.DetailC_aqty5TextBox.Name = "DetailC_aqty5TextBox"
-        Me.DetailC_aqty5TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aqty5TextBox.TabIndex = 87
-        '
-        'DetailC_discdepTextBoxLabel
-        '
-        DetailC_discdepTextBoxLabel.AutoSize = True
-        DetailC_discdepTextBoxLabel.Location = New System.Drawing.Point(470, 295)
-        DetailC_discdepTextBoxLabel.Name = "DetailC_discdepTextBoxLabel"
-        DetailC_discdepTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discdepTextBoxLabel.Text = "Discdep"
-        '
-        'DetailC_discdepTextBox
-        '
-        Me.DetailC_discdepTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discdep", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discdepTextBox.Location = New System.Drawing.Point(562, 292)
-        Me.DetailC_discdepTextBox.Name = "DetailC_discdepTextBox"
-        Me.DetailC_discdepTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discdepTextBox.TabIndex = 88
+        Me.DetailC_typesaleComboBox.TabIndex = 68
         '
         'DetailC_uomTextBoxLabel
         '
         DetailC_uomTextBoxLabel.AutoSize = True
-        DetailC_uomTextBoxLabel.Location = New System.Drawing.Point(702, 295)
+        DetailC_uomTextBoxLabel.Location = New System.Drawing.Point(702, 165)
         DetailC_uomTextBoxLabel.Name = "DetailC_uomTextBoxLabel"
         DetailC_uomTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_uomTextBoxLabel.Text = "U/M"
@@ -3560,15 +3257,15 @@ Partial Class OrderEntry3
         'DetailC_uomTextBox
         '
         Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_uomTextBox.Location = New System.Drawing.Point(794, 292)
+        Me.DetailC_uomTextBox.Location = New System.Drawing.Point(794, 162)
         Me.DetailC_uomTextBox.Name = "DetailC_uomTextBox"
         Me.DetailC_uomTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_uomTextBox.TabIndex = 89
+        Me.DetailC_uomTextBox.TabIndex = 69
         '
         'DetailC_qtyordTextBoxLabel
         '
         DetailC_qtyordTextBoxLabel.AutoSize = True
-        DetailC_qtyordTextBoxLabel.Location = New System.Drawing.Point(6, 321)
+        DetailC_qtyordTextBoxLabel.Location = New System.Drawing.Point(6, 191)
         DetailC_qtyordTextBoxLabel.Name = "DetailC_qtyordTextBoxLabel"
         DetailC_qtyordTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_qtyordTextBoxLabel.Text = "Qty Ord"
@@ -3577,15 +3274,1276 @@ Partial Class OrderEntry3
         '
         Me.DetailC_qtyordTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(98, 318)
+        Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(98, 188)
         Me.DetailC_qtyordTextBox.Name = "DetailC_qtyordTextBox"
         Me.DetailC_qtyordTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_qtyordTextBox.TabIndex = 90
+        Me.DetailC_qtyordTextBox.TabIndex = 70
+        '
+        'DetailC_comt1TextBoxLabel
+        '
+        DetailC_comt1TextBoxLabel.AutoSize = True
+        DetailC_comt1TextBoxLabel.Location = New System.Drawing.Point(238, 191)
+        DetailC_comt1TextBoxLabel.Name = "DetailC_comt1TextBoxLabel"
+        DetailC_comt1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_comt1TextBoxLabel.Text = "Comment 1"
+        '
+        'DetailC_comt1TextBox
+        '
+        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(330, 188)
+        Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
+        Me.DetailC_comt1TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_comt1TextBox.TabIndex = 71
+        '
+        'DetailC_comt2TextBoxLabel
+        '
+        DetailC_comt2TextBoxLabel.AutoSize = True
+        DetailC_comt2TextBoxLabel.Location = New System.Drawing.Point(470, 191)
+        DetailC_comt2TextBoxLabel.Name = "DetailC_comt2TextBoxLabel"
+        DetailC_comt2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_comt2TextBoxLabel.Text = "Comment 2"
+        '
+        'DetailC_comt2TextBox
+        '
+        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(562, 188)
+        Me.DetailC_comt2TextBox.Name = "DetailC_comt2TextBox"
+        Me.DetailC_comt2TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_comt2TextBox.TabIndex = 72
+        '
+        'DetailC_comt3TextBoxLabel
+        '
+        DetailC_comt3TextBoxLabel.AutoSize = True
+        DetailC_comt3TextBoxLabel.Location = New System.Drawing.Point(702, 191)
+        DetailC_comt3TextBoxLabel.Name = "DetailC_comt3TextBoxLabel"
+        DetailC_comt3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_comt3TextBoxLabel.Text = "Comment 3"
+        '
+        'DetailC_comt3TextBox
+        '
+        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(794, 188)
+        Me.DetailC_comt3TextBox.Name = "DetailC_comt3TextBox"
+        Me.DetailC_comt3TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_comt3TextBox.TabIndex = 73
+        '
+        'ItemAddCmd
+        '
+        Me.ItemAddCmd.Location = New System.Drawing.Point(6, 214)
+        Me.ItemAddCmd.Name = "ItemAddCmd"
+        Me.ItemAddCmd.Size = New System.Drawing.Size(224, 22)
+        Me.ItemAddCmd.TabIndex = 74
+        Me.ItemAddCmd.Text = "Add Item"
+        Me.ItemAddCmd.UseVisualStyleBackColor = True
+        '
+        'ItemApplyCmd
+        '
+        Me.ItemApplyCmd.Location = New System.Drawing.Point(238, 214)
+        Me.ItemApplyCmd.Name = "ItemApplyCmd"
+        Me.ItemApplyCmd.Size = New System.Drawing.Size(224, 22)
+        Me.ItemApplyCmd.TabIndex = 75
+        Me.ItemApplyCmd.Text = "Apply Item"
+        Me.ItemApplyCmd.UseVisualStyleBackColor = True
+        '
+        'ItemCancelCmd
+        '
+        Me.ItemCancelCmd.Location = New System.Drawing.Point(470, 214)
+        Me.ItemCancelCmd.Name = "ItemCancelCmd"
+        Me.ItemCancelCmd.Size = New System.Drawing.Size(224, 22)
+        Me.ItemCancelCmd.TabIndex = 76
+        Me.ItemCancelCmd.Text = "Cancel Item"
+        Me.ItemCancelCmd.UseVisualStyleBackColor = True
+        '
+        'ItemDeleteCmd
+        '
+        Me.ItemDeleteCmd.Location = New System.Drawing.Point(702, 214)
+        Me.ItemDeleteCmd.Name = "ItemDeleteCmd"
+        Me.ItemDeleteCmd.Size = New System.Drawing.Size(224, 22)
+        Me.ItemDeleteCmd.TabIndex = 77
+        Me.ItemDeleteCmd.Text = "Delete Item"
+        Me.ItemDeleteCmd.UseVisualStyleBackColor = True
+        '
+        'DetailC_warehouseTextBoxLabel
+        '
+        DetailC_warehouseTextBoxLabel.AutoSize = True
+        DetailC_warehouseTextBoxLabel.Location = New System.Drawing.Point(6, 243)
+        DetailC_warehouseTextBoxLabel.Name = "DetailC_warehouseTextBoxLabel"
+        DetailC_warehouseTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_warehouseTextBoxLabel.Text = "Whse"
+        '
+        'DetailC_warehouseTextBox
+        '
+        Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(98, 240)
+        Me.DetailC_warehouseTextBox.Name = "DetailC_warehouseTextBox"
+        Me.DetailC_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_warehouseTextBox.TabIndex = 78
+        '
+        'DetailC_invnoTextBoxLabel
+        '
+        DetailC_invnoTextBoxLabel.AutoSize = True
+        DetailC_invnoTextBoxLabel.Location = New System.Drawing.Point(238, 243)
+        DetailC_invnoTextBoxLabel.Name = "DetailC_invnoTextBoxLabel"
+        DetailC_invnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_invnoTextBoxLabel.Text = "Order No"
+        '
+        'DetailC_invnoTextBox
+        '
+        Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(330, 240)
+        Me.DetailC_invnoTextBox.Name = "DetailC_invnoTextBox"
+        Me.DetailC_invnoTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_invnoTextBox.TabIndex = 79
+        '
+        'DetailC_keyidTextBoxLabel
+        '
+        DetailC_keyidTextBoxLabel.AutoSize = True
+        DetailC_keyidTextBoxLabel.Location = New System.Drawing.Point(470, 243)
+        DetailC_keyidTextBoxLabel.Name = "DetailC_keyidTextBoxLabel"
+        DetailC_keyidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_keyidTextBoxLabel.Text = "Key"
+        '
+        'DetailC_keyidTextBox
+        '
+        Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(562, 240)
+        Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
+        Me.DetailC_keyidTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_keyidTextBox.TabIndex = 80
+        '
+        'DetailC_shipnoTextBoxLabel
+        '
+        DetailC_shipnoTextBoxLabel.AutoSize = True
+        DetailC_shipnoTextBoxLabel.Location = New System.Drawing.Point(702, 243)
+        DetailC_shipnoTextBoxLabel.Name = "DetailC_shipnoTextBoxLabel"
+        DetailC_shipnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_shipnoTextBoxLabel.Text = "Ship No"
+        '
+        'DetailC_shipnoTextBox
+        '
+        Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_shipnoTextBox.Location = New System.Drawing.Point(794, 240)
+        Me.DetailC_shipnoTextBox.Name = "DetailC_shipnoTextBox"
+        Me.DetailC_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_shipnoTextBox.TabIndex = 81
+        '
+        'DetailC_custnoTextBoxLabel
+        '
+        DetailC_custnoTextBoxLabel.AutoSize = True
+        DetailC_custnoTextBoxLabel.Location = New System.Drawing.Point(6, 269)
+        DetailC_custnoTextBoxLabel.Name = "DetailC_custnoTextBoxLabel"
+        DetailC_custnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_custnoTextBoxLabel.Text = "Cust No"
+        '
+        'DetailC_custnoTextBox
+        '
+        Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_custnoTextBox.Location = New System.Drawing.Point(98, 266)
+        Me.DetailC_custnoTextBox.Name = "DetailC_custnoTextBox"
+        Me.DetailC_custnoTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_custnoTextBox.TabIndex = 82
+        '
+        'DetailC_aprice3TextBoxLabel
+        '
+        DetailC_aprice3TextBoxLabel.AutoSize = True
+        DetailC_aprice3TextBoxLabel.Location = New System.Drawing.Point(238, 269)
+        DetailC_aprice3TextBoxLabel.Name = "DetailC_aprice3TextBoxLabel"
+        DetailC_aprice3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aprice3TextBoxLabel.Text = "Aprice3"
+        '
+        'DetailC_aprice3TextBox
+        '
+        Me.DetailC_aprice3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_aprice3TextBox.Location = New System.Drawing.Point(330, 266)
+        Me.DetailC_aprice3TextBox.Name = "DetailC_aprice3TextBox"
+        Me.DetailC_aprice3TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aprice3TextBox.TabIndex = 83
+        '
+        'DetailC_aprice2TextBoxLabel
+        '
+        DetailC_aprice2TextBoxLabel.AutoSize = True
+        DetailC_aprice2TextBoxLabel.Location = New System.Drawing.Point(470, 269)
+        DetailC_aprice2TextBoxLabel.Name = "DetailC_aprice2TextBoxLabel"
+        DetailC_aprice2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aprice2TextBoxLabel.Text = "Aprice2"
+        '
+        'DetailC_aprice2TextBox
+        '
+        Me.DetailC_aprice2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_aprice2TextBox.Location = New System.Drawing.Point(562, 266)
+        Me.DetailC_aprice2TextBox.Name = "DetailC_aprice2TextBox"
+        Me.DetailC_aprice2TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aprice2TextBox.TabIndex = 84
+        '
+        'DetailC_aprice1TextBoxLabel
+        '
+        DetailC_aprice1TextBoxLabel.AutoSize = True
+        DetailC_aprice1TextBoxLabel.Location = New System.Drawing.Point(702, 269)
+        DetailC_aprice1TextBoxLabel.Name = "DetailC_aprice1TextBoxLabel"
+        DetailC_aprice1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aprice1TextBoxLabel.Text = "Aprice1"
+        '
+        'DetailC_aprice1TextBox
+        '
+        Me.DetailC_aprice1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_aprice1TextBox.Location = New System.Drawing.Point(794, 266)
+        Me.DetailC_aprice1TextBox.Name = "DetailC_aprice1TextBox"
+        Me.DetailC_aprice1TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aprice1TextBox.TabIndex = 85
+        '
+        'DetailC_aprice5TextBoxLabel
+        '
+        DetailC_aprice5TextBoxLabel.AutoSize = True
+        DetailC_aprice5TextBoxLabel.Location = New System.Drawing.Point(6, 295)
+        DetailC_aprice5TextBoxLabel.Name = "DetailC_aprice5TextBoxLabel"
+        DetailC_aprice5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aprice5TextBoxLabel.Text = "Aprice5"
+        '
+        'DetailC_aprice5TextBox
+        '
+        Me.DetailC_aprice5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_aprice5TextBox.Location = New System.Drawing.Point(98, 292)
+        Me.DetailC_aprice5TextBox.Name = "DetailC_aprice5TextBox"
+        Me.DetailC_aprice5TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aprice5TextBox.TabIndex = 86
+        '
+        'DetailC_aprice4TextBoxLabel
+        '
+        DetailC_aprice4TextBoxLabel.AutoSize = True
+        DetailC_aprice4TextBoxLabel.Location = New System.Drawing.Point(238, 295)
+        DetailC_aprice4TextBoxLabel.Name = "DetailC_aprice4TextBoxLabel"
+        DetailC_aprice4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aprice4TextBoxLabel.Text = "Aprice4"
+        '
+        'DetailC_aprice4TextBox
+        '
+        Me.DetailC_aprice4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_aprice4TextBox.Location = New System.Drawing.Point(330, 292)
+        Me.DetailC_aprice4TextBox.Name = "DetailC_aprice4TextBox"
+        Me.DetailC_aprice4TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aprice4TextBox.TabIndex = 87
+        '
+        'DetailC_aqty4TextBoxLabel
+        '
+        DetailC_aqty4TextBoxLabel.AutoSize = True
+        DetailC_aqty4TextBoxLabel.Location = New System.Drawing.Point(470, 295)
+        DetailC_aqty4TextBoxLabel.Name = "DetailC_aqty4TextBoxLabel"
+        DetailC_aqty4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aqty4TextBoxLabel.Text = "Aqty4"
+        '
+        'DetailC_aqty4TextBox
+        '
+        Me.DetailC_aqty4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
+        Me.DetailC_aqty4TextBox.Location = New System.Drawing.Point(562, 292)
+        Me.DetailC_aqty4TextBox.Name = "DetailC_aqty4TextBox"
+        Me.DetailC_aqty4TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aqty4TextBox.TabIndex = 88
+        '
+        'DetailC_aqty3TextBoxLabel
+        '
+        DetailC_aqty3TextBoxLabel.AutoSize = True
+        DetailC_aqty3TextBoxLabel.Location = New System.Drawing.Point(702, 295)
+        DetailC_aqty3TextBoxLabel.Name = "DetailC_aqty3TextBoxLabel"
+        DetailC_aqty3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aqty3TextBoxLabel.Text = "Aqty3"
+        '
+        'DetailC_aqty3TextBox
+        '
+        Me.DetailC_aqty3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
+        Me.DetailC_aqty3TextBox.Location = New System.Drawing.Point(794, 292)
+        Me.DetailC_aqty3TextBox.Name = "DetailC_aqty3TextBox"
+        Me.DetailC_aqty3TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aqty3TextBox.TabIndex = 89
+        '
+        'DetailC_aqty2TextBoxLabel
+        '
+        DetailC_aqty2TextBoxLabel.AutoSize = True
+        DetailC_aqty2TextBoxLabel.Location = New System.Drawing.Point(6, 321)
+        DetailC_aqty2TextBoxLabel.Name = "DetailC_aqty2TextBoxLabel"
+        DetailC_aqty2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aqty2TextBoxLabel.Text = "Aqty2"
+        '
+        'DetailC_aqty2TextBox
+        '
+        Me.DetailC_aqty2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
+        Me.DetailC_aqty2TextBox.Location = New System.Drawing.Point(98, 318)
+        Me.DetailC_aqty2TextBox.Name = "DetailC_aqty2TextBox"
+        Me.DetailC_aqty2TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aqty2TextBox.TabIndex = 90
+        '
+        'DetailC_aqty1TextBoxLabel
+        '
+        DetailC_aqty1TextBoxLabel.AutoSize = True
+        DetailC_aqty1TextBoxLabel.Location = New System.Drawing.Point(238, 321)
+        DetailC_aqty1TextBoxLabel.Name = "DetailC_aqty1TextBoxLabel"
+        DetailC_aqty1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aqty1TextBoxLabel.Text = "Aqty1"
+        '
+        'DetailC_aqty1TextBox
+        '
+        Me.DetailC_aqty1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
+        Me.DetailC_aqty1TextBox.Location = New System.Drawing.Point(330, 318)
+        Me.DetailC_aqty1TextBox.Name = "DetailC_aqty1TextBox"
+        Me.DetailC_aqty1TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aqty1TextBox.TabIndex = 91
+        '
+        'DetailC_aqty5TextBoxLabel
+        '
+        DetailC_aqty5TextBoxLabel.AutoSize = True
+        DetailC_aqty5TextBoxLabel.Location = New System.Drawing.Point(470, 321)
+        DetailC_aqty5TextBoxLabel.Name = "DetailC_aqty5TextBoxLabel"
+        DetailC_aqty5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aqty5TextBoxLabel.Text = "Aqty5"
+        '
+        'DetailC_aqty5TextBox
+        '
+        Me.DetailC_aqty5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
+        Me.DetailC_aqty5TextBox.Location = New System.Drawing.Point(562, 318)
+        Me.DetailC_aqty5TextBox.Name = "DetailC_aqty5TextBox"
+        Me.DetailC_aqty5TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aqty5TextBox.TabIndex = 92
+        '
+        'DetailC_discdepTextBoxLabel
+        '
+        DetailC_discdepTextBoxLabel.AutoSize = True
+        DetailC_discdepTextBoxLabel.Location = New System.Drawing.Point(702, 321)
+        DetailC_discdepTextBoxLabel.Name = "DetailC_discdepTextBoxLabel"
+        DetailC_discdepTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discdepTextBoxLabel.Text = "Discdep"
+        '
+        'DetailC_discdepTextBox
+        '
+        Me.DetailC_discdepTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discdep", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discdepTextBox.Location = New System.Drawing.Point(794, 318)
+        Me.DetailC_discdepTextBox.Name = "DetailC_discdepTextBox"
+        Me.DetailC_discdepTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discdepTextBox.TabIndex = 93
+        '
+        'DetailC_chopsizeTextBoxLabel
+        '
+        DetailC_chopsizeTextBoxLabel.AutoSize = True
+        DetailC_chopsizeTextBoxLabel.Location = New System.Drawing.Point(6, 347)
+        DetailC_chopsizeTextBoxLabel.Name = "DetailC_chopsizeTextBoxLabel"
+        DetailC_chopsizeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_chopsizeTextBoxLabel.Text = "Chop Size"
+        '
+        'DetailC_chopsizeTextBox
+        '
+        Me.DetailC_chopsizeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(98, 344)
+        Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
+        Me.DetailC_chopsizeTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_chopsizeTextBox.TabIndex = 94
+        '
+        'DetailC_runitpriceTextBoxLabel
+        '
+        DetailC_runitpriceTextBoxLabel.AutoSize = True
+        DetailC_runitpriceTextBoxLabel.Location = New System.Drawing.Point(238, 347)
+        DetailC_runitpriceTextBoxLabel.Name = "DetailC_runitpriceTextBoxLabel"
+        DetailC_runitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_runitpriceTextBoxLabel.Text = "Unit Price"
+        '
+        'DetailC_runitpriceTextBox
+        '
+        Me.DetailC_runitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(330, 344)
+        Me.DetailC_runitpriceTextBox.Name = "DetailC_runitpriceTextBox"
+        Me.DetailC_runitpriceTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_runitpriceTextBox.TabIndex = 95
+        '
+        'DetailC_funitpriceTextBoxLabel
+        '
+        DetailC_funitpriceTextBoxLabel.AutoSize = True
+        DetailC_funitpriceTextBoxLabel.Location = New System.Drawing.Point(470, 347)
+        DetailC_funitpriceTextBoxLabel.Name = "DetailC_funitpriceTextBoxLabel"
+        DetailC_funitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_funitpriceTextBoxLabel.Text = "Final Price"
+        '
+        'DetailC_funitpriceTextBox
+        '
+        Me.DetailC_funitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(562, 344)
+        Me.DetailC_funitpriceTextBox.Name = "DetailC_funitpriceTextBox"
+        Me.DetailC_funitpriceTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_funitpriceTextBox.TabIndex = 96
+        '
+        'DetailC_discTextBoxLabel
+        '
+        DetailC_discTextBoxLabel.AutoSize = True
+        DetailC_discTextBoxLabel.Location = New System.Drawing.Point(702, 347)
+        DetailC_discTextBoxLabel.Name = "DetailC_discTextBoxLabel"
+        DetailC_discTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discTextBoxLabel.Text = "Disc %"
+        '
+        'DetailC_discTextBox
+        '
+        Me.DetailC_discTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
+        Me.DetailC_discTextBox.Location = New System.Drawing.Point(794, 344)
+        Me.DetailC_discTextBox.Name = "DetailC_discTextBox"
+        Me.DetailC_discTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discTextBox.TabIndex = 97
+        '
+        'DetailC_totpriceTextBoxLabel
+        '
+        DetailC_totpriceTextBoxLabel.AutoSize = True
+        DetailC_totpriceTextBoxLabel.Location = New System.Drawing.Point(6, 373)
+        DetailC_totpriceTextBoxLabel.Name = "DetailC_totpriceTextBoxLabel"
+        DetailC_totpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_totpriceTextBoxLabel.Text = "Price"
+        '
+        'DetailC_totpriceTextBox
+        '
+        Me.DetailC_totpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(98, 370)
+        Me.DetailC_totpriceTextBox.Name = "DetailC_totpriceTextBox"
+        Me.DetailC_totpriceTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_totpriceTextBox.TabIndex = 98
+        '
+        'DetailC_subtotalTextBoxLabel
+        '
+        DetailC_subtotalTextBoxLabel.AutoSize = True
+        DetailC_subtotalTextBoxLabel.Location = New System.Drawing.Point(238, 373)
+        DetailC_subtotalTextBoxLabel.Name = "DetailC_subtotalTextBoxLabel"
+        DetailC_subtotalTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_subtotalTextBoxLabel.Text = "Sub Total"
+        '
+        'DetailC_subtotalTextBox
+        '
+        Me.DetailC_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(330, 370)
+        Me.DetailC_subtotalTextBox.Name = "DetailC_subtotalTextBox"
+        Me.DetailC_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_subtotalTextBox.TabIndex = 99
+        '
+        'DetailC_sltaxTextBoxLabel
+        '
+        DetailC_sltaxTextBoxLabel.AutoSize = True
+        DetailC_sltaxTextBoxLabel.Location = New System.Drawing.Point(470, 373)
+        DetailC_sltaxTextBoxLabel.Name = "DetailC_sltaxTextBoxLabel"
+        DetailC_sltaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_sltaxTextBoxLabel.Text = "Sales Tax"
+        '
+        'DetailC_sltaxTextBox
+        '
+        Me.DetailC_sltaxTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_sltaxTextBox.Location = New System.Drawing.Point(562, 370)
+        Me.DetailC_sltaxTextBox.Name = "DetailC_sltaxTextBox"
+        Me.DetailC_sltaxTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_sltaxTextBox.TabIndex = 100
+        '
+        'DetailC_salestaxCheckBox
+        '
+        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(702, 370)
+        Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
+        Me.DetailC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_salestaxCheckBox.TabIndex = 101
+        Me.DetailC_salestaxCheckBox.Text = "Salestax"
+        Me.DetailC_salestaxCheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_totsaleTextBoxLabel
+        '
+        DetailC_totsaleTextBoxLabel.AutoSize = True
+        DetailC_totsaleTextBoxLabel.Location = New System.Drawing.Point(6, 399)
+        DetailC_totsaleTextBoxLabel.Name = "DetailC_totsaleTextBoxLabel"
+        DetailC_totsaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_totsaleTextBoxLabel.Text = "Total"
+        '
+        'DetailC_totsaleTextBox
+        '
+        Me.DetailC_totsaleTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_totsaleTextBox.Location = New System.Drawing.Point(98, 396)
+        Me.DetailC_totsaleTextBox.Name = "DetailC_totsaleTextBox"
+        Me.DetailC_totsaleTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_totsaleTextBox.TabIndex = 102
+        '
+        'DetailC_outsidecutCheckBox
+        '
+        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(238, 396)
+        Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
+        Me.DetailC_outsidecutCheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_outsidecutCheckBox.TabIndex = 103
+        Me.DetailC_outsidecutCheckBox.Text = "Outsidecut"
+        Me.DetailC_outsidecutCheckBox.UseVisualStyleBackColor = True
+        '
+        'CmdComt3Detail
+        '
+        Me.CmdComt3Detail.Location = New System.Drawing.Point(470, 396)
+        Me.CmdComt3Detail.Name = "CmdComt3Detail"
+        Me.CmdComt3Detail.Size = New System.Drawing.Size(224, 22)
+        Me.CmdComt3Detail.TabIndex = 104
+        Me.CmdComt3Detail.Text = "Comt3 Detail"
+        Me.CmdComt3Detail.UseVisualStyleBackColor = True
+        '
+        'CmdComt2Detail
+        '
+        Me.CmdComt2Detail.Location = New System.Drawing.Point(702, 396)
+        Me.CmdComt2Detail.Name = "CmdComt2Detail"
+        Me.CmdComt2Detail.Size = New System.Drawing.Size(224, 22)
+        Me.CmdComt2Detail.TabIndex = 105
+        Me.CmdComt2Detail.Text = "Comt2 Detail"
+        Me.CmdComt2Detail.UseVisualStyleBackColor = True
+        '
+        'CmdComt1Detail
+        '
+        Me.CmdComt1Detail.Location = New System.Drawing.Point(6, 422)
+        Me.CmdComt1Detail.Name = "CmdComt1Detail"
+        Me.CmdComt1Detail.Size = New System.Drawing.Size(224, 22)
+        Me.CmdComt1Detail.TabIndex = 106
+        Me.CmdComt1Detail.Text = "Comt1 Detail"
+        Me.CmdComt1Detail.UseVisualStyleBackColor = True
+        '
+        'DetailC_discountonCheckBox
+        '
+        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(238, 422)
+        Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
+        Me.DetailC_discountonCheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_discountonCheckBox.TabIndex = 107
+        Me.DetailC_discountonCheckBox.Text = "Discounton"
+        Me.DetailC_discountonCheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_invtkeyidTextBoxLabel
+        '
+        DetailC_invtkeyidTextBoxLabel.AutoSize = True
+        DetailC_invtkeyidTextBoxLabel.Location = New System.Drawing.Point(470, 425)
+        DetailC_invtkeyidTextBoxLabel.Name = "DetailC_invtkeyidTextBoxLabel"
+        DetailC_invtkeyidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_invtkeyidTextBoxLabel.Text = "Item Key"
+        '
+        'DetailC_invtkeyidTextBox
+        '
+        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(562, 422)
+        Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
+        Me.DetailC_invtkeyidTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_invtkeyidTextBox.TabIndex = 108
+        '
+        'DetailC_shipfromTextBoxLabel
+        '
+        DetailC_shipfromTextBoxLabel.AutoSize = True
+        DetailC_shipfromTextBoxLabel.Location = New System.Drawing.Point(702, 425)
+        DetailC_shipfromTextBoxLabel.Name = "DetailC_shipfromTextBoxLabel"
+        DetailC_shipfromTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_shipfromTextBoxLabel.Text = "Ship From"
+        '
+        'DetailC_shipfromTextBox
+        '
+        Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(794, 422)
+        Me.DetailC_shipfromTextBox.Name = "DetailC_shipfromTextBox"
+        Me.DetailC_shipfromTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_shipfromTextBox.TabIndex = 109
+        '
+        'DetailC_qtyshipTextBoxLabel
+        '
+        DetailC_qtyshipTextBoxLabel.AutoSize = True
+        DetailC_qtyshipTextBoxLabel.Location = New System.Drawing.Point(6, 451)
+        DetailC_qtyshipTextBoxLabel.Name = "DetailC_qtyshipTextBoxLabel"
+        DetailC_qtyshipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_qtyshipTextBoxLabel.Text = "Qty Ship"
+        '
+        'DetailC_qtyshipTextBox
+        '
+        Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(98, 448)
+        Me.DetailC_qtyshipTextBox.Name = "DetailC_qtyshipTextBox"
+        Me.DetailC_qtyshipTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_qtyshipTextBox.TabIndex = 110
+        '
+        'DetailC_qtybackTextBoxLabel
+        '
+        DetailC_qtybackTextBoxLabel.AutoSize = True
+        DetailC_qtybackTextBoxLabel.Location = New System.Drawing.Point(238, 451)
+        DetailC_qtybackTextBoxLabel.Name = "DetailC_qtybackTextBoxLabel"
+        DetailC_qtybackTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_qtybackTextBoxLabel.Text = "Qty Back"
+        '
+        'DetailC_qtybackTextBox
+        '
+        Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(330, 448)
+        Me.DetailC_qtybackTextBox.Name = "DetailC_qtybackTextBox"
+        Me.DetailC_qtybackTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_qtybackTextBox.TabIndex = 111
+        '
+        'DetailC_aloc2TextBoxLabel
+        '
+        DetailC_aloc2TextBoxLabel.AutoSize = True
+        DetailC_aloc2TextBoxLabel.Location = New System.Drawing.Point(470, 451)
+        DetailC_aloc2TextBoxLabel.Name = "DetailC_aloc2TextBoxLabel"
+        DetailC_aloc2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aloc2TextBoxLabel.Text = "Aloc2"
+        '
+        'DetailC_aloc2TextBox
+        '
+        Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(562, 448)
+        Me.DetailC_aloc2TextBox.Name = "DetailC_aloc2TextBox"
+        Me.DetailC_aloc2TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aloc2TextBox.TabIndex = 112
+        '
+        'DetailC_alocTextBoxLabel
+        '
+        DetailC_alocTextBoxLabel.AutoSize = True
+        DetailC_alocTextBoxLabel.Location = New System.Drawing.Point(702, 451)
+        DetailC_alocTextBoxLabel.Name = "DetailC_alocTextBoxLabel"
+        DetailC_alocTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_alocTextBoxLabel.Text = "Allocated"
+        '
+        'DetailC_alocTextBox
+        '
+        Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_alocTextBox.Location = New System.Drawing.Point(794, 448)
+        Me.DetailC_alocTextBox.Name = "DetailC_alocTextBox"
+        Me.DetailC_alocTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_alocTextBox.TabIndex = 113
+        '
+        'DetailC_usageTextBoxLabel
+        '
+        DetailC_usageTextBoxLabel.AutoSize = True
+        DetailC_usageTextBoxLabel.Location = New System.Drawing.Point(6, 477)
+        DetailC_usageTextBoxLabel.Name = "DetailC_usageTextBoxLabel"
+        DetailC_usageTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_usageTextBoxLabel.Text = "Credit"
+        '
+        'DetailC_usageTextBox
+        '
+        Me.DetailC_usageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_usage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_usageTextBox.Location = New System.Drawing.Point(98, 474)
+        Me.DetailC_usageTextBox.Name = "DetailC_usageTextBox"
+        Me.DetailC_usageTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_usageTextBox.TabIndex = 114
+        '
+        'DetailC_shipCheckBox
+        '
+        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(238, 474)
+        Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
+        Me.DetailC_shipCheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_shipCheckBox.TabIndex = 115
+        Me.DetailC_shipCheckBox.Text = "Load Out"
+        Me.DetailC_shipCheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_footage2TextBoxLabel
+        '
+        DetailC_footage2TextBoxLabel.AutoSize = True
+        DetailC_footage2TextBoxLabel.Location = New System.Drawing.Point(470, 477)
+        DetailC_footage2TextBoxLabel.Name = "DetailC_footage2TextBoxLabel"
+        DetailC_footage2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_footage2TextBoxLabel.Text = "Extension"
+        '
+        'DetailC_footage2TextBox
+        '
+        Me.DetailC_footage2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(562, 474)
+        Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
+        Me.DetailC_footage2TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_footage2TextBox.TabIndex = 116
+        '
+        'DetailC_footageTextBoxLabel
+        '
+        DetailC_footageTextBoxLabel.AutoSize = True
+        DetailC_footageTextBoxLabel.Location = New System.Drawing.Point(702, 477)
+        DetailC_footageTextBoxLabel.Name = "DetailC_footageTextBoxLabel"
+        DetailC_footageTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_footageTextBoxLabel.Text = "Unit Price"
+        '
+        'DetailC_footageTextBox
+        '
+        Me.DetailC_footageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
+        Me.DetailC_footageTextBox.Location = New System.Drawing.Point(794, 474)
+        Me.DetailC_footageTextBox.Name = "DetailC_footageTextBox"
+        Me.DetailC_footageTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_footageTextBox.TabIndex = 117
+        '
+        'DetailC_statcodeTextBoxLabel
+        '
+        DetailC_statcodeTextBoxLabel.AutoSize = True
+        DetailC_statcodeTextBoxLabel.Location = New System.Drawing.Point(6, 503)
+        DetailC_statcodeTextBoxLabel.Name = "DetailC_statcodeTextBoxLabel"
+        DetailC_statcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_statcodeTextBoxLabel.Text = "Status"
+        '
+        'DetailC_statcodeTextBox
+        '
+        Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(98, 500)
+        Me.DetailC_statcodeTextBox.Name = "DetailC_statcodeTextBox"
+        Me.DetailC_statcodeTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_statcodeTextBox.TabIndex = 118
+        '
+        'DetailC_typeorderTextBoxLabel
+        '
+        DetailC_typeorderTextBoxLabel.AutoSize = True
+        DetailC_typeorderTextBoxLabel.Location = New System.Drawing.Point(238, 503)
+        DetailC_typeorderTextBoxLabel.Name = "DetailC_typeorderTextBoxLabel"
+        DetailC_typeorderTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_typeorderTextBoxLabel.Text = "Type"
+        '
+        'DetailC_typeorderTextBox
+        '
+        Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_typeorderTextBox.Location = New System.Drawing.Point(330, 500)
+        Me.DetailC_typeorderTextBox.Name = "DetailC_typeorderTextBox"
+        Me.DetailC_typeorderTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_typeorderTextBox.TabIndex = 119
+        '
+        'DetailC_typeTextBoxLabel
+        '
+        DetailC_typeTextBoxLabel.AutoSize = True
+        DetailC_typeTextBoxLabel.Location = New System.Drawing.Point(470, 503)
+        DetailC_typeTextBoxLabel.Name = "DetailC_typeTextBoxLabel"
+        DetailC_typeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_typeTextBoxLabel.Text = "Type"
+        '
+        'DetailC_typeTextBox
+        '
+        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_typeTextBox.Location = New System.Drawing.Point(562, 500)
+        Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
+        Me.DetailC_typeTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_typeTextBox.TabIndex = 120
+        '
+        'DetailC_classTextBoxLabel
+        '
+        DetailC_classTextBoxLabel.AutoSize = True
+        DetailC_classTextBoxLabel.Location = New System.Drawing.Point(702, 503)
+        DetailC_classTextBoxLabel.Name = "DetailC_classTextBoxLabel"
+        DetailC_classTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_classTextBoxLabel.Text = "Class"
+        '
+        'DetailC_classTextBox
+        '
+        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_classTextBox.Location = New System.Drawing.Point(794, 500)
+        Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
+        Me.DetailC_classTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_classTextBox.TabIndex = 121
+        '
+        'DetailC_sttaxTextBoxLabel
+        '
+        DetailC_sttaxTextBoxLabel.AutoSize = True
+        DetailC_sttaxTextBoxLabel.Location = New System.Drawing.Point(6, 529)
+        DetailC_sttaxTextBoxLabel.Name = "DetailC_sttaxTextBoxLabel"
+        DetailC_sttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_sttaxTextBoxLabel.Text = "Sttax"
+        '
+        'DetailC_sttaxTextBox
+        '
+        Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_sttaxTextBox.Location = New System.Drawing.Point(98, 526)
+        Me.DetailC_sttaxTextBox.Name = "DetailC_sttaxTextBox"
+        Me.DetailC_sttaxTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_sttaxTextBox.TabIndex = 122
+        '
+        'DetailC_cttaxTextBoxLabel
+        '
+        DetailC_cttaxTextBoxLabel.AutoSize = True
+        DetailC_cttaxTextBoxLabel.Location = New System.Drawing.Point(238, 529)
+        DetailC_cttaxTextBoxLabel.Name = "DetailC_cttaxTextBoxLabel"
+        DetailC_cttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_cttaxTextBoxLabel.Text = "Cttax"
+        '
+        'DetailC_cttaxTextBox
+        '
+        Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_cttaxTextBox.Location = New System.Drawing.Point(330, 526)
+        Me.DetailC_cttaxTextBox.Name = "DetailC_cttaxTextBox"
+        Me.DetailC_cttaxTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_cttaxTextBox.TabIndex = 123
+        '
+        'DetailC_cytaxTextBoxLabel
+        '
+        DetailC_cytaxTextBoxLabel.AutoSize = True
+        DetailC_cytaxTextBoxLabel.Location = New System.Drawing.Point(470, 529)
+        DetailC_cytaxTextBoxLabel.Name = "DetailC_cytaxTextBoxLabel"
+        DetailC_cytaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_cytaxTextBoxLabel.Text = "Cytax"
+        '
+        'DetailC_cytaxTextBox
+        '
+        Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_cytaxTextBox.Location = New System.Drawing.Point(562, 526)
+        Me.DetailC_cytaxTextBox.Name = "DetailC_cytaxTextBox"
+        Me.DetailC_cytaxTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_cytaxTextBox.TabIndex = 124
+        '
+        'DetailC_taxableTextBoxLabel
+        '
+        DetailC_taxableTextBoxLabel.AutoSize = True
+        DetailC_taxableTextBoxLabel.Location = New System.Drawing.Point(702, 529)
+        DetailC_taxableTextBoxLabel.Name = "DetailC_taxableTextBoxLabel"
+        DetailC_taxableTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_taxableTextBoxLabel.Text = "Taxable"
+        '
+        'DetailC_taxableTextBox
+        '
+        Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(794, 526)
+        Me.DetailC_taxableTextBox.Name = "DetailC_taxableTextBox"
+        Me.DetailC_taxableTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_taxableTextBox.TabIndex = 125
+        '
+        'DetailC_wholesaleTextBoxLabel
+        '
+        DetailC_wholesaleTextBoxLabel.AutoSize = True
+        DetailC_wholesaleTextBoxLabel.Location = New System.Drawing.Point(6, 555)
+        DetailC_wholesaleTextBoxLabel.Name = "DetailC_wholesaleTextBoxLabel"
+        DetailC_wholesaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_wholesaleTextBoxLabel.Text = "Wholesale"
+        '
+        'DetailC_wholesaleTextBox
+        '
+        Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_wholesaleTextBox.Location = New System.Drawing.Point(98, 552)
+        Me.DetailC_wholesaleTextBox.Name = "DetailC_wholesaleTextBox"
+        Me.DetailC_wholesaleTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_wholesaleTextBox.TabIndex = 126
+        '
+        'DetailC_dterequireTextBoxLabel
+        '
+        DetailC_dterequireTextBoxLabel.AutoSize = True
+        DetailC_dterequireTextBoxLabel.Location = New System.Drawing.Point(238, 555)
+        DetailC_dterequireTextBoxLabel.Name = "DetailC_dterequireTextBoxLabel"
+        DetailC_dterequireTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_dterequireTextBoxLabel.Text = "Required"
+        '
+        'DetailC_dterequireTextBox
+        '
+        Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_dterequireTextBox.Location = New System.Drawing.Point(330, 552)
+        Me.DetailC_dterequireTextBox.Name = "DetailC_dterequireTextBox"
+        Me.DetailC_dterequireTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_dterequireTextBox.TabIndex = 127
+        '
+        'DetailC_costTextBoxLabel
+        '
+        DetailC_costTextBoxLabel.AutoSize = True
+        DetailC_costTextBoxLabel.Location = New System.Drawing.Point(470, 555)
+        DetailC_costTextBoxLabel.Name = "DetailC_costTextBoxLabel"
+        DetailC_costTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_costTextBoxLabel.Text = "Cost"
+        '
+        'DetailC_costTextBox
+        '
+        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_costTextBox.Location = New System.Drawing.Point(562, 552)
+        Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
+        Me.DetailC_costTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_costTextBox.TabIndex = 128
+        '
+        'DetailC_discid4TextBoxLabel
+        '
+        DetailC_discid4TextBoxLabel.AutoSize = True
+        DetailC_discid4TextBoxLabel.Location = New System.Drawing.Point(702, 555)
+        DetailC_discid4TextBoxLabel.Name = "DetailC_discid4TextBoxLabel"
+        DetailC_discid4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discid4TextBoxLabel.Text = "Disc 4"
+        '
+        'DetailC_discid4TextBox
+        '
+        Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid4TextBox.Location = New System.Drawing.Point(794, 552)
+        Me.DetailC_discid4TextBox.Name = "DetailC_discid4TextBox"
+        Me.DetailC_discid4TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discid4TextBox.TabIndex = 129
+        '
+        'DetailC_discid3TextBoxLabel
+        '
+        DetailC_discid3TextBoxLabel.AutoSize = True
+        DetailC_discid3TextBoxLabel.Location = New System.Drawing.Point(6, 581)
+        DetailC_discid3TextBoxLabel.Name = "DetailC_discid3TextBoxLabel"
+        DetailC_discid3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discid3TextBoxLabel.Text = "Discid3"
+        '
+        'DetailC_discid3TextBox
+        '
+        Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid3TextBox.Location = New System.Drawing.Point(98, 578)
+        Me.DetailC_discid3TextBox.Name = "DetailC_discid3TextBox"
+        Me.DetailC_discid3TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discid3TextBox.TabIndex = 130
+        '
+        'DetailC_discid2TextBoxLabel
+        '
+        DetailC_discid2TextBoxLabel.AutoSize = True
+        DetailC_discid2TextBoxLabel.Location = New System.Drawing.Point(238, 581)
+        DetailC_discid2TextBoxLabel.Name = "DetailC_discid2TextBoxLabel"
+        DetailC_discid2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discid2TextBoxLabel.Text = "Discid2"
+        '
+        'DetailC_discid2TextBox
+        '
+        Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid2TextBox.Location = New System.Drawing.Point(330, 578)
+        Me.DetailC_discid2TextBox.Name = "DetailC_discid2TextBox"
+        Me.DetailC_discid2TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discid2TextBox.TabIndex = 131
+        '
+        'DetailC_discid1TextBoxLabel
+        '
+        DetailC_discid1TextBoxLabel.AutoSize = True
+        DetailC_discid1TextBoxLabel.Location = New System.Drawing.Point(470, 581)
+        DetailC_discid1TextBoxLabel.Name = "DetailC_discid1TextBoxLabel"
+        DetailC_discid1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discid1TextBoxLabel.Text = "Discid1"
+        '
+        'DetailC_discid1TextBox
+        '
+        Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid1TextBox.Location = New System.Drawing.Point(562, 578)
+        Me.DetailC_discid1TextBox.Name = "DetailC_discid1TextBox"
+        Me.DetailC_discid1TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discid1TextBox.TabIndex = 132
+        '
+        'DetailC_sortlockCheckBox
+        '
+        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(702, 578)
+        Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
+        Me.DetailC_sortlockCheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_sortlockCheckBox.TabIndex = 133
+        Me.DetailC_sortlockCheckBox.Text = "Sortlock"
+        Me.DetailC_sortlockCheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_altqtyTextBoxLabel
+        '
+        DetailC_altqtyTextBoxLabel.AutoSize = True
+        DetailC_altqtyTextBoxLabel.Location = New System.Drawing.Point(6, 607)
+        DetailC_altqtyTextBoxLabel.Name = "DetailC_altqtyTextBoxLabel"
+        DetailC_altqtyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_altqtyTextBoxLabel.Text = "Area"
+        '
+        'DetailC_altqtyTextBox
+        '
+        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(98, 604)
+        Me.DetailC_altqtyTextBox.Name = "DetailC_altqtyTextBox"
+        Me.DetailC_altqtyTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_altqtyTextBox.TabIndex = 134
+        '
+        'DetailC_doneCheckBox
+        '
+        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(238, 604)
+        Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
+        Me.DetailC_doneCheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_doneCheckBox.TabIndex = 135
+        Me.DetailC_doneCheckBox.Text = "Done"
+        Me.DetailC_doneCheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_itemkeyTextBoxLabel
+        '
+        DetailC_itemkeyTextBoxLabel.AutoSize = True
+        DetailC_itemkeyTextBoxLabel.Location = New System.Drawing.Point(470, 607)
+        DetailC_itemkeyTextBoxLabel.Name = "DetailC_itemkeyTextBoxLabel"
+        DetailC_itemkeyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_itemkeyTextBoxLabel.Text = "Itemkey"
+        '
+        'DetailC_itemkeyTextBox
+        '
+        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(562, 604)
+        Me.DetailC_itemkeyTextBox.Name = "DetailC_itemkeyTextBox"
+        Me.DetailC_itemkeyTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_itemkeyTextBox.TabIndex = 136
+        '
+        'DetailC_sortkeyTextBoxLabel
+        '
+        DetailC_sortkeyTextBoxLabel.AutoSize = True
+        DetailC_sortkeyTextBoxLabel.Location = New System.Drawing.Point(702, 607)
+        DetailC_sortkeyTextBoxLabel.Name = "DetailC_sortkeyTextBoxLabel"
+        DetailC_sortkeyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_sortkeyTextBoxLabel.Text = "Sortkey"
+        '
+        'DetailC_sortkeyTextBox
+        '
+        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sortkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(794, 604)
+        Me.DetailC_sortkeyTextBox.Name = "DetailC_sortkeyTextBox"
+        Me.DetailC_sortkeyTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_sortkeyTextBox.TabIndex = 137
+        '
+        'DetailC_addonTextBoxLabel
+        '
+        DetailC_addonTextBoxLabel.AutoSize = True
+        DetailC_addonTextBoxLabel.Location = New System.Drawing.Point(6, 633)
+        DetailC_addonTextBoxLabel.Name = "DetailC_addonTextBoxLabel"
+        DetailC_addonTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_addonTextBoxLabel.Text = "Addon"
+        '
+        'DetailC_addonTextBox
+        '
+        Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_addonTextBox.Location = New System.Drawing.Point(98, 630)
+        Me.DetailC_addonTextBox.Name = "DetailC_addonTextBox"
+        Me.DetailC_addonTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_addonTextBox.TabIndex = 138
+        '
+        'DetailC_locationTextBoxLabel
+        '
+        DetailC_locationTextBoxLabel.AutoSize = True
+        DetailC_locationTextBoxLabel.Location = New System.Drawing.Point(238, 633)
+        DetailC_locationTextBoxLabel.Name = "DetailC_locationTextBoxLabel"
+        DetailC_locationTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_locationTextBoxLabel.Text = "Location"
+        '
+        'DetailC_locationTextBox
+        '
+        Me.DetailC_locationTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_locationTextBox.Location = New System.Drawing.Point(330, 630)
+        Me.DetailC_locationTextBox.Name = "DetailC_locationTextBox"
+        Me.DetailC_locationTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_locationTextBox.TabIndex = 139
+        '
+        'm_Available2TextBoxLabel
+        '
+        m_Available2TextBoxLabel.AutoSize = True
+        m_Available2TextBoxLabel.Location = New System.Drawing.Point(470, 633)
+        m_Available2TextBoxLabel.Name = "m_Available2TextBoxLabel"
+        m_Available2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        m_Available2TextBoxLabel.Text = "Available2"
+        '
+        'm_Available2TextBox
+        '
+        Me.m_Available2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.m_Available2TextBox.Location = New System.Drawing.Point(562, 630)
+        Me.m_Available2TextBox.Name = "m_Available2TextBox"
+        Me.m_Available2TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.m_Available2TextBox.TabIndex = 140
+        '
+        'DetailC_discamtTextBoxLabel
+        '
+        DetailC_discamtTextBoxLabel.AutoSize = True
+        DetailC_discamtTextBoxLabel.Location = New System.Drawing.Point(702, 633)
+        DetailC_discamtTextBoxLabel.Name = "DetailC_discamtTextBoxLabel"
+        DetailC_discamtTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discamtTextBoxLabel.Text = "Discount"
+        '
+        'DetailC_discamtTextBox
+        '
+        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(794, 630)
+        Me.DetailC_discamtTextBox.Name = "DetailC_discamtTextBox"
+        Me.DetailC_discamtTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discamtTextBox.TabIndex = 141
+        '
+        'CmdItemUnit5
+        '
+        Me.CmdItemUnit5.Location = New System.Drawing.Point(6, 656)
+        Me.CmdItemUnit5.Name = "CmdItemUnit5"
+        Me.CmdItemUnit5.Size = New System.Drawing.Size(224, 22)
+        Me.CmdItemUnit5.TabIndex = 142
+        Me.CmdItemUnit5.Text = "Item Unit5"
+        Me.CmdItemUnit5.UseVisualStyleBackColor = True
+        '
+        'CmdItemUnit4
+        '
+        Me.CmdItemUnit4.Location = New System.Drawing.Point(238, 656)
+        Me.CmdItemUnit4.Name = "CmdItemUnit4"
+        Me.CmdItemUnit4.Size = New System.Drawing.Size(224, 22)
+        Me.CmdItemUnit4.TabIndex = 143
+        Me.CmdItemUnit4.Text = "Item Unit4"
+        Me.CmdItemUnit4.UseVisualStyleBackColor = True
+        '
+        'CmdItemUnit3
+        '
+        Me.CmdItemUnit3.Location = New System.Drawing.Point(470, 656)
+        Me.CmdItemUnit3.Name = "CmdItemUnit3"
+        Me.CmdItemUnit3.Size = New System.Drawing.Size(224, 22)
+        Me.CmdItemUnit3.TabIndex = 144
+        Me.CmdItemUnit3.Text = "Item Unit3"
+        Me.CmdItemUnit3.UseVisualStyleBackColor = True
+        '
+        'CmdItemUnit2
+        '
+        Me.CmdItemUnit2.Location = New System.Drawing.Point(702, 656)
+        Me.CmdItemUnit2.Name = "CmdItemUnit2"
+        Me.CmdItemUnit2.Size = New System.Drawing.Size(224, 22)
+        Me.CmdItemUnit2.TabIndex = 145
+        Me.CmdItemUnit2.Text = "Item Unit2"
+        Me.CmdItemUnit2.UseVisualStyleBackColor = True
+        '
+        'CmdItemUnit1
+        '
+        Me.CmdItemUnit1.Location = New System.Drawing.Point(6, 682)
+        Me.CmdItemUnit1.Name = "CmdItemUnit1"
+        Me.CmdItemUnit1.Size = New System.Drawing.Size(224, 22)
+        Me.CmdItemUnit1.TabIndex = 146
+        Me.CmdItemUnit1.Text = "Item Unit1"
+        Me.CmdItemUnit1.UseVisualStyleBackColor = True
+        '
+        'DetailC_altidTextBoxLabel
+        '
+        DetailC_altidTextBoxLabel.AutoSize = True
+        DetailC_altidTextBoxLabel.Location = New System.Drawing.Point(238, 685)
+        DetailC_altidTextBoxLabel.Name = "DetailC_altidTextBoxLabel"
+        DetailC_altidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_altidTextBoxLabel.Text = "Altid"
+        '
+        'DetailC_altidTextBox
+        '
+        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_altidTextBox.Location = New System.Drawing.Point(330, 682)
+        Me.DetailC_altidTextBox.Name = "DetailC_altidTextBox"
+        Me.DetailC_altidTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_altidTextBox.TabIndex = 147
+        '
+        'DetailC_aloc3TextBoxLabel
+        '
+        DetailC_aloc3TextBoxLabel.AutoSize = True
+        DetailC_aloc3TextBoxLabel.Location = New System.Drawing.Point(470, 685)
+        DetailC_aloc3TextBoxLabel.Name = "DetailC_aloc3TextBoxLabel"
+        DetailC_aloc3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_aloc3TextBoxLabel.Text = "Aloc3"
+        '
+        'DetailC_aloc3TextBox
+        '
+        Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(562, 682)
+        Me.DetailC_aloc3TextBox.Name = "DetailC_aloc3TextBox"
+        Me.DetailC_aloc3TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_aloc3TextBox.TabIndex = 148
+        '
+        'DetailC_discid6TextBoxLabel
+        '
+        DetailC_discid6TextBoxLabel.AutoSize = True
+        DetailC_discid6TextBoxLabel.Location = New System.Drawing.Point(702, 685)
+        DetailC_discid6TextBoxLabel.Name = "DetailC_discid6TextBoxLabel"
+        DetailC_discid6TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_discid6TextBoxLabel.Text = "Discid6"
+        '
+        'DetailC_discid6TextBox
+        '
+        Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(794, 682)
+        Me.DetailC_discid6TextBox.Name = "DetailC_discid6TextBox"
+        Me.DetailC_discid6TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_discid6TextBox.TabIndex = 149
+        '
+        'DetailC_discid5CheckBox
+        '
+        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(6, 708)
+        Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
+        Me.DetailC_discid5CheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_discid5CheckBox.TabIndex = 150
+        Me.DetailC_discid5CheckBox.Text = "Posted"
+        Me.DetailC_discid5CheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_dteshipTextBoxLabel
+        '
+        DetailC_dteshipTextBoxLabel.AutoSize = True
+        DetailC_dteshipTextBoxLabel.Location = New System.Drawing.Point(238, 711)
+        DetailC_dteshipTextBoxLabel.Name = "DetailC_dteshipTextBoxLabel"
+        DetailC_dteshipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_dteshipTextBoxLabel.Text = "Ship Date"
+        '
+        'DetailC_dteshipTextBox
+        '
+        Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(330, 708)
+        Me.DetailC_dteshipTextBox.Name = "DetailC_dteshipTextBox"
+        Me.DetailC_dteshipTextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_dteshipTextBox.TabIndex = 151
+        '
+        'DetailC_spare2CheckBox
+        '
+        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(470, 708)
+        Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
+        Me.DetailC_spare2CheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_spare2CheckBox.TabIndex = 152
+        Me.DetailC_spare2CheckBox.Text = "Spare2"
+        Me.DetailC_spare2CheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_spare1TextBoxLabel
+        '
+        DetailC_spare1TextBoxLabel.AutoSize = True
+        DetailC_spare1TextBoxLabel.Location = New System.Drawing.Point(702, 711)
+        DetailC_spare1TextBoxLabel.Name = "DetailC_spare1TextBoxLabel"
+        DetailC_spare1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_spare1TextBoxLabel.Text = "Spare1"
+        '
+        'DetailC_spare1TextBox
+        '
+        Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_spare1TextBox.Location = New System.Drawing.Point(794, 708)
+        Me.DetailC_spare1TextBox.Name = "DetailC_spare1TextBox"
+        Me.DetailC_spare1TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_spare1TextBox.TabIndex = 153
+        '
+        'DetailC_done2CheckBox
+        '
+        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(6, 734)
+        Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
+        Me.DetailC_done2CheckBox.Size = New System.Drawing.Size(224, 22)
+        Me.DetailC_done2CheckBox.TabIndex = 154
+        Me.DetailC_done2CheckBox.Text = "Done2"
+        Me.DetailC_done2CheckBox.UseVisualStyleBackColor = True
+        '
+        'DetailC_spare4TextBoxLabel
+        '
+        DetailC_spare4TextBoxLabel.AutoSize = True
+        DetailC_spare4TextBoxLabel.Location = New System.Drawing.Point(238, 737)
+        DetailC_spare4TextBoxLabel.Name = "DetailC_spare4TextBoxLabel"
+        DetailC_spare4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_spare4TextBoxLabel.Text = "Spare4"
+        '
+        'DetailC_spare4TextBox
+        '
+        Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_spare4TextBox.Location = New System.Drawing.Point(330, 734)
+        Me.DetailC_spare4TextBox.Name = "DetailC_spare4TextBox"
+        Me.DetailC_spare4TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_spare4TextBox.TabIndex = 155
+        '
+        'DetailC_spare3TextBoxLabel
+        '
+        DetailC_spare3TextBoxLabel.AutoSize = True
+        DetailC_spare3TextBoxLabel.Location = New System.Drawing.Point(470, 737)
+        DetailC_spare3TextBoxLabel.Name = "DetailC_spare3TextBoxLabel"
+        DetailC_spare3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
+        DetailC_spare3TextBoxLabel.Text = "Spare3"
+        '
+        'DetailC_spare3TextBox
+        '
+        Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_spare3TextBox.Location = New System.Drawing.Point(562, 734)
+        Me.DetailC_spare3TextBox.Name = "DetailC_spare3TextBox"
+        Me.DetailC_spare3TextBox.Size = New System.Drawing.Size(132, 20)
+        Me.DetailC_spare3TextBox.TabIndex = 156
         '
         'DetailC_right1TextBoxLabel
         '
         DetailC_right1TextBoxLabel.AutoSize = True
-        DetailC_right1TextBoxLabel.Location = New System.Drawing.Point(238, 321)
+        DetailC_right1TextBoxLabel.Location = New System.Drawing.Point(702, 737)
         DetailC_right1TextBoxLabel.Name = "DetailC_right1TextBoxLabel"
         DetailC_right1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_right1TextBoxLabel.Text = "Right1"
@@ -3595,15 +4553,15 @@ Partial Class OrderEntry3
         Me.DetailC_right1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right1TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_right1TextBox.Location = New System.Drawing.Point(330, 318)
+        Me.DetailC_right1TextBox.Location = New System.Drawing.Point(794, 734)
         Me.DetailC_right1TextBox.Name = "DetailC_right1TextBox"
         Me.DetailC_right1TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_right1TextBox.TabIndex = 91
+        Me.DetailC_right1TextBox.TabIndex = 157
         '
         'DetailC_left3TextBoxLabel
         '
         DetailC_left3TextBoxLabel.AutoSize = True
-        DetailC_left3TextBoxLabel.Location = New System.Drawing.Point(470, 321)
+        DetailC_left3TextBoxLabel.Location = New System.Drawing.Point(6, 763)
         DetailC_left3TextBoxLabel.Name = "DetailC_left3TextBoxLabel"
         DetailC_left3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_left3TextBoxLabel.Text = "Left3"
@@ -3612,15 +4570,15 @@ Partial Class OrderEntry3
         '
         Me.DetailC_left3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_left3TextBox.Location = New System.Drawing.Point(562, 318)
+        Me.DetailC_left3TextBox.Location = New System.Drawing.Point(98, 760)
         Me.DetailC_left3TextBox.Name = "DetailC_left3TextBox"
         Me.DetailC_left3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_left3TextBox.TabIndex = 92
+        Me.DetailC_left3TextBox.TabIndex = 158
         '
         'DetailC_left2TextBoxLabel
         '
         DetailC_left2TextBoxLabel.AutoSize = True
-        DetailC_left2TextBoxLabel.Location = New System.Drawing.Point(702, 321)
+        DetailC_left2TextBoxLabel.Location = New System.Drawing.Point(238, 763)
         DetailC_left2TextBoxLabel.Name = "DetailC_left2TextBoxLabel"
         DetailC_left2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_left2TextBoxLabel.Text = "Left2"
@@ -3630,15 +4588,15 @@ Partial Class OrderEntry3
         Me.DetailC_left2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left2TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_left2TextBox.Location = New System.Drawing.Point(794, 318)
+        Me.DetailC_left2TextBox.Location = New System.Drawing.Point(330, 760)
         Me.DetailC_left2TextBox.Name = "DetailC_left2TextBox"
         Me.DetailC_left2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_left2TextBox.TabIndex = 93
+        Me.DetailC_left2TextBox.TabIndex = 159
         '
         'DetailC_left1TextBoxLabel
         '
         DetailC_left1TextBoxLabel.AutoSize = True
-        DetailC_left1TextBoxLabel.Location = New System.Drawing.Point(6, 347)
+        DetailC_left1TextBoxLabel.Location = New System.Drawing.Point(470, 763)
         DetailC_left1TextBoxLabel.Name = "DetailC_left1TextBoxLabel"
         DetailC_left1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_left1TextBoxLabel.Text = "Left1"
@@ -3648,15 +4606,15 @@ Partial Class OrderEntry3
         Me.DetailC_left1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left1TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_left1TextBox.Location = New System.Drawing.Point(98, 344)
+        Me.DetailC_left1TextBox.Location = New System.Drawing.Point(562, 760)
         Me.DetailC_left1TextBox.Name = "DetailC_left1TextBox"
         Me.DetailC_left1TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_left1TextBox.TabIndex = 94
+        Me.DetailC_left1TextBox.TabIndex = 160
         '
         'DetailC_right3TextBoxLabel
         '
         DetailC_right3TextBoxLabel.AutoSize = True
-        DetailC_right3TextBoxLabel.Location = New System.Drawing.Point(238, 347)
+        DetailC_right3TextBoxLabel.Location = New System.Drawing.Point(702, 763)
         DetailC_right3TextBoxLabel.Name = "DetailC_right3TextBoxLabel"
         DetailC_right3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_right3TextBoxLabel.Text = "Right3"
@@ -3666,15 +4624,15 @@ Partial Class OrderEntry3
         Me.DetailC_right3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right3TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_right3TextBox.Location = New System.Drawing.Point(330, 344)
+        Me.DetailC_right3TextBox.Location = New System.Drawing.Point(794, 760)
         Me.DetailC_right3TextBox.Name = "DetailC_right3TextBox"
         Me.DetailC_right3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_right3TextBox.TabIndex = 95
+        Me.DetailC_right3TextBox.TabIndex = 161
         '
         'DetailC_right2TextBoxLabel
         '
         DetailC_right2TextBoxLabel.AutoSize = True
-        DetailC_right2TextBoxLabel.Location = New System.Drawing.Point(470, 347)
+        DetailC_right2TextBoxLabel.Location = New System.Drawing.Point(6, 789)
         DetailC_right2TextBoxLabel.Name = "DetailC_right2TextBoxLabel"
         DetailC_right2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_right2TextBoxLabel.Text = "Right2"
@@ -3684,968 +4642,10 @@ Partial Class OrderEntry3
         Me.DetailC_right2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right2TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_right2TextBox.Location = New System.Drawing.Point(562, 344)
+        Me.DetailC_right2TextBox.Location = New System.Drawing.Point(98, 786)
         Me.DetailC_right2TextBox.Name = "DetailC_right2TextBox"
         Me.DetailC_right2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_right2TextBox.TabIndex = 96
-        '
-        'DetailC_chopsizeTextBoxLabel
-        '
-        DetailC_chopsizeTextBoxLabel.AutoSize = True
-        DetailC_chopsizeTextBoxLabel.Location = New System.Drawing.Point(702, 347)
-        DetailC_chopsizeTextBoxLabel.Name = "DetailC_chopsizeTextBoxLabel"
-        DetailC_chopsizeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_chopsizeTextBoxLabel.Text = "Chop Size"
-        '
-        'DetailC_chopsizeTextBox
-        '
-        Me.DetailC_chopsizeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(794, 344)
-        Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
-        Me.DetailC_chopsizeTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_chopsizeTextBox.TabIndex = 97
-        '
-        'DetailC_runitpriceTextBoxLabel
-        '
-        DetailC_runitpriceTextBoxLabel.AutoSize = True
-        DetailC_runitpriceTextBoxLabel.Location = New System.Drawing.Point(6, 373)
-        DetailC_runitpriceTextBoxLabel.Name = "DetailC_runitpriceTextBoxLabel"
-        DetailC_runitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_runitpriceTextBoxLabel.Text = "Unit Price"
-        '
-        'DetailC_runitpriceTextBox
-        '
-        Me.DetailC_runitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(98, 370)
-        Me.DetailC_runitpriceTextBox.Name = "DetailC_runitpriceTextBox"
-        Me.DetailC_runitpriceTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_runitpriceTextBox.TabIndex = 98
-        '
-        'DetailC_funitpriceTextBoxLabel
-        '
-        DetailC_funitpriceTextBoxLabel.AutoSize = True
-        DetailC_funitpriceTextBoxLabel.Location = New System.Drawing.Point(238, 373)
-        DetailC_funitpriceTextBoxLabel.Name = "DetailC_funitpriceTextBoxLabel"
-        DetailC_funitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_funitpriceTextBoxLabel.Text = "Final Price"
-        '
-        'DetailC_funitpriceTextBox
-        '
-        Me.DetailC_funitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(330, 370)
-        Me.DetailC_funitpriceTextBox.Name = "DetailC_funitpriceTextBox"
-        Me.DetailC_funitpriceTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_funitpriceTextBox.TabIndex = 99
-        '
-        'DetailC_discTextBoxLabel
-        '
-        DetailC_discTextBoxLabel.AutoSize = True
-        DetailC_discTextBoxLabel.Location = New System.Drawing.Point(470, 373)
-        DetailC_discTextBoxLabel.Name = "DetailC_discTextBoxLabel"
-        DetailC_discTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discTextBoxLabel.Text = "Disc %"
-        '
-        'DetailC_discTextBox
-        '
-        Me.DetailC_discTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.DetailC_discTextBox.Location = New System.Drawing.Point(562, 370)
-        Me.DetailC_discTextBox.Name = "DetailC_discTextBox"
-        Me.DetailC_discTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discTextBox.TabIndex = 100
-        '
-        'DetailC_totpriceTextBoxLabel
-        '
-        DetailC_totpriceTextBoxLabel.AutoSize = True
-        DetailC_totpriceTextBoxLabel.Location = New System.Drawing.Point(702, 373)
-        DetailC_totpriceTextBoxLabel.Name = "DetailC_totpriceTextBoxLabel"
-        DetailC_totpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_totpriceTextBoxLabel.Text = "Price"
-        '
-        'DetailC_totpriceTextBox
-        '
-        Me.DetailC_totpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(794, 370)
-        Me.DetailC_totpriceTextBox.Name = "DetailC_totpriceTextBox"
-        Me.DetailC_totpriceTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_totpriceTextBox.TabIndex = 101
-        '
-        'DetailC_subtotalTextBoxLabel
-        '
-        DetailC_subtotalTextBoxLabel.AutoSize = True
-        DetailC_subtotalTextBoxLabel.Location = New System.Drawing.Point(6, 399)
-        DetailC_subtotalTextBoxLabel.Name = "DetailC_subtotalTextBoxLabel"
-        DetailC_subtotalTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_subtotalTextBoxLabel.Text = "Sub Total"
-        '
-        'DetailC_subtotalTextBox
-        '
-        Me.DetailC_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(98, 396)
-        Me.DetailC_subtotalTextBox.Name = "DetailC_subtotalTextBox"
-        Me.DetailC_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_subtotalTextBox.TabIndex = 102
-        '
-        'DetailC_sltaxTextBoxLabel
-        '
-        DetailC_sltaxTextBoxLabel.AutoSize = True
-        DetailC_sltaxTextBoxLabel.Location = New System.Drawing.Point(238, 399)
-        DetailC_sltaxTextBoxLabel.Name = "DetailC_sltaxTextBoxLabel"
-        DetailC_sltaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_sltaxTextBoxLabel.Text = "Sales Tax"
-        '
-        'DetailC_sltaxTextBox
-        '
-        Me.DetailC_sltaxTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_sltaxTextBox.Location = New System.Drawing.Point(330, 396)
-        Me.DetailC_sltaxTextBox.Name = "DetailC_sltaxTextBox"
-        Me.DetailC_sltaxTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_sltaxTextBox.TabIndex = 103
-        '
-        'DetailC_salestaxCheckBox
-        '
-        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(470, 396)
-        Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
-        Me.DetailC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_salestaxCheckBox.TabIndex = 104
-        Me.DetailC_salestaxCheckBox.Text = "Salestax"
-        Me.DetailC_salestaxCheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_totsaleTextBoxLabel
-        '
-        DetailC_totsaleTextBoxLabel.AutoSize = True
-        DetailC_totsaleTextBoxLabel.Location = New System.Drawing.Point(702, 399)
-        DetailC_totsaleTextBoxLabel.Name = "DetailC_totsaleTextBoxLabel"
-        DetailC_totsaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_totsaleTextBoxLabel.Text = "Total"
-        '
-        'DetailC_totsaleTextBox
-        '
-        Me.DetailC_totsaleTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_totsaleTextBox.Location = New System.Drawing.Point(794, 396)
-        Me.DetailC_totsaleTextBox.Name = "DetailC_totsaleTextBox"
-        Me.DetailC_totsaleTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_totsaleTextBox.TabIndex = 105
-        '
-        'DetailC_outsidecutCheckBox
-        '
-        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(6, 422)
-        Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
-        Me.DetailC_outsidecutCheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_outsidecutCheckBox.TabIndex = 106
-        Me.DetailC_outsidecutCheckBox.Text = "Outsidecut"
-        Me.DetailC_outsidecutCheckBox.UseVisualStyleBackColor = True
-        '
-        'CmdComt3Detail
-        '
-        Me.CmdComt3Detail.Location = New System.Drawing.Point(238, 422)
-        Me.CmdComt3Detail.Name = "CmdComt3Detail"
-        Me.CmdComt3Detail.Size = New System.Drawing.Size(224, 22)
-        Me.CmdComt3Detail.TabIndex = 107
-        Me.CmdComt3Detail.Text = "Comt3 Detail"
-        Me.CmdComt3Detail.UseVisualStyleBackColor = True
-        '
-        'CmdComt2Detail
-        '
-        Me.CmdComt2Detail.Location = New System.Drawing.Point(470, 422)
-        Me.CmdComt2Detail.Name = "CmdComt2Detail"
-        Me.CmdComt2Detail.Size = New System.Drawing.Size(224, 22)
-        Me.CmdComt2Detail.TabIndex = 108
-        Me.CmdComt2Detail.Text = "Comt2 Detail"
-        Me.CmdComt2Detail.UseVisualStyleBackColor = True
-        '
-        'CmdComt1Detail
-        '
-        Me.CmdComt1Detail.Location = New System.Drawing.Point(702, 422)
-        Me.CmdComt1Detail.Name = "CmdComt1Detail"
-        Me.CmdComt1Detail.Size = New System.Drawing.Size(224, 22)
-        Me.CmdComt1Detail.TabIndex = 109
-        Me.CmdComt1Detail.Text = "Comt1 Detail"
-        Me.CmdComt1Detail.UseVisualStyleBackColor = True
-        '
-        'DetailC_comt3TextBoxLabel
-        '
-        DetailC_comt3TextBoxLabel.AutoSize = True
-        DetailC_comt3TextBoxLabel.Location = New System.Drawing.Point(6, 451)
-        DetailC_comt3TextBoxLabel.Name = "DetailC_comt3TextBoxLabel"
-        DetailC_comt3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_comt3TextBoxLabel.Text = "Comment 3"
-        '
-        'DetailC_comt3TextBox
-        '
-        Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(98, 448)
-        Me.DetailC_comt3TextBox.Name = "DetailC_comt3TextBox"
-        Me.DetailC_comt3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_comt3TextBox.TabIndex = 110
-        '
-        'DetailC_comt2TextBoxLabel
-        '
-        DetailC_comt2TextBoxLabel.AutoSize = True
-        DetailC_comt2TextBoxLabel.Location = New System.Drawing.Point(238, 451)
-        DetailC_comt2TextBoxLabel.Name = "DetailC_comt2TextBoxLabel"
-        DetailC_comt2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_comt2TextBoxLabel.Text = "Comment 2"
-        '
-        'DetailC_comt2TextBox
-        '
-        Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(330, 448)
-        Me.DetailC_comt2TextBox.Name = "DetailC_comt2TextBox"
-        Me.DetailC_comt2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_comt2TextBox.TabIndex = 111
-        '
-        'DetailC_comt1TextBoxLabel
-        '
-        DetailC_comt1TextBoxLabel.AutoSize = True
-        DetailC_comt1TextBoxLabel.Location = New System.Drawing.Point(470, 451)
-        DetailC_comt1TextBoxLabel.Name = "DetailC_comt1TextBoxLabel"
-        DetailC_comt1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_comt1TextBoxLabel.Text = "Comment 1"
-        '
-        'DetailC_comt1TextBox
-        '
-        Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(562, 448)
-        Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
-        Me.DetailC_comt1TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_comt1TextBox.TabIndex = 112
-        '
-        'DetailC_discountonCheckBox
-        '
-        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(702, 448)
-        Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
-        Me.DetailC_discountonCheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_discountonCheckBox.TabIndex = 113
-        Me.DetailC_discountonCheckBox.Text = "Discounton"
-        Me.DetailC_discountonCheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_invtkeyidTextBoxLabel
-        '
-        DetailC_invtkeyidTextBoxLabel.AutoSize = True
-        DetailC_invtkeyidTextBoxLabel.Location = New System.Drawing.Point(6, 477)
-        DetailC_invtkeyidTextBoxLabel.Name = "DetailC_invtkeyidTextBoxLabel"
-        DetailC_invtkeyidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_invtkeyidTextBoxLabel.Text = "Item Key"
-        '
-        'DetailC_invtkeyidTextBox
-        '
-        Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(98, 474)
-        Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
-        Me.DetailC_invtkeyidTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_invtkeyidTextBox.TabIndex = 114
-        '
-        'DetailC_shipfromTextBoxLabel
-        '
-        DetailC_shipfromTextBoxLabel.AutoSize = True
-        DetailC_shipfromTextBoxLabel.Location = New System.Drawing.Point(238, 477)
-        DetailC_shipfromTextBoxLabel.Name = "DetailC_shipfromTextBoxLabel"
-        DetailC_shipfromTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_shipfromTextBoxLabel.Text = "Ship From"
-        '
-        'DetailC_shipfromTextBox
-        '
-        Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(330, 474)
-        Me.DetailC_shipfromTextBox.Name = "DetailC_shipfromTextBox"
-        Me.DetailC_shipfromTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_shipfromTextBox.TabIndex = 115
-        '
-        'DetailC_qtyshipTextBoxLabel
-        '
-        DetailC_qtyshipTextBoxLabel.AutoSize = True
-        DetailC_qtyshipTextBoxLabel.Location = New System.Drawing.Point(470, 477)
-        DetailC_qtyshipTextBoxLabel.Name = "DetailC_qtyshipTextBoxLabel"
-        DetailC_qtyshipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_qtyshipTextBoxLabel.Text = "Qty Ship"
-        '
-        'DetailC_qtyshipTextBox
-        '
-        Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(562, 474)
-        Me.DetailC_qtyshipTextBox.Name = "DetailC_qtyshipTextBox"
-        Me.DetailC_qtyshipTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_qtyshipTextBox.TabIndex = 116
-        '
-        'DetailC_qtybackTextBoxLabel
-        '
-        DetailC_qtybackTextBoxLabel.AutoSize = True
-        DetailC_qtybackTextBoxLabel.Location = New System.Drawing.Point(702, 477)
-        DetailC_qtybackTextBoxLabel.Name = "DetailC_qtybackTextBoxLabel"
-        DetailC_qtybackTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_qtybackTextBoxLabel.Text = "Qty Back"
-        '
-        'DetailC_qtybackTextBox
-        '
-        Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(794, 474)
-        Me.DetailC_qtybackTextBox.Name = "DetailC_qtybackTextBox"
-        Me.DetailC_qtybackTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_qtybackTextBox.TabIndex = 117
-        '
-        'DetailC_aloc2TextBoxLabel
-        '
-        DetailC_aloc2TextBoxLabel.AutoSize = True
-        DetailC_aloc2TextBoxLabel.Location = New System.Drawing.Point(6, 503)
-        DetailC_aloc2TextBoxLabel.Name = "DetailC_aloc2TextBoxLabel"
-        DetailC_aloc2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aloc2TextBoxLabel.Text = "Aloc2"
-        '
-        'DetailC_aloc2TextBox
-        '
-        Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(98, 500)
-        Me.DetailC_aloc2TextBox.Name = "DetailC_aloc2TextBox"
-        Me.DetailC_aloc2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aloc2TextBox.TabIndex = 118
-        '
-        'DetailC_alocTextBoxLabel
-        '
-        DetailC_alocTextBoxLabel.AutoSize = True
-        DetailC_alocTextBoxLabel.Location = New System.Drawing.Point(238, 503)
-        DetailC_alocTextBoxLabel.Name = "DetailC_alocTextBoxLabel"
-        DetailC_alocTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_alocTextBoxLabel.Text = "Allocated"
-        '
-        'DetailC_alocTextBox
-        '
-        Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_alocTextBox.Location = New System.Drawing.Point(330, 500)
-        Me.DetailC_alocTextBox.Name = "DetailC_alocTextBox"
-        Me.DetailC_alocTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_alocTextBox.TabIndex = 119
-        '
-        'DetailC_usageTextBoxLabel
-        '
-        DetailC_usageTextBoxLabel.AutoSize = True
-        DetailC_usageTextBoxLabel.Location = New System.Drawing.Point(470, 503)
-        DetailC_usageTextBoxLabel.Name = "DetailC_usageTextBoxLabel"
-        DetailC_usageTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_usageTextBoxLabel.Text = "Credit"
-        '
-        'DetailC_usageTextBox
-        '
-        Me.DetailC_usageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_usage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_usageTextBox.Location = New System.Drawing.Point(562, 500)
-        Me.DetailC_usageTextBox.Name = "DetailC_usageTextBox"
-        Me.DetailC_usageTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_usageTextBox.TabIndex = 120
-        '
-        'DetailC_shipCheckBox
-        '
-        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(702, 500)
-        Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
-        Me.DetailC_shipCheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_shipCheckBox.TabIndex = 121
-        Me.DetailC_shipCheckBox.Text = "Load Out"
-        Me.DetailC_shipCheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_footage2TextBoxLabel
-        '
-        DetailC_footage2TextBoxLabel.AutoSize = True
-        DetailC_footage2TextBoxLabel.Location = New System.Drawing.Point(6, 529)
-        DetailC_footage2TextBoxLabel.Name = "DetailC_footage2TextBoxLabel"
-        DetailC_footage2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_footage2TextBoxLabel.Text = "Extension"
-        '
-        'DetailC_footage2TextBox
-        '
-        Me.DetailC_footage2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(98, 526)
-        Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
-        Me.DetailC_footage2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_footage2TextBox.TabIndex = 122
-        '
-        'DetailC_footageTextBoxLabel
-        '
-        DetailC_footageTextBoxLabel.AutoSize = True
-        DetailC_footageTextBoxLabel.Location = New System.Drawing.Point(238, 529)
-        DetailC_footageTextBoxLabel.Name = "DetailC_footageTextBoxLabel"
-        DetailC_footageTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_footageTextBoxLabel.Text = "Unit Price"
-        '
-        'DetailC_footageTextBox
-        '
-        Me.DetailC_footageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_footageTextBox.Location = New System.Drawing.Point(330, 526)
-        Me.DetailC_footageTextBox.Name = "DetailC_footageTextBox"
-        Me.DetailC_footageTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_footageTextBox.TabIndex = 123
-        '
-        'DetailC_statcodeTextBoxLabel
-        '
-        DetailC_statcodeTextBoxLabel.AutoSize = True
-        DetailC_statcodeTextBoxLabel.Location = New System.Drawing.Point(470, 529)
-        DetailC_statcodeTextBoxLabel.Name = "DetailC_statcodeTextBoxLabel"
-        DetailC_statcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_statcodeTextBoxLabel.Text = "Status"
-        '
-        'DetailC_statcodeTextBox
-        '
-        Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(562, 526)
-        Me.DetailC_statcodeTextBox.Name = "DetailC_statcodeTextBox"
-        Me.DetailC_statcodeTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_statcodeTextBox.TabIndex = 124
-        '
-        'DetailC_typeorderTextBoxLabel
-        '
-        DetailC_typeorderTextBoxLabel.AutoSize = True
-        DetailC_typeorderTextBoxLabel.Location = New System.Drawing.Point(702, 529)
-        DetailC_typeorderTextBoxLabel.Name = "DetailC_typeorderTextBoxLabel"
-        DetailC_typeorderTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_typeorderTextBoxLabel.Text = "Type"
-        '
-        'DetailC_typeorderTextBox
-        '
-        Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_typeorderTextBox.Location = New System.Drawing.Point(794, 526)
-        Me.DetailC_typeorderTextBox.Name = "DetailC_typeorderTextBox"
-        Me.DetailC_typeorderTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_typeorderTextBox.TabIndex = 125
-        '
-        'DetailC_typeTextBoxLabel
-        '
-        DetailC_typeTextBoxLabel.AutoSize = True
-        DetailC_typeTextBoxLabel.Location = New System.Drawing.Point(6, 555)
-        DetailC_typeTextBoxLabel.Name = "DetailC_typeTextBoxLabel"
-        DetailC_typeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_typeTextBoxLabel.Text = "Type"
-        '
-        'DetailC_typeTextBox
-        '
-        Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_typeTextBox.Location = New System.Drawing.Point(98, 552)
-        Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
-        Me.DetailC_typeTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_typeTextBox.TabIndex = 126
-        '
-        'DetailC_classTextBoxLabel
-        '
-        DetailC_classTextBoxLabel.AutoSize = True
-        DetailC_classTextBoxLabel.Location = New System.Drawing.Point(238, 555)
-        DetailC_classTextBoxLabel.Name = "DetailC_classTextBoxLabel"
-        DetailC_classTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_classTextBoxLabel.Text = "Class"
-        '
-        'DetailC_classTextBox
-        '
-        Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_classTextBox.Location = New System.Drawing.Point(330, 552)
-        Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
-        Me.DetailC_classTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_classTextBox.TabIndex = 127
-        '
-        'DetailC_sttaxTextBoxLabel
-        '
-        DetailC_sttaxTextBoxLabel.AutoSize = True
-        DetailC_sttaxTextBoxLabel.Location = New System.Drawing.Point(470, 555)
-        DetailC_sttaxTextBoxLabel.Name = "DetailC_sttaxTextBoxLabel"
-        DetailC_sttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_sttaxTextBoxLabel.Text = "Sttax"
-        '
-        'DetailC_sttaxTextBox
-        '
-        Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_sttaxTextBox.Location = New System.Drawing.Point(562, 552)
-        Me.DetailC_sttaxTextBox.Name = "DetailC_sttaxTextBox"
-        Me.DetailC_sttaxTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_sttaxTextBox.TabIndex = 128
-        '
-        'DetailC_cttaxTextBoxLabel
-        '
-        DetailC_cttaxTextBoxLabel.AutoSize = True
-        DetailC_cttaxTextBoxLabel.Location = New System.Drawing.Point(702, 555)
-        DetailC_cttaxTextBoxLabel.Name = "DetailC_cttaxTextBoxLabel"
-        DetailC_cttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_cttaxTextBoxLabel.Text = "Cttax"
-        '
-        'DetailC_cttaxTextBox
-        '
-        Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_cttaxTextBox.Location = New System.Drawing.Point(794, 552)
-        Me.DetailC_cttaxTextBox.Name = "DetailC_cttaxTextBox"
-        Me.DetailC_cttaxTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_cttaxTextBox.TabIndex = 129
-        '
-        'DetailC_cytaxTextBoxLabel
-        '
-        DetailC_cytaxTextBoxLabel.AutoSize = True
-        DetailC_cytaxTextBoxLabel.Location = New System.Drawing.Point(6, 581)
-        DetailC_cytaxTextBoxLabel.Name = "DetailC_cytaxTextBoxLabel"
-        DetailC_cytaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_cytaxTextBoxLabel.Text = "Cytax"
-        '
-        'DetailC_cytaxTextBox
-        '
-        Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_cytaxTextBox.Location = New System.Drawing.Point(98, 578)
-        Me.DetailC_cytaxTextBox.Name = "DetailC_cytaxTextBox"
-        Me.DetailC_cytaxTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_cytaxTextBox.TabIndex = 130
-        '
-        'DetailC_taxableTextBoxLabel
-        '
-        DetailC_taxableTextBoxLabel.AutoSize = True
-        DetailC_taxableTextBoxLabel.Location = New System.Drawing.Point(238, 581)
-        DetailC_taxableTextBoxLabel.Name = "DetailC_taxableTextBoxLabel"
-        DetailC_taxableTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_taxableTextBoxLabel.Text = "Taxable"
-        '
-        'DetailC_taxableTextBox
-        '
-        Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(330, 578)
-        Me.DetailC_taxableTextBox.Name = "DetailC_taxableTextBox"
-        Me.DetailC_taxableTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_taxableTextBox.TabIndex = 131
-        '
-        'DetailC_wholesaleTextBoxLabel
-        '
-        DetailC_wholesaleTextBoxLabel.AutoSize = True
-        DetailC_wholesaleTextBoxLabel.Location = New System.Drawing.Point(470, 581)
-        DetailC_wholesaleTextBoxLabel.Name = "DetailC_wholesaleTextBoxLabel"
-        DetailC_wholesaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_wholesaleTextBoxLabel.Text = "Wholesale"
-        '
-        'DetailC_wholesaleTextBox
-        '
-        Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_wholesaleTextBox.Location = New System.Drawing.Point(562, 578)
-        Me.DetailC_wholesaleTextBox.Name = "DetailC_wholesaleTextBox"
-        Me.DetailC_wholesaleTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_wholesaleTextBox.TabIndex = 132
-        '
-        'DetailC_dterequireTextBoxLabel
-        '
-        DetailC_dterequireTextBoxLabel.AutoSize = True
-        DetailC_dterequireTextBoxLabel.Location = New System.Drawing.Point(702, 581)
-        DetailC_dterequireTextBoxLabel.Name = "DetailC_dterequireTextBoxLabel"
-        DetailC_dterequireTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_dterequireTextBoxLabel.Text = "Required"
-        '
-        'DetailC_dterequireTextBox
-        '
-        Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_dterequireTextBox.Location = New System.Drawing.Point(794, 578)
-        Me.DetailC_dterequireTextBox.Name = "DetailC_dterequireTextBox"
-        Me.DetailC_dterequireTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_dterequireTextBox.TabIndex = 133
-        '
-        'DetailC_costTextBoxLabel
-        '
-        DetailC_costTextBoxLabel.AutoSize = True
-        DetailC_costTextBoxLabel.Location = New System.Drawing.Point(6, 607)
-        DetailC_costTextBoxLabel.Name = "DetailC_costTextBoxLabel"
-        DetailC_costTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_costTextBoxLabel.Text = "Cost"
-        '
-        'DetailC_costTextBox
-        '
-        Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_costTextBox.Location = New System.Drawing.Point(98, 604)
-        Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
-        Me.DetailC_costTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_costTextBox.TabIndex = 134
-        '
-        'DetailC_discid4TextBoxLabel
-        '
-        DetailC_discid4TextBoxLabel.AutoSize = True
-        DetailC_discid4TextBoxLabel.Location = New System.Drawing.Point(238, 607)
-        DetailC_discid4TextBoxLabel.Name = "DetailC_discid4TextBoxLabel"
-        DetailC_discid4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discid4TextBoxLabel.Text = "Disc 4"
-        '
-        'DetailC_discid4TextBox
-        '
-        Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid4TextBox.Location = New System.Drawing.Point(330, 604)
-        Me.DetailC_discid4TextBox.Name = "DetailC_discid4TextBox"
-        Me.DetailC_discid4TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discid4TextBox.TabIndex = 135
-        '
-        'DetailC_discid3TextBoxLabel
-        '
-        DetailC_discid3TextBoxLabel.AutoSize = True
-        DetailC_discid3TextBoxLabel.Location = New System.Drawing.Point(470, 607)
-        DetailC_discid3TextBoxLabel.Name = "DetailC_discid3TextBoxLabel"
-        DetailC_discid3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discid3TextBoxLabel.Text = "Discid3"
-        '
-        'DetailC_discid3TextBox
-        '
-        Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid3TextBox.Location = New System.Drawing.Point(562, 604)
-        Me.DetailC_discid3TextBox.Name = "DetailC_discid3TextBox"
-        Me.DetailC_discid3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discid3TextBox.TabIndex = 136
-        '
-        'DetailC_discid2TextBoxLabel
-        '
-        DetailC_discid2TextBoxLabel.AutoSize = True
-        DetailC_discid2TextBoxLabel.Location = New System.Drawing.Point(702, 607)
-        DetailC_discid2TextBoxLabel.Name = "DetailC_discid2TextBoxLabel"
-        DetailC_discid2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discid2TextBoxLabel.Text = "Discid2"
-        '
-        'DetailC_discid2TextBox
-        '
-        Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid2TextBox.Location = New System.Drawing.Point(794, 604)
-        Me.DetailC_discid2TextBox.Name = "DetailC_discid2TextBox"
-        Me.DetailC_discid2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discid2TextBox.TabIndex = 137
-        '
-        'DetailC_discid1TextBoxLabel
-        '
-        DetailC_discid1TextBoxLabel.AutoSize = True
-        DetailC_discid1TextBoxLabel.Location = New System.Drawing.Point(6, 633)
-        DetailC_discid1TextBoxLabel.Name = "DetailC_discid1TextBoxLabel"
-        DetailC_discid1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discid1TextBoxLabel.Text = "Discid1"
-        '
-        'DetailC_discid1TextBox
-        '
-        Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid1TextBox.Location = New System.Drawing.Point(98, 630)
-        Me.DetailC_discid1TextBox.Name = "DetailC_discid1TextBox"
-        Me.DetailC_discid1TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discid1TextBox.TabIndex = 138
-        '
-        'DetailC_sortlockCheckBox
-        '
-        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(238, 630)
-        Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
-        Me.DetailC_sortlockCheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_sortlockCheckBox.TabIndex = 139
-        Me.DetailC_sortlockCheckBox.Text = "Sortlock"
-        Me.DetailC_sortlockCheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_altqtyTextBoxLabel
-        '
-        DetailC_altqtyTextBoxLabel.AutoSize = True
-        DetailC_altqtyTextBoxLabel.Location = New System.Drawing.Point(470, 633)
-        DetailC_altqtyTextBoxLabel.Name = "DetailC_altqtyTextBoxLabel"
-        DetailC_altqtyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_altqtyTextBoxLabel.Text = "Area"
-        '
-        'DetailC_altqtyTextBox
-        '
-        Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(562, 630)
-        Me.DetailC_altqtyTextBox.Name = "DetailC_altqtyTextBox"
-        Me.DetailC_altqtyTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_altqtyTextBox.TabIndex = 140
-        '
-        'DetailC_doneCheckBox
-        '
-        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(702, 630)
-        Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
-        Me.DetailC_doneCheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_doneCheckBox.TabIndex = 141
-        Me.DetailC_doneCheckBox.Text = "Done"
-        Me.DetailC_doneCheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_itemkeyTextBoxLabel
-        '
-        DetailC_itemkeyTextBoxLabel.AutoSize = True
-        DetailC_itemkeyTextBoxLabel.Location = New System.Drawing.Point(6, 659)
-        DetailC_itemkeyTextBoxLabel.Name = "DetailC_itemkeyTextBoxLabel"
-        DetailC_itemkeyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_itemkeyTextBoxLabel.Text = "Itemkey"
-        '
-        'DetailC_itemkeyTextBox
-        '
-        Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(98, 656)
-        Me.DetailC_itemkeyTextBox.Name = "DetailC_itemkeyTextBox"
-        Me.DetailC_itemkeyTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_itemkeyTextBox.TabIndex = 142
-        '
-        'DetailC_sortkeyTextBoxLabel
-        '
-        DetailC_sortkeyTextBoxLabel.AutoSize = True
-        DetailC_sortkeyTextBoxLabel.Location = New System.Drawing.Point(238, 659)
-        DetailC_sortkeyTextBoxLabel.Name = "DetailC_sortkeyTextBoxLabel"
-        DetailC_sortkeyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_sortkeyTextBoxLabel.Text = "Sortkey"
-        '
-        'DetailC_sortkeyTextBox
-        '
-        Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sortkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(330, 656)
-        Me.DetailC_sortkeyTextBox.Name = "DetailC_sortkeyTextBox"
-        Me.DetailC_sortkeyTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_sortkeyTextBox.TabIndex = 143
-        '
-        'DetailC_addonTextBoxLabel
-        '
-        DetailC_addonTextBoxLabel.AutoSize = True
-        DetailC_addonTextBoxLabel.Location = New System.Drawing.Point(470, 659)
-        DetailC_addonTextBoxLabel.Name = "DetailC_addonTextBoxLabel"
-        DetailC_addonTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_addonTextBoxLabel.Text = "Addon"
-        '
-        'DetailC_addonTextBox
-        '
-        Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_addonTextBox.Location = New System.Drawing.Point(562, 656)
-        Me.DetailC_addonTextBox.Name = "DetailC_addonTextBox"
-        Me.DetailC_addonTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_addonTextBox.TabIndex = 144
-        '
-        'DetailC_locationTextBoxLabel
-        '
-        DetailC_locationTextBoxLabel.AutoSize = True
-        DetailC_locationTextBoxLabel.Location = New System.Drawing.Point(702, 659)
-        DetailC_locationTextBoxLabel.Name = "DetailC_locationTextBoxLabel"
-        DetailC_locationTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_locationTextBoxLabel.Text = "Location"
-        '
-        'DetailC_locationTextBox
-        '
-        Me.DetailC_locationTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_locationTextBox.Location = New System.Drawing.Point(794, 656)
-        Me.DetailC_locationTextBox.Name = "DetailC_locationTextBox"
-        Me.DetailC_locationTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_locationTextBox.TabIndex = 145
-        '
-        'm_Available2TextBoxLabel
-        '
-        m_Available2TextBoxLabel.AutoSize = True
-        m_Available2TextBoxLabel.Location = New System.Drawing.Point(6, 685)
-        m_Available2TextBoxLabel.Name = "m_Available2TextBoxLabel"
-        m_Available2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        m_Available2TextBoxLabel.Text = "Available2"
-        '
-        'm_Available2TextBox
-        '
-        Me.m_Available2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.m_Available2TextBox.Location = New System.Drawing.Point(98, 682)
-        Me.m_Available2TextBox.Name = "m_Available2TextBox"
-        Me.m_Available2TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.m_Available2TextBox.TabIndex = 146
-        '
-        'DetailC_discamtTextBoxLabel
-        '
-        DetailC_discamtTextBoxLabel.AutoSize = True
-        DetailC_discamtTextBoxLabel.Location = New System.Drawing.Point(238, 685)
-        DetailC_discamtTextBoxLabel.Name = "DetailC_discamtTextBoxLabel"
-        DetailC_discamtTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discamtTextBoxLabel.Text = "Discount"
-        '
-        'DetailC_discamtTextBox
-        '
-        Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(330, 682)
-        Me.DetailC_discamtTextBox.Name = "DetailC_discamtTextBox"
-        Me.DetailC_discamtTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discamtTextBox.TabIndex = 147
-        '
-        'CmdItemUnit5
-        '
-        Me.CmdItemUnit5.Location = New System.Drawing.Point(470, 682)
-        Me.CmdItemUnit5.Name = "CmdItemUnit5"
-        Me.CmdItemUnit5.Size = New System.Drawing.Size(224, 22)
-        Me.CmdItemUnit5.TabIndex = 148
-        Me.CmdItemUnit5.Text = "Item Unit5"
-        Me.CmdItemUnit5.UseVisualStyleBackColor = True
-        '
-        'CmdItemUnit4
-        '
-        Me.CmdItemUnit4.Location = New System.Drawing.Point(702, 682)
-        Me.CmdItemUnit4.Name = "CmdItemUnit4"
-        Me.CmdItemUnit4.Size = New System.Drawing.Size(224, 22)
-        Me.CmdItemUnit4.TabIndex = 149
-        Me.CmdItemUnit4.Text = "Item Unit4"
-        Me.CmdItemUnit4.UseVisualStyleBackColor = True
-        '
-        'CmdItemUnit3
-        '
-        Me.CmdItemUnit3.Location = New System.Drawing.Point(6, 708)
-        Me.CmdItemUnit3.Name = "CmdItemUnit3"
-        Me.CmdItemUnit3.Size = New System.Drawing.Size(224, 22)
-        Me.CmdItemUnit3.TabIndex = 150
-        Me.CmdItemUnit3.Text = "Item Unit3"
-        Me.CmdItemUnit3.UseVisualStyleBackColor = True
-        '
-        'CmdItemUnit2
-        '
-        Me.CmdItemUnit2.Location = New System.Drawing.Point(238, 708)
-        Me.CmdItemUnit2.Name = "CmdItemUnit2"
-        Me.CmdItemUnit2.Size = New System.Drawing.Size(224, 22)
-        Me.CmdItemUnit2.TabIndex = 151
-        Me.CmdItemUnit2.Text = "Item Unit2"
-        Me.CmdItemUnit2.UseVisualStyleBackColor = True
-        '
-        'CmdItemUnit1
-        '
-        Me.CmdItemUnit1.Location = New System.Drawing.Point(470, 708)
-        Me.CmdItemUnit1.Name = "CmdItemUnit1"
-        Me.CmdItemUnit1.Size = New System.Drawing.Size(224, 22)
-        Me.CmdItemUnit1.TabIndex = 152
-        Me.CmdItemUnit1.Text = "Item Unit1"
-        Me.CmdItemUnit1.UseVisualStyleBackColor = True
-        '
-        'DetailC_altidTextBoxLabel
-        '
-        DetailC_altidTextBoxLabel.AutoSize = True
-        DetailC_altidTextBoxLabel.Location = New System.Drawing.Point(702, 711)
-        DetailC_altidTextBoxLabel.Name = "DetailC_altidTextBoxLabel"
-        DetailC_altidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_altidTextBoxLabel.Text = "Altid"
-        '
-        'DetailC_altidTextBox
-        '
-        Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_altidTextBox.Location = New System.Drawing.Point(794, 708)
-        Me.DetailC_altidTextBox.Name = "DetailC_altidTextBox"
-        Me.DetailC_altidTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_altidTextBox.TabIndex = 153
-        '
-        'DetailC_aloc3TextBoxLabel
-        '
-        DetailC_aloc3TextBoxLabel.AutoSize = True
-        DetailC_aloc3TextBoxLabel.Location = New System.Drawing.Point(6, 737)
-        DetailC_aloc3TextBoxLabel.Name = "DetailC_aloc3TextBoxLabel"
-        DetailC_aloc3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_aloc3TextBoxLabel.Text = "Aloc3"
-        '
-        'DetailC_aloc3TextBox
-        '
-        Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(98, 734)
-        Me.DetailC_aloc3TextBox.Name = "DetailC_aloc3TextBox"
-        Me.DetailC_aloc3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_aloc3TextBox.TabIndex = 154
-        '
-        'DetailC_discid6TextBoxLabel
-        '
-        DetailC_discid6TextBoxLabel.AutoSize = True
-        DetailC_discid6TextBoxLabel.Location = New System.Drawing.Point(238, 737)
-        DetailC_discid6TextBoxLabel.Name = "DetailC_discid6TextBoxLabel"
-        DetailC_discid6TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_discid6TextBoxLabel.Text = "Discid6"
-        '
-        'DetailC_discid6TextBox
-        '
-        Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(330, 734)
-        Me.DetailC_discid6TextBox.Name = "DetailC_discid6TextBox"
-        Me.DetailC_discid6TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_discid6TextBox.TabIndex = 155
-        '
-        'DetailC_discid5CheckBox
-        '
-        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(470, 734)
-        Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
-        Me.DetailC_discid5CheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_discid5CheckBox.TabIndex = 156
-        Me.DetailC_discid5CheckBox.Text = "Posted"
-        Me.DetailC_discid5CheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_dteshipTextBoxLabel
-        '
-        DetailC_dteshipTextBoxLabel.AutoSize = True
-        DetailC_dteshipTextBoxLabel.Location = New System.Drawing.Point(702, 737)
-        DetailC_dteshipTextBoxLabel.Name = "DetailC_dteshipTextBoxLabel"
-        DetailC_dteshipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_dteshipTextBoxLabel.Text = "Ship Date"
-        '
-        'DetailC_dteshipTextBox
-        '
-        Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(794, 734)
-        Me.DetailC_dteshipTextBox.Name = "DetailC_dteshipTextBox"
-        Me.DetailC_dteshipTextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_dteshipTextBox.TabIndex = 157
-        '
-        'DetailC_spare2CheckBox
-        '
-        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(6, 760)
-        Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
-        Me.DetailC_spare2CheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_spare2CheckBox.TabIndex = 158
-        Me.DetailC_spare2CheckBox.Text = "Spare2"
-        Me.DetailC_spare2CheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_spare1TextBoxLabel
-        '
-        DetailC_spare1TextBoxLabel.AutoSize = True
-        DetailC_spare1TextBoxLabel.Location = New System.Drawing.Point(238, 763)
-        DetailC_spare1TextBoxLabel.Name = "DetailC_spare1TextBoxLabel"
-        DetailC_spare1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_spare1TextBoxLabel.Text = "Spare1"
-        '
-        'DetailC_spare1TextBox
-        '
-        Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare1TextBox.Location = New System.Drawing.Point(330, 760)
-        Me.DetailC_spare1TextBox.Name = "DetailC_spare1TextBox"
-        Me.DetailC_spare1TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_spare1TextBox.TabIndex = 159
-        '
-        'DetailC_done2CheckBox
-        '
-        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(470, 760)
-        Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
-        Me.DetailC_done2CheckBox.Size = New System.Drawing.Size(224, 22)
-        Me.DetailC_done2CheckBox.TabIndex = 160
-        Me.DetailC_done2CheckBox.Text = "Done2"
-        Me.DetailC_done2CheckBox.UseVisualStyleBackColor = True
-        '
-        'DetailC_spare4TextBoxLabel
-        '
-        DetailC_spare4TextBoxLabel.AutoSize = True
-        DetailC_spare4TextBoxLabel.Location = New System.Drawing.Point(702, 763)
-        DetailC_spare4TextBoxLabel.Name = "DetailC_spare4TextBoxLabel"
-        DetailC_spare4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_spare4TextBoxLabel.Text = "Spare4"
-        '
-        'DetailC_spare4TextBox
-        '
-        Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare4TextBox.Location = New System.Drawing.Point(794, 760)
-        Me.DetailC_spare4TextBox.Name = "DetailC_spare4TextBox"
-        Me.DetailC_spare4TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_spare4TextBox.TabIndex = 161
-        '
-        'DetailC_spare3TextBoxLabel
-        '
-        DetailC_spare3TextBoxLabel.AutoSize = True
-        DetailC_spare3TextBoxLabel.Location = New System.Drawing.Point(6, 789)
-        DetailC_spare3TextBoxLabel.Name = "DetailC_spare3TextBoxLabel"
-        DetailC_spare3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
-        DetailC_spare3TextBoxLabel.Text = "Spare3"
-        '
-        'DetailC_spare3TextBox
-        '
-        Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare3TextBox.Location = New System.Drawing.Point(98, 786)
-        Me.DetailC_spare3TextBox.Name = "DetailC_spare3TextBox"
-        Me.DetailC_spare3TextBox.Size = New System.Drawing.Size(132, 20)
-        Me.DetailC_spare3TextBox.TabIndex = 162
+        Me.DetailC_right2TextBox.TabIndex = 162
         '
         'm_CutLeft3Label
         '
@@ -8337,6 +8337,26 @@ Partial Class OrderEntry3
         'Details
         '
         Me.Details.Controls.Add(Me.DetailsDataGridView)
+        Me.Details.Controls.Add(DetailC_itemnoTextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_itemnoTextBox)
+        Me.Details.Controls.Add(DetailC_descripTextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_descripTextBox)
+        Me.Details.Controls.Add(DetailC_typesaleComboBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_typesaleComboBox)
+        Me.Details.Controls.Add(DetailC_uomTextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_uomTextBox)
+        Me.Details.Controls.Add(DetailC_qtyordTextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_qtyordTextBox)
+        Me.Details.Controls.Add(DetailC_comt1TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_comt1TextBox)
+        Me.Details.Controls.Add(DetailC_comt2TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_comt2TextBox)
+        Me.Details.Controls.Add(DetailC_comt3TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_comt3TextBox)
+        Me.Details.Controls.Add(Me.ItemAddCmd)
+        Me.Details.Controls.Add(Me.ItemApplyCmd)
+        Me.Details.Controls.Add(Me.ItemCancelCmd)
+        Me.Details.Controls.Add(Me.ItemDeleteCmd)
         Me.Details.Controls.Add(DetailC_warehouseTextBoxLabel)
         Me.Details.Controls.Add(Me.DetailC_warehouseTextBox)
         Me.Details.Controls.Add(DetailC_invnoTextBoxLabel)
@@ -8347,16 +8367,6 @@ Partial Class OrderEntry3
         Me.Details.Controls.Add(Me.DetailC_shipnoTextBox)
         Me.Details.Controls.Add(DetailC_custnoTextBoxLabel)
         Me.Details.Controls.Add(Me.DetailC_custnoTextBox)
-        Me.Details.Controls.Add(Me.ItemDeleteCmd)
-        Me.Details.Controls.Add(Me.ItemCancelCmd)
-        Me.Details.Controls.Add(Me.ItemApplyCmd)
-        Me.Details.Controls.Add(Me.ItemAddCmd)
-        Me.Details.Controls.Add(DetailC_descripTextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_descripTextBox)
-        Me.Details.Controls.Add(DetailC_itemnoTextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_itemnoTextBox)
-        Me.Details.Controls.Add(DetailC_typesaleComboBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_typesaleComboBox)
         Me.Details.Controls.Add(DetailC_aprice3TextBoxLabel)
         Me.Details.Controls.Add(Me.DetailC_aprice3TextBox)
         Me.Details.Controls.Add(DetailC_aprice2TextBoxLabel)
@@ -8379,22 +8389,6 @@ Partial Class OrderEntry3
         Me.Details.Controls.Add(Me.DetailC_aqty5TextBox)
         Me.Details.Controls.Add(DetailC_discdepTextBoxLabel)
         Me.Details.Controls.Add(Me.DetailC_discdepTextBox)
-        Me.Details.Controls.Add(DetailC_uomTextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_uomTextBox)
-        Me.Details.Controls.Add(DetailC_qtyordTextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_qtyordTextBox)
-        Me.Details.Controls.Add(DetailC_right1TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_right1TextBox)
-        Me.Details.Controls.Add(DetailC_left3TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_left3TextBox)
-        Me.Details.Controls.Add(DetailC_left2TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_left2TextBox)
-        Me.Details.Controls.Add(DetailC_left1TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_left1TextBox)
-        Me.Details.Controls.Add(DetailC_right3TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_right3TextBox)
-        Me.Details.Controls.Add(DetailC_right2TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_right2TextBox)
         Me.Details.Controls.Add(DetailC_chopsizeTextBoxLabel)
         Me.Details.Controls.Add(Me.DetailC_chopsizeTextBox)
         Me.Details.Controls.Add(DetailC_runitpriceTextBoxLabel)
@@ -8416,12 +8410,6 @@ Partial Class OrderEntry3
         Me.Details.Controls.Add(Me.CmdComt3Detail)
         Me.Details.Controls.Add(Me.CmdComt2Detail)
         Me.Details.Controls.Add(Me.CmdComt1Detail)
-        Me.Details.Controls.Add(DetailC_comt3TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_comt3TextBox)
-        Me.Details.Controls.Add(DetailC_comt2TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_comt2TextBox)
-        Me.Details.Controls.Add(DetailC_comt1TextBoxLabel)
-        Me.Details.Controls.Add(Me.DetailC_comt1TextBox)
         Me.Details.Controls.Add(Me.DetailC_discountonCheckBox)
         Me.Details.Controls.Add(DetailC_invtkeyidTextBoxLabel)
         Me.Details.Controls.Add(Me.DetailC_invtkeyidTextBox)
@@ -8510,6 +8498,18 @@ Partial Class OrderEntry3
         Me.Details.Controls.Add(Me.DetailC_spare4TextBox)
         Me.Details.Controls.Add(DetailC_spare3TextBoxLabel)
         Me.Details.Controls.Add(Me.DetailC_spare3TextBox)
+        Me.Details.Controls.Add(DetailC_right1TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_right1TextBox)
+        Me.Details.Controls.Add(DetailC_left3TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_left3TextBox)
+        Me.Details.Controls.Add(DetailC_left2TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_left2TextBox)
+        Me.Details.Controls.Add(DetailC_left1TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_left1TextBox)
+        Me.Details.Controls.Add(DetailC_right3TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_right3TextBox)
+        Me.Details.Controls.Add(DetailC_right2TextBoxLabel)
+        Me.Details.Controls.Add(Me.DetailC_right2TextBox)
         Me.Details.Controls.Add(m_CutLeft3Label)
         Me.Details.Controls.Add(Me.m_CutLeft3)
         Me.Details.Controls.Add(m_CutLeft2Label)
