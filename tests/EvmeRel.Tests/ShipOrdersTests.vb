@@ -246,4 +246,48 @@ Public Class ShipOrdersTests
         Assert.Equal(0D, CDec(Scalar("SELECT c_balance FROM Billing WHERE c_custno = '100001'")))
     End Sub
 
+    ''' <summary>
+    ''' Ticks the check-box cell of the order's row as a click does on Windows: the cell becomes current and
+    ''' the grid raises CurrentCellDirtyStateChanged (Mono's grid never raises it, so it is raised here).
+    ''' </summary>
+    Private Shared Sub TickOrder(ByVal grid As DataGridView, ByVal invNo As String)
+        For Each r As DataGridViewRow In grid.Rows
+            If Trim(CStr(r.Cells(0).Value)) = invNo Then
+                grid.CurrentCell = r.Cells(1)
+                GetType(DataGridView).GetMethod("OnCurrentCellDirtyStateChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {EventArgs.Empty})
+                Exit Sub
+            End If
+        Next
+        Throw New InvalidOperationException("Order " & invNo & " is not listed")
+    End Sub
+
+    <Fact>
+    Public Sub BatchConfirm_ConfirmsTheTickedOrders()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000104", 2)
+        AddOrder("00000105", 3)
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.OnForm(Of PrtOrders)(Sub(f) f.Close())
+        Harness.Answer("Yes")   ' Empty the print queue?
+        Harness.Run(Sub()
+                        ' As MunTranConfirmBatch_Click opens it.
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New HostConfirm
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 2 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        TickOrder(xForm.MasterDataGridView, "00000104")
+                        TickOrder(xForm.MasterDataGridView, "00000105")
+                        Assert.Equal("2", xForm.m_TotConfirmed.Text)
+                        Assert.True(xForm.CmdSaveAll.Enabled)
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() CInt(Scalar("SELECT COUNT(*) FROM TrackOrder")) >= 2, 30)
+                    End Sub, 90)
+        Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000104")))
+        Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000105")))
+    End Sub
+
 End Class
