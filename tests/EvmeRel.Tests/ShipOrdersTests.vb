@@ -290,4 +290,28 @@ Public Class ShipOrdersTests
         Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000105")))
     End Sub
 
+    <Fact>
+    Public Sub BatchRemoval_DeletesAnOldOrderWithItsLines()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000106", 2, "W", Date.Today.AddDays(-60))
+        Harness.Answer("Yes")   ' Delete all of the orders?
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Input("na")     ' the delete password (system password, "na" when not set)
+        Harness.Run(Sub()
+                        ' As MunTranBatchRemoval_Click opens it.
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New HostRemove
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 1 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        TickOrder(xForm.MasterDataGridView, "00000106")
+                        Assert.True(xForm.CmdSaveAll.Enabled)
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno = @p0", "00000106")) = 0, 30)
+                    End Sub, 90)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_invno = @p0", "00000106")))
+    End Sub
+
 End Class
