@@ -1,3 +1,4 @@
+Imports System.Configuration
 Imports System.Data.SqlClient
 
 ''' <summary>
@@ -23,6 +24,9 @@ Public Class ShipOrdersTests
         v_DataSetCloneCustList = New CustomerDataSet().Clone
         v_DataSetCloneInvtList = New InventoryDataSet().Clone
         For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
+        ' The active warehouses, as AssignComp's Load lists them.
+        For i As Integer = 0 To 49 : v_cWarehouseCodes(i) = "" : Next
+        v_cWarehouseCodes(0) = v_CompNo
     End Sub
 
     Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
@@ -312,6 +316,79 @@ Public Class ShipOrdersTests
                         Harness.WaitUntil(Function() CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno = @p0", "00000106")) = 0, 30)
                     End Sub, 90)
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_invno = @p0", "00000106")))
+    End Sub
+
+    ''' <summary>
+    ''' The report stand-in reads the program's connection string from the config file; the test database
+    ''' is set at run time, so its connection string is entered there too (Mono keeps the list read-only
+    ''' in the private field readOnly).
+    ''' </summary>
+    Private Shared Sub PointReportsAtTestDatabase()
+        Const vl_Name As String = "EvmeRel.My.MySettings.EvmeRelOrdersConnectionString"
+        Dim vl_List As ConnectionStringSettingsCollection = ConfigurationManager.ConnectionStrings
+        GetType(ConfigurationElement).GetField("readOnly", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(vl_List, False)
+        vl_List.Remove(vl_Name)
+        vl_List.Add(New ConnectionStringSettings(vl_Name, TestDatabase.ConnectionString))
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a grid whose table is filled in the form's Load shows no rows (its binding source has
+    ''' them); binding the grid again shows them, as Windows shows them from the start.
+    ''' </summary>
+    Private Shared Sub ShowGridRows(ByVal grid As DataGridView)
+        Dim vl_Source As Object = grid.DataSource
+        grid.DataSource = Nothing
+        grid.DataSource = vl_Source
+    End Sub
+
+    ''' <summary>Double-clicks a cell of the grid's row whose column 2 holds the order number.</summary>
+    Private Shared Sub DoubleClickCell(ByVal grid As DataGridView, ByVal invNo As String, ByVal column As Integer)
+        For Each r As DataGridViewRow In grid.Rows
+            If Trim(CStr(r.Cells(2).Value)) = invNo Then
+                grid.CurrentCell = r.Cells(column)
+                GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, r.Index)})
+                Exit Sub
+            End If
+        Next
+        Throw New InvalidOperationException("Order " & invNo & " is not listed")
+    End Sub
+
+    <Fact>
+    Public Sub PrintQueue_PrintsAnOrderAndRecordsIt()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000107", 2, "Q")
+        ' The quote waits in the print queue, as order entry's save leaves it.
+        Exec("INSERT INTO PrintQueue (c_keyid, c_invno, c_customer, c_warehouse, c_custno, c_terms, c_totsale, c_dteadded, c_dteupdated, c_dterequire, c_addon, c_typeorder, c_statcode, c_userct, c_usered, c_printed) " &
+             "VALUES (@p0, @p0, @p1, '001', '100001', 'Net 30', 10, @p2, @p2, @p2, '', 'Q', 'O', '001', '001', 0)", "00000107", "Acme Frames", Date.Now)
+        PointReportsAtTestDatabase()
+        Dim vl_Printed As DataSet = Nothing
+        Harness.OnForm(Of PrtOrders)(Sub(f)
+                                         ' The user picks the order in the list.
+                                         f.OrdNumListBox.ClearSelected()
+                                         f.OrdNumListBox.SelectedIndex = 0
+                                         Harness.WaitUntil(Function() f.CmdPrint.Enabled)
+                                         f.CmdPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Harness.OnForm(Of CustomReports.PrintOrders)(Sub(f)
+                                                         vl_Printed = f.Rows
+                                                         f.Close()
+                                                     End Sub)
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        ' As MunTranPrtQue_Click opens it.
+                        v_OpenFormsL(18) = True
+                        Dim xForm As New PrintQue
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        ShowGridRows(xForm.PrintQueueDataGridView)
+                        Harness.WaitUntil(Function() xForm.PrintQueueDataGridView.RowCount = 1, 5)
+                        DoubleClickCell(xForm.PrintQueueDataGridView, "00000107", 2)
+                    End Sub, 60)
+        Assert.Equal(1, vl_Printed.Tables("Master").Rows.Count)
+        Assert.Equal(1, vl_Printed.Tables("Details").Rows.Count)
+        Assert.True(CBool(Scalar("SELECT c_printed FROM PrintQueue WHERE c_invno = @p0", "00000107")))
     End Sub
 
 End Class
