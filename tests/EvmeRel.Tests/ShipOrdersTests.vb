@@ -391,4 +391,28 @@ Public Class ShipOrdersTests
         Assert.True(CBool(Scalar("SELECT c_printed FROM PrintQueue WHERE c_invno = @p0", "00000107")))
     End Sub
 
+    <Fact>
+    Public Sub TrackOrders_ListsTheOrdersStatus()
+        Prepare()
+        ' Two orders' status rows, as the order screens record them (GLUpdates "TrackOrderUpd").
+        For Each vl_Row As String() In {New String() {"00000108", "Confirmed"}, New String() {"00000109", "Work Order"}}
+            Exec("INSERT INTO TrackOrder (c_warehouse, c_ordno, c_custno, c_company, c_crtdate, c_trndate, c_ordamt, c_typeorder, c_statcode, c_crtuser, c_trnuser, c_rptamt1, c_rptamt2, c_status) " &
+                 "VALUES ('001', @p0, '100001', 'Acme Frames', @p1, @p1, 10, 'C', 'O', '001', '001', 0, 0, @p2)", vl_Row(0), Date.Now, vl_Row(1))
+        Next
+        Dim vl_Listed As New List(Of String)
+        Harness.Run(Sub()
+                        ' As MunTranTrackOrders_Click opens it.
+                        v_OpenFormsL(20) = True
+                        Dim xForm As New TrackOrders
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.TrackOrderBindingSource.Count = 2, 20)
+                        xForm.m_FilterKey.Text = "00000108"   ' search by order number
+                        For Each vl_View As DataRowView In xForm.TrackOrderBindingSource
+                            vl_Listed.Add(Trim(vl_View("c_ordno")) & " " & Trim(vl_View("c_status")))
+                        Next
+                    End Sub, 60)
+        Assert.Equal(New String() {"00000108 Confirmed"}, vl_Listed.ToArray())
+    End Sub
+
 End Class
