@@ -415,4 +415,48 @@ Public Class ShipOrdersTests
         Assert.Equal(New String() {"00000108 Confirmed"}, vl_Listed.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub ConfirmOrder_RefusesAnUnknownNumberAndAQuote()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000110", 2, "Q")
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("No")    ' NOT found... List Open Orders?
+        Harness.Answer("OK")    ' NOT a Work or Back Order
+        Harness.Run(Sub()
+                        Dim xForm = OpenShipOrders("C")
+                        FetchOrder(xForm, "999")
+                        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible AndAlso xForm.m_GetNextPanelOrdNo.Text = "", 20)
+                        FetchOrder(xForm, "110")
+                        Harness.WaitUntil(Function() Harness.Messages.Count = 2 AndAlso xForm.m_GetNextPanel.Visible, 20)
+                    End Sub, 60)
+        Assert.Equal("Order Number - 00000999 NOT found... Do you want to List Open Orders?", Harness.Messages(0))
+        Assert.Equal("Order Number - 00000110 is NOT a Work or Back Order, it cannot be Confirmed... Please retry...", Harness.Messages(1))
+        Assert.Equal("Q", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000110")))
+    End Sub
+
+    <Fact>
+    Public Sub BatchRemoval_WrongPasswordDeletesNothing()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000111", 2, "W", Date.Today.AddDays(-60))
+        Harness.Answer("Yes")   ' Delete all of the orders?
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Input("wrong")
+        Harness.Answer("OK")    ' Invalid Password
+        Harness.Answer("Yes")   ' Exit without saving?
+        Harness.Run(Sub()
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New HostRemove
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 1 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        TickOrder(xForm.MasterDataGridView, "00000111")
+                        xForm.CmdSaveAll.PerformClick()
+                        xForm.Close()
+                    End Sub, 60)
+        Assert.StartsWith("Invalid Password... This process requires a unique password", Harness.Messages(1))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno = @p0", "00000111")))
+    End Sub
+
 End Class
