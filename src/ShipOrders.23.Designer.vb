@@ -974,7 +974,7 @@ Partial Class ShipOrders
     Label86.Name = "Label86"
     Label86.Size = New System.Drawing.Size(96, 15)
     Label86.TabIndex = 314
-    Label86.Text = "Un-Post Date:"
+    Label86.Text = "Confirm Date:"
     '
     'C_dteshipLabel1
     '
@@ -1046,7 +1046,7 @@ Partial Class ShipOrders
     Me.m_GetNextPanelHeader.Name = "m_GetNextPanelHeader"
     Me.m_GetNextPanelHeader.Size = New System.Drawing.Size(190, 15)
     Me.m_GetNextPanelHeader.TabIndex = 247
-    Me.m_GetNextPanelHeader.Text = "Un-Post Shipment Process..."
+    Me.m_GetNextPanelHeader.Text = "Confirm Orders Process..."
     '
     'CmdCancelEdit
     '
@@ -1065,7 +1065,7 @@ Partial Class ShipOrders
     Me.CmdApply.Name = "CmdApply"
     Me.CmdApply.Size = New System.Drawing.Size(60, 27)
     Me.CmdApply.TabIndex = 26
-    Me.CmdApply.Text = "Un-Post"
+    Me.CmdApply.Text = "Apply"
     Me.CmdApply.UseVisualStyleBackColor = False
     '
     'FormHeader
@@ -2878,7 +2878,7 @@ Partial Class ShipOrders
     Me.m_GetNewItemPanel.Controls.Add(Me.ItemC_misc05TextBox)
     Me.m_GetNewItemPanel.Location = New System.Drawing.Point(9, 290)
     Me.m_GetNewItemPanel.Name = "m_GetNewItemPanel"
-    Me.m_GetNewItemPanel.Size = New System.Drawing.Size(860, 340)
+    Me.m_GetNewItemPanel.Size = New System.Drawing.Size(860, 366)
     Me.m_GetNewItemPanel.TabIndex = 501
     Me.m_GetNewItemPanel.Visible = False
     '
@@ -3343,7 +3343,7 @@ Partial Class ShipOrders
     '
     Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc4CheckBox.TabStop = False
-    Me.ItemC_altdisc4CheckBox.Location = New System.Drawing.Point(180, 310)
+    Me.ItemC_altdisc4CheckBox.Location = New System.Drawing.Point(8, 338)
     Me.ItemC_altdisc4CheckBox.Name = "ItemC_altdisc4CheckBox"
     Me.ItemC_altdisc4CheckBox.Size = New System.Drawing.Size(10, 14)
     Me.ItemC_altdisc4CheckBox.TabIndex = 14
@@ -3353,7 +3353,7 @@ Partial Class ShipOrders
     '
     Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc3CheckBox.TabStop = False
-    Me.ItemC_altdisc3CheckBox.Location = New System.Drawing.Point(191, 310)
+    Me.ItemC_altdisc3CheckBox.Location = New System.Drawing.Point(19, 338)
     Me.ItemC_altdisc3CheckBox.Name = "ItemC_altdisc3CheckBox"
     Me.ItemC_altdisc3CheckBox.Size = New System.Drawing.Size(10, 14)
     Me.ItemC_altdisc3CheckBox.TabIndex = 15
@@ -3363,7 +3363,7 @@ Partial Class ShipOrders
     '
     Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc2CheckBox.TabStop = False
-    Me.ItemC_altdisc2CheckBox.Location = New System.Drawing.Point(202, 310)
+    Me.ItemC_altdisc2CheckBox.Location = New System.Drawing.Point(30, 338)
     Me.ItemC_altdisc2CheckBox.Name = "ItemC_altdisc2CheckBox"
     Me.ItemC_altdisc2CheckBox.Size = New System.Drawing.Size(10, 14)
     Me.ItemC_altdisc2CheckBox.TabIndex = 16
@@ -3373,7 +3373,7 @@ Partial Class ShipOrders
     '
     Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altdisc1CheckBox.TabStop = False
-    Me.ItemC_altdisc1CheckBox.Location = New System.Drawing.Point(213, 310)
+    Me.ItemC_altdisc1CheckBox.Location = New System.Drawing.Point(41, 338)
     Me.ItemC_altdisc1CheckBox.Name = "ItemC_altdisc1CheckBox"
     Me.ItemC_altdisc1CheckBox.Size = New System.Drawing.Size(10, 14)
     Me.ItemC_altdisc1CheckBox.TabIndex = 17
@@ -3384,7 +3384,7 @@ Partial Class ShipOrders
     Me.ItemC_altuom3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altuom3TextBox.ReadOnly = True
     Me.ItemC_altuom3TextBox.TabStop = False
-    Me.ItemC_altuom3TextBox.Location = New System.Drawing.Point(224, 310)
+    Me.ItemC_altuom3TextBox.Location = New System.Drawing.Point(52, 338)
     Me.ItemC_altuom3TextBox.Name = "ItemC_altuom3TextBox"
     Me.ItemC_altuom3TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altuom3TextBox.TabIndex = 18
@@ -3394,7 +3394,7 @@ Partial Class ShipOrders
     Me.ItemC_altuom2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altuom2TextBox.ReadOnly = True
     Me.ItemC_altuom2TextBox.TabStop = False
-    Me.ItemC_altuom2TextBox.Location = New System.Drawing.Point(235, 310)
+    Me.ItemC_altuom2TextBox.Location = New System.Drawing.Point(63, 338)
     Me.ItemC_altuom2TextBox.Name = "ItemC_altuom2TextBox"
     Me.ItemC_altuom2TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altuom2TextBox.TabIndex = 19
@@ -3404,7 +3404,7 @@ Partial Class ShipOrders
     Me.ItemC_altuom1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altuom1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altuom1TextBox.ReadOnly = True
     Me.ItemC_altuom1TextBox.TabStop = False
-    Me.ItemC_altuom1TextBox.Location = New System.Drawing.Point(246, 310)
+    Me.ItemC_altuom1TextBox.Location = New System.Drawing.Point(74, 338)
     Me.ItemC_altuom1TextBox.Name = "ItemC_altuom1TextBox"
     Me.ItemC_altuom1TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altuom1TextBox.TabIndex = 20
@@ -3414,7 +3414,7 @@ Partial Class ShipOrders
     Me.ItemC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_uomTextBox.ReadOnly = True
     Me.ItemC_uomTextBox.TabStop = False
-    Me.ItemC_uomTextBox.Location = New System.Drawing.Point(257, 310)
+    Me.ItemC_uomTextBox.Location = New System.Drawing.Point(85, 338)
     Me.ItemC_uomTextBox.Name = "ItemC_uomTextBox"
     Me.ItemC_uomTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_uomTextBox.TabIndex = 21
@@ -3424,7 +3424,7 @@ Partial Class ShipOrders
     Me.ItemC_avgboxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_avgbox", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_avgboxTextBox.ReadOnly = True
     Me.ItemC_avgboxTextBox.TabStop = False
-    Me.ItemC_avgboxTextBox.Location = New System.Drawing.Point(268, 310)
+    Me.ItemC_avgboxTextBox.Location = New System.Drawing.Point(96, 338)
     Me.ItemC_avgboxTextBox.Name = "ItemC_avgboxTextBox"
     Me.ItemC_avgboxTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_avgboxTextBox.TabIndex = 22
@@ -3434,7 +3434,7 @@ Partial Class ShipOrders
     Me.ItemC_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dtepoetaTextBox.ReadOnly = True
     Me.ItemC_dtepoetaTextBox.TabStop = False
-    Me.ItemC_dtepoetaTextBox.Location = New System.Drawing.Point(279, 310)
+    Me.ItemC_dtepoetaTextBox.Location = New System.Drawing.Point(107, 338)
     Me.ItemC_dtepoetaTextBox.Name = "ItemC_dtepoetaTextBox"
     Me.ItemC_dtepoetaTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_dtepoetaTextBox.TabIndex = 23
@@ -3444,7 +3444,7 @@ Partial Class ShipOrders
     Me.ItemC_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_onorderTextBox.ReadOnly = True
     Me.ItemC_onorderTextBox.TabStop = False
-    Me.ItemC_onorderTextBox.Location = New System.Drawing.Point(290, 310)
+    Me.ItemC_onorderTextBox.Location = New System.Drawing.Point(118, 338)
     Me.ItemC_onorderTextBox.Name = "ItemC_onorderTextBox"
     Me.ItemC_onorderTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_onorderTextBox.TabIndex = 24
@@ -3454,7 +3454,7 @@ Partial Class ShipOrders
     Me.ItemC_altqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty2TextBox.ReadOnly = True
     Me.ItemC_altqty2TextBox.TabStop = False
-    Me.ItemC_altqty2TextBox.Location = New System.Drawing.Point(301, 310)
+    Me.ItemC_altqty2TextBox.Location = New System.Drawing.Point(129, 338)
     Me.ItemC_altqty2TextBox.Name = "ItemC_altqty2TextBox"
     Me.ItemC_altqty2TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altqty2TextBox.TabIndex = 25
@@ -3464,7 +3464,7 @@ Partial Class ShipOrders
     Me.ItemC_altqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty1TextBox.ReadOnly = True
     Me.ItemC_altqty1TextBox.TabStop = False
-    Me.ItemC_altqty1TextBox.Location = New System.Drawing.Point(312, 310)
+    Me.ItemC_altqty1TextBox.Location = New System.Drawing.Point(140, 338)
     Me.ItemC_altqty1TextBox.Name = "ItemC_altqty1TextBox"
     Me.ItemC_altqty1TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altqty1TextBox.TabIndex = 26
@@ -3474,7 +3474,7 @@ Partial Class ShipOrders
     Me.ItemC_price5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price5TextBox.ReadOnly = True
     Me.ItemC_price5TextBox.TabStop = False
-    Me.ItemC_price5TextBox.Location = New System.Drawing.Point(323, 310)
+    Me.ItemC_price5TextBox.Location = New System.Drawing.Point(151, 338)
     Me.ItemC_price5TextBox.Name = "ItemC_price5TextBox"
     Me.ItemC_price5TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_price5TextBox.TabIndex = 27
@@ -3484,7 +3484,7 @@ Partial Class ShipOrders
     Me.ItemC_price3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price3TextBox.ReadOnly = True
     Me.ItemC_price3TextBox.TabStop = False
-    Me.ItemC_price3TextBox.Location = New System.Drawing.Point(334, 310)
+    Me.ItemC_price3TextBox.Location = New System.Drawing.Point(162, 338)
     Me.ItemC_price3TextBox.Name = "ItemC_price3TextBox"
     Me.ItemC_price3TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_price3TextBox.TabIndex = 28
@@ -3494,7 +3494,7 @@ Partial Class ShipOrders
     Me.ItemC_price2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price2TextBox.ReadOnly = True
     Me.ItemC_price2TextBox.TabStop = False
-    Me.ItemC_price2TextBox.Location = New System.Drawing.Point(345, 310)
+    Me.ItemC_price2TextBox.Location = New System.Drawing.Point(173, 338)
     Me.ItemC_price2TextBox.Name = "ItemC_price2TextBox"
     Me.ItemC_price2TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_price2TextBox.TabIndex = 29
@@ -3504,7 +3504,7 @@ Partial Class ShipOrders
     Me.ItemC_price1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price1TextBox.ReadOnly = True
     Me.ItemC_price1TextBox.TabStop = False
-    Me.ItemC_price1TextBox.Location = New System.Drawing.Point(356, 310)
+    Me.ItemC_price1TextBox.Location = New System.Drawing.Point(184, 338)
     Me.ItemC_price1TextBox.Name = "ItemC_price1TextBox"
     Me.ItemC_price1TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_price1TextBox.TabIndex = 30
@@ -3513,7 +3513,7 @@ Partial Class ShipOrders
     '
     Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_discontinuedCheckBox.TabStop = False
-    Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(367, 310)
+    Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(195, 338)
     Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
     Me.ItemC_discontinuedCheckBox.Size = New System.Drawing.Size(10, 14)
     Me.ItemC_discontinuedCheckBox.TabIndex = 31
@@ -3524,7 +3524,7 @@ Partial Class ShipOrders
     Me.ItemC_altqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty4TextBox.ReadOnly = True
     Me.ItemC_altqty4TextBox.TabStop = False
-    Me.ItemC_altqty4TextBox.Location = New System.Drawing.Point(378, 310)
+    Me.ItemC_altqty4TextBox.Location = New System.Drawing.Point(206, 338)
     Me.ItemC_altqty4TextBox.Name = "ItemC_altqty4TextBox"
     Me.ItemC_altqty4TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altqty4TextBox.TabIndex = 32
@@ -3534,7 +3534,7 @@ Partial Class ShipOrders
     Me.ItemC_altqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altqty3TextBox.ReadOnly = True
     Me.ItemC_altqty3TextBox.TabStop = False
-    Me.ItemC_altqty3TextBox.Location = New System.Drawing.Point(389, 310)
+    Me.ItemC_altqty3TextBox.Location = New System.Drawing.Point(217, 338)
     Me.ItemC_altqty3TextBox.Name = "ItemC_altqty3TextBox"
     Me.ItemC_altqty3TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altqty3TextBox.TabIndex = 33
@@ -3544,7 +3544,7 @@ Partial Class ShipOrders
     Me.ItemC_altprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice4TextBox.ReadOnly = True
     Me.ItemC_altprice4TextBox.TabStop = False
-    Me.ItemC_altprice4TextBox.Location = New System.Drawing.Point(400, 310)
+    Me.ItemC_altprice4TextBox.Location = New System.Drawing.Point(228, 338)
     Me.ItemC_altprice4TextBox.Name = "ItemC_altprice4TextBox"
     Me.ItemC_altprice4TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altprice4TextBox.TabIndex = 34
@@ -3554,7 +3554,7 @@ Partial Class ShipOrders
     Me.ItemC_altprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice3TextBox.ReadOnly = True
     Me.ItemC_altprice3TextBox.TabStop = False
-    Me.ItemC_altprice3TextBox.Location = New System.Drawing.Point(411, 310)
+    Me.ItemC_altprice3TextBox.Location = New System.Drawing.Point(239, 338)
     Me.ItemC_altprice3TextBox.Name = "ItemC_altprice3TextBox"
     Me.ItemC_altprice3TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altprice3TextBox.TabIndex = 35
@@ -3564,7 +3564,7 @@ Partial Class ShipOrders
     Me.ItemC_altprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice2TextBox.ReadOnly = True
     Me.ItemC_altprice2TextBox.TabStop = False
-    Me.ItemC_altprice2TextBox.Location = New System.Drawing.Point(422, 310)
+    Me.ItemC_altprice2TextBox.Location = New System.Drawing.Point(250, 338)
     Me.ItemC_altprice2TextBox.Name = "ItemC_altprice2TextBox"
     Me.ItemC_altprice2TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altprice2TextBox.TabIndex = 36
@@ -3574,7 +3574,7 @@ Partial Class ShipOrders
     Me.ItemC_altprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_altprice1TextBox.ReadOnly = True
     Me.ItemC_altprice1TextBox.TabStop = False
-    Me.ItemC_altprice1TextBox.Location = New System.Drawing.Point(433, 310)
+    Me.ItemC_altprice1TextBox.Location = New System.Drawing.Point(261, 338)
     Me.ItemC_altprice1TextBox.Name = "ItemC_altprice1TextBox"
     Me.ItemC_altprice1TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altprice1TextBox.TabIndex = 37
@@ -3584,7 +3584,7 @@ Partial Class ShipOrders
     Me.ItemC_price4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_price4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_price4TextBox.ReadOnly = True
     Me.ItemC_price4TextBox.TabStop = False
-    Me.ItemC_price4TextBox.Location = New System.Drawing.Point(444, 310)
+    Me.ItemC_price4TextBox.Location = New System.Drawing.Point(272, 338)
     Me.ItemC_price4TextBox.Name = "ItemC_price4TextBox"
     Me.ItemC_price4TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_price4TextBox.TabIndex = 38
@@ -3594,7 +3594,7 @@ Partial Class ShipOrders
     Me.ItemC_qty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty2TextBox.ReadOnly = True
     Me.ItemC_qty2TextBox.TabStop = False
-    Me.ItemC_qty2TextBox.Location = New System.Drawing.Point(455, 310)
+    Me.ItemC_qty2TextBox.Location = New System.Drawing.Point(283, 338)
     Me.ItemC_qty2TextBox.Name = "ItemC_qty2TextBox"
     Me.ItemC_qty2TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_qty2TextBox.TabIndex = 39
@@ -3604,7 +3604,7 @@ Partial Class ShipOrders
     Me.ItemC_qty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty4TextBox.ReadOnly = True
     Me.ItemC_qty4TextBox.TabStop = False
-    Me.ItemC_qty4TextBox.Location = New System.Drawing.Point(466, 310)
+    Me.ItemC_qty4TextBox.Location = New System.Drawing.Point(294, 338)
     Me.ItemC_qty4TextBox.Name = "ItemC_qty4TextBox"
     Me.ItemC_qty4TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_qty4TextBox.TabIndex = 40
@@ -3614,7 +3614,7 @@ Partial Class ShipOrders
     Me.ItemC_qty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty3TextBox.ReadOnly = True
     Me.ItemC_qty3TextBox.TabStop = False
-    Me.ItemC_qty3TextBox.Location = New System.Drawing.Point(477, 310)
+    Me.ItemC_qty3TextBox.Location = New System.Drawing.Point(305, 338)
     Me.ItemC_qty3TextBox.Name = "ItemC_qty3TextBox"
     Me.ItemC_qty3TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_qty3TextBox.TabIndex = 41
@@ -3624,7 +3624,7 @@ Partial Class ShipOrders
     Me.ItemC_qty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty1TextBox.ReadOnly = True
     Me.ItemC_qty1TextBox.TabStop = False
-    Me.ItemC_qty1TextBox.Location = New System.Drawing.Point(488, 310)
+    Me.ItemC_qty1TextBox.Location = New System.Drawing.Point(316, 338)
     Me.ItemC_qty1TextBox.Name = "ItemC_qty1TextBox"
     Me.ItemC_qty1TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_qty1TextBox.TabIndex = 42
@@ -3634,7 +3634,7 @@ Partial Class ShipOrders
     Me.ItemC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_costTextBox.ReadOnly = True
     Me.ItemC_costTextBox.TabStop = False
-    Me.ItemC_costTextBox.Location = New System.Drawing.Point(499, 310)
+    Me.ItemC_costTextBox.Location = New System.Drawing.Point(327, 338)
     Me.ItemC_costTextBox.Name = "ItemC_costTextBox"
     Me.ItemC_costTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_costTextBox.TabIndex = 43
@@ -3644,7 +3644,7 @@ Partial Class ShipOrders
     Me.ItemC_popcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_popcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_popcodeTextBox.ReadOnly = True
     Me.ItemC_popcodeTextBox.TabStop = False
-    Me.ItemC_popcodeTextBox.Location = New System.Drawing.Point(510, 310)
+    Me.ItemC_popcodeTextBox.Location = New System.Drawing.Point(338, 338)
     Me.ItemC_popcodeTextBox.Name = "ItemC_popcodeTextBox"
     Me.ItemC_popcodeTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_popcodeTextBox.TabIndex = 44
@@ -3653,7 +3653,7 @@ Partial Class ShipOrders
     '
     Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_taxableCheckBox.TabStop = False
-    Me.ItemC_taxableCheckBox.Location = New System.Drawing.Point(521, 310)
+    Me.ItemC_taxableCheckBox.Location = New System.Drawing.Point(349, 338)
     Me.ItemC_taxableCheckBox.Name = "ItemC_taxableCheckBox"
     Me.ItemC_taxableCheckBox.Size = New System.Drawing.Size(10, 14)
     Me.ItemC_taxableCheckBox.TabIndex = 45
@@ -3664,7 +3664,7 @@ Partial Class ShipOrders
     Me.ItemC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_classTextBox.ReadOnly = True
     Me.ItemC_classTextBox.TabStop = False
-    Me.ItemC_classTextBox.Location = New System.Drawing.Point(532, 310)
+    Me.ItemC_classTextBox.Location = New System.Drawing.Point(360, 338)
     Me.ItemC_classTextBox.Name = "ItemC_classTextBox"
     Me.ItemC_classTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_classTextBox.TabIndex = 46
@@ -3674,7 +3674,7 @@ Partial Class ShipOrders
     Me.ItemC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_locationTextBox.ReadOnly = True
     Me.ItemC_locationTextBox.TabStop = False
-    Me.ItemC_locationTextBox.Location = New System.Drawing.Point(543, 310)
+    Me.ItemC_locationTextBox.Location = New System.Drawing.Point(371, 338)
     Me.ItemC_locationTextBox.Name = "ItemC_locationTextBox"
     Me.ItemC_locationTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_locationTextBox.TabIndex = 47
@@ -3684,7 +3684,7 @@ Partial Class ShipOrders
     Me.ItemC_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_costshpTextBox.ReadOnly = True
     Me.ItemC_costshpTextBox.TabStop = False
-    Me.ItemC_costshpTextBox.Location = New System.Drawing.Point(554, 310)
+    Me.ItemC_costshpTextBox.Location = New System.Drawing.Point(382, 338)
     Me.ItemC_costshpTextBox.Name = "ItemC_costshpTextBox"
     Me.ItemC_costshpTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_costshpTextBox.TabIndex = 48
@@ -3694,7 +3694,7 @@ Partial Class ShipOrders
     Me.ItemC_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altvnd3TextBox.ReadOnly = True
     Me.ItemC_altvnd3TextBox.TabStop = False
-    Me.ItemC_altvnd3TextBox.Location = New System.Drawing.Point(565, 310)
+    Me.ItemC_altvnd3TextBox.Location = New System.Drawing.Point(393, 338)
     Me.ItemC_altvnd3TextBox.Name = "ItemC_altvnd3TextBox"
     Me.ItemC_altvnd3TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altvnd3TextBox.TabIndex = 49
@@ -3704,7 +3704,7 @@ Partial Class ShipOrders
     Me.ItemC_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altvnd2TextBox.ReadOnly = True
     Me.ItemC_altvnd2TextBox.TabStop = False
-    Me.ItemC_altvnd2TextBox.Location = New System.Drawing.Point(576, 310)
+    Me.ItemC_altvnd2TextBox.Location = New System.Drawing.Point(404, 338)
     Me.ItemC_altvnd2TextBox.Name = "ItemC_altvnd2TextBox"
     Me.ItemC_altvnd2TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altvnd2TextBox.TabIndex = 50
@@ -3714,7 +3714,7 @@ Partial Class ShipOrders
     Me.ItemC_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altvnd1TextBox.ReadOnly = True
     Me.ItemC_altvnd1TextBox.TabStop = False
-    Me.ItemC_altvnd1TextBox.Location = New System.Drawing.Point(587, 310)
+    Me.ItemC_altvnd1TextBox.Location = New System.Drawing.Point(415, 338)
     Me.ItemC_altvnd1TextBox.Name = "ItemC_altvnd1TextBox"
     Me.ItemC_altvnd1TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altvnd1TextBox.TabIndex = 51
@@ -3724,7 +3724,7 @@ Partial Class ShipOrders
     Me.ItemC_frmtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_frmtypeTextBox.ReadOnly = True
     Me.ItemC_frmtypeTextBox.TabStop = False
-    Me.ItemC_frmtypeTextBox.Location = New System.Drawing.Point(598, 310)
+    Me.ItemC_frmtypeTextBox.Location = New System.Drawing.Point(426, 338)
     Me.ItemC_frmtypeTextBox.Name = "ItemC_frmtypeTextBox"
     Me.ItemC_frmtypeTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_frmtypeTextBox.TabIndex = 52
@@ -3734,7 +3734,7 @@ Partial Class ShipOrders
     Me.ItemC_disc5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc5TextBox.ReadOnly = True
     Me.ItemC_disc5TextBox.TabStop = False
-    Me.ItemC_disc5TextBox.Location = New System.Drawing.Point(609, 310)
+    Me.ItemC_disc5TextBox.Location = New System.Drawing.Point(437, 338)
     Me.ItemC_disc5TextBox.Name = "ItemC_disc5TextBox"
     Me.ItemC_disc5TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_disc5TextBox.TabIndex = 53
@@ -3744,7 +3744,7 @@ Partial Class ShipOrders
     Me.ItemC_disc4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc4TextBox.ReadOnly = True
     Me.ItemC_disc4TextBox.TabStop = False
-    Me.ItemC_disc4TextBox.Location = New System.Drawing.Point(620, 310)
+    Me.ItemC_disc4TextBox.Location = New System.Drawing.Point(448, 338)
     Me.ItemC_disc4TextBox.Name = "ItemC_disc4TextBox"
     Me.ItemC_disc4TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_disc4TextBox.TabIndex = 54
@@ -3754,7 +3754,7 @@ Partial Class ShipOrders
     Me.ItemC_disc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc3TextBox.ReadOnly = True
     Me.ItemC_disc3TextBox.TabStop = False
-    Me.ItemC_disc3TextBox.Location = New System.Drawing.Point(631, 310)
+    Me.ItemC_disc3TextBox.Location = New System.Drawing.Point(459, 338)
     Me.ItemC_disc3TextBox.Name = "ItemC_disc3TextBox"
     Me.ItemC_disc3TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_disc3TextBox.TabIndex = 55
@@ -3764,7 +3764,7 @@ Partial Class ShipOrders
     Me.ItemC_disc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc2TextBox.ReadOnly = True
     Me.ItemC_disc2TextBox.TabStop = False
-    Me.ItemC_disc2TextBox.Location = New System.Drawing.Point(642, 310)
+    Me.ItemC_disc2TextBox.Location = New System.Drawing.Point(470, 338)
     Me.ItemC_disc2TextBox.Name = "ItemC_disc2TextBox"
     Me.ItemC_disc2TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_disc2TextBox.TabIndex = 56
@@ -3774,7 +3774,7 @@ Partial Class ShipOrders
     Me.ItemC_disc1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_disc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
     Me.ItemC_disc1TextBox.ReadOnly = True
     Me.ItemC_disc1TextBox.TabStop = False
-    Me.ItemC_disc1TextBox.Location = New System.Drawing.Point(653, 310)
+    Me.ItemC_disc1TextBox.Location = New System.Drawing.Point(481, 338)
     Me.ItemC_disc1TextBox.Name = "ItemC_disc1TextBox"
     Me.ItemC_disc1TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_disc1TextBox.TabIndex = 57
@@ -3784,7 +3784,7 @@ Partial Class ShipOrders
     Me.ItemC_qty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_qty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_qty5TextBox.ReadOnly = True
     Me.ItemC_qty5TextBox.TabStop = False
-    Me.ItemC_qty5TextBox.Location = New System.Drawing.Point(664, 310)
+    Me.ItemC_qty5TextBox.Location = New System.Drawing.Point(492, 338)
     Me.ItemC_qty5TextBox.Name = "ItemC_qty5TextBox"
     Me.ItemC_qty5TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_qty5TextBox.TabIndex = 58
@@ -3794,7 +3794,7 @@ Partial Class ShipOrders
     Me.ItemC_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_mcrabbetTextBox.ReadOnly = True
     Me.ItemC_mcrabbetTextBox.TabStop = False
-    Me.ItemC_mcrabbetTextBox.Location = New System.Drawing.Point(675, 310)
+    Me.ItemC_mcrabbetTextBox.Location = New System.Drawing.Point(503, 338)
     Me.ItemC_mcrabbetTextBox.Name = "ItemC_mcrabbetTextBox"
     Me.ItemC_mcrabbetTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_mcrabbetTextBox.TabIndex = 59
@@ -3804,7 +3804,7 @@ Partial Class ShipOrders
     Me.ItemC_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_mcheightTextBox.ReadOnly = True
     Me.ItemC_mcheightTextBox.TabStop = False
-    Me.ItemC_mcheightTextBox.Location = New System.Drawing.Point(686, 310)
+    Me.ItemC_mcheightTextBox.Location = New System.Drawing.Point(514, 338)
     Me.ItemC_mcheightTextBox.Name = "ItemC_mcheightTextBox"
     Me.ItemC_mcheightTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_mcheightTextBox.TabIndex = 60
@@ -3814,7 +3814,7 @@ Partial Class ShipOrders
     Me.ItemC_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_mcwidthTextBox.ReadOnly = True
     Me.ItemC_mcwidthTextBox.TabStop = False
-    Me.ItemC_mcwidthTextBox.Location = New System.Drawing.Point(697, 310)
+    Me.ItemC_mcwidthTextBox.Location = New System.Drawing.Point(525, 338)
     Me.ItemC_mcwidthTextBox.Name = "ItemC_mcwidthTextBox"
     Me.ItemC_mcwidthTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_mcwidthTextBox.TabIndex = 61
@@ -3824,7 +3824,7 @@ Partial Class ShipOrders
     Me.ItemC_colorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_color", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_colorTextBox.ReadOnly = True
     Me.ItemC_colorTextBox.TabStop = False
-    Me.ItemC_colorTextBox.Location = New System.Drawing.Point(708, 310)
+    Me.ItemC_colorTextBox.Location = New System.Drawing.Point(536, 338)
     Me.ItemC_colorTextBox.Name = "ItemC_colorTextBox"
     Me.ItemC_colorTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_colorTextBox.TabIndex = 62
@@ -3834,7 +3834,7 @@ Partial Class ShipOrders
     Me.ItemC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_typeTextBox.ReadOnly = True
     Me.ItemC_typeTextBox.TabStop = False
-    Me.ItemC_typeTextBox.Location = New System.Drawing.Point(719, 310)
+    Me.ItemC_typeTextBox.Location = New System.Drawing.Point(547, 338)
     Me.ItemC_typeTextBox.Name = "ItemC_typeTextBox"
     Me.ItemC_typeTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_typeTextBox.TabIndex = 63
@@ -3844,7 +3844,7 @@ Partial Class ShipOrders
     Me.ItemC_iwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_iwidthTextBox.ReadOnly = True
     Me.ItemC_iwidthTextBox.TabStop = False
-    Me.ItemC_iwidthTextBox.Location = New System.Drawing.Point(730, 310)
+    Me.ItemC_iwidthTextBox.Location = New System.Drawing.Point(558, 338)
     Me.ItemC_iwidthTextBox.Name = "ItemC_iwidthTextBox"
     Me.ItemC_iwidthTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_iwidthTextBox.TabIndex = 64
@@ -3854,7 +3854,7 @@ Partial Class ShipOrders
     Me.ItemC_dteprcchgTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteprcchg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dteprcchgTextBox.ReadOnly = True
     Me.ItemC_dteprcchgTextBox.TabStop = False
-    Me.ItemC_dteprcchgTextBox.Location = New System.Drawing.Point(741, 310)
+    Me.ItemC_dteprcchgTextBox.Location = New System.Drawing.Point(569, 338)
     Me.ItemC_dteprcchgTextBox.Name = "ItemC_dteprcchgTextBox"
     Me.ItemC_dteprcchgTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_dteprcchgTextBox.TabIndex = 65
@@ -3864,7 +3864,7 @@ Partial Class ShipOrders
     Me.ItemC_altitemsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altitems", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_altitemsTextBox.ReadOnly = True
     Me.ItemC_altitemsTextBox.TabStop = False
-    Me.ItemC_altitemsTextBox.Location = New System.Drawing.Point(752, 310)
+    Me.ItemC_altitemsTextBox.Location = New System.Drawing.Point(580, 338)
     Me.ItemC_altitemsTextBox.Name = "ItemC_altitemsTextBox"
     Me.ItemC_altitemsTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_altitemsTextBox.TabIndex = 66
@@ -3874,7 +3874,7 @@ Partial Class ShipOrders
     Me.ItemC_auxitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_auxitemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_auxitemnoTextBox.ReadOnly = True
     Me.ItemC_auxitemnoTextBox.TabStop = False
-    Me.ItemC_auxitemnoTextBox.Location = New System.Drawing.Point(763, 310)
+    Me.ItemC_auxitemnoTextBox.Location = New System.Drawing.Point(591, 338)
     Me.ItemC_auxitemnoTextBox.Name = "ItemC_auxitemnoTextBox"
     Me.ItemC_auxitemnoTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_auxitemnoTextBox.TabIndex = 67
@@ -3884,7 +3884,7 @@ Partial Class ShipOrders
     Me.ItemC_vpartnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vpartno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_vpartnoTextBox.ReadOnly = True
     Me.ItemC_vpartnoTextBox.TabStop = False
-    Me.ItemC_vpartnoTextBox.Location = New System.Drawing.Point(774, 310)
+    Me.ItemC_vpartnoTextBox.Location = New System.Drawing.Point(602, 338)
     Me.ItemC_vpartnoTextBox.Name = "ItemC_vpartnoTextBox"
     Me.ItemC_vpartnoTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_vpartnoTextBox.TabIndex = 68
@@ -3894,7 +3894,7 @@ Partial Class ShipOrders
     Me.ItemC_catalogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_catalog", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_catalogTextBox.ReadOnly = True
     Me.ItemC_catalogTextBox.TabStop = False
-    Me.ItemC_catalogTextBox.Location = New System.Drawing.Point(785, 310)
+    Me.ItemC_catalogTextBox.Location = New System.Drawing.Point(613, 338)
     Me.ItemC_catalogTextBox.Name = "ItemC_catalogTextBox"
     Me.ItemC_catalogTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_catalogTextBox.TabIndex = 69
@@ -3904,7 +3904,7 @@ Partial Class ShipOrders
     Me.ItemC_vendnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_vendno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_vendnoTextBox.ReadOnly = True
     Me.ItemC_vendnoTextBox.TabStop = False
-    Me.ItemC_vendnoTextBox.Location = New System.Drawing.Point(796, 310)
+    Me.ItemC_vendnoTextBox.Location = New System.Drawing.Point(624, 338)
     Me.ItemC_vendnoTextBox.Name = "ItemC_vendnoTextBox"
     Me.ItemC_vendnoTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_vendnoTextBox.TabIndex = 70
@@ -3914,7 +3914,7 @@ Partial Class ShipOrders
     Me.ItemC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_descripTextBox.ReadOnly = True
     Me.ItemC_descripTextBox.TabStop = False
-    Me.ItemC_descripTextBox.Location = New System.Drawing.Point(807, 310)
+    Me.ItemC_descripTextBox.Location = New System.Drawing.Point(635, 338)
     Me.ItemC_descripTextBox.Name = "ItemC_descripTextBox"
     Me.ItemC_descripTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_descripTextBox.TabIndex = 71
@@ -3924,7 +3924,7 @@ Partial Class ShipOrders
     Me.ItemC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_itemnoTextBox.ReadOnly = True
     Me.ItemC_itemnoTextBox.TabStop = False
-    Me.ItemC_itemnoTextBox.Location = New System.Drawing.Point(818, 310)
+    Me.ItemC_itemnoTextBox.Location = New System.Drawing.Point(646, 338)
     Me.ItemC_itemnoTextBox.Name = "ItemC_itemnoTextBox"
     Me.ItemC_itemnoTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_itemnoTextBox.TabIndex = 72
@@ -3934,7 +3934,7 @@ Partial Class ShipOrders
     Me.ItemC_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dteupdatedTextBox.ReadOnly = True
     Me.ItemC_dteupdatedTextBox.TabStop = False
-    Me.ItemC_dteupdatedTextBox.Location = New System.Drawing.Point(829, 310)
+    Me.ItemC_dteupdatedTextBox.Location = New System.Drawing.Point(657, 338)
     Me.ItemC_dteupdatedTextBox.Name = "ItemC_dteupdatedTextBox"
     Me.ItemC_dteupdatedTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_dteupdatedTextBox.TabIndex = 73
@@ -3944,7 +3944,7 @@ Partial Class ShipOrders
     Me.ItemC_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_dteaddedTextBox.ReadOnly = True
     Me.ItemC_dteaddedTextBox.TabStop = False
-    Me.ItemC_dteaddedTextBox.Location = New System.Drawing.Point(840, 310)
+    Me.ItemC_dteaddedTextBox.Location = New System.Drawing.Point(668, 338)
     Me.ItemC_dteaddedTextBox.Name = "ItemC_dteaddedTextBox"
     Me.ItemC_dteaddedTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_dteaddedTextBox.TabIndex = 74
@@ -3954,7 +3954,7 @@ Partial Class ShipOrders
     Me.ItemC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_warehouseTextBox.ReadOnly = True
     Me.ItemC_warehouseTextBox.TabStop = False
-    Me.ItemC_warehouseTextBox.Location = New System.Drawing.Point(851, 310)
+    Me.ItemC_warehouseTextBox.Location = New System.Drawing.Point(679, 338)
     Me.ItemC_warehouseTextBox.Name = "ItemC_warehouseTextBox"
     Me.ItemC_warehouseTextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_warehouseTextBox.TabIndex = 75
@@ -3963,7 +3963,7 @@ Partial Class ShipOrders
     '
     Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_nonstockCheckBox.TabStop = False
-    Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(862, 310)
+    Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(690, 338)
     Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
     Me.ItemC_nonstockCheckBox.Size = New System.Drawing.Size(10, 14)
     Me.ItemC_nonstockCheckBox.TabIndex = 76
@@ -3974,7 +3974,7 @@ Partial Class ShipOrders
     Me.ItemC_misc05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
     Me.ItemC_misc05TextBox.ReadOnly = True
     Me.ItemC_misc05TextBox.TabStop = False
-    Me.ItemC_misc05TextBox.Location = New System.Drawing.Point(873, 310)
+    Me.ItemC_misc05TextBox.Location = New System.Drawing.Point(701, 338)
     Me.ItemC_misc05TextBox.Name = "ItemC_misc05TextBox"
     Me.ItemC_misc05TextBox.Size = New System.Drawing.Size(10, 21)
     Me.ItemC_misc05TextBox.TabIndex = 77
