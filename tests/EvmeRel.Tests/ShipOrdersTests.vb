@@ -1,3 +1,4 @@
+Imports System.Configuration
 Imports System.Data.SqlClient
 
 ''' <summary>
@@ -23,6 +24,9 @@ Public Class ShipOrdersTests
         v_DataSetCloneCustList = New CustomerDataSet().Clone
         v_DataSetCloneInvtList = New InventoryDataSet().Clone
         For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
+        ' The active warehouses, as AssignComp's Load lists them.
+        For i As Integer = 0 To 49 : v_cWarehouseCodes(i) = "" : Next
+        v_cWarehouseCodes(0) = v_CompNo
     End Sub
 
     Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
@@ -244,6 +248,215 @@ Public Class ShipOrdersTests
         Assert.Equal("W", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000103")))
         Assert.Equal("O", Trim(Scalar("SELECT c_statcode FROM Master WHERE c_invno = @p0", "00000103")))
         Assert.Equal(0D, CDec(Scalar("SELECT c_balance FROM Billing WHERE c_custno = '100001'")))
+    End Sub
+
+    ''' <summary>
+    ''' Ticks the check-box cell of the order's row as a click does on Windows: the cell becomes current and
+    ''' the grid raises CurrentCellDirtyStateChanged (Mono's grid never raises it, so it is raised here).
+    ''' </summary>
+    Private Shared Sub TickOrder(ByVal grid As DataGridView, ByVal invNo As String)
+        For Each r As DataGridViewRow In grid.Rows
+            If Trim(CStr(r.Cells(0).Value)) = invNo Then
+                grid.CurrentCell = r.Cells(1)
+                GetType(DataGridView).GetMethod("OnCurrentCellDirtyStateChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {EventArgs.Empty})
+                Exit Sub
+            End If
+        Next
+        Throw New InvalidOperationException("Order " & invNo & " is not listed")
+    End Sub
+
+    <Fact>
+    Public Sub BatchConfirm_ConfirmsTheTickedOrders()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000104", 2)
+        AddOrder("00000105", 3)
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.OnForm(Of PrtOrders)(Sub(f) f.Close())
+        Harness.Answer("Yes")   ' Empty the print queue?
+        Harness.Run(Sub()
+                        ' As MunTranConfirmBatch_Click opens it.
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New HostConfirm
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 2 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        TickOrder(xForm.MasterDataGridView, "00000104")
+                        TickOrder(xForm.MasterDataGridView, "00000105")
+                        Assert.Equal("2", xForm.m_TotConfirmed.Text)
+                        Assert.True(xForm.CmdSaveAll.Enabled)
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() CInt(Scalar("SELECT COUNT(*) FROM TrackOrder")) >= 2, 30)
+                    End Sub, 90)
+        Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000104")))
+        Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000105")))
+    End Sub
+
+    <Fact>
+    Public Sub BatchRemoval_DeletesAnOldOrderWithItsLines()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000106", 2, "W", Date.Today.AddDays(-60))
+        Harness.Answer("Yes")   ' Delete all of the orders?
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Input("na")     ' the delete password (system password, "na" when not set)
+        Harness.Run(Sub()
+                        ' As MunTranBatchRemoval_Click opens it.
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New HostRemove
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 1 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        TickOrder(xForm.MasterDataGridView, "00000106")
+                        Assert.True(xForm.CmdSaveAll.Enabled)
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno = @p0", "00000106")) = 0, 30)
+                    End Sub, 90)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_invno = @p0", "00000106")))
+    End Sub
+
+    ''' <summary>
+    ''' The report stand-in reads the program's connection string from the config file; the test database
+    ''' is set at run time, so its connection string is entered there too (Mono keeps the list read-only
+    ''' in the private field readOnly).
+    ''' </summary>
+    Private Shared Sub PointReportsAtTestDatabase()
+        Const vl_Name As String = "EvmeRel.My.MySettings.EvmeRelOrdersConnectionString"
+        Dim vl_List As ConnectionStringSettingsCollection = ConfigurationManager.ConnectionStrings
+        GetType(ConfigurationElement).GetField("readOnly", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(vl_List, False)
+        vl_List.Remove(vl_Name)
+        vl_List.Add(New ConnectionStringSettings(vl_Name, TestDatabase.ConnectionString))
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a grid whose table is filled in the form's Load shows no rows (its binding source has
+    ''' them); binding the grid again shows them, as Windows shows them from the start.
+    ''' </summary>
+    Private Shared Sub ShowGridRows(ByVal grid As DataGridView)
+        Dim vl_Source As Object = grid.DataSource
+        grid.DataSource = Nothing
+        grid.DataSource = vl_Source
+    End Sub
+
+    ''' <summary>Double-clicks a cell of the grid's row whose column 2 holds the order number.</summary>
+    Private Shared Sub DoubleClickCell(ByVal grid As DataGridView, ByVal invNo As String, ByVal column As Integer)
+        For Each r As DataGridViewRow In grid.Rows
+            If Trim(CStr(r.Cells(2).Value)) = invNo Then
+                grid.CurrentCell = r.Cells(column)
+                GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, r.Index)})
+                Exit Sub
+            End If
+        Next
+        Throw New InvalidOperationException("Order " & invNo & " is not listed")
+    End Sub
+
+    <Fact>
+    Public Sub PrintQueue_PrintsAnOrderAndRecordsIt()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000107", 2, "Q")
+        ' The quote waits in the print queue, as order entry's save leaves it.
+        Exec("INSERT INTO PrintQueue (c_keyid, c_invno, c_customer, c_warehouse, c_custno, c_terms, c_totsale, c_dteadded, c_dteupdated, c_dterequire, c_addon, c_typeorder, c_statcode, c_userct, c_usered, c_printed) " &
+             "VALUES (@p0, @p0, @p1, '001', '100001', 'Net 30', 10, @p2, @p2, @p2, '', 'Q', 'O', '001', '001', 0)", "00000107", "Acme Frames", Date.Now)
+        PointReportsAtTestDatabase()
+        Dim vl_Printed As DataSet = Nothing
+        Harness.OnForm(Of PrtOrders)(Sub(f)
+                                         ' The user picks the order in the list.
+                                         f.OrdNumListBox.ClearSelected()
+                                         f.OrdNumListBox.SelectedIndex = 0
+                                         Harness.WaitUntil(Function() f.CmdPrint.Enabled)
+                                         f.CmdPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Harness.OnForm(Of CustomReports.PrintOrders)(Sub(f)
+                                                         vl_Printed = f.Rows
+                                                         f.Close()
+                                                     End Sub)
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        ' As MunTranPrtQue_Click opens it.
+                        v_OpenFormsL(18) = True
+                        Dim xForm As New PrintQue
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        ShowGridRows(xForm.PrintQueueDataGridView)
+                        Harness.WaitUntil(Function() xForm.PrintQueueDataGridView.RowCount = 1, 5)
+                        DoubleClickCell(xForm.PrintQueueDataGridView, "00000107", 2)
+                    End Sub, 60)
+        Assert.Equal(1, vl_Printed.Tables("Master").Rows.Count)
+        Assert.Equal(1, vl_Printed.Tables("Details").Rows.Count)
+        Assert.True(CBool(Scalar("SELECT c_printed FROM PrintQueue WHERE c_invno = @p0", "00000107")))
+    End Sub
+
+    <Fact>
+    Public Sub TrackOrders_ListsTheOrdersStatus()
+        Prepare()
+        ' Two orders' status rows, as the order screens record them (GLUpdates "TrackOrderUpd").
+        For Each vl_Row As String() In {New String() {"00000108", "Confirmed"}, New String() {"00000109", "Work Order"}}
+            Exec("INSERT INTO TrackOrder (c_warehouse, c_ordno, c_custno, c_company, c_crtdate, c_trndate, c_ordamt, c_typeorder, c_statcode, c_crtuser, c_trnuser, c_rptamt1, c_rptamt2, c_status) " &
+                 "VALUES ('001', @p0, '100001', 'Acme Frames', @p1, @p1, 10, 'C', 'O', '001', '001', 0, 0, @p2)", vl_Row(0), Date.Now, vl_Row(1))
+        Next
+        Dim vl_Listed As New List(Of String)
+        Harness.Run(Sub()
+                        ' As MunTranTrackOrders_Click opens it.
+                        v_OpenFormsL(20) = True
+                        Dim xForm As New TrackOrders
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.TrackOrderBindingSource.Count = 2, 20)
+                        xForm.m_FilterKey.Text = "00000108"   ' search by order number
+                        For Each vl_View As DataRowView In xForm.TrackOrderBindingSource
+                            vl_Listed.Add(Trim(vl_View("c_ordno")) & " " & Trim(vl_View("c_status")))
+                        Next
+                    End Sub, 60)
+        Assert.Equal(New String() {"00000108 Confirmed"}, vl_Listed.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmOrder_RefusesAnUnknownNumberAndAQuote()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000110", 2, "Q")
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("No")    ' NOT found... List Open Orders?
+        Harness.Answer("OK")    ' NOT a Work or Back Order
+        Harness.Run(Sub()
+                        Dim xForm = OpenShipOrders("C")
+                        FetchOrder(xForm, "999")
+                        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible AndAlso xForm.m_GetNextPanelOrdNo.Text = "", 20)
+                        FetchOrder(xForm, "110")
+                        Harness.WaitUntil(Function() Harness.Messages.Count = 2 AndAlso xForm.m_GetNextPanel.Visible, 20)
+                    End Sub, 60)
+        Assert.Equal("Order Number - 00000999 NOT found... Do you want to List Open Orders?", Harness.Messages(0))
+        Assert.Equal("Order Number - 00000110 is NOT a Work or Back Order, it cannot be Confirmed... Please retry...", Harness.Messages(1))
+        Assert.Equal("Q", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000110")))
+    End Sub
+
+    <Fact>
+    Public Sub BatchRemoval_WrongPasswordDeletesNothing()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000111", 2, "W", Date.Today.AddDays(-60))
+        Harness.Answer("Yes")   ' Delete all of the orders?
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Input("wrong")
+        Harness.Answer("OK")    ' Invalid Password
+        Harness.Answer("Yes")   ' Exit without saving?
+        Harness.Run(Sub()
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New HostRemove
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 1 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        TickOrder(xForm.MasterDataGridView, "00000111")
+                        xForm.CmdSaveAll.PerformClick()
+                        xForm.Close()
+                    End Sub, 60)
+        Assert.StartsWith("Invalid Password... This process requires a unique password", Harness.Messages(1))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno = @p0", "00000111")))
     End Sub
 
 End Class
