@@ -46,7 +46,6 @@ Partial Class Inventory
         Dim Label_C_dteprcchgTextBox As System.Windows.Forms.Label
         Dim Label_C_dtepoetaTextBox As System.Windows.Forms.Label
         Dim Label_C_alocTextBox As System.Windows.Forms.Label
-        Dim Label_C_onhandTextBox As System.Windows.Forms.Label
         Dim Label_C_onorderTextBox As System.Windows.Forms.Label
         Dim Label_C_reorderTextBox As System.Windows.Forms.Label
         Dim Label_C_dtelstpoTextBox As System.Windows.Forms.Label
@@ -138,6 +137,7 @@ Partial Class Inventory
         Dim Label_C_prevq08TextBox As System.Windows.Forms.Label
         Dim Label_C_prevq07TextBox As System.Windows.Forms.Label
         Dim Label_C_prevq12TextBox As System.Windows.Forms.Label
+        Dim Label_C_onhandTextBox As System.Windows.Forms.Label
         Dim Label_m_AdjustNoteTextBox As System.Windows.Forms.Label
         Dim Label_m_AvailableTextBox2 As System.Windows.Forms.Label
         Dim Label_C_AdjustvaronhandTextBox As System.Windows.Forms.Label
@@ -271,6 +271,15 @@ Partial Class Inventory
         Dim Label_ItemC_altprice1TextBox As System.Windows.Forms.Label
         Dim Label_ItemC_price4TextBox As System.Windows.Forms.Label
         Dim Label_m_KitFilterID As System.Windows.Forms.Label
+        Dim Panel_DetailSalesTab As System.Windows.Forms.Panel
+        Dim Panel_KitTab As System.Windows.Forms.Panel
+        Dim Panel_KitSubKitTab As System.Windows.Forms.Panel
+        Dim Panel_KitSubItemsTab As System.Windows.Forms.Panel
+        Dim Panel_MainTab As System.Windows.Forms.Panel
+        Dim Panel_HistoryTab As System.Windows.Forms.Panel
+        Dim Panel_AdjustTab As System.Windows.Forms.Panel
+        Dim Panel_PopUpsTab As System.Windows.Forms.Panel
+        Dim Panel_AltVendorTab As System.Windows.Forms.Panel
         Me.SystemDataSet = New EvmeRel.SystemDataSet()
         Me.SelOptionsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SelOptionsTableAdapter = New EvmeRel.SystemDataSetTableAdapters.SelOptionsTableAdapter()
@@ -793,7 +802,6 @@ Partial Class Inventory
         Label_C_dteprcchgTextBox = New System.Windows.Forms.Label()
         Label_C_dtepoetaTextBox = New System.Windows.Forms.Label()
         Label_C_alocTextBox = New System.Windows.Forms.Label()
-        Label_C_onhandTextBox = New System.Windows.Forms.Label()
         Label_C_onorderTextBox = New System.Windows.Forms.Label()
         Label_C_reorderTextBox = New System.Windows.Forms.Label()
         Label_C_dtelstpoTextBox = New System.Windows.Forms.Label()
@@ -885,6 +893,7 @@ Partial Class Inventory
         Label_C_prevq08TextBox = New System.Windows.Forms.Label()
         Label_C_prevq07TextBox = New System.Windows.Forms.Label()
         Label_C_prevq12TextBox = New System.Windows.Forms.Label()
+        Label_C_onhandTextBox = New System.Windows.Forms.Label()
         Label_m_AdjustNoteTextBox = New System.Windows.Forms.Label()
         Label_m_AvailableTextBox2 = New System.Windows.Forms.Label()
         Label_C_AdjustvaronhandTextBox = New System.Windows.Forms.Label()
@@ -1018,6 +1027,15 @@ Partial Class Inventory
         Label_ItemC_altprice1TextBox = New System.Windows.Forms.Label()
         Label_ItemC_price4TextBox = New System.Windows.Forms.Label()
         Label_m_KitFilterID = New System.Windows.Forms.Label()
+        Panel_DetailSalesTab = New System.Windows.Forms.Panel()
+        Panel_KitTab = New System.Windows.Forms.Panel()
+        Panel_KitSubKitTab = New System.Windows.Forms.Panel()
+        Panel_KitSubItemsTab = New System.Windows.Forms.Panel()
+        Panel_MainTab = New System.Windows.Forms.Panel()
+        Panel_HistoryTab = New System.Windows.Forms.Panel()
+        Panel_AdjustTab = New System.Windows.Forms.Panel()
+        Panel_PopUpsTab = New System.Windows.Forms.Panel()
+        Panel_AltVendorTab = New System.Windows.Forms.Panel()
         CType(Me.SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SelOptionsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SelOptionsBindingSourceWidth, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1059,6 +1077,186 @@ Partial Class Inventory
         Me.AltVendorTab.SuspendLayout()
         Me.SuspendLayout()
         '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'SelOptionsBindingSource
+        '
+        Me.SelOptionsBindingSource.DataMember = "SelOptions"
+        Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
+        '
+        'SelOptionsTableAdapter
+        '
+        Me.SelOptionsTableAdapter.ClearBeforeFill = True
+        '
+        'SelOptionsBindingSourceWidth
+        '
+        Me.SelOptionsBindingSourceWidth.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceWidth.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceWidth.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
+        '
+        'SelOptionsBindingSourceType
+        '
+        Me.SelOptionsBindingSourceType.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceType.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceType.Filter = "c_active = True and c_typeid = '07' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM
+        '
+        Me.LookUp1BindingSourceUOM.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'LookUp1TableAdapter
+        '
+        Me.LookUp1TableAdapter.ClearBeforeFill = True
+        '
+        'LookUp1BindingSourceColor
+        '
+        Me.LookUp1BindingSourceColor.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceColor.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceColor.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
+        '
+        'LookUp1BindingSourceWebType
+        '
+        Me.LookUp1BindingSourceWebType.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceWebType.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceWebType.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM1
+        '
+        Me.LookUp1BindingSourceUOM1.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM1.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM1.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM3
+        '
+        Me.LookUp1BindingSourceUOM3.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM3.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM3.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM2
+        '
+        Me.LookUp1BindingSourceUOM2.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM2.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM2.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'SelOptionsBindingSourceMatrix
+        '
+        Me.SelOptionsBindingSourceMatrix.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceMatrix.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceMatrix.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
+        '
+        'AdjustBindingSource
+        '
+        Me.AdjustBindingSource.DataMember = "Adjust"
+        Me.AdjustBindingSource.DataSource = Me.InventoryDataSet
+        '
+        'AdjustTableAdapter
+        '
+        Me.AdjustTableAdapter.ClearBeforeFill = True
+        '
+        'OrdersDataSet
+        '
+        Me.OrdersDataSet.DataSetName = "OrdersDataSet"
+        Me.OrdersDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DetailsBindingSource
+        '
+        Me.DetailsBindingSource.DataMember = "Details"
+        Me.DetailsBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'DetailsTableAdapter
+        '
+        Me.DetailsTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManagerOrd
+        '
+        Me.TableAdapterManagerOrd.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManagerOrd.CalendarTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.CardTranTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.DetailKitTableAdapter = Me.DetailKitTableAdapter
+        Me.TableAdapterManagerOrd.DetailsTableAdapter = Me.DetailsTableAdapter
+        Me.TableAdapterManagerOrd.DistributionTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.InvoiceTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.LostSalesTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.MasterTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.PaymentTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.PrintBatchTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.PrintQueueTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.TempDistributionTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.TempPaymentTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.WDOmasterTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.UpdateOrder = EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'BomKitBindingSource
+        '
+        Me.BomKitBindingSource.DataMember = "BomKit"
+        Me.BomKitBindingSource.DataSource = Me.InventoryDataSet
+        '
+        'BomKitTableAdapter
+        '
+        Me.BomKitTableAdapter.ClearBeforeFill = True
+        '
+        'SelOptionsBindingSourceKit
+        '
+        Me.SelOptionsBindingSourceKit.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceKit.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceKit.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
+        '
+        'InventoryBindingSourceKit
+        '
+        Me.InventoryBindingSourceKit.DataMember = "Inventory"
+        Me.InventoryBindingSourceKit.DataSource = Me.InventoryDataSet
+        '
+        'DetailKitBindingSource
+        '
+        Me.DetailKitBindingSource.DataMember = "DetailKit"
+        Me.DetailKitBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'DetailKitTableAdapter
+        '
+        Me.DetailKitTableAdapter.ClearBeforeFill = True
+        '
+        'LookUp1BindingSourceUOMpo
+        '
+        Me.LookUp1BindingSourceUOMpo.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOMpo.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOMpo.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'InventoryDataSet
+        '
+        Me.InventoryDataSet.DataSetName = "InventoryDataSet"
+        Me.InventoryDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'InventoryBindingSource
+        '
+        Me.InventoryBindingSource.DataMember = "Inventory"
+        Me.InventoryBindingSource.DataSource = Me.InventoryDataSet
+        '
+        'InventoryTableAdapter
+        '
+        Me.InventoryTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.AdjustTableAdapter = Me.AdjustTableAdapter
+        Me.TableAdapterManager.BomKitTableAdapter = Me.BomKitTableAdapter
+        Me.TableAdapterManager.DetailsTableAdapter = Nothing
+        Me.TableAdapterManager.GlobalPriceTableAdapter = Nothing
+        Me.TableAdapterManager.InventoryTableAdapter = Me.InventoryTableAdapter
+        Me.TableAdapterManager.MasterTableAdapter = Nothing
+        Me.TableAdapterManager.poShipToTableAdapter = Nothing
+        Me.TableAdapterManager.SubInvtListTableAdapter = Nothing
+        Me.TableAdapterManager.VendorTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'LoadDataThread1
+        '
+        '
         'C_iwidthComboBox
         '
         Me.C_iwidthComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_iwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -1094,7 +1292,7 @@ Partial Class Inventory
         '
         'C_taxableCheckBox
         '
-        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxableCheckBox.AutoSize = True
         Me.C_taxableCheckBox.Location = New System.Drawing.Point(5, 36)
         Me.C_taxableCheckBox.Name = "C_taxableCheckBox"
@@ -1103,7 +1301,7 @@ Partial Class Inventory
         '
         'C_nonstockCheckBox
         '
-        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_nonstockCheckBox.AutoSize = True
         Me.C_nonstockCheckBox.Location = New System.Drawing.Point(255, 36)
         Me.C_nonstockCheckBox.Name = "C_nonstockCheckBox"
@@ -1309,7 +1507,7 @@ Partial Class Inventory
         '
         'C_altdisc2CheckBox
         '
-        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc2CheckBox.AutoSize = True
         Me.C_altdisc2CheckBox.Location = New System.Drawing.Point(5, 244)
         Me.C_altdisc2CheckBox.Name = "C_altdisc2CheckBox"
@@ -1318,7 +1516,7 @@ Partial Class Inventory
         '
         'C_altdisc1CheckBox
         '
-        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc1CheckBox.AutoSize = True
         Me.C_altdisc1CheckBox.Location = New System.Drawing.Point(255, 244)
         Me.C_altdisc1CheckBox.Name = "C_altdisc1CheckBox"
@@ -1327,7 +1525,7 @@ Partial Class Inventory
         '
         'C_altdisc4CheckBox
         '
-        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc4CheckBox.AutoSize = True
         Me.C_altdisc4CheckBox.Location = New System.Drawing.Point(505, 244)
         Me.C_altdisc4CheckBox.Name = "C_altdisc4CheckBox"
@@ -1336,7 +1534,7 @@ Partial Class Inventory
         '
         'C_altdisc3CheckBox
         '
-        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc3CheckBox.AutoSize = True
         Me.C_altdisc3CheckBox.Location = New System.Drawing.Point(5, 270)
         Me.C_altdisc3CheckBox.Name = "C_altdisc3CheckBox"
@@ -1395,7 +1593,7 @@ Partial Class Inventory
         '
         'C_activeCheckBox
         '
-        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_active", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_active", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_activeCheckBox.AutoSize = True
         Me.C_activeCheckBox.Location = New System.Drawing.Point(505, 322)
         Me.C_activeCheckBox.Name = "C_activeCheckBox"
@@ -1441,7 +1639,7 @@ Partial Class Inventory
         '
         'C_websiteCheckBox
         '
-        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_website", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_website", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_websiteCheckBox.AutoSize = True
         Me.C_websiteCheckBox.Location = New System.Drawing.Point(5, 36)
         Me.C_websiteCheckBox.Name = "C_websiteCheckBox"
@@ -2099,7 +2297,7 @@ Partial Class Inventory
         '
         'C_pointlockCheckBox
         '
-        Me.C_pointlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_pointlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_pointlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_pointlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_pointlockCheckBox.AutoSize = True
         Me.C_pointlockCheckBox.Location = New System.Drawing.Point(505, 348)
         Me.C_pointlockCheckBox.Name = "C_pointlockCheckBox"
@@ -2117,407 +2315,17 @@ Partial Class Inventory
         'C_onhandTextBox
         '
         Me.C_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_onhandTextBox.Location = New System.Drawing.Point(350, 372)
+        Me.C_onhandTextBox.Location = New System.Drawing.Point(100, 210)
         Me.C_onhandTextBox.Name = "C_onhandTextBox"
         Me.C_onhandTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_onhandTextBox.TabIndex = 128
         '
-        'C_onorderTextBox
-        '
-        Me.C_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_onorderTextBox.Location = New System.Drawing.Point(600, 372)
-        Me.C_onorderTextBox.Name = "C_onorderTextBox"
-        Me.C_onorderTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_onorderTextBox.TabIndex = 129
-        '
-        'C_reorderTextBox
-        '
-        Me.C_reorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_reorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_reorderTextBox.Location = New System.Drawing.Point(100, 398)
-        Me.C_reorderTextBox.Name = "C_reorderTextBox"
-        Me.C_reorderTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_reorderTextBox.TabIndex = 130
-        '
-        'C_dtelstpoTextBox
-        '
-        Me.C_dtelstpoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtelstpo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dtelstpoTextBox.Location = New System.Drawing.Point(350, 398)
-        Me.C_dtelstpoTextBox.Name = "C_dtelstpoTextBox"
-        Me.C_dtelstpoTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_dtelstpoTextBox.TabIndex = 131
-        '
-        'C_costTextBox
-        '
-        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_costTextBox.Location = New System.Drawing.Point(600, 398)
-        Me.C_costTextBox.Name = "C_costTextBox"
-        Me.C_costTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_costTextBox.TabIndex = 132
-        '
-        'C_eoqTextBox
-        '
-        Me.C_eoqTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_eoq", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_eoqTextBox.Location = New System.Drawing.Point(100, 424)
-        Me.C_eoqTextBox.Name = "C_eoqTextBox"
-        Me.C_eoqTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_eoqTextBox.TabIndex = 133
-        '
-        'm_MtlyAverageTextBox
-        '
-        Me.m_MtlyAverageTextBox.Location = New System.Drawing.Point(600, 554)
-        Me.m_MtlyAverageTextBox.Name = "m_MtlyAverageTextBox"
-        Me.m_MtlyAverageTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.m_MtlyAverageTextBox.TabIndex = 134
-        '
         'm_AdjustNoteTextBox
         '
-        Me.m_AdjustNoteTextBox.Location = New System.Drawing.Point(100, 210)
+        Me.m_AdjustNoteTextBox.Location = New System.Drawing.Point(350, 210)
         Me.m_AdjustNoteTextBox.Name = "m_AdjustNoteTextBox"
         Me.m_AdjustNoteTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.m_AdjustNoteTextBox.TabIndex = 135
-        '
-        'CmdReset
-        '
-        Me.CmdReset.Location = New System.Drawing.Point(255, 424)
-        Me.CmdReset.Name = "CmdReset"
-        Me.CmdReset.Size = New System.Drawing.Size(100, 23)
-        Me.CmdReset.TabIndex = 136
-        Me.CmdReset.Text = "Reset"
-        Me.CmdReset.UseVisualStyleBackColor = True
-        '
-        'm_AvailableTextBox2
-        '
-        Me.m_AvailableTextBox2.Location = New System.Drawing.Point(350, 210)
-        Me.m_AvailableTextBox2.Name = "m_AvailableTextBox2"
-        Me.m_AvailableTextBox2.Size = New System.Drawing.Size(120, 20)
-        Me.m_AvailableTextBox2.TabIndex = 137
-        '
-        'C_altvnd2TextBox
-        '
-        Me.C_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_altvnd2TextBox.MaxLength = 50
-        Me.C_altvnd2TextBox.Location = New System.Drawing.Point(100, 8)
-        Me.C_altvnd2TextBox.Name = "C_altvnd2TextBox"
-        Me.C_altvnd2TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altvnd2TextBox.TabIndex = 138
-        '
-        'C_altvnd1TextBox
-        '
-        Me.C_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_altvnd1TextBox.MaxLength = 50
-        Me.C_altvnd1TextBox.Location = New System.Drawing.Point(350, 8)
-        Me.C_altvnd1TextBox.Name = "C_altvnd1TextBox"
-        Me.C_altvnd1TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altvnd1TextBox.TabIndex = 139
-        '
-        'C_altvnd3TextBox
-        '
-        Me.C_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_altvnd3TextBox.MaxLength = 50
-        Me.C_altvnd3TextBox.Location = New System.Drawing.Point(600, 8)
-        Me.C_altvnd3TextBox.Name = "C_altvnd3TextBox"
-        Me.C_altvnd3TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altvnd3TextBox.TabIndex = 140
-        '
-        'C_altvpn2TextBox
-        '
-        Me.C_altvpn2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_altvpn2TextBox.MaxLength = 50
-        Me.C_altvpn2TextBox.Location = New System.Drawing.Point(100, 34)
-        Me.C_altvpn2TextBox.Name = "C_altvpn2TextBox"
-        Me.C_altvpn2TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altvpn2TextBox.TabIndex = 141
-        '
-        'C_altvpn3TextBox
-        '
-        Me.C_altvpn3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_altvpn3TextBox.MaxLength = 50
-        Me.C_altvpn3TextBox.Location = New System.Drawing.Point(350, 34)
-        Me.C_altvpn3TextBox.Name = "C_altvpn3TextBox"
-        Me.C_altvpn3TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altvpn3TextBox.TabIndex = 142
-        '
-        'C_altvpn1TextBox
-        '
-        Me.C_altvpn1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_altvpn1TextBox.MaxLength = 50
-        Me.C_altvpn1TextBox.Location = New System.Drawing.Point(600, 34)
-        Me.C_altvpn1TextBox.Name = "C_altvpn1TextBox"
-        Me.C_altvpn1TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altvpn1TextBox.TabIndex = 143
-        '
-        'C_notesTextBox
-        '
-        Me.C_notesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_notes", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_notesTextBox.Location = New System.Drawing.Point(100, 60)
-        Me.C_notesTextBox.Name = "C_notesTextBox"
-        Me.C_notesTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_notesTextBox.TabIndex = 144
-        '
-        'C_altcost3TextBox
-        '
-        Me.C_altcost3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_altcost3TextBox.Location = New System.Drawing.Point(350, 60)
-        Me.C_altcost3TextBox.Name = "C_altcost3TextBox"
-        Me.C_altcost3TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altcost3TextBox.TabIndex = 145
-        '
-        'C_altcost2TextBox
-        '
-        Me.C_altcost2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_altcost2TextBox.Location = New System.Drawing.Point(600, 60)
-        Me.C_altcost2TextBox.Name = "C_altcost2TextBox"
-        Me.C_altcost2TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altcost2TextBox.TabIndex = 146
-        '
-        'C_altcost1TextBox
-        '
-        Me.C_altcost1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_altcost1TextBox.Location = New System.Drawing.Point(100, 86)
-        Me.C_altcost1TextBox.Name = "C_altcost1TextBox"
-        Me.C_altcost1TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_altcost1TextBox.TabIndex = 147
-        '
-        'm_DefaultCost
-        '
-        Me.m_DefaultCost.Location = New System.Drawing.Point(350, 86)
-        Me.m_DefaultCost.Name = "m_DefaultCost"
-        Me.m_DefaultCost.Size = New System.Drawing.Size(120, 20)
-        Me.m_DefaultCost.TabIndex = 148
-        '
-        'm_DefaultVPN
-        '
-        Me.m_DefaultVPN.Location = New System.Drawing.Point(600, 86)
-        Me.m_DefaultVPN.Name = "m_DefaultVPN"
-        Me.m_DefaultVPN.Size = New System.Drawing.Size(120, 20)
-        Me.m_DefaultVPN.TabIndex = 149
-        '
-        'm_DefultVendno
-        '
-        Me.m_DefultVendno.Location = New System.Drawing.Point(100, 112)
-        Me.m_DefultVendno.Name = "m_DefultVendno"
-        Me.m_DefultVendno.Size = New System.Drawing.Size(120, 20)
-        Me.m_DefultVendno.TabIndex = 150
-        '
-        'ShapeContainer5
-        '
-        Me.ShapeContainer5.Location = New System.Drawing.Point(3, 3)
-        Me.ShapeContainer5.Margin = New System.Windows.Forms.Padding(0)
-        Me.ShapeContainer5.Name = "ShapeContainer5"
-        Me.ShapeContainer5.Size = New System.Drawing.Size(10, 10)
-        Me.ShapeContainer5.TabIndex = 151
-        Me.ShapeContainer5.TabStop = False
-        '
-        'C_frmtypeComboBox
-        '
-        Me.C_frmtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_frmtypeComboBox.DataSource = Me.SelOptionsBindingSourceMatrix
-        Me.C_frmtypeComboBox.DisplayMember = "c_selname"
-        Me.C_frmtypeComboBox.ValueMember = "c_codeid"
-        Me.C_frmtypeComboBox.FormattingEnabled = True
-        Me.C_frmtypeComboBox.Location = New System.Drawing.Point(100, 164)
-        Me.C_frmtypeComboBox.Name = "C_frmtypeComboBox"
-        Me.C_frmtypeComboBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_frmtypeComboBox.TabIndex = 152
-        '
-        'DetailSalesTab
-        '
-        Me.DetailSalesTab.Controls.Add(Me.SalesItemNoFilter)
-        Me.DetailSalesTab.Controls.Add(Me.SalesCmdSetFilter)
-        Me.DetailSalesTab.Controls.Add(Me.SalesTo_DateTimePicker)
-        Me.DetailSalesTab.Controls.Add(Me.SalesFrom_DateTimePicker)
-        Me.DetailSalesTab.Controls.Add(Me.m_TotSalesAmt)
-        Me.DetailSalesTab.Controls.Add(Me.m_TotSalesQty)
-        Me.DetailSalesTab.Controls.Add(Me.DetailsDataGridView)
-        Me.DetailSalesTab.Controls.Add(Label_SalesItemNoFilter)
-        Me.DetailSalesTab.Controls.Add(Label_SalesTo_DateTimePicker)
-        Me.DetailSalesTab.Controls.Add(Label_SalesFrom_DateTimePicker)
-        Me.DetailSalesTab.Controls.Add(Label_m_TotSalesAmt)
-        Me.DetailSalesTab.Controls.Add(Label_m_TotSalesQty)
-        Me.DetailSalesTab.Location = New System.Drawing.Point(4, 22)
-        Me.DetailSalesTab.Name = "DetailSalesTab"
-        Me.DetailSalesTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.DetailSalesTab.Size = New System.Drawing.Size(775, 517)
-        Me.DetailSalesTab.TabIndex = 153
-        Me.DetailSalesTab.Text = "Detail Sales"
-        Me.DetailSalesTab.UseVisualStyleBackColor = True
-        '
-        'C_mcrabbetTextBox
-        '
-        Me.C_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_mcrabbetTextBox.MaxLength = 50
-        Me.C_mcrabbetTextBox.Location = New System.Drawing.Point(350, 164)
-        Me.C_mcrabbetTextBox.Name = "C_mcrabbetTextBox"
-        Me.C_mcrabbetTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_mcrabbetTextBox.TabIndex = 154
-        '
-        'C_mcheightTextBox
-        '
-        Me.C_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_mcheightTextBox.MaxLength = 50
-        Me.C_mcheightTextBox.Location = New System.Drawing.Point(600, 164)
-        Me.C_mcheightTextBox.Name = "C_mcheightTextBox"
-        Me.C_mcheightTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_mcheightTextBox.TabIndex = 155
-        '
-        'C_mcwidthTextBox
-        '
-        Me.C_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_mcwidthTextBox.MaxLength = 50
-        Me.C_mcwidthTextBox.Location = New System.Drawing.Point(100, 190)
-        Me.C_mcwidthTextBox.Name = "C_mcwidthTextBox"
-        Me.C_mcwidthTextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_mcwidthTextBox.TabIndex = 156
-        '
-        'C_misc05TextBox
-        '
-        Me.C_misc05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_misc05TextBox.MaxLength = 50
-        Me.C_misc05TextBox.Location = New System.Drawing.Point(350, 190)
-        Me.C_misc05TextBox.Name = "C_misc05TextBox"
-        Me.C_misc05TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_misc05TextBox.TabIndex = 157
-        '
-        'C_misc04TextBox
-        '
-        Me.C_misc04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_misc04TextBox.MaxLength = 50
-        Me.C_misc04TextBox.Location = New System.Drawing.Point(600, 190)
-        Me.C_misc04TextBox.Name = "C_misc04TextBox"
-        Me.C_misc04TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_misc04TextBox.TabIndex = 158
-        '
-        'C_misc03TextBox
-        '
-        Me.C_misc03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_misc03TextBox.MaxLength = 50
-        Me.C_misc03TextBox.Location = New System.Drawing.Point(100, 216)
-        Me.C_misc03TextBox.Name = "C_misc03TextBox"
-        Me.C_misc03TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_misc03TextBox.TabIndex = 159
-        '
-        'C_misc02TextBox
-        '
-        Me.C_misc02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_misc02TextBox.MaxLength = 50
-        Me.C_misc02TextBox.Location = New System.Drawing.Point(350, 216)
-        Me.C_misc02TextBox.Name = "C_misc02TextBox"
-        Me.C_misc02TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_misc02TextBox.TabIndex = 160
-        '
-        'C_misc01TextBox
-        '
-        Me.C_misc01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_misc01TextBox.MaxLength = 50
-        Me.C_misc01TextBox.Location = New System.Drawing.Point(600, 216)
-        Me.C_misc01TextBox.Name = "C_misc01TextBox"
-        Me.C_misc01TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_misc01TextBox.TabIndex = 161
-        '
-        'C_ml3TextBox
-        '
-        Me.C_ml3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ml3TextBox.Location = New System.Drawing.Point(100, 242)
-        Me.C_ml3TextBox.Name = "C_ml3TextBox"
-        Me.C_ml3TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_ml3TextBox.TabIndex = 162
-        '
-        'C_ml2TextBox
-        '
-        Me.C_ml2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ml2TextBox.Location = New System.Drawing.Point(350, 242)
-        Me.C_ml2TextBox.Name = "C_ml2TextBox"
-        Me.C_ml2TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_ml2TextBox.TabIndex = 163
-        '
-        'C_ml1TextBox
-        '
-        Me.C_ml1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ml1TextBox.Location = New System.Drawing.Point(600, 242)
-        Me.C_ml1TextBox.Name = "C_ml1TextBox"
-        Me.C_ml1TextBox.Size = New System.Drawing.Size(120, 20)
-        Me.C_ml1TextBox.TabIndex = 164
-        '
-        'ShapeContainer6
-        '
-        Me.ShapeContainer6.Location = New System.Drawing.Point(3, 3)
-        Me.ShapeContainer6.Margin = New System.Windows.Forms.Padding(0)
-        Me.ShapeContainer6.Name = "ShapeContainer6"
-        Me.ShapeContainer6.Size = New System.Drawing.Size(10, 10)
-        Me.ShapeContainer6.TabIndex = 165
-        Me.ShapeContainer6.TabStop = False
-        '
-        'ComtCmdWidth
-        '
-        Me.ComtCmdWidth.Location = New System.Drawing.Point(5, 268)
-        Me.ComtCmdWidth.Name = "ComtCmdWidth"
-        Me.ComtCmdWidth.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdWidth.TabIndex = 166
-        Me.ComtCmdWidth.Text = "Comt Cmd Width"
-        Me.ComtCmdWidth.UseVisualStyleBackColor = True
-        '
-        'ComtCmdRabbet
-        '
-        Me.ComtCmdRabbet.Location = New System.Drawing.Point(255, 268)
-        Me.ComtCmdRabbet.Name = "ComtCmdRabbet"
-        Me.ComtCmdRabbet.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdRabbet.TabIndex = 167
-        Me.ComtCmdRabbet.Text = "Comt Cmd Rabbet"
-        Me.ComtCmdRabbet.UseVisualStyleBackColor = True
-        '
-        'ComtCmdHeight
-        '
-        Me.ComtCmdHeight.Location = New System.Drawing.Point(505, 268)
-        Me.ComtCmdHeight.Name = "ComtCmdHeight"
-        Me.ComtCmdHeight.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdHeight.TabIndex = 168
-        Me.ComtCmdHeight.Text = "Comt Cmd Height"
-        Me.ComtCmdHeight.UseVisualStyleBackColor = True
-        '
-        'ComtCmdMisc2
-        '
-        Me.ComtCmdMisc2.Location = New System.Drawing.Point(5, 294)
-        Me.ComtCmdMisc2.Name = "ComtCmdMisc2"
-        Me.ComtCmdMisc2.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdMisc2.TabIndex = 169
-        Me.ComtCmdMisc2.Text = "Comt Cmd Misc2"
-        Me.ComtCmdMisc2.UseVisualStyleBackColor = True
-        '
-        'ComtCmdMisc1
-        '
-        Me.ComtCmdMisc1.Location = New System.Drawing.Point(255, 294)
-        Me.ComtCmdMisc1.Name = "ComtCmdMisc1"
-        Me.ComtCmdMisc1.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdMisc1.TabIndex = 170
-        Me.ComtCmdMisc1.Text = "Comt Cmd Misc1"
-        Me.ComtCmdMisc1.UseVisualStyleBackColor = True
-        '
-        'ComtCmdMisc5
-        '
-        Me.ComtCmdMisc5.Location = New System.Drawing.Point(505, 294)
-        Me.ComtCmdMisc5.Name = "ComtCmdMisc5"
-        Me.ComtCmdMisc5.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdMisc5.TabIndex = 171
-        Me.ComtCmdMisc5.Text = "Comt Cmd Misc5"
-        Me.ComtCmdMisc5.UseVisualStyleBackColor = True
-        '
-        'ComtCmdMisc4
-        '
-        Me.ComtCmdMisc4.Location = New System.Drawing.Point(5, 320)
-        Me.ComtCmdMisc4.Name = "ComtCmdMisc4"
-        Me.ComtCmdMisc4.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdMisc4.TabIndex = 172
-        Me.ComtCmdMisc4.Text = "Comt Cmd Misc4"
-        Me.ComtCmdMisc4.UseVisualStyleBackColor = True
-        '
-        'ComtCmdMisc3
-        '
-        Me.ComtCmdMisc3.Location = New System.Drawing.Point(255, 320)
-        Me.ComtCmdMisc3.Name = "ComtCmdMisc3"
-        Me.ComtCmdMisc3.Size = New System.Drawing.Size(100, 23)
-        Me.ComtCmdMisc3.TabIndex = 173
-        Me.ComtCmdMisc3.Text = "Comt Cmd Misc3"
-        Me.ComtCmdMisc3.UseVisualStyleBackColor = True
+        Me.m_AdjustNoteTextBox.TabIndex = 129
         '
         'AdjustDataGridView
         '
@@ -2534,7 +2342,7 @@ Partial Class Inventory
         Me.AdjustDataGridView.RowHeadersWidth = 20
         Me.AdjustDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.AdjustDataGridView.Size = New System.Drawing.Size(765, 200)
-        Me.AdjustDataGridView.TabIndex = 174
+        Me.AdjustDataGridView.TabIndex = 130
         '
         'DataGridViewTextBoxColumn42
         '
@@ -2587,10 +2395,404 @@ Partial Class Inventory
         Me.DataGridViewTextBoxColumn47.ReadOnly = True
         Me.DataGridViewTextBoxColumn47.Width = 70
         '
+        'C_onorderTextBox
+        '
+        Me.C_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
+        Me.C_onorderTextBox.Location = New System.Drawing.Point(350, 372)
+        Me.C_onorderTextBox.Name = "C_onorderTextBox"
+        Me.C_onorderTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_onorderTextBox.TabIndex = 131
+        '
+        'C_reorderTextBox
+        '
+        Me.C_reorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_reorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
+        Me.C_reorderTextBox.Location = New System.Drawing.Point(600, 372)
+        Me.C_reorderTextBox.Name = "C_reorderTextBox"
+        Me.C_reorderTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_reorderTextBox.TabIndex = 132
+        '
+        'C_dtelstpoTextBox
+        '
+        Me.C_dtelstpoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtelstpo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_dtelstpoTextBox.Location = New System.Drawing.Point(100, 398)
+        Me.C_dtelstpoTextBox.Name = "C_dtelstpoTextBox"
+        Me.C_dtelstpoTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_dtelstpoTextBox.TabIndex = 133
+        '
+        'C_costTextBox
+        '
+        Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
+        Me.C_costTextBox.Location = New System.Drawing.Point(350, 398)
+        Me.C_costTextBox.Name = "C_costTextBox"
+        Me.C_costTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_costTextBox.TabIndex = 134
+        '
+        'C_eoqTextBox
+        '
+        Me.C_eoqTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_eoq", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_eoqTextBox.Location = New System.Drawing.Point(600, 398)
+        Me.C_eoqTextBox.Name = "C_eoqTextBox"
+        Me.C_eoqTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_eoqTextBox.TabIndex = 135
+        '
+        'm_MtlyAverageTextBox
+        '
+        Me.m_MtlyAverageTextBox.Location = New System.Drawing.Point(600, 554)
+        Me.m_MtlyAverageTextBox.Name = "m_MtlyAverageTextBox"
+        Me.m_MtlyAverageTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.m_MtlyAverageTextBox.TabIndex = 136
+        '
+        'CmdReset
+        '
+        Me.CmdReset.Location = New System.Drawing.Point(5, 424)
+        Me.CmdReset.Name = "CmdReset"
+        Me.CmdReset.Size = New System.Drawing.Size(100, 23)
+        Me.CmdReset.TabIndex = 137
+        Me.CmdReset.Text = "Reset"
+        Me.CmdReset.UseVisualStyleBackColor = True
+        '
+        'm_AvailableTextBox2
+        '
+        Me.m_AvailableTextBox2.Location = New System.Drawing.Point(600, 210)
+        Me.m_AvailableTextBox2.Name = "m_AvailableTextBox2"
+        Me.m_AvailableTextBox2.Size = New System.Drawing.Size(120, 20)
+        Me.m_AvailableTextBox2.TabIndex = 138
+        '
+        'C_altvnd2TextBox
+        '
+        Me.C_altvnd2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altvnd2TextBox.MaxLength = 50
+        Me.C_altvnd2TextBox.Location = New System.Drawing.Point(100, 8)
+        Me.C_altvnd2TextBox.Name = "C_altvnd2TextBox"
+        Me.C_altvnd2TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altvnd2TextBox.TabIndex = 139
+        '
+        'C_altvnd1TextBox
+        '
+        Me.C_altvnd1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altvnd1TextBox.MaxLength = 50
+        Me.C_altvnd1TextBox.Location = New System.Drawing.Point(350, 8)
+        Me.C_altvnd1TextBox.Name = "C_altvnd1TextBox"
+        Me.C_altvnd1TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altvnd1TextBox.TabIndex = 140
+        '
+        'C_altvnd3TextBox
+        '
+        Me.C_altvnd3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvnd3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altvnd3TextBox.MaxLength = 50
+        Me.C_altvnd3TextBox.Location = New System.Drawing.Point(600, 8)
+        Me.C_altvnd3TextBox.Name = "C_altvnd3TextBox"
+        Me.C_altvnd3TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altvnd3TextBox.TabIndex = 141
+        '
+        'C_altvpn2TextBox
+        '
+        Me.C_altvpn2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altvpn2TextBox.MaxLength = 50
+        Me.C_altvpn2TextBox.Location = New System.Drawing.Point(100, 34)
+        Me.C_altvpn2TextBox.Name = "C_altvpn2TextBox"
+        Me.C_altvpn2TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altvpn2TextBox.TabIndex = 142
+        '
+        'C_altvpn3TextBox
+        '
+        Me.C_altvpn3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altvpn3TextBox.MaxLength = 50
+        Me.C_altvpn3TextBox.Location = New System.Drawing.Point(350, 34)
+        Me.C_altvpn3TextBox.Name = "C_altvpn3TextBox"
+        Me.C_altvpn3TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altvpn3TextBox.TabIndex = 143
+        '
+        'C_altvpn1TextBox
+        '
+        Me.C_altvpn1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altvpn1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altvpn1TextBox.MaxLength = 50
+        Me.C_altvpn1TextBox.Location = New System.Drawing.Point(600, 34)
+        Me.C_altvpn1TextBox.Name = "C_altvpn1TextBox"
+        Me.C_altvpn1TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altvpn1TextBox.TabIndex = 144
+        '
+        'C_notesTextBox
+        '
+        Me.C_notesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_notes", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_notesTextBox.Location = New System.Drawing.Point(100, 60)
+        Me.C_notesTextBox.Name = "C_notesTextBox"
+        Me.C_notesTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_notesTextBox.TabIndex = 145
+        '
+        'C_altcost3TextBox
+        '
+        Me.C_altcost3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
+        Me.C_altcost3TextBox.Location = New System.Drawing.Point(350, 60)
+        Me.C_altcost3TextBox.Name = "C_altcost3TextBox"
+        Me.C_altcost3TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altcost3TextBox.TabIndex = 146
+        '
+        'C_altcost2TextBox
+        '
+        Me.C_altcost2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
+        Me.C_altcost2TextBox.Location = New System.Drawing.Point(600, 60)
+        Me.C_altcost2TextBox.Name = "C_altcost2TextBox"
+        Me.C_altcost2TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altcost2TextBox.TabIndex = 147
+        '
+        'C_altcost1TextBox
+        '
+        Me.C_altcost1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_altcost1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
+        Me.C_altcost1TextBox.Location = New System.Drawing.Point(100, 86)
+        Me.C_altcost1TextBox.Name = "C_altcost1TextBox"
+        Me.C_altcost1TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_altcost1TextBox.TabIndex = 148
+        '
+        'm_DefaultCost
+        '
+        Me.m_DefaultCost.Location = New System.Drawing.Point(350, 86)
+        Me.m_DefaultCost.Name = "m_DefaultCost"
+        Me.m_DefaultCost.Size = New System.Drawing.Size(120, 20)
+        Me.m_DefaultCost.TabIndex = 149
+        '
+        'm_DefaultVPN
+        '
+        Me.m_DefaultVPN.Location = New System.Drawing.Point(600, 86)
+        Me.m_DefaultVPN.Name = "m_DefaultVPN"
+        Me.m_DefaultVPN.Size = New System.Drawing.Size(120, 20)
+        Me.m_DefaultVPN.TabIndex = 150
+        '
+        'm_DefultVendno
+        '
+        Me.m_DefultVendno.Location = New System.Drawing.Point(100, 112)
+        Me.m_DefultVendno.Name = "m_DefultVendno"
+        Me.m_DefultVendno.Size = New System.Drawing.Size(120, 20)
+        Me.m_DefultVendno.TabIndex = 151
+        '
+        'ShapeContainer5
+        '
+        Me.ShapeContainer5.Location = New System.Drawing.Point(3, 3)
+        Me.ShapeContainer5.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer5.Name = "ShapeContainer5"
+        Me.ShapeContainer5.Size = New System.Drawing.Size(10, 10)
+        Me.ShapeContainer5.TabIndex = 152
+        Me.ShapeContainer5.TabStop = False
+        '
+        'C_frmtypeComboBox
+        '
+        Me.C_frmtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_frmtypeComboBox.DataSource = Me.SelOptionsBindingSourceMatrix
+        Me.C_frmtypeComboBox.DisplayMember = "c_selname"
+        Me.C_frmtypeComboBox.ValueMember = "c_codeid"
+        Me.C_frmtypeComboBox.FormattingEnabled = True
+        Me.C_frmtypeComboBox.Location = New System.Drawing.Point(100, 164)
+        Me.C_frmtypeComboBox.Name = "C_frmtypeComboBox"
+        Me.C_frmtypeComboBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_frmtypeComboBox.TabIndex = 153
+        '
+        'DetailSalesTab
+        '
+        Panel_DetailSalesTab.Controls.Add(Me.SalesItemNoFilter)
+        Panel_DetailSalesTab.Controls.Add(Me.SalesCmdSetFilter)
+        Panel_DetailSalesTab.Controls.Add(Me.SalesTo_DateTimePicker)
+        Panel_DetailSalesTab.Controls.Add(Me.SalesFrom_DateTimePicker)
+        Panel_DetailSalesTab.Controls.Add(Me.m_TotSalesAmt)
+        Panel_DetailSalesTab.Controls.Add(Me.m_TotSalesQty)
+        Panel_DetailSalesTab.Controls.Add(Me.DetailsDataGridView)
+        Panel_DetailSalesTab.Controls.Add(Label_SalesItemNoFilter)
+        Panel_DetailSalesTab.Controls.Add(Label_SalesTo_DateTimePicker)
+        Panel_DetailSalesTab.Controls.Add(Label_SalesFrom_DateTimePicker)
+        Panel_DetailSalesTab.Controls.Add(Label_m_TotSalesAmt)
+        Panel_DetailSalesTab.Controls.Add(Label_m_TotSalesQty)
+        Panel_DetailSalesTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_DetailSalesTab.Name = "Panel_DetailSalesTab"
+        Panel_DetailSalesTab.TabIndex = 0
+        Me.DetailSalesTab.Controls.Add(Panel_DetailSalesTab)
+        Me.DetailSalesTab.Location = New System.Drawing.Point(4, 22)
+        Me.DetailSalesTab.Name = "DetailSalesTab"
+        Me.DetailSalesTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.DetailSalesTab.Size = New System.Drawing.Size(775, 517)
+        Me.DetailSalesTab.TabIndex = 154
+        Me.DetailSalesTab.Text = "Detail Sales"
+        Me.DetailSalesTab.UseVisualStyleBackColor = True
+        '
+        'C_mcrabbetTextBox
+        '
+        Me.C_mcrabbetTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcrabbet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_mcrabbetTextBox.MaxLength = 50
+        Me.C_mcrabbetTextBox.Location = New System.Drawing.Point(350, 164)
+        Me.C_mcrabbetTextBox.Name = "C_mcrabbetTextBox"
+        Me.C_mcrabbetTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_mcrabbetTextBox.TabIndex = 155
+        '
+        'C_mcheightTextBox
+        '
+        Me.C_mcheightTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcheight", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_mcheightTextBox.MaxLength = 50
+        Me.C_mcheightTextBox.Location = New System.Drawing.Point(600, 164)
+        Me.C_mcheightTextBox.Name = "C_mcheightTextBox"
+        Me.C_mcheightTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_mcheightTextBox.TabIndex = 156
+        '
+        'C_mcwidthTextBox
+        '
+        Me.C_mcwidthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_mcwidth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_mcwidthTextBox.MaxLength = 50
+        Me.C_mcwidthTextBox.Location = New System.Drawing.Point(100, 190)
+        Me.C_mcwidthTextBox.Name = "C_mcwidthTextBox"
+        Me.C_mcwidthTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_mcwidthTextBox.TabIndex = 157
+        '
+        'C_misc05TextBox
+        '
+        Me.C_misc05TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc05", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_misc05TextBox.MaxLength = 50
+        Me.C_misc05TextBox.Location = New System.Drawing.Point(350, 190)
+        Me.C_misc05TextBox.Name = "C_misc05TextBox"
+        Me.C_misc05TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_misc05TextBox.TabIndex = 158
+        '
+        'C_misc04TextBox
+        '
+        Me.C_misc04TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_misc04TextBox.MaxLength = 50
+        Me.C_misc04TextBox.Location = New System.Drawing.Point(600, 190)
+        Me.C_misc04TextBox.Name = "C_misc04TextBox"
+        Me.C_misc04TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_misc04TextBox.TabIndex = 159
+        '
+        'C_misc03TextBox
+        '
+        Me.C_misc03TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc03", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_misc03TextBox.MaxLength = 50
+        Me.C_misc03TextBox.Location = New System.Drawing.Point(100, 216)
+        Me.C_misc03TextBox.Name = "C_misc03TextBox"
+        Me.C_misc03TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_misc03TextBox.TabIndex = 160
+        '
+        'C_misc02TextBox
+        '
+        Me.C_misc02TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc02", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_misc02TextBox.MaxLength = 50
+        Me.C_misc02TextBox.Location = New System.Drawing.Point(350, 216)
+        Me.C_misc02TextBox.Name = "C_misc02TextBox"
+        Me.C_misc02TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_misc02TextBox.TabIndex = 161
+        '
+        'C_misc01TextBox
+        '
+        Me.C_misc01TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_misc01", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_misc01TextBox.MaxLength = 50
+        Me.C_misc01TextBox.Location = New System.Drawing.Point(600, 216)
+        Me.C_misc01TextBox.Name = "C_misc01TextBox"
+        Me.C_misc01TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_misc01TextBox.TabIndex = 162
+        '
+        'C_ml3TextBox
+        '
+        Me.C_ml3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_ml3TextBox.Location = New System.Drawing.Point(100, 242)
+        Me.C_ml3TextBox.Name = "C_ml3TextBox"
+        Me.C_ml3TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_ml3TextBox.TabIndex = 163
+        '
+        'C_ml2TextBox
+        '
+        Me.C_ml2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_ml2TextBox.Location = New System.Drawing.Point(350, 242)
+        Me.C_ml2TextBox.Name = "C_ml2TextBox"
+        Me.C_ml2TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_ml2TextBox.TabIndex = 164
+        '
+        'C_ml1TextBox
+        '
+        Me.C_ml1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_ml1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_ml1TextBox.Location = New System.Drawing.Point(600, 242)
+        Me.C_ml1TextBox.Name = "C_ml1TextBox"
+        Me.C_ml1TextBox.Size = New System.Drawing.Size(120, 20)
+        Me.C_ml1TextBox.TabIndex = 165
+        '
+        'ShapeContainer6
+        '
+        Me.ShapeContainer6.Location = New System.Drawing.Point(3, 3)
+        Me.ShapeContainer6.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer6.Name = "ShapeContainer6"
+        Me.ShapeContainer6.Size = New System.Drawing.Size(10, 10)
+        Me.ShapeContainer6.TabIndex = 166
+        Me.ShapeContainer6.TabStop = False
+        '
+        'ComtCmdWidth
+        '
+        Me.ComtCmdWidth.Location = New System.Drawing.Point(5, 268)
+        Me.ComtCmdWidth.Name = "ComtCmdWidth"
+        Me.ComtCmdWidth.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdWidth.TabIndex = 167
+        Me.ComtCmdWidth.Text = "Comt Cmd Width"
+        Me.ComtCmdWidth.UseVisualStyleBackColor = True
+        '
+        'ComtCmdRabbet
+        '
+        Me.ComtCmdRabbet.Location = New System.Drawing.Point(255, 268)
+        Me.ComtCmdRabbet.Name = "ComtCmdRabbet"
+        Me.ComtCmdRabbet.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdRabbet.TabIndex = 168
+        Me.ComtCmdRabbet.Text = "Comt Cmd Rabbet"
+        Me.ComtCmdRabbet.UseVisualStyleBackColor = True
+        '
+        'ComtCmdHeight
+        '
+        Me.ComtCmdHeight.Location = New System.Drawing.Point(505, 268)
+        Me.ComtCmdHeight.Name = "ComtCmdHeight"
+        Me.ComtCmdHeight.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdHeight.TabIndex = 169
+        Me.ComtCmdHeight.Text = "Comt Cmd Height"
+        Me.ComtCmdHeight.UseVisualStyleBackColor = True
+        '
+        'ComtCmdMisc2
+        '
+        Me.ComtCmdMisc2.Location = New System.Drawing.Point(5, 294)
+        Me.ComtCmdMisc2.Name = "ComtCmdMisc2"
+        Me.ComtCmdMisc2.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdMisc2.TabIndex = 170
+        Me.ComtCmdMisc2.Text = "Comt Cmd Misc2"
+        Me.ComtCmdMisc2.UseVisualStyleBackColor = True
+        '
+        'ComtCmdMisc1
+        '
+        Me.ComtCmdMisc1.Location = New System.Drawing.Point(255, 294)
+        Me.ComtCmdMisc1.Name = "ComtCmdMisc1"
+        Me.ComtCmdMisc1.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdMisc1.TabIndex = 171
+        Me.ComtCmdMisc1.Text = "Comt Cmd Misc1"
+        Me.ComtCmdMisc1.UseVisualStyleBackColor = True
+        '
+        'ComtCmdMisc5
+        '
+        Me.ComtCmdMisc5.Location = New System.Drawing.Point(505, 294)
+        Me.ComtCmdMisc5.Name = "ComtCmdMisc5"
+        Me.ComtCmdMisc5.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdMisc5.TabIndex = 172
+        Me.ComtCmdMisc5.Text = "Comt Cmd Misc5"
+        Me.ComtCmdMisc5.UseVisualStyleBackColor = True
+        '
+        'ComtCmdMisc4
+        '
+        Me.ComtCmdMisc4.Location = New System.Drawing.Point(5, 320)
+        Me.ComtCmdMisc4.Name = "ComtCmdMisc4"
+        Me.ComtCmdMisc4.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdMisc4.TabIndex = 173
+        Me.ComtCmdMisc4.Text = "Comt Cmd Misc4"
+        Me.ComtCmdMisc4.UseVisualStyleBackColor = True
+        '
+        'ComtCmdMisc3
+        '
+        Me.ComtCmdMisc3.Location = New System.Drawing.Point(255, 320)
+        Me.ComtCmdMisc3.Name = "ComtCmdMisc3"
+        Me.ComtCmdMisc3.Size = New System.Drawing.Size(100, 23)
+        Me.ComtCmdMisc3.TabIndex = 174
+        Me.ComtCmdMisc3.Text = "Comt Cmd Misc3"
+        Me.ComtCmdMisc3.UseVisualStyleBackColor = True
+        '
         'C_AdjustvaronhandTextBox
         '
         Me.C_AdjustvaronhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_varonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_AdjustvaronhandTextBox.Location = New System.Drawing.Point(600, 210)
+        Me.C_AdjustvaronhandTextBox.Location = New System.Drawing.Point(100, 236)
         Me.C_AdjustvaronhandTextBox.Name = "C_AdjustvaronhandTextBox"
         Me.C_AdjustvaronhandTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustvaronhandTextBox.TabIndex = 175
@@ -2598,7 +2800,7 @@ Partial Class Inventory
         'C_AdjustnewonhandTextBox
         '
         Me.C_AdjustnewonhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_newonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_AdjustnewonhandTextBox.Location = New System.Drawing.Point(100, 236)
+        Me.C_AdjustnewonhandTextBox.Location = New System.Drawing.Point(350, 236)
         Me.C_AdjustnewonhandTextBox.Name = "C_AdjustnewonhandTextBox"
         Me.C_AdjustnewonhandTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustnewonhandTextBox.TabIndex = 176
@@ -2606,7 +2808,7 @@ Partial Class Inventory
         'C_AdjustoldonhandTextBox
         '
         Me.C_AdjustoldonhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_oldonhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_AdjustoldonhandTextBox.Location = New System.Drawing.Point(350, 236)
+        Me.C_AdjustoldonhandTextBox.Location = New System.Drawing.Point(600, 236)
         Me.C_AdjustoldonhandTextBox.Name = "C_AdjustoldonhandTextBox"
         Me.C_AdjustoldonhandTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustoldonhandTextBox.TabIndex = 177
@@ -2614,7 +2816,7 @@ Partial Class Inventory
         'C_AdjustpostdteTextBox
         '
         Me.C_AdjustpostdteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_postdte", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_AdjustpostdteTextBox.Location = New System.Drawing.Point(600, 236)
+        Me.C_AdjustpostdteTextBox.Location = New System.Drawing.Point(100, 262)
         Me.C_AdjustpostdteTextBox.Name = "C_AdjustpostdteTextBox"
         Me.C_AdjustpostdteTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustpostdteTextBox.TabIndex = 178
@@ -2623,7 +2825,7 @@ Partial Class Inventory
         '
         Me.C_AdjustwarehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustwarehouseTextBox.MaxLength = 3
-        Me.C_AdjustwarehouseTextBox.Location = New System.Drawing.Point(100, 262)
+        Me.C_AdjustwarehouseTextBox.Location = New System.Drawing.Point(350, 262)
         Me.C_AdjustwarehouseTextBox.Name = "C_AdjustwarehouseTextBox"
         Me.C_AdjustwarehouseTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustwarehouseTextBox.TabIndex = 179
@@ -2632,7 +2834,7 @@ Partial Class Inventory
         '
         Me.C_AdjustitemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustitemnoTextBox.MaxLength = 15
-        Me.C_AdjustitemnoTextBox.Location = New System.Drawing.Point(350, 262)
+        Me.C_AdjustitemnoTextBox.Location = New System.Drawing.Point(600, 262)
         Me.C_AdjustitemnoTextBox.Name = "C_AdjustitemnoTextBox"
         Me.C_AdjustitemnoTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustitemnoTextBox.TabIndex = 180
@@ -2641,7 +2843,7 @@ Partial Class Inventory
         '
         Me.C_AdjustkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustkeyidTextBox.MaxLength = 30
-        Me.C_AdjustkeyidTextBox.Location = New System.Drawing.Point(600, 262)
+        Me.C_AdjustkeyidTextBox.Location = New System.Drawing.Point(100, 288)
         Me.C_AdjustkeyidTextBox.Name = "C_AdjustkeyidTextBox"
         Me.C_AdjustkeyidTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustkeyidTextBox.TabIndex = 181
@@ -2650,7 +2852,7 @@ Partial Class Inventory
         '
         Me.C_AdjustuseridTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_userid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_AdjustuseridTextBox.MaxLength = 3
-        Me.C_AdjustuseridTextBox.Location = New System.Drawing.Point(100, 288)
+        Me.C_AdjustuseridTextBox.Location = New System.Drawing.Point(350, 288)
         Me.C_AdjustuseridTextBox.Name = "C_AdjustuseridTextBox"
         Me.C_AdjustuseridTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustuseridTextBox.TabIndex = 182
@@ -2658,23 +2860,23 @@ Partial Class Inventory
         'C_AdjustnoteTextBox
         '
         Me.C_AdjustnoteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AdjustBindingSource, "c_note", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_AdjustnoteTextBox.Location = New System.Drawing.Point(350, 288)
+        Me.C_AdjustnoteTextBox.Location = New System.Drawing.Point(600, 288)
         Me.C_AdjustnoteTextBox.Name = "C_AdjustnoteTextBox"
         Me.C_AdjustnoteTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_AdjustnoteTextBox.TabIndex = 183
         '
         'm_AdjustOldOnHandTextBox
         '
-        Me.m_AdjustOldOnHandTextBox.Location = New System.Drawing.Point(600, 288)
+        Me.m_AdjustOldOnHandTextBox.Location = New System.Drawing.Point(100, 314)
         Me.m_AdjustOldOnHandTextBox.Name = "m_AdjustOldOnHandTextBox"
         Me.m_AdjustOldOnHandTextBox.Size = New System.Drawing.Size(120, 20)
         Me.m_AdjustOldOnHandTextBox.TabIndex = 184
         '
         'C_discontinuedCheckBox
         '
-        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_discontinuedCheckBox.AutoSize = True
-        Me.C_discontinuedCheckBox.Location = New System.Drawing.Point(505, 426)
+        Me.C_discontinuedCheckBox.Location = New System.Drawing.Point(255, 426)
         Me.C_discontinuedCheckBox.Name = "C_discontinuedCheckBox"
         Me.C_discontinuedCheckBox.TabIndex = 185
         Me.C_discontinuedCheckBox.Text = "Discontinued"
@@ -2887,8 +3089,12 @@ Partial Class Inventory
         '
         'KitTab
         '
-        Me.KitTab.Controls.Add(Me.KitTabControl)
-        Me.KitTab.Controls.Add(Me.m_KitHeader)
+        Panel_KitTab.Controls.Add(Me.KitTabControl)
+        Panel_KitTab.Controls.Add(Me.m_KitHeader)
+        Panel_KitTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_KitTab.Name = "Panel_KitTab"
+        Panel_KitTab.TabIndex = 0
+        Me.KitTab.Controls.Add(Panel_KitTab)
         Me.KitTab.Location = New System.Drawing.Point(4, 22)
         Me.KitTab.Name = "KitTab"
         Me.KitTab.Padding = New System.Windows.Forms.Padding(3)
@@ -2909,87 +3115,91 @@ Partial Class Inventory
         '
         'KitSubKitTab
         '
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_footage2TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_footageTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_comt3TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_comt2TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_comt1TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.CmdComt3Detail)
-        Me.KitSubKitTab.Controls.Add(Me.CmdComt2Detail)
-        Me.KitSubKitTab.Controls.Add(Me.CmdComt1Detail)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_subtotalTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_totpriceTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_discTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_funitpriceTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_runitpriceTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_qtyordTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_uomTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_keyidTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_outsidecutCheckBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_chopsizeTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_discamtTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_invtkeyidTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_itemkeyTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_sortkeyTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_sortlockCheckBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_altidTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_altqtyTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_right3TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_costTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_typeTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_right2TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_right1TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_left3TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_left2TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_left1TextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_classTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_typesaleComboBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_descripTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.DetailC_itemnoTextBox)
-        Me.KitSubKitTab.Controls.Add(Me.m_TotCost)
-        Me.KitSubKitTab.Controls.Add(Me.m_TotSale)
-        Me.KitSubKitTab.Controls.Add(Me.Label67)
-        Me.KitSubKitTab.Controls.Add(Me.ItemDeleteCmd)
-        Me.KitSubKitTab.Controls.Add(Me.Label66)
-        Me.KitSubKitTab.Controls.Add(Me.ItemCancelCmd)
-        Me.KitSubKitTab.Controls.Add(Me.ItemApplyCmd)
-        Me.KitSubKitTab.Controls.Add(Me.ItemAddCmd)
-        Me.KitSubKitTab.Controls.Add(Me.ShapeContainer8)
-        Me.KitSubKitTab.Controls.Add(Me.BomKitDataGridView)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_footage2TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_footageTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_comt3TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_comt2TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_comt1TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_subtotalTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_totpriceTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_discTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_funitpriceTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_runitpriceTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_qtyordTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_uomTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_keyidTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_chopsizeTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_discamtTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_invtkeyidTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_itemkeyTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_sortkeyTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_altidTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_altqtyTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_right3TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_costTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_typeTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_right2TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_right1TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_left3TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_left2TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_left1TextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_classTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_typesaleComboBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_descripTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_DetailC_itemnoTextBox)
-        Me.KitSubKitTab.Controls.Add(Label_m_TotCost)
-        Me.KitSubKitTab.Controls.Add(Label_m_TotSale)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_footage2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_footageTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_comt3TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_comt2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_comt1TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.CmdComt3Detail)
+        Panel_KitSubKitTab.Controls.Add(Me.CmdComt2Detail)
+        Panel_KitSubKitTab.Controls.Add(Me.CmdComt1Detail)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_subtotalTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_totpriceTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_discTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_funitpriceTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_runitpriceTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_qtyordTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_uomTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_keyidTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_outsidecutCheckBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_chopsizeTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_discamtTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_invtkeyidTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_itemkeyTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_sortkeyTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_sortlockCheckBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_altidTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_altqtyTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_right3TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_costTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_typeTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_right2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_right1TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_left3TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_left2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_left1TextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_classTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_typesaleComboBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_descripTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.DetailC_itemnoTextBox)
+        Panel_KitSubKitTab.Controls.Add(Me.m_TotCost)
+        Panel_KitSubKitTab.Controls.Add(Me.m_TotSale)
+        Panel_KitSubKitTab.Controls.Add(Me.Label67)
+        Panel_KitSubKitTab.Controls.Add(Me.ItemDeleteCmd)
+        Panel_KitSubKitTab.Controls.Add(Me.Label66)
+        Panel_KitSubKitTab.Controls.Add(Me.ItemCancelCmd)
+        Panel_KitSubKitTab.Controls.Add(Me.ItemApplyCmd)
+        Panel_KitSubKitTab.Controls.Add(Me.ItemAddCmd)
+        Panel_KitSubKitTab.Controls.Add(Me.ShapeContainer8)
+        Panel_KitSubKitTab.Controls.Add(Me.BomKitDataGridView)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_footage2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_footageTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_comt3TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_comt2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_comt1TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_subtotalTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_totpriceTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_discTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_funitpriceTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_runitpriceTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_qtyordTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_uomTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_keyidTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_chopsizeTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_discamtTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_invtkeyidTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_itemkeyTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_sortkeyTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_altidTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_altqtyTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_right3TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_costTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_typeTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_right2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_right1TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_left3TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_left2TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_left1TextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_classTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_typesaleComboBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_descripTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_DetailC_itemnoTextBox)
+        Panel_KitSubKitTab.Controls.Add(Label_m_TotCost)
+        Panel_KitSubKitTab.Controls.Add(Label_m_TotSale)
+        Panel_KitSubKitTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_KitSubKitTab.Name = "Panel_KitSubKitTab"
+        Panel_KitSubKitTab.TabIndex = 0
+        Me.KitSubKitTab.Controls.Add(Panel_KitSubKitTab)
         Me.KitSubKitTab.Location = New System.Drawing.Point(4, 22)
         Me.KitSubKitTab.Name = "KitSubKitTab"
         Me.KitSubKitTab.Padding = New System.Windows.Forms.Padding(3)
@@ -3000,93 +3210,97 @@ Partial Class Inventory
         '
         'KitSubItemsTab
         '
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_nonstockCheckBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_mcrabbetTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_mcheightTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_mcwidthTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_costTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_frmtypeTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_colorTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_classTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_typeTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_iwidthTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_dteprcchgTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altitemsTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_auxitemnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_keyidTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_vpartnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_catalogTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_vendnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_descripTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_itemnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.CmdItemUnit5)
-        Me.KitSubItemsTab.Controls.Add(Me.CmdItemUnit4)
-        Me.KitSubItemsTab.Controls.Add(Me.CmdItemUnit3)
-        Me.KitSubItemsTab.Controls.Add(Me.CmdItemUnit2)
-        Me.KitSubItemsTab.Controls.Add(Me.CmdItemUnit1)
-        Me.KitSubItemsTab.Controls.Add(Me.CmdSetItem)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altuom3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altuom2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altuom1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_uomTextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altqty2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altqty1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_price5TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_price3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_price2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_price1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_discontinuedCheckBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altqty4TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altqty3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altprice4TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altprice3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altprice2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_altprice1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ItemC_price4TextBox)
-        Me.KitSubItemsTab.Controls.Add(Me.ShapeContainer7)
-        Me.KitSubItemsTab.Controls.Add(Me.m_KitCatalogRadio)
-        Me.KitSubItemsTab.Controls.Add(Me.m_KitAuxRadio)
-        Me.KitSubItemsTab.Controls.Add(Me.m_KitvpnRadio)
-        Me.KitSubItemsTab.Controls.Add(Me.m_KitDescripRadio)
-        Me.KitSubItemsTab.Controls.Add(Me.m_KitItemNoRadio)
-        Me.KitSubItemsTab.Controls.Add(Me.m_KitFilterID)
-        Me.KitSubItemsTab.Controls.Add(Me.KitInvtDataGridView)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_mcrabbetTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_mcheightTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_mcwidthTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_costTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_frmtypeTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_colorTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_classTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_typeTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_iwidthTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_dteprcchgTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altitemsTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_auxitemnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_keyidTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_vpartnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_catalogTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_vendnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_descripTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_itemnoTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altuom3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altuom2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altuom1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_uomTextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altqty2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altqty1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_price5TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_price3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_price2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_price1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altqty4TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altqty3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altprice4TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altprice3TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altprice2TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_altprice1TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_ItemC_price4TextBox)
-        Me.KitSubItemsTab.Controls.Add(Label_m_KitFilterID)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_nonstockCheckBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_mcrabbetTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_mcheightTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_mcwidthTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_costTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_frmtypeTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_colorTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_classTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_typeTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_iwidthTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_dteprcchgTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altitemsTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_auxitemnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_keyidTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_vpartnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_catalogTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_vendnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_descripTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_itemnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.CmdItemUnit5)
+        Panel_KitSubItemsTab.Controls.Add(Me.CmdItemUnit4)
+        Panel_KitSubItemsTab.Controls.Add(Me.CmdItemUnit3)
+        Panel_KitSubItemsTab.Controls.Add(Me.CmdItemUnit2)
+        Panel_KitSubItemsTab.Controls.Add(Me.CmdItemUnit1)
+        Panel_KitSubItemsTab.Controls.Add(Me.CmdSetItem)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altuom3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altuom2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altuom1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_uomTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altqty2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altqty1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_price5TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_price3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_price2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_price1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_discontinuedCheckBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altqty4TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altqty3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altprice4TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altprice3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altprice2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_altprice1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ItemC_price4TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Me.ShapeContainer7)
+        Panel_KitSubItemsTab.Controls.Add(Me.m_KitCatalogRadio)
+        Panel_KitSubItemsTab.Controls.Add(Me.m_KitAuxRadio)
+        Panel_KitSubItemsTab.Controls.Add(Me.m_KitvpnRadio)
+        Panel_KitSubItemsTab.Controls.Add(Me.m_KitDescripRadio)
+        Panel_KitSubItemsTab.Controls.Add(Me.m_KitItemNoRadio)
+        Panel_KitSubItemsTab.Controls.Add(Me.m_KitFilterID)
+        Panel_KitSubItemsTab.Controls.Add(Me.KitInvtDataGridView)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_mcrabbetTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_mcheightTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_mcwidthTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_costTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_frmtypeTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_colorTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_classTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_typeTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_iwidthTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_dteprcchgTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altitemsTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_auxitemnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_keyidTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_vpartnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_catalogTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_vendnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_descripTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_itemnoTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altuom3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altuom2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altuom1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_uomTextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altqty2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altqty1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_price5TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_price3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_price2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_price1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altqty4TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altqty3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altprice4TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altprice3TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altprice2TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_altprice1TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_ItemC_price4TextBox)
+        Panel_KitSubItemsTab.Controls.Add(Label_m_KitFilterID)
+        Panel_KitSubItemsTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_KitSubItemsTab.Name = "Panel_KitSubItemsTab"
+        Panel_KitSubItemsTab.TabIndex = 0
+        Me.KitSubItemsTab.Controls.Add(Panel_KitSubItemsTab)
         Me.KitSubItemsTab.Location = New System.Drawing.Point(4, 22)
         Me.KitSubItemsTab.Name = "KitSubItemsTab"
         Me.KitSubItemsTab.Padding = New System.Windows.Forms.Padding(3)
@@ -3241,7 +3455,7 @@ Partial Class Inventory
         '
         'DetailC_outsidecutCheckBox
         '
-        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BomKitBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BomKitBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_outsidecutCheckBox.AutoSize = True
         Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(255, 342)
         Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
@@ -3294,7 +3508,7 @@ Partial Class Inventory
         '
         'DetailC_sortlockCheckBox
         '
-        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BomKitBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BomKitBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortlockCheckBox.AutoSize = True
         Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(255, 394)
         Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
@@ -3608,7 +3822,7 @@ Partial Class Inventory
         '
         'ItemC_nonstockCheckBox
         '
-        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSourceKit, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSourceKit, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_nonstockCheckBox.AutoSize = True
         Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(5, 212)
         Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
@@ -3910,7 +4124,7 @@ Partial Class Inventory
         '
         'ItemC_discontinuedCheckBox
         '
-        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSourceKit, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSourceKit, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_discontinuedCheckBox.AutoSize = True
         Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(505, 498)
         Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
@@ -4156,7 +4370,7 @@ Partial Class Inventory
         Me.C_pouomComboBox.DisplayMember = "c_selname"
         Me.C_pouomComboBox.ValueMember = "c_selname"
         Me.C_pouomComboBox.FormattingEnabled = True
-        Me.C_pouomComboBox.Location = New System.Drawing.Point(100, 450)
+        Me.C_pouomComboBox.Location = New System.Drawing.Point(600, 424)
         Me.C_pouomComboBox.Name = "C_pouomComboBox"
         Me.C_pouomComboBox.Size = New System.Drawing.Size(120, 20)
         Me.C_pouomComboBox.TabIndex = 301
@@ -4164,7 +4378,7 @@ Partial Class Inventory
         'C_poaltqtyTextBox
         '
         Me.C_poaltqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_poaltqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_poaltqtyTextBox.Location = New System.Drawing.Point(350, 450)
+        Me.C_poaltqtyTextBox.Location = New System.Drawing.Point(100, 450)
         Me.C_poaltqtyTextBox.Name = "C_poaltqtyTextBox"
         Me.C_poaltqtyTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_poaltqtyTextBox.TabIndex = 302
@@ -4179,7 +4393,7 @@ Partial Class Inventory
         '
         'C_spare3CheckBox
         '
-        Me.C_spare3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_spare3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_spare3CheckBox.AutoSize = True
         Me.C_spare3CheckBox.Location = New System.Drawing.Point(255, 348)
         Me.C_spare3CheckBox.Name = "C_spare3CheckBox"
@@ -4282,110 +4496,112 @@ Partial Class Inventory
         '
         'MainTab
         '
-        Me.MainTab.Controls.Add(Me.C_iwidthComboBox)
-        Me.MainTab.Controls.Add(Me.C_typeComboBox)
-        Me.MainTab.Controls.Add(Me.C_locationTextBox)
-        Me.MainTab.Controls.Add(Me.C_taxableCheckBox)
-        Me.MainTab.Controls.Add(Me.C_nonstockCheckBox)
-        Me.MainTab.Controls.Add(Me.C_type2TextBox)
-        Me.MainTab.Controls.Add(Me.C_catalogTextBox)
-        Me.MainTab.Controls.Add(Me.C_vendnoTextBox)
-        Me.MainTab.Controls.Add(Me.C_vpartnoTextBox)
-        Me.MainTab.Controls.Add(Me.C_auxitemnoTextBox)
-        Me.MainTab.Controls.Add(Me.C_price2TextBox)
-        Me.MainTab.Controls.Add(Me.C_price1TextBox)
-        Me.MainTab.Controls.Add(Me.C_price4TextBox)
-        Me.MainTab.Controls.Add(Me.C_price3TextBox)
-        Me.MainTab.Controls.Add(Me.C_price5TextBox)
-        Me.MainTab.Controls.Add(Me.C_altprice1TextBox)
-        Me.MainTab.Controls.Add(Me.C_altprice3TextBox)
-        Me.MainTab.Controls.Add(Me.C_altprice2TextBox)
-        Me.MainTab.Controls.Add(Me.C_altprice4TextBox)
-        Me.MainTab.Controls.Add(Me.C_uomComboBox)
-        Me.MainTab.Controls.Add(Me.C_altuom1ComboBox)
-        Me.MainTab.Controls.Add(Me.C_altuom2ComboBox)
-        Me.MainTab.Controls.Add(Me.C_altuom3ComboBox)
-        Me.MainTab.Controls.Add(Me.C_altqty1TextBox)
-        Me.MainTab.Controls.Add(Me.C_altqty4TextBox)
-        Me.MainTab.Controls.Add(Me.C_altqty3TextBox)
-        Me.MainTab.Controls.Add(Me.C_altqty2TextBox)
-        Me.MainTab.Controls.Add(Me.C_altdisc2CheckBox)
-        Me.MainTab.Controls.Add(Me.C_altdisc1CheckBox)
-        Me.MainTab.Controls.Add(Me.C_altdisc4CheckBox)
-        Me.MainTab.Controls.Add(Me.C_altdisc3CheckBox)
-        Me.MainTab.Controls.Add(Me.m_reorderTextBox)
-        Me.MainTab.Controls.Add(Me.m_AvailableTextBox)
-        Me.MainTab.Controls.Add(Me.m_alocTextBox)
-        Me.MainTab.Controls.Add(Me.m_onhandTextBox)
-        Me.MainTab.Controls.Add(Me.m_onorderTextBox)
-        Me.MainTab.Controls.Add(Me.m_pointlockCheckBox)
-        Me.MainTab.Controls.Add(Me.m_dtepoetaTextBox)
-        Me.MainTab.Controls.Add(Me.C_activeCheckBox)
-        Me.MainTab.Controls.Add(Me.C_dteprcchgTextBox)
-        Me.MainTab.Controls.Add(Me.C_dtepoetaTextBox)
-        Me.MainTab.Controls.Add(Me.C_pointlockCheckBox)
-        Me.MainTab.Controls.Add(Me.C_alocTextBox)
-        Me.MainTab.Controls.Add(Me.C_onhandTextBox)
-        Me.MainTab.Controls.Add(Me.C_onorderTextBox)
-        Me.MainTab.Controls.Add(Me.C_reorderTextBox)
-        Me.MainTab.Controls.Add(Me.C_dtelstpoTextBox)
-        Me.MainTab.Controls.Add(Me.C_costTextBox)
-        Me.MainTab.Controls.Add(Me.C_eoqTextBox)
-        Me.MainTab.Controls.Add(Me.CmdReset)
-        Me.MainTab.Controls.Add(Me.C_discontinuedCheckBox)
-        Me.MainTab.Controls.Add(Me.C_pouomComboBox)
-        Me.MainTab.Controls.Add(Me.C_poaltqtyTextBox)
-        Me.MainTab.Controls.Add(Me.C_dteupdatedTextbox)
-        Me.MainTab.Controls.Add(Me.C_dteaddedTextBox)
-        Me.MainTab.Controls.Add(Me.ShapeContainer2)
-        Me.MainTab.Controls.Add(Me.C_classComboBox)
-        Me.MainTab.Controls.Add(Me.C_costshpTextBox)
-        Me.MainTab.Controls.Add(Label_C_iwidthComboBox)
-        Me.MainTab.Controls.Add(Label_C_typeComboBox)
-        Me.MainTab.Controls.Add(Label_C_locationTextBox)
-        Me.MainTab.Controls.Add(Label_C_type2TextBox)
-        Me.MainTab.Controls.Add(Label_C_catalogTextBox)
-        Me.MainTab.Controls.Add(Label_C_vendnoTextBox)
-        Me.MainTab.Controls.Add(Label_C_vpartnoTextBox)
-        Me.MainTab.Controls.Add(Label_C_auxitemnoTextBox)
-        Me.MainTab.Controls.Add(Label_C_price2TextBox)
-        Me.MainTab.Controls.Add(Label_C_price1TextBox)
-        Me.MainTab.Controls.Add(Label_C_price4TextBox)
-        Me.MainTab.Controls.Add(Label_C_price3TextBox)
-        Me.MainTab.Controls.Add(Label_C_price5TextBox)
-        Me.MainTab.Controls.Add(Label_C_altprice1TextBox)
-        Me.MainTab.Controls.Add(Label_C_altprice3TextBox)
-        Me.MainTab.Controls.Add(Label_C_altprice2TextBox)
-        Me.MainTab.Controls.Add(Label_C_altprice4TextBox)
-        Me.MainTab.Controls.Add(Label_C_uomComboBox)
-        Me.MainTab.Controls.Add(Label_C_altuom1ComboBox)
-        Me.MainTab.Controls.Add(Label_C_altuom2ComboBox)
-        Me.MainTab.Controls.Add(Label_C_altuom3ComboBox)
-        Me.MainTab.Controls.Add(Label_C_altqty1TextBox)
-        Me.MainTab.Controls.Add(Label_C_altqty4TextBox)
-        Me.MainTab.Controls.Add(Label_C_altqty3TextBox)
-        Me.MainTab.Controls.Add(Label_C_altqty2TextBox)
-        Me.MainTab.Controls.Add(Label_m_reorderTextBox)
-        Me.MainTab.Controls.Add(Label_m_AvailableTextBox)
-        Me.MainTab.Controls.Add(Label_m_alocTextBox)
-        Me.MainTab.Controls.Add(Label_m_onhandTextBox)
-        Me.MainTab.Controls.Add(Label_m_onorderTextBox)
-        Me.MainTab.Controls.Add(Label_m_dtepoetaTextBox)
-        Me.MainTab.Controls.Add(Label_C_dteprcchgTextBox)
-        Me.MainTab.Controls.Add(Label_C_dtepoetaTextBox)
-        Me.MainTab.Controls.Add(Label_C_alocTextBox)
-        Me.MainTab.Controls.Add(Label_C_onhandTextBox)
-        Me.MainTab.Controls.Add(Label_C_onorderTextBox)
-        Me.MainTab.Controls.Add(Label_C_reorderTextBox)
-        Me.MainTab.Controls.Add(Label_C_dtelstpoTextBox)
-        Me.MainTab.Controls.Add(Label_C_costTextBox)
-        Me.MainTab.Controls.Add(Label_C_eoqTextBox)
-        Me.MainTab.Controls.Add(Label_C_pouomComboBox)
-        Me.MainTab.Controls.Add(Label_C_poaltqtyTextBox)
-        Me.MainTab.Controls.Add(Label_C_dteupdatedTextbox)
-        Me.MainTab.Controls.Add(Label_C_dteaddedTextBox)
-        Me.MainTab.Controls.Add(Label_C_classComboBox)
-        Me.MainTab.Controls.Add(Label_C_costshpTextBox)
+        Panel_MainTab.Controls.Add(Me.C_iwidthComboBox)
+        Panel_MainTab.Controls.Add(Me.C_typeComboBox)
+        Panel_MainTab.Controls.Add(Me.C_locationTextBox)
+        Panel_MainTab.Controls.Add(Me.C_taxableCheckBox)
+        Panel_MainTab.Controls.Add(Me.C_nonstockCheckBox)
+        Panel_MainTab.Controls.Add(Me.C_type2TextBox)
+        Panel_MainTab.Controls.Add(Me.C_catalogTextBox)
+        Panel_MainTab.Controls.Add(Me.C_vendnoTextBox)
+        Panel_MainTab.Controls.Add(Me.C_vpartnoTextBox)
+        Panel_MainTab.Controls.Add(Me.C_auxitemnoTextBox)
+        Panel_MainTab.Controls.Add(Me.C_price2TextBox)
+        Panel_MainTab.Controls.Add(Me.C_price1TextBox)
+        Panel_MainTab.Controls.Add(Me.C_price4TextBox)
+        Panel_MainTab.Controls.Add(Me.C_price3TextBox)
+        Panel_MainTab.Controls.Add(Me.C_price5TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altprice1TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altprice3TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altprice2TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altprice4TextBox)
+        Panel_MainTab.Controls.Add(Me.C_uomComboBox)
+        Panel_MainTab.Controls.Add(Me.C_altuom1ComboBox)
+        Panel_MainTab.Controls.Add(Me.C_altuom2ComboBox)
+        Panel_MainTab.Controls.Add(Me.C_altuom3ComboBox)
+        Panel_MainTab.Controls.Add(Me.C_altqty1TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altqty4TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altqty3TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altqty2TextBox)
+        Panel_MainTab.Controls.Add(Me.C_altdisc2CheckBox)
+        Panel_MainTab.Controls.Add(Me.C_altdisc1CheckBox)
+        Panel_MainTab.Controls.Add(Me.C_altdisc4CheckBox)
+        Panel_MainTab.Controls.Add(Me.C_altdisc3CheckBox)
+        Panel_MainTab.Controls.Add(Me.m_reorderTextBox)
+        Panel_MainTab.Controls.Add(Me.m_AvailableTextBox)
+        Panel_MainTab.Controls.Add(Me.m_alocTextBox)
+        Panel_MainTab.Controls.Add(Me.m_onhandTextBox)
+        Panel_MainTab.Controls.Add(Me.m_onorderTextBox)
+        Panel_MainTab.Controls.Add(Me.m_pointlockCheckBox)
+        Panel_MainTab.Controls.Add(Me.m_dtepoetaTextBox)
+        Panel_MainTab.Controls.Add(Me.C_activeCheckBox)
+        Panel_MainTab.Controls.Add(Me.C_dteprcchgTextBox)
+        Panel_MainTab.Controls.Add(Me.C_dtepoetaTextBox)
+        Panel_MainTab.Controls.Add(Me.C_pointlockCheckBox)
+        Panel_MainTab.Controls.Add(Me.C_alocTextBox)
+        Panel_MainTab.Controls.Add(Me.C_onorderTextBox)
+        Panel_MainTab.Controls.Add(Me.C_reorderTextBox)
+        Panel_MainTab.Controls.Add(Me.C_dtelstpoTextBox)
+        Panel_MainTab.Controls.Add(Me.C_costTextBox)
+        Panel_MainTab.Controls.Add(Me.C_eoqTextBox)
+        Panel_MainTab.Controls.Add(Me.CmdReset)
+        Panel_MainTab.Controls.Add(Me.C_discontinuedCheckBox)
+        Panel_MainTab.Controls.Add(Me.C_pouomComboBox)
+        Panel_MainTab.Controls.Add(Me.C_poaltqtyTextBox)
+        Panel_MainTab.Controls.Add(Me.C_dteupdatedTextbox)
+        Panel_MainTab.Controls.Add(Me.C_dteaddedTextBox)
+        Panel_MainTab.Controls.Add(Me.ShapeContainer2)
+        Panel_MainTab.Controls.Add(Me.C_classComboBox)
+        Panel_MainTab.Controls.Add(Me.C_costshpTextBox)
+        Panel_MainTab.Controls.Add(Label_C_iwidthComboBox)
+        Panel_MainTab.Controls.Add(Label_C_typeComboBox)
+        Panel_MainTab.Controls.Add(Label_C_locationTextBox)
+        Panel_MainTab.Controls.Add(Label_C_type2TextBox)
+        Panel_MainTab.Controls.Add(Label_C_catalogTextBox)
+        Panel_MainTab.Controls.Add(Label_C_vendnoTextBox)
+        Panel_MainTab.Controls.Add(Label_C_vpartnoTextBox)
+        Panel_MainTab.Controls.Add(Label_C_auxitemnoTextBox)
+        Panel_MainTab.Controls.Add(Label_C_price2TextBox)
+        Panel_MainTab.Controls.Add(Label_C_price1TextBox)
+        Panel_MainTab.Controls.Add(Label_C_price4TextBox)
+        Panel_MainTab.Controls.Add(Label_C_price3TextBox)
+        Panel_MainTab.Controls.Add(Label_C_price5TextBox)
+        Panel_MainTab.Controls.Add(Label_C_altprice1TextBox)
+        Panel_MainTab.Controls.Add(Label_C_altprice3TextBox)
+        Panel_MainTab.Controls.Add(Label_C_altprice2TextBox)
+        Panel_MainTab.Controls.Add(Label_C_altprice4TextBox)
+        Panel_MainTab.Controls.Add(Label_C_uomComboBox)
+        Panel_MainTab.Controls.Add(Label_C_altuom1ComboBox)
+        Panel_MainTab.Controls.Add(Label_C_altuom2ComboBox)
+        Panel_MainTab.Controls.Add(Label_C_altuom3ComboBox)
+        Panel_MainTab.Controls.Add(Label_C_altqty1TextBox)
+        Panel_MainTab.Controls.Add(Label_C_altqty4TextBox)
+        Panel_MainTab.Controls.Add(Label_C_altqty3TextBox)
+        Panel_MainTab.Controls.Add(Label_C_altqty2TextBox)
+        Panel_MainTab.Controls.Add(Label_m_reorderTextBox)
+        Panel_MainTab.Controls.Add(Label_m_AvailableTextBox)
+        Panel_MainTab.Controls.Add(Label_m_alocTextBox)
+        Panel_MainTab.Controls.Add(Label_m_onhandTextBox)
+        Panel_MainTab.Controls.Add(Label_m_onorderTextBox)
+        Panel_MainTab.Controls.Add(Label_m_dtepoetaTextBox)
+        Panel_MainTab.Controls.Add(Label_C_dteprcchgTextBox)
+        Panel_MainTab.Controls.Add(Label_C_dtepoetaTextBox)
+        Panel_MainTab.Controls.Add(Label_C_alocTextBox)
+        Panel_MainTab.Controls.Add(Label_C_onorderTextBox)
+        Panel_MainTab.Controls.Add(Label_C_reorderTextBox)
+        Panel_MainTab.Controls.Add(Label_C_dtelstpoTextBox)
+        Panel_MainTab.Controls.Add(Label_C_costTextBox)
+        Panel_MainTab.Controls.Add(Label_C_eoqTextBox)
+        Panel_MainTab.Controls.Add(Label_C_pouomComboBox)
+        Panel_MainTab.Controls.Add(Label_C_poaltqtyTextBox)
+        Panel_MainTab.Controls.Add(Label_C_dteupdatedTextbox)
+        Panel_MainTab.Controls.Add(Label_C_dteaddedTextBox)
+        Panel_MainTab.Controls.Add(Label_C_classComboBox)
+        Panel_MainTab.Controls.Add(Label_C_costshpTextBox)
+        Panel_MainTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_MainTab.Name = "Panel_MainTab"
+        Panel_MainTab.TabIndex = 0
+        Me.MainTab.Controls.Add(Panel_MainTab)
         Me.MainTab.Location = New System.Drawing.Point(4, 22)
         Me.MainTab.Name = "MainTab"
         Me.MainTab.Padding = New System.Windows.Forms.Padding(3)
@@ -4396,167 +4612,171 @@ Partial Class Inventory
         '
         'HistoryTab
         '
-        Me.HistoryTab.Controls.Add(Me.C_prev12TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev11TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev10TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev09TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev08TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev07TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev06TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev05TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev04TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev03TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev02TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prev01TextBox)
-        Me.HistoryTab.Controls.Add(Me.vp_PrevTotalTextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last12TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last11TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last10TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last09TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last08TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last07TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last06TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last05TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last04TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last03TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last02TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_last01TextBox)
-        Me.HistoryTab.Controls.Add(Me.vp_LastTotalTextBox)
-        Me.HistoryTab.Controls.Add(Me.vp_CurtTotalTextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt12TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt11TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt10TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt08TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt07TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt06TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt05TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt04TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt03TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt02TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt09TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt01TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq12TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq11TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq10TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq09TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq08TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq07TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq06TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq05TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq04TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq03TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq02TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_lastq01TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq12TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq11TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq10TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq08TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq07TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq06TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq05TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq04TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq03TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq02TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq09TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq01TextBox)
-        Me.HistoryTab.Controls.Add(Me.vp_LastQTotalTextBox)
-        Me.HistoryTab.Controls.Add(Me.vp_CurtQTotalTextBox)
-        Me.HistoryTab.Controls.Add(Me.ShapeContainer4)
-        Me.HistoryTab.Controls.Add(Me.m_MtlyAverageTextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curtq13TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_curt13TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq04TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq02TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq03TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq01TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq06TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq05TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq11TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq10TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq09TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq08TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq07TextBox)
-        Me.HistoryTab.Controls.Add(Me.C_prevq12TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev12TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev11TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev10TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev09TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev08TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev07TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev06TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev05TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev04TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev03TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev02TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prev01TextBox)
-        Me.HistoryTab.Controls.Add(Label_vp_PrevTotalTextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last12TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last11TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last10TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last09TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last08TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last07TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last06TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last05TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last04TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last03TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last02TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_last01TextBox)
-        Me.HistoryTab.Controls.Add(Label_vp_LastTotalTextBox)
-        Me.HistoryTab.Controls.Add(Label_vp_CurtTotalTextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt12TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt11TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt10TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt08TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt07TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt06TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt05TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt04TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt03TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt02TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt09TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt01TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq12TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq11TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq10TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq09TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq08TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq07TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq06TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq05TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq04TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq03TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq02TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_lastq01TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq12TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq11TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq10TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq08TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq07TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq06TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq05TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq04TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq03TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq02TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq09TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq01TextBox)
-        Me.HistoryTab.Controls.Add(Label_vp_LastQTotalTextBox)
-        Me.HistoryTab.Controls.Add(Label_vp_CurtQTotalTextBox)
-        Me.HistoryTab.Controls.Add(Label_m_MtlyAverageTextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curtq13TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_curt13TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq04TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq02TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq03TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq01TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq06TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq05TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq11TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq10TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq09TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq08TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq07TextBox)
-        Me.HistoryTab.Controls.Add(Label_C_prevq12TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev12TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev11TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev10TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev09TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev08TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev07TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev06TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev05TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev04TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev03TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev02TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prev01TextBox)
+        Panel_HistoryTab.Controls.Add(Me.vp_PrevTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last12TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last11TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last10TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last09TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last08TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last07TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last06TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last05TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last04TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last03TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last02TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_last01TextBox)
+        Panel_HistoryTab.Controls.Add(Me.vp_LastTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Me.vp_CurtTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt12TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt11TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt10TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt08TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt07TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt06TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt05TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt04TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt03TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt02TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt09TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt01TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq12TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq11TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq10TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq09TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq08TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq07TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq06TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq05TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq04TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq03TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq02TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_lastq01TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq12TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq11TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq10TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq08TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq07TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq06TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq05TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq04TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq03TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq02TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq09TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq01TextBox)
+        Panel_HistoryTab.Controls.Add(Me.vp_LastQTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Me.vp_CurtQTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Me.ShapeContainer4)
+        Panel_HistoryTab.Controls.Add(Me.m_MtlyAverageTextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curtq13TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_curt13TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq04TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq02TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq03TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq01TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq06TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq05TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq11TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq10TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq09TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq08TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq07TextBox)
+        Panel_HistoryTab.Controls.Add(Me.C_prevq12TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev12TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev11TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev10TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev09TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev08TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev07TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev06TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev05TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev04TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev03TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev02TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prev01TextBox)
+        Panel_HistoryTab.Controls.Add(Label_vp_PrevTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last12TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last11TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last10TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last09TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last08TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last07TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last06TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last05TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last04TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last03TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last02TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_last01TextBox)
+        Panel_HistoryTab.Controls.Add(Label_vp_LastTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Label_vp_CurtTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt12TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt11TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt10TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt08TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt07TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt06TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt05TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt04TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt03TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt02TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt09TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt01TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq12TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq11TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq10TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq09TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq08TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq07TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq06TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq05TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq04TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq03TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq02TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_lastq01TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq12TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq11TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq10TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq08TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq07TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq06TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq05TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq04TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq03TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq02TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq09TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq01TextBox)
+        Panel_HistoryTab.Controls.Add(Label_vp_LastQTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Label_vp_CurtQTotalTextBox)
+        Panel_HistoryTab.Controls.Add(Label_m_MtlyAverageTextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curtq13TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_curt13TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq04TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq02TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq03TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq01TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq06TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq05TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq11TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq10TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq09TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq08TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq07TextBox)
+        Panel_HistoryTab.Controls.Add(Label_C_prevq12TextBox)
+        Panel_HistoryTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_HistoryTab.Name = "Panel_HistoryTab"
+        Panel_HistoryTab.TabIndex = 0
+        Me.HistoryTab.Controls.Add(Panel_HistoryTab)
         Me.HistoryTab.Location = New System.Drawing.Point(4, 22)
         Me.HistoryTab.Name = "HistoryTab"
         Me.HistoryTab.Padding = New System.Windows.Forms.Padding(3)
@@ -4567,32 +4787,38 @@ Partial Class Inventory
         '
         'AdjustTab
         '
-        Me.AdjustTab.Controls.Add(Me.m_AdjustNoteTextBox)
-        Me.AdjustTab.Controls.Add(Me.m_AvailableTextBox2)
-        Me.AdjustTab.Controls.Add(Me.ShapeContainer6)
-        Me.AdjustTab.Controls.Add(Me.AdjustDataGridView)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustvaronhandTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustnewonhandTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustoldonhandTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustpostdteTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustwarehouseTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustitemnoTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustkeyidTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustuseridTextBox)
-        Me.AdjustTab.Controls.Add(Me.C_AdjustnoteTextBox)
-        Me.AdjustTab.Controls.Add(Me.m_AdjustOldOnHandTextBox)
-        Me.AdjustTab.Controls.Add(Label_m_AdjustNoteTextBox)
-        Me.AdjustTab.Controls.Add(Label_m_AvailableTextBox2)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustvaronhandTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustnewonhandTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustoldonhandTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustpostdteTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustwarehouseTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustitemnoTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustkeyidTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustuseridTextBox)
-        Me.AdjustTab.Controls.Add(Label_C_AdjustnoteTextBox)
-        Me.AdjustTab.Controls.Add(Label_m_AdjustOldOnHandTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_onhandTextBox)
+        Panel_AdjustTab.Controls.Add(Me.m_AdjustNoteTextBox)
+        Panel_AdjustTab.Controls.Add(Me.AdjustDataGridView)
+        Panel_AdjustTab.Controls.Add(Me.m_AvailableTextBox2)
+        Panel_AdjustTab.Controls.Add(Me.ShapeContainer6)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustvaronhandTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustnewonhandTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustoldonhandTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustpostdteTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustwarehouseTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustitemnoTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustkeyidTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustuseridTextBox)
+        Panel_AdjustTab.Controls.Add(Me.C_AdjustnoteTextBox)
+        Panel_AdjustTab.Controls.Add(Me.m_AdjustOldOnHandTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_onhandTextBox)
+        Panel_AdjustTab.Controls.Add(Label_m_AdjustNoteTextBox)
+        Panel_AdjustTab.Controls.Add(Label_m_AvailableTextBox2)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustvaronhandTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustnewonhandTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustoldonhandTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustpostdteTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustwarehouseTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustitemnoTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustkeyidTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustuseridTextBox)
+        Panel_AdjustTab.Controls.Add(Label_C_AdjustnoteTextBox)
+        Panel_AdjustTab.Controls.Add(Label_m_AdjustOldOnHandTextBox)
+        Panel_AdjustTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_AdjustTab.Name = "Panel_AdjustTab"
+        Panel_AdjustTab.TabIndex = 0
+        Me.AdjustTab.Controls.Add(Panel_AdjustTab)
         Me.AdjustTab.Location = New System.Drawing.Point(4, 22)
         Me.AdjustTab.Name = "AdjustTab"
         Me.AdjustTab.Padding = New System.Windows.Forms.Padding(3)
@@ -4603,82 +4829,86 @@ Partial Class Inventory
         '
         'PopUpsTab
         '
-        Me.PopUpsTab.Controls.Add(Me.C_altitemsTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_wasteTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_colorComboBox)
-        Me.PopUpsTab.Controls.Add(Me.C_websiteCheckBox)
-        Me.PopUpsTab.Controls.Add(Me.C_webtypeComboBox)
-        Me.PopUpsTab.Controls.Add(Me.C_webimageTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_lstsyncTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_avgboxTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_qty5TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_qty4TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_qty3TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_qty2TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_qty1TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_disc5TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_disc4TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_disc3TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_disc2TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_disc1TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_frmtypeComboBox)
-        Me.PopUpsTab.Controls.Add(Me.C_mcrabbetTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_mcheightTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_mcwidthTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_misc05TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_misc04TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_misc03TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_misc02TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_misc01TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_ml3TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_ml2TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_ml1TextBox)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdWidth)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdRabbet)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdHeight)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdMisc2)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdMisc1)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdMisc5)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdMisc4)
-        Me.PopUpsTab.Controls.Add(Me.ComtCmdMisc3)
-        Me.PopUpsTab.Controls.Add(Me.C_popcodeTextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_spare4TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_spare3CheckBox)
-        Me.PopUpsTab.Controls.Add(Me.C_spare2TextBox)
-        Me.PopUpsTab.Controls.Add(Me.C_spare1TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_altitemsTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_wasteTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_colorComboBox)
-        Me.PopUpsTab.Controls.Add(Label_C_webtypeComboBox)
-        Me.PopUpsTab.Controls.Add(Label_C_webimageTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_lstsyncTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_avgboxTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_qty5TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_qty4TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_qty3TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_qty2TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_qty1TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_disc5TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_disc4TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_disc3TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_disc2TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_disc1TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_frmtypeComboBox)
-        Me.PopUpsTab.Controls.Add(Label_C_mcrabbetTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_mcheightTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_mcwidthTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_misc05TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_misc04TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_misc03TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_misc02TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_misc01TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_ml3TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_ml2TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_ml1TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_popcodeTextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_spare4TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_spare2TextBox)
-        Me.PopUpsTab.Controls.Add(Label_C_spare1TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_altitemsTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_wasteTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_colorComboBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_websiteCheckBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_webtypeComboBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_webimageTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_lstsyncTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_avgboxTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_qty5TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_qty4TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_qty3TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_qty2TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_qty1TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_disc5TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_disc4TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_disc3TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_disc2TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_disc1TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_frmtypeComboBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_mcrabbetTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_mcheightTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_mcwidthTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_misc05TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_misc04TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_misc03TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_misc02TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_misc01TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_ml3TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_ml2TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_ml1TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdWidth)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdRabbet)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdHeight)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdMisc2)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdMisc1)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdMisc5)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdMisc4)
+        Panel_PopUpsTab.Controls.Add(Me.ComtCmdMisc3)
+        Panel_PopUpsTab.Controls.Add(Me.C_popcodeTextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_spare4TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_spare3CheckBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_spare2TextBox)
+        Panel_PopUpsTab.Controls.Add(Me.C_spare1TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_altitemsTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_wasteTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_colorComboBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_webtypeComboBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_webimageTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_lstsyncTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_avgboxTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_qty5TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_qty4TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_qty3TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_qty2TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_qty1TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_disc5TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_disc4TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_disc3TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_disc2TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_disc1TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_frmtypeComboBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_mcrabbetTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_mcheightTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_mcwidthTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_misc05TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_misc04TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_misc03TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_misc02TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_misc01TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_ml3TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_ml2TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_ml1TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_popcodeTextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_spare4TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_spare2TextBox)
+        Panel_PopUpsTab.Controls.Add(Label_C_spare1TextBox)
+        Panel_PopUpsTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_PopUpsTab.Name = "Panel_PopUpsTab"
+        Panel_PopUpsTab.TabIndex = 0
+        Me.PopUpsTab.Controls.Add(Panel_PopUpsTab)
         Me.PopUpsTab.Location = New System.Drawing.Point(4, 22)
         Me.PopUpsTab.Name = "PopUpsTab"
         Me.PopUpsTab.Padding = New System.Windows.Forms.Padding(3)
@@ -4689,33 +4919,37 @@ Partial Class Inventory
         '
         'AltVendorTab
         '
-        Me.AltVendorTab.Controls.Add(Me.C_altvnd2TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altvnd1TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altvnd3TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altvpn2TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altvpn3TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altvpn1TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_notesTextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altcost3TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altcost2TextBox)
-        Me.AltVendorTab.Controls.Add(Me.C_altcost1TextBox)
-        Me.AltVendorTab.Controls.Add(Me.m_DefaultCost)
-        Me.AltVendorTab.Controls.Add(Me.m_DefaultVPN)
-        Me.AltVendorTab.Controls.Add(Me.m_DefultVendno)
-        Me.AltVendorTab.Controls.Add(Me.ShapeContainer5)
-        Me.AltVendorTab.Controls.Add(Label_C_altvnd2TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altvnd1TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altvnd3TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altvpn2TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altvpn3TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altvpn1TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_notesTextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altcost3TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altcost2TextBox)
-        Me.AltVendorTab.Controls.Add(Label_C_altcost1TextBox)
-        Me.AltVendorTab.Controls.Add(Label_m_DefaultCost)
-        Me.AltVendorTab.Controls.Add(Label_m_DefaultVPN)
-        Me.AltVendorTab.Controls.Add(Label_m_DefultVendno)
+        Panel_AltVendorTab.Controls.Add(Me.C_altvnd2TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altvnd1TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altvnd3TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altvpn2TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altvpn3TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altvpn1TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_notesTextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altcost3TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altcost2TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.C_altcost1TextBox)
+        Panel_AltVendorTab.Controls.Add(Me.m_DefaultCost)
+        Panel_AltVendorTab.Controls.Add(Me.m_DefaultVPN)
+        Panel_AltVendorTab.Controls.Add(Me.m_DefultVendno)
+        Panel_AltVendorTab.Controls.Add(Me.ShapeContainer5)
+        Panel_AltVendorTab.Controls.Add(Label_C_altvnd2TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altvnd1TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altvnd3TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altvpn2TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altvpn3TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altvpn1TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_notesTextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altcost3TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altcost2TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_C_altcost1TextBox)
+        Panel_AltVendorTab.Controls.Add(Label_m_DefaultCost)
+        Panel_AltVendorTab.Controls.Add(Label_m_DefaultVPN)
+        Panel_AltVendorTab.Controls.Add(Label_m_DefultVendno)
+        Panel_AltVendorTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Panel_AltVendorTab.Name = "Panel_AltVendorTab"
+        Panel_AltVendorTab.TabIndex = 0
+        Me.AltVendorTab.Controls.Add(Panel_AltVendorTab)
         Me.AltVendorTab.Location = New System.Drawing.Point(4, 22)
         Me.AltVendorTab.Name = "AltVendorTab"
         Me.AltVendorTab.Padding = New System.Windows.Forms.Padding(3)
@@ -5049,7 +5283,7 @@ Partial Class Inventory
         'C_dteupdatedTextbox
         '
         Me.C_dteupdatedTextbox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dteupdatedTextbox.Location = New System.Drawing.Point(600, 450)
+        Me.C_dteupdatedTextbox.Location = New System.Drawing.Point(350, 450)
         Me.C_dteupdatedTextbox.Name = "C_dteupdatedTextbox"
         Me.C_dteupdatedTextbox.Size = New System.Drawing.Size(120, 20)
         Me.C_dteupdatedTextbox.TabIndex = 327
@@ -5057,7 +5291,7 @@ Partial Class Inventory
         'C_dteaddedTextBox
         '
         Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dteaddedTextBox.Location = New System.Drawing.Point(100, 476)
+        Me.C_dteaddedTextBox.Location = New System.Drawing.Point(600, 450)
         Me.C_dteaddedTextBox.Name = "C_dteaddedTextBox"
         Me.C_dteaddedTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_dteaddedTextBox.TabIndex = 328
@@ -5120,7 +5354,7 @@ Partial Class Inventory
         Me.C_classComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_classComboBox.Items.AddRange(New Object() {"Standard Unit", "Moulding"})
         Me.C_classComboBox.FormattingEnabled = True
-        Me.C_classComboBox.Location = New System.Drawing.Point(350, 476)
+        Me.C_classComboBox.Location = New System.Drawing.Point(100, 476)
         Me.C_classComboBox.Name = "C_classComboBox"
         Me.C_classComboBox.Size = New System.Drawing.Size(120, 20)
         Me.C_classComboBox.TabIndex = 335
@@ -5224,7 +5458,7 @@ Partial Class Inventory
         'C_costshpTextBox
         '
         Me.C_costshpTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_costshp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.C_costshpTextBox.Location = New System.Drawing.Point(600, 476)
+        Me.C_costshpTextBox.Location = New System.Drawing.Point(350, 476)
         Me.C_costshpTextBox.Name = "C_costshpTextBox"
         Me.C_costshpTextBox.Size = New System.Drawing.Size(120, 20)
         Me.C_costshpTextBox.TabIndex = 348
@@ -5696,18 +5930,10 @@ Partial Class Inventory
         Label_C_alocTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_alocTextBox.Text = "Aloc"
         '
-        'Label_C_onhandTextBox
-        '
-        Label_C_onhandTextBox.AutoSize = True
-        Label_C_onhandTextBox.Location = New System.Drawing.Point(255, 375)
-        Label_C_onhandTextBox.Name = "Label_C_onhandTextBox"
-        Label_C_onhandTextBox.Size = New System.Drawing.Size(90, 13)
-        Label_C_onhandTextBox.Text = "Onhand"
-        '
         'Label_C_onorderTextBox
         '
         Label_C_onorderTextBox.AutoSize = True
-        Label_C_onorderTextBox.Location = New System.Drawing.Point(505, 375)
+        Label_C_onorderTextBox.Location = New System.Drawing.Point(255, 375)
         Label_C_onorderTextBox.Name = "Label_C_onorderTextBox"
         Label_C_onorderTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_onorderTextBox.Text = "Onorder"
@@ -5715,7 +5941,7 @@ Partial Class Inventory
         'Label_C_reorderTextBox
         '
         Label_C_reorderTextBox.AutoSize = True
-        Label_C_reorderTextBox.Location = New System.Drawing.Point(5, 401)
+        Label_C_reorderTextBox.Location = New System.Drawing.Point(505, 375)
         Label_C_reorderTextBox.Name = "Label_C_reorderTextBox"
         Label_C_reorderTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_reorderTextBox.Text = "Reorder"
@@ -5723,7 +5949,7 @@ Partial Class Inventory
         'Label_C_dtelstpoTextBox
         '
         Label_C_dtelstpoTextBox.AutoSize = True
-        Label_C_dtelstpoTextBox.Location = New System.Drawing.Point(255, 401)
+        Label_C_dtelstpoTextBox.Location = New System.Drawing.Point(5, 401)
         Label_C_dtelstpoTextBox.Name = "Label_C_dtelstpoTextBox"
         Label_C_dtelstpoTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_dtelstpoTextBox.Text = "Dtelstpo"
@@ -5731,7 +5957,7 @@ Partial Class Inventory
         'Label_C_costTextBox
         '
         Label_C_costTextBox.AutoSize = True
-        Label_C_costTextBox.Location = New System.Drawing.Point(505, 401)
+        Label_C_costTextBox.Location = New System.Drawing.Point(255, 401)
         Label_C_costTextBox.Name = "Label_C_costTextBox"
         Label_C_costTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_costTextBox.Text = "Cost"
@@ -5739,7 +5965,7 @@ Partial Class Inventory
         'Label_C_eoqTextBox
         '
         Label_C_eoqTextBox.AutoSize = True
-        Label_C_eoqTextBox.Location = New System.Drawing.Point(5, 427)
+        Label_C_eoqTextBox.Location = New System.Drawing.Point(505, 401)
         Label_C_eoqTextBox.Name = "Label_C_eoqTextBox"
         Label_C_eoqTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_eoqTextBox.Text = "Eoq"
@@ -5747,7 +5973,7 @@ Partial Class Inventory
         'Label_C_pouomComboBox
         '
         Label_C_pouomComboBox.AutoSize = True
-        Label_C_pouomComboBox.Location = New System.Drawing.Point(5, 453)
+        Label_C_pouomComboBox.Location = New System.Drawing.Point(505, 427)
         Label_C_pouomComboBox.Name = "Label_C_pouomComboBox"
         Label_C_pouomComboBox.Size = New System.Drawing.Size(90, 13)
         Label_C_pouomComboBox.Text = "Pouom"
@@ -5755,7 +5981,7 @@ Partial Class Inventory
         'Label_C_poaltqtyTextBox
         '
         Label_C_poaltqtyTextBox.AutoSize = True
-        Label_C_poaltqtyTextBox.Location = New System.Drawing.Point(255, 453)
+        Label_C_poaltqtyTextBox.Location = New System.Drawing.Point(5, 453)
         Label_C_poaltqtyTextBox.Name = "Label_C_poaltqtyTextBox"
         Label_C_poaltqtyTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_poaltqtyTextBox.Text = "Poaltqty"
@@ -5763,7 +5989,7 @@ Partial Class Inventory
         'Label_C_dteupdatedTextbox
         '
         Label_C_dteupdatedTextbox.AutoSize = True
-        Label_C_dteupdatedTextbox.Location = New System.Drawing.Point(505, 453)
+        Label_C_dteupdatedTextbox.Location = New System.Drawing.Point(255, 453)
         Label_C_dteupdatedTextbox.Name = "Label_C_dteupdatedTextbox"
         Label_C_dteupdatedTextbox.Size = New System.Drawing.Size(90, 13)
         Label_C_dteupdatedTextbox.Text = "Dteupdated"
@@ -5771,7 +5997,7 @@ Partial Class Inventory
         'Label_C_dteaddedTextBox
         '
         Label_C_dteaddedTextBox.AutoSize = True
-        Label_C_dteaddedTextBox.Location = New System.Drawing.Point(5, 479)
+        Label_C_dteaddedTextBox.Location = New System.Drawing.Point(505, 453)
         Label_C_dteaddedTextBox.Name = "Label_C_dteaddedTextBox"
         Label_C_dteaddedTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_dteaddedTextBox.Text = "Dteadded"
@@ -5779,7 +6005,7 @@ Partial Class Inventory
         'Label_C_classComboBox
         '
         Label_C_classComboBox.AutoSize = True
-        Label_C_classComboBox.Location = New System.Drawing.Point(255, 479)
+        Label_C_classComboBox.Location = New System.Drawing.Point(5, 479)
         Label_C_classComboBox.Name = "Label_C_classComboBox"
         Label_C_classComboBox.Size = New System.Drawing.Size(90, 13)
         Label_C_classComboBox.Text = "Class"
@@ -5787,7 +6013,7 @@ Partial Class Inventory
         'Label_C_costshpTextBox
         '
         Label_C_costshpTextBox.AutoSize = True
-        Label_C_costshpTextBox.Location = New System.Drawing.Point(505, 479)
+        Label_C_costshpTextBox.Location = New System.Drawing.Point(255, 479)
         Label_C_costshpTextBox.Name = "Label_C_costshpTextBox"
         Label_C_costshpTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_costshpTextBox.Text = "Costshp"
@@ -6432,10 +6658,18 @@ Partial Class Inventory
         Label_C_prevq12TextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_prevq12TextBox.Text = "Prevq12"
         '
+        'Label_C_onhandTextBox
+        '
+        Label_C_onhandTextBox.AutoSize = True
+        Label_C_onhandTextBox.Location = New System.Drawing.Point(5, 213)
+        Label_C_onhandTextBox.Name = "Label_C_onhandTextBox"
+        Label_C_onhandTextBox.Size = New System.Drawing.Size(90, 13)
+        Label_C_onhandTextBox.Text = "Onhand"
+        '
         'Label_m_AdjustNoteTextBox
         '
         Label_m_AdjustNoteTextBox.AutoSize = True
-        Label_m_AdjustNoteTextBox.Location = New System.Drawing.Point(5, 213)
+        Label_m_AdjustNoteTextBox.Location = New System.Drawing.Point(255, 213)
         Label_m_AdjustNoteTextBox.Name = "Label_m_AdjustNoteTextBox"
         Label_m_AdjustNoteTextBox.Size = New System.Drawing.Size(90, 13)
         Label_m_AdjustNoteTextBox.Text = "Adjust Note"
@@ -6443,7 +6677,7 @@ Partial Class Inventory
         'Label_m_AvailableTextBox2
         '
         Label_m_AvailableTextBox2.AutoSize = True
-        Label_m_AvailableTextBox2.Location = New System.Drawing.Point(255, 213)
+        Label_m_AvailableTextBox2.Location = New System.Drawing.Point(505, 213)
         Label_m_AvailableTextBox2.Name = "Label_m_AvailableTextBox2"
         Label_m_AvailableTextBox2.Size = New System.Drawing.Size(90, 13)
         Label_m_AvailableTextBox2.Text = "Available Text Box2"
@@ -6451,7 +6685,7 @@ Partial Class Inventory
         'Label_C_AdjustvaronhandTextBox
         '
         Label_C_AdjustvaronhandTextBox.AutoSize = True
-        Label_C_AdjustvaronhandTextBox.Location = New System.Drawing.Point(505, 213)
+        Label_C_AdjustvaronhandTextBox.Location = New System.Drawing.Point(5, 239)
         Label_C_AdjustvaronhandTextBox.Name = "Label_C_AdjustvaronhandTextBox"
         Label_C_AdjustvaronhandTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustvaronhandTextBox.Text = "Varonhand"
@@ -6459,7 +6693,7 @@ Partial Class Inventory
         'Label_C_AdjustnewonhandTextBox
         '
         Label_C_AdjustnewonhandTextBox.AutoSize = True
-        Label_C_AdjustnewonhandTextBox.Location = New System.Drawing.Point(5, 239)
+        Label_C_AdjustnewonhandTextBox.Location = New System.Drawing.Point(255, 239)
         Label_C_AdjustnewonhandTextBox.Name = "Label_C_AdjustnewonhandTextBox"
         Label_C_AdjustnewonhandTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustnewonhandTextBox.Text = "Newonhand"
@@ -6467,7 +6701,7 @@ Partial Class Inventory
         'Label_C_AdjustoldonhandTextBox
         '
         Label_C_AdjustoldonhandTextBox.AutoSize = True
-        Label_C_AdjustoldonhandTextBox.Location = New System.Drawing.Point(255, 239)
+        Label_C_AdjustoldonhandTextBox.Location = New System.Drawing.Point(505, 239)
         Label_C_AdjustoldonhandTextBox.Name = "Label_C_AdjustoldonhandTextBox"
         Label_C_AdjustoldonhandTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustoldonhandTextBox.Text = "Oldonhand"
@@ -6475,7 +6709,7 @@ Partial Class Inventory
         'Label_C_AdjustpostdteTextBox
         '
         Label_C_AdjustpostdteTextBox.AutoSize = True
-        Label_C_AdjustpostdteTextBox.Location = New System.Drawing.Point(505, 239)
+        Label_C_AdjustpostdteTextBox.Location = New System.Drawing.Point(5, 265)
         Label_C_AdjustpostdteTextBox.Name = "Label_C_AdjustpostdteTextBox"
         Label_C_AdjustpostdteTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustpostdteTextBox.Text = "Postdte"
@@ -6483,7 +6717,7 @@ Partial Class Inventory
         'Label_C_AdjustwarehouseTextBox
         '
         Label_C_AdjustwarehouseTextBox.AutoSize = True
-        Label_C_AdjustwarehouseTextBox.Location = New System.Drawing.Point(5, 265)
+        Label_C_AdjustwarehouseTextBox.Location = New System.Drawing.Point(255, 265)
         Label_C_AdjustwarehouseTextBox.Name = "Label_C_AdjustwarehouseTextBox"
         Label_C_AdjustwarehouseTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustwarehouseTextBox.Text = "Warehouse"
@@ -6491,7 +6725,7 @@ Partial Class Inventory
         'Label_C_AdjustitemnoTextBox
         '
         Label_C_AdjustitemnoTextBox.AutoSize = True
-        Label_C_AdjustitemnoTextBox.Location = New System.Drawing.Point(255, 265)
+        Label_C_AdjustitemnoTextBox.Location = New System.Drawing.Point(505, 265)
         Label_C_AdjustitemnoTextBox.Name = "Label_C_AdjustitemnoTextBox"
         Label_C_AdjustitemnoTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustitemnoTextBox.Text = "Itemno"
@@ -6499,7 +6733,7 @@ Partial Class Inventory
         'Label_C_AdjustkeyidTextBox
         '
         Label_C_AdjustkeyidTextBox.AutoSize = True
-        Label_C_AdjustkeyidTextBox.Location = New System.Drawing.Point(505, 265)
+        Label_C_AdjustkeyidTextBox.Location = New System.Drawing.Point(5, 291)
         Label_C_AdjustkeyidTextBox.Name = "Label_C_AdjustkeyidTextBox"
         Label_C_AdjustkeyidTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustkeyidTextBox.Text = "Keyid"
@@ -6507,7 +6741,7 @@ Partial Class Inventory
         'Label_C_AdjustuseridTextBox
         '
         Label_C_AdjustuseridTextBox.AutoSize = True
-        Label_C_AdjustuseridTextBox.Location = New System.Drawing.Point(5, 291)
+        Label_C_AdjustuseridTextBox.Location = New System.Drawing.Point(255, 291)
         Label_C_AdjustuseridTextBox.Name = "Label_C_AdjustuseridTextBox"
         Label_C_AdjustuseridTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustuseridTextBox.Text = "Userid"
@@ -6515,7 +6749,7 @@ Partial Class Inventory
         'Label_C_AdjustnoteTextBox
         '
         Label_C_AdjustnoteTextBox.AutoSize = True
-        Label_C_AdjustnoteTextBox.Location = New System.Drawing.Point(255, 291)
+        Label_C_AdjustnoteTextBox.Location = New System.Drawing.Point(505, 291)
         Label_C_AdjustnoteTextBox.Name = "Label_C_AdjustnoteTextBox"
         Label_C_AdjustnoteTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_AdjustnoteTextBox.Text = "Note"
@@ -6523,7 +6757,7 @@ Partial Class Inventory
         'Label_m_AdjustOldOnHandTextBox
         '
         Label_m_AdjustOldOnHandTextBox.AutoSize = True
-        Label_m_AdjustOldOnHandTextBox.Location = New System.Drawing.Point(505, 291)
+        Label_m_AdjustOldOnHandTextBox.Location = New System.Drawing.Point(5, 317)
         Label_m_AdjustOldOnHandTextBox.Name = "Label_m_AdjustOldOnHandTextBox"
         Label_m_AdjustOldOnHandTextBox.Size = New System.Drawing.Size(90, 13)
         Label_m_AdjustOldOnHandTextBox.Text = "Adjust Old On Hand"
@@ -7561,186 +7795,6 @@ Partial Class Inventory
         Me.RectangleShape1.Location = New System.Drawing.Point(1, 1)
         Me.RectangleShape1.Name = "RectangleShape1"
         Me.RectangleShape1.Size = New System.Drawing.Size(5, 5)
-        '
-        'SystemDataSet
-        '
-        Me.SystemDataSet.DataSetName = "SystemDataSet"
-        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'SelOptionsBindingSource
-        '
-        Me.SelOptionsBindingSource.DataMember = "SelOptions"
-        Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
-        '
-        'SelOptionsTableAdapter
-        '
-        Me.SelOptionsTableAdapter.ClearBeforeFill = True
-        '
-        'SelOptionsBindingSourceWidth
-        '
-        Me.SelOptionsBindingSourceWidth.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceWidth.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceWidth.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
-        '
-        'SelOptionsBindingSourceType
-        '
-        Me.SelOptionsBindingSourceType.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceType.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceType.Filter = "c_active = True and c_typeid = '07' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM
-        '
-        Me.LookUp1BindingSourceUOM.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'LookUp1TableAdapter
-        '
-        Me.LookUp1TableAdapter.ClearBeforeFill = True
-        '
-        'LookUp1BindingSourceColor
-        '
-        Me.LookUp1BindingSourceColor.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceColor.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceColor.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
-        '
-        'LookUp1BindingSourceWebType
-        '
-        Me.LookUp1BindingSourceWebType.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceWebType.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceWebType.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM1
-        '
-        Me.LookUp1BindingSourceUOM1.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM1.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM1.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM3
-        '
-        Me.LookUp1BindingSourceUOM3.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM3.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM3.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM2
-        '
-        Me.LookUp1BindingSourceUOM2.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM2.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM2.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'SelOptionsBindingSourceMatrix
-        '
-        Me.SelOptionsBindingSourceMatrix.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceMatrix.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceMatrix.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
-        '
-        'AdjustBindingSource
-        '
-        Me.AdjustBindingSource.DataMember = "Adjust"
-        Me.AdjustBindingSource.DataSource = Me.InventoryDataSet
-        '
-        'AdjustTableAdapter
-        '
-        Me.AdjustTableAdapter.ClearBeforeFill = True
-        '
-        'OrdersDataSet
-        '
-        Me.OrdersDataSet.DataSetName = "OrdersDataSet"
-        Me.OrdersDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'DetailsBindingSource
-        '
-        Me.DetailsBindingSource.DataMember = "Details"
-        Me.DetailsBindingSource.DataSource = Me.OrdersDataSet
-        '
-        'DetailsTableAdapter
-        '
-        Me.DetailsTableAdapter.ClearBeforeFill = True
-        '
-        'TableAdapterManagerOrd
-        '
-        Me.TableAdapterManagerOrd.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManagerOrd.CalendarTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.CardTranTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.DetailKitTableAdapter = Me.DetailKitTableAdapter
-        Me.TableAdapterManagerOrd.DetailsTableAdapter = Me.DetailsTableAdapter
-        Me.TableAdapterManagerOrd.DistributionTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.InvoiceTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.LostSalesTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.MasterTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.PaymentTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.PrintBatchTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.PrintQueueTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.TempDistributionTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.TempPaymentTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.WDOmasterTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.UpdateOrder = EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        '
-        'BomKitBindingSource
-        '
-        Me.BomKitBindingSource.DataMember = "BomKit"
-        Me.BomKitBindingSource.DataSource = Me.InventoryDataSet
-        '
-        'BomKitTableAdapter
-        '
-        Me.BomKitTableAdapter.ClearBeforeFill = True
-        '
-        'SelOptionsBindingSourceKit
-        '
-        Me.SelOptionsBindingSourceKit.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceKit.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceKit.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
-        '
-        'InventoryBindingSourceKit
-        '
-        Me.InventoryBindingSourceKit.DataMember = "Inventory"
-        Me.InventoryBindingSourceKit.DataSource = Me.InventoryDataSet
-        '
-        'DetailKitBindingSource
-        '
-        Me.DetailKitBindingSource.DataMember = "DetailKit"
-        Me.DetailKitBindingSource.DataSource = Me.OrdersDataSet
-        '
-        'DetailKitTableAdapter
-        '
-        Me.DetailKitTableAdapter.ClearBeforeFill = True
-        '
-        'LookUp1BindingSourceUOMpo
-        '
-        Me.LookUp1BindingSourceUOMpo.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOMpo.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOMpo.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'InventoryDataSet
-        '
-        Me.InventoryDataSet.DataSetName = "InventoryDataSet"
-        Me.InventoryDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'InventoryBindingSource
-        '
-        Me.InventoryBindingSource.DataMember = "Inventory"
-        Me.InventoryBindingSource.DataSource = Me.InventoryDataSet
-        '
-        'InventoryTableAdapter
-        '
-        Me.InventoryTableAdapter.ClearBeforeFill = True
-        '
-        'TableAdapterManager
-        '
-        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.AdjustTableAdapter = Me.AdjustTableAdapter
-        Me.TableAdapterManager.BomKitTableAdapter = Me.BomKitTableAdapter
-        Me.TableAdapterManager.DetailsTableAdapter = Nothing
-        Me.TableAdapterManager.GlobalPriceTableAdapter = Nothing
-        Me.TableAdapterManager.InventoryTableAdapter = Me.InventoryTableAdapter
-        Me.TableAdapterManager.MasterTableAdapter = Nothing
-        Me.TableAdapterManager.poShipToTableAdapter = Nothing
-        Me.TableAdapterManager.SubInvtListTableAdapter = Nothing
-        Me.TableAdapterManager.VendorTableAdapter = Nothing
-        Me.TableAdapterManager.UpdateOrder = EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        '
-        'LoadDataThread1
-        '
         '
         'Inventory
         '

@@ -270,6 +270,186 @@ Partial Class QuickInvt
         Me.BaseBindingNavigator.SuspendLayout()
         Me.SuspendLayout()
         '
+        'LookUp1BindingSourceUOMpo
+        '
+        Me.LookUp1BindingSourceUOMpo.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOMpo.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOMpo.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'LoadDataThread1
+        '
+        '
+        'InventoryDataSet
+        '
+        Me.InventoryDataSet.DataSetName = "InventoryDataSet"
+        Me.InventoryDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'InventoryBindingSource
+        '
+        Me.InventoryBindingSource.DataMember = "Inventory"
+        Me.InventoryBindingSource.DataSource = Me.InventoryDataSet
+        '
+        'InventoryTableAdapter
+        '
+        Me.InventoryTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.AdjustTableAdapter = Me.AdjustTableAdapter
+        Me.TableAdapterManager.BomKitTableAdapter = Me.BomKitTableAdapter
+        Me.TableAdapterManager.DetailsTableAdapter = Nothing
+        Me.TableAdapterManager.GlobalPriceTableAdapter = Nothing
+        Me.TableAdapterManager.InventoryTableAdapter = Me.InventoryTableAdapter
+        Me.TableAdapterManager.MasterTableAdapter = Nothing
+        Me.TableAdapterManager.poShipToTableAdapter = Nothing
+        Me.TableAdapterManager.SubInvtListTableAdapter = Nothing
+        Me.TableAdapterManager.VendorTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'SystemDataSet
+        '
+        Me.SystemDataSet.DataSetName = "SystemDataSet"
+        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'SelOptionsBindingSource
+        '
+        Me.SelOptionsBindingSource.DataMember = "SelOptions"
+        Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
+        '
+        'SelOptionsTableAdapter
+        '
+        Me.SelOptionsTableAdapter.ClearBeforeFill = True
+        '
+        'SelOptionsBindingSourceWidth
+        '
+        Me.SelOptionsBindingSourceWidth.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceWidth.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceWidth.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
+        '
+        'SelOptionsBindingSourceType
+        '
+        Me.SelOptionsBindingSourceType.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceType.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceType.Filter = "c_active = True and c_typeid = '07' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM
+        '
+        Me.LookUp1BindingSourceUOM.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'LookUp1TableAdapter
+        '
+        Me.LookUp1TableAdapter.ClearBeforeFill = True
+        '
+        'LookUp1BindingSourceColor
+        '
+        Me.LookUp1BindingSourceColor.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceColor.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceColor.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
+        '
+        'LookUp1BindingSourceWebType
+        '
+        Me.LookUp1BindingSourceWebType.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceWebType.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceWebType.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM1
+        '
+        Me.LookUp1BindingSourceUOM1.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM1.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM1.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM3
+        '
+        Me.LookUp1BindingSourceUOM3.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM3.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM3.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'LookUp1BindingSourceUOM2
+        '
+        Me.LookUp1BindingSourceUOM2.DataMember = "LookUp1"
+        Me.LookUp1BindingSourceUOM2.DataSource = Me.SystemDataSet
+        Me.LookUp1BindingSourceUOM2.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
+        '
+        'SelOptionsBindingSourceMatrix
+        '
+        Me.SelOptionsBindingSourceMatrix.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceMatrix.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceMatrix.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
+        '
+        'AdjustBindingSource
+        '
+        Me.AdjustBindingSource.DataMember = "Adjust"
+        Me.AdjustBindingSource.DataSource = Me.InventoryDataSet
+        '
+        'AdjustTableAdapter
+        '
+        Me.AdjustTableAdapter.ClearBeforeFill = True
+        '
+        'OrdersDataSet
+        '
+        Me.OrdersDataSet.DataSetName = "OrdersDataSet"
+        Me.OrdersDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'DetailsBindingSource
+        '
+        Me.DetailsBindingSource.DataMember = "Details"
+        Me.DetailsBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'DetailsTableAdapter
+        '
+        Me.DetailsTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManagerOrd
+        '
+        Me.TableAdapterManagerOrd.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManagerOrd.CalendarTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.CardTranTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.DetailKitTableAdapter = Me.DetailKitTableAdapter
+        Me.TableAdapterManagerOrd.DetailsTableAdapter = Me.DetailsTableAdapter
+        Me.TableAdapterManagerOrd.DistributionTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.InvoiceTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.LostSalesTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.MasterTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.PaymentTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.PrintBatchTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.PrintQueueTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.TempDistributionTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.TempPaymentTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.WDOmasterTableAdapter = Nothing
+        Me.TableAdapterManagerOrd.UpdateOrder = EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'BomKitBindingSource
+        '
+        Me.BomKitBindingSource.DataMember = "BomKit"
+        Me.BomKitBindingSource.DataSource = Me.InventoryDataSet
+        '
+        'BomKitTableAdapter
+        '
+        Me.BomKitTableAdapter.ClearBeforeFill = True
+        '
+        'SelOptionsBindingSourceKit
+        '
+        Me.SelOptionsBindingSourceKit.DataMember = "SelOptions"
+        Me.SelOptionsBindingSourceKit.DataSource = Me.SystemDataSet
+        Me.SelOptionsBindingSourceKit.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
+        '
+        'InventoryBindingSourceKit
+        '
+        Me.InventoryBindingSourceKit.DataMember = "Inventory"
+        Me.InventoryBindingSourceKit.DataSource = Me.InventoryDataSet
+        '
+        'DetailKitBindingSource
+        '
+        Me.DetailKitBindingSource.DataMember = "DetailKit"
+        Me.DetailKitBindingSource.DataSource = Me.OrdersDataSet
+        '
+        'DetailKitTableAdapter
+        '
+        Me.DetailKitTableAdapter.ClearBeforeFill = True
+        '
         'C_frmtypeComboBox
         '
         Me.C_frmtypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_frmtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -359,7 +539,7 @@ Partial Class QuickInvt
         '
         'C_nonstockCheckBox
         '
-        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_nonstockCheckBox.AutoSize = True
         Me.C_nonstockCheckBox.Location = New System.Drawing.Point(320, 110)
         Me.C_nonstockCheckBox.Name = "C_nonstockCheckBox"
@@ -368,7 +548,7 @@ Partial Class QuickInvt
         '
         'C_taxableCheckBox
         '
-        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxableCheckBox.AutoSize = True
         Me.C_taxableCheckBox.Location = New System.Drawing.Point(510, 110)
         Me.C_taxableCheckBox.Name = "C_taxableCheckBox"
@@ -454,7 +634,7 @@ Partial Class QuickInvt
         '
         'C_discontinuedCheckBox
         '
-        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_discontinuedCheckBox.AutoSize = True
         Me.C_discontinuedCheckBox.Location = New System.Drawing.Point(510, 188)
         Me.C_discontinuedCheckBox.Name = "C_discontinuedCheckBox"
@@ -492,7 +672,7 @@ Partial Class QuickInvt
         '
         'C_websiteCheckBox
         '
-        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_website", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_websiteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_website", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_websiteCheckBox.AutoSize = True
         Me.C_websiteCheckBox.Location = New System.Drawing.Point(700, 214)
         Me.C_websiteCheckBox.Name = "C_websiteCheckBox"
@@ -567,7 +747,7 @@ Partial Class QuickInvt
         '
         'C_altdisc4CheckBox
         '
-        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc4CheckBox.AutoSize = True
         Me.C_altdisc4CheckBox.Location = New System.Drawing.Point(320, 318)
         Me.C_altdisc4CheckBox.Name = "C_altdisc4CheckBox"
@@ -576,7 +756,7 @@ Partial Class QuickInvt
         '
         'C_altdisc3CheckBox
         '
-        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc3CheckBox.AutoSize = True
         Me.C_altdisc3CheckBox.Location = New System.Drawing.Point(510, 318)
         Me.C_altdisc3CheckBox.Name = "C_altdisc3CheckBox"
@@ -585,7 +765,7 @@ Partial Class QuickInvt
         '
         'C_activeCheckBox
         '
-        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_active", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_active", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_activeCheckBox.AutoSize = True
         Me.C_activeCheckBox.Location = New System.Drawing.Point(700, 318)
         Me.C_activeCheckBox.Name = "C_activeCheckBox"
@@ -594,7 +774,7 @@ Partial Class QuickInvt
         '
         'C_altdisc2CheckBox
         '
-        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc2CheckBox.AutoSize = True
         Me.C_altdisc2CheckBox.Location = New System.Drawing.Point(320, 344)
         Me.C_altdisc2CheckBox.Name = "C_altdisc2CheckBox"
@@ -603,7 +783,7 @@ Partial Class QuickInvt
         '
         'C_altdisc1CheckBox
         '
-        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_altdisc1CheckBox.AutoSize = True
         Me.C_altdisc1CheckBox.Location = New System.Drawing.Point(510, 344)
         Me.C_altdisc1CheckBox.Name = "C_altdisc1CheckBox"
@@ -1576,186 +1756,6 @@ Partial Class QuickInvt
         Label_C_popcodeTextBox.Name = "Label_C_popcodeTextBox"
         Label_C_popcodeTextBox.Size = New System.Drawing.Size(90, 13)
         Label_C_popcodeTextBox.Text = "Popcode"
-        '
-        'LookUp1BindingSourceUOMpo
-        '
-        Me.LookUp1BindingSourceUOMpo.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOMpo.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOMpo.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'LoadDataThread1
-        '
-        '
-        'InventoryDataSet
-        '
-        Me.InventoryDataSet.DataSetName = "InventoryDataSet"
-        Me.InventoryDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'InventoryBindingSource
-        '
-        Me.InventoryBindingSource.DataMember = "Inventory"
-        Me.InventoryBindingSource.DataSource = Me.InventoryDataSet
-        '
-        'InventoryTableAdapter
-        '
-        Me.InventoryTableAdapter.ClearBeforeFill = True
-        '
-        'TableAdapterManager
-        '
-        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.AdjustTableAdapter = Me.AdjustTableAdapter
-        Me.TableAdapterManager.BomKitTableAdapter = Me.BomKitTableAdapter
-        Me.TableAdapterManager.DetailsTableAdapter = Nothing
-        Me.TableAdapterManager.GlobalPriceTableAdapter = Nothing
-        Me.TableAdapterManager.InventoryTableAdapter = Me.InventoryTableAdapter
-        Me.TableAdapterManager.MasterTableAdapter = Nothing
-        Me.TableAdapterManager.poShipToTableAdapter = Nothing
-        Me.TableAdapterManager.SubInvtListTableAdapter = Nothing
-        Me.TableAdapterManager.VendorTableAdapter = Nothing
-        Me.TableAdapterManager.UpdateOrder = EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        '
-        'SystemDataSet
-        '
-        Me.SystemDataSet.DataSetName = "SystemDataSet"
-        Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'SelOptionsBindingSource
-        '
-        Me.SelOptionsBindingSource.DataMember = "SelOptions"
-        Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
-        '
-        'SelOptionsTableAdapter
-        '
-        Me.SelOptionsTableAdapter.ClearBeforeFill = True
-        '
-        'SelOptionsBindingSourceWidth
-        '
-        Me.SelOptionsBindingSourceWidth.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceWidth.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceWidth.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
-        '
-        'SelOptionsBindingSourceType
-        '
-        Me.SelOptionsBindingSourceType.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceType.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceType.Filter = "c_active = True and c_typeid = '07' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM
-        '
-        Me.LookUp1BindingSourceUOM.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'LookUp1TableAdapter
-        '
-        Me.LookUp1TableAdapter.ClearBeforeFill = True
-        '
-        'LookUp1BindingSourceColor
-        '
-        Me.LookUp1BindingSourceColor.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceColor.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceColor.Filter = "c_active = True and c_typeid = '05' and c_level = '2'"
-        '
-        'LookUp1BindingSourceWebType
-        '
-        Me.LookUp1BindingSourceWebType.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceWebType.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceWebType.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM1
-        '
-        Me.LookUp1BindingSourceUOM1.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM1.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM1.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM3
-        '
-        Me.LookUp1BindingSourceUOM3.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM3.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM3.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'LookUp1BindingSourceUOM2
-        '
-        Me.LookUp1BindingSourceUOM2.DataMember = "LookUp1"
-        Me.LookUp1BindingSourceUOM2.DataSource = Me.SystemDataSet
-        Me.LookUp1BindingSourceUOM2.Filter = "c_active = True and c_typeid = '04' and c_level = '2'"
-        '
-        'SelOptionsBindingSourceMatrix
-        '
-        Me.SelOptionsBindingSourceMatrix.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceMatrix.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceMatrix.Filter = "c_active = True and c_typeid = '06' and c_level = '2'"
-        '
-        'AdjustBindingSource
-        '
-        Me.AdjustBindingSource.DataMember = "Adjust"
-        Me.AdjustBindingSource.DataSource = Me.InventoryDataSet
-        '
-        'AdjustTableAdapter
-        '
-        Me.AdjustTableAdapter.ClearBeforeFill = True
-        '
-        'OrdersDataSet
-        '
-        Me.OrdersDataSet.DataSetName = "OrdersDataSet"
-        Me.OrdersDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'DetailsBindingSource
-        '
-        Me.DetailsBindingSource.DataMember = "Details"
-        Me.DetailsBindingSource.DataSource = Me.OrdersDataSet
-        '
-        'DetailsTableAdapter
-        '
-        Me.DetailsTableAdapter.ClearBeforeFill = True
-        '
-        'TableAdapterManagerOrd
-        '
-        Me.TableAdapterManagerOrd.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManagerOrd.CalendarTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.CardTranTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.DetailKitTableAdapter = Me.DetailKitTableAdapter
-        Me.TableAdapterManagerOrd.DetailsTableAdapter = Me.DetailsTableAdapter
-        Me.TableAdapterManagerOrd.DistributionTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.InvoiceTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.LostSalesTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.MasterTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.PaymentTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.PrintBatchTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.PrintQueueTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.TempDistributionTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.TempPaymentTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.WDOmasterTableAdapter = Nothing
-        Me.TableAdapterManagerOrd.UpdateOrder = EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        '
-        'BomKitBindingSource
-        '
-        Me.BomKitBindingSource.DataMember = "BomKit"
-        Me.BomKitBindingSource.DataSource = Me.InventoryDataSet
-        '
-        'BomKitTableAdapter
-        '
-        Me.BomKitTableAdapter.ClearBeforeFill = True
-        '
-        'SelOptionsBindingSourceKit
-        '
-        Me.SelOptionsBindingSourceKit.DataMember = "SelOptions"
-        Me.SelOptionsBindingSourceKit.DataSource = Me.SystemDataSet
-        Me.SelOptionsBindingSourceKit.Filter = "c_active = True and c_typeid = '03' and c_level = '2'"
-        '
-        'InventoryBindingSourceKit
-        '
-        Me.InventoryBindingSourceKit.DataMember = "Inventory"
-        Me.InventoryBindingSourceKit.DataSource = Me.InventoryDataSet
-        '
-        'DetailKitBindingSource
-        '
-        Me.DetailKitBindingSource.DataMember = "DetailKit"
-        Me.DetailKitBindingSource.DataSource = Me.OrdersDataSet
-        '
-        'DetailKitTableAdapter
-        '
-        Me.DetailKitTableAdapter.ClearBeforeFill = True
         '
         'QuickInvt
         '

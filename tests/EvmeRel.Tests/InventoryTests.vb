@@ -34,6 +34,18 @@ Public Class InventoryTests
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A field's edit accepted (as when the user leaves it): raises its Validated event.</summary>
+    Private Shared Sub Validated(ByVal box As Control)
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A user pressing Tab in a field: focus moves on and the field is validated.</summary>
+    Private Shared Sub TabOut(ByVal f As Form, ByVal box As Control)
+        If Not box.Focused Then box.Focus()
+        f.SelectNextControl(box, True, True, True, True)
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The pick lists the item screens' combo boxes show: units (LookUp1), widths, matrix and item types (SelOptions).</summary>
     Private Shared Sub AddPickLists()
         Exec("INSERT INTO LookUp1 (c_keyid, c_typeid, c_level, c_selname, c_active) VALUES ('U00001', '04', '2', 'EA', 1)")
@@ -45,6 +57,46 @@ Public Class InventoryTests
         Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('T00001', '07', '001', 'Stock', '2', 1)")
     End Sub
 
+    ''' <summary>An item of warehouse 001 as the item file keeps it: every column filled (blank, zero, today), then the given values.</summary>
+    Private Shared Sub AddItem(ByVal itemNo As String, ByVal onHand As Decimal, ByVal cost As Decimal, Optional ByVal vendNo As String = "V1", Optional ByVal price1 As Decimal = 10D)
+        Dim ds As New InventoryDataSet
+        Dim r = ds.Inventory.NewInventoryRow()
+        For Each c As DataColumn In ds.Inventory.Columns
+            If c.DataType Is GetType(String) Then
+                r(c) = ""
+            ElseIf c.DataType Is GetType(Boolean) Then
+                r(c) = False
+            ElseIf c.DataType Is GetType(Date) Then
+                r(c) = Date.Today
+            Else
+                r(c) = 0
+            End If
+        Next
+        r.c_keyid = Right(New String("0"c, 30) & "001" & itemNo, 30)
+        r.c_warehouse = "001"
+        r.c_itemno = itemNo
+        r.c_descrip = "Item " & itemNo
+        r.c_class = "Standard Unit"
+        r.c_type2 = "00"
+        r.c_eoq = 1
+        r.c_poaltqty = 1
+        r.c_popcode = "  0  0"
+        r.c_uom = "EA"
+        r.c_pouom = "EA"
+        r.c_color = "Oak"
+        r.c_webtype = "None"
+        r.c_type = "Stock"
+        r.c_iwidth = "1 inch"
+        r.c_frmtype = "000"
+        r.c_active = True
+        r.c_onhand = onHand
+        r.c_cost = cost
+        r.c_vendno = vendNo
+        r.c_price1 = price1
+        ds.Inventory.AddInventoryRow(r)
+        Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Update(ds.Inventory)
+    End Sub
+
     ''' <summary>Opens the item file as File > Inventory (Single) does and waits for its load.</summary>
     Private Shared Function OpenInventory(ByVal runType As String) As Inventory
         v_OpenFormsL(1) = True
@@ -52,8 +104,7 @@ Public Class InventoryTests
         xForm.ReceiveVars(runType)
         xForm.TopLevel = True
         xForm.Show()
-        Harness.WaitUntil(Function() Not v_cThreadRunning(1))
-        Application.DoEvents()
+        Harness.WaitUntil(Function() xForm.CmdRefresh.Enabled)
         Return xForm
     End Function
 
@@ -70,8 +121,9 @@ Public Class InventoryTests
                         LeaveField(f.C_itemnoTextBox)
                         f.C_descripTextBox.Text = "Oak frame"
                         f.C_price1TextBox.Text = "12.50"
-                        Harness.Answer("No")
                         f.CmdApply.PerformClick()
+                        Harness.Answer("Yes")
+                        Harness.Answer("No")
                         f.CmdSaveAll.PerformClick()
                         f.Close()
                     End Sub)
@@ -93,6 +145,33 @@ Public Class InventoryTests
                         frm.Close()
                     End Sub)
         Assert.Equal("FRAME-100 Oak frame", vl_Found)
+    End Sub
+
+    <Fact>
+    Public Sub AdjustmentChangesOnHandAndIsLogged()
+        TestDatabase.Fresh()
+        Session.SetUp()
+        AddPickLists()
+        AddItem("FRAME-200", 5D, 2D)
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("H")
+                        f.m_TypeIDFilter.Text = "FRAME-200"
+                        f.CmdEdit.PerformClick()
+                        f.TabControl1.SelectedTab = f.AdjustTab
+                        f.C_onhandTextBox.Focus()
+                        f.C_onhandTextBox.Text = "8.00"
+                        Validated(f.C_onhandTextBox)
+                        f.m_AdjustNoteTextBox.Text = "Recount"
+                        Harness.Answer("Yes")
+                        TabOut(f, f.m_AdjustNoteTextBox)
+                        Harness.Answer("Yes")
+                        f.CmdSaveAll.PerformClick()
+                        Harness.Answer("No")
+                        f.Close()
+                    End Sub)
+        Assert.Equal(8D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'FRAME-200'")))
+        Assert.Equal(3D, CDec(Scalar("SELECT c_varonhand FROM Adjust WHERE c_itemno = 'FRAME-200'")))
+        Assert.Equal("Recount", Scalar("SELECT c_note FROM Adjust WHERE c_itemno = 'FRAME-200'"))
     End Sub
 
 End Class

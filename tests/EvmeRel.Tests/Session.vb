@@ -1,7 +1,7 @@
 Imports EvmeRel
 
 ''' <summary>
-''' The session state the start leaves behind (logon as Administrator, group 001's options, then
+''' The session state the start leaves behind (logon as Administrator: the user's name, defaults and warehouses, group 001's options; then
 ''' AssignComp.SetupSystemVars for warehouse 001), for tests that open a screen directly.
 ''' </summary>
 Public Module Session
@@ -12,6 +12,11 @@ Public Module Session
         Dim vl_Groups As New SystemDataSetTableAdapters.UserGroupsTableAdapter
         vl_Groups.Fill(vl_Sys.UserGroups)
         v_UsersOptions = vl_Sys.UserGroups(0).c_options
+        Dim vl_Users As New SystemDataSetTableAdapters.UsersTableAdapter
+        vl_Users.Fill(vl_Sys.Users)
+        v_UserSelName = vl_Sys.Users(0).c_selname
+        v_UserDefaults = Trim(vl_Sys.Users(0).c_defaults)
+        v_UserWareHouseAccess = Trim(vl_Sys.Users(0).c_warehouse)
         Using f As New AssignComp
             f.WarehouseTableAdapter.Fill(f.SystemDataSet.Warehouse)
             v_CompNo = f.SystemDataSet.Warehouse(0).c_selname
