@@ -98,7 +98,6 @@ Partial Class Catalog
         '
         Me.CatalogBindingSource.DataMember = "Catalog"
         Me.CatalogBindingSource.DataSource = Me.SystemDataSet
-        Me.CatalogBindingSource.Sort = "c_keyid"
         '
         'SystemDataSet
         '

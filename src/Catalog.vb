@@ -7,6 +7,7 @@ Public Class Catalog
 
     Private Sub Catalog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.CatalogTableAdapter.Fill(Me.SystemDataSet.Catalog)
+        Me.CatalogBindingSource.Sort = "c_keyid"
 
     End Sub
     Private Sub CmdSaveAll_Click(sender As Object, e As EventArgs) Handles CmdSaveAll.Click

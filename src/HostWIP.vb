@@ -13,6 +13,7 @@ Public Class HostWIP
             Me.DetailKitTableAdapter.FillByWIP1(Me.OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False)
             Dim orderTable3 As System.Data.DataTable = Me.OrdersDataSet.DetailKit
             Me.OrdersDataSet.Details.Merge(orderTable3)
+            Me.DetailsBindingSource.Sort = "c_invno"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

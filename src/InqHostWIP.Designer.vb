@@ -185,7 +185,6 @@ Partial Class InqHostWIP
         '
         Me.DetailsBindingSource.DataMember = "Details"
         Me.DetailsBindingSource.DataSource = Me.OrdersDataSet
-        Me.DetailsBindingSource.Sort = "c_invno"
         '
         'OrdersDataSet
         '

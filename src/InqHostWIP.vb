@@ -22,6 +22,7 @@ Public Class InqHostWIP
             Me.DetailKitTableAdapter.FillByAlocSet(Me.OrdersDataSet.DetailKit, vp_KeyID, "O")
             Dim orderTable3 As System.Data.DataTable = Me.OrdersDataSet.DetailKit
             Me.OrdersDataSet.Details.Merge(orderTable3)
+            Me.DetailsBindingSource.Sort = "c_invno"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -197,7 +197,6 @@ Partial Class RemoteWIP
         '
         Me.DetailsBindingSource.DataMember = "Details"
         Me.DetailsBindingSource.DataSource = Me.OrdersDataSet
-        Me.DetailsBindingSource.Sort = "c_invno"
         '
         'OrdersDataSet
         '

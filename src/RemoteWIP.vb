@@ -14,6 +14,7 @@ Public Class RemoteWIP
             Me.DetailKitTableAdapter.FillByWIP2(Me.OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
             Dim orderTable3 As System.Data.DataTable = Me.OrdersDataSet.DetailKit
             Me.OrdersDataSet.Details.Merge(orderTable3)
+            Me.DetailsBindingSource.Sort = "c_invno"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

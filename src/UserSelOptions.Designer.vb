@@ -143,7 +143,6 @@ Partial Class UserSelOptions
         Me.SelOptionsBindingSource.DataMember = "SelOptions"
         Me.SelOptionsBindingSource.DataSource = Me.SystemDataSet
         Me.SelOptionsBindingSource.Filter = "c_typeid = '05' or c_typeid = '06'"
-        Me.SelOptionsBindingSource.Sort = "c_typeid, c_codeid"
         '
         'SystemDataSet
         '

@@ -7,6 +7,7 @@ Public Class UserSelOptions
 
     Private Sub UserSelOptions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.SelOptionsTableAdapter.Fill(Me.SystemDataSet.SelOptions)
+        Me.SelOptionsBindingSource.Sort = "c_typeid, c_codeid"
 
     End Sub
     Private Sub CmdSaveAll_Click(sender As Object, e As EventArgs) Handles CmdSaveAll.Click

@@ -57,11 +57,9 @@ Public Class InventoryTests
         Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('T00001', '07', '001', 'Stock', '2', 1)")
     End Sub
 
-    ''' <summary>An item of warehouse 001 as the item file keeps it: every column filled (blank, zero, today), then the given values.</summary>
-    Private Shared Sub AddItem(ByVal itemNo As String, ByVal onHand As Decimal, ByVal cost As Decimal, Optional ByVal vendNo As String = "V1", Optional ByVal price1 As Decimal = 10D)
-        Dim ds As New InventoryDataSet
-        Dim r = ds.Inventory.NewInventoryRow()
-        For Each c As DataColumn In ds.Inventory.Columns
+    ''' <summary>A row as the program keeps it: every column filled (blank, zero, false, today).</summary>
+    Private Shared Sub FillDefaults(ByVal r As DataRow)
+        For Each c As DataColumn In r.Table.Columns
             If c.DataType Is GetType(String) Then
                 r(c) = ""
             ElseIf c.DataType Is GetType(Boolean) Then
@@ -72,7 +70,18 @@ Public Class InventoryTests
                 r(c) = 0
             End If
         Next
-        r.c_keyid = Right(New String("0"c, 30) & "001" & itemNo, 30)
+    End Sub
+
+    Private Shared Function ItemKey(ByVal itemNo As String) As String
+        Return Right(New String("0"c, 30) & "001" & itemNo, 30)
+    End Function
+
+    ''' <summary>An item of warehouse 001 as the item file keeps it: every column filled (blank, zero, today), then the given values.</summary>
+    Private Shared Sub AddItem(ByVal itemNo As String, ByVal onHand As Decimal, ByVal cost As Decimal, Optional ByVal vendNo As String = "V1", Optional ByVal price1 As Decimal = 10D)
+        Dim ds As New InventoryDataSet
+        Dim r = ds.Inventory.NewInventoryRow()
+        FillDefaults(r)
+        r.c_keyid = ItemKey(itemNo)
         r.c_warehouse = "001"
         r.c_itemno = itemNo
         r.c_descrip = "Item " & itemNo
@@ -172,6 +181,112 @@ Public Class InventoryTests
         Assert.Equal(8D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal(3D, CDec(Scalar("SELECT c_varonhand FROM Adjust WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal("Recount", Scalar("SELECT c_note FROM Adjust WHERE c_itemno = 'FRAME-200'"))
+    End Sub
+
+    <Fact>
+    Public Sub ChartRowSavedInUnitInchesIsReadBack()
+        TestDatabase.Fresh()
+        Session.SetUp()
+        Exec("INSERT INTO UnitInches (c_ui, c_wth001) VALUES ('012', 1.00)")
+        Harness.OnForm(Of UnitInches)(Sub(f)
+                                          Dim col = f.UnitInchesDataGridView.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "c_wth001")
+                                          f.UnitInchesDataGridView.CurrentCell = f.UnitInchesDataGridView.Rows(0).Cells(col.Index)
+                                          f.UnitInchesDataGridView.CurrentCell.Value = 2.75D
+                                          Harness.Answer("Yes")
+                                          f.CmdSaveAll.PerformClick()
+                                          f.CmdCancelEdit.PerformClick()
+                                      End Sub)
+        Harness.Run(Sub()
+                        Using xForm As New UnitInches
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal(2.75D, CDec(Scalar("SELECT c_wth001 FROM UnitInches WHERE c_ui = '012'")))
+    End Sub
+
+    <Fact>
+    Public Sub NegativePriceIsRefusedWithTheCodesMessage()
+        TestDatabase.Fresh()
+        Session.SetUp()
+        AddPickLists()
+        AddItem("FRAME-300", 5D, 2D)
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("H")
+                        f.m_TypeIDFilter.Text = "FRAME-300"
+                        f.CmdEdit.PerformClick()
+                        f.C_price1TextBox.Focus()
+                        f.C_price1TextBox.Text = "-1.00"
+                        Harness.Answer("OK")
+                        Validated(f.C_price1TextBox)
+                        f.CmdCancelEdit.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Contains("Invalid Input - Must be greater than ZERO and Not Blank...", Harness.Messages)
+        Assert.Equal(10D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-300'")))
+    End Sub
+
+    <Fact>
+    Public Sub ResetAllocationRebuildsAllocatedAndOnOrderFromOpenOrdersAndPOs()
+        TestDatabase.Fresh()
+        Session.SetUp()
+        AddItem("FRAME-400", 20D, 2D)
+        Exec("UPDATE Inventory SET c_aloc = 99, c_onorder = 99 WHERE c_itemno = 'FRAME-400'")
+        ' an open order line (allocates 4) and an open PO line (6 on order) for the item
+        Dim ods As New OrdersDataSet
+        Dim ol = ods.Details.NewDetailsRow()
+        FillDefaults(ol)
+        ol.c_keyid = "L1" : ol.c_invno = "100" : ol.c_warehouse = "001" : ol.c_itemno = "FRAME-400" : ol.c_invtkeyid = ItemKey("FRAME-400")
+        ol.c_statcode = "O" : ol.c_typeorder = "W" : ol.c_class = "Standard Unit" : ol.c_qtyord = 4 : ol.c_aloc = 4
+        ods.Details.AddDetailsRow(ol)
+        Call New OrdersDataSetTableAdapters.DetailsTableAdapter().Update(ods.Details)
+        Dim ids As New InventoryDataSet
+        Dim pl = ids.Details.NewDetailsRow()
+        FillDefaults(pl)
+        pl.c_keyid = "P1" : pl.c_invno = "500" : pl.c_warehouse = "001" : pl.c_itemno = "FRAME-400" : pl.c_invtkeyid = ItemKey("FRAME-400")
+        pl.c_statcode = "O" : pl.c_typeorder = "O" : pl.c_qtyord = 6 : pl.c_aloc = 6
+        ids.Details.AddDetailsRow(pl)
+        Call New InventoryDataSetTableAdapters.DetailsTableAdapter().Update(ids.Details)
+
+        Harness.OnForm(Of InventoryAloc)(Sub(f)
+                                             Harness.WaitUntil(Function() f.CmdReset.Enabled And Not v_cThreadRunning(1))
+                                             f.CmdReset.PerformClick()
+                                             Harness.WaitUntil(Function() f.CmdSaveAll.Enabled And Not v_cThreadRunning(1))
+                                             Harness.Answer("Yes")
+                                             f.CmdSaveAll.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        Harness.Run(Sub()
+                        Using xForm As New InventoryAloc
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal(4D, CDec(Scalar("SELECT c_aloc FROM Inventory WHERE c_itemno = 'FRAME-400'")))
+        Assert.Equal(6D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'FRAME-400'")))
+    End Sub
+
+    <Fact>
+    Public Sub CatalogRowIsSaved()
+        TestDatabase.Fresh()
+        Session.SetUp()
+        Harness.OnForm(Of Catalog)(Sub(f)
+                                       f.CmdAddNewRec.PerformClick()
+                                       Dim r = CType(f.CatalogBindingSource.Current, DataRowView)
+                                       r("c_keyid") = "LJ"
+                                       r("c_descrip") = "Larson Juhl"
+                                       f.CatalogBindingSource.EndEdit()
+                                       Harness.Answer("Yes")
+                                       f.CmdSaveAll.PerformClick()
+                                       f.CmdCancelEdit.PerformClick()
+                                   End Sub)
+        Harness.Run(Sub()
+                        Using xForm As New Catalog
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("Larson Juhl", Scalar("SELECT c_descrip FROM Catalog WHERE c_keyid = 'LJ'"))
     End Sub
 
 End Class

@@ -2,11 +2,17 @@ Imports EvmeRel
 
 ''' <summary>
 ''' The session state the start leaves behind (logon as Administrator: the user's name, defaults and warehouses, group 001's options; then
-''' AssignComp.SetupSystemVars for warehouse 001), for tests that open a screen directly.
+''' AssignComp.SetupSystemVars for warehouse 001; the thread flags cleared and the empty list copies kept, as the
+''' main menu does), for tests that open a screen directly.
 ''' </summary>
 Public Module Session
 
     Public Sub SetUp()
+        For i As Integer = 1 To 4
+            v_cThreadRunning(i) = False
+        Next
+        v_DataSetCloneCustList = New CustomerDataSet().Clone
+        v_DataSetCloneInvtList = New InventoryDataSet().Clone
         v_cUserName = "Administrator"
         Dim vl_Sys As New SystemDataSet
         Dim vl_Groups As New SystemDataSetTableAdapters.UserGroupsTableAdapter
