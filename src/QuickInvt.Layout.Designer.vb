@@ -697,6 +697,7 @@ Partial Class QuickInvt
         '
         'm_dtepoetaTextBox
         '
+        Me.m_dtepoetaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_dtepoeta", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.m_dtepoetaTextBox.Location = New System.Drawing.Point(795, 238)
         Me.m_dtepoetaTextBox.Name = "m_dtepoetaTextBox"
         Me.m_dtepoetaTextBox.Size = New System.Drawing.Size(120, 20)
@@ -704,6 +705,7 @@ Partial Class QuickInvt
         '
         'm_pointlockCheckBox
         '
+        Me.m_pointlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_pointlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.m_pointlockCheckBox.AutoSize = True
         Me.m_pointlockCheckBox.Location = New System.Drawing.Point(320, 266)
         Me.m_pointlockCheckBox.Name = "m_pointlockCheckBox"
@@ -719,6 +721,7 @@ Partial Class QuickInvt
         '
         'm_alocTextBox
         '
+        Me.m_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.m_alocTextBox.Location = New System.Drawing.Point(795, 264)
         Me.m_alocTextBox.Name = "m_alocTextBox"
         Me.m_alocTextBox.Size = New System.Drawing.Size(120, 20)
@@ -726,6 +729,7 @@ Partial Class QuickInvt
         '
         'm_onhandTextBox
         '
+        Me.m_onhandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onhand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.m_onhandTextBox.Location = New System.Drawing.Point(415, 290)
         Me.m_onhandTextBox.Name = "m_onhandTextBox"
         Me.m_onhandTextBox.Size = New System.Drawing.Size(120, 20)
@@ -733,6 +737,7 @@ Partial Class QuickInvt
         '
         'm_onorderTextBox
         '
+        Me.m_onorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_onorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.m_onorderTextBox.Location = New System.Drawing.Point(605, 290)
         Me.m_onorderTextBox.Name = "m_onorderTextBox"
         Me.m_onorderTextBox.Size = New System.Drawing.Size(120, 20)
@@ -740,6 +745,7 @@ Partial Class QuickInvt
         '
         'm_reorderTextBox
         '
+        Me.m_reorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_reorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
         Me.m_reorderTextBox.Location = New System.Drawing.Point(795, 290)
         Me.m_reorderTextBox.Name = "m_reorderTextBox"
         Me.m_reorderTextBox.Size = New System.Drawing.Size(120, 20)

@@ -289,4 +289,32 @@ Public Class InventoryTests
         Assert.Equal("Larson Juhl", Scalar("SELECT c_descrip FROM Catalog WHERE c_keyid = 'LJ'"))
     End Sub
 
+    <Fact>
+    Public Sub QuickEditChangesAPrice()
+        TestDatabase.Fresh()
+        Session.SetUp()
+        AddPickLists()
+        AddItem("FRAME-500", 5D, 2D)
+        Harness.OnForm(Of QuickInvt)(Sub(f)
+                                         Harness.WaitUntil(Function() f.CmdRefresh.Enabled And Not v_cThreadRunning(1))
+                                         f.m_TypeIDFilter.Text = "FRAME-500"
+                                         f.m_SaveAtApply.Checked = True
+                                         f.CmdEdit.PerformClick()
+                                         f.C_price1TextBox.Focus()
+                                         f.C_price1TextBox.Text = "15.00"
+                                         Validated(f.C_price1TextBox)
+                                         f.CmdApply.PerformClick()
+                                         f.CmdCancelEdit.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Harness.Run(Sub()
+                        Using frm As New QuickInvt
+                            frm.ReceiveVars("S")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal(15D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-500'")))
+    End Sub
+
 End Class
