@@ -25,6 +25,14 @@ Public Module Session
         v_UserWareHouseAccess = Trim(vl_Sys.Users(0).c_warehouse)
         Using f As New AssignComp
             f.WarehouseTableAdapter.Fill(f.SystemDataSet.Warehouse)
+            ' the active warehouses' names, as AssignComp's Load keeps them
+            Dim n As Integer = 0
+            For i As Integer = 0 To 49
+                v_cWarehouseCodes(i) = ""
+            Next
+            For Each w In f.SystemDataSet.Warehouse
+                If w.c_active Then v_cWarehouseCodes(n) = w.c_selname : n += 1
+            Next
             v_CompNo = f.SystemDataSet.Warehouse(0).c_selname
             f.SetupSystemVars()
         End Using
