@@ -62,7 +62,7 @@ Public Class Customer
     ''' </summary>
     Private Sub SetShipToFilter()
         Dim cCustNo As String = "XXZXZX"
-        If Not BillingBindingSource.Current Is Nothing Then
+        If (BillingBindingSource.Count > 0 AndAlso BillingBindingSource.Position >= 0 AndAlso BillingBindingSource.Position < BillingBindingSource.Count) Then
             If Not IsDBNull(BillingBindingSource.Current("c_custno")) Then cCustNo = BillingBindingSource.Current("c_custno")
         End If
         ShipToBindingSource.Filter = "(c_custno = '" & Trim(cCustNo).Replace("'", "''") & "')"
@@ -115,7 +115,7 @@ Public Class Customer
     ''' warehouse.
     ''' </summary>
     Private Sub CmdAddShipTo_Click(sender As Object, e As EventArgs) Handles CmdAddShipTo.Click
-        If BillingBindingSource.Current Is Nothing Then Exit Sub
+        If (BillingBindingSource.Count = 0 OrElse BillingBindingSource.Position < 0 OrElse BillingBindingSource.Position >= BillingBindingSource.Count) Then Exit Sub
         Me.Validate()
         BillingBindingSource.EndEdit()
         Dim c_Bill As DataRowView = BillingBindingSource.Current
@@ -203,7 +203,7 @@ Public Class Customer
         Next
 
         Dim vl_KeyIDpointer As String = ""
-        If Not BillingBindingSource.Current Is Nothing Then vl_KeyIDpointer = BillingBindingSource.Current("c_custno")
+        If (BillingBindingSource.Count > 0 AndAlso BillingBindingSource.Position >= 0 AndAlso BillingBindingSource.Position < BillingBindingSource.Count) Then vl_KeyIDpointer = BillingBindingSource.Current("c_custno")
         Try
             Me.TableAdapterManager.UpdateAll(Me.CustomerDataSet)
         Catch ex As Exception

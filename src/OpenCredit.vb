@@ -60,7 +60,7 @@ Public Class OpenCredit
     ''' </summary>
     Private Sub SetInvoiceFilter()
         Dim cCustNo As String = "XXZXZX"
-        If Not PaymentBindingSource.Current Is Nothing Then
+        If (PaymentBindingSource.Count > 0 AndAlso PaymentBindingSource.Position >= 0 AndAlso PaymentBindingSource.Position < PaymentBindingSource.Count) Then
             cCustNo = PaymentBindingSource.Current("c_custno")
         End If
         InvoiceBindingSource.Filter = "(c_custno = '" & Trim(cCustNo).Replace("'", "''") & "' AND c_statcode = 'P' AND c_ibal > 0)"
@@ -73,7 +73,7 @@ Public Class OpenCredit
     Private Sub SetApplyAmount()
         Dim cOpenBal As Decimal = 0
         Dim cInvBal As Decimal = 0
-        If PaymentBindingSource.Current Is Nothing Or InvoiceBindingSource.Current Is Nothing Then
+        If (PaymentBindingSource.Count = 0 OrElse PaymentBindingSource.Position < 0 OrElse PaymentBindingSource.Position >= PaymentBindingSource.Count) Or (InvoiceBindingSource.Count = 0 OrElse InvoiceBindingSource.Position < 0 OrElse InvoiceBindingSource.Position >= InvoiceBindingSource.Count) Then
             m_ApplyAmt.Text = "0.00"
             Exit Sub
         End If
@@ -90,7 +90,7 @@ Public Class OpenCredit
     ''' journal lines (open credit debited, receivables credited) staged.
     ''' </summary>
     Private Sub CmdApply_Click(sender As Object, e As EventArgs) Handles CmdApply.Click
-        If PaymentBindingSource.Current Is Nothing Or InvoiceBindingSource.Current Is Nothing Then Exit Sub
+        If (PaymentBindingSource.Count = 0 OrElse PaymentBindingSource.Position < 0 OrElse PaymentBindingSource.Position >= PaymentBindingSource.Count) Or (InvoiceBindingSource.Count = 0 OrElse InvoiceBindingSource.Position < 0 OrElse InvoiceBindingSource.Position >= InvoiceBindingSource.Count) Then Exit Sub
 
         Dim c_PayRow As DataRowView = PaymentBindingSource.Current
         Dim c_InvRow As DataRowView = InvoiceBindingSource.Current

@@ -66,7 +66,7 @@ Public Class PaymentQue
     End Sub
 
     Private Sub CmdDeleteRec_Click(sender As Object, e As EventArgs) Handles CmdDeleteRec.Click
-        If PaymentBindingSource.Current Is Nothing Then Exit Sub
+        If (PaymentBindingSource.Count = 0 OrElse PaymentBindingSource.Position < 0 OrElse PaymentBindingSource.Position >= PaymentBindingSource.Count) Then Exit Sub
         v_Msg = "Are you sure? Delete this record"
         v_MsgIcon = 2
         p_GetYesNo()

@@ -57,7 +57,7 @@ Public Class SysDisc
     ''' </summary>
     Private Sub SetRuleFilter()
         Dim cKey As String = "XXZXZX"
-        If Not SysDiscBindingSource.Current Is Nothing Then cKey = SysDiscBindingSource.Current("c_custno")
+        If (SysDiscBindingSource.Count > 0 AndAlso SysDiscBindingSource.Position >= 0 AndAlso SysDiscBindingSource.Position < SysDiscBindingSource.Count) Then cKey = SysDiscBindingSource.Current("c_custno")
         DiscountBindingSource.Filter = "(c_custno = '" & Trim(cKey).Replace("'", "''") & "')"
     End Sub
 
@@ -88,7 +88,7 @@ Public Class SysDisc
     ''' today, no breaks.
     ''' </summary>
     Private Sub CmdAddNewRec_Click(sender As Object, e As EventArgs) Handles CmdAddNewRec.Click
-        If SysDiscBindingSource.Current Is Nothing Then Exit Sub
+        If (SysDiscBindingSource.Count = 0 OrElse SysDiscBindingSource.Position < 0 OrElse SysDiscBindingSource.Position >= SysDiscBindingSource.Count) Then Exit Sub
         Dim cKey As String = Trim(SysDiscBindingSource.Current("c_custno"))
         Dim v_Seq As Int16 = 0
         Dim v_No As Int16 = 0
@@ -131,7 +131,7 @@ Public Class SysDisc
     End Sub
 
     Private Sub CmdDeleteRec_Click(sender As Object, e As EventArgs) Handles CmdDeleteRec.Click
-        If DiscountBindingSource.Current Is Nothing Then Exit Sub
+        If (DiscountBindingSource.Count = 0 OrElse DiscountBindingSource.Position < 0 OrElse DiscountBindingSource.Position >= DiscountBindingSource.Count) Then Exit Sub
         v_Msg = "Are you sure? Delete this record"
         v_MsgIcon = 2
         p_GetYesNo()

@@ -25,7 +25,7 @@ Public Class VoidPayApp
     End Sub
 
     Private Sub CmdApply_Click(sender As Object, e As EventArgs) Handles CmdApply.Click
-        If DistributionBindingSource.Current Is Nothing Then Exit Sub
+        If (DistributionBindingSource.Count = 0 OrElse DistributionBindingSource.Position < 0 OrElse DistributionBindingSource.Position >= DistributionBindingSource.Count) Then Exit Sub
         Dim c_Dist As DataRowView = DistributionBindingSource.Current
         v_Msg = "Are you sure? UnDo the application of payment " & Trim(c_Dist("c_cashid")) & " to invoice " & Trim(c_Dist("c_invno"))
         v_MsgIcon = 2

@@ -33,7 +33,7 @@ Public Class VoidPayment
     End Sub
 
     Private Sub CmdApply_Click(sender As Object, e As EventArgs) Handles CmdApply.Click
-        If PaymentBindingSource.Current Is Nothing Then Exit Sub
+        If (PaymentBindingSource.Count = 0 OrElse PaymentBindingSource.Position < 0 OrElse PaymentBindingSource.Position >= PaymentBindingSource.Count) Then Exit Sub
         Dim c_Pay As DataRowView = PaymentBindingSource.Current
         If Mid(c_Pay("c_type"), 1, 3) = "007" Then
             v_Msg = "*** Write-Off Cannot be Voided ***"
