@@ -1,0 +1,777 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AdShipTo
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.CustomerDataSet = New EvmeRel.CustomerDataSet()
+        Me.FormHeader = New System.Windows.Forms.Label()
+        Me.BaseBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.ShipToBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.CmdMoveFirstRec = New System.Windows.Forms.ToolStripButton()
+        Me.CmdMovePrvRec = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdMoveNextRec = New System.Windows.Forms.ToolStripButton()
+        Me.CmdMoveLastRec = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdAddNewRec = New System.Windows.Forms.ToolStripButton()
+        Me.CmdDeleteRec = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CmdSaveAll = New System.Windows.Forms.ToolStripButton()
+        Me.TableAdapterManager = New EvmeRel.CustomerDataSetTableAdapters.TableAdapterManager()
+        Me.ShipToTableAdapter = New EvmeRel.CustomerDataSetTableAdapters.ShipToTableAdapter()
+        Me.LoadDataThreadAD1 = New EvmeRel.LoadDataThreadAD(Me.components)
+        Me.ShipToDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn23 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn24 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn25 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn26 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn27 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn28 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn29 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn30 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn31 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn32 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn33 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn34 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn35 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn36 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn37 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn38 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn39 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn40 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn41 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn42 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn43 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn44 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn45 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn46 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn47 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn48 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn49 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn50 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn51 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn52 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn53 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn54 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn55 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn56 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn57 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn58 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn59 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn60 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn61 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn62 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn63 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn64 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn65 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewCheckBoxColumn66 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn67 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewCheckBoxColumn68 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        CType(Me.CustomerDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BaseBindingNavigator.SuspendLayout()
+        CType(Me.ShipToBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ShipToDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'CustomerDataSet
+        '
+        Me.CustomerDataSet.DataSetName = "CustomerDataSet"
+        Me.CustomerDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'FormHeader
+        '
+        Me.FormHeader.AutoSize = True
+        Me.FormHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormHeader.Location = New System.Drawing.Point(18, 3)
+        Me.FormHeader.Name = "FormHeader"
+        Me.FormHeader.Size = New System.Drawing.Size(180, 16)
+        Me.FormHeader.TabIndex = 31
+        Me.FormHeader.Text = "Customer Ship To File"
+        '
+        'BaseBindingNavigator
+        '
+        Me.BaseBindingNavigator.AddNewItem = Nothing
+        Me.BaseBindingNavigator.BindingSource = Me.ShipToBindingSource
+        Me.BaseBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.BaseBindingNavigator.DeleteItem = Nothing
+        Me.BaseBindingNavigator.Dock = System.Windows.Forms.DockStyle.None
+        Me.BaseBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdMoveFirstRec, Me.CmdMovePrvRec, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.CmdMoveNextRec, Me.CmdMoveLastRec, Me.BindingNavigatorSeparator2, Me.CmdAddNewRec, Me.CmdDeleteRec, Me.ToolStripSeparator3, Me.CmdSaveAll})
+        Me.BaseBindingNavigator.Location = New System.Drawing.Point(360, 3)
+        Me.BaseBindingNavigator.MoveFirstItem = Me.CmdMoveFirstRec
+        Me.BaseBindingNavigator.MoveLastItem = Me.CmdMoveLastRec
+        Me.BaseBindingNavigator.MoveNextItem = Me.CmdMoveNextRec
+        Me.BaseBindingNavigator.MovePreviousItem = Me.CmdMovePrvRec
+        Me.BaseBindingNavigator.Name = "BaseBindingNavigator"
+        Me.BaseBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.BaseBindingNavigator.Size = New System.Drawing.Size(420, 25)
+        Me.BaseBindingNavigator.TabIndex = 32
+        '
+        'ShipToBindingSource
+        '
+        Me.ShipToBindingSource.DataMember = "ShipTo"
+        Me.ShipToBindingSource.DataSource = Me.CustomerDataSet
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        '
+        'CmdMoveFirstRec
+        '
+        Me.CmdMoveFirstRec.Name = "CmdMoveFirstRec"
+        Me.CmdMoveFirstRec.Size = New System.Drawing.Size(23, 22)
+        Me.CmdMoveFirstRec.Text = "|<"
+        '
+        'CmdMovePrvRec
+        '
+        Me.CmdMovePrvRec.Name = "CmdMovePrvRec"
+        Me.CmdMovePrvRec.Size = New System.Drawing.Size(23, 22)
+        Me.CmdMovePrvRec.Text = "<"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 25)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdMoveNextRec
+        '
+        Me.CmdMoveNextRec.Name = "CmdMoveNextRec"
+        Me.CmdMoveNextRec.Size = New System.Drawing.Size(23, 22)
+        Me.CmdMoveNextRec.Text = ">"
+        '
+        'CmdMoveLastRec
+        '
+        Me.CmdMoveLastRec.Name = "CmdMoveLastRec"
+        Me.CmdMoveLastRec.Size = New System.Drawing.Size(23, 22)
+        Me.CmdMoveLastRec.Text = ">|"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdAddNewRec
+        '
+        Me.CmdAddNewRec.Name = "CmdAddNewRec"
+        Me.CmdAddNewRec.Size = New System.Drawing.Size(33, 22)
+        Me.CmdAddNewRec.Text = "Add"
+        '
+        'CmdDeleteRec
+        '
+        Me.CmdDeleteRec.Name = "CmdDeleteRec"
+        Me.CmdDeleteRec.Size = New System.Drawing.Size(44, 22)
+        Me.CmdDeleteRec.Text = "Delete"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 25)
+        '
+        'CmdSaveAll
+        '
+        Me.CmdSaveAll.Name = "CmdSaveAll"
+        Me.CmdSaveAll.Size = New System.Drawing.Size(52, 22)
+        Me.CmdSaveAll.Text = "Save All"
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.ShipToTableAdapter = Me.ShipToTableAdapter
+        Me.TableAdapterManager.UpdateOrder = EvmeRel.CustomerDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'ShipToTableAdapter
+        '
+        Me.ShipToTableAdapter.ClearBeforeFill = True
+        '
+        'ShipToDataGridView
+        '
+        Me.ShipToDataGridView.AllowUserToAddRows = False
+        Me.ShipToDataGridView.AllowUserToDeleteRows = False
+        Me.ShipToDataGridView.AutoGenerateColumns = False
+        Me.ShipToDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ShipToDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewCheckBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewCheckBoxColumn50, Me.DataGridViewTextBoxColumn51, Me.DataGridViewCheckBoxColumn52, Me.DataGridViewTextBoxColumn53, Me.DataGridViewTextBoxColumn54, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn56, Me.DataGridViewCheckBoxColumn57, Me.DataGridViewCheckBoxColumn58, Me.DataGridViewCheckBoxColumn59, Me.DataGridViewCheckBoxColumn60, Me.DataGridViewCheckBoxColumn61, Me.DataGridViewCheckBoxColumn62, Me.DataGridViewCheckBoxColumn63, Me.DataGridViewCheckBoxColumn64, Me.DataGridViewCheckBoxColumn65, Me.DataGridViewCheckBoxColumn66, Me.DataGridViewTextBoxColumn67, Me.DataGridViewCheckBoxColumn68})
+        Me.ShipToDataGridView.DataSource = Me.ShipToBindingSource
+        Me.ShipToDataGridView.Location = New System.Drawing.Point(5, 36)
+        Me.ShipToDataGridView.Name = "ShipToDataGridView"
+        Me.ShipToDataGridView.RowHeadersWidth = 25
+        Me.ShipToDataGridView.Size = New System.Drawing.Size(874, 548)
+        Me.ShipToDataGridView.TabIndex = 0
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "c_shipno"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "c_shipno"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "c_custno"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "c_custno"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "c_company"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "c_company"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "c_addr1"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "c_addr1"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "c_addr2"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "c_addr2"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "c_addr3"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "c_addr3"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        '
+        'DataGridViewTextBoxColumn7
+        '
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "c_addr4"
+        Me.DataGridViewTextBoxColumn7.HeaderText = "c_addr4"
+        Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "c_city"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "c_city"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        '
+        'DataGridViewTextBoxColumn9
+        '
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "c_state"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "c_state"
+        Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
+        '
+        'DataGridViewTextBoxColumn10
+        '
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "c_zip"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "c_zip"
+        Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
+        '
+        'DataGridViewTextBoxColumn11
+        '
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "c_contact"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "c_contact"
+        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
+        '
+        'DataGridViewTextBoxColumn12
+        '
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "c_locphone"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "c_locphone"
+        Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "c_tolphone"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "c_tolphone"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        '
+        'DataGridViewTextBoxColumn14
+        '
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "c_locfaxphone"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "c_locfaxphone"
+        Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
+        '
+        'DataGridViewTextBoxColumn15
+        '
+        Me.DataGridViewTextBoxColumn15.DataPropertyName = "c_mobilephone"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "c_mobilephone"
+        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
+        '
+        'DataGridViewTextBoxColumn16
+        '
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "c_website"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "c_website"
+        Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
+        '
+        'DataGridViewTextBoxColumn17
+        '
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "c_email"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "c_email"
+        Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
+        '
+        'DataGridViewTextBoxColumn18
+        '
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "c_comt1"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "c_comt1"
+        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
+        '
+        'DataGridViewTextBoxColumn19
+        '
+        Me.DataGridViewTextBoxColumn19.DataPropertyName = "c_comt2"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "c_comt2"
+        Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "c_comt3"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "c_comt3"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        '
+        'DataGridViewTextBoxColumn21
+        '
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "c_class"
+        Me.DataGridViewTextBoxColumn21.HeaderText = "c_class"
+        Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
+        '
+        'DataGridViewTextBoxColumn22
+        '
+        Me.DataGridViewTextBoxColumn22.DataPropertyName = "c_hotnotes"
+        Me.DataGridViewTextBoxColumn22.HeaderText = "c_hotnotes"
+        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
+        '
+        'DataGridViewTextBoxColumn23
+        '
+        Me.DataGridViewTextBoxColumn23.DataPropertyName = "c_dteadded"
+        Me.DataGridViewTextBoxColumn23.HeaderText = "c_dteadded"
+        Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
+        '
+        'DataGridViewTextBoxColumn24
+        '
+        Me.DataGridViewTextBoxColumn24.DataPropertyName = "c_dteupdated"
+        Me.DataGridViewTextBoxColumn24.HeaderText = "c_dteupdated"
+        Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
+        '
+        'DataGridViewTextBoxColumn25
+        '
+        Me.DataGridViewTextBoxColumn25.DataPropertyName = "c_selname"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "c_selname"
+        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
+        '
+        'DataGridViewCheckBoxColumn26
+        '
+        Me.DataGridViewCheckBoxColumn26.DataPropertyName = "c_active"
+        Me.DataGridViewCheckBoxColumn26.HeaderText = "c_active"
+        Me.DataGridViewCheckBoxColumn26.Name = "DataGridViewCheckBoxColumn26"
+        '
+        'DataGridViewTextBoxColumn27
+        '
+        Me.DataGridViewTextBoxColumn27.DataPropertyName = "c_route1"
+        Me.DataGridViewTextBoxColumn27.HeaderText = "c_route1"
+        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
+        '
+        'DataGridViewTextBoxColumn28
+        '
+        Me.DataGridViewTextBoxColumn28.DataPropertyName = "c_route2"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "c_route2"
+        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
+        '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "c_route3"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "c_route3"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        '
+        'DataGridViewTextBoxColumn30
+        '
+        Me.DataGridViewTextBoxColumn30.DataPropertyName = "c_route4"
+        Me.DataGridViewTextBoxColumn30.HeaderText = "c_route4"
+        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
+        '
+        'DataGridViewTextBoxColumn31
+        '
+        Me.DataGridViewTextBoxColumn31.DataPropertyName = "c_route5"
+        Me.DataGridViewTextBoxColumn31.HeaderText = "c_route5"
+        Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
+        '
+        'DataGridViewTextBoxColumn32
+        '
+        Me.DataGridViewTextBoxColumn32.DataPropertyName = "c_terrcode"
+        Me.DataGridViewTextBoxColumn32.HeaderText = "c_terrcode"
+        Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
+        '
+        'DataGridViewTextBoxColumn33
+        '
+        Me.DataGridViewTextBoxColumn33.DataPropertyName = "c_taxcode"
+        Me.DataGridViewTextBoxColumn33.HeaderText = "c_taxcode"
+        Me.DataGridViewTextBoxColumn33.Name = "DataGridViewTextBoxColumn33"
+        '
+        'DataGridViewTextBoxColumn34
+        '
+        Me.DataGridViewTextBoxColumn34.DataPropertyName = "c_shipvia"
+        Me.DataGridViewTextBoxColumn34.HeaderText = "c_shipvia"
+        Me.DataGridViewTextBoxColumn34.Name = "DataGridViewTextBoxColumn34"
+        '
+        'DataGridViewTextBoxColumn35
+        '
+        Me.DataGridViewTextBoxColumn35.DataPropertyName = "c_owner"
+        Me.DataGridViewTextBoxColumn35.HeaderText = "c_owner"
+        Me.DataGridViewTextBoxColumn35.Name = "DataGridViewTextBoxColumn35"
+        '
+        'DataGridViewTextBoxColumn36
+        '
+        Me.DataGridViewTextBoxColumn36.DataPropertyName = "c_manager"
+        Me.DataGridViewTextBoxColumn36.HeaderText = "c_manager"
+        Me.DataGridViewTextBoxColumn36.Name = "DataGridViewTextBoxColumn36"
+        '
+        'DataGridViewTextBoxColumn37
+        '
+        Me.DataGridViewTextBoxColumn37.DataPropertyName = "c_framer"
+        Me.DataGridViewTextBoxColumn37.HeaderText = "c_framer"
+        Me.DataGridViewTextBoxColumn37.Name = "DataGridViewTextBoxColumn37"
+        '
+        'DataGridViewTextBoxColumn38
+        '
+        Me.DataGridViewTextBoxColumn38.DataPropertyName = "c_other"
+        Me.DataGridViewTextBoxColumn38.HeaderText = "c_other"
+        Me.DataGridViewTextBoxColumn38.Name = "DataGridViewTextBoxColumn38"
+        '
+        'DataGridViewTextBoxColumn39
+        '
+        Me.DataGridViewTextBoxColumn39.DataPropertyName = "c_bushours"
+        Me.DataGridViewTextBoxColumn39.HeaderText = "c_bushours"
+        Me.DataGridViewTextBoxColumn39.Name = "DataGridViewTextBoxColumn39"
+        '
+        'DataGridViewTextBoxColumn40
+        '
+        Me.DataGridViewTextBoxColumn40.DataPropertyName = "c_note"
+        Me.DataGridViewTextBoxColumn40.HeaderText = "c_note"
+        Me.DataGridViewTextBoxColumn40.Name = "DataGridViewTextBoxColumn40"
+        '
+        'DataGridViewTextBoxColumn41
+        '
+        Me.DataGridViewTextBoxColumn41.DataPropertyName = "c_weekinc"
+        Me.DataGridViewTextBoxColumn41.HeaderText = "c_weekinc"
+        Me.DataGridViewTextBoxColumn41.Name = "DataGridViewTextBoxColumn41"
+        '
+        'DataGridViewTextBoxColumn42
+        '
+        Me.DataGridViewTextBoxColumn42.DataPropertyName = "c_ncdate"
+        Me.DataGridViewTextBoxColumn42.HeaderText = "c_ncdate"
+        Me.DataGridViewTextBoxColumn42.Name = "DataGridViewTextBoxColumn42"
+        '
+        'DataGridViewTextBoxColumn43
+        '
+        Me.DataGridViewTextBoxColumn43.DataPropertyName = "c_lcdate"
+        Me.DataGridViewTextBoxColumn43.HeaderText = "c_lcdate"
+        Me.DataGridViewTextBoxColumn43.Name = "DataGridViewTextBoxColumn43"
+        '
+        'DataGridViewTextBoxColumn44
+        '
+        Me.DataGridViewTextBoxColumn44.DataPropertyName = "c_mapcode"
+        Me.DataGridViewTextBoxColumn44.HeaderText = "c_mapcode"
+        Me.DataGridViewTextBoxColumn44.Name = "DataGridViewTextBoxColumn44"
+        '
+        'DataGridViewTextBoxColumn45
+        '
+        Me.DataGridViewTextBoxColumn45.DataPropertyName = "c_misc1"
+        Me.DataGridViewTextBoxColumn45.HeaderText = "c_misc1"
+        Me.DataGridViewTextBoxColumn45.Name = "DataGridViewTextBoxColumn45"
+        '
+        'DataGridViewTextBoxColumn46
+        '
+        Me.DataGridViewTextBoxColumn46.DataPropertyName = "c_misc2"
+        Me.DataGridViewTextBoxColumn46.HeaderText = "c_misc2"
+        Me.DataGridViewTextBoxColumn46.Name = "DataGridViewTextBoxColumn46"
+        '
+        'DataGridViewTextBoxColumn47
+        '
+        Me.DataGridViewTextBoxColumn47.DataPropertyName = "c_misc3"
+        Me.DataGridViewTextBoxColumn47.HeaderText = "c_misc3"
+        Me.DataGridViewTextBoxColumn47.Name = "DataGridViewTextBoxColumn47"
+        '
+        'DataGridViewTextBoxColumn48
+        '
+        Me.DataGridViewTextBoxColumn48.DataPropertyName = "c_misc4"
+        Me.DataGridViewTextBoxColumn48.HeaderText = "c_misc4"
+        Me.DataGridViewTextBoxColumn48.Name = "DataGridViewTextBoxColumn48"
+        '
+        'DataGridViewTextBoxColumn49
+        '
+        Me.DataGridViewTextBoxColumn49.DataPropertyName = "c_misc5"
+        Me.DataGridViewTextBoxColumn49.HeaderText = "c_misc5"
+        Me.DataGridViewTextBoxColumn49.Name = "DataGridViewTextBoxColumn49"
+        '
+        'DataGridViewCheckBoxColumn50
+        '
+        Me.DataGridViewCheckBoxColumn50.DataPropertyName = "c_maillist"
+        Me.DataGridViewCheckBoxColumn50.HeaderText = "c_maillist"
+        Me.DataGridViewCheckBoxColumn50.Name = "DataGridViewCheckBoxColumn50"
+        '
+        'DataGridViewTextBoxColumn51
+        '
+        Me.DataGridViewTextBoxColumn51.DataPropertyName = "c_mailname"
+        Me.DataGridViewTextBoxColumn51.HeaderText = "c_mailname"
+        Me.DataGridViewTextBoxColumn51.Name = "DataGridViewTextBoxColumn51"
+        '
+        'DataGridViewCheckBoxColumn52
+        '
+        Me.DataGridViewCheckBoxColumn52.DataPropertyName = "c_emaillist"
+        Me.DataGridViewCheckBoxColumn52.HeaderText = "c_emaillist"
+        Me.DataGridViewCheckBoxColumn52.Name = "DataGridViewCheckBoxColumn52"
+        '
+        'DataGridViewTextBoxColumn53
+        '
+        Me.DataGridViewTextBoxColumn53.DataPropertyName = "c_mdvendor"
+        Me.DataGridViewTextBoxColumn53.HeaderText = "c_mdvendor"
+        Me.DataGridViewTextBoxColumn53.Name = "DataGridViewTextBoxColumn53"
+        '
+        'DataGridViewTextBoxColumn54
+        '
+        Me.DataGridViewTextBoxColumn54.DataPropertyName = "c_glvendor"
+        Me.DataGridViewTextBoxColumn54.HeaderText = "c_glvendor"
+        Me.DataGridViewTextBoxColumn54.Name = "DataGridViewTextBoxColumn54"
+        '
+        'DataGridViewTextBoxColumn55
+        '
+        Me.DataGridViewTextBoxColumn55.DataPropertyName = "c_mbvendor"
+        Me.DataGridViewTextBoxColumn55.HeaderText = "c_mbvendor"
+        Me.DataGridViewTextBoxColumn55.Name = "DataGridViewTextBoxColumn55"
+        '
+        'DataGridViewTextBoxColumn56
+        '
+        Me.DataGridViewTextBoxColumn56.DataPropertyName = "c_fbvendor"
+        Me.DataGridViewTextBoxColumn56.HeaderText = "c_fbvendor"
+        Me.DataGridViewTextBoxColumn56.Name = "DataGridViewTextBoxColumn56"
+        '
+        'DataGridViewCheckBoxColumn57
+        '
+        Me.DataGridViewCheckBoxColumn57.DataPropertyName = "c_type1"
+        Me.DataGridViewCheckBoxColumn57.HeaderText = "c_type1"
+        Me.DataGridViewCheckBoxColumn57.Name = "DataGridViewCheckBoxColumn57"
+        '
+        'DataGridViewCheckBoxColumn58
+        '
+        Me.DataGridViewCheckBoxColumn58.DataPropertyName = "c_type2"
+        Me.DataGridViewCheckBoxColumn58.HeaderText = "c_type2"
+        Me.DataGridViewCheckBoxColumn58.Name = "DataGridViewCheckBoxColumn58"
+        '
+        'DataGridViewCheckBoxColumn59
+        '
+        Me.DataGridViewCheckBoxColumn59.DataPropertyName = "c_type3"
+        Me.DataGridViewCheckBoxColumn59.HeaderText = "c_type3"
+        Me.DataGridViewCheckBoxColumn59.Name = "DataGridViewCheckBoxColumn59"
+        '
+        'DataGridViewCheckBoxColumn60
+        '
+        Me.DataGridViewCheckBoxColumn60.DataPropertyName = "c_type4"
+        Me.DataGridViewCheckBoxColumn60.HeaderText = "c_type4"
+        Me.DataGridViewCheckBoxColumn60.Name = "DataGridViewCheckBoxColumn60"
+        '
+        'DataGridViewCheckBoxColumn61
+        '
+        Me.DataGridViewCheckBoxColumn61.DataPropertyName = "c_type5"
+        Me.DataGridViewCheckBoxColumn61.HeaderText = "c_type5"
+        Me.DataGridViewCheckBoxColumn61.Name = "DataGridViewCheckBoxColumn61"
+        '
+        'DataGridViewCheckBoxColumn62
+        '
+        Me.DataGridViewCheckBoxColumn62.DataPropertyName = "c_type6"
+        Me.DataGridViewCheckBoxColumn62.HeaderText = "c_type6"
+        Me.DataGridViewCheckBoxColumn62.Name = "DataGridViewCheckBoxColumn62"
+        '
+        'DataGridViewCheckBoxColumn63
+        '
+        Me.DataGridViewCheckBoxColumn63.DataPropertyName = "c_type7"
+        Me.DataGridViewCheckBoxColumn63.HeaderText = "c_type7"
+        Me.DataGridViewCheckBoxColumn63.Name = "DataGridViewCheckBoxColumn63"
+        '
+        'DataGridViewCheckBoxColumn64
+        '
+        Me.DataGridViewCheckBoxColumn64.DataPropertyName = "c_type8"
+        Me.DataGridViewCheckBoxColumn64.HeaderText = "c_type8"
+        Me.DataGridViewCheckBoxColumn64.Name = "DataGridViewCheckBoxColumn64"
+        '
+        'DataGridViewCheckBoxColumn65
+        '
+        Me.DataGridViewCheckBoxColumn65.DataPropertyName = "c_type9"
+        Me.DataGridViewCheckBoxColumn65.HeaderText = "c_type9"
+        Me.DataGridViewCheckBoxColumn65.Name = "DataGridViewCheckBoxColumn65"
+        '
+        'DataGridViewCheckBoxColumn66
+        '
+        Me.DataGridViewCheckBoxColumn66.DataPropertyName = "c_type10"
+        Me.DataGridViewCheckBoxColumn66.HeaderText = "c_type10"
+        Me.DataGridViewCheckBoxColumn66.Name = "DataGridViewCheckBoxColumn66"
+        '
+        'DataGridViewTextBoxColumn67
+        '
+        Me.DataGridViewTextBoxColumn67.DataPropertyName = "c_lstsync"
+        Me.DataGridViewTextBoxColumn67.HeaderText = "c_lstsync"
+        Me.DataGridViewTextBoxColumn67.Name = "DataGridViewTextBoxColumn67"
+        '
+        'DataGridViewCheckBoxColumn68
+        '
+        Me.DataGridViewCheckBoxColumn68.DataPropertyName = "c_crdalert"
+        Me.DataGridViewCheckBoxColumn68.HeaderText = "c_crdalert"
+        Me.DataGridViewCheckBoxColumn68.Name = "DataGridViewCheckBoxColumn68"
+        '
+        'AdShipTo
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(884, 614)
+        Me.Controls.Add(Me.BaseBindingNavigator)
+        Me.Controls.Add(Me.FormHeader)
+        Me.Controls.Add(Me.ShipToDataGridView)
+        Me.MaximizeBox = False
+        Me.Name = "AdShipTo"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Admin Editer"
+        CType(Me.CustomerDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BaseBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BaseBindingNavigator.ResumeLayout(False)
+        Me.BaseBindingNavigator.PerformLayout()
+        CType(Me.ShipToBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ShipToDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents FormHeader As System.Windows.Forms.Label
+    Friend WithEvents BaseBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents CmdMoveFirstRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMovePrvRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdMoveNextRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdMoveLastRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdDeleteRec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CustomerDataSet As EvmeRel.CustomerDataSet
+    Friend WithEvents TableAdapterManager As EvmeRel.CustomerDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents LoadDataThreadAD1 As EvmeRel.LoadDataThreadAD
+    Friend WithEvents ShipToBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ShipToTableAdapter As EvmeRel.CustomerDataSetTableAdapters.ShipToTableAdapter
+    Friend WithEvents ShipToDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn26 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn27 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn29 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn30 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn31 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn32 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn33 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn35 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn37 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn40 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn41 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn43 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn44 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn45 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn48 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn49 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn50 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn51 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn52 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn53 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn54 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn55 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn56 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn57 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn58 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn59 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn60 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn61 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn62 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn63 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn64 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn65 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn66 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn67 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn68 As System.Windows.Forms.DataGridViewCheckBoxColumn
+End Class

@@ -1,0 +1,67 @@
+Public Class LinkCodes
+
+    Private Sub LinkCodes_Load(sender As Object, e As EventArgs) Handles Me.Load
+        TrdLoadTables()
+    End Sub
+
+    Private Sub CmdSaveAll_Click(sender As Object, e As EventArgs) Handles CmdSaveAll.Click
+        Using dialog As New GLUpdates
+            dialog.ReceiveVars("GetPassword")
+            dialog.TopLevel = True
+            dialog.ShowDialog()
+        End Using
+
+        Dim v_Password As String = f_ReturnValuesC(25, 1)
+        Dim myValue As String = InputBox("Please enter the Admin Editer Password:", "Editer Security", "")
+
+        If myValue = v_Password Then
+            v_Msg = v_SaveMessage
+            v_MsgIcon = 3
+            p_GetYesNo()
+            If v_ans = "Yes" Then
+                Try
+                    Validate()
+                    LinkCodesBindingSource.EndEdit()
+                    p_ProGressBar(True, "Updating GL Link Codes File...", 2)
+                    TableAdapterManager.UpdateAll(GeneralDataSet)
+                    v_WorkProGressBar.Hide()
+                Catch ex As Exception
+                    v_WorkProGressBar.Hide()
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
+                End Try
+                TrdLoadTables()
+            End If
+        Else
+            v_Msg = "Invalid Password... This process requires a unique password for security reasons... Please contact Administrator for that password..."
+            v_MsgIcon = 3
+            p_GetOkOnly()
+        End If
+    End Sub
+
+    Private Sub CmdAddNewRec_Click(sender As Object, e As EventArgs) Handles CmdAddNewRec.Click
+        LinkCodesBindingSource.AddNew()
+    End Sub
+
+    Private Sub CmdDeleteRec_Click(sender As Object, e As EventArgs) Handles CmdDeleteRec.Click
+        v_Msg = "Are you sure? " & "Delete this record"
+        v_MsgIcon = 2
+        p_GetYesNo()
+        If v_ans = "No" Then
+            Exit Sub
+        End If
+        Try
+            LinkCodesBindingSource.RemoveCurrent()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub TrdLoadTables()
+        Me.GeneralDataSet.LinkCodes.Clear()
+        Try
+            Me.LinkCodesTableAdapter.Fill(Me.GeneralDataSet.LinkCodes)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+End Class
