@@ -62,6 +62,7 @@ Public Class AdOrdDetails
     Private Sub TrdLoadTables()
         Me.OrdersDataSet.Details.Clear()
         p_PassValuesC(24, "O")
+        p_PassValuesC(25, Date.Today.ToShortDateString)
         p_ProGressBar(True, "Loading Order Details File...", 3)
         LoadDataThreadAD1.WhatThread("Customer", "na", "na", "na", "na", "na", "na", "na", "Details", "na", "na", "na", "Load")
     End Sub
