@@ -32,6 +32,8 @@ Public Class StartTests
 
     Private Shared Function Start() As String
         Dim vl_Info As String = Nothing
+        ' Closing the main menu logs the user and the seat out through two self-closing MiscUpdates.
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Run(Sub()
                         Dim m As New MainMenu
                         m.Show()
@@ -61,6 +63,26 @@ Public Class StartTests
         ta.Fill(ds.UserLicense)
         Assert.Equal(SystemInformation.ComputerName, Trim(ds.UserLicense.First(Function(r) r.c_keyid = "001").c_workstation))
         Assert.NotEqual("", Trim(ds.UserLicense.First(Function(r) r.c_keyid = "000").c_sysid02))
+    End Sub
+
+    <Fact>
+    Public Sub ExitLogsOutAndFreesTheSeat_SecondStartSkipsEulaAndSeatChoice()
+        TestDatabase.Fresh()
+        ContinueTrial(True)
+        Harness.OnForm(Of AssignLic)(Sub(f) f.CmdApply.PerformClick())
+        LogOn("admin")
+        Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
+        Start()
+        Dim ds As New SystemDataSet
+        Call New SystemDataSetTableAdapters.UsersTableAdapter().Fill(ds.Users)
+        Call New SystemDataSetTableAdapters.UserLicenseTableAdapter().Fill(ds.UserLicense)
+        Assert.Equal("N", Trim(ds.Users(0).c_logon))
+        Assert.Equal("0", Trim(ds.UserLicense.First(Function(r) r.c_keyid = "001").c_licensecnt))
+
+        ContinueTrial(False)
+        LogOn("admin")
+        Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
+        Assert.Contains("Warehouse:    001", Start())
     End Sub
 
     <Fact>

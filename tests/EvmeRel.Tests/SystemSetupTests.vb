@@ -208,6 +208,7 @@ Public Class SystemSetupTests
                                         f.CmdApply.PerformClick()
                                     End Sub)
         Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
+        Harness.Ignore(Of MiscUpdates)()
         Dim vl_Info As String = Nothing
         Dim vl_Enabled As New Dictionary(Of String, Boolean)
         Harness.Run(Sub()
