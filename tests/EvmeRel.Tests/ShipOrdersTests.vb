@@ -7,6 +7,18 @@ Imports System.Data.SqlClient
 ''' "O", with its lines); the screens are opened the way their menu handlers open them.
 ''' </summary>
 Public Class ShipOrdersTests
+    Implements IDisposable
+
+    ' Session state these tests set beyond Session.LogOn, put back after each test for the others.
+    Private ReadOnly vp_UserDefaults As String = v_UserDefaults
+    Private ReadOnly vp_WarehouseCodes As String() = CType(v_cWarehouseCodes.Clone(), String())
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        v_UserDefaults = vp_UserDefaults
+        v_cWarehouseCodes = vp_WarehouseCodes
+        Dim vl_List As ConnectionStringSettingsCollection = ConfigurationManager.ConnectionStrings
+        If vl_List(ReportSetting) IsNot Nothing Then vl_List.Remove(ReportSetting)
+    End Sub
 
     ' ---------- session and data ----------
 
@@ -323,8 +335,10 @@ Public Class ShipOrdersTests
     ''' is set at run time, so its connection string is entered there too (Mono keeps the list read-only
     ''' in the private field readOnly).
     ''' </summary>
+    Private Const ReportSetting As String = "EvmeRel.My.MySettings.EvmeRelOrdersConnectionString"
+
     Private Shared Sub PointReportsAtTestDatabase()
-        Const vl_Name As String = "EvmeRel.My.MySettings.EvmeRelOrdersConnectionString"
+        Const vl_Name As String = ReportSetting
         Dim vl_List As ConnectionStringSettingsCollection = ConfigurationManager.ConnectionStrings
         GetType(ConfigurationElement).GetField("readOnly", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(vl_List, False)
         vl_List.Remove(vl_Name)
