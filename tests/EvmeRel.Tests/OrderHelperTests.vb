@@ -1,0 +1,278 @@
+' The order helpers of issue 12 (jobs 4, 14, 15, 16, 17 of jobs.md): each is opened the way the
+' order screens open it, used as a user would, and what it saved is read back from the database.
+Imports System.Data.SqlClient
+Imports EvmeRel
+
+Public Class OrderHelperTests
+
+    Private Shared Sub Exec(ByVal sql As String, ParamArray values() As Object)
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
+        Dim vl_Table As New DataTable
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                Using rd = cmd.ExecuteReader()
+                    vl_Table.Load(rd)
+                End Using
+            End Using
+        End Using
+        Return vl_Table
+    End Function
+
+    ''' <summary>A user entering or leaving a box: raises its Enter or Leave.</summary>
+    Private Shared Sub Fire(ByVal c As Control, ByVal what As String)
+        GetType(Control).GetMethod(what, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub AddCustomer()
+        Exec("INSERT INTO Billing (c_custno, c_company, c_locphone, c_active) VALUES ('C00001', 'FIRST CUSTOMER', '555-0100', 1)")
+    End Sub
+
+    ''' <summary>Runs OrdItemSubCharge as the line item screen's Sub-Charge link does; returns slots 10 and 11.</summary>
+    Private Shared Function SubCharge() As String()
+        Dim vl_Result As String() = Nothing
+        Harness.Run(Sub()
+                        Using frmSubCharge As New OrdItemSubCharge
+                            frmSubCharge.ReceiveVars("MLD100", "OAK MOULDING", 2D, "FT", 20D, 20D, 8D, 160D)
+                            frmSubCharge.TopLevel = True
+                            frmSubCharge.ShowDialog()
+                        End Using
+                        vl_Result = {f_ReturnValuesC(10, 1), f_ReturnValuesC(11, 1)}
+                    End Sub)
+        Return vl_Result
+    End Function
+
+    <Fact>
+    Public Sub Job16_SubChargeMarksUpTheBaseThenTheOversizeRate()
+        TestDatabase.Fresh()
+        Harness.OnForm(Of OrdItemSubCharge)(Sub(f)
+                                                f.m_Rate1ComboBox.SelectedItem = "10%"
+                                                Assert.Equal("22.00", f.DetailC_FinalPriceTextBox.Text)
+                                                f.m_Rate2ComboBox.SelectedItem = "10%"
+                                                Assert.Equal("24.20", f.DetailC_FinalPriceTextBox.Text)
+                                                ' the chop total is the footage at the final price
+                                                Assert.Equal("193.60", f.DetailC_totpriceTextBox2.Text)
+                                                f.CardApplyCmd.PerformClick()
+                                            End Sub)
+        Assert.Equal({"GOOD", "24.20"}, SubCharge())
+    End Sub
+
+    <Fact>
+    Public Sub Job16_DollarPriceLocksApplyUntilTypedAndCancelHandsBackNothing()
+        TestDatabase.Fresh()
+        Harness.OnForm(Of OrdItemSubCharge)(Sub(f)
+                                                f.m_Rate2ComboBox.SelectedItem = "Dollar"
+                                                Assert.False(f.CardApplyCmd.Enabled)
+                                                f.DetailC_FinalPriceTextBox.Text = "$31.5"
+                                                Fire(f.DetailC_FinalPriceTextBox, "OnValidated")
+                                                Assert.True(f.CardApplyCmd.Enabled)
+                                                Assert.Equal("252.00", f.DetailC_totpriceTextBox2.Text)
+                                                f.CardApplyCmd.PerformClick()
+                                            End Sub)
+        Assert.Equal({"GOOD", "31.5"}, SubCharge())
+
+        Harness.OnForm(Of OrdItemSubCharge)(Sub(f)
+                                                f.m_Rate1ComboBox.SelectedItem = "50%"
+                                                f.CardCancelCmd.PerformClick()
+                                            End Sub)
+        Assert.Equal("CANCEL", SubCharge()(0))
+    End Sub
+
+    <Fact>
+    Public Sub Job14_ACardPickedForTheOrderIsSavedToCardTran()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddCustomer()
+        Exec("INSERT INTO CreditCard (c_keyid, c_custno, c_name, c_addr1, c_city, c_state, c_zip, c_cardname, c_cardnumber, c_cardexpdte, c_cardvcode, c_default, c_active) " &
+             "VALUES ('000000000001', 'C00001', 'JOHN FIRST', '1 MAIN ST', 'AKRON', 'OHIO', '44301', 'VISA', 'TESTCARD01', @p0, '123', 1, 1)", New Date(2030, 5, 31))
+        Harness.OnForm(Of SelectCrdCard)(Sub(f)
+                                             Assert.False(f.CardApplyCmd.Enabled)
+                                             f.CardSelectCmd.PerformClick()
+                                             Assert.Equal("VISA", f.C_CardNameTextBox.Text)
+                                             Assert.Equal("AKRON, OH 44301", f.C_addr2CardTextBox.Text)
+                                             f.CardApplyCmd.PerformClick()
+                                         End Sub)
+        Harness.OnForm(Of LookUpCrdCard)(Sub(f)
+                                             Assert.Equal(1, f.CreditCardDataGridView.Rows.Count)
+                                             f.CmdApply.PerformClick()
+                                         End Sub)
+        Harness.Run(Sub()
+                        Using Sub30 As New SelectCrdCard
+                            Sub30.ReceiveVars("C00001", "00000001", "R0001")
+                            Sub30.TopLevel = True
+                            Sub30.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim vl_Card = Query("SELECT * FROM CardTran WHERE c_invno = '00000001'")
+        Assert.Equal(1, vl_Card.Rows.Count)
+        Dim r = vl_Card.Rows(0)
+        Assert.Equal("00000001C", Trim(r("c_codeid")))
+        Assert.Equal("C00001", Trim(r("c_custno")))
+        Assert.Equal("FIRST CUSTOMER", Trim(r("c_company")))
+        Assert.Equal("VISA", Trim(r("c_cardname")))
+        Assert.Equal("TESTCARD01", Trim(r("c_cardnumber")))
+        Assert.Equal(New Date(2030, 5, 31), CDate(r("c_cardexpdte")).Date)
+        Assert.Equal("R0001", Trim(r("c_route")))
+        Assert.Equal("O", Trim(r("c_statcode")))
+    End Sub
+
+
+    ''' <summary>A stock mat in warehouse 001 and the sale types line items offer (SelOptions "03").</summary>
+    Private Shared Sub AddKitData()
+        Exec("INSERT INTO Inventory (c_keyid, c_itemno, c_descrip, c_warehouse, c_active, c_type, c_class, c_uom, c_price1, c_price2, c_price3, c_price4, c_price5, c_cost, c_costshp, c_onhand, c_aloc, c_onorder, " &
+             "c_nonstock, c_altdisc1, c_altdisc2, c_altdisc3, c_altdisc4, c_pointlock, c_taxable, c_website, c_discontinued, c_spare3) " &
+             "VALUES ('001MAT100', 'MAT100', 'WHITE MAT', '001', 1, 'Mats', 'Stock', 'EA', 2.50, 2.50, 2.50, 2.50, 2.50, 1.00, 0, 10, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0)")
+        Dim n As Integer = 0
+        For Each t In {"Chop", "Length", "Join", "Box", "Split Box", "Units", "Square"}
+            n += 1
+            Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES (@p0, '03', @p1, @p2, '2', 1)", "00000" & n, "00" & n, t)
+        Next
+    End Sub
+
+    ''' <summary>Opens OrdItemSubKit as the order screens do for a Custom Frame line; returns slot 20 (the kit total).</summary>
+    Private Shared Function Kit() As String
+        Dim vl_Total As String = Nothing
+        Harness.Run(Sub()
+                        Using frm3 As New OrdItemSubKit()
+                            frm3.ReceiveVars("FRAME1", "CUSTOM FRAME", "00000001", "C00001", "S00001", "001")
+                            frm3.TopLevel = True : frm3.ShowDialog()
+                        End Using
+                        vl_Total = f_ReturnValuesC(20, 1)
+                    End Sub, 60)
+        Return vl_Total
+    End Function
+
+    <Fact>
+    Public Sub Job17_AKitComponentAddedThroughLineItemEntryIsSavedToDetailKit()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddKitData()
+        Harness.OnForm(Of OrdItemSubKit)(Sub(f)
+                                             Harness.WaitUntil(Function() f.CmdAddItem.Enabled, 20)
+                                             f.CmdAddItem.PerformClick()
+                                             f.m_TypeIDFilter.Text = "MAT100"
+                                             Assert.Equal(1, f.SubInvtListDataGridView.Rows.Count)
+                                             ' End in the item list picks the current item
+                                             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SubInvtListDataGridView, {New KeyEventArgs(Keys.End)})
+                                             Assert.Equal("MAT100", f.ItemC_itemnoTextBox.Text)
+                                             Assert.Equal("10.00", f.m_AvailableTextBox.Text)
+                                             f.m_GetNewItemPanelCmdApply.PerformClick()
+                                             Assert.Equal("5.00", f.m_TotSaleTextBox.Text)
+                                             f.CmdSaveAll.PerformClick()
+                                         End Sub)
+        Harness.OnForm(Of OrdLineItems)(Sub(f)
+                                            Harness.WaitUntil(Function() f.DetailC_keyidTextBox.Text <> "")
+                                            Assert.Equal("00000001A001", f.DetailC_keyidTextBox.Text)
+                                            Fire(f.DetailC_typesaleComboBox, "OnLeave")
+                                            f.DetailC_qtyordTextBox.Text = "2.00"
+                                            Fire(f.DetailC_qtyordTextBox, "OnLeave")
+                                            Fire(f.DetailC_comt1TextBox, "OnEnter")
+                                            Assert.Equal("5.00", f.DetailC_subtotalTextBox.Text)
+                                            f.CmdApply.PerformClick()
+                                        End Sub)
+        ' the sale type's price goes through the discount step (OrderUpdates "Discounts")
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Answer("Yes")
+        Assert.Equal("5.00", Kit())
+        Assert.Contains(Harness.Messages, Function(m) m.StartsWith("This action will update all changed records"))
+
+        Dim vl_Kit = Query("SELECT * FROM DetailKit WHERE c_invno = '00000001'")
+        Assert.Equal(1, vl_Kit.Rows.Count)
+        Dim r = vl_Kit.Rows(0)
+        Assert.Equal("00000001A001", Trim(r("c_keyid")))
+        Assert.Equal("MAT100", Trim(r("c_itemno")))
+        Assert.Equal("FRAME1", Trim(r("c_itemkey")))
+        Assert.Equal("001MAT100", Trim(r("c_invtkeyid")))
+        Assert.Equal("C00001", Trim(r("c_custno")))
+        Assert.Equal(2D, CDec(r("c_qtyord")))
+        Assert.Equal(5D, CDec(r("c_subtotal")))
+    End Sub
+
+
+    ''' <summary>Opens SetShipTo as the order screen's ship-to links do; returns slots 10 to 14.</summary>
+    Private Shared Function ShipTo(ByVal mode As Boolean) As String()
+        Dim vl_Result As String() = Nothing
+        Harness.Run(Sub()
+                        Using F_SettingsShipTo As New SetShipTo
+                            F_SettingsShipTo.ReceiveVars("00000001", mode, "S")
+                            F_SettingsShipTo.TopLevel = True
+                            F_SettingsShipTo.ShowDialog()
+                        End Using
+                        vl_Result = {f_ReturnValuesC(10, 1), f_ReturnValuesC(11, 1), f_ReturnValuesC(12, 1), f_ReturnValuesC(13, 1), f_ReturnValuesC(14, 1)}
+                    End Sub)
+        Return vl_Result
+    End Function
+
+    <Fact>
+    Public Sub Job15_AOneOffShipToIsSavedToPoShipToAndRemovedAgain()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Harness.OnForm(Of SetShipTo)(Sub(f)
+                                         Assert.False(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr1TextBox.Text = "ACME GALLERY"
+                                         f.ShipToC_addr2TextBox.Text = "12 SIDE ST"
+                                         Assert.False(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr3TextBox.Text = "AKRON, OH 44301"
+                                         Assert.True(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr4TextBox.Text = "DOCK 2"
+                                         f.ShipToCmdApply.PerformClick()
+                                     End Sub)
+        Assert.Equal({"A", "ACME GALLERY", "12 SIDE ST", "AKRON, OH 44301", "DOCK 2"}, ShipTo(True))
+        Dim vl_Addr = Query("SELECT * FROM poShipTo WHERE c_ponum = '00000001'")
+        Assert.Equal(1, vl_Addr.Rows.Count)
+        Assert.Equal("ACME GALLERY", Trim(vl_Addr.Rows(0)("c_addr1")))
+        Assert.Equal("AKRON, OH 44301", Trim(vl_Addr.Rows(0)("c_addr3")))
+        Assert.Equal("O", Trim(vl_Addr.Rows(0)("c_statcode")))
+        Assert.Equal("S", Trim(vl_Addr.Rows(0)("c_typeorder")))
+
+        ' opened again, the order's address is shown for editing
+        Harness.OnForm(Of SetShipTo)(Sub(f)
+                                         Assert.Equal("ACME GALLERY", f.ShipToC_addr1TextBox.Text)
+                                         f.ShipToC_addr1TextBox.Text = "ACME FRAMES"
+                                         f.ShipToCmdApply.PerformClick()
+                                     End Sub)
+        Assert.Equal("A", ShipTo(True)(0))
+        Assert.Equal("ACME FRAMES", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
+
+        ' the delete link (mode False) marks it deleted without showing it
+        Assert.Equal("D", ShipTo(False)(0))
+        Assert.Equal("D", Trim(Query("SELECT c_statcode FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Job15_AnEmptyNameOffersTBDAndAnEmptyStreetIsRefused()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Harness.OnForm(Of SetShipTo)(Sub(f)
+                                         f.ShipToC_addr1TextBox.Text = "ACME GALLERY"
+                                         Fire(f.ShipToC_addr2TextBox, "OnValidated")
+                                         Assert.False(f.ShipToCmdApply.Enabled)
+                                         f.ShipToC_addr1TextBox.Text = ""
+                                         Fire(f.ShipToC_addr1TextBox, "OnValidated")
+                                         Assert.Equal("TBD...", f.ShipToC_addr1TextBox.Text)
+                                         Assert.True(f.ShipToCmdApply.Enabled)
+                                         f.ShipToCmdApply.PerformClick()
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Assert.Equal({"A", "TBD...", "TBD", "", ""}, ShipTo(True))
+        Assert.Equal("Invalid Entry - You must enter at least one character for Street Address and City/State/Zip fields for a proper Address...", Harness.Messages(0))
+        Assert.Equal("Is this a TBD (To-Be-Determined)?", Harness.Messages(1))
+        Assert.Equal("TBD...", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
+    End Sub
+
+End Class
