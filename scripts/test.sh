@@ -9,7 +9,14 @@ dotnet build tests/EvmeRel.Tests -nologo -v q -clp:NoSummary
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 out=$(mktemp)
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" timeout 3000 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
+# Xvfb picks a free display itself and tells its number (no race with other X servers here).
+dfile=$(mktemp)
+Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$dfile" >/dev/null 2>&1 &
+xvfb=$!
+for _ in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
+export DISPLAY=":$(head -1 "$dfile")"
+timeout 3000 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
+kill "$xvfb" 2>/dev/null; rm -f "$dfile"
 set -e
 line=$(grep -E '^ +EvmeRel\.Tests(\.dll)? +Total: [0-9]+' "$out" | tail -1)
 num() { grep -oE "$1: [0-9]+" <<<"$line" | grep -oE '[0-9]+' || echo 0; }

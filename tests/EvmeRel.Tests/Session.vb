@@ -22,8 +22,15 @@ Public Module Session
             vl_Form.SalesCallTableAdapter.Fill(vl_Form.SystemDataSet.SalesCall)
             vl_Form.WarehouseTableAdapter.Fill(vl_Form.SystemDataSet.Warehouse)
             v_CompNo = vl_Form.SystemDataSet.Warehouse(0).c_selname
+            ' AssignComp's load lists every active warehouse
+            Dim vl_Slot As Integer = 0
+            For i As Integer = 0 To 49 : v_cWarehouseCodes(i) = "" : Next
+            For Each vl_Row As SystemDataSet.WarehouseRow In vl_Form.SystemDataSet.Warehouse.Rows
+                If vl_Row.c_active Then v_cWarehouseCodes(vl_Slot) = vl_Row.c_selname : vl_Slot += 1
+            Next
             vl_Form.SetupSystemVars()
         End Using
+        v_HasLogOn = True
         v_cThreadRunning(1) = False
         v_cThreadRunning(2) = False
         v_cThreadRunning(3) = False
