@@ -23,6 +23,7 @@ Public NotInheritable Class Harness
     Private Shared ReadOnly vp_Closing As New List(Of Form)
     Private Shared vp_Deadline As Date
     Private Shared vp_Failure As String
+    Private Shared ReadOnly vp_Ignored As New List(Of Type)
 
     ''' <summary>Texts of the message boxes shown during the last Run, in order.</summary>
     Public Shared ReadOnly Messages As New List(Of String)
@@ -57,6 +58,14 @@ Public NotInheritable Class Harness
     ''' <summary>The next window is a T that does its work and closes by itself (e.g. MiscUpdates).</summary>
     Public Shared Sub Expect(Of T As Form)()
         OnForm(Of T)(Sub(f) Return)
+    End Sub
+
+    ''' <summary>
+    ''' Windows of type T are left alone during the next Run: for self-closing dialogs (GLUpdates)
+    ''' that close too fast to be answered reliably.
+    ''' </summary>
+    Public Shared Sub Ignore(Of T As Form)()
+        vp_Ignored.Add(GetType(T))
     End Sub
 
     ''' <summary>Clicks the button whose caption (without its '&amp;') is buttonText.</summary>
@@ -117,6 +126,7 @@ Public NotInheritable Class Harness
             vl_Left = vp_Answers.Count
             vp_Answers.Clear()
         End SyncLock
+        vp_Ignored.Clear()
         If Not vl_Back Then
             vp_UiThread = Nothing   ' stuck: the next Run starts a fresh UI thread
             Fail("The UI thread did not come back after " & timeoutSeconds & " s; windows: " & String.Join(", ", Windows))
@@ -178,7 +188,7 @@ Public NotInheritable Class Harness
             SyncLock vp_Answers
                 If vp_Answers.Count > 0 Then vl_Next = vp_Answers.Peek().Key
             End SyncLock
-            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
+            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso Not vp_Ignored.Contains(x.GetType()) AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
             If vl_Top Is Nothing OrElse vp_Seen.Contains(vl_Top) Then Exit Sub
             vp_Seen.Add(vl_Top)
             Dim vl_Text As String = MessageText(vl_Top)

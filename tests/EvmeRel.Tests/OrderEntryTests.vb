@@ -1,0 +1,198 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Order entry (issue 11): orders entered in OrderEntry (home warehouse), OrderEntry3 (all
+''' warehouses) and EditOrders (one order at a time), opened as the Orders menu entries open them.
+''' </summary>
+<Collection("Screens")>
+Public Class OrderEntryTests
+
+    ''' <summary>Every column of the row gets a blank value of its type, so the screens read no nulls.</summary>
+    Private Shared Sub Blank(ByVal r As DataRow)
+        For Each c As DataColumn In r.Table.Columns
+            If c.DataType Is GetType(String) Then r(c) = ""
+            If c.DataType Is GetType(Decimal) Then r(c) = 0D
+            If c.DataType Is GetType(Short) Then r(c) = CShort(0)
+            If c.DataType Is GetType(Integer) Then r(c) = 0
+            If c.DataType Is GetType(Boolean) Then r(c) = False
+            If c.DataType Is GetType(Date) Then r(c) = Date.Today
+        Next
+    End Sub
+
+    ''' <summary>Warehouse 001 closed its last period at the end of last month, so today lies in the current period.</summary>
+    Friend Shared Sub OpenCurrentPeriod()
+        Dim vl_Sys As New SystemDataSet
+        Dim vl_Adapter As New SystemDataSetTableAdapters.WarehouseTableAdapter
+        vl_Adapter.Fill(vl_Sys.Warehouse)
+        Dim vl_Row = vl_Sys.Warehouse.Rows.Cast(Of SystemDataSet.WarehouseRow)().First(Function(r) r.c_sysid = "001")
+        vl_Row.c_lstcldate = Date.Today.AddDays(-Date.Today.Day)
+        vl_Row.c_curtprd = Date.Today.ToString("MM")
+        vl_Adapter.Update(vl_Sys.Warehouse)
+    End Sub
+
+    ''' <summary>The type of sale "Units" the order lines are sold by.</summary>
+    Friend Shared Sub AddTypeSale()
+        Dim vl_Sys As New SystemDataSet
+        vl_Sys.SelOptions.AddSelOptionsRow("000301", "03", "001", "Each", "", "2", True)
+        Dim vl_Adapter As New SystemDataSetTableAdapters.SelOptionsTableAdapter
+        vl_Adapter.Update(vl_Sys.SelOptions)
+    End Sub
+
+    ''' <summary>Customer 000100 with one ship-to 000001 of warehouse 001.</summary>
+    Friend Shared Sub AddCustomer()
+        Dim vl_Cust As New CustomerDataSet
+        Dim b = vl_Cust.Billing.NewBillingRow()
+        Blank(b)
+        b.c_custno = "000100" : b.c_company = "Acme Builders" : b.c_addr1 = "1 Mill Road" : b.c_city = "Springfield"
+        b.c_state = "IL" : b.c_zip = "62701" : b.c_terms = "Net 30" : b.c_active = True
+        vl_Cust.Billing.AddBillingRow(b)
+        Dim s = vl_Cust.ShipTo.NewShipToRow()
+        Blank(s)
+        s.c_custno = "000100" : s.c_shipno = "000101" : s.c_company = "Acme Builders"
+        s.c_addr1 = "1 Mill Road" : s.c_city = "Springfield" : s.c_state = "IL" : s.c_zip = "62701"
+        s.c_misc5 = "001 Main Warehouse" : s.c_active = True
+        vl_Cust.ShipTo.AddShipToRow(s)
+        Dim vl_Bill As New CustomerDataSetTableAdapters.BillingTableAdapter
+        vl_Bill.Update(vl_Cust.Billing)
+        Dim vl_Ship As New CustomerDataSetTableAdapters.ShipToTableAdapter
+        vl_Ship.Update(vl_Cust.ShipTo)
+    End Sub
+
+    ''' <summary>Customer 000200, active, with no ship-to account.</summary>
+    Friend Shared Sub AddCustomerWithoutShipTo()
+        Dim vl_Cust As New CustomerDataSet
+        Dim b = vl_Cust.Billing.NewBillingRow()
+        Blank(b)
+        b.c_custno = "000200" : b.c_company = "Bare Account" : b.c_terms = "Net 30" : b.c_active = True
+        vl_Cust.Billing.AddBillingRow(b)
+        Dim vl_Bill As New CustomerDataSetTableAdapters.BillingTableAdapter
+        vl_Bill.Update(vl_Cust.Billing)
+    End Sub
+
+    ''' <summary>An open work order of the warehouse for customer 000100 with two lines of 2 at 5.00 and 3.00.</summary>
+    Friend Shared Sub AddOrder(ByVal invno As String, ByVal warehouse As String)
+        Dim ds As New OrdersDataSet
+        Dim m = ds.Master.NewMasterRow()
+        Blank(m)
+        m.c_invno = invno : m.c_custno = "000100" : m.c_shipno = "000101" : m.c_company = "Acme Builders"
+        m.c_warehouse = warehouse : m.c_statcode = "O" : m.c_typeorder = "W" : m.c_subtotal = 16D : m.c_totsale = 16D
+        ds.Master.AddMasterRow(m)
+        Dim vl_Line As Integer = 0
+        For Each vl_Item In {"BOARD-A", "BOARD-B"}
+            vl_Line += 1
+            Dim d = ds.Details.NewDetailsRow()
+            Blank(d)
+            d.c_keyid = invno & "000" & vl_Line : d.c_invno = invno : d.c_warehouse = warehouse : d.c_custno = "000100"
+            d.c_shipno = "000101" : d.c_itemno = vl_Item : d.c_statcode = "O" : d.c_typeorder = "W" : d.c_typesale = "Each"
+            d.c_qtyord = 2D : d.c_funitprice = If(vl_Line = 1, 5D, 3D) : d.c_totprice = d.c_funitprice : d.c_subtotal = 2D * d.c_funitprice
+            d.c_totsale = d.c_subtotal : d.c_shipfrom = warehouse
+            Dim vl_Key As String = "000000000000000000000000000000" & warehouse & vl_Item
+            d.c_invtkeyid = Mid(vl_Key, Len(vl_Key) - 29, 30)
+            ds.Details.AddDetailsRow(d)
+        Next
+        Dim vl_Master As New OrdersDataSetTableAdapters.MasterTableAdapter
+        vl_Master.Update(ds.Master)
+        Dim vl_Details As New OrdersDataSetTableAdapters.DetailsTableAdapter
+        vl_Details.Update(ds.Details)
+    End Sub
+
+    ''' <summary>An active stock item of the warehouse, sold by the each at price1.</summary>
+    Friend Shared Sub AddItem(ByVal warehouse As String, ByVal itemno As String, ByVal descrip As String, ByVal price As Decimal, ByVal onhand As Decimal)
+        Dim ds As New InventoryDataSet
+        Dim r = ds.Inventory.NewInventoryRow()
+        Blank(r)
+        Dim vl_Key As String = "000000000000000000000000000000" & warehouse & itemno
+        r.c_keyid = Mid(vl_Key, Len(vl_Key) - 29, 30)
+        r.c_warehouse = warehouse : r.c_itemno = itemno : r.c_descrip = descrip : r.c_vpartno = itemno
+        r.c_class = "Stock" : r.c_type = "Lumber" : r.c_location = "A1" : r.c_uom = "Each"
+        r.c_price1 = price : r.c_onhand = onhand : r.c_active = True
+        ds.Inventory.AddInventoryRow(r)
+        Dim vl_Adapter As New InventoryDataSetTableAdapters.InventoryTableAdapter
+        vl_Adapter.Update(ds.Inventory)
+    End Sub
+
+    Friend Shared Function Scalar(ByVal sql As String) As Object
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Return New SqlCommand(sql, vl_Con).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Opens OrderEntry as Orders > Order Entry (Home-Warehouse) does and waits for its data.</summary>
+    Private Shared Function OpenOrderEntry() As OrderEntry
+        v_OpenFormsL(2) = True
+        Dim xForm As New OrderEntry
+        xForm.TopLevel = True
+        xForm.Show()
+        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.CmdAddNewRec.Enabled, 30)
+        Return xForm
+    End Function
+
+    ''' <summary>Opens OrderEntry3 as Orders > Order Entry (Multi-Warehouse) does and waits for its data.</summary>
+    Private Shared Function OpenOrderEntry3() As OrderEntry3
+        v_OpenFormsL(2) = True
+        Dim xForm As New OrderEntry3
+        xForm.TopLevel = True
+        xForm.Show()
+        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.CmdAddNewRec.Enabled, 30)
+        Return xForm
+    End Function
+
+    ''' <summary>A fresh database in the current period with the type of sale, a customer and two items of warehouse 001.</summary>
+    Private Shared Sub Prepare()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        TestDatabase.Fresh()
+        OpenCurrentPeriod()
+        Session.LogOn()
+        AddTypeSale()
+        AddCustomer()
+        AddCustomerWithoutShipTo()
+        AddItem("001", "BOARD-A", "Oak board", 5D, 100D)
+        AddItem("001", "BOARD-B", "Pine board", 3D, 100D)
+    End Sub
+
+    <Fact>
+    Public Sub OrderEntry_NewOrderWithoutTypeOfOrder_IsRefused()
+        Prepare()
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        Dim frm = OpenOrderEntry()
+                        frm.CmdAddNewRec.PerformClick()
+                        frm.m_BillFilterCustNo.Text = "000100"
+                        frm.CmdSetShipTo.PerformClick()
+                        frm.CmdCancelEdit.PerformClick()
+                    End Sub, 60)
+        Assert.Equal({"You must select a Type Order when creating a new order..."}, Harness.Messages.ToArray())
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Master")))
+    End Sub
+
+    ''' <summary>
+    ''' The home-warehouse screen lists the open orders of the warehouse logged into, the multi-warehouse
+    ''' screen those of every warehouse, each with its lines.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry_ListsOpenOrdersOfItsWarehouse_OrderEntry3_OfAllWarehouses()
+        Prepare()
+        AddOrder("10000001", "001")
+        AddOrder("10000002", "002")
+        Dim vl_Orders As String = "", vl_Lines As Integer = 0
+        Harness.Run(Sub()
+                        Dim frm = OpenOrderEntry()
+                        vl_Orders = String.Join(",", frm.OrdersDataSet.Master.Select("", "c_invno").Select(Function(r) CStr(r("c_invno")).Trim()))
+                        vl_Lines = frm.OrdersDataSet.Details.Rows.Count
+                    End Sub, 60)
+        Assert.Equal("10000001", vl_Orders)
+        Assert.Equal(2, vl_Lines)
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Dim frm = OpenOrderEntry3()
+                        vl_Orders = String.Join(",", frm.OrdersDataSet.Master.Select("", "c_invno").Select(Function(r) CStr(r("c_invno")).Trim()))
+                        vl_Lines = frm.OrdersDataSet.Details.Rows.Count
+                    End Sub, 60)
+        Assert.Equal("10000001,10000002", vl_Orders)
+        Assert.Equal(4, vl_Lines)
+    End Sub
+
+End Class
