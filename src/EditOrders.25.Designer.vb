@@ -1271,7 +1271,7 @@ Partial Class EditOrders
         Me.BaseBindingNavigator.MovePreviousItem = Me.CmdMovePrvRec
         Me.BaseBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
         Me.BaseBindingNavigator.Name = "BaseBindingNavigator"
-        Me.BaseBindingNavigator.Size = New System.Drawing.Size(1200, 25)
+        Me.BaseBindingNavigator.Size = New System.Drawing.Size(1000, 25)
         Me.BaseBindingNavigator.TabIndex = 0
         Me.BaseBindingNavigator.Text = "BindingNavigator1"
         '
@@ -1333,6 +1333,13 @@ Partial Class EditOrders
         'ToolStripSeparator1
         '
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "c_keyid"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Key"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.Width = 80
         '
         'DataGridViewTextBoxColumn8
         '
@@ -1456,13 +1463,6 @@ Partial Class EditOrders
         Me.DataGridViewTextBoxColumn17.HeaderText = "Unit Price"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         Me.DataGridViewTextBoxColumn17.Width = 80
-        '
-        'DataGridViewTextBoxColumn1
-        '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "c_keyid"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "Key"
-        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
-        Me.DataGridViewTextBoxColumn1.Width = 80
         '
         'c_typesale
         '
@@ -1819,7 +1819,7 @@ Partial Class EditOrders
         '
         'CmdAdd3
         '
-        Me.CmdAdd3.Location = New System.Drawing.Point(702, 6)
+        Me.CmdAdd3.Location = New System.Drawing.Point(6, 32)
         Me.CmdAdd3.Name = "CmdAdd3"
         Me.CmdAdd3.Size = New System.Drawing.Size(224, 22)
         Me.CmdAdd3.TabIndex = 12
@@ -1828,7 +1828,7 @@ Partial Class EditOrders
         '
         'CmdAdd2
         '
-        Me.CmdAdd2.Location = New System.Drawing.Point(6, 32)
+        Me.CmdAdd2.Location = New System.Drawing.Point(238, 32)
         Me.CmdAdd2.Name = "CmdAdd2"
         Me.CmdAdd2.Size = New System.Drawing.Size(224, 22)
         Me.CmdAdd2.TabIndex = 13
@@ -1837,7 +1837,7 @@ Partial Class EditOrders
         '
         'CmdAdd1
         '
-        Me.CmdAdd1.Location = New System.Drawing.Point(238, 32)
+        Me.CmdAdd1.Location = New System.Drawing.Point(470, 32)
         Me.CmdAdd1.Name = "CmdAdd1"
         Me.CmdAdd1.Size = New System.Drawing.Size(224, 22)
         Me.CmdAdd1.TabIndex = 14
@@ -1846,7 +1846,7 @@ Partial Class EditOrders
         '
         'CmdSubstract4
         '
-        Me.CmdSubstract4.Location = New System.Drawing.Point(470, 32)
+        Me.CmdSubstract4.Location = New System.Drawing.Point(6, 58)
         Me.CmdSubstract4.Name = "CmdSubstract4"
         Me.CmdSubstract4.Size = New System.Drawing.Size(224, 22)
         Me.CmdSubstract4.TabIndex = 15
@@ -1855,7 +1855,7 @@ Partial Class EditOrders
         '
         'CmdSubstract3
         '
-        Me.CmdSubstract3.Location = New System.Drawing.Point(702, 32)
+        Me.CmdSubstract3.Location = New System.Drawing.Point(238, 58)
         Me.CmdSubstract3.Name = "CmdSubstract3"
         Me.CmdSubstract3.Size = New System.Drawing.Size(224, 22)
         Me.CmdSubstract3.TabIndex = 16
@@ -1864,7 +1864,7 @@ Partial Class EditOrders
         '
         'CmdSubstract2
         '
-        Me.CmdSubstract2.Location = New System.Drawing.Point(6, 58)
+        Me.CmdSubstract2.Location = New System.Drawing.Point(470, 58)
         Me.CmdSubstract2.Name = "CmdSubstract2"
         Me.CmdSubstract2.Size = New System.Drawing.Size(224, 22)
         Me.CmdSubstract2.TabIndex = 17
@@ -1873,7 +1873,7 @@ Partial Class EditOrders
         '
         'CmdSubstract1
         '
-        Me.CmdSubstract1.Location = New System.Drawing.Point(238, 58)
+        Me.CmdSubstract1.Location = New System.Drawing.Point(6, 84)
         Me.CmdSubstract1.Name = "CmdSubstract1"
         Me.CmdSubstract1.Size = New System.Drawing.Size(224, 22)
         Me.CmdSubstract1.TabIndex = 18
@@ -1883,14 +1883,14 @@ Partial Class EditOrders
         'm_DefUPS4Label
         '
         m_DefUPS4Label.AutoSize = True
-        m_DefUPS4Label.Location = New System.Drawing.Point(470, 61)
+        m_DefUPS4Label.Location = New System.Drawing.Point(238, 87)
         m_DefUPS4Label.Name = "m_DefUPS4Label"
         m_DefUPS4Label.Size = New System.Drawing.Size(88, 13)
         m_DefUPS4Label.Text = "Def UPS4"
         '
         'm_DefUPS4
         '
-        Me.m_DefUPS4.Location = New System.Drawing.Point(562, 58)
+        Me.m_DefUPS4.Location = New System.Drawing.Point(330, 84)
         Me.m_DefUPS4.Name = "m_DefUPS4"
         Me.m_DefUPS4.Size = New System.Drawing.Size(132, 20)
         Me.m_DefUPS4.TabIndex = 19
@@ -1898,14 +1898,14 @@ Partial Class EditOrders
         'm_DefUPS3Label
         '
         m_DefUPS3Label.AutoSize = True
-        m_DefUPS3Label.Location = New System.Drawing.Point(702, 61)
+        m_DefUPS3Label.Location = New System.Drawing.Point(470, 87)
         m_DefUPS3Label.Name = "m_DefUPS3Label"
         m_DefUPS3Label.Size = New System.Drawing.Size(88, 13)
         m_DefUPS3Label.Text = "Def UPS3"
         '
         'm_DefUPS3
         '
-        Me.m_DefUPS3.Location = New System.Drawing.Point(794, 58)
+        Me.m_DefUPS3.Location = New System.Drawing.Point(562, 84)
         Me.m_DefUPS3.Name = "m_DefUPS3"
         Me.m_DefUPS3.Size = New System.Drawing.Size(132, 20)
         Me.m_DefUPS3.TabIndex = 20
@@ -1913,14 +1913,14 @@ Partial Class EditOrders
         'm_DefUPS2Label
         '
         m_DefUPS2Label.AutoSize = True
-        m_DefUPS2Label.Location = New System.Drawing.Point(6, 87)
+        m_DefUPS2Label.Location = New System.Drawing.Point(6, 113)
         m_DefUPS2Label.Name = "m_DefUPS2Label"
         m_DefUPS2Label.Size = New System.Drawing.Size(88, 13)
         m_DefUPS2Label.Text = "Def UPS2"
         '
         'm_DefUPS2
         '
-        Me.m_DefUPS2.Location = New System.Drawing.Point(98, 84)
+        Me.m_DefUPS2.Location = New System.Drawing.Point(98, 110)
         Me.m_DefUPS2.Name = "m_DefUPS2"
         Me.m_DefUPS2.Size = New System.Drawing.Size(132, 20)
         Me.m_DefUPS2.TabIndex = 21
@@ -1928,21 +1928,21 @@ Partial Class EditOrders
         'm_DefUPS1Label
         '
         m_DefUPS1Label.AutoSize = True
-        m_DefUPS1Label.Location = New System.Drawing.Point(238, 87)
+        m_DefUPS1Label.Location = New System.Drawing.Point(238, 113)
         m_DefUPS1Label.Name = "m_DefUPS1Label"
         m_DefUPS1Label.Size = New System.Drawing.Size(88, 13)
         m_DefUPS1Label.Text = "Def UPS1"
         '
         'm_DefUPS1
         '
-        Me.m_DefUPS1.Location = New System.Drawing.Point(330, 84)
+        Me.m_DefUPS1.Location = New System.Drawing.Point(330, 110)
         Me.m_DefUPS1.Name = "m_DefUPS1"
         Me.m_DefUPS1.Size = New System.Drawing.Size(132, 20)
         Me.m_DefUPS1.TabIndex = 22
         '
         'Label76
         '
-        Me.Label76.Location = New System.Drawing.Point(470, 84)
+        Me.Label76.Location = New System.Drawing.Point(470, 110)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(224, 22)
         Me.Label76.TabIndex = 23
@@ -1951,21 +1951,21 @@ Partial Class EditOrders
         'm_TotalShipAmtLabel
         '
         m_TotalShipAmtLabel.AutoSize = True
-        m_TotalShipAmtLabel.Location = New System.Drawing.Point(702, 87)
+        m_TotalShipAmtLabel.Location = New System.Drawing.Point(6, 139)
         m_TotalShipAmtLabel.Name = "m_TotalShipAmtLabel"
         m_TotalShipAmtLabel.Size = New System.Drawing.Size(88, 13)
         m_TotalShipAmtLabel.Text = "Total Ship Amt"
         '
         'm_TotalShipAmt
         '
-        Me.m_TotalShipAmt.Location = New System.Drawing.Point(794, 84)
+        Me.m_TotalShipAmt.Location = New System.Drawing.Point(98, 136)
         Me.m_TotalShipAmt.Name = "m_TotalShipAmt"
         Me.m_TotalShipAmt.Size = New System.Drawing.Size(132, 20)
         Me.m_TotalShipAmt.TabIndex = 24
         '
         'm_UPS4Header
         '
-        Me.m_UPS4Header.Location = New System.Drawing.Point(6, 110)
+        Me.m_UPS4Header.Location = New System.Drawing.Point(238, 136)
         Me.m_UPS4Header.Name = "m_UPS4Header"
         Me.m_UPS4Header.Size = New System.Drawing.Size(224, 22)
         Me.m_UPS4Header.TabIndex = 25
@@ -1973,7 +1973,7 @@ Partial Class EditOrders
         '
         'm_UPS3Header
         '
-        Me.m_UPS3Header.Location = New System.Drawing.Point(238, 110)
+        Me.m_UPS3Header.Location = New System.Drawing.Point(470, 136)
         Me.m_UPS3Header.Name = "m_UPS3Header"
         Me.m_UPS3Header.Size = New System.Drawing.Size(224, 22)
         Me.m_UPS3Header.TabIndex = 26
@@ -1981,7 +1981,7 @@ Partial Class EditOrders
         '
         'm_UPS2Header
         '
-        Me.m_UPS2Header.Location = New System.Drawing.Point(470, 110)
+        Me.m_UPS2Header.Location = New System.Drawing.Point(6, 162)
         Me.m_UPS2Header.Name = "m_UPS2Header"
         Me.m_UPS2Header.Size = New System.Drawing.Size(224, 22)
         Me.m_UPS2Header.TabIndex = 27
@@ -1989,7 +1989,7 @@ Partial Class EditOrders
         '
         'm_UPS1Header
         '
-        Me.m_UPS1Header.Location = New System.Drawing.Point(702, 110)
+        Me.m_UPS1Header.Location = New System.Drawing.Point(238, 162)
         Me.m_UPS1Header.Name = "m_UPS1Header"
         Me.m_UPS1Header.Size = New System.Drawing.Size(224, 22)
         Me.m_UPS1Header.TabIndex = 28
@@ -1998,7 +1998,7 @@ Partial Class EditOrders
         'C_ups1TextBoxLabel
         '
         C_ups1TextBoxLabel.AutoSize = True
-        C_ups1TextBoxLabel.Location = New System.Drawing.Point(6, 139)
+        C_ups1TextBoxLabel.Location = New System.Drawing.Point(470, 165)
         C_ups1TextBoxLabel.Name = "C_ups1TextBoxLabel"
         C_ups1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_ups1TextBoxLabel.Text = "Ups1"
@@ -2006,7 +2006,7 @@ Partial Class EditOrders
         'C_ups1TextBox
         '
         Me.C_ups1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ups1TextBox.Location = New System.Drawing.Point(98, 136)
+        Me.C_ups1TextBox.Location = New System.Drawing.Point(562, 162)
         Me.C_ups1TextBox.Name = "C_ups1TextBox"
         Me.C_ups1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_ups1TextBox.TabIndex = 29
@@ -2014,7 +2014,7 @@ Partial Class EditOrders
         'C_ups3TextBoxLabel
         '
         C_ups3TextBoxLabel.AutoSize = True
-        C_ups3TextBoxLabel.Location = New System.Drawing.Point(238, 139)
+        C_ups3TextBoxLabel.Location = New System.Drawing.Point(6, 191)
         C_ups3TextBoxLabel.Name = "C_ups3TextBoxLabel"
         C_ups3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_ups3TextBoxLabel.Text = "Ups3"
@@ -2022,7 +2022,7 @@ Partial Class EditOrders
         'C_ups3TextBox
         '
         Me.C_ups3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ups3TextBox.Location = New System.Drawing.Point(330, 136)
+        Me.C_ups3TextBox.Location = New System.Drawing.Point(98, 188)
         Me.C_ups3TextBox.Name = "C_ups3TextBox"
         Me.C_ups3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_ups3TextBox.TabIndex = 30
@@ -2030,7 +2030,7 @@ Partial Class EditOrders
         'C_ups2TextBoxLabel
         '
         C_ups2TextBoxLabel.AutoSize = True
-        C_ups2TextBoxLabel.Location = New System.Drawing.Point(470, 139)
+        C_ups2TextBoxLabel.Location = New System.Drawing.Point(238, 191)
         C_ups2TextBoxLabel.Name = "C_ups2TextBoxLabel"
         C_ups2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_ups2TextBoxLabel.Text = "Ups2"
@@ -2038,7 +2038,7 @@ Partial Class EditOrders
         'C_ups2TextBox
         '
         Me.C_ups2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ups2TextBox.Location = New System.Drawing.Point(562, 136)
+        Me.C_ups2TextBox.Location = New System.Drawing.Point(330, 188)
         Me.C_ups2TextBox.Name = "C_ups2TextBox"
         Me.C_ups2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_ups2TextBox.TabIndex = 31
@@ -2046,7 +2046,7 @@ Partial Class EditOrders
         'C_ups5TextBoxLabel
         '
         C_ups5TextBoxLabel.AutoSize = True
-        C_ups5TextBoxLabel.Location = New System.Drawing.Point(702, 139)
+        C_ups5TextBoxLabel.Location = New System.Drawing.Point(470, 191)
         C_ups5TextBoxLabel.Name = "C_ups5TextBoxLabel"
         C_ups5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_ups5TextBoxLabel.Text = "Ups5"
@@ -2054,7 +2054,7 @@ Partial Class EditOrders
         'C_ups5TextBox
         '
         Me.C_ups5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ups5TextBox.Location = New System.Drawing.Point(794, 136)
+        Me.C_ups5TextBox.Location = New System.Drawing.Point(562, 188)
         Me.C_ups5TextBox.Name = "C_ups5TextBox"
         Me.C_ups5TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_ups5TextBox.TabIndex = 32
@@ -2062,7 +2062,7 @@ Partial Class EditOrders
         'C_ups4TextBoxLabel
         '
         C_ups4TextBoxLabel.AutoSize = True
-        C_ups4TextBoxLabel.Location = New System.Drawing.Point(6, 165)
+        C_ups4TextBoxLabel.Location = New System.Drawing.Point(6, 217)
         C_ups4TextBoxLabel.Name = "C_ups4TextBoxLabel"
         C_ups4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_ups4TextBoxLabel.Text = "Ups4"
@@ -2070,14 +2070,14 @@ Partial Class EditOrders
         'C_ups4TextBox
         '
         Me.C_ups4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ups4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ups4TextBox.Location = New System.Drawing.Point(98, 162)
+        Me.C_ups4TextBox.Location = New System.Drawing.Point(98, 214)
         Me.C_ups4TextBox.Name = "C_ups4TextBox"
         Me.C_ups4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_ups4TextBox.TabIndex = 33
         '
         'm_ShippingPanelApply
         '
-        Me.m_ShippingPanelApply.Location = New System.Drawing.Point(238, 162)
+        Me.m_ShippingPanelApply.Location = New System.Drawing.Point(238, 214)
         Me.m_ShippingPanelApply.Name = "m_ShippingPanelApply"
         Me.m_ShippingPanelApply.Size = New System.Drawing.Size(224, 22)
         Me.m_ShippingPanelApply.TabIndex = 34
@@ -2089,7 +2089,7 @@ Partial Class EditOrders
         Me.SubInvtListDataGridView.DataSource = Me.SubInvtListBindingSource
         Me.SubInvtListDataGridView.Location = New System.Drawing.Point(6, 6)
         Me.SubInvtListDataGridView.Name = "SubInvtListDataGridView"
-        Me.SubInvtListDataGridView.Size = New System.Drawing.Size(1110, 110)
+        Me.SubInvtListDataGridView.Size = New System.Drawing.Size(930, 110)
         Me.SubInvtListDataGridView.TabIndex = 35
         '
         'InventoryDataGridView
@@ -2097,7 +2097,7 @@ Partial Class EditOrders
         Me.InventoryDataGridView.DataSource = Me.InventoryBindingSource
         Me.InventoryDataGridView.Location = New System.Drawing.Point(6, 122)
         Me.InventoryDataGridView.Name = "InventoryDataGridView"
-        Me.InventoryDataGridView.Size = New System.Drawing.Size(1110, 170)
+        Me.InventoryDataGridView.Size = New System.Drawing.Size(930, 170)
         Me.InventoryDataGridView.TabIndex = 36
         '
         'Label9
@@ -3307,7 +3307,7 @@ Partial Class EditOrders
         'ShipToC_shipnoTextBoxLabel
         '
         ShipToC_shipnoTextBoxLabel.AutoSize = True
-        ShipToC_shipnoTextBoxLabel.Location = New System.Drawing.Point(702, 9)
+        ShipToC_shipnoTextBoxLabel.Location = New System.Drawing.Point(6, 35)
         ShipToC_shipnoTextBoxLabel.Name = "ShipToC_shipnoTextBoxLabel"
         ShipToC_shipnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_shipnoTextBoxLabel.Text = "Ship Ship No"
@@ -3315,7 +3315,7 @@ Partial Class EditOrders
         'ShipToC_shipnoTextBox
         '
         Me.ShipToC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_shipnoTextBox.Location = New System.Drawing.Point(794, 6)
+        Me.ShipToC_shipnoTextBox.Location = New System.Drawing.Point(98, 32)
         Me.ShipToC_shipnoTextBox.Name = "ShipToC_shipnoTextBox"
         Me.ShipToC_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_shipnoTextBox.TabIndex = 119
@@ -3323,7 +3323,7 @@ Partial Class EditOrders
         'ShipToC_mdvendorTextBoxLabel
         '
         ShipToC_mdvendorTextBoxLabel.AutoSize = True
-        ShipToC_mdvendorTextBoxLabel.Location = New System.Drawing.Point(6, 35)
+        ShipToC_mdvendorTextBoxLabel.Location = New System.Drawing.Point(238, 35)
         ShipToC_mdvendorTextBoxLabel.Name = "ShipToC_mdvendorTextBoxLabel"
         ShipToC_mdvendorTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_mdvendorTextBoxLabel.Text = "Ship Mdvendor"
@@ -3331,7 +3331,7 @@ Partial Class EditOrders
         'ShipToC_mdvendorTextBox
         '
         Me.ShipToC_mdvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mdvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_mdvendorTextBox.Location = New System.Drawing.Point(98, 32)
+        Me.ShipToC_mdvendorTextBox.Location = New System.Drawing.Point(330, 32)
         Me.ShipToC_mdvendorTextBox.Name = "ShipToC_mdvendorTextBox"
         Me.ShipToC_mdvendorTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_mdvendorTextBox.TabIndex = 120
@@ -3339,7 +3339,7 @@ Partial Class EditOrders
         'ShipToC_glvendorTextBoxLabel
         '
         ShipToC_glvendorTextBoxLabel.AutoSize = True
-        ShipToC_glvendorTextBoxLabel.Location = New System.Drawing.Point(238, 35)
+        ShipToC_glvendorTextBoxLabel.Location = New System.Drawing.Point(470, 35)
         ShipToC_glvendorTextBoxLabel.Name = "ShipToC_glvendorTextBoxLabel"
         ShipToC_glvendorTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_glvendorTextBoxLabel.Text = "Ship Glvendor"
@@ -3347,7 +3347,7 @@ Partial Class EditOrders
         'ShipToC_glvendorTextBox
         '
         Me.ShipToC_glvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_glvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_glvendorTextBox.Location = New System.Drawing.Point(330, 32)
+        Me.ShipToC_glvendorTextBox.Location = New System.Drawing.Point(562, 32)
         Me.ShipToC_glvendorTextBox.Name = "ShipToC_glvendorTextBox"
         Me.ShipToC_glvendorTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_glvendorTextBox.TabIndex = 121
@@ -3355,7 +3355,7 @@ Partial Class EditOrders
         'ShipToC_mbvendorTextBoxLabel
         '
         ShipToC_mbvendorTextBoxLabel.AutoSize = True
-        ShipToC_mbvendorTextBoxLabel.Location = New System.Drawing.Point(470, 35)
+        ShipToC_mbvendorTextBoxLabel.Location = New System.Drawing.Point(6, 61)
         ShipToC_mbvendorTextBoxLabel.Name = "ShipToC_mbvendorTextBoxLabel"
         ShipToC_mbvendorTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_mbvendorTextBoxLabel.Text = "Ship Mbvendor"
@@ -3363,7 +3363,7 @@ Partial Class EditOrders
         'ShipToC_mbvendorTextBox
         '
         Me.ShipToC_mbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_mbvendorTextBox.Location = New System.Drawing.Point(562, 32)
+        Me.ShipToC_mbvendorTextBox.Location = New System.Drawing.Point(98, 58)
         Me.ShipToC_mbvendorTextBox.Name = "ShipToC_mbvendorTextBox"
         Me.ShipToC_mbvendorTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_mbvendorTextBox.TabIndex = 122
@@ -3371,7 +3371,7 @@ Partial Class EditOrders
         'ShipToC_fbvendorTextBoxLabel
         '
         ShipToC_fbvendorTextBoxLabel.AutoSize = True
-        ShipToC_fbvendorTextBoxLabel.Location = New System.Drawing.Point(702, 35)
+        ShipToC_fbvendorTextBoxLabel.Location = New System.Drawing.Point(238, 61)
         ShipToC_fbvendorTextBoxLabel.Name = "ShipToC_fbvendorTextBoxLabel"
         ShipToC_fbvendorTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_fbvendorTextBoxLabel.Text = "Ship Fbvendor"
@@ -3379,14 +3379,14 @@ Partial Class EditOrders
         'ShipToC_fbvendorTextBox
         '
         Me.ShipToC_fbvendorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_fbvendor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_fbvendorTextBox.Location = New System.Drawing.Point(794, 32)
+        Me.ShipToC_fbvendorTextBox.Location = New System.Drawing.Point(330, 58)
         Me.ShipToC_fbvendorTextBox.Name = "ShipToC_fbvendorTextBox"
         Me.ShipToC_fbvendorTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_fbvendorTextBox.TabIndex = 123
         '
         'm_ShipToDone
         '
-        Me.m_ShipToDone.Location = New System.Drawing.Point(6, 58)
+        Me.m_ShipToDone.Location = New System.Drawing.Point(470, 58)
         Me.m_ShipToDone.Name = "m_ShipToDone"
         Me.m_ShipToDone.Size = New System.Drawing.Size(224, 22)
         Me.m_ShipToDone.TabIndex = 124
@@ -3396,7 +3396,7 @@ Partial Class EditOrders
         'ShipToC_mobilephoneTextBoxLabel
         '
         ShipToC_mobilephoneTextBoxLabel.AutoSize = True
-        ShipToC_mobilephoneTextBoxLabel.Location = New System.Drawing.Point(238, 61)
+        ShipToC_mobilephoneTextBoxLabel.Location = New System.Drawing.Point(6, 87)
         ShipToC_mobilephoneTextBoxLabel.Name = "ShipToC_mobilephoneTextBoxLabel"
         ShipToC_mobilephoneTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_mobilephoneTextBoxLabel.Text = "Ship Mobilephone"
@@ -3404,7 +3404,7 @@ Partial Class EditOrders
         'ShipToC_mobilephoneTextBox
         '
         Me.ShipToC_mobilephoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mobilephone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_mobilephoneTextBox.Location = New System.Drawing.Point(330, 58)
+        Me.ShipToC_mobilephoneTextBox.Location = New System.Drawing.Point(98, 84)
         Me.ShipToC_mobilephoneTextBox.Name = "ShipToC_mobilephoneTextBox"
         Me.ShipToC_mobilephoneTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_mobilephoneTextBox.TabIndex = 125
@@ -3412,7 +3412,7 @@ Partial Class EditOrders
         'ShipToC_locfaxphoneTextBoxLabel
         '
         ShipToC_locfaxphoneTextBoxLabel.AutoSize = True
-        ShipToC_locfaxphoneTextBoxLabel.Location = New System.Drawing.Point(470, 61)
+        ShipToC_locfaxphoneTextBoxLabel.Location = New System.Drawing.Point(238, 87)
         ShipToC_locfaxphoneTextBoxLabel.Name = "ShipToC_locfaxphoneTextBoxLabel"
         ShipToC_locfaxphoneTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_locfaxphoneTextBoxLabel.Text = "Ship Locfaxphone"
@@ -3420,7 +3420,7 @@ Partial Class EditOrders
         'ShipToC_locfaxphoneTextBox
         '
         Me.ShipToC_locfaxphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locfaxphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_locfaxphoneTextBox.Location = New System.Drawing.Point(562, 58)
+        Me.ShipToC_locfaxphoneTextBox.Location = New System.Drawing.Point(330, 84)
         Me.ShipToC_locfaxphoneTextBox.Name = "ShipToC_locfaxphoneTextBox"
         Me.ShipToC_locfaxphoneTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_locfaxphoneTextBox.TabIndex = 126
@@ -3428,7 +3428,7 @@ Partial Class EditOrders
         'ShipToC_tolphoneTextBoxLabel
         '
         ShipToC_tolphoneTextBoxLabel.AutoSize = True
-        ShipToC_tolphoneTextBoxLabel.Location = New System.Drawing.Point(702, 61)
+        ShipToC_tolphoneTextBoxLabel.Location = New System.Drawing.Point(470, 87)
         ShipToC_tolphoneTextBoxLabel.Name = "ShipToC_tolphoneTextBoxLabel"
         ShipToC_tolphoneTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_tolphoneTextBoxLabel.Text = "Ship Tolphone"
@@ -3436,7 +3436,7 @@ Partial Class EditOrders
         'ShipToC_tolphoneTextBox
         '
         Me.ShipToC_tolphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_tolphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_tolphoneTextBox.Location = New System.Drawing.Point(794, 58)
+        Me.ShipToC_tolphoneTextBox.Location = New System.Drawing.Point(562, 84)
         Me.ShipToC_tolphoneTextBox.Name = "ShipToC_tolphoneTextBox"
         Me.ShipToC_tolphoneTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_tolphoneTextBox.TabIndex = 127
@@ -3444,7 +3444,7 @@ Partial Class EditOrders
         'ShipToC_locphoneTextBoxLabel
         '
         ShipToC_locphoneTextBoxLabel.AutoSize = True
-        ShipToC_locphoneTextBoxLabel.Location = New System.Drawing.Point(6, 87)
+        ShipToC_locphoneTextBoxLabel.Location = New System.Drawing.Point(6, 113)
         ShipToC_locphoneTextBoxLabel.Name = "ShipToC_locphoneTextBoxLabel"
         ShipToC_locphoneTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_locphoneTextBoxLabel.Text = "Ship Phone"
@@ -3452,7 +3452,7 @@ Partial Class EditOrders
         'ShipToC_locphoneTextBox
         '
         Me.ShipToC_locphoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_locphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_locphoneTextBox.Location = New System.Drawing.Point(98, 84)
+        Me.ShipToC_locphoneTextBox.Location = New System.Drawing.Point(98, 110)
         Me.ShipToC_locphoneTextBox.Name = "ShipToC_locphoneTextBox"
         Me.ShipToC_locphoneTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_locphoneTextBox.TabIndex = 128
@@ -3460,7 +3460,7 @@ Partial Class EditOrders
         'ShipToC_zipTextBoxLabel
         '
         ShipToC_zipTextBoxLabel.AutoSize = True
-        ShipToC_zipTextBoxLabel.Location = New System.Drawing.Point(238, 87)
+        ShipToC_zipTextBoxLabel.Location = New System.Drawing.Point(238, 113)
         ShipToC_zipTextBoxLabel.Name = "ShipToC_zipTextBoxLabel"
         ShipToC_zipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_zipTextBoxLabel.Text = "Ship Zip"
@@ -3468,7 +3468,7 @@ Partial Class EditOrders
         'ShipToC_zipTextBox
         '
         Me.ShipToC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_zip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_zipTextBox.Location = New System.Drawing.Point(330, 84)
+        Me.ShipToC_zipTextBox.Location = New System.Drawing.Point(330, 110)
         Me.ShipToC_zipTextBox.Name = "ShipToC_zipTextBox"
         Me.ShipToC_zipTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_zipTextBox.TabIndex = 129
@@ -3476,7 +3476,7 @@ Partial Class EditOrders
         'ShipToC_stateTextBoxLabel
         '
         ShipToC_stateTextBoxLabel.AutoSize = True
-        ShipToC_stateTextBoxLabel.Location = New System.Drawing.Point(470, 87)
+        ShipToC_stateTextBoxLabel.Location = New System.Drawing.Point(470, 113)
         ShipToC_stateTextBoxLabel.Name = "ShipToC_stateTextBoxLabel"
         ShipToC_stateTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_stateTextBoxLabel.Text = "Ship State"
@@ -3484,7 +3484,7 @@ Partial Class EditOrders
         'ShipToC_stateTextBox
         '
         Me.ShipToC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_state", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_stateTextBox.Location = New System.Drawing.Point(562, 84)
+        Me.ShipToC_stateTextBox.Location = New System.Drawing.Point(562, 110)
         Me.ShipToC_stateTextBox.Name = "ShipToC_stateTextBox"
         Me.ShipToC_stateTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_stateTextBox.TabIndex = 130
@@ -3492,7 +3492,7 @@ Partial Class EditOrders
         'ShipToC_cityTextBoxLabel
         '
         ShipToC_cityTextBoxLabel.AutoSize = True
-        ShipToC_cityTextBoxLabel.Location = New System.Drawing.Point(702, 87)
+        ShipToC_cityTextBoxLabel.Location = New System.Drawing.Point(6, 139)
         ShipToC_cityTextBoxLabel.Name = "ShipToC_cityTextBoxLabel"
         ShipToC_cityTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_cityTextBoxLabel.Text = "Ship City"
@@ -3500,7 +3500,7 @@ Partial Class EditOrders
         'ShipToC_cityTextBox
         '
         Me.ShipToC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_city", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_cityTextBox.Location = New System.Drawing.Point(794, 84)
+        Me.ShipToC_cityTextBox.Location = New System.Drawing.Point(98, 136)
         Me.ShipToC_cityTextBox.Name = "ShipToC_cityTextBox"
         Me.ShipToC_cityTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_cityTextBox.TabIndex = 131
@@ -3508,7 +3508,7 @@ Partial Class EditOrders
         'ShipToC_addr4TextBoxLabel
         '
         ShipToC_addr4TextBoxLabel.AutoSize = True
-        ShipToC_addr4TextBoxLabel.Location = New System.Drawing.Point(6, 113)
+        ShipToC_addr4TextBoxLabel.Location = New System.Drawing.Point(238, 139)
         ShipToC_addr4TextBoxLabel.Name = "ShipToC_addr4TextBoxLabel"
         ShipToC_addr4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_addr4TextBoxLabel.Text = "Ship Address 4"
@@ -3516,7 +3516,7 @@ Partial Class EditOrders
         'ShipToC_addr4TextBox
         '
         Me.ShipToC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_addr4TextBox.Location = New System.Drawing.Point(98, 110)
+        Me.ShipToC_addr4TextBox.Location = New System.Drawing.Point(330, 136)
         Me.ShipToC_addr4TextBox.Name = "ShipToC_addr4TextBox"
         Me.ShipToC_addr4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_addr4TextBox.TabIndex = 132
@@ -3524,7 +3524,7 @@ Partial Class EditOrders
         'ShipToC_addr3TextBoxLabel
         '
         ShipToC_addr3TextBoxLabel.AutoSize = True
-        ShipToC_addr3TextBoxLabel.Location = New System.Drawing.Point(238, 113)
+        ShipToC_addr3TextBoxLabel.Location = New System.Drawing.Point(470, 139)
         ShipToC_addr3TextBoxLabel.Name = "ShipToC_addr3TextBoxLabel"
         ShipToC_addr3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_addr3TextBoxLabel.Text = "Ship Address 3"
@@ -3532,7 +3532,7 @@ Partial Class EditOrders
         'ShipToC_addr3TextBox
         '
         Me.ShipToC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_addr3TextBox.Location = New System.Drawing.Point(330, 110)
+        Me.ShipToC_addr3TextBox.Location = New System.Drawing.Point(562, 136)
         Me.ShipToC_addr3TextBox.Name = "ShipToC_addr3TextBox"
         Me.ShipToC_addr3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_addr3TextBox.TabIndex = 133
@@ -3540,7 +3540,7 @@ Partial Class EditOrders
         'ShipToC_addr2TextBoxLabel
         '
         ShipToC_addr2TextBoxLabel.AutoSize = True
-        ShipToC_addr2TextBoxLabel.Location = New System.Drawing.Point(470, 113)
+        ShipToC_addr2TextBoxLabel.Location = New System.Drawing.Point(6, 165)
         ShipToC_addr2TextBoxLabel.Name = "ShipToC_addr2TextBoxLabel"
         ShipToC_addr2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_addr2TextBoxLabel.Text = "Ship Address 2"
@@ -3548,7 +3548,7 @@ Partial Class EditOrders
         'ShipToC_addr2TextBox
         '
         Me.ShipToC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_addr2TextBox.Location = New System.Drawing.Point(562, 110)
+        Me.ShipToC_addr2TextBox.Location = New System.Drawing.Point(98, 162)
         Me.ShipToC_addr2TextBox.Name = "ShipToC_addr2TextBox"
         Me.ShipToC_addr2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_addr2TextBox.TabIndex = 134
@@ -3556,7 +3556,7 @@ Partial Class EditOrders
         'ShipToC_addr1TextBoxLabel
         '
         ShipToC_addr1TextBoxLabel.AutoSize = True
-        ShipToC_addr1TextBoxLabel.Location = New System.Drawing.Point(702, 113)
+        ShipToC_addr1TextBoxLabel.Location = New System.Drawing.Point(238, 165)
         ShipToC_addr1TextBoxLabel.Name = "ShipToC_addr1TextBoxLabel"
         ShipToC_addr1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_addr1TextBoxLabel.Text = "Ship Address 1"
@@ -3564,7 +3564,7 @@ Partial Class EditOrders
         'ShipToC_addr1TextBox
         '
         Me.ShipToC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_addr1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_addr1TextBox.Location = New System.Drawing.Point(794, 110)
+        Me.ShipToC_addr1TextBox.Location = New System.Drawing.Point(330, 162)
         Me.ShipToC_addr1TextBox.Name = "ShipToC_addr1TextBox"
         Me.ShipToC_addr1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_addr1TextBox.TabIndex = 135
@@ -3572,7 +3572,7 @@ Partial Class EditOrders
         'ShipToC_companyTextBoxLabel
         '
         ShipToC_companyTextBoxLabel.AutoSize = True
-        ShipToC_companyTextBoxLabel.Location = New System.Drawing.Point(6, 139)
+        ShipToC_companyTextBoxLabel.Location = New System.Drawing.Point(470, 165)
         ShipToC_companyTextBoxLabel.Name = "ShipToC_companyTextBoxLabel"
         ShipToC_companyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_companyTextBoxLabel.Text = "Ship Company"
@@ -3580,7 +3580,7 @@ Partial Class EditOrders
         'ShipToC_companyTextBox
         '
         Me.ShipToC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_companyTextBox.Location = New System.Drawing.Point(98, 136)
+        Me.ShipToC_companyTextBox.Location = New System.Drawing.Point(562, 162)
         Me.ShipToC_companyTextBox.Name = "ShipToC_companyTextBox"
         Me.ShipToC_companyTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_companyTextBox.TabIndex = 136
@@ -3588,7 +3588,7 @@ Partial Class EditOrders
         'ShipToC_shipviaTextBoxLabel
         '
         ShipToC_shipviaTextBoxLabel.AutoSize = True
-        ShipToC_shipviaTextBoxLabel.Location = New System.Drawing.Point(238, 139)
+        ShipToC_shipviaTextBoxLabel.Location = New System.Drawing.Point(6, 191)
         ShipToC_shipviaTextBoxLabel.Name = "ShipToC_shipviaTextBoxLabel"
         ShipToC_shipviaTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_shipviaTextBoxLabel.Text = "Ship Ship Via"
@@ -3596,7 +3596,7 @@ Partial Class EditOrders
         'ShipToC_shipviaTextBox
         '
         Me.ShipToC_shipviaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_shipviaTextBox.Location = New System.Drawing.Point(330, 136)
+        Me.ShipToC_shipviaTextBox.Location = New System.Drawing.Point(98, 188)
         Me.ShipToC_shipviaTextBox.Name = "ShipToC_shipviaTextBox"
         Me.ShipToC_shipviaTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_shipviaTextBox.TabIndex = 137
@@ -3604,7 +3604,7 @@ Partial Class EditOrders
         'ShipToC_taxcodeTextBoxLabel
         '
         ShipToC_taxcodeTextBoxLabel.AutoSize = True
-        ShipToC_taxcodeTextBoxLabel.Location = New System.Drawing.Point(470, 139)
+        ShipToC_taxcodeTextBoxLabel.Location = New System.Drawing.Point(238, 191)
         ShipToC_taxcodeTextBoxLabel.Name = "ShipToC_taxcodeTextBoxLabel"
         ShipToC_taxcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_taxcodeTextBoxLabel.Text = "Ship Tax Code"
@@ -3612,7 +3612,7 @@ Partial Class EditOrders
         'ShipToC_taxcodeTextBox
         '
         Me.ShipToC_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_taxcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_taxcodeTextBox.Location = New System.Drawing.Point(562, 136)
+        Me.ShipToC_taxcodeTextBox.Location = New System.Drawing.Point(330, 188)
         Me.ShipToC_taxcodeTextBox.Name = "ShipToC_taxcodeTextBox"
         Me.ShipToC_taxcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_taxcodeTextBox.TabIndex = 138
@@ -3620,7 +3620,7 @@ Partial Class EditOrders
         'ShipToC_terrcodeTextBoxLabel
         '
         ShipToC_terrcodeTextBoxLabel.AutoSize = True
-        ShipToC_terrcodeTextBoxLabel.Location = New System.Drawing.Point(702, 139)
+        ShipToC_terrcodeTextBoxLabel.Location = New System.Drawing.Point(470, 191)
         ShipToC_terrcodeTextBoxLabel.Name = "ShipToC_terrcodeTextBoxLabel"
         ShipToC_terrcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_terrcodeTextBoxLabel.Text = "Ship Territory"
@@ -3628,7 +3628,7 @@ Partial Class EditOrders
         'ShipToC_terrcodeTextBox
         '
         Me.ShipToC_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_terrcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_terrcodeTextBox.Location = New System.Drawing.Point(794, 136)
+        Me.ShipToC_terrcodeTextBox.Location = New System.Drawing.Point(562, 188)
         Me.ShipToC_terrcodeTextBox.Name = "ShipToC_terrcodeTextBox"
         Me.ShipToC_terrcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_terrcodeTextBox.TabIndex = 139
@@ -3636,7 +3636,7 @@ Partial Class EditOrders
         'ShipToC_route4TextBoxLabel
         '
         ShipToC_route4TextBoxLabel.AutoSize = True
-        ShipToC_route4TextBoxLabel.Location = New System.Drawing.Point(6, 165)
+        ShipToC_route4TextBoxLabel.Location = New System.Drawing.Point(6, 217)
         ShipToC_route4TextBoxLabel.Name = "ShipToC_route4TextBoxLabel"
         ShipToC_route4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_route4TextBoxLabel.Text = "Ship Route4"
@@ -3644,7 +3644,7 @@ Partial Class EditOrders
         'ShipToC_route4TextBox
         '
         Me.ShipToC_route4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_route4TextBox.Location = New System.Drawing.Point(98, 162)
+        Me.ShipToC_route4TextBox.Location = New System.Drawing.Point(98, 214)
         Me.ShipToC_route4TextBox.Name = "ShipToC_route4TextBox"
         Me.ShipToC_route4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_route4TextBox.TabIndex = 140
@@ -3652,7 +3652,7 @@ Partial Class EditOrders
         'ShipToC_route3TextBoxLabel
         '
         ShipToC_route3TextBoxLabel.AutoSize = True
-        ShipToC_route3TextBoxLabel.Location = New System.Drawing.Point(238, 165)
+        ShipToC_route3TextBoxLabel.Location = New System.Drawing.Point(238, 217)
         ShipToC_route3TextBoxLabel.Name = "ShipToC_route3TextBoxLabel"
         ShipToC_route3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_route3TextBoxLabel.Text = "Ship Route3"
@@ -3660,7 +3660,7 @@ Partial Class EditOrders
         'ShipToC_route3TextBox
         '
         Me.ShipToC_route3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_route3TextBox.Location = New System.Drawing.Point(330, 162)
+        Me.ShipToC_route3TextBox.Location = New System.Drawing.Point(330, 214)
         Me.ShipToC_route3TextBox.Name = "ShipToC_route3TextBox"
         Me.ShipToC_route3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_route3TextBox.TabIndex = 141
@@ -3668,7 +3668,7 @@ Partial Class EditOrders
         'ShipToC_route2TextBoxLabel
         '
         ShipToC_route2TextBoxLabel.AutoSize = True
-        ShipToC_route2TextBoxLabel.Location = New System.Drawing.Point(470, 165)
+        ShipToC_route2TextBoxLabel.Location = New System.Drawing.Point(470, 217)
         ShipToC_route2TextBoxLabel.Name = "ShipToC_route2TextBoxLabel"
         ShipToC_route2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_route2TextBoxLabel.Text = "Ship Route2"
@@ -3676,7 +3676,7 @@ Partial Class EditOrders
         'ShipToC_route2TextBox
         '
         Me.ShipToC_route2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_route2TextBox.Location = New System.Drawing.Point(562, 162)
+        Me.ShipToC_route2TextBox.Location = New System.Drawing.Point(562, 214)
         Me.ShipToC_route2TextBox.Name = "ShipToC_route2TextBox"
         Me.ShipToC_route2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_route2TextBox.TabIndex = 142
@@ -3684,7 +3684,7 @@ Partial Class EditOrders
         'ShipToC_route1TextBoxLabel
         '
         ShipToC_route1TextBoxLabel.AutoSize = True
-        ShipToC_route1TextBoxLabel.Location = New System.Drawing.Point(702, 165)
+        ShipToC_route1TextBoxLabel.Location = New System.Drawing.Point(6, 243)
         ShipToC_route1TextBoxLabel.Name = "ShipToC_route1TextBoxLabel"
         ShipToC_route1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_route1TextBoxLabel.Text = "Ship Route1"
@@ -3692,7 +3692,7 @@ Partial Class EditOrders
         'ShipToC_route1TextBox
         '
         Me.ShipToC_route1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_route1TextBox.Location = New System.Drawing.Point(794, 162)
+        Me.ShipToC_route1TextBox.Location = New System.Drawing.Point(98, 240)
         Me.ShipToC_route1TextBox.Name = "ShipToC_route1TextBox"
         Me.ShipToC_route1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_route1TextBox.TabIndex = 143
@@ -3700,7 +3700,7 @@ Partial Class EditOrders
         'ShipToC_route5TextBoxLabel
         '
         ShipToC_route5TextBoxLabel.AutoSize = True
-        ShipToC_route5TextBoxLabel.Location = New System.Drawing.Point(6, 191)
+        ShipToC_route5TextBoxLabel.Location = New System.Drawing.Point(238, 243)
         ShipToC_route5TextBoxLabel.Name = "ShipToC_route5TextBoxLabel"
         ShipToC_route5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_route5TextBoxLabel.Text = "Ship Route5"
@@ -3708,7 +3708,7 @@ Partial Class EditOrders
         'ShipToC_route5TextBox
         '
         Me.ShipToC_route5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_route5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_route5TextBox.Location = New System.Drawing.Point(98, 188)
+        Me.ShipToC_route5TextBox.Location = New System.Drawing.Point(330, 240)
         Me.ShipToC_route5TextBox.Name = "ShipToC_route5TextBox"
         Me.ShipToC_route5TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_route5TextBox.TabIndex = 144
@@ -3716,7 +3716,7 @@ Partial Class EditOrders
         'ShipToC_mapcodeTextBoxLabel
         '
         ShipToC_mapcodeTextBoxLabel.AutoSize = True
-        ShipToC_mapcodeTextBoxLabel.Location = New System.Drawing.Point(238, 191)
+        ShipToC_mapcodeTextBoxLabel.Location = New System.Drawing.Point(470, 243)
         ShipToC_mapcodeTextBoxLabel.Name = "ShipToC_mapcodeTextBoxLabel"
         ShipToC_mapcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_mapcodeTextBoxLabel.Text = "Ship Map"
@@ -3724,7 +3724,7 @@ Partial Class EditOrders
         'ShipToC_mapcodeTextBox
         '
         Me.ShipToC_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_mapcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_mapcodeTextBox.Location = New System.Drawing.Point(330, 188)
+        Me.ShipToC_mapcodeTextBox.Location = New System.Drawing.Point(562, 240)
         Me.ShipToC_mapcodeTextBox.Name = "ShipToC_mapcodeTextBox"
         Me.ShipToC_mapcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_mapcodeTextBox.TabIndex = 145
@@ -3732,7 +3732,7 @@ Partial Class EditOrders
         'ShipToC_hotnotesTextBoxLabel
         '
         ShipToC_hotnotesTextBoxLabel.AutoSize = True
-        ShipToC_hotnotesTextBoxLabel.Location = New System.Drawing.Point(470, 191)
+        ShipToC_hotnotesTextBoxLabel.Location = New System.Drawing.Point(6, 269)
         ShipToC_hotnotesTextBoxLabel.Name = "ShipToC_hotnotesTextBoxLabel"
         ShipToC_hotnotesTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_hotnotesTextBoxLabel.Text = "Ship Hotnotes"
@@ -3740,7 +3740,7 @@ Partial Class EditOrders
         'ShipToC_hotnotesTextBox
         '
         Me.ShipToC_hotnotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_hotnotes", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_hotnotesTextBox.Location = New System.Drawing.Point(562, 188)
+        Me.ShipToC_hotnotesTextBox.Location = New System.Drawing.Point(98, 266)
         Me.ShipToC_hotnotesTextBox.Name = "ShipToC_hotnotesTextBox"
         Me.ShipToC_hotnotesTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_hotnotesTextBox.TabIndex = 146
@@ -3748,7 +3748,7 @@ Partial Class EditOrders
         'ShipToC_comt3TextBoxLabel
         '
         ShipToC_comt3TextBoxLabel.AutoSize = True
-        ShipToC_comt3TextBoxLabel.Location = New System.Drawing.Point(702, 191)
+        ShipToC_comt3TextBoxLabel.Location = New System.Drawing.Point(238, 269)
         ShipToC_comt3TextBoxLabel.Name = "ShipToC_comt3TextBoxLabel"
         ShipToC_comt3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_comt3TextBoxLabel.Text = "Ship Comment 3"
@@ -3756,7 +3756,7 @@ Partial Class EditOrders
         'ShipToC_comt3TextBox
         '
         Me.ShipToC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_comt3TextBox.Location = New System.Drawing.Point(794, 188)
+        Me.ShipToC_comt3TextBox.Location = New System.Drawing.Point(330, 266)
         Me.ShipToC_comt3TextBox.Name = "ShipToC_comt3TextBox"
         Me.ShipToC_comt3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_comt3TextBox.TabIndex = 147
@@ -3764,7 +3764,7 @@ Partial Class EditOrders
         'ShipToC_comt2TextBoxLabel
         '
         ShipToC_comt2TextBoxLabel.AutoSize = True
-        ShipToC_comt2TextBoxLabel.Location = New System.Drawing.Point(6, 217)
+        ShipToC_comt2TextBoxLabel.Location = New System.Drawing.Point(470, 269)
         ShipToC_comt2TextBoxLabel.Name = "ShipToC_comt2TextBoxLabel"
         ShipToC_comt2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_comt2TextBoxLabel.Text = "Ship Comment 2"
@@ -3772,7 +3772,7 @@ Partial Class EditOrders
         'ShipToC_comt2TextBox
         '
         Me.ShipToC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_comt2TextBox.Location = New System.Drawing.Point(98, 214)
+        Me.ShipToC_comt2TextBox.Location = New System.Drawing.Point(562, 266)
         Me.ShipToC_comt2TextBox.Name = "ShipToC_comt2TextBox"
         Me.ShipToC_comt2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_comt2TextBox.TabIndex = 148
@@ -3780,7 +3780,7 @@ Partial Class EditOrders
         'ShipToC_comt1TextBoxLabel
         '
         ShipToC_comt1TextBoxLabel.AutoSize = True
-        ShipToC_comt1TextBoxLabel.Location = New System.Drawing.Point(238, 217)
+        ShipToC_comt1TextBoxLabel.Location = New System.Drawing.Point(6, 295)
         ShipToC_comt1TextBoxLabel.Name = "ShipToC_comt1TextBoxLabel"
         ShipToC_comt1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_comt1TextBoxLabel.Text = "Ship Comment 1"
@@ -3788,7 +3788,7 @@ Partial Class EditOrders
         'ShipToC_comt1TextBox
         '
         Me.ShipToC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_comt1TextBox.Location = New System.Drawing.Point(330, 214)
+        Me.ShipToC_comt1TextBox.Location = New System.Drawing.Point(98, 292)
         Me.ShipToC_comt1TextBox.Name = "ShipToC_comt1TextBox"
         Me.ShipToC_comt1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_comt1TextBox.TabIndex = 149
@@ -3796,7 +3796,7 @@ Partial Class EditOrders
         'ShipToC_contactTextBoxLabel
         '
         ShipToC_contactTextBoxLabel.AutoSize = True
-        ShipToC_contactTextBoxLabel.Location = New System.Drawing.Point(470, 217)
+        ShipToC_contactTextBoxLabel.Location = New System.Drawing.Point(238, 295)
         ShipToC_contactTextBoxLabel.Name = "ShipToC_contactTextBoxLabel"
         ShipToC_contactTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipToC_contactTextBoxLabel.Text = "Ship Contact"
@@ -3804,7 +3804,7 @@ Partial Class EditOrders
         'ShipToC_contactTextBox
         '
         Me.ShipToC_contactTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ShipToBindingSource, "c_contact", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.ShipToC_contactTextBox.Location = New System.Drawing.Point(562, 214)
+        Me.ShipToC_contactTextBox.Location = New System.Drawing.Point(330, 292)
         Me.ShipToC_contactTextBox.Name = "ShipToC_contactTextBox"
         Me.ShipToC_contactTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipToC_contactTextBox.TabIndex = 150
@@ -3812,14 +3812,14 @@ Partial Class EditOrders
         'm_ShipToAddr1Label
         '
         m_ShipToAddr1Label.AutoSize = True
-        m_ShipToAddr1Label.Location = New System.Drawing.Point(702, 217)
+        m_ShipToAddr1Label.Location = New System.Drawing.Point(470, 295)
         m_ShipToAddr1Label.Name = "m_ShipToAddr1Label"
         m_ShipToAddr1Label.Size = New System.Drawing.Size(88, 13)
         m_ShipToAddr1Label.Text = "Ship To Addr1"
         '
         'm_ShipToAddr1
         '
-        Me.m_ShipToAddr1.Location = New System.Drawing.Point(794, 214)
+        Me.m_ShipToAddr1.Location = New System.Drawing.Point(562, 292)
         Me.m_ShipToAddr1.Name = "m_ShipToAddr1"
         Me.m_ShipToAddr1.Size = New System.Drawing.Size(132, 20)
         Me.m_ShipToAddr1.TabIndex = 151
@@ -3827,14 +3827,14 @@ Partial Class EditOrders
         'm_ShipToAddr4Label
         '
         m_ShipToAddr4Label.AutoSize = True
-        m_ShipToAddr4Label.Location = New System.Drawing.Point(6, 243)
+        m_ShipToAddr4Label.Location = New System.Drawing.Point(6, 321)
         m_ShipToAddr4Label.Name = "m_ShipToAddr4Label"
         m_ShipToAddr4Label.Size = New System.Drawing.Size(88, 13)
         m_ShipToAddr4Label.Text = "Ship To Addr4"
         '
         'm_ShipToAddr4
         '
-        Me.m_ShipToAddr4.Location = New System.Drawing.Point(98, 240)
+        Me.m_ShipToAddr4.Location = New System.Drawing.Point(98, 318)
         Me.m_ShipToAddr4.Name = "m_ShipToAddr4"
         Me.m_ShipToAddr4.Size = New System.Drawing.Size(132, 20)
         Me.m_ShipToAddr4.TabIndex = 152
@@ -3842,14 +3842,14 @@ Partial Class EditOrders
         'm_ShipToAddr3Label
         '
         m_ShipToAddr3Label.AutoSize = True
-        m_ShipToAddr3Label.Location = New System.Drawing.Point(238, 243)
+        m_ShipToAddr3Label.Location = New System.Drawing.Point(238, 321)
         m_ShipToAddr3Label.Name = "m_ShipToAddr3Label"
         m_ShipToAddr3Label.Size = New System.Drawing.Size(88, 13)
         m_ShipToAddr3Label.Text = "Ship To Addr3"
         '
         'm_ShipToAddr3
         '
-        Me.m_ShipToAddr3.Location = New System.Drawing.Point(330, 240)
+        Me.m_ShipToAddr3.Location = New System.Drawing.Point(330, 318)
         Me.m_ShipToAddr3.Name = "m_ShipToAddr3"
         Me.m_ShipToAddr3.Size = New System.Drawing.Size(132, 20)
         Me.m_ShipToAddr3.TabIndex = 153
@@ -3857,14 +3857,14 @@ Partial Class EditOrders
         'm_ShipToAddr2Label
         '
         m_ShipToAddr2Label.AutoSize = True
-        m_ShipToAddr2Label.Location = New System.Drawing.Point(470, 243)
+        m_ShipToAddr2Label.Location = New System.Drawing.Point(470, 321)
         m_ShipToAddr2Label.Name = "m_ShipToAddr2Label"
         m_ShipToAddr2Label.Size = New System.Drawing.Size(88, 13)
         m_ShipToAddr2Label.Text = "Ship To Addr2"
         '
         'm_ShipToAddr2
         '
-        Me.m_ShipToAddr2.Location = New System.Drawing.Point(562, 240)
+        Me.m_ShipToAddr2.Location = New System.Drawing.Point(562, 318)
         Me.m_ShipToAddr2.Name = "m_ShipToAddr2"
         Me.m_ShipToAddr2.Size = New System.Drawing.Size(132, 20)
         Me.m_ShipToAddr2.TabIndex = 154
@@ -3874,7 +3874,7 @@ Partial Class EditOrders
         Me.DetailsDataGridView.DataSource = Me.DetailsBindingSource
         Me.DetailsDataGridView.Location = New System.Drawing.Point(6, 6)
         Me.DetailsDataGridView.Name = "DetailsDataGridView"
-        Me.DetailsDataGridView.Size = New System.Drawing.Size(1170, 200)
+        Me.DetailsDataGridView.Size = New System.Drawing.Size(970, 200)
         Me.DetailsDataGridView.TabIndex = 155
         '
         'CmdCancelEdit
@@ -3923,7 +3923,7 @@ Partial Class EditOrders
         'C_dteconfirmDispyTextBoxLabel
         '
         C_dteconfirmDispyTextBoxLabel.AutoSize = True
-        C_dteconfirmDispyTextBoxLabel.Location = New System.Drawing.Point(934, 215)
+        C_dteconfirmDispyTextBoxLabel.Location = New System.Drawing.Point(6, 241)
         C_dteconfirmDispyTextBoxLabel.Name = "C_dteconfirmDispyTextBoxLabel"
         C_dteconfirmDispyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_dteconfirmDispyTextBoxLabel.Text = "Confirmed"
@@ -3932,7 +3932,7 @@ Partial Class EditOrders
         '
         Me.C_dteconfirmDispyTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_dteconfirmDispyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
-        Me.C_dteconfirmDispyTextBox.Location = New System.Drawing.Point(1026, 212)
+        Me.C_dteconfirmDispyTextBox.Location = New System.Drawing.Point(98, 238)
         Me.C_dteconfirmDispyTextBox.Name = "C_dteconfirmDispyTextBox"
         Me.C_dteconfirmDispyTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_dteconfirmDispyTextBox.TabIndex = 160
@@ -3940,7 +3940,7 @@ Partial Class EditOrders
         'C_dteupdatedTextBoxLabel
         '
         C_dteupdatedTextBoxLabel.AutoSize = True
-        C_dteupdatedTextBoxLabel.Location = New System.Drawing.Point(6, 241)
+        C_dteupdatedTextBoxLabel.Location = New System.Drawing.Point(238, 241)
         C_dteupdatedTextBoxLabel.Name = "C_dteupdatedTextBoxLabel"
         C_dteupdatedTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_dteupdatedTextBoxLabel.Text = "Updated"
@@ -3949,7 +3949,7 @@ Partial Class EditOrders
         '
         Me.C_dteupdatedTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_dteupdatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteupdated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
-        Me.C_dteupdatedTextBox.Location = New System.Drawing.Point(98, 238)
+        Me.C_dteupdatedTextBox.Location = New System.Drawing.Point(330, 238)
         Me.C_dteupdatedTextBox.Name = "C_dteupdatedTextBox"
         Me.C_dteupdatedTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_dteupdatedTextBox.TabIndex = 161
@@ -3957,7 +3957,7 @@ Partial Class EditOrders
         'C_shipnoTextBoxLabel
         '
         C_shipnoTextBoxLabel.AutoSize = True
-        C_shipnoTextBoxLabel.Location = New System.Drawing.Point(238, 241)
+        C_shipnoTextBoxLabel.Location = New System.Drawing.Point(470, 241)
         C_shipnoTextBoxLabel.Name = "C_shipnoTextBoxLabel"
         C_shipnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_shipnoTextBoxLabel.Text = "Ship No"
@@ -3965,7 +3965,7 @@ Partial Class EditOrders
         'C_shipnoTextBox
         '
         Me.C_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_shipnoTextBox.Location = New System.Drawing.Point(330, 238)
+        Me.C_shipnoTextBox.Location = New System.Drawing.Point(562, 238)
         Me.C_shipnoTextBox.Name = "C_shipnoTextBox"
         Me.C_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_shipnoTextBox.TabIndex = 162
@@ -3973,7 +3973,7 @@ Partial Class EditOrders
         'C_custnoTextBoxLabel
         '
         C_custnoTextBoxLabel.AutoSize = True
-        C_custnoTextBoxLabel.Location = New System.Drawing.Point(470, 241)
+        C_custnoTextBoxLabel.Location = New System.Drawing.Point(702, 241)
         C_custnoTextBoxLabel.Name = "C_custnoTextBoxLabel"
         C_custnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_custnoTextBoxLabel.Text = "Cust No"
@@ -3982,7 +3982,7 @@ Partial Class EditOrders
         '
         Me.C_custnoTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.C_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_custnoTextBox.Location = New System.Drawing.Point(562, 238)
+        Me.C_custnoTextBox.Location = New System.Drawing.Point(794, 238)
         Me.C_custnoTextBox.Name = "C_custnoTextBox"
         Me.C_custnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_custnoTextBox.TabIndex = 163
@@ -3990,7 +3990,7 @@ Partial Class EditOrders
         'C_addressTextBoxLabel
         '
         C_addressTextBoxLabel.AutoSize = True
-        C_addressTextBoxLabel.Location = New System.Drawing.Point(702, 241)
+        C_addressTextBoxLabel.Location = New System.Drawing.Point(6, 267)
         C_addressTextBoxLabel.Name = "C_addressTextBoxLabel"
         C_addressTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_addressTextBoxLabel.Text = "Address"
@@ -3998,7 +3998,7 @@ Partial Class EditOrders
         'C_addressTextBox
         '
         Me.C_addressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_address", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_addressTextBox.Location = New System.Drawing.Point(794, 238)
+        Me.C_addressTextBox.Location = New System.Drawing.Point(98, 264)
         Me.C_addressTextBox.Name = "C_addressTextBox"
         Me.C_addressTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_addressTextBox.TabIndex = 164
@@ -4006,7 +4006,7 @@ Partial Class EditOrders
         'C_companyTextBoxLabel
         '
         C_companyTextBoxLabel.AutoSize = True
-        C_companyTextBoxLabel.Location = New System.Drawing.Point(934, 241)
+        C_companyTextBoxLabel.Location = New System.Drawing.Point(238, 267)
         C_companyTextBoxLabel.Name = "C_companyTextBoxLabel"
         C_companyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_companyTextBoxLabel.Text = "Company"
@@ -4014,7 +4014,7 @@ Partial Class EditOrders
         'C_companyTextBox
         '
         Me.C_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_companyTextBox.Location = New System.Drawing.Point(1026, 238)
+        Me.C_companyTextBox.Location = New System.Drawing.Point(330, 264)
         Me.C_companyTextBox.Name = "C_companyTextBox"
         Me.C_companyTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_companyTextBox.TabIndex = 165
@@ -4022,7 +4022,7 @@ Partial Class EditOrders
         'C_invnoTextBoxLabel
         '
         C_invnoTextBoxLabel.AutoSize = True
-        C_invnoTextBoxLabel.Location = New System.Drawing.Point(6, 267)
+        C_invnoTextBoxLabel.Location = New System.Drawing.Point(470, 267)
         C_invnoTextBoxLabel.Name = "C_invnoTextBoxLabel"
         C_invnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_invnoTextBoxLabel.Text = "Order No"
@@ -4030,7 +4030,7 @@ Partial Class EditOrders
         'C_invnoTextBox
         '
         Me.C_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_invnoTextBox.Location = New System.Drawing.Point(98, 264)
+        Me.C_invnoTextBox.Location = New System.Drawing.Point(562, 264)
         Me.C_invnoTextBox.Name = "C_invnoTextBox"
         Me.C_invnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_invnoTextBox.TabIndex = 166
@@ -4038,7 +4038,7 @@ Partial Class EditOrders
         'C_dteaddedTextBoxLabel
         '
         C_dteaddedTextBoxLabel.AutoSize = True
-        C_dteaddedTextBoxLabel.Location = New System.Drawing.Point(238, 267)
+        C_dteaddedTextBoxLabel.Location = New System.Drawing.Point(702, 267)
         C_dteaddedTextBoxLabel.Name = "C_dteaddedTextBoxLabel"
         C_dteaddedTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_dteaddedTextBoxLabel.Text = "Added"
@@ -4047,7 +4047,7 @@ Partial Class EditOrders
         '
         Me.C_dteaddedTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_dteaddedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteadded", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "MM/dd/yyyy hh:mm tt"))
-        Me.C_dteaddedTextBox.Location = New System.Drawing.Point(330, 264)
+        Me.C_dteaddedTextBox.Location = New System.Drawing.Point(794, 264)
         Me.C_dteaddedTextBox.Name = "C_dteaddedTextBox"
         Me.C_dteaddedTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_dteaddedTextBox.TabIndex = 167
@@ -4055,7 +4055,7 @@ Partial Class EditOrders
         'C_totbalpluscolTextBoxLabel
         '
         C_totbalpluscolTextBoxLabel.AutoSize = True
-        C_totbalpluscolTextBoxLabel.Location = New System.Drawing.Point(470, 267)
+        C_totbalpluscolTextBoxLabel.Location = New System.Drawing.Point(6, 293)
         C_totbalpluscolTextBoxLabel.Name = "C_totbalpluscolTextBoxLabel"
         C_totbalpluscolTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_totbalpluscolTextBoxLabel.Text = "Bal + Collect"
@@ -4064,7 +4064,7 @@ Partial Class EditOrders
         '
         Me.C_totbalpluscolTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_totbalpluscolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totbalpluscol", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_totbalpluscolTextBox.Location = New System.Drawing.Point(562, 264)
+        Me.C_totbalpluscolTextBox.Location = New System.Drawing.Point(98, 290)
         Me.C_totbalpluscolTextBox.Name = "C_totbalpluscolTextBox"
         Me.C_totbalpluscolTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_totbalpluscolTextBox.TabIndex = 168
@@ -4072,7 +4072,7 @@ Partial Class EditOrders
         'C_ibalTextBoxLabel
         '
         C_ibalTextBoxLabel.AutoSize = True
-        C_ibalTextBoxLabel.Location = New System.Drawing.Point(702, 267)
+        C_ibalTextBoxLabel.Location = New System.Drawing.Point(238, 293)
         C_ibalTextBoxLabel.Name = "C_ibalTextBoxLabel"
         C_ibalTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_ibalTextBoxLabel.Text = "Balance"
@@ -4080,7 +4080,7 @@ Partial Class EditOrders
         'C_ibalTextBox
         '
         Me.C_ibalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ibal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_ibalTextBox.Location = New System.Drawing.Point(794, 264)
+        Me.C_ibalTextBox.Location = New System.Drawing.Point(330, 290)
         Me.C_ibalTextBox.Name = "C_ibalTextBox"
         Me.C_ibalTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_ibalTextBox.TabIndex = 169
@@ -4088,7 +4088,7 @@ Partial Class EditOrders
         'C_cashdiscCheckBox
         '
         Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_cashdiscCheckBox.Location = New System.Drawing.Point(934, 264)
+        Me.C_cashdiscCheckBox.Location = New System.Drawing.Point(470, 290)
         Me.C_cashdiscCheckBox.Name = "C_cashdiscCheckBox"
         Me.C_cashdiscCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_cashdiscCheckBox.TabIndex = 170
@@ -4098,7 +4098,7 @@ Partial Class EditOrders
         'C_discbalTextBoxLabel
         '
         C_discbalTextBoxLabel.AutoSize = True
-        C_discbalTextBoxLabel.Location = New System.Drawing.Point(6, 293)
+        C_discbalTextBoxLabel.Location = New System.Drawing.Point(702, 293)
         C_discbalTextBoxLabel.Name = "C_discbalTextBoxLabel"
         C_discbalTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_discbalTextBoxLabel.Text = "Disc Bal"
@@ -4107,7 +4107,7 @@ Partial Class EditOrders
         '
         Me.C_discbalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_discbalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discbal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_discbalTextBox.Location = New System.Drawing.Point(98, 290)
+        Me.C_discbalTextBox.Location = New System.Drawing.Point(794, 290)
         Me.C_discbalTextBox.Name = "C_discbalTextBox"
         Me.C_discbalTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_discbalTextBox.TabIndex = 171
@@ -4115,7 +4115,7 @@ Partial Class EditOrders
         'C_discamtTextBoxLabel
         '
         C_discamtTextBoxLabel.AutoSize = True
-        C_discamtTextBoxLabel.Location = New System.Drawing.Point(238, 293)
+        C_discamtTextBoxLabel.Location = New System.Drawing.Point(6, 319)
         C_discamtTextBoxLabel.Name = "C_discamtTextBoxLabel"
         C_discamtTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_discamtTextBoxLabel.Text = "Discount"
@@ -4124,7 +4124,7 @@ Partial Class EditOrders
         '
         Me.C_discamtTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_discamtTextBox.Location = New System.Drawing.Point(330, 290)
+        Me.C_discamtTextBox.Location = New System.Drawing.Point(98, 316)
         Me.C_discamtTextBox.Name = "C_discamtTextBox"
         Me.C_discamtTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_discamtTextBox.TabIndex = 172
@@ -4132,7 +4132,7 @@ Partial Class EditOrders
         'C_colamtTextBoxLabel
         '
         C_colamtTextBoxLabel.AutoSize = True
-        C_colamtTextBoxLabel.Location = New System.Drawing.Point(470, 293)
+        C_colamtTextBoxLabel.Location = New System.Drawing.Point(238, 319)
         C_colamtTextBoxLabel.Name = "C_colamtTextBoxLabel"
         C_colamtTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_colamtTextBoxLabel.Text = "Collect"
@@ -4141,7 +4141,7 @@ Partial Class EditOrders
         '
         Me.C_colamtTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_colamtTextBox.Location = New System.Drawing.Point(562, 290)
+        Me.C_colamtTextBox.Location = New System.Drawing.Point(330, 316)
         Me.C_colamtTextBox.Name = "C_colamtTextBox"
         Me.C_colamtTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_colamtTextBox.TabIndex = 173
@@ -4149,7 +4149,7 @@ Partial Class EditOrders
         'C_totsaleTextBoxLabel
         '
         C_totsaleTextBoxLabel.AutoSize = True
-        C_totsaleTextBoxLabel.Location = New System.Drawing.Point(702, 293)
+        C_totsaleTextBoxLabel.Location = New System.Drawing.Point(470, 319)
         C_totsaleTextBoxLabel.Name = "C_totsaleTextBoxLabel"
         C_totsaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_totsaleTextBoxLabel.Text = "Total"
@@ -4158,7 +4158,7 @@ Partial Class EditOrders
         '
         Me.C_totsaleTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_totsaleTextBox.Location = New System.Drawing.Point(794, 290)
+        Me.C_totsaleTextBox.Location = New System.Drawing.Point(562, 316)
         Me.C_totsaleTextBox.Name = "C_totsaleTextBox"
         Me.C_totsaleTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_totsaleTextBox.TabIndex = 174
@@ -4166,7 +4166,7 @@ Partial Class EditOrders
         'C_shipamtTextBoxLabel
         '
         C_shipamtTextBoxLabel.AutoSize = True
-        C_shipamtTextBoxLabel.Location = New System.Drawing.Point(934, 293)
+        C_shipamtTextBoxLabel.Location = New System.Drawing.Point(702, 319)
         C_shipamtTextBoxLabel.Name = "C_shipamtTextBoxLabel"
         C_shipamtTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_shipamtTextBoxLabel.Text = "Shipping"
@@ -4175,7 +4175,7 @@ Partial Class EditOrders
         '
         Me.C_shipamtTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_shipamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_shipamtTextBox.Location = New System.Drawing.Point(1026, 290)
+        Me.C_shipamtTextBox.Location = New System.Drawing.Point(794, 316)
         Me.C_shipamtTextBox.Name = "C_shipamtTextBox"
         Me.C_shipamtTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_shipamtTextBox.TabIndex = 175
@@ -4183,7 +4183,7 @@ Partial Class EditOrders
         'C_shippingCheckBox
         '
         Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_shippingCheckBox.Location = New System.Drawing.Point(6, 316)
+        Me.C_shippingCheckBox.Location = New System.Drawing.Point(6, 342)
         Me.C_shippingCheckBox.Name = "C_shippingCheckBox"
         Me.C_shippingCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_shippingCheckBox.TabIndex = 176
@@ -4193,7 +4193,7 @@ Partial Class EditOrders
         'C_salestaxCheckBox
         '
         Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_salestaxCheckBox.Location = New System.Drawing.Point(238, 316)
+        Me.C_salestaxCheckBox.Location = New System.Drawing.Point(238, 342)
         Me.C_salestaxCheckBox.Name = "C_salestaxCheckBox"
         Me.C_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_salestaxCheckBox.TabIndex = 177
@@ -4203,7 +4203,7 @@ Partial Class EditOrders
         'C_subtotalTextBoxLabel
         '
         C_subtotalTextBoxLabel.AutoSize = True
-        C_subtotalTextBoxLabel.Location = New System.Drawing.Point(470, 319)
+        C_subtotalTextBoxLabel.Location = New System.Drawing.Point(470, 345)
         C_subtotalTextBoxLabel.Name = "C_subtotalTextBoxLabel"
         C_subtotalTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_subtotalTextBoxLabel.Text = "Sub Total"
@@ -4212,7 +4212,7 @@ Partial Class EditOrders
         '
         Me.C_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_subtotalTextBox.Location = New System.Drawing.Point(562, 316)
+        Me.C_subtotalTextBox.Location = New System.Drawing.Point(562, 342)
         Me.C_subtotalTextBox.Name = "C_subtotalTextBox"
         Me.C_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_subtotalTextBox.TabIndex = 178
@@ -4220,7 +4220,7 @@ Partial Class EditOrders
         'ShipC_subtotalTextBoxLabel
         '
         ShipC_subtotalTextBoxLabel.AutoSize = True
-        ShipC_subtotalTextBoxLabel.Location = New System.Drawing.Point(702, 319)
+        ShipC_subtotalTextBoxLabel.Location = New System.Drawing.Point(702, 345)
         ShipC_subtotalTextBoxLabel.Name = "ShipC_subtotalTextBoxLabel"
         ShipC_subtotalTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipC_subtotalTextBoxLabel.Text = "Ship Sub Total"
@@ -4229,7 +4229,7 @@ Partial Class EditOrders
         '
         Me.ShipC_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ShipC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.ShipC_subtotalTextBox.Location = New System.Drawing.Point(794, 316)
+        Me.ShipC_subtotalTextBox.Location = New System.Drawing.Point(794, 342)
         Me.ShipC_subtotalTextBox.Name = "ShipC_subtotalTextBox"
         Me.ShipC_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipC_subtotalTextBox.TabIndex = 179
@@ -4237,7 +4237,7 @@ Partial Class EditOrders
         'ShipC_totpriceTextBoxLabel
         '
         ShipC_totpriceTextBoxLabel.AutoSize = True
-        ShipC_totpriceTextBoxLabel.Location = New System.Drawing.Point(934, 319)
+        ShipC_totpriceTextBoxLabel.Location = New System.Drawing.Point(6, 371)
         ShipC_totpriceTextBoxLabel.Name = "ShipC_totpriceTextBoxLabel"
         ShipC_totpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipC_totpriceTextBoxLabel.Text = "Ship Price"
@@ -4246,7 +4246,7 @@ Partial Class EditOrders
         '
         Me.ShipC_totpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ShipC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.ShipC_totpriceTextBox.Location = New System.Drawing.Point(1026, 316)
+        Me.ShipC_totpriceTextBox.Location = New System.Drawing.Point(98, 368)
         Me.ShipC_totpriceTextBox.Name = "ShipC_totpriceTextBox"
         Me.ShipC_totpriceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipC_totpriceTextBox.TabIndex = 180
@@ -4254,7 +4254,7 @@ Partial Class EditOrders
         'ShipC_funitpriceTextBoxLabel
         '
         ShipC_funitpriceTextBoxLabel.AutoSize = True
-        ShipC_funitpriceTextBoxLabel.Location = New System.Drawing.Point(6, 345)
+        ShipC_funitpriceTextBoxLabel.Location = New System.Drawing.Point(238, 371)
         ShipC_funitpriceTextBoxLabel.Name = "ShipC_funitpriceTextBoxLabel"
         ShipC_funitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipC_funitpriceTextBoxLabel.Text = "Ship Final Price"
@@ -4263,7 +4263,7 @@ Partial Class EditOrders
         '
         Me.ShipC_funitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ShipC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.ShipC_funitpriceTextBox.Location = New System.Drawing.Point(98, 342)
+        Me.ShipC_funitpriceTextBox.Location = New System.Drawing.Point(330, 368)
         Me.ShipC_funitpriceTextBox.Name = "ShipC_funitpriceTextBox"
         Me.ShipC_funitpriceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipC_funitpriceTextBox.TabIndex = 181
@@ -4271,7 +4271,7 @@ Partial Class EditOrders
         'ShipC_runitpriceTextBoxLabel
         '
         ShipC_runitpriceTextBoxLabel.AutoSize = True
-        ShipC_runitpriceTextBoxLabel.Location = New System.Drawing.Point(238, 345)
+        ShipC_runitpriceTextBoxLabel.Location = New System.Drawing.Point(470, 371)
         ShipC_runitpriceTextBoxLabel.Name = "ShipC_runitpriceTextBoxLabel"
         ShipC_runitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         ShipC_runitpriceTextBoxLabel.Text = "Ship Unit Price"
@@ -4280,7 +4280,7 @@ Partial Class EditOrders
         '
         Me.ShipC_runitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ShipC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.ShipC_runitpriceTextBox.Location = New System.Drawing.Point(330, 342)
+        Me.ShipC_runitpriceTextBox.Location = New System.Drawing.Point(562, 368)
         Me.ShipC_runitpriceTextBox.Name = "ShipC_runitpriceTextBox"
         Me.ShipC_runitpriceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.ShipC_runitpriceTextBox.TabIndex = 182
@@ -4288,7 +4288,7 @@ Partial Class EditOrders
         'C_sltaxTextBoxLabel
         '
         C_sltaxTextBoxLabel.AutoSize = True
-        C_sltaxTextBoxLabel.Location = New System.Drawing.Point(470, 345)
+        C_sltaxTextBoxLabel.Location = New System.Drawing.Point(702, 371)
         C_sltaxTextBoxLabel.Name = "C_sltaxTextBoxLabel"
         C_sltaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_sltaxTextBoxLabel.Text = "Sales Tax"
@@ -4297,7 +4297,7 @@ Partial Class EditOrders
         '
         Me.C_sltaxTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.C_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.C_sltaxTextBox.Location = New System.Drawing.Point(562, 342)
+        Me.C_sltaxTextBox.Location = New System.Drawing.Point(794, 368)
         Me.C_sltaxTextBox.Name = "C_sltaxTextBox"
         Me.C_sltaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_sltaxTextBox.TabIndex = 183
@@ -4305,7 +4305,7 @@ Partial Class EditOrders
         'C_mapcodeTextBoxLabel
         '
         C_mapcodeTextBoxLabel.AutoSize = True
-        C_mapcodeTextBoxLabel.Location = New System.Drawing.Point(702, 345)
+        C_mapcodeTextBoxLabel.Location = New System.Drawing.Point(6, 397)
         C_mapcodeTextBoxLabel.Name = "C_mapcodeTextBoxLabel"
         C_mapcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_mapcodeTextBoxLabel.Text = "Map"
@@ -4313,7 +4313,7 @@ Partial Class EditOrders
         'C_mapcodeTextBox
         '
         Me.C_mapcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_mapcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_mapcodeTextBox.Location = New System.Drawing.Point(794, 342)
+        Me.C_mapcodeTextBox.Location = New System.Drawing.Point(98, 394)
         Me.C_mapcodeTextBox.Name = "C_mapcodeTextBox"
         Me.C_mapcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_mapcodeTextBox.TabIndex = 184
@@ -4321,7 +4321,7 @@ Partial Class EditOrders
         'C_deptcodeTextBoxLabel
         '
         C_deptcodeTextBoxLabel.AutoSize = True
-        C_deptcodeTextBoxLabel.Location = New System.Drawing.Point(934, 345)
+        C_deptcodeTextBoxLabel.Location = New System.Drawing.Point(238, 397)
         C_deptcodeTextBoxLabel.Name = "C_deptcodeTextBoxLabel"
         C_deptcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_deptcodeTextBoxLabel.Text = "Dept"
@@ -4331,7 +4331,7 @@ Partial Class EditOrders
         Me.C_deptcodeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_deptcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.C_deptcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_deptcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_deptcodeTextBox.Location = New System.Drawing.Point(1026, 342)
+        Me.C_deptcodeTextBox.Location = New System.Drawing.Point(330, 394)
         Me.C_deptcodeTextBox.Name = "C_deptcodeTextBox"
         Me.C_deptcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_deptcodeTextBox.TabIndex = 185
@@ -4339,7 +4339,7 @@ Partial Class EditOrders
         'C_taxcodeTextBoxLabel
         '
         C_taxcodeTextBoxLabel.AutoSize = True
-        C_taxcodeTextBoxLabel.Location = New System.Drawing.Point(6, 371)
+        C_taxcodeTextBoxLabel.Location = New System.Drawing.Point(470, 397)
         C_taxcodeTextBoxLabel.Name = "C_taxcodeTextBoxLabel"
         C_taxcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_taxcodeTextBoxLabel.Text = "Tax Code"
@@ -4349,7 +4349,7 @@ Partial Class EditOrders
         Me.C_taxcodeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_taxcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.C_taxcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_taxcodeTextBox.Location = New System.Drawing.Point(98, 368)
+        Me.C_taxcodeTextBox.Location = New System.Drawing.Point(562, 394)
         Me.C_taxcodeTextBox.Name = "C_taxcodeTextBox"
         Me.C_taxcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_taxcodeTextBox.TabIndex = 186
@@ -4357,7 +4357,7 @@ Partial Class EditOrders
         'C_terrcodeTextBoxLabel
         '
         C_terrcodeTextBoxLabel.AutoSize = True
-        C_terrcodeTextBoxLabel.Location = New System.Drawing.Point(238, 371)
+        C_terrcodeTextBoxLabel.Location = New System.Drawing.Point(702, 397)
         C_terrcodeTextBoxLabel.Name = "C_terrcodeTextBoxLabel"
         C_terrcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_terrcodeTextBoxLabel.Text = "Territory"
@@ -4367,7 +4367,7 @@ Partial Class EditOrders
         Me.C_terrcodeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_terrcodeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.C_terrcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terrcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_terrcodeTextBox.Location = New System.Drawing.Point(330, 368)
+        Me.C_terrcodeTextBox.Location = New System.Drawing.Point(794, 394)
         Me.C_terrcodeTextBox.Name = "C_terrcodeTextBox"
         Me.C_terrcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_terrcodeTextBox.TabIndex = 187
@@ -4375,7 +4375,7 @@ Partial Class EditOrders
         'C_comt3TextBoxLabel
         '
         C_comt3TextBoxLabel.AutoSize = True
-        C_comt3TextBoxLabel.Location = New System.Drawing.Point(470, 371)
+        C_comt3TextBoxLabel.Location = New System.Drawing.Point(6, 423)
         C_comt3TextBoxLabel.Name = "C_comt3TextBoxLabel"
         C_comt3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_comt3TextBoxLabel.Text = "Comment 3"
@@ -4383,7 +4383,7 @@ Partial Class EditOrders
         'C_comt3TextBox
         '
         Me.C_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_comt3TextBox.Location = New System.Drawing.Point(562, 368)
+        Me.C_comt3TextBox.Location = New System.Drawing.Point(98, 420)
         Me.C_comt3TextBox.Name = "C_comt3TextBox"
         Me.C_comt3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_comt3TextBox.TabIndex = 188
@@ -4391,7 +4391,7 @@ Partial Class EditOrders
         'C_comt2TextBoxLabel
         '
         C_comt2TextBoxLabel.AutoSize = True
-        C_comt2TextBoxLabel.Location = New System.Drawing.Point(702, 371)
+        C_comt2TextBoxLabel.Location = New System.Drawing.Point(238, 423)
         C_comt2TextBoxLabel.Name = "C_comt2TextBoxLabel"
         C_comt2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_comt2TextBoxLabel.Text = "Comment 2"
@@ -4399,7 +4399,7 @@ Partial Class EditOrders
         'C_comt2TextBox
         '
         Me.C_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_comt2TextBox.Location = New System.Drawing.Point(794, 368)
+        Me.C_comt2TextBox.Location = New System.Drawing.Point(330, 420)
         Me.C_comt2TextBox.Name = "C_comt2TextBox"
         Me.C_comt2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_comt2TextBox.TabIndex = 189
@@ -4407,7 +4407,7 @@ Partial Class EditOrders
         'C_comt1TextBoxLabel
         '
         C_comt1TextBoxLabel.AutoSize = True
-        C_comt1TextBoxLabel.Location = New System.Drawing.Point(934, 371)
+        C_comt1TextBoxLabel.Location = New System.Drawing.Point(470, 423)
         C_comt1TextBoxLabel.Name = "C_comt1TextBoxLabel"
         C_comt1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_comt1TextBoxLabel.Text = "Comment 1"
@@ -4415,7 +4415,7 @@ Partial Class EditOrders
         'C_comt1TextBox
         '
         Me.C_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_comt1TextBox.Location = New System.Drawing.Point(1026, 368)
+        Me.C_comt1TextBox.Location = New System.Drawing.Point(562, 420)
         Me.C_comt1TextBox.Name = "C_comt1TextBox"
         Me.C_comt1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_comt1TextBox.TabIndex = 190
@@ -4423,7 +4423,7 @@ Partial Class EditOrders
         'C_ponumTextBoxLabel
         '
         C_ponumTextBoxLabel.AutoSize = True
-        C_ponumTextBoxLabel.Location = New System.Drawing.Point(6, 397)
+        C_ponumTextBoxLabel.Location = New System.Drawing.Point(702, 423)
         C_ponumTextBoxLabel.Name = "C_ponumTextBoxLabel"
         C_ponumTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_ponumTextBoxLabel.Text = "PO No"
@@ -4432,7 +4432,7 @@ Partial Class EditOrders
         '
         Me.C_ponumTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.C_ponumTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_ponum", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_ponumTextBox.Location = New System.Drawing.Point(98, 394)
+        Me.C_ponumTextBox.Location = New System.Drawing.Point(794, 420)
         Me.C_ponumTextBox.Name = "C_ponumTextBox"
         Me.C_ponumTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_ponumTextBox.TabIndex = 191
@@ -4440,7 +4440,7 @@ Partial Class EditOrders
         'C_shipviaComboBoxLabel
         '
         C_shipviaComboBoxLabel.AutoSize = True
-        C_shipviaComboBoxLabel.Location = New System.Drawing.Point(238, 397)
+        C_shipviaComboBoxLabel.Location = New System.Drawing.Point(6, 449)
         C_shipviaComboBoxLabel.Name = "C_shipviaComboBoxLabel"
         C_shipviaComboBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_shipviaComboBoxLabel.Text = "Ship Via"
@@ -4452,7 +4452,7 @@ Partial Class EditOrders
         Me.C_shipviaComboBox.ValueMember = "c_selname"
         Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_shipviaComboBox.Location = New System.Drawing.Point(330, 394)
+        Me.C_shipviaComboBox.Location = New System.Drawing.Point(98, 446)
         Me.C_shipviaComboBox.Name = "C_shipviaComboBox"
         Me.C_shipviaComboBox.Size = New System.Drawing.Size(132, 20)
         Me.C_shipviaComboBox.TabIndex = 192
@@ -4460,7 +4460,7 @@ Partial Class EditOrders
         'C_routeTextBoxLabel
         '
         C_routeTextBoxLabel.AutoSize = True
-        C_routeTextBoxLabel.Location = New System.Drawing.Point(470, 397)
+        C_routeTextBoxLabel.Location = New System.Drawing.Point(238, 449)
         C_routeTextBoxLabel.Name = "C_routeTextBoxLabel"
         C_routeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_routeTextBoxLabel.Text = "Route"
@@ -4469,7 +4469,7 @@ Partial Class EditOrders
         '
         Me.C_routeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.C_routeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_route", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_routeTextBox.Location = New System.Drawing.Point(562, 394)
+        Me.C_routeTextBox.Location = New System.Drawing.Point(330, 446)
         Me.C_routeTextBox.Name = "C_routeTextBox"
         Me.C_routeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_routeTextBox.TabIndex = 193
@@ -4477,7 +4477,7 @@ Partial Class EditOrders
         'C_termsComboBoxLabel
         '
         C_termsComboBoxLabel.AutoSize = True
-        C_termsComboBoxLabel.Location = New System.Drawing.Point(702, 397)
+        C_termsComboBoxLabel.Location = New System.Drawing.Point(470, 449)
         C_termsComboBoxLabel.Name = "C_termsComboBoxLabel"
         C_termsComboBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_termsComboBoxLabel.Text = "Terms"
@@ -4489,7 +4489,7 @@ Partial Class EditOrders
         Me.C_termsComboBox.ValueMember = "c_selname"
         Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_termsComboBox.Location = New System.Drawing.Point(794, 394)
+        Me.C_termsComboBox.Location = New System.Drawing.Point(562, 446)
         Me.C_termsComboBox.Name = "C_termsComboBox"
         Me.C_termsComboBox.Size = New System.Drawing.Size(132, 20)
         Me.C_termsComboBox.TabIndex = 194
@@ -4497,7 +4497,7 @@ Partial Class EditOrders
         'C_dteconfirmDateTimePickerLabel
         '
         C_dteconfirmDateTimePickerLabel.AutoSize = True
-        C_dteconfirmDateTimePickerLabel.Location = New System.Drawing.Point(934, 397)
+        C_dteconfirmDateTimePickerLabel.Location = New System.Drawing.Point(702, 449)
         C_dteconfirmDateTimePickerLabel.Name = "C_dteconfirmDateTimePickerLabel"
         C_dteconfirmDateTimePickerLabel.Size = New System.Drawing.Size(88, 13)
         C_dteconfirmDateTimePickerLabel.Text = "Confirmed"
@@ -4507,7 +4507,7 @@ Partial Class EditOrders
         Me.C_dteconfirmDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.C_dteconfirmDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
         Me.C_dteconfirmDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteconfirm", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dteconfirmDateTimePicker.Location = New System.Drawing.Point(1026, 394)
+        Me.C_dteconfirmDateTimePicker.Location = New System.Drawing.Point(794, 446)
         Me.C_dteconfirmDateTimePicker.Name = "C_dteconfirmDateTimePicker"
         Me.C_dteconfirmDateTimePicker.Size = New System.Drawing.Size(132, 20)
         Me.C_dteconfirmDateTimePicker.TabIndex = 195
@@ -4515,7 +4515,7 @@ Partial Class EditOrders
         'C_dterequireDateTimePickerLabel
         '
         C_dterequireDateTimePickerLabel.AutoSize = True
-        C_dterequireDateTimePickerLabel.Location = New System.Drawing.Point(6, 423)
+        C_dterequireDateTimePickerLabel.Location = New System.Drawing.Point(6, 475)
         C_dterequireDateTimePickerLabel.Name = "C_dterequireDateTimePickerLabel"
         C_dterequireDateTimePickerLabel.Size = New System.Drawing.Size(88, 13)
         C_dterequireDateTimePickerLabel.Text = "Required"
@@ -4523,14 +4523,14 @@ Partial Class EditOrders
         'C_dterequireDateTimePicker
         '
         Me.C_dterequireDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dterequireDateTimePicker.Location = New System.Drawing.Point(98, 420)
+        Me.C_dterequireDateTimePicker.Location = New System.Drawing.Point(98, 472)
         Me.C_dterequireDateTimePicker.Name = "C_dterequireDateTimePicker"
         Me.C_dterequireDateTimePicker.Size = New System.Drawing.Size(132, 20)
         Me.C_dterequireDateTimePicker.TabIndex = 196
         '
         'm_LoadOutCheckBox
         '
-        Me.m_LoadOutCheckBox.Location = New System.Drawing.Point(238, 420)
+        Me.m_LoadOutCheckBox.Location = New System.Drawing.Point(238, 472)
         Me.m_LoadOutCheckBox.Name = "m_LoadOutCheckBox"
         Me.m_LoadOutCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.m_LoadOutCheckBox.TabIndex = 197
@@ -4539,7 +4539,7 @@ Partial Class EditOrders
         '
         'm_PostPaymentCheckBox
         '
-        Me.m_PostPaymentCheckBox.Location = New System.Drawing.Point(470, 420)
+        Me.m_PostPaymentCheckBox.Location = New System.Drawing.Point(470, 472)
         Me.m_PostPaymentCheckBox.Name = "m_PostPaymentCheckBox"
         Me.m_PostPaymentCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.m_PostPaymentCheckBox.TabIndex = 198
@@ -4548,7 +4548,7 @@ Partial Class EditOrders
         '
         'm_PrintCheckBox
         '
-        Me.m_PrintCheckBox.Location = New System.Drawing.Point(702, 420)
+        Me.m_PrintCheckBox.Location = New System.Drawing.Point(702, 472)
         Me.m_PrintCheckBox.Name = "m_PrintCheckBox"
         Me.m_PrintCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.m_PrintCheckBox.TabIndex = 199
@@ -4558,7 +4558,7 @@ Partial Class EditOrders
         'C_typeorderTextBoxLabel
         '
         C_typeorderTextBoxLabel.AutoSize = True
-        C_typeorderTextBoxLabel.Location = New System.Drawing.Point(934, 423)
+        C_typeorderTextBoxLabel.Location = New System.Drawing.Point(6, 501)
         C_typeorderTextBoxLabel.Name = "C_typeorderTextBoxLabel"
         C_typeorderTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_typeorderTextBoxLabel.Text = "Type"
@@ -4566,7 +4566,7 @@ Partial Class EditOrders
         'C_typeorderTextBox
         '
         Me.C_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_typeorderTextBox.Location = New System.Drawing.Point(1026, 420)
+        Me.C_typeorderTextBox.Location = New System.Drawing.Point(98, 498)
         Me.C_typeorderTextBox.Name = "C_typeorderTextBox"
         Me.C_typeorderTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_typeorderTextBox.TabIndex = 200
@@ -4574,7 +4574,7 @@ Partial Class EditOrders
         'C_statcodeTextBoxLabel
         '
         C_statcodeTextBoxLabel.AutoSize = True
-        C_statcodeTextBoxLabel.Location = New System.Drawing.Point(6, 449)
+        C_statcodeTextBoxLabel.Location = New System.Drawing.Point(238, 501)
         C_statcodeTextBoxLabel.Name = "C_statcodeTextBoxLabel"
         C_statcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_statcodeTextBoxLabel.Text = "Status"
@@ -4582,7 +4582,7 @@ Partial Class EditOrders
         'C_statcodeTextBox
         '
         Me.C_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_statcodeTextBox.Location = New System.Drawing.Point(98, 446)
+        Me.C_statcodeTextBox.Location = New System.Drawing.Point(330, 498)
         Me.C_statcodeTextBox.Name = "C_statcodeTextBox"
         Me.C_statcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_statcodeTextBox.TabIndex = 201
@@ -4590,7 +4590,7 @@ Partial Class EditOrders
         'C_userspTextBoxLabel
         '
         C_userspTextBoxLabel.AutoSize = True
-        C_userspTextBoxLabel.Location = New System.Drawing.Point(238, 449)
+        C_userspTextBoxLabel.Location = New System.Drawing.Point(470, 501)
         C_userspTextBoxLabel.Name = "C_userspTextBoxLabel"
         C_userspTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_userspTextBoxLabel.Text = "Usersp"
@@ -4598,7 +4598,7 @@ Partial Class EditOrders
         'C_userspTextBox
         '
         Me.C_userspTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usersp", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_userspTextBox.Location = New System.Drawing.Point(330, 446)
+        Me.C_userspTextBox.Location = New System.Drawing.Point(562, 498)
         Me.C_userspTextBox.Name = "C_userspTextBox"
         Me.C_userspTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_userspTextBox.TabIndex = 202
@@ -4606,7 +4606,7 @@ Partial Class EditOrders
         'C_usercfTextBoxLabel
         '
         C_usercfTextBoxLabel.AutoSize = True
-        C_usercfTextBoxLabel.Location = New System.Drawing.Point(470, 449)
+        C_usercfTextBoxLabel.Location = New System.Drawing.Point(702, 501)
         C_usercfTextBoxLabel.Name = "C_usercfTextBoxLabel"
         C_usercfTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_usercfTextBoxLabel.Text = "Usercf"
@@ -4614,7 +4614,7 @@ Partial Class EditOrders
         'C_usercfTextBox
         '
         Me.C_usercfTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usercf", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_usercfTextBox.Location = New System.Drawing.Point(562, 446)
+        Me.C_usercfTextBox.Location = New System.Drawing.Point(794, 498)
         Me.C_usercfTextBox.Name = "C_usercfTextBox"
         Me.C_usercfTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_usercfTextBox.TabIndex = 203
@@ -4622,7 +4622,7 @@ Partial Class EditOrders
         'C_dteclosedTextBoxLabel
         '
         C_dteclosedTextBoxLabel.AutoSize = True
-        C_dteclosedTextBoxLabel.Location = New System.Drawing.Point(702, 449)
+        C_dteclosedTextBoxLabel.Location = New System.Drawing.Point(6, 527)
         C_dteclosedTextBoxLabel.Name = "C_dteclosedTextBoxLabel"
         C_dteclosedTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_dteclosedTextBoxLabel.Text = "Dteclosed"
@@ -4630,14 +4630,14 @@ Partial Class EditOrders
         'C_dteclosedTextBox
         '
         Me.C_dteclosedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dteclosed", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dteclosedTextBox.Location = New System.Drawing.Point(794, 446)
+        Me.C_dteclosedTextBox.Location = New System.Drawing.Point(98, 524)
         Me.C_dteclosedTextBox.Name = "C_dteclosedTextBox"
         Me.C_dteclosedTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_dteclosedTextBox.TabIndex = 204
         '
         'CmdEdit
         '
-        Me.CmdEdit.Location = New System.Drawing.Point(934, 446)
+        Me.CmdEdit.Location = New System.Drawing.Point(238, 524)
         Me.CmdEdit.Name = "CmdEdit"
         Me.CmdEdit.Size = New System.Drawing.Size(224, 22)
         Me.CmdEdit.TabIndex = 205
@@ -4647,7 +4647,7 @@ Partial Class EditOrders
         'InvC_invnoTextBoxLabel
         '
         InvC_invnoTextBoxLabel.AutoSize = True
-        InvC_invnoTextBoxLabel.Location = New System.Drawing.Point(6, 475)
+        InvC_invnoTextBoxLabel.Location = New System.Drawing.Point(470, 527)
         InvC_invnoTextBoxLabel.Name = "InvC_invnoTextBoxLabel"
         InvC_invnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         InvC_invnoTextBoxLabel.Text = "Inv Order No"
@@ -4655,7 +4655,7 @@ Partial Class EditOrders
         'InvC_invnoTextBox
         '
         Me.InvC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InvoiceBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.InvC_invnoTextBox.Location = New System.Drawing.Point(98, 472)
+        Me.InvC_invnoTextBox.Location = New System.Drawing.Point(562, 524)
         Me.InvC_invnoTextBox.Name = "InvC_invnoTextBox"
         Me.InvC_invnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.InvC_invnoTextBox.TabIndex = 206
@@ -4663,7 +4663,7 @@ Partial Class EditOrders
         'BillingC_custnoTextBoxLabel
         '
         BillingC_custnoTextBoxLabel.AutoSize = True
-        BillingC_custnoTextBoxLabel.Location = New System.Drawing.Point(238, 475)
+        BillingC_custnoTextBoxLabel.Location = New System.Drawing.Point(702, 527)
         BillingC_custnoTextBoxLabel.Name = "BillingC_custnoTextBoxLabel"
         BillingC_custnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_custnoTextBoxLabel.Text = "Bill Cust No"
@@ -4671,7 +4671,7 @@ Partial Class EditOrders
         'BillingC_custnoTextBox
         '
         Me.BillingC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_custnoTextBox.Location = New System.Drawing.Point(330, 472)
+        Me.BillingC_custnoTextBox.Location = New System.Drawing.Point(794, 524)
         Me.BillingC_custnoTextBox.Name = "BillingC_custnoTextBox"
         Me.BillingC_custnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_custnoTextBox.TabIndex = 207
@@ -4679,7 +4679,7 @@ Partial Class EditOrders
         'DetailC_keyidTextBoxLabel
         '
         DetailC_keyidTextBoxLabel.AutoSize = True
-        DetailC_keyidTextBoxLabel.Location = New System.Drawing.Point(470, 475)
+        DetailC_keyidTextBoxLabel.Location = New System.Drawing.Point(6, 553)
         DetailC_keyidTextBoxLabel.Name = "DetailC_keyidTextBoxLabel"
         DetailC_keyidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_keyidTextBoxLabel.Text = "Key"
@@ -4687,7 +4687,7 @@ Partial Class EditOrders
         'DetailC_keyidTextBox
         '
         Me.DetailC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(562, 472)
+        Me.DetailC_keyidTextBox.Location = New System.Drawing.Point(98, 550)
         Me.DetailC_keyidTextBox.Name = "DetailC_keyidTextBox"
         Me.DetailC_keyidTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_keyidTextBox.TabIndex = 208
@@ -4695,7 +4695,7 @@ Partial Class EditOrders
         'DetailC_invtkeyidTextBoxLabel
         '
         DetailC_invtkeyidTextBoxLabel.AutoSize = True
-        DetailC_invtkeyidTextBoxLabel.Location = New System.Drawing.Point(702, 475)
+        DetailC_invtkeyidTextBoxLabel.Location = New System.Drawing.Point(238, 553)
         DetailC_invtkeyidTextBoxLabel.Name = "DetailC_invtkeyidTextBoxLabel"
         DetailC_invtkeyidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_invtkeyidTextBoxLabel.Text = "Item Key"
@@ -4703,7 +4703,7 @@ Partial Class EditOrders
         'DetailC_invtkeyidTextBox
         '
         Me.DetailC_invtkeyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invtkeyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(794, 472)
+        Me.DetailC_invtkeyidTextBox.Location = New System.Drawing.Point(330, 550)
         Me.DetailC_invtkeyidTextBox.Name = "DetailC_invtkeyidTextBox"
         Me.DetailC_invtkeyidTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_invtkeyidTextBox.TabIndex = 209
@@ -4711,7 +4711,7 @@ Partial Class EditOrders
         'DetailC_invnoTextBoxLabel
         '
         DetailC_invnoTextBoxLabel.AutoSize = True
-        DetailC_invnoTextBoxLabel.Location = New System.Drawing.Point(934, 475)
+        DetailC_invnoTextBoxLabel.Location = New System.Drawing.Point(470, 553)
         DetailC_invnoTextBoxLabel.Name = "DetailC_invnoTextBoxLabel"
         DetailC_invnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_invnoTextBoxLabel.Text = "Order No"
@@ -4719,7 +4719,7 @@ Partial Class EditOrders
         'DetailC_invnoTextBox
         '
         Me.DetailC_invnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(1026, 472)
+        Me.DetailC_invnoTextBox.Location = New System.Drawing.Point(562, 550)
         Me.DetailC_invnoTextBox.Name = "DetailC_invnoTextBox"
         Me.DetailC_invnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_invnoTextBox.TabIndex = 210
@@ -4727,7 +4727,7 @@ Partial Class EditOrders
         'DetailC_dteshipTextBoxLabel
         '
         DetailC_dteshipTextBoxLabel.AutoSize = True
-        DetailC_dteshipTextBoxLabel.Location = New System.Drawing.Point(6, 501)
+        DetailC_dteshipTextBoxLabel.Location = New System.Drawing.Point(702, 553)
         DetailC_dteshipTextBoxLabel.Name = "DetailC_dteshipTextBoxLabel"
         DetailC_dteshipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_dteshipTextBoxLabel.Text = "Ship Date"
@@ -4735,7 +4735,7 @@ Partial Class EditOrders
         'DetailC_dteshipTextBox
         '
         Me.DetailC_dteshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(98, 498)
+        Me.DetailC_dteshipTextBox.Location = New System.Drawing.Point(794, 550)
         Me.DetailC_dteshipTextBox.Name = "DetailC_dteshipTextBox"
         Me.DetailC_dteshipTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_dteshipTextBox.TabIndex = 211
@@ -4743,7 +4743,7 @@ Partial Class EditOrders
         'DetailC_aloc3TextBoxLabel
         '
         DetailC_aloc3TextBoxLabel.AutoSize = True
-        DetailC_aloc3TextBoxLabel.Location = New System.Drawing.Point(238, 501)
+        DetailC_aloc3TextBoxLabel.Location = New System.Drawing.Point(6, 579)
         DetailC_aloc3TextBoxLabel.Name = "DetailC_aloc3TextBoxLabel"
         DetailC_aloc3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aloc3TextBoxLabel.Text = "Aloc3"
@@ -4751,7 +4751,7 @@ Partial Class EditOrders
         'DetailC_aloc3TextBox
         '
         Me.DetailC_aloc3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(330, 498)
+        Me.DetailC_aloc3TextBox.Location = New System.Drawing.Point(98, 576)
         Me.DetailC_aloc3TextBox.Name = "DetailC_aloc3TextBox"
         Me.DetailC_aloc3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aloc3TextBox.TabIndex = 212
@@ -4759,7 +4759,7 @@ Partial Class EditOrders
         'DetailC_locationTextBoxLabel
         '
         DetailC_locationTextBoxLabel.AutoSize = True
-        DetailC_locationTextBoxLabel.Location = New System.Drawing.Point(470, 501)
+        DetailC_locationTextBoxLabel.Location = New System.Drawing.Point(238, 579)
         DetailC_locationTextBoxLabel.Name = "DetailC_locationTextBoxLabel"
         DetailC_locationTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_locationTextBoxLabel.Text = "Location"
@@ -4768,7 +4768,7 @@ Partial Class EditOrders
         '
         Me.DetailC_locationTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.DetailC_locationTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_location", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_locationTextBox.Location = New System.Drawing.Point(562, 498)
+        Me.DetailC_locationTextBox.Location = New System.Drawing.Point(330, 576)
         Me.DetailC_locationTextBox.Name = "DetailC_locationTextBox"
         Me.DetailC_locationTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_locationTextBox.TabIndex = 213
@@ -4776,7 +4776,7 @@ Partial Class EditOrders
         'DetailC_costTextBoxLabel
         '
         DetailC_costTextBoxLabel.AutoSize = True
-        DetailC_costTextBoxLabel.Location = New System.Drawing.Point(702, 501)
+        DetailC_costTextBoxLabel.Location = New System.Drawing.Point(470, 579)
         DetailC_costTextBoxLabel.Name = "DetailC_costTextBoxLabel"
         DetailC_costTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_costTextBoxLabel.Text = "Cost"
@@ -4784,7 +4784,7 @@ Partial Class EditOrders
         'DetailC_costTextBox
         '
         Me.DetailC_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_costTextBox.Location = New System.Drawing.Point(794, 498)
+        Me.DetailC_costTextBox.Location = New System.Drawing.Point(562, 576)
         Me.DetailC_costTextBox.Name = "DetailC_costTextBox"
         Me.DetailC_costTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_costTextBox.TabIndex = 214
@@ -4792,7 +4792,7 @@ Partial Class EditOrders
         'DetailC_taxableTextBoxLabel
         '
         DetailC_taxableTextBoxLabel.AutoSize = True
-        DetailC_taxableTextBoxLabel.Location = New System.Drawing.Point(934, 501)
+        DetailC_taxableTextBoxLabel.Location = New System.Drawing.Point(702, 579)
         DetailC_taxableTextBoxLabel.Name = "DetailC_taxableTextBoxLabel"
         DetailC_taxableTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_taxableTextBoxLabel.Text = "Taxable"
@@ -4800,7 +4800,7 @@ Partial Class EditOrders
         'DetailC_taxableTextBox
         '
         Me.DetailC_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(1026, 498)
+        Me.DetailC_taxableTextBox.Location = New System.Drawing.Point(794, 576)
         Me.DetailC_taxableTextBox.Name = "DetailC_taxableTextBox"
         Me.DetailC_taxableTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_taxableTextBox.TabIndex = 215
@@ -4808,7 +4808,7 @@ Partial Class EditOrders
         'DetailC_statcodeTextBoxLabel
         '
         DetailC_statcodeTextBoxLabel.AutoSize = True
-        DetailC_statcodeTextBoxLabel.Location = New System.Drawing.Point(6, 527)
+        DetailC_statcodeTextBoxLabel.Location = New System.Drawing.Point(6, 605)
         DetailC_statcodeTextBoxLabel.Name = "DetailC_statcodeTextBoxLabel"
         DetailC_statcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_statcodeTextBoxLabel.Text = "Status"
@@ -4816,7 +4816,7 @@ Partial Class EditOrders
         'DetailC_statcodeTextBox
         '
         Me.DetailC_statcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_statcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(98, 524)
+        Me.DetailC_statcodeTextBox.Location = New System.Drawing.Point(98, 602)
         Me.DetailC_statcodeTextBox.Name = "DetailC_statcodeTextBox"
         Me.DetailC_statcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_statcodeTextBox.TabIndex = 216
@@ -4824,7 +4824,7 @@ Partial Class EditOrders
         'C_sttaxTextBoxLabel
         '
         C_sttaxTextBoxLabel.AutoSize = True
-        C_sttaxTextBoxLabel.Location = New System.Drawing.Point(238, 527)
+        C_sttaxTextBoxLabel.Location = New System.Drawing.Point(238, 605)
         C_sttaxTextBoxLabel.Name = "C_sttaxTextBoxLabel"
         C_sttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_sttaxTextBoxLabel.Text = "Sttax"
@@ -4832,7 +4832,7 @@ Partial Class EditOrders
         'C_sttaxTextBox
         '
         Me.C_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_sttaxTextBox.Location = New System.Drawing.Point(330, 524)
+        Me.C_sttaxTextBox.Location = New System.Drawing.Point(330, 602)
         Me.C_sttaxTextBox.Name = "C_sttaxTextBox"
         Me.C_sttaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_sttaxTextBox.TabIndex = 217
@@ -4840,7 +4840,7 @@ Partial Class EditOrders
         'C_cttaxTextBoxLabel
         '
         C_cttaxTextBoxLabel.AutoSize = True
-        C_cttaxTextBoxLabel.Location = New System.Drawing.Point(470, 527)
+        C_cttaxTextBoxLabel.Location = New System.Drawing.Point(470, 605)
         C_cttaxTextBoxLabel.Name = "C_cttaxTextBoxLabel"
         C_cttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_cttaxTextBoxLabel.Text = "Cttax"
@@ -4848,7 +4848,7 @@ Partial Class EditOrders
         'C_cttaxTextBox
         '
         Me.C_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_cttaxTextBox.Location = New System.Drawing.Point(562, 524)
+        Me.C_cttaxTextBox.Location = New System.Drawing.Point(562, 602)
         Me.C_cttaxTextBox.Name = "C_cttaxTextBox"
         Me.C_cttaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_cttaxTextBox.TabIndex = 218
@@ -4856,7 +4856,7 @@ Partial Class EditOrders
         'C_cytaxTextBoxLabel
         '
         C_cytaxTextBoxLabel.AutoSize = True
-        C_cytaxTextBoxLabel.Location = New System.Drawing.Point(702, 527)
+        C_cytaxTextBoxLabel.Location = New System.Drawing.Point(702, 605)
         C_cytaxTextBoxLabel.Name = "C_cytaxTextBoxLabel"
         C_cytaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_cytaxTextBoxLabel.Text = "Cytax"
@@ -4864,7 +4864,7 @@ Partial Class EditOrders
         'C_cytaxTextBox
         '
         Me.C_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_cytaxTextBox.Location = New System.Drawing.Point(794, 524)
+        Me.C_cytaxTextBox.Location = New System.Drawing.Point(794, 602)
         Me.C_cytaxTextBox.Name = "C_cytaxTextBox"
         Me.C_cytaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_cytaxTextBox.TabIndex = 219
@@ -4872,7 +4872,7 @@ Partial Class EditOrders
         'C_taxableTextBoxLabel
         '
         C_taxableTextBoxLabel.AutoSize = True
-        C_taxableTextBoxLabel.Location = New System.Drawing.Point(934, 527)
+        C_taxableTextBoxLabel.Location = New System.Drawing.Point(6, 631)
         C_taxableTextBoxLabel.Name = "C_taxableTextBoxLabel"
         C_taxableTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_taxableTextBoxLabel.Text = "Taxable"
@@ -4880,7 +4880,7 @@ Partial Class EditOrders
         'C_taxableTextBox
         '
         Me.C_taxableTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_taxableTextBox.Location = New System.Drawing.Point(1026, 524)
+        Me.C_taxableTextBox.Location = New System.Drawing.Point(98, 628)
         Me.C_taxableTextBox.Name = "C_taxableTextBox"
         Me.C_taxableTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_taxableTextBox.TabIndex = 220
@@ -4888,7 +4888,7 @@ Partial Class EditOrders
         'C_wholesaleTextBoxLabel
         '
         C_wholesaleTextBoxLabel.AutoSize = True
-        C_wholesaleTextBoxLabel.Location = New System.Drawing.Point(6, 553)
+        C_wholesaleTextBoxLabel.Location = New System.Drawing.Point(238, 631)
         C_wholesaleTextBoxLabel.Name = "C_wholesaleTextBoxLabel"
         C_wholesaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_wholesaleTextBoxLabel.Text = "Wholesale"
@@ -4896,7 +4896,7 @@ Partial Class EditOrders
         'C_wholesaleTextBox
         '
         Me.C_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_wholesaleTextBox.Location = New System.Drawing.Point(98, 550)
+        Me.C_wholesaleTextBox.Location = New System.Drawing.Point(330, 628)
         Me.C_wholesaleTextBox.Name = "C_wholesaleTextBox"
         Me.C_wholesaleTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_wholesaleTextBox.TabIndex = 221
@@ -4904,7 +4904,7 @@ Partial Class EditOrders
         'C_costTextBoxLabel
         '
         C_costTextBoxLabel.AutoSize = True
-        C_costTextBoxLabel.Location = New System.Drawing.Point(238, 553)
+        C_costTextBoxLabel.Location = New System.Drawing.Point(470, 631)
         C_costTextBoxLabel.Name = "C_costTextBoxLabel"
         C_costTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_costTextBoxLabel.Text = "Cost"
@@ -4912,7 +4912,7 @@ Partial Class EditOrders
         'C_costTextBox
         '
         Me.C_costTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cost", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_costTextBox.Location = New System.Drawing.Point(330, 550)
+        Me.C_costTextBox.Location = New System.Drawing.Point(562, 628)
         Me.C_costTextBox.Name = "C_costTextBox"
         Me.C_costTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_costTextBox.TabIndex = 222
@@ -4920,7 +4920,7 @@ Partial Class EditOrders
         'C_discdaysTextBoxLabel
         '
         C_discdaysTextBoxLabel.AutoSize = True
-        C_discdaysTextBoxLabel.Location = New System.Drawing.Point(470, 553)
+        C_discdaysTextBoxLabel.Location = New System.Drawing.Point(702, 631)
         C_discdaysTextBoxLabel.Name = "C_discdaysTextBoxLabel"
         C_discdaysTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_discdaysTextBoxLabel.Text = "Discdays"
@@ -4928,7 +4928,7 @@ Partial Class EditOrders
         'C_discdaysTextBox
         '
         Me.C_discdaysTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_discdays", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_discdaysTextBox.Location = New System.Drawing.Point(562, 550)
+        Me.C_discdaysTextBox.Location = New System.Drawing.Point(794, 628)
         Me.C_discdaysTextBox.Name = "C_discdaysTextBox"
         Me.C_discdaysTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_discdaysTextBox.TabIndex = 223
@@ -4936,7 +4936,7 @@ Partial Class EditOrders
         'HistC_keyidTextBoxLabel
         '
         HistC_keyidTextBoxLabel.AutoSize = True
-        HistC_keyidTextBoxLabel.Location = New System.Drawing.Point(702, 553)
+        HistC_keyidTextBoxLabel.Location = New System.Drawing.Point(6, 657)
         HistC_keyidTextBoxLabel.Name = "HistC_keyidTextBoxLabel"
         HistC_keyidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         HistC_keyidTextBoxLabel.Text = "Hist Key"
@@ -4944,7 +4944,7 @@ Partial Class EditOrders
         'HistC_keyidTextBox
         '
         Me.HistC_keyidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HistoryBindingSource, "c_keyid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.HistC_keyidTextBox.Location = New System.Drawing.Point(794, 550)
+        Me.HistC_keyidTextBox.Location = New System.Drawing.Point(98, 654)
         Me.HistC_keyidTextBox.Name = "HistC_keyidTextBox"
         Me.HistC_keyidTextBox.Size = New System.Drawing.Size(132, 20)
         Me.HistC_keyidTextBox.TabIndex = 224
@@ -4952,7 +4952,7 @@ Partial Class EditOrders
         'C_warehouseTextBoxLabel
         '
         C_warehouseTextBoxLabel.AutoSize = True
-        C_warehouseTextBoxLabel.Location = New System.Drawing.Point(934, 553)
+        C_warehouseTextBoxLabel.Location = New System.Drawing.Point(238, 657)
         C_warehouseTextBoxLabel.Name = "C_warehouseTextBoxLabel"
         C_warehouseTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_warehouseTextBoxLabel.Text = "Whse"
@@ -4961,7 +4961,7 @@ Partial Class EditOrders
         '
         Me.C_warehouseTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.C_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_warehouseTextBox.Location = New System.Drawing.Point(1026, 550)
+        Me.C_warehouseTextBox.Location = New System.Drawing.Point(330, 654)
         Me.C_warehouseTextBox.Name = "C_warehouseTextBox"
         Me.C_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_warehouseTextBox.TabIndex = 225
@@ -4969,7 +4969,7 @@ Partial Class EditOrders
         'C_dteshipDateTimePickerLabel
         '
         C_dteshipDateTimePickerLabel.AutoSize = True
-        C_dteshipDateTimePickerLabel.Location = New System.Drawing.Point(6, 579)
+        C_dteshipDateTimePickerLabel.Location = New System.Drawing.Point(470, 657)
         C_dteshipDateTimePickerLabel.Name = "C_dteshipDateTimePickerLabel"
         C_dteshipDateTimePickerLabel.Size = New System.Drawing.Size(88, 13)
         C_dteshipDateTimePickerLabel.Text = "Ship Date"
@@ -4979,7 +4979,7 @@ Partial Class EditOrders
         Me.C_dteshipDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.C_dteshipDateTimePicker.CustomFormat = "dddd,MMM dd, yyyy - hh:mmtt "
         Me.C_dteshipDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MasterBindingSource, "c_dteship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dteshipDateTimePicker.Location = New System.Drawing.Point(98, 576)
+        Me.C_dteshipDateTimePicker.Location = New System.Drawing.Point(562, 654)
         Me.C_dteshipDateTimePicker.Name = "C_dteshipDateTimePicker"
         Me.C_dteshipDateTimePicker.Size = New System.Drawing.Size(132, 20)
         Me.C_dteshipDateTimePicker.TabIndex = 226
@@ -4987,7 +4987,7 @@ Partial Class EditOrders
         'C_dtedueTextBoxLabel
         '
         C_dtedueTextBoxLabel.AutoSize = True
-        C_dtedueTextBoxLabel.Location = New System.Drawing.Point(238, 579)
+        C_dtedueTextBoxLabel.Location = New System.Drawing.Point(702, 657)
         C_dtedueTextBoxLabel.Name = "C_dtedueTextBoxLabel"
         C_dtedueTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_dtedueTextBoxLabel.Text = "Dtedue"
@@ -4995,7 +4995,7 @@ Partial Class EditOrders
         'C_dtedueTextBox
         '
         Me.C_dtedueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_dtedue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_dtedueTextBox.Location = New System.Drawing.Point(330, 576)
+        Me.C_dtedueTextBox.Location = New System.Drawing.Point(794, 654)
         Me.C_dtedueTextBox.Name = "C_dtedueTextBox"
         Me.C_dtedueTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_dtedueTextBox.TabIndex = 227
@@ -5003,7 +5003,7 @@ Partial Class EditOrders
         'C_cardidTextBoxLabel
         '
         C_cardidTextBoxLabel.AutoSize = True
-        C_cardidTextBoxLabel.Location = New System.Drawing.Point(470, 579)
+        C_cardidTextBoxLabel.Location = New System.Drawing.Point(6, 683)
         C_cardidTextBoxLabel.Name = "C_cardidTextBoxLabel"
         C_cardidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_cardidTextBoxLabel.Text = "Cardid"
@@ -5011,7 +5011,7 @@ Partial Class EditOrders
         'C_cardidTextBox
         '
         Me.C_cardidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_cardid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_cardidTextBox.Location = New System.Drawing.Point(562, 576)
+        Me.C_cardidTextBox.Location = New System.Drawing.Point(98, 680)
         Me.C_cardidTextBox.Name = "C_cardidTextBox"
         Me.C_cardidTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_cardidTextBox.TabIndex = 228
@@ -5019,7 +5019,7 @@ Partial Class EditOrders
         'C_useredTextBoxLabel
         '
         C_useredTextBoxLabel.AutoSize = True
-        C_useredTextBoxLabel.Location = New System.Drawing.Point(702, 579)
+        C_useredTextBoxLabel.Location = New System.Drawing.Point(238, 683)
         C_useredTextBoxLabel.Name = "C_useredTextBoxLabel"
         C_useredTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_useredTextBoxLabel.Text = "Usered"
@@ -5027,7 +5027,7 @@ Partial Class EditOrders
         'C_useredTextBox
         '
         Me.C_useredTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_usered", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_useredTextBox.Location = New System.Drawing.Point(794, 576)
+        Me.C_useredTextBox.Location = New System.Drawing.Point(330, 680)
         Me.C_useredTextBox.Name = "C_useredTextBox"
         Me.C_useredTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_useredTextBox.TabIndex = 229
@@ -5035,7 +5035,7 @@ Partial Class EditOrders
         'C_taxitemCheckBox
         '
         Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_taxitemCheckBox.Location = New System.Drawing.Point(934, 576)
+        Me.C_taxitemCheckBox.Location = New System.Drawing.Point(470, 680)
         Me.C_taxitemCheckBox.Name = "C_taxitemCheckBox"
         Me.C_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_taxitemCheckBox.TabIndex = 230
@@ -5045,7 +5045,7 @@ Partial Class EditOrders
         'C_inhouseCheckBox
         '
         Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_inhouseCheckBox.Location = New System.Drawing.Point(6, 602)
+        Me.C_inhouseCheckBox.Location = New System.Drawing.Point(702, 680)
         Me.C_inhouseCheckBox.Name = "C_inhouseCheckBox"
         Me.C_inhouseCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_inhouseCheckBox.TabIndex = 231
@@ -5055,7 +5055,7 @@ Partial Class EditOrders
         'DetailC_warehouseTextBoxLabel
         '
         DetailC_warehouseTextBoxLabel.AutoSize = True
-        DetailC_warehouseTextBoxLabel.Location = New System.Drawing.Point(238, 605)
+        DetailC_warehouseTextBoxLabel.Location = New System.Drawing.Point(6, 709)
         DetailC_warehouseTextBoxLabel.Name = "DetailC_warehouseTextBoxLabel"
         DetailC_warehouseTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_warehouseTextBoxLabel.Text = "Whse"
@@ -5063,7 +5063,7 @@ Partial Class EditOrders
         'DetailC_warehouseTextBox
         '
         Me.DetailC_warehouseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_warehouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(330, 602)
+        Me.DetailC_warehouseTextBox.Location = New System.Drawing.Point(98, 706)
         Me.DetailC_warehouseTextBox.Name = "DetailC_warehouseTextBox"
         Me.DetailC_warehouseTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_warehouseTextBox.TabIndex = 232
@@ -5071,7 +5071,7 @@ Partial Class EditOrders
         'DetailC_itemnoTextBoxLabel
         '
         DetailC_itemnoTextBoxLabel.AutoSize = True
-        DetailC_itemnoTextBoxLabel.Location = New System.Drawing.Point(470, 605)
+        DetailC_itemnoTextBoxLabel.Location = New System.Drawing.Point(238, 709)
         DetailC_itemnoTextBoxLabel.Name = "DetailC_itemnoTextBoxLabel"
         DetailC_itemnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_itemnoTextBoxLabel.Text = "Item No"
@@ -5080,7 +5080,7 @@ Partial Class EditOrders
         '
         Me.DetailC_itemnoTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_itemnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(562, 602)
+        Me.DetailC_itemnoTextBox.Location = New System.Drawing.Point(330, 706)
         Me.DetailC_itemnoTextBox.Name = "DetailC_itemnoTextBox"
         Me.DetailC_itemnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_itemnoTextBox.TabIndex = 233
@@ -5088,7 +5088,7 @@ Partial Class EditOrders
         'DetailC_descripTextBoxLabel
         '
         DetailC_descripTextBoxLabel.AutoSize = True
-        DetailC_descripTextBoxLabel.Location = New System.Drawing.Point(702, 605)
+        DetailC_descripTextBoxLabel.Location = New System.Drawing.Point(470, 709)
         DetailC_descripTextBoxLabel.Name = "DetailC_descripTextBoxLabel"
         DetailC_descripTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_descripTextBoxLabel.Text = "Description"
@@ -5096,7 +5096,7 @@ Partial Class EditOrders
         'DetailC_descripTextBox
         '
         Me.DetailC_descripTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_descrip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_descripTextBox.Location = New System.Drawing.Point(794, 602)
+        Me.DetailC_descripTextBox.Location = New System.Drawing.Point(562, 706)
         Me.DetailC_descripTextBox.Name = "DetailC_descripTextBox"
         Me.DetailC_descripTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_descripTextBox.TabIndex = 234
@@ -5104,7 +5104,7 @@ Partial Class EditOrders
         'DetailC_qtyordTextBoxLabel
         '
         DetailC_qtyordTextBoxLabel.AutoSize = True
-        DetailC_qtyordTextBoxLabel.Location = New System.Drawing.Point(934, 605)
+        DetailC_qtyordTextBoxLabel.Location = New System.Drawing.Point(702, 709)
         DetailC_qtyordTextBoxLabel.Name = "DetailC_qtyordTextBoxLabel"
         DetailC_qtyordTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_qtyordTextBoxLabel.Text = "Qty Ord"
@@ -5113,7 +5113,7 @@ Partial Class EditOrders
         '
         Me.DetailC_qtyordTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_qtyordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyord", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(1026, 602)
+        Me.DetailC_qtyordTextBox.Location = New System.Drawing.Point(794, 706)
         Me.DetailC_qtyordTextBox.Name = "DetailC_qtyordTextBox"
         Me.DetailC_qtyordTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_qtyordTextBox.TabIndex = 235
@@ -5121,7 +5121,7 @@ Partial Class EditOrders
         'DetailC_chopsizeTextBoxLabel
         '
         DetailC_chopsizeTextBoxLabel.AutoSize = True
-        DetailC_chopsizeTextBoxLabel.Location = New System.Drawing.Point(6, 631)
+        DetailC_chopsizeTextBoxLabel.Location = New System.Drawing.Point(6, 735)
         DetailC_chopsizeTextBoxLabel.Name = "DetailC_chopsizeTextBoxLabel"
         DetailC_chopsizeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_chopsizeTextBoxLabel.Text = "Chop Size"
@@ -5130,7 +5130,7 @@ Partial Class EditOrders
         '
         Me.DetailC_chopsizeTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.DetailC_chopsizeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_chopsize", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(98, 628)
+        Me.DetailC_chopsizeTextBox.Location = New System.Drawing.Point(98, 732)
         Me.DetailC_chopsizeTextBox.Name = "DetailC_chopsizeTextBox"
         Me.DetailC_chopsizeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_chopsizeTextBox.TabIndex = 236
@@ -5138,7 +5138,7 @@ Partial Class EditOrders
         'DetailC_footage2TextBoxLabel
         '
         DetailC_footage2TextBoxLabel.AutoSize = True
-        DetailC_footage2TextBoxLabel.Location = New System.Drawing.Point(238, 631)
+        DetailC_footage2TextBoxLabel.Location = New System.Drawing.Point(238, 735)
         DetailC_footage2TextBoxLabel.Name = "DetailC_footage2TextBoxLabel"
         DetailC_footage2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_footage2TextBoxLabel.Text = "Extension"
@@ -5147,7 +5147,7 @@ Partial Class EditOrders
         '
         Me.DetailC_footage2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_footage2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(330, 628)
+        Me.DetailC_footage2TextBox.Location = New System.Drawing.Point(330, 732)
         Me.DetailC_footage2TextBox.Name = "DetailC_footage2TextBox"
         Me.DetailC_footage2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_footage2TextBox.TabIndex = 237
@@ -5155,7 +5155,7 @@ Partial Class EditOrders
         'DetailC_uomTextBoxLabel
         '
         DetailC_uomTextBoxLabel.AutoSize = True
-        DetailC_uomTextBoxLabel.Location = New System.Drawing.Point(470, 631)
+        DetailC_uomTextBoxLabel.Location = New System.Drawing.Point(470, 735)
         DetailC_uomTextBoxLabel.Name = "DetailC_uomTextBoxLabel"
         DetailC_uomTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_uomTextBoxLabel.Text = "U/M"
@@ -5163,7 +5163,7 @@ Partial Class EditOrders
         'DetailC_uomTextBox
         '
         Me.DetailC_uomTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_uom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_uomTextBox.Location = New System.Drawing.Point(562, 628)
+        Me.DetailC_uomTextBox.Location = New System.Drawing.Point(562, 732)
         Me.DetailC_uomTextBox.Name = "DetailC_uomTextBox"
         Me.DetailC_uomTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_uomTextBox.TabIndex = 238
@@ -5171,7 +5171,7 @@ Partial Class EditOrders
         'DetailC_classTextBoxLabel
         '
         DetailC_classTextBoxLabel.AutoSize = True
-        DetailC_classTextBoxLabel.Location = New System.Drawing.Point(702, 631)
+        DetailC_classTextBoxLabel.Location = New System.Drawing.Point(702, 735)
         DetailC_classTextBoxLabel.Name = "DetailC_classTextBoxLabel"
         DetailC_classTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_classTextBoxLabel.Text = "Class"
@@ -5179,7 +5179,7 @@ Partial Class EditOrders
         'DetailC_classTextBox
         '
         Me.DetailC_classTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_class", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_classTextBox.Location = New System.Drawing.Point(794, 628)
+        Me.DetailC_classTextBox.Location = New System.Drawing.Point(794, 732)
         Me.DetailC_classTextBox.Name = "DetailC_classTextBox"
         Me.DetailC_classTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_classTextBox.TabIndex = 239
@@ -5187,7 +5187,7 @@ Partial Class EditOrders
         'DetailC_typeTextBoxLabel
         '
         DetailC_typeTextBoxLabel.AutoSize = True
-        DetailC_typeTextBoxLabel.Location = New System.Drawing.Point(934, 631)
+        DetailC_typeTextBoxLabel.Location = New System.Drawing.Point(6, 761)
         DetailC_typeTextBoxLabel.Name = "DetailC_typeTextBoxLabel"
         DetailC_typeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_typeTextBoxLabel.Text = "Type"
@@ -5195,7 +5195,7 @@ Partial Class EditOrders
         'DetailC_typeTextBox
         '
         Me.DetailC_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_typeTextBox.Location = New System.Drawing.Point(1026, 628)
+        Me.DetailC_typeTextBox.Location = New System.Drawing.Point(98, 758)
         Me.DetailC_typeTextBox.Name = "DetailC_typeTextBox"
         Me.DetailC_typeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_typeTextBox.TabIndex = 240
@@ -5203,7 +5203,7 @@ Partial Class EditOrders
         'DetailC_typesaleTextBoxLabel
         '
         DetailC_typesaleTextBoxLabel.AutoSize = True
-        DetailC_typesaleTextBoxLabel.Location = New System.Drawing.Point(6, 657)
+        DetailC_typesaleTextBoxLabel.Location = New System.Drawing.Point(238, 761)
         DetailC_typesaleTextBoxLabel.Name = "DetailC_typesaleTextBoxLabel"
         DetailC_typesaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_typesaleTextBoxLabel.Text = "Type Sale"
@@ -5211,7 +5211,7 @@ Partial Class EditOrders
         'DetailC_typesaleTextBox
         '
         Me.DetailC_typesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_typesaleTextBox.Location = New System.Drawing.Point(98, 654)
+        Me.DetailC_typesaleTextBox.Location = New System.Drawing.Point(330, 758)
         Me.DetailC_typesaleTextBox.Name = "DetailC_typesaleTextBox"
         Me.DetailC_typesaleTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_typesaleTextBox.TabIndex = 241
@@ -5219,7 +5219,7 @@ Partial Class EditOrders
         'DetailC_comt1TextBoxLabel
         '
         DetailC_comt1TextBoxLabel.AutoSize = True
-        DetailC_comt1TextBoxLabel.Location = New System.Drawing.Point(238, 657)
+        DetailC_comt1TextBoxLabel.Location = New System.Drawing.Point(470, 761)
         DetailC_comt1TextBoxLabel.Name = "DetailC_comt1TextBoxLabel"
         DetailC_comt1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_comt1TextBoxLabel.Text = "Comment 1"
@@ -5227,7 +5227,7 @@ Partial Class EditOrders
         'DetailC_comt1TextBox
         '
         Me.DetailC_comt1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(330, 654)
+        Me.DetailC_comt1TextBox.Location = New System.Drawing.Point(562, 758)
         Me.DetailC_comt1TextBox.Name = "DetailC_comt1TextBox"
         Me.DetailC_comt1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_comt1TextBox.TabIndex = 242
@@ -5235,7 +5235,7 @@ Partial Class EditOrders
         'DetailC_shipfromTextBoxLabel
         '
         DetailC_shipfromTextBoxLabel.AutoSize = True
-        DetailC_shipfromTextBoxLabel.Location = New System.Drawing.Point(470, 657)
+        DetailC_shipfromTextBoxLabel.Location = New System.Drawing.Point(702, 761)
         DetailC_shipfromTextBoxLabel.Name = "DetailC_shipfromTextBoxLabel"
         DetailC_shipfromTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_shipfromTextBoxLabel.Text = "Ship From"
@@ -5243,7 +5243,7 @@ Partial Class EditOrders
         'DetailC_shipfromTextBox
         '
         Me.DetailC_shipfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(562, 654)
+        Me.DetailC_shipfromTextBox.Location = New System.Drawing.Point(794, 758)
         Me.DetailC_shipfromTextBox.Name = "DetailC_shipfromTextBox"
         Me.DetailC_shipfromTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_shipfromTextBox.TabIndex = 243
@@ -5251,7 +5251,7 @@ Partial Class EditOrders
         'DetailC_qtyshipTextBoxLabel
         '
         DetailC_qtyshipTextBoxLabel.AutoSize = True
-        DetailC_qtyshipTextBoxLabel.Location = New System.Drawing.Point(702, 657)
+        DetailC_qtyshipTextBoxLabel.Location = New System.Drawing.Point(6, 787)
         DetailC_qtyshipTextBoxLabel.Name = "DetailC_qtyshipTextBoxLabel"
         DetailC_qtyshipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_qtyshipTextBoxLabel.Text = "Qty Ship"
@@ -5259,7 +5259,7 @@ Partial Class EditOrders
         'DetailC_qtyshipTextBox
         '
         Me.DetailC_qtyshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(794, 654)
+        Me.DetailC_qtyshipTextBox.Location = New System.Drawing.Point(98, 784)
         Me.DetailC_qtyshipTextBox.Name = "DetailC_qtyshipTextBox"
         Me.DetailC_qtyshipTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_qtyshipTextBox.TabIndex = 244
@@ -5267,7 +5267,7 @@ Partial Class EditOrders
         'DetailC_qtybackTextBoxLabel
         '
         DetailC_qtybackTextBoxLabel.AutoSize = True
-        DetailC_qtybackTextBoxLabel.Location = New System.Drawing.Point(934, 657)
+        DetailC_qtybackTextBoxLabel.Location = New System.Drawing.Point(238, 787)
         DetailC_qtybackTextBoxLabel.Name = "DetailC_qtybackTextBoxLabel"
         DetailC_qtybackTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_qtybackTextBoxLabel.Text = "Qty Back"
@@ -5275,7 +5275,7 @@ Partial Class EditOrders
         'DetailC_qtybackTextBox
         '
         Me.DetailC_qtybackTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_qtyback", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(1026, 654)
+        Me.DetailC_qtybackTextBox.Location = New System.Drawing.Point(330, 784)
         Me.DetailC_qtybackTextBox.Name = "DetailC_qtybackTextBox"
         Me.DetailC_qtybackTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_qtybackTextBox.TabIndex = 245
@@ -5283,7 +5283,7 @@ Partial Class EditOrders
         'DetailC_discid6TextBoxLabel
         '
         DetailC_discid6TextBoxLabel.AutoSize = True
-        DetailC_discid6TextBoxLabel.Location = New System.Drawing.Point(6, 683)
+        DetailC_discid6TextBoxLabel.Location = New System.Drawing.Point(470, 787)
         DetailC_discid6TextBoxLabel.Name = "DetailC_discid6TextBoxLabel"
         DetailC_discid6TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discid6TextBoxLabel.Text = "Discid6"
@@ -5291,7 +5291,7 @@ Partial Class EditOrders
         'DetailC_discid6TextBox
         '
         Me.DetailC_discid6TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(98, 680)
+        Me.DetailC_discid6TextBox.Location = New System.Drawing.Point(562, 784)
         Me.DetailC_discid6TextBox.Name = "DetailC_discid6TextBox"
         Me.DetailC_discid6TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discid6TextBox.TabIndex = 246
@@ -5299,7 +5299,7 @@ Partial Class EditOrders
         'DetailC_aloc2TextBoxLabel
         '
         DetailC_aloc2TextBoxLabel.AutoSize = True
-        DetailC_aloc2TextBoxLabel.Location = New System.Drawing.Point(238, 683)
+        DetailC_aloc2TextBoxLabel.Location = New System.Drawing.Point(702, 787)
         DetailC_aloc2TextBoxLabel.Name = "DetailC_aloc2TextBoxLabel"
         DetailC_aloc2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aloc2TextBoxLabel.Text = "Aloc2"
@@ -5307,7 +5307,7 @@ Partial Class EditOrders
         'DetailC_aloc2TextBox
         '
         Me.DetailC_aloc2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(330, 680)
+        Me.DetailC_aloc2TextBox.Location = New System.Drawing.Point(794, 784)
         Me.DetailC_aloc2TextBox.Name = "DetailC_aloc2TextBox"
         Me.DetailC_aloc2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aloc2TextBox.TabIndex = 247
@@ -5315,7 +5315,7 @@ Partial Class EditOrders
         'BillingC_taxitemCheckBox
         '
         Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_taxitemCheckBox.Location = New System.Drawing.Point(470, 680)
+        Me.BillingC_taxitemCheckBox.Location = New System.Drawing.Point(6, 810)
         Me.BillingC_taxitemCheckBox.Name = "BillingC_taxitemCheckBox"
         Me.BillingC_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.BillingC_taxitemCheckBox.TabIndex = 248
@@ -5325,7 +5325,7 @@ Partial Class EditOrders
         'C_addonTextBoxLabel
         '
         C_addonTextBoxLabel.AutoSize = True
-        C_addonTextBoxLabel.Location = New System.Drawing.Point(702, 683)
+        C_addonTextBoxLabel.Location = New System.Drawing.Point(238, 813)
         C_addonTextBoxLabel.Name = "C_addonTextBoxLabel"
         C_addonTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_addonTextBoxLabel.Text = "Addon"
@@ -5333,7 +5333,7 @@ Partial Class EditOrders
         'C_addonTextBox
         '
         Me.C_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_addonTextBox.Location = New System.Drawing.Point(794, 680)
+        Me.C_addonTextBox.Location = New System.Drawing.Point(330, 810)
         Me.C_addonTextBox.Name = "C_addonTextBox"
         Me.C_addonTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_addonTextBox.TabIndex = 249
@@ -5341,7 +5341,7 @@ Partial Class EditOrders
         'BillingC_discclassTextBoxLabel
         '
         BillingC_discclassTextBoxLabel.AutoSize = True
-        BillingC_discclassTextBoxLabel.Location = New System.Drawing.Point(934, 683)
+        BillingC_discclassTextBoxLabel.Location = New System.Drawing.Point(470, 813)
         BillingC_discclassTextBoxLabel.Name = "BillingC_discclassTextBoxLabel"
         BillingC_discclassTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_discclassTextBoxLabel.Text = "Bill Discclass"
@@ -5349,14 +5349,14 @@ Partial Class EditOrders
         'BillingC_discclassTextBox
         '
         Me.BillingC_discclassTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_discclass", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_discclassTextBox.Location = New System.Drawing.Point(1026, 680)
+        Me.BillingC_discclassTextBox.Location = New System.Drawing.Point(562, 810)
         Me.BillingC_discclassTextBox.Name = "BillingC_discclassTextBox"
         Me.BillingC_discclassTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_discclassTextBox.TabIndex = 250
         '
         'CmdAddItem
         '
-        Me.CmdAddItem.Location = New System.Drawing.Point(6, 706)
+        Me.CmdAddItem.Location = New System.Drawing.Point(702, 810)
         Me.CmdAddItem.Name = "CmdAddItem"
         Me.CmdAddItem.Size = New System.Drawing.Size(224, 22)
         Me.CmdAddItem.TabIndex = 251
@@ -5365,7 +5365,7 @@ Partial Class EditOrders
         '
         'CmdDeleteItem
         '
-        Me.CmdDeleteItem.Location = New System.Drawing.Point(238, 706)
+        Me.CmdDeleteItem.Location = New System.Drawing.Point(6, 836)
         Me.CmdDeleteItem.Name = "CmdDeleteItem"
         Me.CmdDeleteItem.Size = New System.Drawing.Size(224, 22)
         Me.CmdDeleteItem.TabIndex = 252
@@ -5375,7 +5375,7 @@ Partial Class EditOrders
         'DetailC_spare4TextBoxLabel
         '
         DetailC_spare4TextBoxLabel.AutoSize = True
-        DetailC_spare4TextBoxLabel.Location = New System.Drawing.Point(470, 709)
+        DetailC_spare4TextBoxLabel.Location = New System.Drawing.Point(238, 839)
         DetailC_spare4TextBoxLabel.Name = "DetailC_spare4TextBoxLabel"
         DetailC_spare4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_spare4TextBoxLabel.Text = "Spare4"
@@ -5383,7 +5383,7 @@ Partial Class EditOrders
         'DetailC_spare4TextBox
         '
         Me.DetailC_spare4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare4TextBox.Location = New System.Drawing.Point(562, 706)
+        Me.DetailC_spare4TextBox.Location = New System.Drawing.Point(330, 836)
         Me.DetailC_spare4TextBox.Name = "DetailC_spare4TextBox"
         Me.DetailC_spare4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_spare4TextBox.TabIndex = 253
@@ -5391,7 +5391,7 @@ Partial Class EditOrders
         'DetailC_spare3TextBoxLabel
         '
         DetailC_spare3TextBoxLabel.AutoSize = True
-        DetailC_spare3TextBoxLabel.Location = New System.Drawing.Point(702, 709)
+        DetailC_spare3TextBoxLabel.Location = New System.Drawing.Point(470, 839)
         DetailC_spare3TextBoxLabel.Name = "DetailC_spare3TextBoxLabel"
         DetailC_spare3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_spare3TextBoxLabel.Text = "Spare3"
@@ -5399,7 +5399,7 @@ Partial Class EditOrders
         'DetailC_spare3TextBox
         '
         Me.DetailC_spare3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare3TextBox.Location = New System.Drawing.Point(794, 706)
+        Me.DetailC_spare3TextBox.Location = New System.Drawing.Point(562, 836)
         Me.DetailC_spare3TextBox.Name = "DetailC_spare3TextBox"
         Me.DetailC_spare3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_spare3TextBox.TabIndex = 254
@@ -5407,7 +5407,7 @@ Partial Class EditOrders
         'DetailC_spare2CheckBox
         '
         Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(934, 706)
+        Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(702, 836)
         Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
         Me.DetailC_spare2CheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_spare2CheckBox.TabIndex = 255
@@ -5417,7 +5417,7 @@ Partial Class EditOrders
         'DetailC_spare1TextBoxLabel
         '
         DetailC_spare1TextBoxLabel.AutoSize = True
-        DetailC_spare1TextBoxLabel.Location = New System.Drawing.Point(6, 735)
+        DetailC_spare1TextBoxLabel.Location = New System.Drawing.Point(6, 865)
         DetailC_spare1TextBoxLabel.Name = "DetailC_spare1TextBoxLabel"
         DetailC_spare1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_spare1TextBoxLabel.Text = "Spare1"
@@ -5425,7 +5425,7 @@ Partial Class EditOrders
         'DetailC_spare1TextBox
         '
         Me.DetailC_spare1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_spare1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_spare1TextBox.Location = New System.Drawing.Point(98, 732)
+        Me.DetailC_spare1TextBox.Location = New System.Drawing.Point(98, 862)
         Me.DetailC_spare1TextBox.Name = "DetailC_spare1TextBox"
         Me.DetailC_spare1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_spare1TextBox.TabIndex = 256
@@ -5433,7 +5433,7 @@ Partial Class EditOrders
         'DetailC_done2CheckBox
         '
         Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(238, 732)
+        Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(238, 862)
         Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
         Me.DetailC_done2CheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_done2CheckBox.TabIndex = 257
@@ -5443,7 +5443,7 @@ Partial Class EditOrders
         'DetailC_discid5CheckBox
         '
         Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(470, 732)
+        Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(470, 862)
         Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
         Me.DetailC_discid5CheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_discid5CheckBox.TabIndex = 258
@@ -5453,7 +5453,7 @@ Partial Class EditOrders
         'DetailC_altidTextBoxLabel
         '
         DetailC_altidTextBoxLabel.AutoSize = True
-        DetailC_altidTextBoxLabel.Location = New System.Drawing.Point(702, 735)
+        DetailC_altidTextBoxLabel.Location = New System.Drawing.Point(702, 865)
         DetailC_altidTextBoxLabel.Name = "DetailC_altidTextBoxLabel"
         DetailC_altidTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_altidTextBoxLabel.Text = "Altid"
@@ -5461,7 +5461,7 @@ Partial Class EditOrders
         'DetailC_altidTextBox
         '
         Me.DetailC_altidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altid", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_altidTextBox.Location = New System.Drawing.Point(794, 732)
+        Me.DetailC_altidTextBox.Location = New System.Drawing.Point(794, 862)
         Me.DetailC_altidTextBox.Name = "DetailC_altidTextBox"
         Me.DetailC_altidTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_altidTextBox.TabIndex = 259
@@ -5469,7 +5469,7 @@ Partial Class EditOrders
         'DetailC_addonTextBoxLabel
         '
         DetailC_addonTextBoxLabel.AutoSize = True
-        DetailC_addonTextBoxLabel.Location = New System.Drawing.Point(934, 735)
+        DetailC_addonTextBoxLabel.Location = New System.Drawing.Point(6, 891)
         DetailC_addonTextBoxLabel.Name = "DetailC_addonTextBoxLabel"
         DetailC_addonTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_addonTextBoxLabel.Text = "Addon"
@@ -5477,7 +5477,7 @@ Partial Class EditOrders
         'DetailC_addonTextBox
         '
         Me.DetailC_addonTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_addon", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_addonTextBox.Location = New System.Drawing.Point(1026, 732)
+        Me.DetailC_addonTextBox.Location = New System.Drawing.Point(98, 888)
         Me.DetailC_addonTextBox.Name = "DetailC_addonTextBox"
         Me.DetailC_addonTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_addonTextBox.TabIndex = 260
@@ -5485,7 +5485,7 @@ Partial Class EditOrders
         'DetailC_doneCheckBox
         '
         Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(6, 758)
+        Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(238, 888)
         Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
         Me.DetailC_doneCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_doneCheckBox.TabIndex = 261
@@ -5495,7 +5495,7 @@ Partial Class EditOrders
         'DetailC_itemkeyTextBoxLabel
         '
         DetailC_itemkeyTextBoxLabel.AutoSize = True
-        DetailC_itemkeyTextBoxLabel.Location = New System.Drawing.Point(238, 761)
+        DetailC_itemkeyTextBoxLabel.Location = New System.Drawing.Point(470, 891)
         DetailC_itemkeyTextBoxLabel.Name = "DetailC_itemkeyTextBoxLabel"
         DetailC_itemkeyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_itemkeyTextBoxLabel.Text = "Itemkey"
@@ -5503,7 +5503,7 @@ Partial Class EditOrders
         'DetailC_itemkeyTextBox
         '
         Me.DetailC_itemkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_itemkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(330, 758)
+        Me.DetailC_itemkeyTextBox.Location = New System.Drawing.Point(562, 888)
         Me.DetailC_itemkeyTextBox.Name = "DetailC_itemkeyTextBox"
         Me.DetailC_itemkeyTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_itemkeyTextBox.TabIndex = 262
@@ -5511,7 +5511,7 @@ Partial Class EditOrders
         'DetailC_sortkeyTextBoxLabel
         '
         DetailC_sortkeyTextBoxLabel.AutoSize = True
-        DetailC_sortkeyTextBoxLabel.Location = New System.Drawing.Point(470, 761)
+        DetailC_sortkeyTextBoxLabel.Location = New System.Drawing.Point(702, 891)
         DetailC_sortkeyTextBoxLabel.Name = "DetailC_sortkeyTextBoxLabel"
         DetailC_sortkeyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_sortkeyTextBoxLabel.Text = "Sortkey"
@@ -5519,7 +5519,7 @@ Partial Class EditOrders
         'DetailC_sortkeyTextBox
         '
         Me.DetailC_sortkeyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sortkey", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(562, 758)
+        Me.DetailC_sortkeyTextBox.Location = New System.Drawing.Point(794, 888)
         Me.DetailC_sortkeyTextBox.Name = "DetailC_sortkeyTextBox"
         Me.DetailC_sortkeyTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_sortkeyTextBox.TabIndex = 263
@@ -5527,7 +5527,7 @@ Partial Class EditOrders
         'DetailC_sortlockCheckBox
         '
         Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(702, 758)
+        Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(6, 914)
         Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
         Me.DetailC_sortlockCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_sortlockCheckBox.TabIndex = 264
@@ -5537,7 +5537,7 @@ Partial Class EditOrders
         'DetailC_discid4TextBoxLabel
         '
         DetailC_discid4TextBoxLabel.AutoSize = True
-        DetailC_discid4TextBoxLabel.Location = New System.Drawing.Point(934, 761)
+        DetailC_discid4TextBoxLabel.Location = New System.Drawing.Point(238, 917)
         DetailC_discid4TextBoxLabel.Name = "DetailC_discid4TextBoxLabel"
         DetailC_discid4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discid4TextBoxLabel.Text = "Disc 4"
@@ -5545,7 +5545,7 @@ Partial Class EditOrders
         'DetailC_discid4TextBox
         '
         Me.DetailC_discid4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid4TextBox.Location = New System.Drawing.Point(1026, 758)
+        Me.DetailC_discid4TextBox.Location = New System.Drawing.Point(330, 914)
         Me.DetailC_discid4TextBox.Name = "DetailC_discid4TextBox"
         Me.DetailC_discid4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discid4TextBox.TabIndex = 265
@@ -5553,7 +5553,7 @@ Partial Class EditOrders
         'DetailC_discid1TextBoxLabel
         '
         DetailC_discid1TextBoxLabel.AutoSize = True
-        DetailC_discid1TextBoxLabel.Location = New System.Drawing.Point(6, 787)
+        DetailC_discid1TextBoxLabel.Location = New System.Drawing.Point(470, 917)
         DetailC_discid1TextBoxLabel.Name = "DetailC_discid1TextBoxLabel"
         DetailC_discid1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discid1TextBoxLabel.Text = "Discid1"
@@ -5561,7 +5561,7 @@ Partial Class EditOrders
         'DetailC_discid1TextBox
         '
         Me.DetailC_discid1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid1TextBox.Location = New System.Drawing.Point(98, 784)
+        Me.DetailC_discid1TextBox.Location = New System.Drawing.Point(562, 914)
         Me.DetailC_discid1TextBox.Name = "DetailC_discid1TextBox"
         Me.DetailC_discid1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discid1TextBox.TabIndex = 266
@@ -5569,7 +5569,7 @@ Partial Class EditOrders
         'DetailC_shipCheckBox
         '
         Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(238, 784)
+        Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(702, 914)
         Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
         Me.DetailC_shipCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_shipCheckBox.TabIndex = 267
@@ -5579,7 +5579,7 @@ Partial Class EditOrders
         'DetailC_alocTextBoxLabel
         '
         DetailC_alocTextBoxLabel.AutoSize = True
-        DetailC_alocTextBoxLabel.Location = New System.Drawing.Point(470, 787)
+        DetailC_alocTextBoxLabel.Location = New System.Drawing.Point(6, 943)
         DetailC_alocTextBoxLabel.Name = "DetailC_alocTextBoxLabel"
         DetailC_alocTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_alocTextBoxLabel.Text = "Allocated"
@@ -5587,7 +5587,7 @@ Partial Class EditOrders
         'DetailC_alocTextBox
         '
         Me.DetailC_alocTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aloc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_alocTextBox.Location = New System.Drawing.Point(562, 784)
+        Me.DetailC_alocTextBox.Location = New System.Drawing.Point(98, 940)
         Me.DetailC_alocTextBox.Name = "DetailC_alocTextBox"
         Me.DetailC_alocTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_alocTextBox.TabIndex = 268
@@ -5595,7 +5595,7 @@ Partial Class EditOrders
         'DetailC_shipnoTextBoxLabel
         '
         DetailC_shipnoTextBoxLabel.AutoSize = True
-        DetailC_shipnoTextBoxLabel.Location = New System.Drawing.Point(702, 787)
+        DetailC_shipnoTextBoxLabel.Location = New System.Drawing.Point(238, 943)
         DetailC_shipnoTextBoxLabel.Name = "DetailC_shipnoTextBoxLabel"
         DetailC_shipnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_shipnoTextBoxLabel.Text = "Ship No"
@@ -5603,7 +5603,7 @@ Partial Class EditOrders
         'DetailC_shipnoTextBox
         '
         Me.DetailC_shipnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_shipno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_shipnoTextBox.Location = New System.Drawing.Point(794, 784)
+        Me.DetailC_shipnoTextBox.Location = New System.Drawing.Point(330, 940)
         Me.DetailC_shipnoTextBox.Name = "DetailC_shipnoTextBox"
         Me.DetailC_shipnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_shipnoTextBox.TabIndex = 269
@@ -5611,7 +5611,7 @@ Partial Class EditOrders
         'DetailC_custnoTextBoxLabel
         '
         DetailC_custnoTextBoxLabel.AutoSize = True
-        DetailC_custnoTextBoxLabel.Location = New System.Drawing.Point(934, 787)
+        DetailC_custnoTextBoxLabel.Location = New System.Drawing.Point(470, 943)
         DetailC_custnoTextBoxLabel.Name = "DetailC_custnoTextBoxLabel"
         DetailC_custnoTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_custnoTextBoxLabel.Text = "Cust No"
@@ -5619,7 +5619,7 @@ Partial Class EditOrders
         'DetailC_custnoTextBox
         '
         Me.DetailC_custnoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_custno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_custnoTextBox.Location = New System.Drawing.Point(1026, 784)
+        Me.DetailC_custnoTextBox.Location = New System.Drawing.Point(562, 940)
         Me.DetailC_custnoTextBox.Name = "DetailC_custnoTextBox"
         Me.DetailC_custnoTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_custnoTextBox.TabIndex = 270
@@ -5627,7 +5627,7 @@ Partial Class EditOrders
         'DetailC_dterequireTextBoxLabel
         '
         DetailC_dterequireTextBoxLabel.AutoSize = True
-        DetailC_dterequireTextBoxLabel.Location = New System.Drawing.Point(6, 813)
+        DetailC_dterequireTextBoxLabel.Location = New System.Drawing.Point(702, 943)
         DetailC_dterequireTextBoxLabel.Name = "DetailC_dterequireTextBoxLabel"
         DetailC_dterequireTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_dterequireTextBoxLabel.Text = "Required"
@@ -5635,7 +5635,7 @@ Partial Class EditOrders
         'DetailC_dterequireTextBox
         '
         Me.DetailC_dterequireTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_dterequire", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_dterequireTextBox.Location = New System.Drawing.Point(98, 810)
+        Me.DetailC_dterequireTextBox.Location = New System.Drawing.Point(794, 940)
         Me.DetailC_dterequireTextBox.Name = "DetailC_dterequireTextBox"
         Me.DetailC_dterequireTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_dterequireTextBox.TabIndex = 271
@@ -5643,7 +5643,7 @@ Partial Class EditOrders
         'DetailC_cytaxTextBoxLabel
         '
         DetailC_cytaxTextBoxLabel.AutoSize = True
-        DetailC_cytaxTextBoxLabel.Location = New System.Drawing.Point(238, 813)
+        DetailC_cytaxTextBoxLabel.Location = New System.Drawing.Point(6, 969)
         DetailC_cytaxTextBoxLabel.Name = "DetailC_cytaxTextBoxLabel"
         DetailC_cytaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_cytaxTextBoxLabel.Text = "Cytax"
@@ -5651,7 +5651,7 @@ Partial Class EditOrders
         'DetailC_cytaxTextBox
         '
         Me.DetailC_cytaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cytax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_cytaxTextBox.Location = New System.Drawing.Point(330, 810)
+        Me.DetailC_cytaxTextBox.Location = New System.Drawing.Point(98, 966)
         Me.DetailC_cytaxTextBox.Name = "DetailC_cytaxTextBox"
         Me.DetailC_cytaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_cytaxTextBox.TabIndex = 272
@@ -5659,7 +5659,7 @@ Partial Class EditOrders
         'DetailC_cttaxTextBoxLabel
         '
         DetailC_cttaxTextBoxLabel.AutoSize = True
-        DetailC_cttaxTextBoxLabel.Location = New System.Drawing.Point(470, 813)
+        DetailC_cttaxTextBoxLabel.Location = New System.Drawing.Point(238, 969)
         DetailC_cttaxTextBoxLabel.Name = "DetailC_cttaxTextBoxLabel"
         DetailC_cttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_cttaxTextBoxLabel.Text = "Cttax"
@@ -5667,7 +5667,7 @@ Partial Class EditOrders
         'DetailC_cttaxTextBox
         '
         Me.DetailC_cttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_cttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_cttaxTextBox.Location = New System.Drawing.Point(562, 810)
+        Me.DetailC_cttaxTextBox.Location = New System.Drawing.Point(330, 966)
         Me.DetailC_cttaxTextBox.Name = "DetailC_cttaxTextBox"
         Me.DetailC_cttaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_cttaxTextBox.TabIndex = 273
@@ -5675,7 +5675,7 @@ Partial Class EditOrders
         'DetailC_sttaxTextBoxLabel
         '
         DetailC_sttaxTextBoxLabel.AutoSize = True
-        DetailC_sttaxTextBoxLabel.Location = New System.Drawing.Point(702, 813)
+        DetailC_sttaxTextBoxLabel.Location = New System.Drawing.Point(470, 969)
         DetailC_sttaxTextBoxLabel.Name = "DetailC_sttaxTextBoxLabel"
         DetailC_sttaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_sttaxTextBoxLabel.Text = "Sttax"
@@ -5683,7 +5683,7 @@ Partial Class EditOrders
         'DetailC_sttaxTextBox
         '
         Me.DetailC_sttaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sttax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_sttaxTextBox.Location = New System.Drawing.Point(794, 810)
+        Me.DetailC_sttaxTextBox.Location = New System.Drawing.Point(562, 966)
         Me.DetailC_sttaxTextBox.Name = "DetailC_sttaxTextBox"
         Me.DetailC_sttaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_sttaxTextBox.TabIndex = 274
@@ -5691,7 +5691,7 @@ Partial Class EditOrders
         'DetailC_typeorderTextBoxLabel
         '
         DetailC_typeorderTextBoxLabel.AutoSize = True
-        DetailC_typeorderTextBoxLabel.Location = New System.Drawing.Point(934, 813)
+        DetailC_typeorderTextBoxLabel.Location = New System.Drawing.Point(702, 969)
         DetailC_typeorderTextBoxLabel.Name = "DetailC_typeorderTextBoxLabel"
         DetailC_typeorderTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_typeorderTextBoxLabel.Text = "Type"
@@ -5699,7 +5699,7 @@ Partial Class EditOrders
         'DetailC_typeorderTextBox
         '
         Me.DetailC_typeorderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typeorder", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_typeorderTextBox.Location = New System.Drawing.Point(1026, 810)
+        Me.DetailC_typeorderTextBox.Location = New System.Drawing.Point(794, 966)
         Me.DetailC_typeorderTextBox.Name = "DetailC_typeorderTextBox"
         Me.DetailC_typeorderTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_typeorderTextBox.TabIndex = 275
@@ -5707,7 +5707,7 @@ Partial Class EditOrders
         'DetailC_discamtTextBoxLabel
         '
         DetailC_discamtTextBoxLabel.AutoSize = True
-        DetailC_discamtTextBoxLabel.Location = New System.Drawing.Point(6, 839)
+        DetailC_discamtTextBoxLabel.Location = New System.Drawing.Point(6, 995)
         DetailC_discamtTextBoxLabel.Name = "DetailC_discamtTextBoxLabel"
         DetailC_discamtTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discamtTextBoxLabel.Text = "Discount"
@@ -5715,7 +5715,7 @@ Partial Class EditOrders
         'DetailC_discamtTextBox
         '
         Me.DetailC_discamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(98, 836)
+        Me.DetailC_discamtTextBox.Location = New System.Drawing.Point(98, 992)
         Me.DetailC_discamtTextBox.Name = "DetailC_discamtTextBox"
         Me.DetailC_discamtTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discamtTextBox.TabIndex = 276
@@ -5723,7 +5723,7 @@ Partial Class EditOrders
         'DetailC_discid2TextBoxLabel
         '
         DetailC_discid2TextBoxLabel.AutoSize = True
-        DetailC_discid2TextBoxLabel.Location = New System.Drawing.Point(238, 839)
+        DetailC_discid2TextBoxLabel.Location = New System.Drawing.Point(238, 995)
         DetailC_discid2TextBoxLabel.Name = "DetailC_discid2TextBoxLabel"
         DetailC_discid2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discid2TextBoxLabel.Text = "Discid2"
@@ -5731,7 +5731,7 @@ Partial Class EditOrders
         'DetailC_discid2TextBox
         '
         Me.DetailC_discid2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid2TextBox.Location = New System.Drawing.Point(330, 836)
+        Me.DetailC_discid2TextBox.Location = New System.Drawing.Point(330, 992)
         Me.DetailC_discid2TextBox.Name = "DetailC_discid2TextBox"
         Me.DetailC_discid2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discid2TextBox.TabIndex = 277
@@ -5739,7 +5739,7 @@ Partial Class EditOrders
         'DetailC_discid3TextBoxLabel
         '
         DetailC_discid3TextBoxLabel.AutoSize = True
-        DetailC_discid3TextBoxLabel.Location = New System.Drawing.Point(470, 839)
+        DetailC_discid3TextBoxLabel.Location = New System.Drawing.Point(470, 995)
         DetailC_discid3TextBoxLabel.Name = "DetailC_discid3TextBoxLabel"
         DetailC_discid3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discid3TextBoxLabel.Text = "Discid3"
@@ -5747,7 +5747,7 @@ Partial Class EditOrders
         'DetailC_discid3TextBox
         '
         Me.DetailC_discid3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discid3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discid3TextBox.Location = New System.Drawing.Point(562, 836)
+        Me.DetailC_discid3TextBox.Location = New System.Drawing.Point(562, 992)
         Me.DetailC_discid3TextBox.Name = "DetailC_discid3TextBox"
         Me.DetailC_discid3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discid3TextBox.TabIndex = 278
@@ -5755,7 +5755,7 @@ Partial Class EditOrders
         'DetailC_altqtyTextBoxLabel
         '
         DetailC_altqtyTextBoxLabel.AutoSize = True
-        DetailC_altqtyTextBoxLabel.Location = New System.Drawing.Point(702, 839)
+        DetailC_altqtyTextBoxLabel.Location = New System.Drawing.Point(702, 995)
         DetailC_altqtyTextBoxLabel.Name = "DetailC_altqtyTextBoxLabel"
         DetailC_altqtyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_altqtyTextBoxLabel.Text = "Area"
@@ -5763,7 +5763,7 @@ Partial Class EditOrders
         'DetailC_altqtyTextBox
         '
         Me.DetailC_altqtyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_altqty", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(794, 836)
+        Me.DetailC_altqtyTextBox.Location = New System.Drawing.Point(794, 992)
         Me.DetailC_altqtyTextBox.Name = "DetailC_altqtyTextBox"
         Me.DetailC_altqtyTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_altqtyTextBox.TabIndex = 279
@@ -5771,7 +5771,7 @@ Partial Class EditOrders
         'DetailC_wholesaleTextBoxLabel
         '
         DetailC_wholesaleTextBoxLabel.AutoSize = True
-        DetailC_wholesaleTextBoxLabel.Location = New System.Drawing.Point(934, 839)
+        DetailC_wholesaleTextBoxLabel.Location = New System.Drawing.Point(6, 1021)
         DetailC_wholesaleTextBoxLabel.Name = "DetailC_wholesaleTextBoxLabel"
         DetailC_wholesaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_wholesaleTextBoxLabel.Text = "Wholesale"
@@ -5779,7 +5779,7 @@ Partial Class EditOrders
         'DetailC_wholesaleTextBox
         '
         Me.DetailC_wholesaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_wholesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_wholesaleTextBox.Location = New System.Drawing.Point(1026, 836)
+        Me.DetailC_wholesaleTextBox.Location = New System.Drawing.Point(98, 1018)
         Me.DetailC_wholesaleTextBox.Name = "DetailC_wholesaleTextBox"
         Me.DetailC_wholesaleTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_wholesaleTextBox.TabIndex = 280
@@ -5787,7 +5787,7 @@ Partial Class EditOrders
         'DetailC_usageTextBoxLabel
         '
         DetailC_usageTextBoxLabel.AutoSize = True
-        DetailC_usageTextBoxLabel.Location = New System.Drawing.Point(6, 865)
+        DetailC_usageTextBoxLabel.Location = New System.Drawing.Point(238, 1021)
         DetailC_usageTextBoxLabel.Name = "DetailC_usageTextBoxLabel"
         DetailC_usageTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_usageTextBoxLabel.Text = "Credit"
@@ -5796,7 +5796,7 @@ Partial Class EditOrders
         '
         Me.DetailC_usageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_usageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_usage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_usageTextBox.Location = New System.Drawing.Point(98, 862)
+        Me.DetailC_usageTextBox.Location = New System.Drawing.Point(330, 1018)
         Me.DetailC_usageTextBox.Name = "DetailC_usageTextBox"
         Me.DetailC_usageTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_usageTextBox.TabIndex = 281
@@ -5804,7 +5804,7 @@ Partial Class EditOrders
         'DetailC_totsaleTextBoxLabel
         '
         DetailC_totsaleTextBoxLabel.AutoSize = True
-        DetailC_totsaleTextBoxLabel.Location = New System.Drawing.Point(238, 865)
+        DetailC_totsaleTextBoxLabel.Location = New System.Drawing.Point(470, 1021)
         DetailC_totsaleTextBoxLabel.Name = "DetailC_totsaleTextBoxLabel"
         DetailC_totsaleTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_totsaleTextBoxLabel.Text = "Total"
@@ -5813,7 +5813,7 @@ Partial Class EditOrders
         '
         Me.DetailC_totsaleTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_totsaleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totsale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_totsaleTextBox.Location = New System.Drawing.Point(330, 862)
+        Me.DetailC_totsaleTextBox.Location = New System.Drawing.Point(562, 1018)
         Me.DetailC_totsaleTextBox.Name = "DetailC_totsaleTextBox"
         Me.DetailC_totsaleTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_totsaleTextBox.TabIndex = 282
@@ -5821,7 +5821,7 @@ Partial Class EditOrders
         'DetailC_sltaxTextBoxLabel
         '
         DetailC_sltaxTextBoxLabel.AutoSize = True
-        DetailC_sltaxTextBoxLabel.Location = New System.Drawing.Point(470, 865)
+        DetailC_sltaxTextBoxLabel.Location = New System.Drawing.Point(702, 1021)
         DetailC_sltaxTextBoxLabel.Name = "DetailC_sltaxTextBoxLabel"
         DetailC_sltaxTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_sltaxTextBoxLabel.Text = "Sales Tax"
@@ -5830,7 +5830,7 @@ Partial Class EditOrders
         '
         Me.DetailC_sltaxTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_sltaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_sltax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_sltaxTextBox.Location = New System.Drawing.Point(562, 862)
+        Me.DetailC_sltaxTextBox.Location = New System.Drawing.Point(794, 1018)
         Me.DetailC_sltaxTextBox.Name = "DetailC_sltaxTextBox"
         Me.DetailC_sltaxTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_sltaxTextBox.TabIndex = 283
@@ -5838,7 +5838,7 @@ Partial Class EditOrders
         'DetailC_salestaxCheckBox
         '
         Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(702, 862)
+        Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(6, 1044)
         Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
         Me.DetailC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_salestaxCheckBox.TabIndex = 284
@@ -5848,7 +5848,7 @@ Partial Class EditOrders
         'DetailC_subtotalTextBoxLabel
         '
         DetailC_subtotalTextBoxLabel.AutoSize = True
-        DetailC_subtotalTextBoxLabel.Location = New System.Drawing.Point(934, 865)
+        DetailC_subtotalTextBoxLabel.Location = New System.Drawing.Point(238, 1047)
         DetailC_subtotalTextBoxLabel.Name = "DetailC_subtotalTextBoxLabel"
         DetailC_subtotalTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_subtotalTextBoxLabel.Text = "Sub Total"
@@ -5857,7 +5857,7 @@ Partial Class EditOrders
         '
         Me.DetailC_subtotalTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_subtotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_subtotal", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(1026, 862)
+        Me.DetailC_subtotalTextBox.Location = New System.Drawing.Point(330, 1044)
         Me.DetailC_subtotalTextBox.Name = "DetailC_subtotalTextBox"
         Me.DetailC_subtotalTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_subtotalTextBox.TabIndex = 285
@@ -5865,7 +5865,7 @@ Partial Class EditOrders
         'DetailC_totpriceTextBoxLabel
         '
         DetailC_totpriceTextBoxLabel.AutoSize = True
-        DetailC_totpriceTextBoxLabel.Location = New System.Drawing.Point(6, 891)
+        DetailC_totpriceTextBoxLabel.Location = New System.Drawing.Point(470, 1047)
         DetailC_totpriceTextBoxLabel.Name = "DetailC_totpriceTextBoxLabel"
         DetailC_totpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_totpriceTextBoxLabel.Text = "Price"
@@ -5874,7 +5874,7 @@ Partial Class EditOrders
         '
         Me.DetailC_totpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_totpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_totprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(98, 888)
+        Me.DetailC_totpriceTextBox.Location = New System.Drawing.Point(562, 1044)
         Me.DetailC_totpriceTextBox.Name = "DetailC_totpriceTextBox"
         Me.DetailC_totpriceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_totpriceTextBox.TabIndex = 286
@@ -5882,7 +5882,7 @@ Partial Class EditOrders
         'DetailC_discTextBoxLabel
         '
         DetailC_discTextBoxLabel.AutoSize = True
-        DetailC_discTextBoxLabel.Location = New System.Drawing.Point(238, 891)
+        DetailC_discTextBoxLabel.Location = New System.Drawing.Point(702, 1047)
         DetailC_discTextBoxLabel.Name = "DetailC_discTextBoxLabel"
         DetailC_discTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discTextBoxLabel.Text = "Disc %"
@@ -5891,7 +5891,7 @@ Partial Class EditOrders
         '
         Me.DetailC_discTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_discTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_disc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N5"))
-        Me.DetailC_discTextBox.Location = New System.Drawing.Point(330, 888)
+        Me.DetailC_discTextBox.Location = New System.Drawing.Point(794, 1044)
         Me.DetailC_discTextBox.Name = "DetailC_discTextBox"
         Me.DetailC_discTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discTextBox.TabIndex = 287
@@ -5899,7 +5899,7 @@ Partial Class EditOrders
         'DetailC_funitpriceTextBoxLabel
         '
         DetailC_funitpriceTextBoxLabel.AutoSize = True
-        DetailC_funitpriceTextBoxLabel.Location = New System.Drawing.Point(470, 891)
+        DetailC_funitpriceTextBoxLabel.Location = New System.Drawing.Point(6, 1073)
         DetailC_funitpriceTextBoxLabel.Name = "DetailC_funitpriceTextBoxLabel"
         DetailC_funitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_funitpriceTextBoxLabel.Text = "Final Price"
@@ -5908,7 +5908,7 @@ Partial Class EditOrders
         '
         Me.DetailC_funitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_funitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_funitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(562, 888)
+        Me.DetailC_funitpriceTextBox.Location = New System.Drawing.Point(98, 1070)
         Me.DetailC_funitpriceTextBox.Name = "DetailC_funitpriceTextBox"
         Me.DetailC_funitpriceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_funitpriceTextBox.TabIndex = 288
@@ -5916,7 +5916,7 @@ Partial Class EditOrders
         'DetailC_runitpriceTextBoxLabel
         '
         DetailC_runitpriceTextBoxLabel.AutoSize = True
-        DetailC_runitpriceTextBoxLabel.Location = New System.Drawing.Point(702, 891)
+        DetailC_runitpriceTextBoxLabel.Location = New System.Drawing.Point(238, 1073)
         DetailC_runitpriceTextBoxLabel.Name = "DetailC_runitpriceTextBoxLabel"
         DetailC_runitpriceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_runitpriceTextBoxLabel.Text = "Unit Price"
@@ -5925,7 +5925,7 @@ Partial Class EditOrders
         '
         Me.DetailC_runitpriceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_runitpriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_runitprice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(794, 888)
+        Me.DetailC_runitpriceTextBox.Location = New System.Drawing.Point(330, 1070)
         Me.DetailC_runitpriceTextBox.Name = "DetailC_runitpriceTextBox"
         Me.DetailC_runitpriceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_runitpriceTextBox.TabIndex = 289
@@ -5933,7 +5933,7 @@ Partial Class EditOrders
         'DetailC_footageTextBoxLabel
         '
         DetailC_footageTextBoxLabel.AutoSize = True
-        DetailC_footageTextBoxLabel.Location = New System.Drawing.Point(934, 891)
+        DetailC_footageTextBoxLabel.Location = New System.Drawing.Point(470, 1073)
         DetailC_footageTextBoxLabel.Name = "DetailC_footageTextBoxLabel"
         DetailC_footageTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_footageTextBoxLabel.Text = "Unit Price"
@@ -5942,7 +5942,7 @@ Partial Class EditOrders
         '
         Me.DetailC_footageTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_footageTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_footage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_footageTextBox.Location = New System.Drawing.Point(1026, 888)
+        Me.DetailC_footageTextBox.Location = New System.Drawing.Point(562, 1070)
         Me.DetailC_footageTextBox.Name = "DetailC_footageTextBox"
         Me.DetailC_footageTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_footageTextBox.TabIndex = 290
@@ -5950,7 +5950,7 @@ Partial Class EditOrders
         'DetailC_outsidecutCheckBox
         '
         Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(6, 914)
+        Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(702, 1070)
         Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
         Me.DetailC_outsidecutCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_outsidecutCheckBox.TabIndex = 291
@@ -5960,7 +5960,7 @@ Partial Class EditOrders
         'DetailC_right3TextBoxLabel
         '
         DetailC_right3TextBoxLabel.AutoSize = True
-        DetailC_right3TextBoxLabel.Location = New System.Drawing.Point(238, 917)
+        DetailC_right3TextBoxLabel.Location = New System.Drawing.Point(6, 1099)
         DetailC_right3TextBoxLabel.Name = "DetailC_right3TextBoxLabel"
         DetailC_right3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_right3TextBoxLabel.Text = "Right3"
@@ -5970,7 +5970,7 @@ Partial Class EditOrders
         Me.DetailC_right3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right3TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_right3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_right3TextBox.Location = New System.Drawing.Point(330, 914)
+        Me.DetailC_right3TextBox.Location = New System.Drawing.Point(98, 1096)
         Me.DetailC_right3TextBox.Name = "DetailC_right3TextBox"
         Me.DetailC_right3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_right3TextBox.TabIndex = 292
@@ -5978,7 +5978,7 @@ Partial Class EditOrders
         'DetailC_right2TextBoxLabel
         '
         DetailC_right2TextBoxLabel.AutoSize = True
-        DetailC_right2TextBoxLabel.Location = New System.Drawing.Point(470, 917)
+        DetailC_right2TextBoxLabel.Location = New System.Drawing.Point(238, 1099)
         DetailC_right2TextBoxLabel.Name = "DetailC_right2TextBoxLabel"
         DetailC_right2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_right2TextBoxLabel.Text = "Right2"
@@ -5988,7 +5988,7 @@ Partial Class EditOrders
         Me.DetailC_right2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right2TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_right2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_right2TextBox.Location = New System.Drawing.Point(562, 914)
+        Me.DetailC_right2TextBox.Location = New System.Drawing.Point(330, 1096)
         Me.DetailC_right2TextBox.Name = "DetailC_right2TextBox"
         Me.DetailC_right2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_right2TextBox.TabIndex = 293
@@ -5996,7 +5996,7 @@ Partial Class EditOrders
         'DetailC_right1TextBoxLabel
         '
         DetailC_right1TextBoxLabel.AutoSize = True
-        DetailC_right1TextBoxLabel.Location = New System.Drawing.Point(702, 917)
+        DetailC_right1TextBoxLabel.Location = New System.Drawing.Point(470, 1099)
         DetailC_right1TextBoxLabel.Name = "DetailC_right1TextBoxLabel"
         DetailC_right1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_right1TextBoxLabel.Text = "Right1"
@@ -6006,7 +6006,7 @@ Partial Class EditOrders
         Me.DetailC_right1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_right1TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_right1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_right1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_right1TextBox.Location = New System.Drawing.Point(794, 914)
+        Me.DetailC_right1TextBox.Location = New System.Drawing.Point(562, 1096)
         Me.DetailC_right1TextBox.Name = "DetailC_right1TextBox"
         Me.DetailC_right1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_right1TextBox.TabIndex = 294
@@ -6014,7 +6014,7 @@ Partial Class EditOrders
         'DetailC_left3TextBoxLabel
         '
         DetailC_left3TextBoxLabel.AutoSize = True
-        DetailC_left3TextBoxLabel.Location = New System.Drawing.Point(934, 917)
+        DetailC_left3TextBoxLabel.Location = New System.Drawing.Point(702, 1099)
         DetailC_left3TextBoxLabel.Name = "DetailC_left3TextBoxLabel"
         DetailC_left3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_left3TextBoxLabel.Text = "Left3"
@@ -6023,7 +6023,7 @@ Partial Class EditOrders
         '
         Me.DetailC_left3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_left3TextBox.Location = New System.Drawing.Point(1026, 914)
+        Me.DetailC_left3TextBox.Location = New System.Drawing.Point(794, 1096)
         Me.DetailC_left3TextBox.Name = "DetailC_left3TextBox"
         Me.DetailC_left3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_left3TextBox.TabIndex = 295
@@ -6031,7 +6031,7 @@ Partial Class EditOrders
         'DetailC_left2TextBoxLabel
         '
         DetailC_left2TextBoxLabel.AutoSize = True
-        DetailC_left2TextBoxLabel.Location = New System.Drawing.Point(6, 943)
+        DetailC_left2TextBoxLabel.Location = New System.Drawing.Point(6, 1125)
         DetailC_left2TextBoxLabel.Name = "DetailC_left2TextBoxLabel"
         DetailC_left2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_left2TextBoxLabel.Text = "Left2"
@@ -6041,7 +6041,7 @@ Partial Class EditOrders
         Me.DetailC_left2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left2TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_left2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_left2TextBox.Location = New System.Drawing.Point(98, 940)
+        Me.DetailC_left2TextBox.Location = New System.Drawing.Point(98, 1122)
         Me.DetailC_left2TextBox.Name = "DetailC_left2TextBox"
         Me.DetailC_left2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_left2TextBox.TabIndex = 296
@@ -6049,7 +6049,7 @@ Partial Class EditOrders
         'DetailC_left1TextBoxLabel
         '
         DetailC_left1TextBoxLabel.AutoSize = True
-        DetailC_left1TextBoxLabel.Location = New System.Drawing.Point(238, 943)
+        DetailC_left1TextBoxLabel.Location = New System.Drawing.Point(238, 1125)
         DetailC_left1TextBoxLabel.Name = "DetailC_left1TextBoxLabel"
         DetailC_left1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_left1TextBoxLabel.Text = "Left1"
@@ -6059,7 +6059,7 @@ Partial Class EditOrders
         Me.DetailC_left1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_left1TextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.DetailC_left1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_left1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_left1TextBox.Location = New System.Drawing.Point(330, 940)
+        Me.DetailC_left1TextBox.Location = New System.Drawing.Point(330, 1122)
         Me.DetailC_left1TextBox.Name = "DetailC_left1TextBox"
         Me.DetailC_left1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_left1TextBox.TabIndex = 297
@@ -6067,7 +6067,7 @@ Partial Class EditOrders
         'DetailC_discdepTextBoxLabel
         '
         DetailC_discdepTextBoxLabel.AutoSize = True
-        DetailC_discdepTextBoxLabel.Location = New System.Drawing.Point(470, 943)
+        DetailC_discdepTextBoxLabel.Location = New System.Drawing.Point(470, 1125)
         DetailC_discdepTextBoxLabel.Name = "DetailC_discdepTextBoxLabel"
         DetailC_discdepTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_discdepTextBoxLabel.Text = "Discdep"
@@ -6076,7 +6076,7 @@ Partial Class EditOrders
         '
         Me.DetailC_discdepTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.DetailC_discdepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_discdep", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discdepTextBox.Location = New System.Drawing.Point(562, 940)
+        Me.DetailC_discdepTextBox.Location = New System.Drawing.Point(562, 1122)
         Me.DetailC_discdepTextBox.Name = "DetailC_discdepTextBox"
         Me.DetailC_discdepTextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_discdepTextBox.TabIndex = 298
@@ -6084,7 +6084,7 @@ Partial Class EditOrders
         'DetailC_discountonCheckBox
         '
         Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(702, 940)
+        Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(702, 1122)
         Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
         Me.DetailC_discountonCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.DetailC_discountonCheckBox.TabIndex = 299
@@ -6094,7 +6094,7 @@ Partial Class EditOrders
         'DetailC_aqty5TextBoxLabel
         '
         DetailC_aqty5TextBoxLabel.AutoSize = True
-        DetailC_aqty5TextBoxLabel.Location = New System.Drawing.Point(934, 943)
+        DetailC_aqty5TextBoxLabel.Location = New System.Drawing.Point(6, 1151)
         DetailC_aqty5TextBoxLabel.Name = "DetailC_aqty5TextBoxLabel"
         DetailC_aqty5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aqty5TextBoxLabel.Text = "Aqty5"
@@ -6103,7 +6103,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aqty5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aqty5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty5TextBox.Location = New System.Drawing.Point(1026, 940)
+        Me.DetailC_aqty5TextBox.Location = New System.Drawing.Point(98, 1148)
         Me.DetailC_aqty5TextBox.Name = "DetailC_aqty5TextBox"
         Me.DetailC_aqty5TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aqty5TextBox.TabIndex = 300
@@ -6111,7 +6111,7 @@ Partial Class EditOrders
         'DetailC_aqty4TextBoxLabel
         '
         DetailC_aqty4TextBoxLabel.AutoSize = True
-        DetailC_aqty4TextBoxLabel.Location = New System.Drawing.Point(6, 969)
+        DetailC_aqty4TextBoxLabel.Location = New System.Drawing.Point(238, 1151)
         DetailC_aqty4TextBoxLabel.Name = "DetailC_aqty4TextBoxLabel"
         DetailC_aqty4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aqty4TextBoxLabel.Text = "Aqty4"
@@ -6120,7 +6120,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aqty4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aqty4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty4TextBox.Location = New System.Drawing.Point(98, 966)
+        Me.DetailC_aqty4TextBox.Location = New System.Drawing.Point(330, 1148)
         Me.DetailC_aqty4TextBox.Name = "DetailC_aqty4TextBox"
         Me.DetailC_aqty4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aqty4TextBox.TabIndex = 301
@@ -6128,7 +6128,7 @@ Partial Class EditOrders
         'DetailC_aqty3TextBoxLabel
         '
         DetailC_aqty3TextBoxLabel.AutoSize = True
-        DetailC_aqty3TextBoxLabel.Location = New System.Drawing.Point(238, 969)
+        DetailC_aqty3TextBoxLabel.Location = New System.Drawing.Point(470, 1151)
         DetailC_aqty3TextBoxLabel.Name = "DetailC_aqty3TextBoxLabel"
         DetailC_aqty3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aqty3TextBoxLabel.Text = "Aqty3"
@@ -6137,7 +6137,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aqty3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aqty3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty3TextBox.Location = New System.Drawing.Point(330, 966)
+        Me.DetailC_aqty3TextBox.Location = New System.Drawing.Point(562, 1148)
         Me.DetailC_aqty3TextBox.Name = "DetailC_aqty3TextBox"
         Me.DetailC_aqty3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aqty3TextBox.TabIndex = 302
@@ -6145,7 +6145,7 @@ Partial Class EditOrders
         'DetailC_aqty2TextBoxLabel
         '
         DetailC_aqty2TextBoxLabel.AutoSize = True
-        DetailC_aqty2TextBoxLabel.Location = New System.Drawing.Point(470, 969)
+        DetailC_aqty2TextBoxLabel.Location = New System.Drawing.Point(702, 1151)
         DetailC_aqty2TextBoxLabel.Name = "DetailC_aqty2TextBoxLabel"
         DetailC_aqty2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aqty2TextBoxLabel.Text = "Aqty2"
@@ -6154,7 +6154,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aqty2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aqty2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty2TextBox.Location = New System.Drawing.Point(562, 966)
+        Me.DetailC_aqty2TextBox.Location = New System.Drawing.Point(794, 1148)
         Me.DetailC_aqty2TextBox.Name = "DetailC_aqty2TextBox"
         Me.DetailC_aqty2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aqty2TextBox.TabIndex = 303
@@ -6162,7 +6162,7 @@ Partial Class EditOrders
         'DetailC_aqty1TextBoxLabel
         '
         DetailC_aqty1TextBoxLabel.AutoSize = True
-        DetailC_aqty1TextBoxLabel.Location = New System.Drawing.Point(702, 969)
+        DetailC_aqty1TextBoxLabel.Location = New System.Drawing.Point(6, 1177)
         DetailC_aqty1TextBoxLabel.Name = "DetailC_aqty1TextBoxLabel"
         DetailC_aqty1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aqty1TextBoxLabel.Text = "Aqty1"
@@ -6171,7 +6171,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aqty1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aqty1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aqty1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N0"))
-        Me.DetailC_aqty1TextBox.Location = New System.Drawing.Point(794, 966)
+        Me.DetailC_aqty1TextBox.Location = New System.Drawing.Point(98, 1174)
         Me.DetailC_aqty1TextBox.Name = "DetailC_aqty1TextBox"
         Me.DetailC_aqty1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aqty1TextBox.TabIndex = 304
@@ -6179,7 +6179,7 @@ Partial Class EditOrders
         'DetailC_aprice5TextBoxLabel
         '
         DetailC_aprice5TextBoxLabel.AutoSize = True
-        DetailC_aprice5TextBoxLabel.Location = New System.Drawing.Point(934, 969)
+        DetailC_aprice5TextBoxLabel.Location = New System.Drawing.Point(238, 1177)
         DetailC_aprice5TextBoxLabel.Name = "DetailC_aprice5TextBoxLabel"
         DetailC_aprice5TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aprice5TextBoxLabel.Text = "Aprice5"
@@ -6188,7 +6188,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aprice5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aprice5TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice5TextBox.Location = New System.Drawing.Point(1026, 966)
+        Me.DetailC_aprice5TextBox.Location = New System.Drawing.Point(330, 1174)
         Me.DetailC_aprice5TextBox.Name = "DetailC_aprice5TextBox"
         Me.DetailC_aprice5TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aprice5TextBox.TabIndex = 305
@@ -6196,7 +6196,7 @@ Partial Class EditOrders
         'DetailC_aprice4TextBoxLabel
         '
         DetailC_aprice4TextBoxLabel.AutoSize = True
-        DetailC_aprice4TextBoxLabel.Location = New System.Drawing.Point(6, 995)
+        DetailC_aprice4TextBoxLabel.Location = New System.Drawing.Point(470, 1177)
         DetailC_aprice4TextBoxLabel.Name = "DetailC_aprice4TextBoxLabel"
         DetailC_aprice4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aprice4TextBoxLabel.Text = "Aprice4"
@@ -6205,7 +6205,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aprice4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aprice4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice4TextBox.Location = New System.Drawing.Point(98, 992)
+        Me.DetailC_aprice4TextBox.Location = New System.Drawing.Point(562, 1174)
         Me.DetailC_aprice4TextBox.Name = "DetailC_aprice4TextBox"
         Me.DetailC_aprice4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aprice4TextBox.TabIndex = 306
@@ -6213,7 +6213,7 @@ Partial Class EditOrders
         'DetailC_aprice3TextBoxLabel
         '
         DetailC_aprice3TextBoxLabel.AutoSize = True
-        DetailC_aprice3TextBoxLabel.Location = New System.Drawing.Point(238, 995)
+        DetailC_aprice3TextBoxLabel.Location = New System.Drawing.Point(702, 1177)
         DetailC_aprice3TextBoxLabel.Name = "DetailC_aprice3TextBoxLabel"
         DetailC_aprice3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aprice3TextBoxLabel.Text = "Aprice3"
@@ -6222,7 +6222,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aprice3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aprice3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice3TextBox.Location = New System.Drawing.Point(330, 992)
+        Me.DetailC_aprice3TextBox.Location = New System.Drawing.Point(794, 1174)
         Me.DetailC_aprice3TextBox.Name = "DetailC_aprice3TextBox"
         Me.DetailC_aprice3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aprice3TextBox.TabIndex = 307
@@ -6230,7 +6230,7 @@ Partial Class EditOrders
         'DetailC_aprice2TextBoxLabel
         '
         DetailC_aprice2TextBoxLabel.AutoSize = True
-        DetailC_aprice2TextBoxLabel.Location = New System.Drawing.Point(470, 995)
+        DetailC_aprice2TextBoxLabel.Location = New System.Drawing.Point(6, 1203)
         DetailC_aprice2TextBoxLabel.Name = "DetailC_aprice2TextBoxLabel"
         DetailC_aprice2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aprice2TextBoxLabel.Text = "Aprice2"
@@ -6239,7 +6239,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aprice2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aprice2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice2TextBox.Location = New System.Drawing.Point(562, 992)
+        Me.DetailC_aprice2TextBox.Location = New System.Drawing.Point(98, 1200)
         Me.DetailC_aprice2TextBox.Name = "DetailC_aprice2TextBox"
         Me.DetailC_aprice2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aprice2TextBox.TabIndex = 308
@@ -6247,7 +6247,7 @@ Partial Class EditOrders
         'DetailC_aprice1TextBoxLabel
         '
         DetailC_aprice1TextBoxLabel.AutoSize = True
-        DetailC_aprice1TextBoxLabel.Location = New System.Drawing.Point(702, 995)
+        DetailC_aprice1TextBoxLabel.Location = New System.Drawing.Point(238, 1203)
         DetailC_aprice1TextBoxLabel.Name = "DetailC_aprice1TextBoxLabel"
         DetailC_aprice1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_aprice1TextBoxLabel.Text = "Aprice1"
@@ -6256,7 +6256,7 @@ Partial Class EditOrders
         '
         Me.DetailC_aprice1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.DetailC_aprice1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_aprice1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.DetailC_aprice1TextBox.Location = New System.Drawing.Point(794, 992)
+        Me.DetailC_aprice1TextBox.Location = New System.Drawing.Point(330, 1200)
         Me.DetailC_aprice1TextBox.Name = "DetailC_aprice1TextBox"
         Me.DetailC_aprice1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_aprice1TextBox.TabIndex = 309
@@ -6264,7 +6264,7 @@ Partial Class EditOrders
         'DetailC_comt3TextBoxLabel
         '
         DetailC_comt3TextBoxLabel.AutoSize = True
-        DetailC_comt3TextBoxLabel.Location = New System.Drawing.Point(934, 995)
+        DetailC_comt3TextBoxLabel.Location = New System.Drawing.Point(470, 1203)
         DetailC_comt3TextBoxLabel.Name = "DetailC_comt3TextBoxLabel"
         DetailC_comt3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_comt3TextBoxLabel.Text = "Comment 3"
@@ -6272,7 +6272,7 @@ Partial Class EditOrders
         'DetailC_comt3TextBox
         '
         Me.DetailC_comt3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(1026, 992)
+        Me.DetailC_comt3TextBox.Location = New System.Drawing.Point(562, 1200)
         Me.DetailC_comt3TextBox.Name = "DetailC_comt3TextBox"
         Me.DetailC_comt3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_comt3TextBox.TabIndex = 310
@@ -6280,7 +6280,7 @@ Partial Class EditOrders
         'DetailC_comt2TextBoxLabel
         '
         DetailC_comt2TextBoxLabel.AutoSize = True
-        DetailC_comt2TextBoxLabel.Location = New System.Drawing.Point(6, 1021)
+        DetailC_comt2TextBoxLabel.Location = New System.Drawing.Point(702, 1203)
         DetailC_comt2TextBoxLabel.Name = "DetailC_comt2TextBoxLabel"
         DetailC_comt2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         DetailC_comt2TextBoxLabel.Text = "Comment 2"
@@ -6288,14 +6288,14 @@ Partial Class EditOrders
         'DetailC_comt2TextBox
         '
         Me.DetailC_comt2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_comt2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(98, 1018)
+        Me.DetailC_comt2TextBox.Location = New System.Drawing.Point(794, 1200)
         Me.DetailC_comt2TextBox.Name = "DetailC_comt2TextBox"
         Me.DetailC_comt2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.DetailC_comt2TextBox.TabIndex = 311
         '
         'm_DefaultRoutes
         '
-        Me.m_DefaultRoutes.Location = New System.Drawing.Point(238, 1018)
+        Me.m_DefaultRoutes.Location = New System.Drawing.Point(6, 1226)
         Me.m_DefaultRoutes.Name = "m_DefaultRoutes"
         Me.m_DefaultRoutes.Size = New System.Drawing.Size(224, 22)
         Me.m_DefaultRoutes.TabIndex = 312
@@ -6304,7 +6304,7 @@ Partial Class EditOrders
         'C_convquoteCheckBox
         '
         Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_convquoteCheckBox.Location = New System.Drawing.Point(470, 1018)
+        Me.C_convquoteCheckBox.Location = New System.Drawing.Point(238, 1226)
         Me.C_convquoteCheckBox.Name = "C_convquoteCheckBox"
         Me.C_convquoteCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.C_convquoteCheckBox.TabIndex = 313
@@ -6314,7 +6314,7 @@ Partial Class EditOrders
         'C_orderfromTextBoxLabel
         '
         C_orderfromTextBoxLabel.AutoSize = True
-        C_orderfromTextBoxLabel.Location = New System.Drawing.Point(702, 1021)
+        C_orderfromTextBoxLabel.Location = New System.Drawing.Point(470, 1229)
         C_orderfromTextBoxLabel.Name = "C_orderfromTextBoxLabel"
         C_orderfromTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_orderfromTextBoxLabel.Text = "Orderfrom"
@@ -6322,14 +6322,14 @@ Partial Class EditOrders
         'C_orderfromTextBox
         '
         Me.C_orderfromTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_orderfrom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_orderfromTextBox.Location = New System.Drawing.Point(794, 1018)
+        Me.C_orderfromTextBox.Location = New System.Drawing.Point(562, 1226)
         Me.C_orderfromTextBox.Name = "C_orderfromTextBox"
         Me.C_orderfromTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_orderfromTextBox.TabIndex = 314
         '
         'BillingStatus
         '
-        Me.BillingStatus.Location = New System.Drawing.Point(934, 1018)
+        Me.BillingStatus.Location = New System.Drawing.Point(702, 1226)
         Me.BillingStatus.Name = "BillingStatus"
         Me.BillingStatus.Size = New System.Drawing.Size(224, 22)
         Me.BillingStatus.TabIndex = 315
@@ -6338,7 +6338,7 @@ Partial Class EditOrders
         'BillingC_cbalanceTextBoxLabel
         '
         BillingC_cbalanceTextBoxLabel.AutoSize = True
-        BillingC_cbalanceTextBoxLabel.Location = New System.Drawing.Point(6, 1047)
+        BillingC_cbalanceTextBoxLabel.Location = New System.Drawing.Point(6, 1255)
         BillingC_cbalanceTextBoxLabel.Name = "BillingC_cbalanceTextBoxLabel"
         BillingC_cbalanceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_cbalanceTextBoxLabel.Text = "Bill Current"
@@ -6347,7 +6347,7 @@ Partial Class EditOrders
         '
         Me.BillingC_cbalanceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.BillingC_cbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_cbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.BillingC_cbalanceTextBox.Location = New System.Drawing.Point(98, 1044)
+        Me.BillingC_cbalanceTextBox.Location = New System.Drawing.Point(98, 1252)
         Me.BillingC_cbalanceTextBox.Name = "BillingC_cbalanceTextBox"
         Me.BillingC_cbalanceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_cbalanceTextBox.TabIndex = 316
@@ -6355,7 +6355,7 @@ Partial Class EditOrders
         'BillingC_pbalanceTextBoxLabel
         '
         BillingC_pbalanceTextBoxLabel.AutoSize = True
-        BillingC_pbalanceTextBoxLabel.Location = New System.Drawing.Point(238, 1047)
+        BillingC_pbalanceTextBoxLabel.Location = New System.Drawing.Point(238, 1255)
         BillingC_pbalanceTextBoxLabel.Name = "BillingC_pbalanceTextBoxLabel"
         BillingC_pbalanceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_pbalanceTextBoxLabel.Text = "Bill Past Due"
@@ -6364,7 +6364,7 @@ Partial Class EditOrders
         '
         Me.BillingC_pbalanceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.BillingC_pbalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_pbalance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.BillingC_pbalanceTextBox.Location = New System.Drawing.Point(330, 1044)
+        Me.BillingC_pbalanceTextBox.Location = New System.Drawing.Point(330, 1252)
         Me.BillingC_pbalanceTextBox.Name = "BillingC_pbalanceTextBox"
         Me.BillingC_pbalanceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_pbalanceTextBox.TabIndex = 317
@@ -6372,7 +6372,7 @@ Partial Class EditOrders
         'BillingC_balanceTextBoxLabel
         '
         BillingC_balanceTextBoxLabel.AutoSize = True
-        BillingC_balanceTextBoxLabel.Location = New System.Drawing.Point(470, 1047)
+        BillingC_balanceTextBoxLabel.Location = New System.Drawing.Point(470, 1255)
         BillingC_balanceTextBoxLabel.Name = "BillingC_balanceTextBoxLabel"
         BillingC_balanceTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_balanceTextBoxLabel.Text = "Bill Balance"
@@ -6381,7 +6381,7 @@ Partial Class EditOrders
         '
         Me.BillingC_balanceTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.BillingC_balanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_balance", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Nothing, "N2"))
-        Me.BillingC_balanceTextBox.Location = New System.Drawing.Point(562, 1044)
+        Me.BillingC_balanceTextBox.Location = New System.Drawing.Point(562, 1252)
         Me.BillingC_balanceTextBox.Name = "BillingC_balanceTextBox"
         Me.BillingC_balanceTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_balanceTextBox.TabIndex = 318
@@ -6389,7 +6389,7 @@ Partial Class EditOrders
         'BillingC_colamtTextBoxLabel
         '
         BillingC_colamtTextBoxLabel.AutoSize = True
-        BillingC_colamtTextBoxLabel.Location = New System.Drawing.Point(702, 1047)
+        BillingC_colamtTextBoxLabel.Location = New System.Drawing.Point(702, 1255)
         BillingC_colamtTextBoxLabel.Name = "BillingC_colamtTextBoxLabel"
         BillingC_colamtTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_colamtTextBoxLabel.Text = "Bill Collect"
@@ -6397,7 +6397,7 @@ Partial Class EditOrders
         'BillingC_colamtTextBox
         '
         Me.BillingC_colamtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_colamt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_colamtTextBox.Location = New System.Drawing.Point(794, 1044)
+        Me.BillingC_colamtTextBox.Location = New System.Drawing.Point(794, 1252)
         Me.BillingC_colamtTextBox.Name = "BillingC_colamtTextBox"
         Me.BillingC_colamtTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_colamtTextBox.TabIndex = 319
@@ -6405,7 +6405,7 @@ Partial Class EditOrders
         'BillingC_colnoticeCheckBox
         '
         Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_colnotice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_colnoticeCheckBox.Location = New System.Drawing.Point(934, 1044)
+        Me.BillingC_colnoticeCheckBox.Location = New System.Drawing.Point(6, 1278)
         Me.BillingC_colnoticeCheckBox.Name = "BillingC_colnoticeCheckBox"
         Me.BillingC_colnoticeCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.BillingC_colnoticeCheckBox.TabIndex = 320
@@ -6415,7 +6415,7 @@ Partial Class EditOrders
         'BillingC_lockalertCheckBox
         '
         Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_lockalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_lockalertCheckBox.Location = New System.Drawing.Point(6, 1070)
+        Me.BillingC_lockalertCheckBox.Location = New System.Drawing.Point(238, 1278)
         Me.BillingC_lockalertCheckBox.Name = "BillingC_lockalertCheckBox"
         Me.BillingC_lockalertCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.BillingC_lockalertCheckBox.TabIndex = 321
@@ -6425,7 +6425,7 @@ Partial Class EditOrders
         'BillingC_crdalertCheckBox
         '
         Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_crdalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_crdalertCheckBox.Location = New System.Drawing.Point(238, 1070)
+        Me.BillingC_crdalertCheckBox.Location = New System.Drawing.Point(470, 1278)
         Me.BillingC_crdalertCheckBox.Name = "BillingC_crdalertCheckBox"
         Me.BillingC_crdalertCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.BillingC_crdalertCheckBox.TabIndex = 322
@@ -6435,7 +6435,7 @@ Partial Class EditOrders
         'BillingC_salestaxCheckBox
         '
         Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_salestaxCheckBox.Location = New System.Drawing.Point(470, 1070)
+        Me.BillingC_salestaxCheckBox.Location = New System.Drawing.Point(702, 1278)
         Me.BillingC_salestaxCheckBox.Name = "BillingC_salestaxCheckBox"
         Me.BillingC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
         Me.BillingC_salestaxCheckBox.TabIndex = 323
@@ -6445,7 +6445,7 @@ Partial Class EditOrders
         'BillingC_termsTextBoxLabel
         '
         BillingC_termsTextBoxLabel.AutoSize = True
-        BillingC_termsTextBoxLabel.Location = New System.Drawing.Point(702, 1073)
+        BillingC_termsTextBoxLabel.Location = New System.Drawing.Point(6, 1307)
         BillingC_termsTextBoxLabel.Name = "BillingC_termsTextBoxLabel"
         BillingC_termsTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_termsTextBoxLabel.Text = "Bill Terms"
@@ -6453,7 +6453,7 @@ Partial Class EditOrders
         'BillingC_termsTextBox
         '
         Me.BillingC_termsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_termsTextBox.Location = New System.Drawing.Point(794, 1070)
+        Me.BillingC_termsTextBox.Location = New System.Drawing.Point(98, 1304)
         Me.BillingC_termsTextBox.Name = "BillingC_termsTextBox"
         Me.BillingC_termsTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_termsTextBox.TabIndex = 324
@@ -6461,7 +6461,7 @@ Partial Class EditOrders
         'C_closedTextBoxLabel
         '
         C_closedTextBoxLabel.AutoSize = True
-        C_closedTextBoxLabel.Location = New System.Drawing.Point(934, 1073)
+        C_closedTextBoxLabel.Location = New System.Drawing.Point(238, 1307)
         C_closedTextBoxLabel.Name = "C_closedTextBoxLabel"
         C_closedTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_closedTextBoxLabel.Text = "Closed"
@@ -6469,7 +6469,7 @@ Partial Class EditOrders
         'C_closedTextBox
         '
         Me.C_closedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_closed", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_closedTextBox.Location = New System.Drawing.Point(1026, 1070)
+        Me.C_closedTextBox.Location = New System.Drawing.Point(330, 1304)
         Me.C_closedTextBox.Name = "C_closedTextBox"
         Me.C_closedTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_closedTextBox.TabIndex = 325
@@ -6477,7 +6477,7 @@ Partial Class EditOrders
         'BillingC_noteTextBoxLabel
         '
         BillingC_noteTextBoxLabel.AutoSize = True
-        BillingC_noteTextBoxLabel.Location = New System.Drawing.Point(6, 1099)
+        BillingC_noteTextBoxLabel.Location = New System.Drawing.Point(470, 1307)
         BillingC_noteTextBoxLabel.Name = "BillingC_noteTextBoxLabel"
         BillingC_noteTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_noteTextBoxLabel.Text = "Bill Note"
@@ -6485,14 +6485,14 @@ Partial Class EditOrders
         'BillingC_noteTextBox
         '
         Me.BillingC_noteTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_note", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_noteTextBox.Location = New System.Drawing.Point(98, 1096)
+        Me.BillingC_noteTextBox.Location = New System.Drawing.Point(562, 1304)
         Me.BillingC_noteTextBox.Name = "BillingC_noteTextBox"
         Me.BillingC_noteTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_noteTextBox.TabIndex = 326
         '
         'CmdViewShipto
         '
-        Me.CmdViewShipto.Location = New System.Drawing.Point(238, 1096)
+        Me.CmdViewShipto.Location = New System.Drawing.Point(702, 1304)
         Me.CmdViewShipto.Name = "CmdViewShipto"
         Me.CmdViewShipto.Size = New System.Drawing.Size(224, 22)
         Me.CmdViewShipto.TabIndex = 327
@@ -6501,7 +6501,7 @@ Partial Class EditOrders
         'BillingC_zipTextBoxLabel
         '
         BillingC_zipTextBoxLabel.AutoSize = True
-        BillingC_zipTextBoxLabel.Location = New System.Drawing.Point(470, 1099)
+        BillingC_zipTextBoxLabel.Location = New System.Drawing.Point(6, 1333)
         BillingC_zipTextBoxLabel.Name = "BillingC_zipTextBoxLabel"
         BillingC_zipTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_zipTextBoxLabel.Text = "Bill Zip"
@@ -6509,7 +6509,7 @@ Partial Class EditOrders
         'BillingC_zipTextBox
         '
         Me.BillingC_zipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_zip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_zipTextBox.Location = New System.Drawing.Point(562, 1096)
+        Me.BillingC_zipTextBox.Location = New System.Drawing.Point(98, 1330)
         Me.BillingC_zipTextBox.Name = "BillingC_zipTextBox"
         Me.BillingC_zipTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_zipTextBox.TabIndex = 328
@@ -6517,7 +6517,7 @@ Partial Class EditOrders
         'BillingC_stateTextBoxLabel
         '
         BillingC_stateTextBoxLabel.AutoSize = True
-        BillingC_stateTextBoxLabel.Location = New System.Drawing.Point(702, 1099)
+        BillingC_stateTextBoxLabel.Location = New System.Drawing.Point(238, 1333)
         BillingC_stateTextBoxLabel.Name = "BillingC_stateTextBoxLabel"
         BillingC_stateTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_stateTextBoxLabel.Text = "Bill State"
@@ -6525,7 +6525,7 @@ Partial Class EditOrders
         'BillingC_stateTextBox
         '
         Me.BillingC_stateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_state", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_stateTextBox.Location = New System.Drawing.Point(794, 1096)
+        Me.BillingC_stateTextBox.Location = New System.Drawing.Point(330, 1330)
         Me.BillingC_stateTextBox.Name = "BillingC_stateTextBox"
         Me.BillingC_stateTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_stateTextBox.TabIndex = 329
@@ -6533,7 +6533,7 @@ Partial Class EditOrders
         'BillingC_cityTextBoxLabel
         '
         BillingC_cityTextBoxLabel.AutoSize = True
-        BillingC_cityTextBoxLabel.Location = New System.Drawing.Point(934, 1099)
+        BillingC_cityTextBoxLabel.Location = New System.Drawing.Point(470, 1333)
         BillingC_cityTextBoxLabel.Name = "BillingC_cityTextBoxLabel"
         BillingC_cityTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_cityTextBoxLabel.Text = "Bill City"
@@ -6541,7 +6541,7 @@ Partial Class EditOrders
         'BillingC_cityTextBox
         '
         Me.BillingC_cityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_city", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_cityTextBox.Location = New System.Drawing.Point(1026, 1096)
+        Me.BillingC_cityTextBox.Location = New System.Drawing.Point(562, 1330)
         Me.BillingC_cityTextBox.Name = "BillingC_cityTextBox"
         Me.BillingC_cityTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_cityTextBox.TabIndex = 330
@@ -6549,7 +6549,7 @@ Partial Class EditOrders
         'BillingC_addr4TextBoxLabel
         '
         BillingC_addr4TextBoxLabel.AutoSize = True
-        BillingC_addr4TextBoxLabel.Location = New System.Drawing.Point(6, 1125)
+        BillingC_addr4TextBoxLabel.Location = New System.Drawing.Point(702, 1333)
         BillingC_addr4TextBoxLabel.Name = "BillingC_addr4TextBoxLabel"
         BillingC_addr4TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_addr4TextBoxLabel.Text = "Bill Address 4"
@@ -6557,7 +6557,7 @@ Partial Class EditOrders
         'BillingC_addr4TextBox
         '
         Me.BillingC_addr4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_addr4TextBox.Location = New System.Drawing.Point(98, 1122)
+        Me.BillingC_addr4TextBox.Location = New System.Drawing.Point(794, 1330)
         Me.BillingC_addr4TextBox.Name = "BillingC_addr4TextBox"
         Me.BillingC_addr4TextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_addr4TextBox.TabIndex = 331
@@ -6565,7 +6565,7 @@ Partial Class EditOrders
         'BillingC_addr3TextBoxLabel
         '
         BillingC_addr3TextBoxLabel.AutoSize = True
-        BillingC_addr3TextBoxLabel.Location = New System.Drawing.Point(238, 1125)
+        BillingC_addr3TextBoxLabel.Location = New System.Drawing.Point(6, 1359)
         BillingC_addr3TextBoxLabel.Name = "BillingC_addr3TextBoxLabel"
         BillingC_addr3TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_addr3TextBoxLabel.Text = "Bill Address 3"
@@ -6573,7 +6573,7 @@ Partial Class EditOrders
         'BillingC_addr3TextBox
         '
         Me.BillingC_addr3TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_addr3TextBox.Location = New System.Drawing.Point(330, 1122)
+        Me.BillingC_addr3TextBox.Location = New System.Drawing.Point(98, 1356)
         Me.BillingC_addr3TextBox.Name = "BillingC_addr3TextBox"
         Me.BillingC_addr3TextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_addr3TextBox.TabIndex = 332
@@ -6581,7 +6581,7 @@ Partial Class EditOrders
         'BillingC_addr2TextBoxLabel
         '
         BillingC_addr2TextBoxLabel.AutoSize = True
-        BillingC_addr2TextBoxLabel.Location = New System.Drawing.Point(470, 1125)
+        BillingC_addr2TextBoxLabel.Location = New System.Drawing.Point(238, 1359)
         BillingC_addr2TextBoxLabel.Name = "BillingC_addr2TextBoxLabel"
         BillingC_addr2TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_addr2TextBoxLabel.Text = "Bill Address 2"
@@ -6589,7 +6589,7 @@ Partial Class EditOrders
         'BillingC_addr2TextBox
         '
         Me.BillingC_addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_addr2TextBox.Location = New System.Drawing.Point(562, 1122)
+        Me.BillingC_addr2TextBox.Location = New System.Drawing.Point(330, 1356)
         Me.BillingC_addr2TextBox.Name = "BillingC_addr2TextBox"
         Me.BillingC_addr2TextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_addr2TextBox.TabIndex = 333
@@ -6597,7 +6597,7 @@ Partial Class EditOrders
         'BillingC_addr1TextBoxLabel
         '
         BillingC_addr1TextBoxLabel.AutoSize = True
-        BillingC_addr1TextBoxLabel.Location = New System.Drawing.Point(702, 1125)
+        BillingC_addr1TextBoxLabel.Location = New System.Drawing.Point(470, 1359)
         BillingC_addr1TextBoxLabel.Name = "BillingC_addr1TextBoxLabel"
         BillingC_addr1TextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_addr1TextBoxLabel.Text = "Bill Address 1"
@@ -6605,7 +6605,7 @@ Partial Class EditOrders
         'BillingC_addr1TextBox
         '
         Me.BillingC_addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_addr1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_addr1TextBox.Location = New System.Drawing.Point(794, 1122)
+        Me.BillingC_addr1TextBox.Location = New System.Drawing.Point(562, 1356)
         Me.BillingC_addr1TextBox.Name = "BillingC_addr1TextBox"
         Me.BillingC_addr1TextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_addr1TextBox.TabIndex = 334
@@ -6613,7 +6613,7 @@ Partial Class EditOrders
         'BillingC_companyTextBoxLabel
         '
         BillingC_companyTextBoxLabel.AutoSize = True
-        BillingC_companyTextBoxLabel.Location = New System.Drawing.Point(934, 1125)
+        BillingC_companyTextBoxLabel.Location = New System.Drawing.Point(702, 1359)
         BillingC_companyTextBoxLabel.Name = "BillingC_companyTextBoxLabel"
         BillingC_companyTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         BillingC_companyTextBoxLabel.Text = "Bill Company"
@@ -6621,14 +6621,14 @@ Partial Class EditOrders
         'BillingC_companyTextBox
         '
         Me.BillingC_companyTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BillingBindingSource, "c_company", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.BillingC_companyTextBox.Location = New System.Drawing.Point(1026, 1122)
+        Me.BillingC_companyTextBox.Location = New System.Drawing.Point(794, 1356)
         Me.BillingC_companyTextBox.Name = "BillingC_companyTextBox"
         Me.BillingC_companyTextBox.Size = New System.Drawing.Size(132, 20)
         Me.BillingC_companyTextBox.TabIndex = 335
         '
         'CmdAddOn
         '
-        Me.CmdAddOn.Location = New System.Drawing.Point(6, 1148)
+        Me.CmdAddOn.Location = New System.Drawing.Point(6, 1382)
         Me.CmdAddOn.Name = "CmdAddOn"
         Me.CmdAddOn.Size = New System.Drawing.Size(224, 22)
         Me.CmdAddOn.TabIndex = 336
@@ -6637,7 +6637,7 @@ Partial Class EditOrders
         '
         'm_SelCC_Link
         '
-        Me.m_SelCC_Link.Location = New System.Drawing.Point(238, 1148)
+        Me.m_SelCC_Link.Location = New System.Drawing.Point(238, 1382)
         Me.m_SelCC_Link.Name = "m_SelCC_Link"
         Me.m_SelCC_Link.Size = New System.Drawing.Size(224, 22)
         Me.m_SelCC_Link.TabIndex = 337
@@ -6645,7 +6645,7 @@ Partial Class EditOrders
         '
         'm_DefaultRoutesCmd
         '
-        Me.m_DefaultRoutesCmd.Location = New System.Drawing.Point(470, 1148)
+        Me.m_DefaultRoutesCmd.Location = New System.Drawing.Point(470, 1382)
         Me.m_DefaultRoutesCmd.Name = "m_DefaultRoutesCmd"
         Me.m_DefaultRoutesCmd.Size = New System.Drawing.Size(224, 22)
         Me.m_DefaultRoutesCmd.TabIndex = 338
@@ -6654,7 +6654,7 @@ Partial Class EditOrders
         '
         'LinkShipLabels
         '
-        Me.LinkShipLabels.Location = New System.Drawing.Point(702, 1148)
+        Me.LinkShipLabels.Location = New System.Drawing.Point(702, 1382)
         Me.LinkShipLabels.Name = "LinkShipLabels"
         Me.LinkShipLabels.Size = New System.Drawing.Size(224, 22)
         Me.LinkShipLabels.TabIndex = 339
@@ -6663,7 +6663,7 @@ Partial Class EditOrders
         'C_arcodeTextBoxLabel
         '
         C_arcodeTextBoxLabel.AutoSize = True
-        C_arcodeTextBoxLabel.Location = New System.Drawing.Point(934, 1151)
+        C_arcodeTextBoxLabel.Location = New System.Drawing.Point(6, 1411)
         C_arcodeTextBoxLabel.Name = "C_arcodeTextBoxLabel"
         C_arcodeTextBoxLabel.Size = New System.Drawing.Size(88, 13)
         C_arcodeTextBoxLabel.Text = "Arcode"
@@ -6671,14 +6671,14 @@ Partial Class EditOrders
         'C_arcodeTextBox
         '
         Me.C_arcodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_arcode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_arcodeTextBox.Location = New System.Drawing.Point(1026, 1148)
+        Me.C_arcodeTextBox.Location = New System.Drawing.Point(98, 1408)
         Me.C_arcodeTextBox.Name = "C_arcodeTextBox"
         Me.C_arcodeTextBox.Size = New System.Drawing.Size(132, 20)
         Me.C_arcodeTextBox.TabIndex = 340
         '
         'm_ChgShipToLink
         '
-        Me.m_ChgShipToLink.Location = New System.Drawing.Point(6, 1174)
+        Me.m_ChgShipToLink.Location = New System.Drawing.Point(238, 1408)
         Me.m_ChgShipToLink.Name = "m_ChgShipToLink"
         Me.m_ChgShipToLink.Size = New System.Drawing.Size(224, 22)
         Me.m_ChgShipToLink.TabIndex = 341
@@ -6686,7 +6686,7 @@ Partial Class EditOrders
         '
         'm_ManShipToLink
         '
-        Me.m_ManShipToLink.Location = New System.Drawing.Point(238, 1174)
+        Me.m_ManShipToLink.Location = New System.Drawing.Point(470, 1408)
         Me.m_ManShipToLink.Name = "m_ManShipToLink"
         Me.m_ManShipToLink.Size = New System.Drawing.Size(224, 22)
         Me.m_ManShipToLink.TabIndex = 342
@@ -6694,7 +6694,7 @@ Partial Class EditOrders
         '
         'm_DeltShipToLink
         '
-        Me.m_DeltShipToLink.Location = New System.Drawing.Point(470, 1174)
+        Me.m_DeltShipToLink.Location = New System.Drawing.Point(702, 1408)
         Me.m_DeltShipToLink.Name = "m_DeltShipToLink"
         Me.m_DeltShipToLink.Size = New System.Drawing.Size(224, 22)
         Me.m_DeltShipToLink.TabIndex = 343
@@ -6702,7 +6702,7 @@ Partial Class EditOrders
         '
         'm_LinkWebOrders
         '
-        Me.m_LinkWebOrders.Location = New System.Drawing.Point(702, 1174)
+        Me.m_LinkWebOrders.Location = New System.Drawing.Point(6, 1434)
         Me.m_LinkWebOrders.Name = "m_LinkWebOrders"
         Me.m_LinkWebOrders.Size = New System.Drawing.Size(224, 22)
         Me.m_LinkWebOrders.TabIndex = 344
@@ -6722,7 +6722,7 @@ Partial Class EditOrders
         Me.m_GetNextPanel.Controls.Add(m_PrtCopiesLabel)
         Me.m_GetNextPanel.AutoScroll = True
         Me.m_GetNextPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.m_GetNextPanel.Location = New System.Drawing.Point(300, 120)
+        Me.m_GetNextPanel.Location = New System.Drawing.Point(200, 120)
         Me.m_GetNextPanel.Name = "m_GetNextPanel"
         Me.m_GetNextPanel.Size = New System.Drawing.Size(600, 260)
         Me.m_GetNextPanel.TabIndex = 345
@@ -6768,9 +6768,9 @@ Partial Class EditOrders
         Me.m_ShippingPanel.Controls.Add(Me.m_ShippingPanelApply)
         Me.m_ShippingPanel.AutoScroll = True
         Me.m_ShippingPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.m_ShippingPanel.Location = New System.Drawing.Point(100, 120)
+        Me.m_ShippingPanel.Location = New System.Drawing.Point(20, 120)
         Me.m_ShippingPanel.Name = "m_ShippingPanel"
-        Me.m_ShippingPanel.Size = New System.Drawing.Size(960, 300)
+        Me.m_ShippingPanel.Size = New System.Drawing.Size(940, 300)
         Me.m_ShippingPanel.TabIndex = 346
         Me.m_ShippingPanel.Visible = False
         '
@@ -6922,9 +6922,9 @@ Partial Class EditOrders
         Me.m_GetNewItemPanel.Controls.Add(Me.ItemC_misc05TextBox)
         Me.m_GetNewItemPanel.AutoScroll = True
         Me.m_GetNewItemPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.m_GetNewItemPanel.Location = New System.Drawing.Point(20, 100)
+        Me.m_GetNewItemPanel.Location = New System.Drawing.Point(10, 90)
         Me.m_GetNewItemPanel.Name = "m_GetNewItemPanel"
-        Me.m_GetNewItemPanel.Size = New System.Drawing.Size(1140, 600)
+        Me.m_GetNewItemPanel.Size = New System.Drawing.Size(960, 600)
         Me.m_GetNewItemPanel.TabIndex = 347
         Me.m_GetNewItemPanel.Visible = False
         '
@@ -7006,9 +7006,9 @@ Partial Class EditOrders
         Me.m_ShipToPanel.Controls.Add(Me.m_ShipToAddr2)
         Me.m_ShipToPanel.AutoScroll = True
         Me.m_ShipToPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.m_ShipToPanel.Location = New System.Drawing.Point(100, 120)
+        Me.m_ShipToPanel.Location = New System.Drawing.Point(20, 120)
         Me.m_ShipToPanel.Name = "m_ShipToPanel"
-        Me.m_ShipToPanel.Size = New System.Drawing.Size(960, 420)
+        Me.m_ShipToPanel.Size = New System.Drawing.Size(940, 420)
         Me.m_ShipToPanel.TabIndex = 348
         Me.m_ShipToPanel.Visible = False
         '
@@ -7018,9 +7018,9 @@ Partial Class EditOrders
         Me.DetailsDataGridView.AllowUserToDeleteRows = False
         Me.DetailsDataGridView.AutoGenerateColumns = False
         Me.DetailsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DetailsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn50, Me.DataGridViewCheckBoxColumn7, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn18, Me.c_altqty, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn1, Me.c_typesale, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.c_subtotal, Me.c_totprice})
+        Me.DetailsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn50, Me.DataGridViewCheckBoxColumn7, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn18, Me.c_altqty, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn17, Me.c_typesale, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.c_subtotal, Me.c_totprice})
         Me.DetailsDataGridView.DataSource = Me.DetailsBindingSource
-        Me.DetailsDataGridView.ReadOnly = False
+        Me.DetailsDataGridView.ReadOnly = True
         Me.DetailsDataGridView.RowHeadersWidth = 24
         '
         'InventoryDataGridView columns
@@ -7049,7 +7049,7 @@ Partial Class EditOrders
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1200, 760)
+        Me.ClientSize = New System.Drawing.Size(1000, 740)
         Me.Controls.Add(Me.m_GetNextPanel)
         Me.Controls.Add(Me.m_ShippingPanel)
         Me.Controls.Add(Me.m_GetNewItemPanel)
