@@ -317,4 +317,45 @@ Public Class InventoryTests
         Assert.Equal(15D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-500'")))
     End Sub
 
+    <Fact>
+    Public Sub RenamingAnItemNumberChangesItInEveryTable()
+        TestDatabase.Fresh()
+        Session.SetUp()
+        AddPickLists()
+        AddItem("FRAME-800", 5D, 2D)
+        Dim ods As New OrdersDataSet
+        Dim ol = ods.Details.NewDetailsRow()
+        FillDefaults(ol)
+        ol.c_keyid = "L8" : ol.c_invno = "108" : ol.c_warehouse = "001" : ol.c_itemno = "FRAME-800" : ol.c_invtkeyid = ItemKey("FRAME-800") : ol.c_statcode = "O"
+        ods.Details.AddDetailsRow(ol)
+        Call New OrdersDataSetTableAdapters.DetailsTableAdapter().Update(ods.Details)
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("S")
+                        f.m_TypeIDFilter.Text = "FRAME-800"
+                        Validated(f.m_TypeIDFilter)
+                        Harness.WaitUntil(Function() f.C_itemnoTextBox.Text = "FRAME-800" And Not v_cThreadRunning(1))
+                        f.InventoryDataGridView.Focus()
+                        Application.DoEvents()
+                        Harness.WaitUntil(Function() Not v_cThreadRunning(1))
+                        Harness.OnForm(Of ReNameItem)(Sub(r)
+                                                          r.m_GetNextPanelOrdNo.Text = "FRAME-801"
+                                                          Validated(r.m_GetNextPanelOrdNo)
+                                                          r.m_GetNextSearch.PerformClick()
+                                                          Harness.Answer("Yes")
+                                                          r.CmdApply.PerformClick()
+                                                          Harness.Expect(Of GLUpdates)()
+                                                          Harness.Input("na")
+                                                          Harness.Answer("OK")
+                                                          r.CmdSaveAll.PerformClick()
+                                                          r.Close()
+                                                      End Sub)
+                        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.m_RenameItemLink, {New LinkLabelLinkClickedEventArgs(Nothing)})
+                        Harness.WaitUntil(Function() Not v_cThreadRunning(1))
+                        f.Close()
+                    End Sub)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_itemno = 'FRAME-801'")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_itemno = 'FRAME-800'")))
+        Assert.Equal("FRAME-801", Trim(Scalar("SELECT c_itemno FROM Details WHERE c_keyid = 'L8'")))
+    End Sub
+
 End Class
