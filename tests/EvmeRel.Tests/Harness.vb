@@ -23,6 +23,8 @@ Public NotInheritable Class Harness
     Private Shared ReadOnly vp_Closing As New List(Of Form)
     Private Shared vp_Deadline As Date
     Private Shared vp_Failure As String
+    Private Shared vp_CloseAll As Boolean
+    Private Shared ReadOnly vp_Ignored As New List(Of Type)
 
     ''' <summary>Texts of the message boxes shown during the last Run, in order.</summary>
     Public Shared ReadOnly Messages As New List(Of String)
@@ -57,6 +59,23 @@ Public NotInheritable Class Harness
     ''' <summary>The next window is a T that does its work and closes by itself (e.g. MiscUpdates).</summary>
     Public Shared Sub Expect(Of T As Form)()
         OnForm(Of T)(Sub(f) Return)
+    End Sub
+
+    ''' <summary>
+    ''' Windows of type T are left alone during the next Run: for self-closing dialogs (GLUpdates)
+    ''' that close too fast to be answered reliably.
+    ''' </summary>
+    Public Shared Sub Ignore(Of T As Form)()
+        vp_Ignored.Add(GetType(T))
+    End Sub
+
+    ''' <summary>
+    ''' Until the next Run ends, every window no answer is queued for is closed as a user leaving
+    ''' it would: a message box by its Cancel, No or OK button, any other window (modal or not) by
+    ''' its close box. Windows records each.
+    ''' </summary>
+    Public Shared Sub CloseEverything()
+        vp_CloseAll = True
     End Sub
 
     ''' <summary>Clicks the button whose caption (without its '&amp;') is buttonText.</summary>
@@ -103,10 +122,15 @@ Public NotInheritable Class Harness
                         Finally
                             vl_Timer.Stop()
                             vl_Timer.Dispose()
+                            vp_CloseAll = False
                             ' Windows the action left showing (shown without ShowDialog) are closed for the next
                             ' test; hidden ones (the shared progress bar) are kept.
                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(vl_Before).ToArray()
-                                If f.Visible Then f.Close()
+                                If f Is DeclareSystemVar.v_WorkProGressBar Then
+                                    f.Hide()
+                                ElseIf f.Visible Then
+                                    f.Close()
+                                End If
                             Next
                             vl_Done.Set()
                         End Try
@@ -117,6 +141,7 @@ Public NotInheritable Class Harness
             vl_Left = vp_Answers.Count
             vp_Answers.Clear()
         End SyncLock
+        vp_Ignored.Clear()
         If Not vl_Back Then
             vp_UiThread = Nothing   ' stuck: the next Run starts a fresh UI thread
             Fail("The UI thread did not come back after " & timeoutSeconds & " s; windows: " & String.Join(", ", Windows))
@@ -141,6 +166,9 @@ Public NotInheritable Class Harness
         Dim vl_Work As New BlockingCollection(Of Action)
         vp_Work = vl_Work
         vp_UiThread = New Thread(Sub()
+                                     ' An exception that leaves an event handler fails the test, where Mono
+                                     ' would otherwise end the application and close every window.
+                                     AddHandler Application.ThreadException, Sub(s, e) If vp_Failure Is Nothing Then vp_Failure = "Unhandled: " & e.Exception.ToString()
                                      For Each w As Action In vl_Work.GetConsumingEnumerable()
                                          w()
                                      Next
@@ -163,7 +191,7 @@ Public NotInheritable Class Harness
             Dim vl_Open As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
             If vp_Failure IsNot Nothing Then
                 For Each f As Form In vl_Open.Reverse()
-                    If Not vp_Closing.Contains(f) AndAlso f.IsHandleCreated Then
+                    If Not vp_Closing.Contains(f) AndAlso f.IsHandleCreated AndAlso f IsNot DeclareSystemVar.v_WorkProGressBar Then
                         vp_Closing.Add(f)
                         f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
                     End If
@@ -178,8 +206,10 @@ Public NotInheritable Class Harness
             SyncLock vp_Answers
                 If vp_Answers.Count > 0 Then vl_Next = vp_Answers.Peek().Key
             End SyncLock
-            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x))))
+            Dim vl_Top As Form = vl_Open.LastOrDefault(Function(x) x.Visible AndAlso x.IsHandleCreated AndAlso (x.Modal OrElse (vl_Next IsNot Nothing AndAlso vl_Next.IsInstanceOfType(x)) OrElse (vp_CloseAll AndAlso x IsNot DeclareSystemVar.v_WorkProGressBar)))
             If vl_Top Is Nothing OrElse vp_Seen.Contains(vl_Top) Then Exit Sub
+            ' An ignored dialog on top keeps the windows under it waiting (they are disabled meanwhile).
+            If vp_Ignored.Contains(vl_Top.GetType()) Then Exit Sub
             vp_Seen.Add(vl_Top)
             Dim vl_Text As String = MessageText(vl_Top)
             Windows.Add(vl_Top.Text)
@@ -188,6 +218,7 @@ Public NotInheritable Class Harness
             SyncLock vp_Answers
                 If vp_Answers.Count > 0 Then vl_Answer = vp_Answers.Dequeue().Value
             End SyncLock
+            If vl_Answer Is Nothing AndAlso vp_CloseAll Then vl_Answer = AddressOf CloseWindow
             If vl_Answer Is Nothing Then
                 vp_Failure = "No answer queued for window '" & vl_Top.Text & "'" & If(vl_Text Is Nothing, "", ": " & vl_Text)
                 Exit Sub
@@ -211,6 +242,20 @@ Public NotInheritable Class Harness
         If vl_Field Is Nothing Then Return f.Text
         Return CStr(vl_Field.GetValue(f))
     End Function
+
+    Private Shared Sub CloseWindow(ByVal f As Form)
+        If MessageText(f) Is Nothing Then
+            f.Close()
+            Exit Sub
+        End If
+        For Each vl_Caption As String In {"Cancel", "No", "OK"}
+            Dim vl_Button As Button = FindButton(f, vl_Caption)
+            If vl_Button IsNot Nothing Then
+                vl_Button.PerformClick()
+                Exit Sub
+            End If
+        Next
+    End Sub
 
     Private Shared Function FindButton(ByVal parent As Control, ByVal buttonText As String) As Button
         For Each c As Control In parent.Controls

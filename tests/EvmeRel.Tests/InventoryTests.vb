@@ -120,7 +120,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub NewItemIsSavedAndFoundByTheOnHandInquiry()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         AddPickLists()
         Harness.Run(Sub()
                         Dim f = OpenInventory("S")
@@ -159,7 +159,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub AdjustmentChangesOnHandAndIsLogged()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         AddPickLists()
         AddItem("FRAME-200", 5D, 2D)
         Harness.Run(Sub()
@@ -186,7 +186,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub ChartRowSavedInUnitInchesIsReadBack()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         Exec("INSERT INTO UnitInches (c_ui, c_wth001) VALUES ('012', 1.00)")
         Harness.OnForm(Of UnitInches)(Sub(f)
                                           Dim col = f.UnitInchesDataGridView.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "c_wth001")
@@ -208,7 +208,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub NegativePriceIsRefusedWithTheCodesMessage()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         AddPickLists()
         AddItem("FRAME-300", 5D, 2D)
         Harness.Run(Sub()
@@ -229,7 +229,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub ResetAllocationRebuildsAllocatedAndOnOrderFromOpenOrdersAndPOs()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         AddItem("FRAME-400", 20D, 2D)
         Exec("UPDATE Inventory SET c_aloc = 99, c_onorder = 99 WHERE c_itemno = 'FRAME-400'")
         ' an open order line (allocates 4) and an open PO line (6 on order) for the item
@@ -269,7 +269,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub CatalogRowIsSaved()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         Harness.OnForm(Of Catalog)(Sub(f)
                                        f.CmdAddNewRec.PerformClick()
                                        Dim r = CType(f.CatalogBindingSource.Current, DataRowView)
@@ -292,7 +292,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub QuickEditChangesAPrice()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         AddPickLists()
         AddItem("FRAME-500", 5D, 2D)
         Harness.OnForm(Of QuickInvt)(Sub(f)

@@ -1,41 +1,35 @@
-Imports EvmeRel
-
 ''' <summary>
-''' The session state the start leaves behind (logon as Administrator: the user's name, defaults and warehouses, group 001's options; then
-''' AssignComp.SetupSystemVars for warehouse 001; the thread flags cleared and the empty list copies kept, as the
-''' main menu does), for tests that open a screen directly.
+''' Leaves the session state the start leaves once "Administrator" has logged on (SysLogon's user
+''' and group values) and warehouse 001 was chosen (AssignComp.SetupSystemVars over the database's
+''' Warehouse, SalesCall and GLsystem rows), and what the main menu's load sets, for tests that
+''' open a screen directly.
 ''' </summary>
 Public Module Session
 
-    Public Sub SetUp()
-        For i As Integer = 1 To 4
-            v_cThreadRunning(i) = False
-        Next
+    Public Sub LogOn()
+        Dim ds As New SystemDataSet
+        Call New SystemDataSetTableAdapters.UsersTableAdapter().Fill(ds.Users)
+        Call New SystemDataSetTableAdapters.UserGroupsTableAdapter().Fill(ds.UserGroups)
+        Dim vl_User = ds.Users.First(Function(r) Trim(r.c_username) = "Administrator")
+        v_UserSelName = vl_User.c_selname
+        v_UserWareHouseAccess = Trim(vl_User.c_warehouse)
+        v_UserDefaults = Trim(vl_User.c_defaults)
+        v_cUserName = "Administrator"
+        v_UsersOptions = ds.UserGroups.First(Function(r) r.c_usergroupid = Mid(vl_User.c_usergroup, 1, 3)).c_options
+        p_PassValuesC(2, v_UserWareHouseAccess)
+        Using vl_Form As New AssignComp
+            vl_Form.GLsystemTableAdapter.Fill(vl_Form.GeneralDataSet.GLsystem)
+            vl_Form.SalesCallTableAdapter.Fill(vl_Form.SystemDataSet.SalesCall)
+            vl_Form.WarehouseTableAdapter.Fill(vl_Form.SystemDataSet.Warehouse)
+            v_CompNo = vl_Form.SystemDataSet.Warehouse(0).c_selname
+            vl_Form.SetupSystemVars()
+        End Using
+        v_cThreadRunning(1) = False
+        v_cThreadRunning(2) = False
+        v_cThreadRunning(3) = False
+        v_cThreadRunning(4) = False
         v_DataSetCloneCustList = New CustomerDataSet().Clone
         v_DataSetCloneInvtList = New InventoryDataSet().Clone
-        v_cUserName = "Administrator"
-        Dim vl_Sys As New SystemDataSet
-        Dim vl_Groups As New SystemDataSetTableAdapters.UserGroupsTableAdapter
-        vl_Groups.Fill(vl_Sys.UserGroups)
-        v_UsersOptions = vl_Sys.UserGroups(0).c_options
-        Dim vl_Users As New SystemDataSetTableAdapters.UsersTableAdapter
-        vl_Users.Fill(vl_Sys.Users)
-        v_UserSelName = vl_Sys.Users(0).c_selname
-        v_UserDefaults = Trim(vl_Sys.Users(0).c_defaults)
-        v_UserWareHouseAccess = Trim(vl_Sys.Users(0).c_warehouse)
-        Using f As New AssignComp
-            f.WarehouseTableAdapter.Fill(f.SystemDataSet.Warehouse)
-            ' the active warehouses' names, as AssignComp's Load keeps them
-            Dim n As Integer = 0
-            For i As Integer = 0 To 49
-                v_cWarehouseCodes(i) = ""
-            Next
-            For Each w In f.SystemDataSet.Warehouse
-                If w.c_active Then v_cWarehouseCodes(n) = w.c_selname : n += 1
-            Next
-            v_CompNo = f.SystemDataSet.Warehouse(0).c_selname
-            f.SetupSystemVars()
-        End Using
     End Sub
 
 End Module
