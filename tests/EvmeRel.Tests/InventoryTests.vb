@@ -320,7 +320,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub RenamingAnItemNumberChangesItInEveryTable()
         TestDatabase.Fresh()
-        Session.SetUp()
+        Session.LogOn()
         AddPickLists()
         AddItem("FRAME-800", 5D, 2D)
         Dim ods As New OrdersDataSet
