@@ -25,6 +25,22 @@ Module BindingUtilities
         Next
     End Sub
 
+    ''' <summary>
+    ''' Only the Boolean / CheckState conversion, for a screen that writes its rows itself and
+    ''' only shows them through its bound boxes.
+    ''' </summary>
+    Sub p_BindCheckStates(ByVal cParent As Control)
+        For Each cControl As Control In cParent.Controls
+            For Each cBinding As Binding In cControl.DataBindings.Cast(Of Binding)().ToArray()
+                If cBinding.PropertyName = "CheckState" Then
+                    AddHandler cBinding.Format, AddressOf p_BooleanToCheckState
+                    AddHandler cBinding.Parse, AddressOf p_CheckStateToBoolean
+                End If
+            Next
+            p_BindCheckStates(cControl)
+        Next
+    End Sub
+
     Private Sub p_BooleanToCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If IsDBNull(e.Value) OrElse e.Value Is Nothing Then
             e.Value = CheckState.Indeterminate

@@ -133,9 +133,9 @@ Public Class OrderHelperTests
 
     ''' <summary>A stock mat in warehouse 001 and the sale types line items offer (SelOptions "03").</summary>
     Private Shared Sub AddKitData()
-        Exec("INSERT INTO Inventory (c_keyid, c_itemno, c_descrip, c_warehouse, c_active, c_type, c_class, c_uom, c_price1, c_price2, c_price3, c_price4, c_price5, c_cost, c_costshp, c_onhand, c_aloc, c_onorder, " &
+        Exec("INSERT INTO Inventory (c_keyid, c_itemno, c_descrip, c_warehouse, c_active, c_type, c_class, c_uom, c_location, c_frmtype, c_price1, c_price2, c_price3, c_price4, c_price5, c_cost, c_costshp, c_onhand, c_aloc, c_onorder, " &
              "c_nonstock, c_altdisc1, c_altdisc2, c_altdisc3, c_altdisc4, c_pointlock, c_taxable, c_website, c_discontinued, c_spare3) " &
-             "VALUES ('001MAT100', 'MAT100', 'WHITE MAT', '001', 1, 'Mats', 'Stock', 'EA', 2.50, 2.50, 2.50, 2.50, 2.50, 1.00, 0, 10, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0)")
+             "VALUES ('001MAT100', 'MAT100', 'WHITE MAT', '001', 1, 'Mats', 'Stock', 'EA', 'A1', '000', 2.50, 2.50, 2.50, 2.50, 2.50, 1.00, 0, 10, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0)")
         Dim n As Integer = 0
         For Each t In {"Chop", "Length", "Join", "Box", "Split Box", "Units", "Square"}
             n += 1
@@ -274,5 +274,6 @@ Public Class OrderHelperTests
         Assert.Equal("Is this a TBD (To-Be-Determined)?", Harness.Messages(1))
         Assert.Equal("TBD...", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
     End Sub
+
 
 End Class
