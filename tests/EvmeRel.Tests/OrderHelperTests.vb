@@ -161,6 +161,7 @@ Public Class OrderHelperTests
         TestDatabase.Fresh()
         Session.LogOnWarehouse001()
         AddKitData()
+        Exec("INSERT INTO LookUp1 (c_keyid, c_typeid, c_level, c_selname, c_active) VALUES ('000001', '20', '2', 'CUT TO FIT', 1)")
         Harness.OnForm(Of OrdItemSubKit)(Sub(f)
                                              Harness.WaitUntil(Function() f.CmdAddItem.Enabled, 20)
                                              f.CmdAddItem.PerformClick()
@@ -182,10 +183,14 @@ Public Class OrderHelperTests
                                             Fire(f.DetailC_qtyordTextBox, "OnLeave")
                                             Fire(f.DetailC_comt1TextBox, "OnEnter")
                                             Assert.Equal("5.00", f.DetailC_subtotalTextBox.Text)
+                                            ' the comment button fills the line's first comment from the stock comments
+                                            f.CmdComt1Detail.PerformClick()
+                                            Assert.Equal("CUT TO FIT", f.DetailC_comt1TextBox.Text)
                                             f.CmdApply.PerformClick()
                                         End Sub)
         ' the sale type's price goes through the discount step (OrderUpdates "Discounts")
         Harness.Expect(Of OrderUpdates)()
+        Harness.OnForm(Of LookUpComment)(Sub(f) f.CmdApply.PerformClick())
         Harness.Answer("Yes")
         Assert.Equal("5.00", Kit())
         Assert.Contains(Harness.Messages, Function(m) m.StartsWith("This action will update all changed records"))
@@ -200,6 +205,7 @@ Public Class OrderHelperTests
         Assert.Equal("C00001", Trim(r("c_custno")))
         Assert.Equal(2D, CDec(r("c_qtyord")))
         Assert.Equal(5D, CDec(r("c_subtotal")))
+        Assert.Equal("CUT TO FIT", Trim(r("c_comt1")))
     End Sub
 
 
