@@ -133,9 +133,9 @@ Public Class OrderHelperTests
 
     ''' <summary>A stock mat in warehouse 001 and the sale types line items offer (SelOptions "03").</summary>
     Private Shared Sub AddKitData()
-        Exec("INSERT INTO Inventory (c_keyid, c_itemno, c_descrip, c_warehouse, c_active, c_type, c_class, c_uom, c_price1, c_price2, c_price3, c_price4, c_price5, c_cost, c_costshp, c_onhand, c_aloc, c_onorder, " &
+        Exec("INSERT INTO Inventory (c_keyid, c_itemno, c_descrip, c_warehouse, c_active, c_type, c_class, c_uom, c_location, c_frmtype, c_price1, c_price2, c_price3, c_price4, c_price5, c_cost, c_costshp, c_onhand, c_aloc, c_onorder, " &
              "c_nonstock, c_altdisc1, c_altdisc2, c_altdisc3, c_altdisc4, c_pointlock, c_taxable, c_website, c_discontinued, c_spare3) " &
-             "VALUES ('001MAT100', 'MAT100', 'WHITE MAT', '001', 1, 'Mats', 'Stock', 'EA', 2.50, 2.50, 2.50, 2.50, 2.50, 1.00, 0, 10, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0)")
+             "VALUES ('001MAT100', 'MAT100', 'WHITE MAT', '001', 1, 'Mats', 'Stock', 'EA', 'A1', '000', 2.50, 2.50, 2.50, 2.50, 2.50, 1.00, 0, 10, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0)")
         Dim n As Integer = 0
         For Each t In {"Chop", "Length", "Join", "Box", "Split Box", "Units", "Square"}
             n += 1
@@ -161,6 +161,7 @@ Public Class OrderHelperTests
         TestDatabase.Fresh()
         Session.LogOn()
         AddKitData()
+        Exec("INSERT INTO LookUp1 (c_keyid, c_typeid, c_level, c_selname, c_active) VALUES ('000001', '20', '2', 'CUT TO FIT', 1)")
         Harness.OnForm(Of OrdItemSubKit)(Sub(f)
                                              Harness.WaitUntil(Function() f.CmdAddItem.Enabled, 20)
                                              f.CmdAddItem.PerformClick()
@@ -182,10 +183,14 @@ Public Class OrderHelperTests
                                             Fire(f.DetailC_qtyordTextBox, "OnLeave")
                                             Fire(f.DetailC_comt1TextBox, "OnEnter")
                                             Assert.Equal("5.00", f.DetailC_subtotalTextBox.Text)
+                                            ' the comment button fills the line's first comment from the stock comments
+                                            f.CmdComt1Detail.PerformClick()
+                                            Assert.Equal("CUT TO FIT", f.DetailC_comt1TextBox.Text)
                                             f.CmdApply.PerformClick()
                                         End Sub)
         ' the sale type's price goes through the discount step (OrderUpdates "Discounts")
         Harness.Expect(Of OrderUpdates)()
+        Harness.OnForm(Of LookUpComment)(Sub(f) f.CmdApply.PerformClick())
         Harness.Answer("Yes")
         Assert.Equal("5.00", Kit())
         Assert.Contains(Harness.Messages, Function(m) m.StartsWith("This action will update all changed records"))
@@ -200,6 +205,7 @@ Public Class OrderHelperTests
         Assert.Equal("C00001", Trim(r("c_custno")))
         Assert.Equal(2D, CDec(r("c_qtyord")))
         Assert.Equal(5D, CDec(r("c_subtotal")))
+        Assert.Equal("CUT TO FIT", Trim(r("c_comt1")))
     End Sub
 
 
@@ -274,5 +280,6 @@ Public Class OrderHelperTests
         Assert.Equal("Is this a TBD (To-Be-Determined)?", Harness.Messages(1))
         Assert.Equal("TBD...", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
     End Sub
+
 
 End Class
