@@ -1,0 +1,167 @@
+' Receivables and discounts (issue 16): discount classes in pricing, open credits, a payment
+' application undone.
+Imports EvmeRel
+
+Public Class ReceivablesTests
+
+    Private Shared Sub AddCustomer(ByVal custno As String, ByVal balance As Decimal)
+        Dim ds As New CustomerDataSet
+        Dim r As DataRow = ds.Billing.NewRow()
+        r("c_custno") = custno : r("c_company") = "Customer " & custno : r("c_active") = True
+        r("c_crdlimit") = 0 : r("c_holddays") = 90 : r("c_crdalert") = False : r("c_autoalert") = False : r("c_lockalert") = False
+        r("c_balance") = balance : r("c_pbalance") = 0 : r("c_cbalance") = balance : r("c_discclass") = "CLSD07"
+        ds.Billing.Rows.Add(r)
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Update(ds.Billing)
+    End Sub
+
+    Private Shared Sub AddInvoice(ByVal invno As String, ByVal custno As String, ByVal total As Decimal, ByVal balance As Decimal)
+        Dim ds As New OrdersDataSet
+        Dim r As DataRow = ds.Invoice.NewRow()
+        r("c_invno") = invno : r("c_custno") = custno : r("c_company") = "Customer " & custno : r("c_statcode") = "P"
+        r("c_totsale") = total : r("c_ibal") = balance : r("c_discbal") = 0 : r("c_discamt") = 0 : r("c_colamt") = 0
+        r("c_dteship") = Date.Today : r("c_dtedue") = Date.Today.AddDays(30) : r("c_dteclosed") = Date.Today.AddYears(20)
+        r("c_typeorder") = "S" : r("c_terms") = "Net 30" : r("c_cardid") = ""
+        ds.Invoice.Rows.Add(r)
+        Call New OrdersDataSetTableAdapters.InvoiceTableAdapter().Update(ds.Invoice)
+    End Sub
+
+    Private Shared Sub AddPayment(ByVal cashid As String, ByVal custno As String, ByVal amount As Decimal, ByVal openbal As Decimal)
+        Dim ds As New OrdersDataSet
+        Dim r As DataRow = ds.Payment.NewRow()
+        r("c_cashid") = cashid : r("c_custno") = custno : r("c_company") = "Customer " & custno : r("c_warehouse") = "001"
+        r("c_refno") = "CHK" & cashid.Substring(6) : r("c_dtepaid") = Date.Today : r("c_amtpaid") = amount : r("c_openbal") = openbal
+        r("c_type") = "002,Check" : r("c_arcode") = "P" : r("c_userid") = "Adm" : r("c_batch") = "0001"
+        ds.Payment.Rows.Add(r)
+        Call New OrdersDataSetTableAdapters.PaymentTableAdapter().Update(ds.Payment)
+    End Sub
+
+    Private Shared Function ReadOrders() As OrdersDataSet
+        Dim ds As New OrdersDataSet
+        Call New OrdersDataSetTableAdapters.InvoiceTableAdapter().Fill(ds.Invoice)
+        Call New OrdersDataSetTableAdapters.PaymentTableAdapter().Fill(ds.Payment)
+        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Fill(ds.Distribution)
+        Return ds
+    End Function
+
+    Private Shared Function ReadBilling(ByVal custno As String) As CustomerDataSet.BillingRow
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().FillByCustNo(ds.Billing, custno)
+        Return ds.Billing.Single()
+    End Function
+
+    <Fact>
+    Public Sub DiscountClassIsSavedAndUsedInPricing()
+        CustomerTests.FreshSession()
+        Harness.OnForm(Of SysDisc)(Sub(f)
+                                       f.m_ClassCode.Text = "07"
+                                       f.CmdAddClass.PerformClick()
+                                       f.CmdAddNewRec.PerformClick()
+                                       Dim r As DataRowView = f.DiscountBindingSource.Current
+                                       r("c_descrip") = "Class 07 frames"
+                                       r("c_itemtype") = "001"
+                                       r("c_qty1") = 1
+                                       r("c_disc1") = 0.1D
+                                       f.CmdSaveAll.PerformClick()
+                                       f.CmdCancelEdit.PerformClick()
+                                   End Sub)
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Using f As New SysDisc
+                            f.ReceiveVars("1")
+                            f.TopLevel = True
+                            f.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.SysDiscTableAdapter().Fill(ds.SysDisc)
+        Call New CustomerDataSetTableAdapters.DiscountTableAdapter().Fill(ds.Discount)
+        Assert.Equal("CLSD07", Trim(ds.SysDisc.Single().c_custno))
+        Dim vl_Rule = ds.Discount.Single()
+        Assert.Equal("CLSD070001", Trim(vl_Rule.c_codeid))
+        Assert.Equal("CLSD07", Trim(vl_Rule.c_custno))
+
+        ' an order line of item type 001 for a customer of discount class CLSD07, priced at 10.00
+        For i As Integer = 0 To 10 : v_OrderPrice(i) = 0 : Next
+        For i As Integer = 0 To 12 : v_OrderQty(i) = 0 : v_OrderDisc(i) = 0 : Next
+        v_OrderPrice(0) = 10D
+        p_PassValuesC(20, "000001") : p_PassValuesC(21, "CLSD07") : p_PassValuesC(22, "ITEM1") : p_PassValuesC(23, "001")
+        p_PassValuesC(24, "") : p_PassValuesC(25, "V00001") : p_PassValuesC(26, "AAABBB") : p_PassValuesC(27, "")
+        p_PassValuesC(28, "") : p_PassValuesC(29, "") : p_PassValuesC(30, "")
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Using f As New OrderUpdates
+                            f.ReceiveVars("Discounts", Date.Now, New String(500) {})
+                            f.TopLevel = True
+                            f.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal(9D, v_OrderPrice(1))
+        Assert.Equal(1S, v_OrderQty(1))
+        Assert.Equal("Class", f_ReturnValuesC(20, 1))
+        Assert.Equal("CLSD070001", f_ReturnValuesC(23, 1))
+    End Sub
+
+
+    <Fact>
+    Public Sub OpenCreditAboveTheInvoiceBalanceIsRefused()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 20D)
+        AddInvoice("00000100", "000001", 20D, 20D)
+        AddPayment("00000001", "000001", 50D, 50D)
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        v_OpenFormsL(4) = True
+                        Dim f As New OpenCredit
+                        f.ReceiveVars("ZZ")
+                        f.TopLevel = True
+                        f.Show()
+                        f.m_ApplyAmt.Text = "30.00"
+                        f.CmdApply.PerformClick()
+                        f.m_ApplyAmt.Text = "0"
+                        f.CmdApply.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("Apply Amount cannot be greater then Invoice Balance...", Harness.Messages(0))
+        Assert.Equal("Apply Amount must be a positive value...", Harness.Messages(1))
+        Assert.Empty(ReadOrders().Distribution)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentApplicationIsUndone()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 60D)
+        AddInvoice("00000100", "000001", 100D, 60D)
+        AddPayment("00000001", "000001", 40D, 0D)
+        Dim dd As New OrdersDataSet
+        Dim r As DataRow = dd.Distribution.NewRow()
+        r("c_keyid") = "000000010001" : r("c_cashid") = "00000001" : r("c_custno") = "000001" : r("c_invno") = "00000100"
+        r("c_refno") = "CHK01" : r("c_dtepaid") = Date.Today : r("c_amtpaid") = 40D : r("c_discamt") = 0D
+        dd.Distribution.Rows.Add(r)
+        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Update(dd.Distribution)
+
+        Harness.OnForm(Of VoidPayApp)(Sub(f)
+                                          Assert.Equal(1, f.DistributionBindingSource.Count)
+                                          f.CmdApply.PerformClick()
+                                          f.CmdCancelEdit.PerformClick()
+                                      End Sub)
+        Harness.Answer("Yes")
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Using f As New VoidPayApp
+                            f.ReceiveVars("000001")
+                            f.TopLevel = True
+                            f.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim ds = ReadOrders()
+        Assert.Empty(ds.Distribution)
+        Assert.Equal(100D, ds.Invoice.Single().c_ibal)
+        Assert.Equal(40D, ds.Payment.Single().c_openbal)
+        Dim vl_Bill = ReadBilling("000001")
+        Assert.Equal(100D, vl_Bill.c_balance)
+        Assert.Equal(-40D, vl_Bill.c_pbalance)
+        Assert.Equal(60D, vl_Bill.c_cbalance)
+    End Sub
+
+End Class
