@@ -103,6 +103,46 @@ Public Class ReceivablesTests
 
 
     <Fact>
+    Public Sub OpenCreditIsAppliedToAnOpenInvoice()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 100D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        AddPayment("00000001", "000001", 50D, 50D)
+        ' Post Shipments offers it for the customer of the order just posted, on the ship date
+        Dim vl_Apply As String = ""
+        Harness.OnForm(Of OpenCredit)(Sub(f)
+                                          vl_Apply = f.m_ApplyAmt.Text
+                                          f.CmdApply.PerformClick()
+                                          f.CmdSaveAll.PerformClick()
+                                      End Sub)
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Call f_ReturnStrDate(True, Date.Now)
+                        Call p_PassValuesC(45, v_StrToDayDate)
+                        v_OpenFormsL(4) = True
+                        Using f As New OpenCredit()
+                            f.ReceiveVars("000001")
+                            f.TopLevel = True
+                            f.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("50.00", vl_Apply)
+        Assert.False(v_OpenFormsL(4))
+        Dim ds = ReadOrders()
+        Assert.Equal(0D, ds.Payment.Single().c_openbal)
+        Assert.Equal(50D, ds.Invoice.Single().c_ibal)
+        Assert.Equal("P", Trim(ds.Invoice.Single().c_statcode))
+        Dim vl_Dist = ds.Distribution.Single()
+        Assert.Equal("000000010001", Trim(vl_Dist.c_keyid))
+        Assert.Equal("00000100", Trim(vl_Dist.c_invno))
+        Assert.Equal(50D, vl_Dist.c_amtpaid)
+        Dim vl_Bill = ReadBilling("000001")
+        Assert.Equal(50D, vl_Bill.c_balance)
+        Assert.Equal(0D, vl_Bill.c_pbalance)
+        Assert.Equal(50D, vl_Bill.c_cbalance)
+    End Sub
+
+    <Fact>
     Public Sub OpenCreditAboveTheInvoiceBalanceIsRefused()
         CustomerTests.FreshSession()
         AddCustomer("000001", 20D)
