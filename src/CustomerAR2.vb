@@ -25,7 +25,7 @@ Public Class CustomerAR2
         Call p_PassValuesI(11, 0)
         Call p_ProGressBar(True, "Loading Account Data...", 4)
         Call LoadDataThreadRpt1.WhatThread("CustomerAR2", "Billing", "Invoice", "Payment", "na", "na", "na", "na",
-                                            "na", "na", "na", "na", "na")
+                                            "na", "na", "na", "na", "SubUpdate")
     End Sub
 
     Private Sub CmdCancelEdit_Click(sender As Object, e As EventArgs) Handles CmdCancelEdit.Click

@@ -1,5 +1,5 @@
 ' Receivables and discounts (issue 16): discount classes in pricing, open credits, a payment
-' application undone.
+' application undone, account balances reset.
 Imports EvmeRel
 
 Public Class ReceivablesTests
@@ -204,4 +204,30 @@ Public Class ReceivablesTests
         Assert.Equal(60D, vl_Bill.c_cbalance)
     End Sub
 
+
+    <Fact>
+    Public Sub ResetAccountBalanceRecomputesFromTheOpenItems()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 999D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        AddPayment("00000001", "000001", 30D, 30D)
+        Harness.OnForm(Of CustomerAR2)(Sub(f)
+                                           f.CmdApply.PerformClick()
+                                           Harness.WaitUntil(Function() f.CmdApply.Enabled, 30)
+                                           f.CmdCancelEdit.PerformClick()
+                                       End Sub)
+        Harness.Answer("Yes")
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        Using Frm As New CustomerAR2
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.StartsWith("Account Balances ReSet - ", Harness.Messages(1))
+        Dim vl_Bill = ReadBilling("000001")
+        Assert.Equal(100D, vl_Bill.c_balance)
+        Assert.Equal(-30D, vl_Bill.c_pbalance)
+        Assert.Equal(70D, vl_Bill.c_cbalance)
+    End Sub
 End Class
