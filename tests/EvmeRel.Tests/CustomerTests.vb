@@ -4,8 +4,9 @@ Imports EvmeRel
 Public Class CustomerTests
 
     ''' <summary>
-    ''' A fresh database and the session the start leaves; the shared progress window is made and
-    ''' first shown on the UI thread, as the start does (Mono cannot map it first inside a Load).
+    ''' A fresh database and the session the start leaves (with the user's defaults the logon reads:
+    ''' saves are confirmed); the shared progress window is made and first shown on the UI thread,
+    ''' as the start does (Mono cannot map it first inside a Load).
     ''' </summary>
     Friend Shared Sub FreshSession()
         TestDatabase.Fresh()
@@ -14,6 +15,9 @@ Public Class CustomerTests
                         p_ProGressBar(True, "Retrieving System Data........", 2)
                         v_WorkProGressBar.Hide()
                         Session.LogOn()
+                        Dim vl_Sys As New SystemDataSet
+                        Call New SystemDataSetTableAdapters.UsersTableAdapter().Fill(vl_Sys.Users)
+                        v_UserDefaults = Trim(vl_Sys.Users(0).c_defaults)
                     End Sub)
     End Sub
 
@@ -21,6 +25,7 @@ Public Class CustomerTests
     Friend Shared Sub NewCustomerWithShipTo(ByVal company As String)
         Harness.Expect(Of MiscUpdates)()
         Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")
         Harness.Run(Sub()
                         v_OpenFormsL(0) = True
                         Dim f As New Customer

@@ -115,6 +115,7 @@ Public Class ReceivablesTests
                                           f.CmdApply.PerformClick()
                                           f.CmdSaveAll.PerformClick()
                                       End Sub)
+        Harness.Answer("Yes")
         Harness.Expect(Of OrderUpdates)()
         Harness.Run(Sub()
                         Call f_ReturnStrDate(True, Date.Now)
