@@ -1,5 +1,5 @@
 ' Receivables and discounts (issue 16): discount classes in pricing, open credits, a payment
-' application undone, account balances reset.
+' application undone, a payment voided, account balances reset.
 Imports EvmeRel
 
 Public Class ReceivablesTests
@@ -230,5 +230,46 @@ Public Class ReceivablesTests
         Assert.Equal(100D, vl_Bill.c_balance)
         Assert.Equal(-30D, vl_Bill.c_pbalance)
         Assert.Equal(70D, vl_Bill.c_cbalance)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentIsVoidedAndItsApplicationUndone()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 60D)
+        AddInvoice("00000100", "000001", 100D, 60D)
+        AddPayment("00000001", "000001", 40D, 0D)
+        Dim dd As New OrdersDataSet
+        Dim r As DataRow = dd.Distribution.NewRow()
+        r("c_keyid") = "000000010001" : r("c_cashid") = "00000001" : r("c_custno") = "000001" : r("c_invno") = "00000100"
+        r("c_refno") = "CHK01" : r("c_dtepaid") = Date.Today : r("c_amtpaid") = 40D : r("c_discamt") = 0D
+        dd.Distribution.Rows.Add(r)
+        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Update(dd.Distribution)
+
+        Harness.OnForm(Of VoidPayment)(Sub(f)
+                                           f.m_TypeIDFilterCustNo.Text = "000001"
+                                           f.CmdApply.PerformClick()
+                                           f.CmdCancelEdit.PerformClick()
+                                       End Sub)
+        Harness.Answer("Yes")
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Using xForm As New VoidPayment
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim ds = ReadOrders()
+        Assert.Empty(ds.Payment)
+        Assert.Empty(ds.Distribution)
+        Assert.Equal(100D, ds.Invoice.Single().c_ibal)
+        Assert.Equal("P", Trim(ds.Invoice.Single().c_statcode))
+        Dim hs As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.HistoryTableAdapter().Fill(hs.History)
+        Assert.Equal(40D, hs.History.Single().c_debit)
+        Assert.Equal("000001000001", Trim(hs.History.Single().c_keyid))
+        Dim vl_Bill = ReadBilling("000001")
+        Assert.Equal(100D, vl_Bill.c_balance)
+        Assert.Equal(0D, vl_Bill.c_pbalance)
+        Assert.Equal(100D, vl_Bill.c_cbalance)
     End Sub
 End Class
