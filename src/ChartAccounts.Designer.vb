@@ -538,7 +538,7 @@ Partial Class ChartAccounts
         '
         'C_crdnegativeCheckBox
         '
-        Me.C_crdnegativeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AccountsBindingSource, "c_crdnegative", True))
+        Me.C_crdnegativeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AccountsBindingSource, "c_crdnegative", True))
         Me.C_crdnegativeCheckBox.Location = New System.Drawing.Point(25, 136)
         Me.C_crdnegativeCheckBox.Name = "C_crdnegativeCheckBox"
         Me.C_crdnegativeCheckBox.Size = New System.Drawing.Size(129, 24)
@@ -548,7 +548,7 @@ Partial Class ChartAccounts
         '
         'C_activeCheckBox
         '
-        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AccountsBindingSource, "c_active", True))
+        Me.C_activeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AccountsBindingSource, "c_active", True))
         Me.C_activeCheckBox.Location = New System.Drawing.Point(25, 160)
         Me.C_activeCheckBox.Name = "C_activeCheckBox"
         Me.C_activeCheckBox.Size = New System.Drawing.Size(127, 24)

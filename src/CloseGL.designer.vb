@@ -758,7 +758,7 @@ Partial Class CloseGL
         '
         'C_crdnegativeCheckBox
         '
-        Me.C_crdnegativeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.AccountsBindingSource, "c_crdnegative", True))
+        Me.C_crdnegativeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AccountsBindingSource, "c_crdnegative", True))
         Me.C_crdnegativeCheckBox.Location = New System.Drawing.Point(829, 7)
         Me.C_crdnegativeCheckBox.Name = "C_crdnegativeCheckBox"
         Me.C_crdnegativeCheckBox.Size = New System.Drawing.Size(20, 24)

@@ -498,7 +498,7 @@ Public Class DotPrintLabels
             ipn = PrinterSettings.InstalledPrinters.Item(i)
             ComboInstalledPrinters.Items.Add(ipn)
         Next
-        ' Throws when no printers are installed, because index 0 does not exist.
+        If ComboInstalledPrinters.Items.Count = 0 Then Exit Sub
         ComboInstalledPrinters.SelectedIndex = 0
 
         Dim intMax As Int16 = ComboInstalledPrinters.Items.Count

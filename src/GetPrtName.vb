@@ -125,8 +125,7 @@ Public Class GetPrtName
 
     ''' <summary>
     ''' Lists every installed printer, then selects the first whose name contains the search text,
-    ''' or index 0 when none does; at least one installed printer is needed for the index 0
-    ''' selection.
+    ''' or index 0 when none does; with no printer installed nothing is selected.
     ''' </summary>
     Private Sub SetInstalledPrinters()
 
@@ -139,6 +138,7 @@ Public Class GetPrtName
             ComboInstalledPrinters.Items.Add(prtName)
         Next i
 
+        If ComboInstalledPrinters.Items.Count = 0 Then Exit Sub
         ComboInstalledPrinters.SelectedIndex = 0
 
         Dim nPrinters As Int16 = ComboInstalledPrinters.Items.Count

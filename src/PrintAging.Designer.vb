@@ -395,7 +395,7 @@ Partial Class PrintAging
         '
         'BillingC_prtstateCheckBox
         '
-        Me.BillingC_prtstateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_prtstate", True))
+        Me.BillingC_prtstateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_prtstate", True))
         Me.BillingC_prtstateCheckBox.Location = New System.Drawing.Point(705, 10)
         Me.BillingC_prtstateCheckBox.Name = "BillingC_prtstateCheckBox"
         Me.BillingC_prtstateCheckBox.Size = New System.Drawing.Size(20, 20)

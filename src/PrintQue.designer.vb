@@ -156,7 +156,7 @@ Partial Class PrintQue
         '
         'C_printedCheckBox
         '
-        Me.C_printedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PrintQueueBindingSource, "c_printed", True))
+        Me.C_printedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrintQueueBindingSource, "c_printed", True))
         Me.C_printedCheckBox.Location = New System.Drawing.Point(860, 3)
         Me.C_printedCheckBox.Name = "C_printedCheckBox"
         Me.C_printedCheckBox.Size = New System.Drawing.Size(20, 20)
