@@ -406,6 +406,50 @@ Public Class ShipOrdersTests
     End Sub
 
     <Fact>
+    Public Sub PrintQueue_AutomatedPrintAsksForThePrinterWithNoneInstalled()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000110", 2, "W")
+        ' A work order in the queue prints automated (PrintQue passes True for W, B, R, A, C).
+        Exec("INSERT INTO PrintQueue (c_keyid, c_invno, c_customer, c_warehouse, c_custno, c_terms, c_totsale, c_dteadded, c_dteupdated, c_dterequire, c_addon, c_typeorder, c_statcode, c_userct, c_usered, c_printed) " &
+             "VALUES (@p0, @p0, @p1, '001', '100001', 'Net 30', 10, @p2, @p2, @p2, '', 'W', 'O', '001', '001', 0)", "00000110", "Acme Frames", Date.Now)
+        PointReportsAtTestDatabase()
+        Dim vl_Printers As Integer = -1
+        Harness.OnForm(Of PrtOrders)(Sub(f)
+                                         Assert.Equal(CheckState.Checked, f.m_PrtAutoMateCheckBox.CheckState)
+                                         f.OrdNumListBox.ClearSelected()
+                                         f.OrdNumListBox.SelectedIndex = 0
+                                         Harness.WaitUntil(Function() f.CmdPrint.Enabled)
+                                         f.CmdPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' The printer choice opens on an empty list here; its Print hands on no printer name.
+        Harness.OnForm(Of GetPrtName)(Sub(f)
+                                          vl_Printers = f.ComboInstalledPrinters.Items.Count
+                                          f.m_PrtDialog.PerformClick()
+                                      End Sub)
+        ' Told to print on a named printer, the report stand-in closes itself once shown (too fast to
+        ' be answered); the order is then marked printed (OrderUpdates).
+        Harness.Ignore(Of CustomReports.PrintOrders)()
+        Harness.Ignore(Of OrderUpdates)()
+        ' Slot 9 is raised only once a printer name other than "NOGOOD" came back, just before the report.
+        p_PassValuesL(9, False)
+        Harness.Run(Sub()
+                        v_OpenFormsL(18) = True
+                        Dim xForm As New PrintQue
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        ShowGridRows(xForm.PrintQueueDataGridView)
+                        Harness.WaitUntil(Function() xForm.PrintQueueDataGridView.RowCount = 1, 5)
+                        DoubleClickCell(xForm.PrintQueueDataGridView, "00000110", 2)
+                    End Sub, 60)
+        Assert.Equal(0, vl_Printers)
+        Assert.Equal("", f_ReturnValuesC(12, 1))
+        Assert.True(f_ReturnValuesL(9, 1))
+        Assert.True(CBool(Scalar("SELECT c_printed FROM PrintQueue WHERE c_invno = @p0", "00000110")))
+    End Sub
+
+    <Fact>
     Public Sub TrackOrders_ListsTheOrdersStatus()
         Prepare()
         ' Two orders' status rows, as the order screens record them (GLUpdates "TrackOrderUpd").
