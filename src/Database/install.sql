@@ -56,6 +56,22 @@ VALUES ('02003', '02', '003', 'Australia', '', '2', 1);
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
 VALUES ('02004', '02', '004', 'United Kingdom', '', '2', 1);
 
+-- SelOptions type 12: the merge fields the form letters replace ({c_option} in a letter), kept in Form Letters Setup.
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12001', '12', '001', 'Company Name', 'c_company', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12002', '12', '002', 'Address Line 1', 'c_addr1', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12003', '12', '003', 'Address Line 2', 'c_addr2', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12004', '12', '004', 'Address Line 3', 'c_addr3', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12005', '12', '005', 'Contact', 'c_contact', '2', 1);
+
 -- MnuOptions: the menu access options a user group's option string holds, one Y/N at position c_storeid,
 -- named after the menu items the main menu switches off with them (MainMenu.2.vb SysSetMenu), or after
 -- the screens that read them; User Groups > Menu Options lists them.
