@@ -6,20 +6,20 @@ Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 
-Public Module TestSmtp
+Public NotInheritable Class TestSmtp
 
-    Private server As Process
-    Private mailDir As String
-    Private hooked As Boolean
+    Private Shared server As Process
+    Private Shared mailDir As String
+    Private Shared hooked As Boolean
 
     ''' <summary>The port of the server the last Start() started.</summary>
-    Public Property Port As Integer
+    Public Shared Property Port As Integer
 
     ''' <summary>
     ''' (Re)starts the server on a free port with an empty Maildir, and sets the user's c_stmpsrv and
     ''' c_emailport (in the database TestDatabase.Fresh() made) to it.
     ''' </summary>
-    Public Sub Start(Optional ByVal userId As String = "001")
+    Public Shared Sub Start(Optional ByVal userId As String = "001")
         StopServer()
         If Not hooked Then
             AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) StopServer()
@@ -60,7 +60,7 @@ Public Module TestSmtp
     End Sub
 
     ''' <summary>The raw text of each message received so far, oldest first.</summary>
-    Public Function Messages() As List(Of String)
+    Public Shared Function Messages() As List(Of String)
         Dim vl_List As New List(Of String)
         Dim vl_New = Path.Combine(mailDir, "new")
         If Directory.Exists(vl_New) Then
@@ -71,7 +71,41 @@ Public Module TestSmtp
         Return vl_List
     End Function
 
-    Private Sub StopServer()
+    ''' <summary>
+    ''' A message's text with each base64 part (body, attachments) decoded in place, for asserting on
+    ''' what the recipient reads.
+    ''' </summary>
+    Public Shared Function Decoded(ByVal raw As String) As String
+        Dim vl_Out As New Text.StringBuilder()
+        Dim vl_Lines = raw.Replace(vbCr, "").Split(CChar(vbLf))
+        Dim vl_Base64 As Boolean = False
+        Dim vl_InBody As Boolean = False
+        Dim vl_Block As New Text.StringBuilder()
+        For Each vl_Line In vl_Lines
+            If vl_Line.StartsWith("--") Then
+                vl_Base64 = False : vl_InBody = False
+            ElseIf vl_Line.ToLowerInvariant().StartsWith("content-transfer-encoding: base64") Then
+                vl_Base64 = True
+            ElseIf vl_Line = "" AndAlso vl_Base64 AndAlso Not vl_InBody Then
+                vl_InBody = True
+                vl_Out.AppendLine(vl_Line)
+                Continue For
+            End If
+            If vl_InBody AndAlso vl_Base64 AndAlso vl_Line <> "" Then
+                vl_Block.Append(vl_Line)
+                Continue For
+            End If
+            If vl_Block.Length > 0 Then
+                vl_Out.AppendLine(Text.Encoding.UTF8.GetString(Convert.FromBase64String(vl_Block.ToString())))
+                vl_Block.Clear()
+            End If
+            vl_Out.AppendLine(vl_Line)
+        Next
+        If vl_Block.Length > 0 Then vl_Out.AppendLine(Text.Encoding.UTF8.GetString(Convert.FromBase64String(vl_Block.ToString())))
+        Return vl_Out.ToString()
+    End Function
+
+    Private Shared Sub StopServer()
         If server IsNot Nothing Then
             Try
                 If Not server.HasExited Then
@@ -86,4 +120,4 @@ Public Module TestSmtp
         If mailDir IsNot Nothing AndAlso Directory.Exists(mailDir) Then Directory.Delete(mailDir, True)
     End Sub
 
-End Module
+End Class

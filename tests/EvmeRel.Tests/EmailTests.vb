@@ -1,0 +1,120 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+''' <summary>
+''' E-mail (issue 19): the program's mail goes by SMTP (System.Net.Mail) to the host and port in
+''' the sender's Users row, here a real SMTP server (TestSmtp) that keeps what it receives.
+''' </summary>
+Public Class EmailTests
+
+    ''' <summary>A fresh database, logged on as Administrator, its mail pointed at a new SMTP server.</summary>
+    Private Shared Sub Prepare()
+        TestDatabase.Fresh()
+        TestSmtp.Start()
+        Session.LogOn()
+        v_HasLogOn = True
+        v_UserSelName = "001 Administrator"
+        v_UserDefaults = Trim(Scalar("SELECT c_defaults FROM Users WHERE c_userid = '001'"))
+        For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
+    End Sub
+
+    Friend Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Dim vl_Cmd As New SqlCommand(sql, vl_Con)
+            For i As Integer = 0 To values.Length - 1
+                vl_Cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            vl_Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Friend Shared Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Dim vl_Cmd As New SqlCommand(sql, vl_Con)
+            For i As Integer = 0 To values.Length - 1
+                vl_Cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return vl_Cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>A user's double-click on a grid row's header.</summary>
+    Private Shared Sub DoubleClickRowHeader(ByVal grid As DataGridView, ByVal rowIndex As Integer)
+        grid.CurrentCell = grid.Rows(rowIndex).Cells(0)
+        Dim vl_Args As New DataGridViewCellMouseEventArgs(-1, rowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+        GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {vl_Args})
+    End Sub
+
+    <Fact>
+    Public Sub InternalEmailArrivesWithSubjectAndBody()
+        Prepare()
+        Exec("INSERT INTO Users (c_userid, c_username, c_password, c_fullname, c_selname, c_usergroup, c_active, c_emailadr) VALUES ('002', 'Clerk', 'pw', 'Order Clerk', '002 Clerk', '001 Administrators', 1, @p0)", "clerk@localhost.localdomain")
+
+        Harness.OnForm(Of SendEmail)(Sub(f)
+                                         f.vp_Body.Text = "Please call the Smith account today."
+                                         f.CmdApply.PerformClick()
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        ' Tools > Internal eMail, as MunInternalEmail_Click opens it
+                        v_OpenFormsL(12) = True
+                        Dim frm As New InSideEmail
+                        frm.TopLevel = True
+                        frm.Show()
+                        Dim vl_Row = frm.UsersDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(2).Value.ToString()) = "clerk@localhost.localdomain")
+                        DoubleClickRowHeader(frm.UsersDataGridView, vl_Row.Index)
+                        Assert.Equal("clerk@localhost.localdomain", frm.m_SendTo.Text)
+                        frm.CmdEmail.PerformClick()
+                        frm.Close()
+                    End Sub)
+        Assert.Contains("eMail has been sent...", Harness.Messages)
+        Dim vl_Mail = TestSmtp.Messages()
+        Assert.Single(vl_Mail)
+        Assert.Contains("To: clerk@localhost.localdomain", vl_Mail(0))
+        Assert.Contains("Subject: Internal eMail", vl_Mail(0))
+        Assert.Contains("Please call the Smith account today.", TestSmtp.Decoded(vl_Mail(0)))
+    End Sub
+
+    <Fact>
+    Public Sub MessageWithoutRecipientOrSubjectCannotBeSent()
+        Prepare()
+        ' No recipient at all: the composition refuses itself with the code's message.
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        p_PassValuesC(5, "") : p_PassValuesC(6, "Internal eMail") : p_PassValuesC(7, "")
+                        p_PassValuesC(8, "") : p_PassValuesC(9, "") : p_PassValuesC(10, "")
+                        Using vl_Form = New SendEmail()
+                            vl_Form.ReceiveVars("Internal eMail", "000", False, False)
+                            vl_Form.TopLevel = True
+                            vl_Form.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.StartsWith("NO Send To eMail Address...", Harness.Messages(0))
+        Assert.False(f_ReturnValuesL(5, 1))
+
+        ' A recipient but the subject emptied, or the subject but the recipient emptied: Send is off.
+        Dim vl_NoSubject, vl_NoRecipient As Boolean
+        Harness.OnForm(Of SendEmail)(Sub(f)
+                                         f.vp_Subject.Text = ""
+                                         vl_NoSubject = f.CmdApply.Enabled
+                                         f.vp_Subject.Text = "Internal eMail"
+                                         f.vp_SendTo.Text = ""
+                                         vl_NoRecipient = f.CmdApply.Enabled
+                                         f.CmdCancelEdit.PerformClick()
+                                     End Sub)
+        Harness.Run(Sub()
+                        p_PassValuesC(5, "clerk@localhost.localdomain")
+                        Using vl_Form = New SendEmail()
+                            vl_Form.ReceiveVars("Internal eMail", "000", False, False)
+                            vl_Form.TopLevel = True
+                            vl_Form.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.False(vl_NoSubject)
+        Assert.False(vl_NoRecipient)
+        Assert.Empty(TestSmtp.Messages())
+    End Sub
+
+End Class
