@@ -117,4 +117,59 @@ Public Class EmailTests
         Assert.Empty(TestSmtp.Messages())
     End Sub
 
+    ''' <summary>A user's click on a check box (it toggles and raises Click).</summary>
+    Private Shared Sub ClickCheck(ByVal box As CheckBox)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Focus leaving a field: its Validated handlers run.</summary>
+    Private Shared Sub Validated(ByVal box As Control)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub MassEmailSendsOnePerCustomerAndListsOneWithoutAddress()
+        Prepare()
+        For Each vl_Cust In {({"100001", "Alder Frames", "alder@shop.example"}), ({"100002", "Birch Framing", ""}), ({"100003", "Cedar Gallery", "cedar@shop.example"})}
+            Exec("INSERT INTO Billing (c_custno, c_company, c_email, c_emaillist, c_active) VALUES (@p0, @p1, @p2, 1, 1)", vl_Cust(0), vl_Cust(1), vl_Cust(2))
+        Next
+        Dim vl_Exceptions As New List(Of String)
+        Harness.Ignore(Of GLUpdates)()
+        Harness.OnForm(Of MassEmail)(Sub(f)
+                                         ClickCheck(f.m_UseBccCheckBox)        ' one message per address
+                                         f.CmdLoad.PerformClick()
+                                         Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso f.vp_Subject.Enabled)
+                                         Assert.Equal("3", f.m_TotBillTextBox.Text)
+                                         f.vp_Subject.Text = "Spring sale"
+                                         f.vp_Body.Text = "Twenty percent off all frames."
+                                         Validated(f.vp_Body)
+                                         Harness.Input("na")
+                                         Harness.Answer("Yes")
+                                         Harness.OnForm(Of MassEmailExcp)(Sub(x)
+                                                                              For Each r As DataRowView In x.BillingBindingSource
+                                                                                  vl_Exceptions.Add(Trim(r("c_custno")))
+                                                                              Next
+                                                                              x.Close()
+                                                                          End Sub)
+                                         Harness.Answer("OK")
+                                         f.CmdApply.PerformClick()
+                                     End Sub)
+        Harness.Run(Sub()
+                        Using frm As New MassEmail
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Contains(Harness.Messages, Function(m) m.StartsWith("System indicates that some email addresses did NOT go out"))
+        Assert.Equal({"100002"}, vl_Exceptions.ToArray())
+        Dim vl_Mail = TestSmtp.Messages()
+        Assert.Equal(2, vl_Mail.Count)
+        Assert.Contains(vl_Mail, Function(m) m.Contains("To: alder@shop.example"))
+        Assert.Contains(vl_Mail, Function(m) m.Contains("To: cedar@shop.example"))
+        Assert.All(vl_Mail, Sub(m)
+                                Assert.Contains("Subject: Spring sale", m)
+                                Assert.Contains("Twenty percent off all frames.", TestSmtp.Decoded(m))
+                            End Sub)
+    End Sub
+
 End Class
