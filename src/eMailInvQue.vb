@@ -752,6 +752,8 @@ GetOutOfHere:
     ''' box and leaves Apply disabled.
     ''' </summary>
     Private Sub AnySetup_Validated(sender As Object, e As EventArgs) Handles m_SetupUserIDTextBox.Validated
+        ' Mono validates the hidden setup box when the form closes; only an open setup panel is checked.
+        If m_PanelSetup.Visible = False Then Exit Sub
         If CType(sender, TextBox).Name.StartsWith("m_SetupUserIDTextBox") Then
             If f_IsStringEmpty(m_SetupUserIDTextBox.Text) Then
                 v_Msg = "You must enter a Valid UserID as the Default eMail Sender..."

@@ -20,6 +20,16 @@ Namespace CustomReports
         Private Const SettingDefault As String = "Data Source=127.0.0.1,14330;Initial Catalog=EvmeRel;User ID=evmerel;Password=evmerel;Encrypt=False"
 
         Friend Function ConnectionString() As String
+            ' The value the running program uses (its settings object, which may have been changed
+            ' in memory, e.g. by the tests), else the config file's.
+            For Each asm As Reflection.Assembly In AppDomain.CurrentDomain.GetAssemblies()
+                If asm.GetName().Name <> "EvmeRel" Then Continue For
+                Dim settingsType As Type = asm.GetType("EvmeRel.My.MySettings")
+                If settingsType Is Nothing Then Exit For
+                Dim settings As Object = settingsType.GetProperty("Default").GetValue(Nothing, Nothing)
+                Dim value As Object = settingsType.GetProperty("Item", New Type() {GetType(String)}).GetValue(settings, New Object() {"EvmeRelOrdersConnectionString"})
+                If value IsNot Nothing AndAlso CStr(value) <> "" Then Return CStr(value)
+            Next
             Dim entry As ConnectionStringSettings = ConfigurationManager.ConnectionStrings(SettingName)
             If entry IsNot Nothing AndAlso Not String.IsNullOrEmpty(entry.ConnectionString) Then Return entry.ConnectionString
             Return SettingDefault

@@ -172,4 +172,40 @@ Public Class EmailTests
                             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub InvoiceEmailRunSendsEachQueuedInvoiceWithItsPdf()
+        Prepare()
+        Exec("UPDATE GLsystem SET c_password9 = '001' WHERE c_keyid = '002'")     ' the run's sender (its Setup link)
+        For Each vl_Cust In {({"100001", "Alder Frames", "alder@shop.example", "00001001"}), ({"100003", "Cedar Gallery", "cedar@shop.example", "00001002"})}
+            Exec("INSERT INTO Billing (c_custno, c_company, c_email, c_emailinv, c_emaillist, c_active) VALUES (@p0, @p1, @p2, 1, 1, 1)", vl_Cust(0), vl_Cust(1), vl_Cust(2))
+            Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES (@p0, @p1, @p2, 'P', 'I', 'NNN', @p3)", vl_Cust(3), vl_Cust(0), vl_Cust(1), Date.Today)
+        Next
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of CustomReports.PrintOrders)()
+        Harness.Ignore(Of SendEmail)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of SysTimeOut)()
+        Harness.Input("na")
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        ' Reports > Accounts Receivable > Invoice eMail, as MunRptArInvEmail_Click opens it
+                        v_OpenFormsL(21) = True
+                        Dim frm As New eMailInvQue
+                        frm.TopLevel = True
+                        frm.Show()
+                        frm.CmdeMail.PerformClick()
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Contains("Process has Completed...", Harness.Messages)
+        Dim vl_Mail = TestSmtp.Messages()
+        Assert.Equal(2, vl_Mail.Count)
+        For Each vl_Inv In {({"alder@shop.example", "00001001"}), ({"cedar@shop.example", "00001002"})}
+            Dim vl_One = vl_Mail.Single(Function(m) m.Contains("To: " & vl_Inv(0)))
+            Assert.Contains("Subject: ", vl_One)
+            Assert.Matches("filename=.*Inv_" & vl_Inv(1) & "\.pdf", vl_One)
+            Assert.Contains("Order " & vl_Inv(1), TestSmtp.Decoded(vl_One))
+            Assert.Equal("YNN", Trim(Scalar("SELECT c_usered FROM Invoice WHERE c_invno = @p0", vl_Inv(1))))
+        Next
+    End Sub
+
 End Class
