@@ -36,8 +36,9 @@ Public Class RptInventory
 
         ' Both pickers display only the month name. The To picker is disabled and later hidden, so
         ' the end date passed to the report is always the time the form loaded.
-        m_From_DateTimePicker.Text = Date.Now()
-        m_To_DateTimePicker.Text = Date.Now()
+        ' Set through Value: Mono parses Text with the picker's "MMMM" custom format only.
+        m_From_DateTimePicker.Value = Date.Now()
+        m_To_DateTimePicker.Value = Date.Now()
         m_FilterStock.CheckState = CheckState.Checked
         m_FilterDiscontinued.CheckState = CheckState.Checked
         m_FilterActive.CheckState = CheckState.Checked

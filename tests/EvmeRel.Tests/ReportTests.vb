@@ -1,0 +1,84 @@
+Imports System.Reflection
+
+''' <summary>
+''' Reports, labels, letters, exports and the print / e-mail queues (issue 18). A report works when
+''' its criteria form hands the viewer exactly the rows for its criteria and its parameters; the
+''' viewer stand-in keeps what it was shown (ReportViewer.ReportData, LocalReport.Parameters).
+''' </summary>
+Public Class ReportTests
+
+    Private Shared Sub Prepare()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        v_HasLogOn = True
+        v_UserSelName = "001 Administrator"
+        v_UserDefaults = Trim(EmailTests.Scalar("SELECT c_defaults FROM Users WHERE c_userid = '001'"))
+        For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
+    End Sub
+
+    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        EmailTests.Exec(sql, values)
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Return EmailTests.Scalar(sql, values)
+    End Function
+
+    ''' <summary>What a report form showed: its data source rows and its parameters.</summary>
+    Private Class Shown
+        Public Data As DataSet
+        Public Parameters As New Dictionary(Of String, String)
+    End Class
+
+    ''' <summary>The next window is a report form of type T: waits for its viewer to show the report, keeps it, closes.</summary>
+    Private Shared Function OnReport(Of T As Form)(ByVal viewer As Func(Of T, Microsoft.Reporting.WinForms.ReportViewer)) As Shown
+        Dim vl_Shown As New Shown
+        Harness.OnForm(Of T)(Sub(f)
+                                 Harness.WaitUntil(Function() viewer(f).ReportData IsNot Nothing, 20)
+                                 vl_Shown.Data = viewer(f).ReportData
+                                 For Each p In viewer(f).LocalReport.Parameters
+                                     vl_Shown.Parameters(p.Name) = String.Join(",", p.Values.Cast(Of String)())
+                                 Next
+                                 f.Close()
+                             End Sub)
+        Return vl_Shown
+    End Function
+
+    Private Shared Function Column(ByVal table As DataTable, ByVal name As String) As String()
+        Return table.Rows.Cast(Of DataRow)().Select(Function(r) Trim(r(name).ToString())).OrderBy(Function(x) x).ToArray()
+    End Function
+
+    Private Shared Sub AddItem(ByVal itemNo As String, ByVal vendNo As String, ByVal active As Boolean, ByVal onHand As Decimal)
+        Exec("INSERT INTO Inventory (c_keyid, c_warehouse, c_itemno, c_descrip, c_vendno, c_catalog, c_type, c_active, c_nonstock, c_discontinued, c_website, c_onhand, c_price1) " &
+             "VALUES (@p0, '001', @p1, @p2, @p3, 'FRAMES', 'Stock', @p4, 0, 0, 0, @p5, 10)", "001" & itemNo, itemNo, itemNo & " item", vendNo, active, onHand)
+    End Sub
+
+    <Fact>
+    Public Sub InventoryPriceListShowsTheActiveItemsOfTheVendor()
+        Prepare()
+        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('04001', '04', '001', 'Stock', '2', 1)")
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00002", True, 5)
+        AddItem("MAT-100", "V00001", False, 5)
+        AddItem("MAT-200", "V00001", True, 0)
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            f.m_VendNo.Text = "V00001"
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Dim vl_Shown = OnReport(Of PrintInventory)(Function(f) f.ReportViewer1)
+        ' Reports > Inventory > Price List, as its menu handler opens it
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("P")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"FRAME-100", "MAT-200"}, Column(vl_Shown.Data.Tables("InventoryDataSet_Inventory"), "c_itemno"))
+        Assert.Equal("Inventory Price List Report", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("By Catalog", vl_Shown.Parameters("SubTitle"))
+        Assert.Equal("OFF", vl_Shown.Parameters("OrderNum"))
+    End Sub
+
+End Class
