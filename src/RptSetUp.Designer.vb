@@ -31,6 +31,7 @@ Partial Class RptSetUp
         Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.SelOptionsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SystemDataSet = New EvmeRel.SystemDataSet()
+        Me.CmdAddNewRec = New System.Windows.Forms.Button()
         Me.CmdSaveAll = New System.Windows.Forms.Button()
         Me.CmdCancelEdit = New System.Windows.Forms.Button()
         Me.SelOptionsTableAdapter = New EvmeRel.SystemDataSetTableAdapters.SelOptionsTableAdapter()
@@ -52,6 +53,7 @@ Partial Class RptSetUp
         '
         'SelOptionsDataGridView
         '
+        Me.SelOptionsDataGridView.AllowUserToAddRows = False
         Me.SelOptionsDataGridView.AutoGenerateColumns = False
         Me.SelOptionsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.SelOptionsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewCheckBoxColumn1})
@@ -99,6 +101,15 @@ Partial Class RptSetUp
         '
         Me.SystemDataSet.DataSetName = "SystemDataSet"
         Me.SystemDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'CmdAddNewRec
+        '
+        Me.CmdAddNewRec.Location = New System.Drawing.Point(335, 350)
+        Me.CmdAddNewRec.Name = "CmdAddNewRec"
+        Me.CmdAddNewRec.Size = New System.Drawing.Size(75, 23)
+        Me.CmdAddNewRec.TabIndex = 4
+        Me.CmdAddNewRec.Text = "Add"
+        Me.CmdAddNewRec.UseVisualStyleBackColor = True
         '
         'CmdSaveAll
         '
@@ -149,6 +160,7 @@ Partial Class RptSetUp
         Me.ClientSize = New System.Drawing.Size(584, 385)
         Me.Controls.Add(Me.CmdCancelEdit)
         Me.Controls.Add(Me.CmdSaveAll)
+        Me.Controls.Add(Me.CmdAddNewRec)
         Me.Controls.Add(Me.SelOptionsDataGridView)
         Me.Controls.Add(Me.FormHeader)
         Me.Name = "RptSetUp"
@@ -169,6 +181,7 @@ Partial Class RptSetUp
     Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents SelOptionsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SystemDataSet As EvmeRel.SystemDataSet
+    Friend WithEvents CmdAddNewRec As System.Windows.Forms.Button
     Friend WithEvents CmdSaveAll As System.Windows.Forms.Button
     Friend WithEvents CmdCancelEdit As System.Windows.Forms.Button
     Friend WithEvents SelOptionsTableAdapter As EvmeRel.SystemDataSetTableAdapters.SelOptionsTableAdapter

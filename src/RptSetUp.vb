@@ -9,7 +9,7 @@ Public Class RptSetUp
         AddHandler Me.SystemDataSet.SelOptions.TableNewRow, AddressOf SelOptions_TableNewRow
     End Sub
     ''' <summary>
-    ''' A new row (the grid's new line) takes the next free code and the key, type and level the
+    ''' A new row (Add) takes the next free code and the key, type and level the
     ''' letters look for.
     ''' </summary>
     Private Sub SelOptions_TableNewRow(sender As Object, e As DataTableNewRowEventArgs)
@@ -25,6 +25,14 @@ Public Class RptSetUp
         e.Row.Item("c_typeid") = "12"
         e.Row.Item("c_level") = "2"
         e.Row.Item("c_active") = True
+    End Sub
+    ''' <summary>
+    ''' Adds the new row to the table at once and makes it the grid's current row for editing.
+    ''' </summary>
+    Private Sub CmdAddNewRec_Click(sender As Object, e As EventArgs) Handles CmdAddNewRec.Click
+        Dim row As DataRow = Me.SystemDataSet.SelOptions.NewRow()
+        Me.SystemDataSet.SelOptions.Rows.Add(row)
+        Me.SelOptionsBindingSource.Position = Me.SelOptionsBindingSource.Find("c_keyid", row.Item("c_keyid"))
     End Sub
     Private Sub CmdSaveAll_Click(sender As Object, e As EventArgs) Handles CmdSaveAll.Click
         v_Msg = v_SaveMessage

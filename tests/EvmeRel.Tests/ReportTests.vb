@@ -81,4 +81,59 @@ Public Class ReportTests
         Assert.Equal("OFF", vl_Shown.Parameters("OrderNum"))
     End Sub
 
+    <Fact>
+    Public Sub InvoicePrintQueuePrintsTheUnprintedInvoicesAndMarksThem()
+        Prepare()
+        Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00002001', '100001', 'Alder Frames', 'P', 'I', 'NNN', @p0)", Date.Today)
+        Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00002002', '100003', 'Cedar Gallery', 'P', 'I', 'NYN', @p0)", Date.Today)
+        Dim vl_Queued As New List(Of String)
+        Harness.Ignore(Of CustomReports.PrintOrders)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.OnForm(Of PrtInvQue)(Sub(f)
+                                         For Each r As DataRowView In f.InvoiceBindingSource
+                                             vl_Queued.Add(Trim(r("c_invno")))
+                                         Next
+                                         Harness.Answer("OK")
+                                         f.CmdPrint.PerformClick()
+                                         Assert.Equal(0, f.InvoiceBindingSource.Count)
+                                         ' and with nothing left to print, the code's message
+                                         Harness.Answer("OK")
+                                         f.CmdPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Invoice Print Queue, as MunRptArInvPrtQue_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New PrtInvQue
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00002001"}, vl_Queued.ToArray())
+        Assert.Equal({"Process has Completed...", "No Invoices found that have not already been Printed..."}, Harness.Messages.ToArray())
+        Assert.Equal("NYN", Trim(Scalar("SELECT c_usered FROM Invoice WHERE c_invno = '00002001'")))
+    End Sub
+
+    <Fact>
+    Public Sub FormLettersSetupSavesANewMergeField()
+        Prepare()
+        Harness.OnForm(Of RptSetUp)(Sub(f)
+                                        Assert.Equal(5, f.SelOptionsBindingSource.Count)
+                                        f.CmdAddNewRec.PerformClick()
+                                        Dim vl_New = CType(f.SelOptionsBindingSource.Current, DataRowView)
+                                        vl_New("c_selname") = "Phone"
+                                        vl_New("c_option") = "c_locphone"
+                                        Harness.Answer("Yes")
+                                        f.CmdSaveAll.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        ' System > Form Letters Setup, as MunSysFormLettersSetup_Click opens it
+        Harness.Run(Sub()
+                        Using xForm As New RptSetUp
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("c_locphone", Trim(Scalar("SELECT c_option FROM SelOptions WHERE c_keyid = '12006' AND c_typeid = '12' AND c_level = '2' AND c_active = 1")))
+    End Sub
+
 End Class
