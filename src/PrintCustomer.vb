@@ -463,6 +463,7 @@ Public Class PrintCustomer
                         ' tokens take three passes: two replacements and one miss.
                         For i As Int16 = 0 To 50
                             RichTextBox1.Find(vp_FindValue, RichTextBoxFinds.MatchCase)
+                            If InStr(RichTextBox1.Text, vp_FindValue) > 0 Then RichTextBox1.Select(InStr(RichTextBox1.Text, vp_FindValue) - 1, Len(vp_FindValue)) ' Mono's Find does not select what it finds
                             If Trim(RichTextBox1.SelectedText) = vp_FindValue Then
                                 RichTextBox1.SelectedText = vp_ReplaceValue
                             Else

@@ -572,6 +572,7 @@ Public Class PrtFormLetter
                 Dim vl_count As Int16 = 0
                 Do
                     RichTextBox1.Find(vl_CheckBullet, RichTextBoxFinds.MatchCase)
+                    If InStr(RichTextBox1.Text, vl_CheckBullet) > 0 Then RichTextBox1.Select(InStr(RichTextBox1.Text, vl_CheckBullet) - 1, Len(vl_CheckBullet)) ' Mono's Find does not select what it finds
                     If Trim(RichTextBox1.SelectedText) = vl_CheckBullet Then
                         RichTextBox1.SelectedText = vl_FirstName
                         vl_count = vl_count + 1
@@ -760,6 +761,7 @@ Public Class PrtFormLetter
                 Dim vl_count As Int16 = 0
                 Do
                     RichTextBox1.Find(vl_CheckBullet, RichTextBoxFinds.MatchCase)
+                    If InStr(RichTextBox1.Text, vl_CheckBullet) > 0 Then RichTextBox1.Select(InStr(RichTextBox1.Text, vl_CheckBullet) - 1, Len(vl_CheckBullet)) ' Mono's Find does not select what it finds
                     If Trim(RichTextBox1.SelectedText) = vl_CheckBullet Then
                         RichTextBox1.SelectedText = vl_FirstName
                         vl_count = vl_count + 1
