@@ -136,4 +136,38 @@ Public Class ReportTests
         Assert.Equal("c_locphone", Trim(Scalar("SELECT c_option FROM SelOptions WHERE c_keyid = '12006' AND c_typeid = '12' AND c_level = '2' AND c_active = 1")))
     End Sub
 
+    ''' <summary>A customer's billing row with the period sales columns the screens add up.</summary>
+    Private Shared Sub AddCustomer(ByVal custNo As String, ByVal company As String, ByVal state As String, ByVal active As Boolean)
+        Dim vl_Periods = String.Join(", ", {"curt", "last", "prev"}.SelectMany(Function(p) Enumerable.Range(1, 12).Select(Function(n) "c_" & p & n.ToString("00"))))
+        Dim vl_Zeros = String.Join(", ", Enumerable.Repeat("0", 36))
+        Exec("INSERT INTO Billing (c_custno, c_company, c_addr1, c_state, c_active, c_emaillist, " & vl_Periods & ") VALUES (@p0, @p1, '1 Main St', @p2, @p3, 0, " & vl_Zeros & ")", custNo, company, state, active)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerExportCopiesTheFilteredRowsWithHeaders()
+        Prepare()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", True)
+        AddCustomer("100003", "Cedar Gallery", "NY", False)
+        Dim vl_Copied As String = Nothing
+        Harness.OnForm(Of ExportCust)(Sub(f)
+                                          Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso f.BillingBindingSource.Count > 0)
+                                          f.m_FilterState.Text = "NY"
+                                          f.BillingDataGridView.SelectAll()
+                                          vl_Copied = f.BillingDataGridView.GetClipboardContent().GetText()
+                                          f.Close()
+                                      End Sub)
+        ' Utility > Export Customers, as MunUtilityExportCustomers_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New ExportCust
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim vl_Lines = vl_Copied.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(2, vl_Lines.Length)
+        Assert.StartsWith("AcctNo" & vbTab & "Customer Name" & vbTab & "Address", vl_Lines(0).TrimStart(vbTab(0)))
+        Assert.StartsWith("100001" & vbTab & "Alder Frames" & vbTab & "1 Main St", vl_Lines(1).TrimStart(vbTab(0)))
+    End Sub
+
 End Class
