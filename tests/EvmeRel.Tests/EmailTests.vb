@@ -14,7 +14,6 @@ Public Class EmailTests
         Session.LogOn()
         v_HasLogOn = True
         v_UserSelName = "001 Administrator"
-        v_UserDefaults = Trim(Scalar("SELECT c_defaults FROM Users WHERE c_userid = '001'"))
         For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
     End Sub
 

@@ -12,7 +12,6 @@ Public Class ReportTests
         Session.LogOn()
         v_HasLogOn = True
         v_UserSelName = "001 Administrator"
-        v_UserDefaults = Trim(EmailTests.Scalar("SELECT c_defaults FROM Users WHERE c_userid = '001'"))
         For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
     End Sub
 
@@ -140,7 +139,8 @@ Public Class ReportTests
     Private Shared Sub AddCustomer(ByVal custNo As String, ByVal company As String, ByVal state As String, ByVal active As Boolean)
         Dim vl_Periods = String.Join(", ", {"curt", "last", "prev"}.SelectMany(Function(p) Enumerable.Range(1, 12).Select(Function(n) "c_" & p & n.ToString("00"))))
         Dim vl_Zeros = String.Join(", ", Enumerable.Repeat("0", 36))
-        Exec("INSERT INTO Billing (c_custno, c_company, c_addr1, c_state, c_active, c_emaillist, " & vl_Periods & ") VALUES (@p0, @p1, '1 Main St', @p2, @p3, 0, " & vl_Zeros & ")", custNo, company, state, active)
+        Exec("INSERT INTO Billing (c_custno, c_company, c_addr1, c_addr2, c_addr3, c_addr4, c_city, c_state, c_zip, c_active, c_emaillist, " & vl_Periods & ") " &
+             "VALUES (@p0, @p1, '1 Main St', '', '', '', 'Albany', @p2, '12201', @p3, 0, " & vl_Zeros & ")", custNo, company, state, active)
     End Sub
 
     <Fact>
@@ -168,6 +168,42 @@ Public Class ReportTests
         Assert.Equal(2, vl_Lines.Length)
         Assert.StartsWith("AcctNo" & vbTab & "Customer Name" & vbTab & "Address", vl_Lines(0).TrimStart(vbTab(0)))
         Assert.StartsWith("100001" & vbTab & "Alder Frames" & vbTab & "1 Main St", vl_Lines(1).TrimStart(vbTab(0)))
+    End Sub
+
+    ''' <summary>Focus leaving a field: its Validated handlers run.</summary>
+    Private Shared Sub LeaveField(ByVal box As Control)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub MailingLabelsListTheChosenCustomers()
+        Prepare()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", True)
+        AddCustomer("100003", "Cedar Gallery", "NY", True)
+        Dim vl_Total As String = Nothing
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustAddrLabels)(Sub(f)
+                                                 For Each vl_No In {"100001", "100003"}
+                                                     f.m_GetNextPanelOrdNo.Text = vl_No
+                                                     LeaveField(f.m_GetNextPanelOrdNo)
+                                                     f.m_GetNextSearch.PerformClick()
+                                                 Next
+                                                 vl_Total = f.m_RunningTotText.Text
+                                                 vl_Shown = OnReport(Of PrintAddrLabels)(Function(r) r.ReportViewer1)
+                                                 f.CmdBuild.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        ' Reports > Customers > Address Labels, as its menu handler opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustAddrLabels
+                            m_Rpt.ReceiveVars("C")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("Total Labels: 2", vl_Total)
+        Assert.Equal({"100001", "100003"}, Column(vl_Shown.Data.Tables("CustomerDataSet_Billing"), "c_custno"))
     End Sub
 
 End Class
