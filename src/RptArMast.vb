@@ -25,9 +25,10 @@ Public Class RptArMast
         WarehouseTableAdapter.FillBySysID(SystemDataSet.Warehouse, "001")
         ' Default windows: the post-date range covers the last 65 days and the payment cut-off is
         ' 31 days back; Invoice Ledger later moves From to today.
-        m_From_DateTimePicker.Text = DateTime.Now.AddDays(-65)
-        m_To_DateTimePicker.Text = DateTime.Now
-        m_Payment_DateTimePicker.Text = DateTime.Now.AddDays(-31)
+        ' Set through Value: Mono parses a picker's Text with its display format only.
+        m_From_DateTimePicker.Value = DateTime.Now.AddDays(-65)
+        m_To_DateTimePicker.Value = DateTime.Now
+        m_Payment_DateTimePicker.Value = DateTime.Now.AddDays(-31)
         m_FilterCrdCard.CheckState = CheckState.Unchecked
         m_FilterOnlyCrdCard.CheckState = CheckState.Unchecked
         m_FilterOnlyCrdCard.Enabled = False
@@ -73,7 +74,7 @@ Public Class RptArMast
         If f_IsThisCharPresent("I", vp_ReportType) Then
             FormHeader.Text = "Invoice Ledger"
 
-            m_From_DateTimePicker.Text = DateTime.Now
+            m_From_DateTimePicker.Value = DateTime.Now
             m_FilterCrdCard.Enabled = False
             m_FilterNoMatch.Enabled = False
             m_FilterOpenCredits.Enabled = False

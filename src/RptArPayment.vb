@@ -20,8 +20,9 @@ Public Class RptArPayment
 
         Me.WarehouseTableAdapter.FillBySysID(Me.SystemDataSet.Warehouse, "001")
 
-        m_From_DateTimePicker.Text = Date.Now
-        m_To_DateTimePicker.Text = Date.Now
+        ' Set through Value: Mono parses a picker's Text with its display format only.
+        m_From_DateTimePicker.Value = Date.Now
+        m_To_DateTimePicker.Value = Date.Now
 
         m_IncludeReturns.CheckState = CheckState.Unchecked
         m_FilterNoMatch.CheckState = CheckState.Unchecked

@@ -45,8 +45,9 @@ Public Class RptCustomer
         WarehouseTableAdapter.FillBySysID(SystemDataSet.Warehouse, "001")
 
         'Establish date range as today
-        m_From_DateTimePicker.Text = Date.Now
-        m_To_DateTimePicker.Text = Date.Now
+        ' Set through Value: Mono parses a picker's Text with its display format only.
+        m_From_DateTimePicker.Value = Date.Now
+        m_To_DateTimePicker.Value = Date.Now
 
         'Set a few things before we call SetOptions
         m_DateHeader.Text = "Date account was created..."

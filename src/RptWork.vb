@@ -40,9 +40,10 @@ Public Class RptWork
 
     ' Default range runs from 365 days before now up to now. The U and Y reports keep it. The SITC
     ' branch replaces the start.
-    m_From_DateTimePicker.Text = Date.Now.AddDays(-365)
+    ' Set through Value: Mono parses a picker's Text with its display format only.
+    m_From_DateTimePicker.Value = Date.Now.AddDays(-365)
 
-    m_To_DateTimePicker.Text = Date.Now
+    m_To_DateTimePicker.Value = Date.Now
 
     m_FilterBack.CheckState = CheckState.Checked
     m_FilterQuote.CheckState = CheckState.Checked
