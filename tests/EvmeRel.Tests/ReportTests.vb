@@ -78,6 +78,23 @@ Public Class ReportTests
         Assert.Equal("Inventory Price List Report", vl_Shown.Parameters("MainTitle"))
         Assert.Equal("By Catalog", vl_Shown.Parameters("SubTitle"))
         Assert.Equal("OFF", vl_Shown.Parameters("OrderNum"))
+
+        ' A vendor with no items: the report form says so and closes.
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            f.m_VendNo.Text = "V00009"
+                                            Harness.Ignore(Of PrintInventory)()
+                                            Harness.Answer("OK")
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("P")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"No Inventory Items found to report for Criteria given..."}, Harness.Messages.ToArray())
     End Sub
 
     <Fact>
