@@ -223,4 +223,63 @@ Public Class ReportTests
         Assert.Equal({"100001", "100003"}, Column(vl_Shown.Data.Tables("CustomerDataSet_Billing"), "c_custno"))
     End Sub
 
+    ''' <summary>Empty columns get the value an entry screen leaves in them ("", 0, False, today).</summary>
+    Private Shared Sub Defaults(ByVal row As DataRow)
+        For Each c As DataColumn In row.Table.Columns
+            If Not IsDBNull(row(c)) Then Continue For
+            If c.DataType Is GetType(String) Then
+                row(c) = ""
+            ElseIf c.DataType Is GetType(Boolean) Then
+                row(c) = False
+            ElseIf c.DataType Is GetType(Date) Then
+                row(c) = Date.Today
+            Else
+                row(c) = Convert.ChangeType(0, c.DataType)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>A customer who gets printed statements, with one open (posted) invoice of amount, shipped daysOld days ago.</summary>
+    Private Shared Sub AddOpenInvoice(ByVal custNo As String, ByVal company As String, ByVal invNo As String, ByVal amount As Decimal, ByVal daysOld As Integer)
+        Dim cds As New CustomerDataSet
+        Dim b = cds.Billing.NewRow()
+        b("c_custno") = custNo : b("c_company") = company : b("c_addr1") = "1 Main St"
+        b("c_active") = True : b("c_prtstate") = True : b("c_balance") = amount
+        Defaults(b)
+        cds.Billing.Rows.Add(b)
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Update(cds.Billing)
+        Dim ods As New OrdersDataSet
+        Dim i = ods.Invoice.NewRow()
+        i("c_invno") = invNo : i("c_custno") = custNo : i("c_company") = company : i("c_statcode") = "P" : i("c_typeorder") = "I"
+        i("c_warehouse") = "001" : i("c_usered") = "NNN" : i("c_dteship") = Date.Today.AddDays(-daysOld)
+        i("c_totsale") = amount : i("c_ibal") = amount : i("c_discbal") = amount
+        Defaults(i)
+        ods.Invoice.Rows.Add(i)
+        Call New OrdersDataSetTableAdapters.InvoiceTableAdapter().Update(ods.Invoice)
+    End Sub
+
+    <Fact>
+    Public Sub AgingShowsAnOpenInvoiceInItsAgeBucket()
+        Prepare()
+        AddOpenInvoice("100001", "Alder Frames", "00003001", 200D, 75)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArMast)(Sub(f)
+                                         vl_Shown = OnReport(Of PrintAging)(Function(r) r.ReportViewer1)
+                                         f.CmdBuild.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Aging, as MunRptArAging_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArMast
+                            Frm.ReceiveVars("A")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Rows = vl_Shown.Data.Tables("OrdersDataSet_Invoice").Rows.Cast(Of DataRow)().Where(Function(r) Trim(r("c_invno").ToString()) = "00003001").ToList()
+        Assert.Single(vl_Rows)
+        ' 75 days old: the 61-90 bucket
+        Assert.Equal({"0.00", "0.00", "200.00", "0.00"}, {"c_ups1", "c_ups2", "c_ups3", "c_ups4"}.Select(Function(c) Trim(vl_Rows(0)(c).ToString())).ToArray())
+    End Sub
+
 End Class
