@@ -282,4 +282,37 @@ Public Class ReportTests
         Assert.Equal({"0.00", "0.00", "200.00", "0.00"}, {"c_ups1", "c_ups2", "c_ups3", "c_ups4"}.Select(Function(c) Trim(vl_Rows(0)(c).ToString())).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub StatementEmailQueueSendsEachQueuedCustomerHisStatement()
+        Prepare()
+        TestSmtp.Start()
+        Exec("UPDATE GLsystem SET c_password9 = '001' WHERE c_keyid = '002'")     ' the queue's sender
+        AddOpenInvoice("100001", "Alder Frames", "00004001", 120D, 10)
+        AddOpenInvoice("100002", "Birch Framing", "00004002", 80D, 10)
+        Exec("UPDATE Billing SET c_emailstm = 1, c_email = 'alder@shop.example' WHERE c_custno = '100001'")
+        Dim vl_Queued As New List(Of String)
+        Harness.Ignore(Of PrintAging)()
+        Harness.Ignore(Of SendEmail)()
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        ' Reports > Accounts Receivable > Global Statement eMail, as MunRptArStmEmail_Click opens it
+                        v_OpenFormsL(21) = True
+                        Dim frm As New StateMentQue
+                        frm.TopLevel = True
+                        frm.Show()
+                        For Each r As DataRowView In frm.BillingBindingSource
+                            vl_Queued.Add(Trim(r("c_custno")))
+                        Next
+                        frm.CmdeMail.PerformClick()
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Equal({"100001"}, vl_Queued.ToArray())
+        Assert.False(v_OpenFormsL(21))
+        Assert.Equal({"Process has Completed... Statements eMailed: 1   Not Sent: 0"}, Harness.Messages.ToArray())
+        Dim vl_Mail = TestSmtp.Messages()
+        Assert.Single(vl_Mail)
+        Assert.Contains("To: alder@shop.example", vl_Mail(0))
+        Assert.Matches("filename=.*Statement_100001\.pdf", vl_Mail(0))
+    End Sub
+
 End Class
