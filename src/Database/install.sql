@@ -4,7 +4,8 @@
 
 -- A new, never-run trial installation: UserLicense 000 holds no trial date and no key
 -- (the first trial run writes them); one seat row 001 not yet assigned to a workstation.
--- Logon: Administrator / admin.
+-- Logon: Administrator / admin. Its mail goes by SMTP to the local server scripts/start.sh starts
+-- (localhost:2525, no SSL/TLS: c_defaults positions 48 and 50 "N").
 
 INSERT INTO [dbo].[UserLicense] ([c_keyid], [c_custno], [c_shipno], [c_dteadded], [c_licenseno], [c_workstation], [c_pmak], [c_pmakdate], [c_licensecnt], [c_username], [c_defaults], [c_sysid01], [c_sysid02], [c_sysid03], [c_sysid04], [c_sysid05])
 VALUES ('000', '000000', '000000', NULL, '', NULL, 'na', 'na', '1', '', 'YYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYY', '3', '', '0000', '', '0');
@@ -16,7 +17,7 @@ INSERT INTO [dbo].[UserGroups] ([c_usergroupid], [c_active], [c_options])
 VALUES ('001', 1, 'YYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYY');
 
 INSERT INTO [dbo].[Users] ([c_userid], [c_username], [c_password], [c_fullname], [c_selname], [c_usergroup], [c_active], [c_allowchg], [c_logon], [c_logoff], [c_warehouse], [c_defaults], [c_emailadr], [c_emailid], [c_emailpw], [c_emailport], [c_stmpsrv], [c_emailsign])
-VALUES ('001', 'Administrator', 'admin', 'Administrator', '001 Administrator', '001 Administrators', 1, 1, 'N', NULL, 'YYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYNN', 'YYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYY', NULL, NULL, NULL, NULL, NULL, NULL);
+VALUES ('001', 'Administrator', 'admin', 'Administrator', '001 Administrator', '001 Administrators', 1, 1, 'N', NULL, 'YYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYNN', 'YYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYYNYN', 'administrator@localhost.localdomain', 'administrator', 'admin', '2525', 'localhost', NULL);
 
 INSERT INTO [dbo].[Warehouse] ([c_sysid], [c_company], [c_addr1], [c_addr2], [c_addr3], [c_addr4], [c_locphone], [c_tolphone], [c_locfaxphone], [c_tolfaxphone], [c_wocounter], [c_pocounter], [c_chcounter], [c_ctcounter], [c_shcounter], [c_vdcounter], [c_vdcountera], [c_wocountera], [c_pocountera], [c_chcountera], [c_ctcountera], [c_shcountera], [c_chopmax], [c_curtprd], [c_sttax], [c_cttax], [c_cytax], [c_timeout], [c_upsno], [c_clbdef], [c_holdsys], [c_dteadded], [c_dteupdated], [c_lstcldate], [c_lstclyear], [c_prtshiplab], [c_prtchoplab], [c_defroute], [c_sortloc], [c_addcust], [c_addvend], [c_hotnotes], [c_hidecard], [c_isthist1], [c_bestdisc], [c_locfor5], [c_wostyle], [c_ivstyle], [c_rtstyle], [c_wocopy], [c_ivcopy], [c_rtcopy], [c_prttimer], [c_arcode], [c_country], [c_woextra], [c_kitextra], [c_wocopykit], [c_ivcopykit], [c_msg01], [c_msg02], [c_msg03], [c_msg04], [c_msg05], [c_msg06], [c_selname], [c_manager], [c_manemail], [c_installid], [c_chplabsize], [c_shplabsize], [c_headwo], [c_headso], [c_headiv], [c_headcf], [c_spare1], [c_spare2], [c_spare3], [c_spare4], [c_spare5], [c_spare6], [c_spare7], [c_spare8], [c_active])
 VALUES ('001', 'Main Warehouse', '', NULL, NULL, NULL, NULL, NULL, NULL, NULL, 0, 0, 0, 0, 0, 0, 'X', 'X', 'X', 'X', 'X', 'X', 0, '01', 0, 0, 0, 80, '', '', 0, NULL, NULL, '2025-12-31 00:00:00', '2025-12-31 00:00:00', 0, 0, 0, 0, 0, 0, 0, 1, 0, 0, 0, '', '', '', 1, 1, 1, 0, 'ON', 'United States', 0, 0, 1, 1, '', '', '', NULL, NULL, NULL, '001 Main Warehouse', '', '', '4', '1x2', '4x2', 'Work Order', 'Sales Order', 'Invoice', 'Confirmation', '', '', '', '', '0', '0', 0, 0, 1);
@@ -55,6 +56,22 @@ VALUES ('02003', '02', '003', 'Australia', '', '2', 1);
 
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
 VALUES ('02004', '02', '004', 'United Kingdom', '', '2', 1);
+
+-- SelOptions type 12: the merge fields the form letters replace ({c_option} in a letter), kept in Form Letters Setup.
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12001', '12', '001', 'Company Name', 'c_company', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12002', '12', '002', 'Address Line 1', 'c_addr1', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12003', '12', '003', 'Address Line 2', 'c_addr2', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12004', '12', '004', 'Address Line 3', 'c_addr3', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('12005', '12', '005', 'Contact', 'c_contact', '2', 1);
 
 -- MnuOptions: the menu access options a user group's option string holds, one Y/N at position c_storeid,
 -- named after the menu items the main menu switches off with them (MainMenu.2.vb SysSetMenu), or after

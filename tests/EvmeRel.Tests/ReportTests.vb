@@ -1,0 +1,318 @@
+Imports System.Reflection
+
+''' <summary>
+''' Reports, labels, letters, exports and the print / e-mail queues (issue 18). A report works when
+''' its criteria form hands the viewer exactly the rows for its criteria and its parameters; the
+''' viewer stand-in keeps what it was shown (ReportViewer.ReportData, LocalReport.Parameters).
+''' </summary>
+Public Class ReportTests
+
+    Private Shared Sub Prepare()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        v_HasLogOn = True
+        v_UserSelName = "001 Administrator"
+        For i As Integer = 1 To 4 : v_cThreadRunning(i) = False : Next
+    End Sub
+
+    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        EmailTests.Exec(sql, values)
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        Return EmailTests.Scalar(sql, values)
+    End Function
+
+    ''' <summary>What a report form showed: its data source rows and its parameters.</summary>
+    Private Class Shown
+        Public Data As DataSet
+        Public Parameters As New Dictionary(Of String, String)
+    End Class
+
+    ''' <summary>The next window is a report form of type T: waits for its viewer to show the report, keeps it, closes.</summary>
+    Private Shared Function OnReport(Of T As Form)(ByVal viewer As Func(Of T, Microsoft.Reporting.WinForms.ReportViewer)) As Shown
+        Dim vl_Shown As New Shown
+        Harness.OnForm(Of T)(Sub(f)
+                                 Harness.WaitUntil(Function() viewer(f).ReportData IsNot Nothing, 20)
+                                 vl_Shown.Data = viewer(f).ReportData
+                                 For Each p In viewer(f).LocalReport.Parameters
+                                     vl_Shown.Parameters(p.Name) = String.Join(",", p.Values.Cast(Of String)())
+                                 Next
+                                 f.Close()
+                             End Sub)
+        Return vl_Shown
+    End Function
+
+    Private Shared Function Column(ByVal table As DataTable, ByVal name As String) As String()
+        Return table.Rows.Cast(Of DataRow)().Select(Function(r) Trim(r(name).ToString())).OrderBy(Function(x) x).ToArray()
+    End Function
+
+    Private Shared Sub AddItem(ByVal itemNo As String, ByVal vendNo As String, ByVal active As Boolean, ByVal onHand As Decimal)
+        Exec("INSERT INTO Inventory (c_keyid, c_warehouse, c_itemno, c_descrip, c_vendno, c_catalog, c_type, c_active, c_nonstock, c_discontinued, c_website, c_onhand, c_price1) " &
+             "VALUES (@p0, '001', @p1, @p2, @p3, 'FRAMES', 'Stock', @p4, 0, 0, 0, @p5, 10)", "001" & itemNo, itemNo, itemNo & " item", vendNo, active, onHand)
+    End Sub
+
+    <Fact>
+    Public Sub InventoryPriceListShowsTheActiveItemsOfTheVendor()
+        Prepare()
+        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('04001', '04', '001', 'Stock', '2', 1)")
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00002", True, 5)
+        AddItem("MAT-100", "V00001", False, 5)
+        AddItem("MAT-200", "V00001", True, 0)
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            f.m_VendNo.Text = "V00001"
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Dim vl_Shown = OnReport(Of PrintInventory)(Function(f) f.ReportViewer1)
+        ' Reports > Inventory > Price List, as its menu handler opens it
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("P")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"FRAME-100", "MAT-200"}, Column(vl_Shown.Data.Tables("InventoryDataSet_Inventory"), "c_itemno"))
+        Assert.Equal("Inventory Price List Report", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("By Catalog", vl_Shown.Parameters("SubTitle"))
+        Assert.Equal("OFF", vl_Shown.Parameters("OrderNum"))
+
+        ' A vendor with no items: the report form says so and closes.
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            f.m_VendNo.Text = "V00009"
+                                            Harness.Ignore(Of PrintInventory)()
+                                            Harness.Answer("OK")
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("P")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"No Inventory Items found to report for Criteria given..."}, Harness.Messages.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub InvoicePrintQueuePrintsTheUnprintedInvoicesAndMarksThem()
+        Prepare()
+        Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00002001', '100001', 'Alder Frames', 'P', 'I', 'NNN', @p0)", Date.Today)
+        Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00002002', '100003', 'Cedar Gallery', 'P', 'I', 'NYN', @p0)", Date.Today)
+        Dim vl_Queued As New List(Of String)
+        Harness.Ignore(Of CustomReports.PrintOrders)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.OnForm(Of PrtInvQue)(Sub(f)
+                                         For Each r As DataRowView In f.InvoiceBindingSource
+                                             vl_Queued.Add(Trim(r("c_invno")))
+                                         Next
+                                         Harness.Answer("OK")
+                                         f.CmdPrint.PerformClick()
+                                         Assert.Equal(0, f.InvoiceBindingSource.Count)
+                                         ' and with nothing left to print, the code's message
+                                         Harness.Answer("OK")
+                                         f.CmdPrint.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Invoice Print Queue, as MunRptArInvPrtQue_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New PrtInvQue
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00002001"}, vl_Queued.ToArray())
+        Assert.Equal({"Process has Completed...", "No Invoices found that have not already been Printed..."}, Harness.Messages.ToArray())
+        Assert.Equal("NYN", Trim(Scalar("SELECT c_usered FROM Invoice WHERE c_invno = '00002001'")))
+    End Sub
+
+    <Fact>
+    Public Sub FormLettersSetupSavesANewMergeField()
+        Prepare()
+        Harness.OnForm(Of RptSetUp)(Sub(f)
+                                        Assert.Equal(5, f.SelOptionsBindingSource.Count)
+                                        f.CmdAddNewRec.PerformClick()
+                                        Dim vl_New = CType(f.SelOptionsBindingSource.Current, DataRowView)
+                                        vl_New("c_selname") = "Phone"
+                                        vl_New("c_option") = "c_locphone"
+                                        Harness.Answer("Yes")
+                                        f.CmdSaveAll.PerformClick()
+                                        f.Close()
+                                    End Sub)
+        ' System > Form Letters Setup, as MunSysFormLettersSetup_Click opens it
+        Harness.Run(Sub()
+                        Using xForm As New RptSetUp
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("c_locphone", Trim(Scalar("SELECT c_option FROM SelOptions WHERE c_keyid = '12006' AND c_typeid = '12' AND c_level = '2' AND c_active = 1")))
+    End Sub
+
+    ''' <summary>A customer's billing row with the period sales columns the screens add up.</summary>
+    Private Shared Sub AddCustomer(ByVal custNo As String, ByVal company As String, ByVal state As String, ByVal active As Boolean)
+        Dim vl_Periods = String.Join(", ", {"curt", "last", "prev"}.SelectMany(Function(p) Enumerable.Range(1, 12).Select(Function(n) "c_" & p & n.ToString("00"))))
+        Dim vl_Zeros = String.Join(", ", Enumerable.Repeat("0", 36))
+        Exec("INSERT INTO Billing (c_custno, c_company, c_addr1, c_addr2, c_addr3, c_addr4, c_city, c_state, c_zip, c_active, c_emaillist, " & vl_Periods & ") " &
+             "VALUES (@p0, @p1, '1 Main St', '', '', '', 'Albany', @p2, '12201', @p3, 0, " & vl_Zeros & ")", custNo, company, state, active)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerExportCopiesTheFilteredRowsWithHeaders()
+        Prepare()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", True)
+        AddCustomer("100003", "Cedar Gallery", "NY", False)
+        Dim vl_Copied As String = Nothing
+        Harness.OnForm(Of ExportCust)(Sub(f)
+                                          Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso f.BillingBindingSource.Count > 0)
+                                          f.m_FilterState.Text = "NY"
+                                          f.BillingDataGridView.SelectAll()
+                                          vl_Copied = f.BillingDataGridView.GetClipboardContent().GetText()
+                                          f.Close()
+                                      End Sub)
+        ' Utility > Export Customers, as MunUtilityExportCustomers_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New ExportCust
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim vl_Lines = vl_Copied.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(2, vl_Lines.Length)
+        Assert.StartsWith("AcctNo" & vbTab & "Customer Name" & vbTab & "Address", vl_Lines(0).TrimStart(vbTab(0)))
+        Assert.StartsWith("100001" & vbTab & "Alder Frames" & vbTab & "1 Main St", vl_Lines(1).TrimStart(vbTab(0)))
+    End Sub
+
+    ''' <summary>Focus leaving a field: its Validated handlers run.</summary>
+    Private Shared Sub LeaveField(ByVal box As Control)
+        GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub MailingLabelsListTheChosenCustomers()
+        Prepare()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", True)
+        AddCustomer("100003", "Cedar Gallery", "NY", True)
+        Dim vl_Total As String = Nothing
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustAddrLabels)(Sub(f)
+                                                 For Each vl_No In {"100001", "100003"}
+                                                     f.m_GetNextPanelOrdNo.Text = vl_No
+                                                     LeaveField(f.m_GetNextPanelOrdNo)
+                                                     f.m_GetNextSearch.PerformClick()
+                                                 Next
+                                                 vl_Total = f.m_RunningTotText.Text
+                                                 vl_Shown = OnReport(Of PrintAddrLabels)(Function(r) r.ReportViewer1)
+                                                 f.CmdBuild.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        ' Reports > Customers > Address Labels, as its menu handler opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustAddrLabels
+                            m_Rpt.ReceiveVars("C")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("Total Labels: 2", vl_Total)
+        Assert.Equal({"100001", "100003"}, Column(vl_Shown.Data.Tables("CustomerDataSet_Billing"), "c_custno"))
+    End Sub
+
+    ''' <summary>Empty columns get the value an entry screen leaves in them ("", 0, False, today).</summary>
+    Private Shared Sub Defaults(ByVal row As DataRow)
+        For Each c As DataColumn In row.Table.Columns
+            If Not IsDBNull(row(c)) Then Continue For
+            If c.DataType Is GetType(String) Then
+                row(c) = ""
+            ElseIf c.DataType Is GetType(Boolean) Then
+                row(c) = False
+            ElseIf c.DataType Is GetType(Date) Then
+                row(c) = Date.Today
+            Else
+                row(c) = Convert.ChangeType(0, c.DataType)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>A customer who gets printed statements, with one open (posted) invoice of amount, shipped daysOld days ago.</summary>
+    Private Shared Sub AddOpenInvoice(ByVal custNo As String, ByVal company As String, ByVal invNo As String, ByVal amount As Decimal, ByVal daysOld As Integer)
+        Dim cds As New CustomerDataSet
+        Dim b = cds.Billing.NewRow()
+        b("c_custno") = custNo : b("c_company") = company : b("c_addr1") = "1 Main St"
+        b("c_active") = True : b("c_prtstate") = True : b("c_balance") = amount
+        Defaults(b)
+        cds.Billing.Rows.Add(b)
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Update(cds.Billing)
+        Dim ods As New OrdersDataSet
+        Dim i = ods.Invoice.NewRow()
+        i("c_invno") = invNo : i("c_custno") = custNo : i("c_company") = company : i("c_statcode") = "P" : i("c_typeorder") = "I"
+        i("c_warehouse") = "001" : i("c_usered") = "NNN" : i("c_dteship") = Date.Today.AddDays(-daysOld)
+        i("c_totsale") = amount : i("c_ibal") = amount : i("c_discbal") = amount
+        Defaults(i)
+        ods.Invoice.Rows.Add(i)
+        Call New OrdersDataSetTableAdapters.InvoiceTableAdapter().Update(ods.Invoice)
+    End Sub
+
+    <Fact>
+    Public Sub AgingShowsAnOpenInvoiceInItsAgeBucket()
+        Prepare()
+        AddOpenInvoice("100001", "Alder Frames", "00003001", 200D, 75)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArMast)(Sub(f)
+                                         vl_Shown = OnReport(Of PrintAging)(Function(r) r.ReportViewer1)
+                                         f.CmdBuild.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Aging, as MunRptArAging_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArMast
+                            Frm.ReceiveVars("A")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Rows = vl_Shown.Data.Tables("OrdersDataSet_Invoice").Rows.Cast(Of DataRow)().Where(Function(r) Trim(r("c_invno").ToString()) = "00003001").ToList()
+        Assert.Single(vl_Rows)
+        ' 75 days old: the 61-90 bucket
+        Assert.Equal({"0.00", "0.00", "200.00", "0.00"}, {"c_ups1", "c_ups2", "c_ups3", "c_ups4"}.Select(Function(c) Trim(vl_Rows(0)(c).ToString())).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub StatementEmailQueueSendsEachQueuedCustomerHisStatement()
+        Prepare()
+        TestSmtp.Start()
+        Exec("UPDATE GLsystem SET c_password9 = '001' WHERE c_keyid = '002'")     ' the queue's sender
+        AddOpenInvoice("100001", "Alder Frames", "00004001", 120D, 10)
+        AddOpenInvoice("100002", "Birch Framing", "00004002", 80D, 10)
+        Exec("UPDATE Billing SET c_emailstm = 1, c_email = 'alder@shop.example' WHERE c_custno = '100001'")
+        Dim vl_Queued As New List(Of String)
+        Harness.Ignore(Of PrintAging)()
+        Harness.Ignore(Of SendEmail)()
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        ' Reports > Accounts Receivable > Global Statement eMail, as MunRptArStmEmail_Click opens it
+                        v_OpenFormsL(21) = True
+                        Dim frm As New StateMentQue
+                        frm.TopLevel = True
+                        frm.Show()
+                        For Each r As DataRowView In frm.BillingBindingSource
+                            vl_Queued.Add(Trim(r("c_custno")))
+                        Next
+                        frm.CmdeMail.PerformClick()
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Equal({"100001"}, vl_Queued.ToArray())
+        Assert.False(v_OpenFormsL(21))
+        Assert.Equal({"Process has Completed... Statements eMailed: 1   Not Sent: 0"}, Harness.Messages.ToArray())
+        Dim vl_Mail = TestSmtp.Messages()
+        Assert.Single(vl_Mail)
+        Assert.Contains("To: alder@shop.example", vl_Mail(0))
+        Assert.Matches("filename=.*Statement_100001\.pdf", vl_Mail(0))
+    End Sub
+
+End Class
