@@ -1855,7 +1855,8 @@ Partial Public Class SalesCallFM
         '
         'SalesTo_DateTimePicker
         '
-        Me.SalesTo_DateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.SalesTo_DateTimePicker.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
+        Me.SalesTo_DateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.SalesTo_DateTimePicker.Location = New System.Drawing.Point(200, 8)
         Me.SalesTo_DateTimePicker.Name = "SalesTo_DateTimePicker"
         Me.SalesTo_DateTimePicker.Size = New System.Drawing.Size(120, 20)
@@ -1863,7 +1864,8 @@ Partial Public Class SalesCallFM
         '
         'SalesFrom_DateTimePicker
         '
-        Me.SalesFrom_DateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.SalesFrom_DateTimePicker.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
+        Me.SalesFrom_DateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.SalesFrom_DateTimePicker.Location = New System.Drawing.Point(45, 8)
         Me.SalesFrom_DateTimePicker.Name = "SalesFrom_DateTimePicker"
         Me.SalesFrom_DateTimePicker.Size = New System.Drawing.Size(120, 20)
@@ -2530,7 +2532,8 @@ Partial Public Class SalesCallFM
         '
         'LostSalesToDateTimePicker
         '
-        Me.LostSalesToDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.LostSalesToDateTimePicker.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
+        Me.LostSalesToDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.LostSalesToDateTimePicker.Location = New System.Drawing.Point(200, 8)
         Me.LostSalesToDateTimePicker.Name = "LostSalesToDateTimePicker"
         Me.LostSalesToDateTimePicker.Size = New System.Drawing.Size(120, 20)
@@ -2538,7 +2541,8 @@ Partial Public Class SalesCallFM
         '
         'LostSalesFromDateTimePicker
         '
-        Me.LostSalesFromDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.LostSalesFromDateTimePicker.CustomFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern & " " & System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern
+        Me.LostSalesFromDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.LostSalesFromDateTimePicker.Location = New System.Drawing.Point(45, 8)
         Me.LostSalesFromDateTimePicker.Name = "LostSalesFromDateTimePicker"
         Me.LostSalesFromDateTimePicker.Size = New System.Drawing.Size(120, 20)

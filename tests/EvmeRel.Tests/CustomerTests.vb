@@ -5,7 +5,7 @@ Public Class CustomerTests
 
     ''' <summary>
     ''' A fresh database and the session the start leaves (with the user's defaults the logon reads:
-    ''' saves are confirmed); the shared progress window is made and first shown on the UI thread,
+    ''' saves are confirmed, and the active warehouses the warehouse choice lists); the shared progress window is made and first shown on the UI thread,
     ''' as the start does (Mono cannot map it first inside a Load).
     ''' </summary>
     Friend Shared Sub FreshSession()
@@ -18,6 +18,7 @@ Public Class CustomerTests
                         Dim vl_Sys As New SystemDataSet
                         Call New SystemDataSetTableAdapters.UsersTableAdapter().Fill(vl_Sys.Users)
                         v_UserDefaults = Trim(vl_Sys.Users(0).c_defaults)
+                        v_cWarehouseCodes(0) = "001 Main Warehouse"
                     End Sub)
     End Sub
 
