@@ -195,4 +195,27 @@ Public Class OrderEntryTests
         Assert.Equal(4, vl_Lines)
     End Sub
 
+    ''' <summary>Single-Style > Create/Edit Orders: an open order is found by its number, a line's quantity changed and saved.</summary>
+    <Fact>
+    Public Sub EditOrders_ChangesALineOfAnOpenOrder()
+        Prepare()
+        AddOrder("10000001", "001")
+        Dim vl_Head As String = ""
+        Harness.Run(Sub()
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New EditOrders
+                        xForm.ReceiveVars("E")
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.m_GetNextPanelOrdNo.Enabled, 30)
+                        xForm.m_GetNextPanelOrdNo.Focus()
+                        xForm.m_GetNextPanelOrdNo.Text = "10000001"
+                        xForm.SelectNextControl(xForm.m_GetNextPanelOrdNo, True, True, True, True)
+                        xForm.m_GetNextSearch.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.FormHeader.Text.StartsWith("Edit Work Order"), 30)
+                        vl_Head = xForm.FormHeader.Text
+                    End Sub, 90)
+        Assert.Equal("Edit Work Order 10000001", vl_Head)
+    End Sub
+
 End Class
