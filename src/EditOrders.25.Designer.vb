@@ -4451,7 +4451,6 @@ Partial Class EditOrders
         Me.C_shipviaComboBox.DisplayMember = "c_selname"
         Me.C_shipviaComboBox.ValueMember = "c_selname"
         Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shipviaComboBox.Location = New System.Drawing.Point(98, 446)
         Me.C_shipviaComboBox.Name = "C_shipviaComboBox"
         Me.C_shipviaComboBox.Size = New System.Drawing.Size(132, 20)
@@ -4488,7 +4487,6 @@ Partial Class EditOrders
         Me.C_termsComboBox.DisplayMember = "c_selname"
         Me.C_termsComboBox.ValueMember = "c_selname"
         Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_termsComboBox.Location = New System.Drawing.Point(562, 446)
         Me.C_termsComboBox.Name = "C_termsComboBox"
         Me.C_termsComboBox.Size = New System.Drawing.Size(132, 20)

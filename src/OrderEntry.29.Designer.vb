@@ -2216,7 +2216,6 @@ Partial Class OrderEntry
         Me.C_termsComboBox.DisplayMember = "c_selname"
         Me.C_termsComboBox.ValueMember = "c_selname"
         Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_termsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_terms", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_termsComboBox.Location = New System.Drawing.Point(794, 214)
         Me.C_termsComboBox.Name = "C_termsComboBox"
         Me.C_termsComboBox.Size = New System.Drawing.Size(132, 20)
@@ -2303,7 +2302,6 @@ Partial Class OrderEntry
         Me.C_shipviaComboBox.DisplayMember = "c_selname"
         Me.C_shipviaComboBox.ValueMember = "c_selname"
         Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.C_shipviaComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MasterBindingSource, "c_shipvia", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shipviaComboBox.Location = New System.Drawing.Point(98, 266)
         Me.C_shipviaComboBox.Name = "C_shipviaComboBox"
         Me.C_shipviaComboBox.Size = New System.Drawing.Size(132, 20)
@@ -3048,7 +3046,6 @@ Partial Class OrderEntry
         Me.DetailC_typesaleComboBox.DisplayMember = "c_selname"
         Me.DetailC_typesaleComboBox.ValueMember = "c_selname"
         Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.DetailC_typesaleComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DetailsBindingSource, "c_typesale", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_typesaleComboBox.Location = New System.Drawing.Point(562, 162)
         Me.DetailC_typesaleComboBox.Name = "DetailC_typesaleComboBox"
         Me.DetailC_typesaleComboBox.Size = New System.Drawing.Size(132, 20)
@@ -4812,7 +4809,6 @@ Partial Class OrderEntry
         Me.CashC_typeComboBox.DisplayMember = "c_selname"
         Me.CashC_typeComboBox.ValueMember = "c_selname"
         Me.CashC_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PaymentBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.CashC_typeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.PaymentBindingSource, "c_type", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CashC_typeComboBox.Location = New System.Drawing.Point(98, 58)
         Me.CashC_typeComboBox.Name = "CashC_typeComboBox"
         Me.CashC_typeComboBox.Size = New System.Drawing.Size(132, 20)

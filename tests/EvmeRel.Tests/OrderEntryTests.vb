@@ -38,6 +38,15 @@ Public Class OrderEntryTests
         vl_Adapter.Update(vl_Sys.SelOptions)
     End Sub
 
+    ''' <summary>The terms "Net 30" and the ship via "Truck" the order header's lists offer.</summary>
+    Friend Shared Sub AddTermsAndShipVia()
+        Dim vl_Sys As New SystemDataSet
+        vl_Sys.Terms.AddTermsRow("0102", "02", "Net 30", True, "01", "2", 30, 0, 0D, False, False, False, False, False, 0D, 0D)
+        vl_Sys.LookUp1.AddLookUp1Row("030201", "03", "2", "Truck", True)
+        Call New SystemDataSetTableAdapters.TermsTableAdapter().Update(vl_Sys.Terms)
+        Call New SystemDataSetTableAdapters.LookUp1TableAdapter().Update(vl_Sys.LookUp1)
+    End Sub
+
     ''' <summary>Customer 000100 with one ship-to 000001 of warehouse 001.</summary>
     Friend Shared Sub AddCustomer()
         Dim vl_Cust As New CustomerDataSet
@@ -76,6 +85,7 @@ Public Class OrderEntryTests
         Blank(m)
         m.c_invno = invno : m.c_custno = "000100" : m.c_shipno = "000101" : m.c_company = "Acme Builders"
         m.c_warehouse = warehouse : m.c_statcode = "O" : m.c_typeorder = "W" : m.c_subtotal = 16D : m.c_totsale = 16D
+        m.c_terms = "Net 30" : m.c_shipvia = "Truck"
         ds.Master.AddMasterRow(m)
         Dim vl_Line As Integer = 0
         For Each vl_Item In {"BOARD-A", "BOARD-B"}
@@ -146,6 +156,7 @@ Public Class OrderEntryTests
         OpenCurrentPeriod()
         Session.LogOn()
         AddTypeSale()
+        AddTermsAndShipVia()
         AddCustomer()
         AddCustomerWithoutShipTo()
         AddItem("001", "BOARD-A", "Oak board", 5D, 100D)
@@ -200,6 +211,7 @@ Public Class OrderEntryTests
     Public Sub EditOrders_ChangesALineOfAnOpenOrder()
         Prepare()
         AddOrder("10000001", "001")
+        Harness.Ignore(Of GLUpdates)()
         Dim vl_Head As String = ""
         Harness.Run(Sub()
                         v_OpenFormsL(2) = True
@@ -214,8 +226,35 @@ Public Class OrderEntryTests
                         xForm.m_GetNextSearch.PerformClick()
                         Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.FormHeader.Text.StartsWith("Edit Work Order"), 30)
                         vl_Head = xForm.FormHeader.Text
+                        ' the user double-clicks the first line's row header and sets its quantity to 4
+                        Harness.OnForm(Of OrdLineItems)(Sub(f)
+                                                            Harness.WaitUntil(Function() f.DetailC_keyidTextBox.Text <> "" AndAlso f.DetailC_typesaleComboBox.Enabled, 10)
+                                                            f.DetailC_typesaleComboBox.Focus()
+                                                            f.SelectNextControl(f.DetailC_typesaleComboBox, True, True, True, True)
+                                                            f.DetailC_qtyordTextBox.Focus()
+                                                            f.DetailC_qtyordTextBox.Text = "4"
+                                                            f.DetailC_comt1TextBox.Focus()
+                                                            f.CmdApply.PerformClick()
+                                                        End Sub)
+                        Dim vl_Grid = xForm.DetailsDataGridView
+                        vl_Grid.CurrentCell = vl_Grid.Rows(0).Cells(0)
+                        GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vl_Grid, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                        ' and the PO number of the header, then applies and saves all
+                        xForm.C_ponumTextBox.Focus()
+                        xForm.C_ponumTextBox.Text = "PO-77"
+                        Assert.True(xForm.CmdApply.Enabled)
+                        xForm.CmdApply.PerformClick()
+                        Assert.True(xForm.CmdSaveAll.Enabled)
+                        Harness.Answer("Yes")
+                        ' the print dialog the save opens is left without printing
+                        Harness.OnForm(Of PrtOrders)(Sub(f) f.Close())
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_qtyord = 4")) = 1, 30)
                     End Sub, 90)
         Assert.Equal("Edit Work Order 10000001", vl_Head)
+        Assert.Equal(4D, CDec(Scalar("SELECT c_qtyord FROM Details WHERE c_keyid = '100000010001'")))
+        Assert.Equal(2D, CDec(Scalar("SELECT c_qtyord FROM Details WHERE c_keyid = '100000010002'")))
+        Assert.Equal("PO-77", Trim(CStr(Scalar("SELECT c_ponum FROM Master WHERE c_invno = '10000001'"))))
     End Sub
 
 End Class
