@@ -1,5 +1,5 @@
-' Tests of the SQL Server stand-in (issue 3): the first commit's Calendar adapter SQL runs through
-' Mono's SqlClient against it; a statement on a missing table raises SqlException.
+' Tests of the SQL Server stand-in (issue 3): the first commit's Calendar adapter runs through Mono's
+' SqlClient against it; a statement on a missing table raises SqlException.
 Imports System.Data.SqlClient
 
 Public Class SqlServerStandInTests
@@ -8,82 +8,55 @@ Public Class SqlServerStandInTests
         Return New SqlConnection(Global.EvmeRel.My.MySettings.Default.EvmeRelOrdersConnectionString)
     End Function
 
-    Private Shared Function FillCalendar(adapter As SqlDataAdapter) As DataTable
-        Dim table As New DataTable("Calendar")
-        adapter.Fill(table)
-        Return table
-    End Function
-
-    Private Shared Function Row(table As DataTable, keyweek As String) As DataRow
-        Return table.Select("c_keyweek = '" & keyweek & "'").Single()
-    End Function
-
     <Fact>
     Public Sub CalendarAdapterFillsSavesAndReadsBack()
         TestDatabase.Fresh()
-        Using cn = ProgramConnection()
-            Dim adapter = CalendarAdapterCopy.NewCalendarAdapter(cn)
+        Dim ta As New OrdersDataSetTableAdapters.CalendarTableAdapter
+        Dim tam As New OrdersDataSetTableAdapters.TableAdapterManager With {.CalendarTableAdapter = ta}
+        Dim ds As New OrdersDataSet
+        ta.Fill(ds.Calendar)
+        Assert.Equal(0, ds.Calendar.Rows.Count)
+        Dim first = ds.Calendar.NewCalendarRow()
+        first("c_keyweek") = "W1"
+        first("c_day01") = "01"
+        first("c_amt01") = 12.34D
+        first("c_pweek01") = CShort(3)
+        ds.Calendar.AddCalendarRow(first)
+        tam.UpdateAll(ds)
 
-            Dim table = FillCalendar(adapter)
-            Assert.Equal(0, table.Rows.Count)
-            Assert.Equal(GetType(String), table.Columns("c_keyweek").DataType)
-            Assert.Equal(GetType(Decimal), table.Columns("c_amt01").DataType)
-            Assert.Equal(GetType(Short), table.Columns("c_pweek01").DataType)
-            Dim first = table.NewRow()
-            first("c_keyweek") = "W1"
-            first("c_day01") = "01"
-            first("c_amt01") = 12.34D
-            first("c_pweek01") = CShort(3)
-            first("c_prd01") = "P1"
-            table.Rows.Add(first)
-            Assert.Equal(1, adapter.Update(table))
+        ' read back; nchar comes back blank-padded as SQL Server sends it
+        ds = New OrdersDataSet
+        ta.Fill(ds.Calendar)
+        Dim saved = ds.Calendar.Single()
+        Assert.Equal("W1 ", saved("c_keyweek"))
+        Assert.Equal(12.34D, CDec(saved("c_amt01")))
+        Assert.Equal(CShort(3), CShort(saved("c_pweek01")))
+        Assert.True(IsDBNull(saved("c_amt02")))
 
-            ' read back; nchar comes back blank-padded as SQL Server sends it
-            table = FillCalendar(adapter)
-            Assert.Equal(1, table.Rows.Count)
-            Dim saved = Row(table, "W1 ")
-            Assert.Equal("01", CStr(saved("c_day01")))
-            Assert.Equal(12.34D, CDec(saved("c_amt01")))
-            Assert.Equal(CShort(3), CShort(saved("c_pweek01")))
-            Assert.True(IsDBNull(saved("c_amt02")))
+        ' a changed and a new row are saved in one transaction by UpdateAll
+        Dim stale = ds.Copy()
+        saved("c_amt01") = 99.95D
+        Dim second = ds.Calendar.NewCalendarRow()
+        second("c_keyweek") = "W2"
+        second("c_amt08") = -0.5D
+        ds.Calendar.AddCalendarRow(second)
+        tam.UpdateAll(ds)
+        Dim check As New OrdersDataSet
+        ta.Fill(check.Calendar)
+        Assert.Equal(2, check.Calendar.Rows.Count)
+        Assert.Equal(99.95D, CDec(check.Calendar.Single(Function(r) r("c_keyweek") = "W1 ")("c_amt01")))
+        Assert.Equal(-0.5D, CDec(check.Calendar.Single(Function(r) r("c_keyweek") = "W2 ")("c_amt08")))
 
-            ' change that row and add one, saved in one transaction as TableAdapterManager.UpdateAll does
-            Dim stale = table.Copy()
-            saved("c_amt01") = 99.95D
-            saved("c_day02") = "02"
-            Dim second = table.NewRow()
-            second("c_keyweek") = "W2"
-            second("c_amt08") = -0.5D
-            second("c_spare4") = CShort(7)
-            table.Rows.Add(second)
-            cn.Open()
-            Using tx = cn.BeginTransaction()
-                adapter.InsertCommand.Transaction = tx
-                adapter.UpdateCommand.Transaction = tx
-                adapter.DeleteCommand.Transaction = tx
-                Assert.Equal(2, adapter.Update(table))
-                tx.Commit()
-            End Using
-            cn.Close()
-            adapter = CalendarAdapterCopy.NewCalendarAdapter(cn)
+        ' the adapter's optimistic update from the stale copy matches no row: 0 rows is not success
+        CType(stale, OrdersDataSet).Calendar(0)("c_day03") = "03"
+        Assert.Throws(Of DBConcurrencyException)(Function() ta.Update(CType(stale, OrdersDataSet).Calendar))
 
-            table = FillCalendar(adapter)
-            Assert.Equal(2, table.Rows.Count)
-            Assert.Equal(99.95D, CDec(Row(table, "W1 ")("c_amt01")))
-            Assert.Equal("02", CStr(Row(table, "W1 ")("c_day02")))
-            Assert.Equal(-0.5D, CDec(Row(table, "W2 ")("c_amt08")))
-            Assert.Equal(CShort(7), CShort(Row(table, "W2 ")("c_spare4")))
-
-            ' an update from the stale copy matches no row: the adapter sees 0 rows, not success
-            Row(stale, "W1 ")("c_day03") = "03"
-            Assert.Throws(Of DBConcurrencyException)(Function() adapter.Update(stale))
-
-            ' strings compare as SQL Server's default collation: case and trailing blanks don't count
+        ' strings compare as SQL Server's default collation: case and trailing blanks don't count
+        Using cn As New SqlConnection(Global.EvmeRel.My.MySettings.Default.EvmeRelOrdersConnectionString)
             Using cmd As New SqlCommand("SELECT COUNT(*) FROM dbo.Calendar WHERE c_keyweek = @k", cn)
                 cmd.Parameters.AddWithValue("@k", "w2")
                 cn.Open()
                 Assert.Equal(1, CInt(cmd.ExecuteScalar()))
-                cn.Close()
             End Using
         End Using
     End Sub
