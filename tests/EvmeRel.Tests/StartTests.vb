@@ -104,4 +104,37 @@ Public Class StartTests
         ta.Fill(ds.Users)
         Assert.Equal("N", Trim(ds.Users(0).c_logon))
     End Sub
+    <Fact>
+    Public Sub ChangeWarehouseLinkSwitchesToAnotherActiveWarehouse()
+        TestDatabase.Fresh()
+        Dim ds As New SystemDataSet
+        Dim ta As New SystemDataSetTableAdapters.WarehouseTableAdapter
+        ta.Fill(ds.Warehouse)
+        Dim vl_Second = ds.Warehouse.NewWarehouseRow()
+        vl_Second.ItemArray = ds.Warehouse(0).ItemArray
+        vl_Second("c_sysid") = "002"
+        vl_Second("c_selname") = "002 Branch"
+        ds.Warehouse.AddWarehouseRow(vl_Second)
+        ta.Update(ds.Warehouse)
+
+        ContinueTrial(True)
+        Harness.OnForm(Of AssignLic)(Sub(f) f.CmdApply.PerformClick())
+        LogOn("admin")
+        Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
+        Harness.OnForm(Of AssignComp)(Sub(f)
+                                          f.WarehouseDataGridView.CurrentCell = f.WarehouseDataGridView.Rows(1).Cells(0)
+                                          f.CmdApply.PerformClick()
+                                      End Sub)
+        Harness.Ignore(Of MiscUpdates)()
+        Dim vl_Info As String = Nothing
+        Harness.Run(Sub()
+                        Dim m As New MainMenu
+                        m.Show()
+                        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.LinkChgWarehouse, {EventArgs.Empty})
+                        vl_Info = m.MainInfo.Text
+                        m.Close()
+                    End Sub, 60)
+        Assert.Contains("Warehouse:    002 Branch", vl_Info)
+        Assert.StartsWith("002", DeclareSystemVar.v_CompNo)
+    End Sub
 End Class
