@@ -1048,7 +1048,7 @@ Partial Class InqOnHand
         '
         'C_discontinuedCheckBox
         '
-        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True))
+        Me.C_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True))
         Me.C_discontinuedCheckBox.ForeColor = System.Drawing.Color.Maroon
         Me.C_discontinuedCheckBox.Location = New System.Drawing.Point(473, 207)
         Me.C_discontinuedCheckBox.Name = "C_discontinuedCheckBox"
@@ -1203,7 +1203,7 @@ Partial Class InqOnHand
         '
         'C_nonstockCheckBox
         '
-        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True))
+        Me.C_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True))
         Me.C_nonstockCheckBox.Location = New System.Drawing.Point(473, 224)
         Me.C_nonstockCheckBox.Name = "C_nonstockCheckBox"
         Me.C_nonstockCheckBox.Size = New System.Drawing.Size(82, 20)

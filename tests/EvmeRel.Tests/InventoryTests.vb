@@ -358,4 +358,42 @@ Public Class InventoryTests
         Assert.Equal("FRAME-801", Trim(Scalar("SELECT c_itemno FROM Details WHERE c_keyid = 'L8'")))
     End Sub
 
+    <Fact>
+    Public Sub GlobalPriceChangeByVendorRecalculatesTheMatchingItemsOnly()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-900", 5D, 2D, "V1")
+        AddItem("FRAME-901", 5D, 2D, "V2")
+        AddItem("FRAME-902", 5D, 2D, "V1")
+        Exec("UPDATE Inventory SET c_catalog = 'ABC' WHERE c_itemno IN ('FRAME-900', 'FRAME-901')")
+        Exec("UPDATE Inventory SET c_catalog = 'XYZ' WHERE c_itemno = 'FRAME-902'")
+        Harness.OnForm(Of PriceChg)(Sub(f)
+                                        Harness.WaitUntil(Function() f.CmdAddNewRec.Enabled And Not v_cThreadRunning(1))
+                                        f.CmdAddNewRec.PerformClick()
+                                        f.C_vendnoTextBox.Text = "V1"
+                                        f.C_catalog1TextBox.Text = "ABC"
+                                        f.C_rate1TextBox.Text = "0.10000"
+                                        f.C_descripTextBox.Text = "Vendor V1 up 10%"
+                                        LeaveField(f.C_descripTextBox)
+                                        f.CmdApply.PerformClick()
+                                        f.TabControl1.SelectedTab = f.TabUpdate
+                                        f.UpdCmdUpdate.PerformClick()
+                                        f.UpdCmdApply.PerformClick()
+                                        Harness.Answer("Yes")
+                                        f.CmdSaveAll.PerformClick()
+                                        Harness.WaitUntil(Function() Not v_cThreadRunning(1))
+                                        f.Close()
+                                    End Sub)
+        Harness.Run(Sub()
+                        Using xForm As New PriceChg
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal(11D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-900'")))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-901'")))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-902'")))
+        Assert.Equal("Vendor V1 up 10%", Scalar("SELECT c_descrip FROM GlobalPrice WHERE c_vendno = 'V1'"))
+    End Sub
+
 End Class
