@@ -121,7 +121,6 @@ Public Class InventoryTests
     Public Sub NewItemIsSavedAndFoundByTheOnHandInquiry()
         TestDatabase.Fresh()
         Session.LogOn()
-        v_UserDefaults = ""     ' no user default 10 (OnHand adjustment question) left over from an earlier test
         AddPickLists()
         Harness.Run(Sub()
                         Dim f = OpenInventory("S")
