@@ -1,0 +1,35 @@
+''' <summary>
+''' A BindingSource whose AddNew makes the added row current, as the .NET Framework's BindingSource
+''' does. Under Mono, AddNew over a DataView leaves the position on the row that was current, so
+''' the bound controls a screen fills right after AddNew would write into that old row; and moving
+''' the position with bindings that update on every change stops at the first empty number or date
+''' of the new row (Mono cannot show an empty column in every control). So the position is
+''' moved with the bindings suspended, and each bound control is then shown the new row's value.
+''' </summary>
+Public Class AddNewBindingSource
+    Inherits System.Windows.Forms.BindingSource
+
+    Public Sub New(ByVal container As System.ComponentModel.IContainer)
+        MyBase.New(container)
+    End Sub
+
+    Public Overrides Function AddNew() As Object
+        Dim vl_New As Object = MyBase.AddNew()
+        Dim vl_Index As Integer = Me.IndexOf(vl_New)
+        If vl_Index >= 0 AndAlso Me.Position <> vl_Index Then
+            Me.SuspendBinding()
+            Me.Position = vl_Index
+            Me.ResumeBinding()
+            For Each vl_Binding As System.Windows.Forms.Binding In Me.CurrencyManager.Bindings
+                Try
+                    vl_Binding.ReadValue()
+                Catch ex As Exception
+                    ' An empty column that the control cannot show (a check box's Boolean) keeps
+                    ' the control as it was; the screen writes it next.
+                End Try
+            Next
+        End If
+        Return vl_New
+    End Function
+
+End Class
