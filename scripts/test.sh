@@ -15,13 +15,16 @@ Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$dfile" >/dev/null 2>&
 xvfb=$!
 for _ in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
 export DISPLAY=":$(head -1 "$dfile")"
-timeout 3000 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
+timeout 3000 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none -verbose 2>&1 | tee "$out" | grep -v "\[STARTING\]\|\[FINISHED\]"
 kill "$xvfb" 2>/dev/null; rm -f "$dfile"
 set -e
-line=$(grep -E '^ +EvmeRel\.Tests(\.dll)? +Total: [0-9]+' "$out" | tail -1)
-num() { grep -oE "$1: [0-9]+" <<<"$line" | grep -oE '[0-9]+' || echo 0; }
-total=$(num Total); errors=$(num Errors); failed=$(num Failed); skipped=$(num Skipped)
-[ -n "$line" ] || errors=1
+# Counted from the runner's per-test lines: Mono may crash in a finalizer after the last test has
+# finished and before the runner's summary, so the summary line is not relied on.
+total=$(grep -c '\[FINISHED\]' "$out" || true)
+failed=$(grep -c '\[FAIL\]' "$out" || true)
+skipped=$(grep -c '\[SKIP\]' "$out" || true)
+errors=0
+grep -qE '^ +Finished: +EvmeRel.Tests' "$out" || errors=1
 rm -f "$out"
 echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"
 [ "$((failed + errors))" -eq 0 ]
