@@ -1485,4 +1485,199 @@ Module Main
 
 #End Region
 
+#Region "Lost Sales"
+    ''' <summary>
+    ''' Keeps the lost-sales queue in v_cLostSalesUpdAry, one detail line per row, read from the
+    ''' current Details row. "Empty" clears it; "AddCode" adds the current line with code "1" (as it
+    ''' was before an edit), "2" (after the edit or delete) or "3" (when the order is posted);
+    ''' "UnDoCode" marks the rows of the invoice in cUpdCode "Skip"; "Update" turns each drop in
+    ''' quantity into a LostSales row (keyed by GLUpdates "LostSalesNo") and clears the queue. The
+    ''' rows are saved with the caller's UpdateAll of OrdersDataSet.
+    ''' </summary>
+    Public Sub p_SetLostSalesAryUpd(ByVal cDoWhat As String, ByVal cUpdCode As String, ByVal t_Details As BindingSource, ByVal t_DeleteBox As Control, ByVal t_LostSales As DataTable)
+        'LostSales Array (v_cLostSalesUpdAry)
+        ' 0-InvNo ; 1-KeyId ; 2-Warehouse ; 3-CustNo ; 4-ShipNo ; 5-ItemNo ; 6-Descrip ; 7-QtyOrd ; 8-QtyShip ; 9-ChopSize
+        ' 10-Footage2 ; 11-Uom ; 12-Class ; 13-Type ; 14-Code ("1" previous, "2" current, "3" posted) ; 15-ActPrice (RUnitPrice)
+        ' 16-FUnitPrice ; 17-TotPrice ; 18-SubTotal ; 19-TypeOrder ; 20-TypeSale ; 21-Comt1 ; 22-ShipFrom ; 23-AddOn
+        ' 24-InvtKeyId ; 25-Deleted (D) ; 35-QStatus (U for Update; Skip)
+        Dim vLoopCtr As Integer
+        Dim vCol As Integer
+
+        Select Case Trim(cDoWhat)
+            Case "Empty"
+                For vLoopCtr = 0 To 499
+                    For vCol = 0 To 35
+                        v_cLostSalesUpdAry(vLoopCtr, vCol) = ""
+                    Next
+                Next
+
+            Case "AddCode"
+                Dim v_DRV As DataRowView = TryCast(t_Details.Current, DataRowView)
+                If v_DRV Is Nothing Then Exit Sub
+                Dim vAvailRow As Integer = -1
+                For vLoopCtr = 0 To 499
+                    If f_IsStringEmpty(v_cLostSalesUpdAry(vLoopCtr, 0)) Then
+                        vAvailRow = vLoopCtr
+                        Exit For
+                    End If
+                Next
+                ' A full queue takes no more lines.
+                If vAvailRow < 0 Then Exit Sub
+                Dim vFields() As String = {"c_invno", "c_keyid", "c_warehouse", "c_custno", "c_shipno", "c_itemno", "c_descrip",
+                                           "c_qtyord", "c_qtyship", "c_chopsize", "c_footage2", "c_uom", "c_class", "c_type"}
+                For vCol = 0 To 13
+                    v_cLostSalesUpdAry(vAvailRow, vCol) = f_LostSalesText(v_DRV, vFields(vCol))
+                Next
+                v_cLostSalesUpdAry(vAvailRow, 14) = Trim(cUpdCode)
+                v_cLostSalesUpdAry(vAvailRow, 15) = f_LostSalesText(v_DRV, "c_runitprice")
+                v_cLostSalesUpdAry(vAvailRow, 16) = f_LostSalesText(v_DRV, "c_funitprice")
+                v_cLostSalesUpdAry(vAvailRow, 17) = f_LostSalesText(v_DRV, "c_totprice")
+                v_cLostSalesUpdAry(vAvailRow, 18) = f_LostSalesText(v_DRV, "c_subtotal")
+                v_cLostSalesUpdAry(vAvailRow, 19) = f_LostSalesText(v_DRV, "c_typeorder")
+                v_cLostSalesUpdAry(vAvailRow, 20) = f_LostSalesText(v_DRV, "c_typesale")
+                v_cLostSalesUpdAry(vAvailRow, 21) = f_LostSalesText(v_DRV, "c_comt1")
+                v_cLostSalesUpdAry(vAvailRow, 22) = f_LostSalesText(v_DRV, "c_shipfrom")
+                v_cLostSalesUpdAry(vAvailRow, 23) = f_LostSalesText(v_DRV, "c_addon")
+                v_cLostSalesUpdAry(vAvailRow, 24) = f_LostSalesText(v_DRV, "c_invtkeyid")
+                ' A line being deleted is flagged "D" in its discid6 box before this call.
+                v_cLostSalesUpdAry(vAvailRow, 25) = ""
+                If Trim(t_DeleteBox.Text) = "D" Or f_LostSalesText(v_DRV, "c_statcode") = "D" Then
+                    v_cLostSalesUpdAry(vAvailRow, 25) = "D"
+                End If
+                v_cLostSalesUpdAry(vAvailRow, 35) = "U"
+
+            Case "UnDoCode"
+                ' The invoice is back to its original values, so nothing queued for it is lost.
+                For vLoopCtr = 0 To 499
+                    If f_IsStringEmpty(v_cLostSalesUpdAry(vLoopCtr, 0)) Then Exit For
+                    If Trim(v_cLostSalesUpdAry(vLoopCtr, 0)) = Trim(cUpdCode) Then
+                        v_cLostSalesUpdAry(vLoopCtr, 35) = "Skip"
+                    End If
+                Next
+
+            Case "Update"
+                ' An empty first row means nothing was queued.
+                If f_IsStringEmpty(v_cLostSalesUpdAry(0, 0)) Then Exit Sub
+                Dim vLastQty(499) As String
+                Dim vQtyLost As Decimal
+                Dim vQtyPrev As Decimal
+                Dim vQtyOrd As Decimal
+                Dim vQtyShip As Decimal
+                Dim vReason As String
+                Dim vPrev As Integer
+                For vLoopCtr = 0 To 499
+                    If f_IsStringEmpty(v_cLostSalesUpdAry(vLoopCtr, 0)) Then Exit For
+                    If v_cLostSalesUpdAry(vLoopCtr, 35) <> "U" Then Continue For
+                    ' Misc lines, quotes and returns hold no stock to lose.
+                    If Trim(v_cLostSalesUpdAry(vLoopCtr, 12)) = "Misc" Then Continue For
+                    If f_IsThisCharPresent("QR", v_cLostSalesUpdAry(vLoopCtr, 19)) Then Continue For
+                    vQtyOrd = 0 : vQtyShip = 0 : vQtyPrev = 0 : vQtyLost = 0 : vReason = ""
+                    Decimal.TryParse(v_cLostSalesUpdAry(vLoopCtr, 7), vQtyOrd)
+                    Decimal.TryParse(v_cLostSalesUpdAry(vLoopCtr, 8), vQtyShip)
+                    Select Case v_cLostSalesUpdAry(vLoopCtr, 14)
+                        Case "1"
+                            ' The line as it was; a later "2" for the same line is measured against it.
+                            vLastQty(vLoopCtr) = v_cLostSalesUpdAry(vLoopCtr, 7)
+                        Case "2"
+                            ' The last "1" before this row for the same line is the quantity it had.
+                            vPrev = -1
+                            For vCol = vLoopCtr - 1 To 0 Step -1
+                                If v_cLostSalesUpdAry(vCol, 1) = v_cLostSalesUpdAry(vLoopCtr, 1) And
+                                    v_cLostSalesUpdAry(vCol, 35) = "U" And Not f_IsStringEmpty(vLastQty(vCol)) Then
+                                    vPrev = vCol
+                                    Exit For
+                                End If
+                            Next
+                            If vPrev >= 0 Then
+                                Decimal.TryParse(vLastQty(vPrev), vQtyPrev)
+                                If v_cLostSalesUpdAry(vLoopCtr, 25) = "D" Then
+                                    vQtyLost = vQtyPrev
+                                    vReason = "Line Deleted"
+                                Else
+                                    vQtyLost = vQtyPrev - vQtyOrd
+                                    vReason = "Order Qty Changed"
+                                End If
+                                ' The next change of the same line is measured from this quantity.
+                                vLastQty(vPrev) = ""
+                                vLastQty(vLoopCtr) = v_cLostSalesUpdAry(vLoopCtr, 7)
+                            End If
+                        Case "3"
+                            ' Posted: whatever was ordered and not shipped is lost.
+                            If v_cLostSalesUpdAry(vLoopCtr, 25) <> "D" Then
+                                vQtyLost = vQtyOrd - vQtyShip
+                                vReason = "Short Shipped"
+                            End If
+                    End Select
+                    If vQtyLost <= 0 Then Continue For
+
+                    Using Sub9 As New GLUpdates
+                        Sub9.ReceiveVars("LostSalesNo")
+                        Sub9.TopLevel = True
+                        Sub9.ShowDialog()
+                    End Using
+                    If Mid(f_ReturnValuesC(9, 1), 1, 6) = "NOGOOD" Then
+                        v_Msg = "Lost Sales Counter not found... Check with administrator..."
+                        v_MsgIcon = 1
+                        p_GetOkOnly()
+                        Exit For
+                    End If
+
+                    Dim v_DR As DataRow = t_LostSales.NewRow()
+                    v_DR("c_keyid") = Trim(f_ReturnValuesC(9, 1))
+                    v_DR("c_invno") = v_cLostSalesUpdAry(vLoopCtr, 0)
+                    v_DR("c_warehouse") = v_cLostSalesUpdAry(vLoopCtr, 2)
+                    v_DR("c_custno") = v_cLostSalesUpdAry(vLoopCtr, 3)
+                    v_DR("c_shipno") = v_cLostSalesUpdAry(vLoopCtr, 4)
+                    v_DR("c_itemno") = v_cLostSalesUpdAry(vLoopCtr, 5)
+                    v_DR("c_descrip") = v_cLostSalesUpdAry(vLoopCtr, 6)
+                    v_DR("c_qtyord") = vQtyOrd
+                    v_DR("c_qtyship") = vQtyShip
+                    v_DR("c_qtylost") = vQtyLost
+                    v_DR("c_chopsize") = v_cLostSalesUpdAry(vLoopCtr, 9)
+                    v_DR("c_footage2") = f_LostSalesDec(v_cLostSalesUpdAry(vLoopCtr, 10))
+                    v_DR("c_uom") = v_cLostSalesUpdAry(vLoopCtr, 11)
+                    v_DR("c_class") = v_cLostSalesUpdAry(vLoopCtr, 12)
+                    v_DR("c_type") = v_cLostSalesUpdAry(vLoopCtr, 13)
+                    v_DR("c_typesale") = v_cLostSalesUpdAry(vLoopCtr, 20)
+                    v_DR("c_typeorder") = v_cLostSalesUpdAry(vLoopCtr, 19)
+                    v_DR("c_reason") = vReason
+                    v_DR("c_runitprice") = f_LostSalesDec(v_cLostSalesUpdAry(vLoopCtr, 15))
+                    v_DR("c_funitprice") = f_LostSalesDec(v_cLostSalesUpdAry(vLoopCtr, 16))
+                    v_DR("c_totprice") = f_LostSalesDec(v_cLostSalesUpdAry(vLoopCtr, 17))
+                    v_DR("c_subtotal") = f_LostSalesDec(v_cLostSalesUpdAry(vLoopCtr, 18))
+                    v_DR("c_dtelost") = Date.Now
+                    v_DR("c_comt1") = v_cLostSalesUpdAry(vLoopCtr, 21)
+                    v_DR("c_shipfrom") = v_cLostSalesUpdAry(vLoopCtr, 22)
+                    v_DR("c_addon") = v_cLostSalesUpdAry(vLoopCtr, 23)
+                    v_DR("c_invtkeyid") = v_cLostSalesUpdAry(vLoopCtr, 24)
+                    v_DR("c_spare1") = ""
+                    v_DR("c_spare2") = False
+                    v_DR("c_spare3") = 0D
+                    v_DR("c_spare4") = 0D
+                    t_LostSales.Rows.Add(v_DR)
+                Next
+                'Clears Out Lost Sales Reporting Array...
+                p_SetLostSalesAryUpd("Empty", "0", t_Details, t_DeleteBox, t_LostSales)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' The text of one column of the row, "" for a null or a column the row does not have.
+    ''' </summary>
+    Private Function f_LostSalesText(ByVal v_DRV As DataRowView, ByVal cColumn As String) As String
+        If Not v_DRV.Row.Table.Columns.Contains(cColumn) Then Return ""
+        If IsDBNull(v_DRV(cColumn)) Then Return ""
+        Return Trim(CStr(v_DRV(cColumn)))
+    End Function
+
+    ''' <summary>
+    ''' A queued amount as a number; text that does not parse gives 0.
+    ''' </summary>
+    Private Function f_LostSalesDec(ByVal cValue As String) As Decimal
+        Dim vValue As Decimal = 0
+        Decimal.TryParse(cValue, vValue)
+        Return vValue
+    End Function
+#End Region
+
 End Module
