@@ -39,7 +39,7 @@ Public Class OrderHelperTests
     End Sub
 
     Private Shared Sub AddCustomer()
-        Exec("INSERT INTO Billing (c_custno, c_company, c_locphone, c_active) VALUES ('C00001', 'FIRST CUSTOMER', '555-0100', 1)")
+        Exec("INSERT INTO Billing (c_custno, c_company, c_locphone, c_active, c_taxitem, c_discclass) VALUES ('C00001', 'FIRST CUSTOMER', '555-0100', 1, 0, '')")
     End Sub
 
     ''' <summary>Runs OrdItemSubCharge as the line item screen's Sub-Charge link does; returns slots 10 and 11.</summary>
@@ -281,5 +281,64 @@ Public Class OrderHelperTests
         Assert.Equal("TBD...", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
     End Sub
 
+
+
+    ''' <summary>Opens AddWebOrders as the order screen's Web Orders link does, for order 00000001 of C00001 ship-to S00001.</summary>
+    Private Shared Sub WebOrders()
+        Harness.Run(Sub()
+                        Using myInvoices As New AddWebOrders
+                            With myInvoices
+                                .ReceiveVars("C00001", "00000001", "S00001", False, "000", "N")
+                                .TopLevel = True
+                                .ShowDialog()
+                            End With
+                        End Using
+                    End Sub, 60)
+    End Sub
+
+    ''' <summary>
+    ''' The harness may hand over a form while its own work still runs in a dialog it opened (the
+    ''' dialog's loop is then under the handler): act runs once done() holds, posted from a timer.
+    ''' </summary>
+    Private Shared Sub WhenReady(ByVal f As Form, ByVal done As Func(Of Boolean), ByVal act As Action)
+        Dim vl_Timer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler vl_Timer.Tick, Sub()
+                                      If Not done() Then Exit Sub
+                                      vl_Timer.Dispose()
+                                      ' posted: Mono runs no tick while a tick runs, and act may open dialogs
+                                      f.BeginInvoke(act)
+                                  End Sub
+        vl_Timer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub Job4_APendingWebOrderIsImportedIntoTheOrder()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddCustomer()
+        AddKitData()
+        ' the item's break, alternate-unit and waste figures as the Inventory screen saves them
+        Exec("UPDATE Inventory SET c_qty1 = 0, c_qty2 = 0, c_qty3 = 0, c_qty4 = 0, c_qty5 = 0, c_disc1 = 0, c_disc2 = 0, c_disc3 = 0, c_disc4 = 0, c_disc5 = 0, " &
+             "c_altqty1 = 0, c_altqty2 = 0, c_altqty3 = 0, c_altqty4 = 0, c_altprice1 = 0, c_altprice2 = 0, c_altprice3 = 0, c_altprice4 = 0, c_waste = 0")
+        Exec("INSERT INTO WebOrders (c_keyid, c_custno, c_shipno, c_invtkeyid, c_class, c_typesale, c_qtyord, c_left1, c_left2, c_left3, c_right1, c_right2, c_right3, c_statcode, c_comt1) " &
+             "VALUES ('000000000001', 'C00001', 'S00001', '001MAT100', 'S', '0', 4, 0, 0, 0, 0, 0, 0, 'O', 'GIFT WRAP')")
+        ' the line's price goes through the discount step (OrderUpdates "Discounts") as the list loads
+        Harness.Expect(Of OrderUpdates)()
+        Harness.OnForm(Of AddWebOrders)(Sub(f) WhenReady(f, Function() f.CardApplyCmd.Enabled,
+                                                          Sub()
+                                                              Assert.Equal("MAT100 - 4.00 - EA -  - 2.50", f.ListBox1.Items(0))
+                                                              f.CardApplyCmd.PerformClick()
+                                                          End Sub))
+        WebOrders()
+        Dim vl_Lines = Query("SELECT * FROM Details WHERE c_invno = '00000001'")
+        Assert.Equal(1, vl_Lines.Rows.Count)
+        Dim r = vl_Lines.Rows(0)
+        Assert.Equal("000000010001", Trim(r("c_keyid")))
+        Assert.Equal("MAT100", Trim(r("c_itemno")))
+        Assert.Equal(4D, CDec(r("c_qtyord")))
+        Assert.Equal(10D, CDec(r("c_subtotal")))
+        Assert.Equal("GIFT WRAP", Trim(r("c_comt3")))
+        Assert.Equal("C", Trim(Query("SELECT c_statcode FROM WebOrders WHERE c_keyid = '000000000001'").Rows(0)(0)))
+    End Sub
 
 End Class
