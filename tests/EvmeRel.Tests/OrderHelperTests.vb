@@ -311,15 +311,19 @@ Public Class OrderHelperTests
         vl_Timer.Start()
     End Sub
 
+    ''' <summary>The customer and a stock mat with its break, alternate-unit and waste figures as the Inventory screen saves them.</summary>
+    Private Shared Sub AddWebOrderData()
+        AddCustomer()
+        AddKitData()
+        Exec("UPDATE Inventory SET c_qty1 = 0, c_qty2 = 0, c_qty3 = 0, c_qty4 = 0, c_qty5 = 0, c_disc1 = 0, c_disc2 = 0, c_disc3 = 0, c_disc4 = 0, c_disc5 = 0, " &
+             "c_altqty1 = 0, c_altqty2 = 0, c_altqty3 = 0, c_altqty4 = 0, c_altprice1 = 0, c_altprice2 = 0, c_altprice3 = 0, c_altprice4 = 0, c_waste = 0")
+    End Sub
+
     <Fact>
     Public Sub Job4_APendingWebOrderIsImportedIntoTheOrder()
         TestDatabase.Fresh()
         Session.LogOn()
-        AddCustomer()
-        AddKitData()
-        ' the item's break, alternate-unit and waste figures as the Inventory screen saves them
-        Exec("UPDATE Inventory SET c_qty1 = 0, c_qty2 = 0, c_qty3 = 0, c_qty4 = 0, c_qty5 = 0, c_disc1 = 0, c_disc2 = 0, c_disc3 = 0, c_disc4 = 0, c_disc5 = 0, " &
-             "c_altqty1 = 0, c_altqty2 = 0, c_altqty3 = 0, c_altqty4 = 0, c_altprice1 = 0, c_altprice2 = 0, c_altprice3 = 0, c_altprice4 = 0, c_waste = 0")
+        AddWebOrderData()
         Exec("INSERT INTO WebOrders (c_keyid, c_custno, c_shipno, c_invtkeyid, c_class, c_typesale, c_qtyord, c_left1, c_left2, c_left3, c_right1, c_right2, c_right3, c_statcode, c_comt1) " &
              "VALUES ('000000000001', 'C00001', 'S00001', '001MAT100', 'S', '0', 4, 0, 0, 0, 0, 0, 0, 'O', 'GIFT WRAP')")
         ' the line's price goes through the discount step (OrderUpdates "Discounts") as the list loads
@@ -339,6 +343,30 @@ Public Class OrderHelperTests
         Assert.Equal(10D, CDec(r("c_subtotal")))
         Assert.Equal("GIFT WRAP", Trim(r("c_comt3")))
         Assert.Equal("C", Trim(Query("SELECT c_statcode FROM WebOrders WHERE c_keyid = '000000000001'").Rows(0)(0)))
+    End Sub
+
+
+    <Fact>
+    Public Sub Job4_WithNothingPendingTheUserIsToldAndClearSetsTheRowsAsideUnimported()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddWebOrderData()
+        ' a row of another ship-to is not this order's
+        Exec("INSERT INTO WebOrders (c_keyid, c_custno, c_shipno, c_invtkeyid, c_class, c_typesale, c_qtyord, c_left1, c_left2, c_left3, c_right1, c_right2, c_right3, c_statcode, c_comt1) " &
+             "VALUES ('000000000001', 'C00001', 'S00002', '001MAT100', 'S', '0', 4, 0, 0, 0, 0, 0, 0, 'O', NULL)")
+        Harness.Answer("OK")
+        WebOrders()
+        Assert.Equal("No Web Orders Found for this Customer... Make sure to match the ShipTo Number: S00001", Harness.Messages(0))
+        Assert.Equal("O", Trim(Query("SELECT c_statcode FROM WebOrders WHERE c_keyid = '000000000001'").Rows(0)(0)))
+
+        Exec("UPDATE WebOrders SET c_shipno = 'S00001'")
+        Harness.Expect(Of OrderUpdates)()
+        Harness.OnForm(Of AddWebOrders)(Sub(f) WhenReady(f, Function() f.CardCmdClear.Enabled, Sub() f.CardCmdClear.PerformClick()))
+        Harness.Answer("Yes")
+        WebOrders()
+        Assert.StartsWith("This Action will Remove Web Orders from this Waiting Table for this Account", Harness.Messages(0))
+        Assert.Equal("P", Trim(Query("SELECT c_statcode FROM WebOrders WHERE c_keyid = '000000000001'").Rows(0)(0)))
+        Assert.Equal(0, Query("SELECT * FROM Details WHERE c_invno = '00000001'").Rows.Count)
     End Sub
 
 End Class
