@@ -369,4 +369,130 @@ Public Class OrderHelperTests
         Assert.Equal(0, Query("SELECT * FROM Details WHERE c_invno = '00000001'").Rows.Count)
     End Sub
 
+
+    ''' <summary>Customer 000100 (ship-to 000101 of warehouse 001), 000200 without ship-to, and 000300 with ship-tos 000301 and 000302.</summary>
+    Private Shared Sub AddAccounts()
+        OrderEntryTests.AddCustomer()
+        OrderEntryTests.AddCustomerWithoutShipTo()
+        Dim vl_Cust As New CustomerDataSet
+        Dim vl_Bill As New CustomerDataSetTableAdapters.BillingTableAdapter
+        Dim vl_Ship As New CustomerDataSetTableAdapters.ShipToTableAdapter
+        vl_Bill.FillByCustNo(vl_Cust.Billing, "000100")
+        vl_Ship.FillByCustNo(vl_Cust.ShipTo, "000100")
+        Dim b = vl_Cust.Billing.NewBillingRow()
+        b.ItemArray = vl_Cust.Billing(0).ItemArray
+        b.c_custno = "000300" : b.c_company = "Zenith Frames"
+        vl_Cust.Billing.AddBillingRow(b)
+        For Each vl_No In {"000301", "000302"}
+            Dim s = vl_Cust.ShipTo.NewShipToRow()
+            s.ItemArray = vl_Cust.ShipTo(0).ItemArray
+            s.c_custno = "000300" : s.c_shipno = vl_No : s.c_company = "Zenith Frames " & vl_No
+            vl_Cust.ShipTo.AddShipToRow(s)
+        Next
+        vl_Bill.Update(vl_Cust.Billing)
+        vl_Ship.Update(vl_Cust.ShipTo)
+    End Sub
+
+    ''' <summary>Opens OrdCustList as Create/Edit Orders' new-order command does, over the customer list the screen holds; returns slots 10 to 13.</summary>
+    Private Shared Function CustList() As String()
+        Dim vl_Result As String() = Nothing
+        Harness.Run(Sub()
+                        ' the screen's loader moves the active customers into SubCustList
+                        Dim vl_Cust As New CustomerDataSet
+                        Call New CustomerDataSetTableAdapters.BillingTableAdapter().FillBySubActive(vl_Cust.Billing, True)
+                        vl_Cust.Tables("SubCustList").Merge(vl_Cust.Tables("Billing"))
+                        vl_Cust.Billing.Clear()
+                        p_PassValuesC(10, "NOGOOD")
+                        p_PassValuesC(11, "")
+                        p_PassValuesC(12, "")
+                        p_PassValuesC(13, "")
+                        Using CallCustList As New OrdCustList
+                            With CallCustList
+                                .ReceiveVars("N", vl_Cust)
+                                .TopLevel = True
+                                .ShowDialog()
+                            End With
+                        End Using
+                        vl_Result = {f_ReturnValuesC(10, 1), f_ReturnValuesC(11, 1), f_ReturnValuesC(12, 1), f_ReturnValuesC(13, 1)}
+                    End Sub)
+        Return vl_Result
+    End Function
+
+    ''' <summary>The user types a name in the list's filter, clicks the account in the customer grid and presses End: the account and its ship-tos load.</summary>
+    Private Shared Sub LoadAccount(ByVal f As OrdCustList, ByVal name As String)
+        f.m_BillFilterName.Text = name
+        Assert.Equal(1, f.SubCustListDataGridView.Rows.Count)
+        f.SubCustListDataGridView.CurrentCell = f.SubCustListDataGridView.Rows(0).Cells(0)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SubCustListDataGridView, {New KeyEventArgs(Keys.End)})
+    End Sub
+
+    <Fact>
+    Public Sub ACustomerAndShipToPickedFromTheListGoToTheNewOrder()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddAccounts()
+        Harness.OnForm(Of OrdCustList)(Sub(f)
+                                           Assert.Equal(3, f.SubCustListDataGridView.Rows.Count)
+                                           ' an account without ship-to cannot be picked
+                                           LoadAccount(f, "Bare")
+                                           Assert.False(f.CmdApply.Enabled)
+                                           LoadAccount(f, "Zenith")
+                                           Assert.Equal("Good", f.BillingStatus.Text)
+                                           Assert.Equal("Zenith Frames", f.BillingC_companyTextBox.Text)
+                                           Assert.Equal(2, f.ShipToDataGridView.Rows.Count)
+                                           f.ShipToDataGridView.CurrentCell = f.ShipToDataGridView.Rows(1).Cells(0)
+                                           Assert.Equal("Work Order", f.CmdTypeOrder.Text)
+                                           f.CmdTypeOrder.SelectedItem = "Quote"
+                                           f.CmdApply.PerformClick()
+                                       End Sub)
+        Assert.Equal({"000300", "000302", "Quote", "001"}, CustList())
+
+        ' cancelled, the new-order command gets nothing
+        Harness.OnForm(Of OrdCustList)(Sub(f) f.CmdCancelEdit.PerformClick())
+        Assert.Equal("NOGOOD", CustList()(0))
+    End Sub
+
+    <Fact>
+    Public Sub ACreditAlertAsksAndACreditLockWantsItsPassword()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddAccounts()
+        Exec("UPDATE Billing SET c_crdalert = 1 WHERE c_custno = '000100'")
+        ' declined, nothing is picked; accepted, the account is
+        Harness.OnForm(Of OrdCustList)(Sub(f)
+                                           LoadAccount(f, "Acme")
+                                           Assert.Equal("Credit Alert", f.BillingStatus.Text)
+                                           f.CmdApply.PerformClick()
+                                           Assert.False(f.CmdApply.Enabled)
+                                           LoadAccount(f, "Acme")
+                                           f.CmdApply.PerformClick()
+                                       End Sub)
+        Harness.Answer("No")
+        Harness.Answer("Yes")
+        Assert.Equal({"000100", "000101", "Work Order", "001"}, CustList())
+        Assert.Equal({"CREDIT ALERT - This account has been put on credit alert... Do you want to continue to create this order?"}, Harness.Messages.Distinct().ToArray())
+
+        ' locked: each try makes a new system password 12; a wrong one refuses the account, the one
+        ' the input box offers (the user may be shown it) lets it through
+        Exec("UPDATE Billing SET c_lockalert = 1 WHERE c_custno = '000100'")
+        Harness.OnForm(Of OrdCustList)(Sub(f)
+                                           LoadAccount(f, "Acme")
+                                           Assert.Equal("Credit Alert - LOCKED", f.BillingStatus.Text)
+                                           f.CmdApply.PerformClick()
+                                           LoadAccount(f, "Acme")
+                                           f.CmdApply.PerformClick()
+                                       End Sub)
+        Harness.Answer("Yes")
+        Harness.Expect(Of GLUpdates)()
+        Harness.Input("WRONG")
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Harness.Expect(Of GLUpdates)()
+        Harness.Answer("OK")
+        Assert.Equal({"000100", "000101", "Work Order", "001"}, CustList())
+        Assert.NotEqual("na", Trim(Query("SELECT c_password12 FROM GLsystem WHERE c_keyid = '001'").Rows(0)(0)))
+        Assert.StartsWith("CREDIT ALERT LOCK - This account has been put on credit hold lockdown", Harness.Messages(0))
+        Assert.Equal("Invalid Password... This process requires a unique password for security reasons... Please contact Administrator for that password...", Harness.Messages(1))
+    End Sub
+
 End Class
