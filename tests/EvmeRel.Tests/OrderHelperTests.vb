@@ -495,4 +495,47 @@ Public Class OrderHelperTests
         Assert.Equal("Invalid Password... This process requires a unique password for security reasons... Please contact Administrator for that password...", Harness.Messages(1))
     End Sub
 
+
+    <Fact>
+    Public Sub AnotherShipToOfTheCustomerIsPickedForTheOpenOrder()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        TestDatabase.Fresh()
+        OrderEntryTests.OpenCurrentPeriod()
+        Session.LogOn()
+        OrderEntryTests.AddTypeSale()
+        OrderEntryTests.AddTermsAndShipVia()
+        AddAccounts()
+        OrderEntryTests.AddOrder("10000001", "001")
+        Exec("UPDATE Master SET c_custno = '000300', c_shipno = '000301', c_company = 'Zenith Frames'")
+        Exec("UPDATE Details SET c_custno = '000300', c_shipno = '000301'")
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_ShipNo As String = ""
+        Harness.Run(Sub()
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New EditOrders
+                        xForm.ReceiveVars("E")
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.m_GetNextPanelOrdNo.Enabled, 30)
+                        xForm.m_GetNextPanelOrdNo.Focus()
+                        xForm.m_GetNextPanelOrdNo.Text = "10000001"
+                        xForm.SelectNextControl(xForm.m_GetNextPanelOrdNo, True, True, True, True)
+                        xForm.m_GetNextSearch.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.FormHeader.Text.StartsWith("Edit Work Order"), 30)
+                        ' the change ship-to link lists the customer's ship-tos; the user picks the second
+                        Harness.OnForm(Of OrdCustListShp)(Sub(f)
+                                                              Assert.Equal("Zenith Frames", f.BillingC_companyTextBox.Text)
+                                                              Assert.Equal(2, f.ShipToDataGridView.Rows.Count)
+                                                              f.ShipToDataGridView.CurrentCell = f.ShipToDataGridView.Rows(1).Cells(0)
+                                                              f.CmdApply.PerformClick()
+                                                          End Sub)
+                        Harness.Answer("OK")
+                        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xForm.m_ChgShipToLink, {New LinkLabelLinkClickedEventArgs(xForm.m_ChgShipToLink.Links(0))})
+                        vl_ShipNo = xForm.C_shipnoTextBox.Text
+                    End Sub, 90)
+        Assert.Equal("000302", vl_ShipNo)
+        Assert.Equal("The ShipTo Account No: 000301 has changed to: 000302 The Route, ShipVia, Salesman may have changed...", Harness.Messages.Last())
+    End Sub
+
 End Class
