@@ -3279,7 +3279,7 @@ Partial Class EditOrders
         '
         'Comt3ShipToCmd
         '
-        Me.Comt3ShipToCmd.Location = New System.Drawing.Point(6, 6)
+        Me.Comt3ShipToCmd.Location = New System.Drawing.Point(6, 1460)
         Me.Comt3ShipToCmd.Name = "Comt3ShipToCmd"
         Me.Comt3ShipToCmd.Size = New System.Drawing.Size(224, 22)
         Me.Comt3ShipToCmd.TabIndex = 116
@@ -3288,7 +3288,7 @@ Partial Class EditOrders
         '
         'Comt2ShipToCmd
         '
-        Me.Comt2ShipToCmd.Location = New System.Drawing.Point(238, 6)
+        Me.Comt2ShipToCmd.Location = New System.Drawing.Point(238, 1460)
         Me.Comt2ShipToCmd.Name = "Comt2ShipToCmd"
         Me.Comt2ShipToCmd.Size = New System.Drawing.Size(224, 22)
         Me.Comt2ShipToCmd.TabIndex = 117
@@ -3297,7 +3297,7 @@ Partial Class EditOrders
         '
         'Comt1ShipToCmd
         '
-        Me.Comt1ShipToCmd.Location = New System.Drawing.Point(470, 6)
+        Me.Comt1ShipToCmd.Location = New System.Drawing.Point(470, 1460)
         Me.Comt1ShipToCmd.Name = "Comt1ShipToCmd"
         Me.Comt1ShipToCmd.Size = New System.Drawing.Size(224, 22)
         Me.Comt1ShipToCmd.TabIndex = 118
@@ -6928,9 +6928,6 @@ Partial Class EditOrders
         '
         'm_ShipToPanel
         '
-        Me.m_ShipToPanel.Controls.Add(Me.Comt3ShipToCmd)
-        Me.m_ShipToPanel.Controls.Add(Me.Comt2ShipToCmd)
-        Me.m_ShipToPanel.Controls.Add(Me.Comt1ShipToCmd)
         Me.m_ShipToPanel.Controls.Add(ShipToC_shipnoTextBoxLabel)
         Me.m_ShipToPanel.Controls.Add(Me.ShipToC_shipnoTextBox)
         Me.m_ShipToPanel.Controls.Add(ShipToC_mdvendorTextBoxLabel)
@@ -7391,6 +7388,9 @@ Partial Class EditOrders
         Me.Controls.Add(Me.m_ManShipToLink)
         Me.Controls.Add(Me.m_DeltShipToLink)
         Me.Controls.Add(Me.m_LinkWebOrders)
+        Me.Controls.Add(Me.Comt3ShipToCmd)
+        Me.Controls.Add(Me.Comt2ShipToCmd)
+        Me.Controls.Add(Me.Comt1ShipToCmd)
         Me.Controls.Add(Me.BaseBindingNavigator)
         Me.AutoScroll = True
         Me.Name = "EditOrders"

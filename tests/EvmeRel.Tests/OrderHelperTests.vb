@@ -496,8 +496,8 @@ Public Class OrderHelperTests
     End Sub
 
 
-    <Fact>
-    Public Sub AnotherShipToOfTheCustomerIsPickedForTheOpenOrder()
+    ''' <summary>A fresh database in the current period with the sale type, terms and ship via the order screens offer.</summary>
+    Private Shared Sub PrepareOrders()
         Harness.Ignore(Of MiscUpdates)()
         Harness.Ignore(Of OrderUpdates)()
         TestDatabase.Fresh()
@@ -505,6 +505,27 @@ Public Class OrderHelperTests
         Session.LogOn()
         OrderEntryTests.AddTypeSale()
         OrderEntryTests.AddTermsAndShipVia()
+    End Sub
+
+    ''' <summary>Opens Single-Style &gt; Create/Edit Orders and finds the order by its number (on the UI thread).</summary>
+    Private Shared Function OpenOrder(ByVal invno As String) As EditOrders
+        v_OpenFormsL(2) = True
+        Dim xForm As New EditOrders
+        xForm.ReceiveVars("E")
+        xForm.TopLevel = True
+        xForm.Show()
+        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.m_GetNextPanelOrdNo.Enabled, 30)
+        xForm.m_GetNextPanelOrdNo.Focus()
+        xForm.m_GetNextPanelOrdNo.Text = invno
+        xForm.SelectNextControl(xForm.m_GetNextPanelOrdNo, True, True, True, True)
+        xForm.m_GetNextSearch.PerformClick()
+        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.FormHeader.Text.StartsWith("Edit Work Order"), 30)
+        Return xForm
+    End Function
+
+    <Fact>
+    Public Sub AnotherShipToOfTheCustomerIsPickedForTheOpenOrder()
+        PrepareOrders()
         AddAccounts()
         OrderEntryTests.AddOrder("10000001", "001")
         Exec("UPDATE Master SET c_custno = '000300', c_shipno = '000301', c_company = 'Zenith Frames'")
@@ -512,17 +533,7 @@ Public Class OrderHelperTests
         Harness.Ignore(Of GLUpdates)()
         Dim vl_ShipNo As String = ""
         Harness.Run(Sub()
-                        v_OpenFormsL(2) = True
-                        Dim xForm As New EditOrders
-                        xForm.ReceiveVars("E")
-                        xForm.TopLevel = True
-                        xForm.Show()
-                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.m_GetNextPanelOrdNo.Enabled, 30)
-                        xForm.m_GetNextPanelOrdNo.Focus()
-                        xForm.m_GetNextPanelOrdNo.Text = "10000001"
-                        xForm.SelectNextControl(xForm.m_GetNextPanelOrdNo, True, True, True, True)
-                        xForm.m_GetNextSearch.PerformClick()
-                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.FormHeader.Text.StartsWith("Edit Work Order"), 30)
+                        Dim xForm = OpenOrder("10000001")
                         ' the change ship-to link lists the customer's ship-tos; the user picks the second
                         Harness.OnForm(Of OrdCustListShp)(Sub(f)
                                                               Assert.Equal("Zenith Frames", f.BillingC_companyTextBox.Text)
@@ -536,6 +547,47 @@ Public Class OrderHelperTests
                     End Sub, 90)
         Assert.Equal("000302", vl_ShipNo)
         Assert.Equal("The ShipTo Account No: 000301 has changed to: 000302 The Route, ShipVia, Salesman may have changed...", Harness.Messages.Last())
+    End Sub
+
+
+    <Fact>
+    Public Sub EachLookUpOfTheOrderHeaderPutsItsPickIntoTheBoxThatOpenedIt()
+        PrepareOrders()
+        OrderEntryTests.AddCustomer()
+        OrderEntryTests.AddOrder("10000001", "001")
+        For Each r In {({"000001", "03", "1", "T01", "", "NORTH TERRITORY"}), ({"000002", "03", "1", "T02", "", "SOUTH TERRITORY"}),
+                       ({"000003", "02", "1", "S01", "", "JONES"}), ({"000004", "04", "2", "R01", "R0001", "MONDAY ROUTE"})}
+            Exec("INSERT INTO LookUp2 (c_keyid, c_typeid, c_levelid, c_level, c_codeid, c_codeid5, c_selname, c_active) VALUES (@p0, @p1, @p2, '2', @p3, @p4, @p5, 1)", r(0), r(1), r(2), r(3), r(4), r(5))
+        Next
+        Exec("INSERT INTO TaxCodes (c_codeid, c_strate, c_ctrate, c_cyrate, c_active) VALUES ('T10', 6, 1, 0.5, 1)")
+        Exec("INSERT INTO LookUp1 (c_keyid, c_typeid, c_level, c_selname, c_active) VALUES ('000001', '20', '2', 'CALL BEFORE DELIVERY', 1)")
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_Boxes As String() = Nothing
+        Harness.Run(Sub()
+                        Dim xForm = OpenOrder("10000001")
+                        Harness.OnForm(Of LookUpComment)(Sub(f) f.CmdApply.PerformClick())
+                        xForm.Comt2ShipToCmd.PerformClick()
+                        ' the user types the start of a code and leaves the box: its list opens on what was typed
+                        Dim vl_Pick = Sub(box As TextBox, typed As String)
+                                          box.Focus()
+                                          box.Text = typed
+                                          Fire(box, "OnValidated")
+                                      End Sub
+                        Harness.OnForm(Of LookUp2Sel)(Sub(f)
+                                                          Assert.Equal(2, f.LookUp2DataGridView.Rows.Count)
+                                                          f.m_TypeIDFilter.Text = "SOUTH"
+                                                          f.CmdApply.PerformClick()
+                                                      End Sub)
+                        vl_Pick(xForm.C_terrcodeTextBox, "T")
+                        Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
+                        vl_Pick(xForm.C_deptcodeTextBox, "S")
+                        Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
+                        vl_Pick(xForm.C_routeTextBox, "R")
+                        Harness.OnForm(Of LookUpTaxCode)(Sub(f) f.CmdApply.PerformClick())
+                        vl_Pick(xForm.C_taxcodeTextBox, "T1")
+                        vl_Boxes = {xForm.C_terrcodeTextBox.Text, xForm.C_deptcodeTextBox.Text, xForm.C_routeTextBox.Text, xForm.C_taxcodeTextBox.Text, xForm.C_comt2TextBox.Text}
+                    End Sub, 90)
+        Assert.Equal({"T02", "S01", "R0001", "T10", "CALL BEFORE DELIVERY"}, vl_Boxes)
     End Sub
 
 End Class
