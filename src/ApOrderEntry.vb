@@ -1,7 +1,17 @@
 ''' <summary>
 ''' Payables: enters a vendor invoice as an open payable (apMaster type "M" with its apDetails line) to be approved and paid.
+''' ApOrderCredit is this screen for vendor credits.
 ''' </summary>
 Public Class ApOrderEntry
+    ''' <summary>
+    ''' "M" for a vendor invoice; "C" for a vendor credit, saved with a negative amount and balance
+    ''' and its journal sides reversed, so it reduces what is owed when the payables are paid.
+    ''' </summary>
+    Protected vp_TypeOrder As String = "M"
+    ''' <summary>What the document number is called in the messages.</summary>
+    Protected vp_DocName As String = "Invoice Number"
+    ''' <summary>Marks the document number in the journal note.</summary>
+    Protected vp_NoteCode As String = "INV:"
 
     Private Sub ApOrderEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         m_Company.ReadOnly = True
@@ -47,7 +57,7 @@ Public Class ApOrderEntry
             p_GetOkOnly() : m_VendNo.Focus() : Exit Sub
         End If
         If f_IsStringEmpty(vl_InvNo) Then
-            v_Msg = "Invalid Input - Invoice Number cannot be blank"
+            v_Msg = "Invalid Input - " & vp_DocName & " cannot be blank"
             p_GetOkOnly() : m_InvNo.Focus() : Exit Sub
         End If
         If vl_Amount <= 0 Then
@@ -63,7 +73,7 @@ Public Class ApOrderEntry
         p_PassValuesC(10, vl_VendNo)
         Using viSyPass = New GLUpdates : viSyPass.ReceiveVars("TestApInvNo") : viSyPass.TopLevel = True : viSyPass.ShowDialog() : End Using
         If Trim(f_ReturnValuesC(9, 1)) = "NOGOOD" Then
-            v_Msg = "System indicates - that this Invoice Number Already Exist for this Vendor, please verify before continuing..."
+            v_Msg = "System indicates - that this " & vp_DocName & " Already Exist for this Vendor, please verify before continuing..."
             v_MsgIcon = 1
             p_GetOkOnly()
             Exit Sub
@@ -89,6 +99,13 @@ Public Class ApOrderEntry
 
         Dim vl_Vendor As DataRow = Me.InventoryDataSet.Vendor.Rows(0)
         Dim vl_Value As Decimal = vl_Amount
+        Dim vl_Side As String = "D"
+        Dim vl_Other As String = "C"
+        If vp_TypeOrder = "C" Then
+            vl_Value = -vl_Amount
+            vl_Side = "C"
+            vl_Other = "D"
+        End If
         Dim vl_Row As DataRow = Me.GeneralDataSet.apMaster.NewRow()
         vl_Row("c_apnum") = vl_NewKeyapno
         vl_Row("c_vendno") = vl_VendNo
@@ -109,7 +126,7 @@ Public Class ApOrderEntry
         vl_Row("c_invno") = vl_InvNo
         vl_Row("c_cashdisc") = False
         vl_Row("c_approved") = False
-        vl_Row("c_typeorder") = "M"
+        vl_Row("c_typeorder") = vp_TypeOrder
         vl_Row("c_statcode") = "O"
         vl_Row("c_refno") = "n/a"
         vl_Row("c_arcode") = "Y"
@@ -144,13 +161,13 @@ Public Class ApOrderEntry
             Exit Sub
         End Try
 
-        ' Journal: the expense account and the payables control, as PoOrderEntry posts them.
+        ' Journal: the expense account and the payables control, as PoOrderEntry posts them (reversed for a credit).
         f_ReturnStrDate(True, m_InvDate.Value)
         Dim vl_Date As String = v_StrToDayDate
-        Dim vl_Note As String = vl_VendNo & ", INV:" & vl_InvNo & " - " & Trim(m_Company.Text)
+        Dim vl_Note As String = vl_VendNo & ", " & vp_NoteCode & vl_InvNo & " - " & Trim(m_Company.Text)
         f_SetJournalEntry("E", "5", "", "", "", "", "", "", "")
-        f_SetJournalEntry("M", "5", "D", Mid(vl_GLAcctNo, 1, 8), vl_InvNo, vl_Amount.ToString("0.00"), vl_Date, vl_Note, "D")
-        f_SetJournalEntry("S", "5", "T", "1", vl_InvNo, vl_Amount.ToString("0.00"), vl_Date, vl_Note, "C")
+        f_SetJournalEntry("M", "5", "D", Mid(vl_GLAcctNo, 1, 8), vl_InvNo, vl_Amount.ToString("0.00"), vl_Date, vl_Note, vl_Side)
+        f_SetJournalEntry("S", "5", "T", "1", vl_InvNo, vl_Amount.ToString("0.00"), vl_Date, vl_Note, vl_Other)
         Using FrmKeyGen As New GLUpdates
             FrmKeyGen.ReceiveVars("PostJournal5")
             FrmKeyGen.TopLevel = True
