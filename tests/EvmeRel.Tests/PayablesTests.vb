@@ -198,6 +198,56 @@ Public Class PayablesTests
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM apMaster")))
     End Sub
 
+    <Fact>
+    Public Sub PaymentRules()
+        NewBooks()
+        Harness.Ignore(Of GLUpdates)()
+        ' Nothing approved to pay, nothing open to pay by hand.
+        Harness.OnForm(Of apProChecks)(Sub(f)
+                                           Harness.ClickButton(f, "Process")
+                                           f.Close()
+                                       End Sub)
+        Harness.Answer("OK")
+        Harness.OnForm(Of apPayment)(Sub(f)
+                                         f.m_CheckNo.Text = "5001"
+                                         f.m_Amount.Text = "10"
+                                         Harness.ClickButton(f, "Post")
+                                         f.Close()
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        Using frm As New apProChecks
+                            frm.ShowDialog()
+                        End Using
+                        Using frm As New apPayment
+                            frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal({"No Approved Payables found to pay...", "No open Payable selected to pay..."}, Harness.Messages.ToArray())
+
+        ' A manual payment needs a check number and an amount.
+        AddPayable("P0000001", "V00002", "INV-300", "M", 500D, 500D, "O", False)
+        Harness.OnForm(Of apPayment)(Sub(f)
+                                         f.m_CheckNo.Text = ""
+                                         f.m_Amount.Text = "10"
+                                         Harness.ClickButton(f, "Post")
+                                         f.m_CheckNo.Text = "5001"
+                                         f.m_Amount.Text = "0"
+                                         Harness.ClickButton(f, "Post")
+                                         f.Close()
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        Using frm As New apPayment
+                            frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal({"Invalid Input - Check Number cannot be blank", "Invalid Input - Amount must be greater than zero"}, Harness.Messages.ToArray())
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM apRegister")))
+        Assert.Equal(500D, CDec(Scalar("SELECT c_balance FROM apMaster WHERE c_apnum = 'P0000001'")))
+    End Sub
+
     ''' <summary>Builds a payables report from RptApMast and returns the invoice numbers its report shows.</summary>
     Private Shared Function PayablesReport(ByVal reportType As String) As String()
         Dim vl_Shown As New List(Of String)
@@ -232,6 +282,37 @@ Public Class PayablesTests
         Assert.Equal({"INV-A", "INV-B"}, PayablesReport("C"))
         Assert.Equal({"INV-A"}, PayablesReport("A"))
         Assert.Equal({"INV-A", "INV-B", "INV-C"}, PayablesReport("H"))
+    End Sub
+
+    <Fact>
+    Public Sub ReportDatesMustBeInOrder()
+        NewBooks()
+        Harness.OnForm(Of RptApMast)(Sub(f)
+                                         f.m_DateCheckBox.Checked = True
+                                         f.m_ToDate.Value = f.m_FromDate.Value.AddDays(-1)
+                                         Harness.ClickButton(f, "Build")
+                                         f.Close()
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.OnForm(Of RptApPayment)(Sub(f)
+                                            f.m_ToDate.Value = f.m_FromDate.Value.AddDays(-1)
+                                            Harness.ClickButton(f, "Build")
+                                            f.Close()
+                                        End Sub)
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptApMast
+                            m_Rpt.ReceiveVars("H")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                        Using m_Rpt As New RptApPayment
+                            m_Rpt.ReceiveVars("A")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal({"Invalid Input - To Date cannot be before From Date", "Invalid Input - To Date cannot be before From Date"}, Harness.Messages.ToArray())
     End Sub
 
     <Fact>
