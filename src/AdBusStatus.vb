@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Admin editer over the BusStatus table: rows are added, changed or deleted in the grid and written
 ''' back only by Save All, behind the editer password.
+''' AdBusStatus2 is this editer with last year's buckets.
 ''' </summary>
 Public Class AdBusStatus
 
