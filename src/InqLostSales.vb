@@ -47,10 +47,10 @@ Public Class InqLostSales
                 FormHeader.Text = "Detail Lost Sales - " & Trim(vp_ItemNoKey) & ", " & vp_CallDescrip
         End Select
 
-        ' The Date values are converted to text, which the pickers parse, giving a range from 365
+        ' The Date values go to Value (Mono's picker parses Text only in its display format), giving a range from 365
         ' days ago up to now.
-        LostSalesFromDateTimePicker.Text = System.DateTime.Now.AddDays(-365)
-        LostSalesToDateTimePicker.Text = System.DateTime.Now
+        LostSalesFromDateTimePicker.Value = System.DateTime.Now.AddDays(-365)
+        LostSalesToDateTimePicker.Value = System.DateTime.Now
 
         m_RadioItemNo.Checked = False
         m_RadioReason.Checked = False

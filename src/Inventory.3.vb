@@ -127,10 +127,10 @@ Partial Public Class Inventory
 
         Set_mVariables()
         ' The sales date range defaults to the twelve months up to today, for example from the
-        ' same day one year ago through today. The Date values are turned into text when they are
-        ' assigned to Text.
-        SalesFrom_DateTimePicker.Text = DateTime.Now.AddMonths(-12)
-        SalesTo_DateTimePicker.Text = DateTime.Now
+        ' same day one year ago through today. The Date values go to Value (Mono's picker parses
+        ' Text only in its own display format).
+        SalesFrom_DateTimePicker.Value = DateTime.Now.AddMonths(-12)
+        SalesTo_DateTimePicker.Value = DateTime.Now
         ' The flag is cleared last, after every tab, radio button and date has been set.
         vp_IsTabLoading = False
     End Sub

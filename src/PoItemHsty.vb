@@ -39,14 +39,14 @@ Public Class PoItemHsty
     ''' </summary>
     Private Sub HostWIP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        ' Set up Dates
-        m_From_DateTimePicker.Text = DateTime.Now.AddDays(-90)
+        ' Set up Dates (Value: Mono's picker parses Text only in its own display format)
+        m_From_DateTimePicker.Value = DateTime.Now.AddDays(-90)
         m_ItemNoRadio.Checked = True
         m_OrderNoRadio.Checked = False
         LoadAllData()
         vp_AllowSaveAll = False
         m_ReceiptsINCheckBox.CheckState = CheckState.Checked
-        m_To_DateTimePicker.Text = DateTime.Now.AddDays(30)
+        m_To_DateTimePicker.Value = DateTime.Now.AddDays(30)
         SetFilter()
         vp_HasLoaded = True
 

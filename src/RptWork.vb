@@ -109,11 +109,11 @@ Public Class RptWork
       End If
     End If
 
-    ' Ledger group. The start date becomes the day after the stored c_lstcldate. The Text
-    ' assignment must parse before AddDays(1) shifts the Value.
+    ' Ledger group. The start date becomes the day after the stored c_lstcldate. The Value
+    ' assignment (not Text: Mono parses Text only in its display format) must parse before AddDays(1) shifts the Value.
     If Main.f_IsThisCharPresent("SITC", vp_ReportType) Then
       'Restricted By TimeFrame
-      m_From_DateTimePicker.Text = C_lstcldateTextBox.Text
+      m_From_DateTimePicker.Value = C_lstcldateTextBox.Text
       m_From_DateTimePicker.Value = m_From_DateTimePicker.Value.AddDays(1)
 
       FormHeader.Text = "Sales Ledger (Master)"

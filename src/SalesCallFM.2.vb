@@ -156,12 +156,12 @@ Partial Public Class SalesCallFM
         ' A Date is assigned to Text, so VB converts it to a string, which the picker then parses.
         ' The default range is one year back from now, for example from the same day twelve months
         ' ago up to today; the lost-sales tab below uses the same range.
-        SalesFrom_DateTimePicker.Text = Date.Now.AddMonths(-12)
-        SalesTo_DateTimePicker.Text = Date.Now
+        SalesFrom_DateTimePicker.Value = Date.Now.AddMonths(-12)
+        SalesTo_DateTimePicker.Value = Date.Now
 
         TabControl1.SelectedTab = TabLostSales
-        LostSalesFromDateTimePicker.Text = Date.Now.AddMonths(-12)
-        LostSalesToDateTimePicker.Text = Date.Now
+        LostSalesFromDateTimePicker.Value = Date.Now.AddMonths(-12)
+        LostSalesToDateTimePicker.Value = Date.Now
 
         TabControl1.SelectedTab = TabNotes
 

@@ -535,7 +535,7 @@ Partial Public Class SalesCallFM
                 pvInt *= 7
                 ' Setting the picker raises ValueChanged, which goes through AnyTextChangeShipTo
                 ' and re-checks Apply while editing.
-                C_ncdateDateTimePicker.Text = pvcdate.AddDays(pvInt)
+                C_ncdateDateTimePicker.Value = pvcdate.AddDays(pvInt)
             End If
         End If
 

@@ -57,6 +57,24 @@ VALUES ('02003', '02', '003', 'Australia', '', '2', 1);
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
 VALUES ('02004', '02', '004', 'United Kingdom', '', '2', 1);
 
+-- SelOptions type 04: item types (RptInventory's type list, which starts at its first entry).
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('04001', '04', '001', 'Stock', '', '2', 1);
+
+-- SelOptions type 10: payment types (Payment, the order screens' cash tab, RptArPayment); the code reads
+-- the three leading digits (001/002 cash and check, 003 card, 007 write-off).
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('10001', '10', '001', '001 Cash', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('10002', '10', '002', '002 Check', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('10003', '10', '003', '003 Credit Card', '', '2', 1);
+
+INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
+VALUES ('10007', '10', '007', '007 Write-Off', '', '2', 1);
+
 -- SelOptions type 12: the merge fields the form letters replace ({c_option} in a letter), kept in Form Letters Setup.
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
 VALUES ('12001', '12', '001', 'Company Name', 'c_company', '2', 1);

@@ -210,6 +210,8 @@ Public NotInheritable Class Harness
             If vl_Top Is Nothing OrElse vp_Seen.Contains(vl_Top) Then Exit Sub
             ' An ignored dialog on top keeps the windows under it waiting (they are disabled meanwhile).
             If vp_Ignored.Contains(vl_Top.GetType()) Then Exit Sub
+            ' A user leaves a screen only once its background load is done.
+            If vp_CloseAll AndAlso vl_Next Is Nothing AndAlso MessageText(vl_Top) Is Nothing AndAlso DeclareSystemVar.v_cThreadRunning.Contains(True) Then Exit Sub
             vp_Seen.Add(vl_Top)
             Dim vl_Text As String = MessageText(vl_Top)
             Windows.Add(vl_Top.Text)

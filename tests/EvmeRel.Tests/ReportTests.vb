@@ -55,7 +55,6 @@ Public Class ReportTests
     <Fact>
     Public Sub InventoryPriceListShowsTheActiveItemsOfTheVendor()
         Prepare()
-        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('04001', '04', '001', 'Stock', '2', 1)")
         AddItem("FRAME-100", "V00001", True, 5)
         AddItem("FRAME-200", "V00002", True, 5)
         AddItem("MAT-100", "V00001", False, 5)
