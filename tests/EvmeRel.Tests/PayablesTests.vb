@@ -199,6 +199,27 @@ Public Class PayablesTests
     End Sub
 
     <Fact>
+    Public Sub CheckRegisterMarksACheckCleared()
+        NewBooks()
+        Scalar("INSERT INTO apRegister (c_cashid, c_vendno, c_company, c_warehouse, c_trandate, c_trantype, c_refno, c_debit, c_credit, c_balance, c_cleared) " &
+               "VALUES ('0000001001', 'V00001', 'Acme Supply', '001', @p0, 'C', '0000001001', 0, 500, 0, 0)", Date.Today)
+        Harness.OnForm(Of apRegister)(Sub(f)
+                                          f.ApRegisterDataGridView.CurrentCell = f.ApRegisterDataGridView.Rows(0).Cells("DataGridViewColumn7")
+                                          CType(f.ApRegisterBindingSource.Current, DataRowView)("c_cleared") = True
+                                          Harness.ClickButton(f, "Save All")
+                                          f.Close()
+                                      End Sub)
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Using frm As New apRegister
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.True(CBool(Scalar("SELECT c_cleared FROM apRegister WHERE c_cashid = '0000001001'")))
+    End Sub
+
+    <Fact>
     Public Sub PaymentRules()
         NewBooks()
         Harness.Ignore(Of GLUpdates)()
