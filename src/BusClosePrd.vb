@@ -40,7 +40,9 @@ Public Class BusClosePrd
         Dim vl_PeriodNo As Integer = 0
         Integer.TryParse(vl_Period, vl_PeriodNo)
         vl_PeriodNo += 1
-        If vl_PeriodNo > 13 Then vl_PeriodNo = 1
+        ' After period 12 it starts again at 01: CloseGL reads the current period as a month (1 to 12),
+        ' and its close of period 12 goes on to the year close, which sets period 01.
+        If vl_PeriodNo > 12 Then vl_PeriodNo = 1
         Dim vl_NewPeriod As String = vl_PeriodNo.ToString("00")
         For Each x_row As DataRow In Me.SystemDataSet.Warehouse.Rows
             x_row("c_curtprd") = vl_NewPeriod
