@@ -19,7 +19,6 @@ Partial Class ApOrderCredit
         '
         'ApOrderCredit
         '
-        Me.ClientSize = New System.Drawing.Size(900, 395)
         Me.Name = "ApOrderCredit"
         Me.Text = "Payables (Credit)"
         Me.ResumeLayout(False)
