@@ -21,6 +21,10 @@ Partial Public Class Warehouse
         ' Try; the add flag is still cleared below, so a failed apply never bumps the counter
         ' later.
         Try
+            ' For Mono: its EndEdit writes no box into the row; Windows' writes every one.
+            For Each v_Binding As Binding In WarehouseBindingSource.CurrencyManager.Bindings
+                v_Binding.WriteValue()
+            Next
             WarehouseBindingSource.EndEdit()
             ' vp_KeyIDCount advances only for a record started by CmdAddNewRec, so the next
             ' suggested ID follows on; an applied edit leaves it alone.

@@ -80,7 +80,8 @@ Partial Class Warehouse
         Me.RectangleShape2 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShape1 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.C_headcfTextBox = New System.Windows.Forms.TextBox()
-        Me.WarehouseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        ' For Mono: its AddNew makes the new warehouse current, as Windows does.
+        Me.WarehouseBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.SystemDataSet = New EvmeRel.SystemDataSet()
         Me.C_spare8CheckBox = New System.Windows.Forms.CheckBox()
         Me.C_spare7CheckBox = New System.Windows.Forms.CheckBox()

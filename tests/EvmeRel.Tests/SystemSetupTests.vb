@@ -74,6 +74,37 @@ Public Class SystemSetupTests
     End Sub
 
     <Fact>
+    Public Sub NewWarehouseIsAddedAndSaved()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Harness.OnForm(Of Warehouse)(Sub(f)
+                                         f.CmdAddNewRec.PerformClick()
+                                         Assert.Equal("002", f.C_sysidTextBox.Text)
+                                         ' the user tabs out of the suggested id
+                                         f.SelectNextControl(f.C_sysidTextBox, True, True, True, True)
+                                         Assert.True(f.C_companyTextBox.Enabled)
+                                         f.C_companyTextBox.Text = "North Warehouse"
+                                         f.CmdApply.PerformClick()
+                                         f.CmdSaveAll.PerformClick()
+                                         CloseWarehouse(f)
+                                     End Sub)
+        Harness.Answer("Yes")
+        Harness.Answer("OK")
+        Harness.Run(Sub() OpenModal(New Warehouse))
+        Assert.Equal(2, Harness.Messages.Count)
+
+        Dim ds As New SystemDataSet
+        Call New WarehouseTableAdapter().Fill(ds.Warehouse)
+        Assert.Equal("001,002", String.Join(",", ds.Warehouse.Select(Function(r) Trim(r.c_sysid)).OrderBy(Function(k) k)))
+        Dim vl_New = ds.Warehouse.Single(Function(r) Trim(r.c_sysid) = "002")
+        Assert.Equal("002,North Warehouse", Trim(vl_New.c_selname))
+        Assert.Equal(120, vl_New.c_wocounter)
+        Assert.Equal("01", Trim(vl_New.c_curtprd))
+        Assert.True(vl_New.c_holdsys)
+        Assert.Equal("Main Warehouse", Trim(ds.Warehouse.Single(Function(r) Trim(r.c_sysid) = "001").c_company))
+    End Sub
+
+    <Fact>
     Public Sub SystemPasswordChangeIsKept()
         TestDatabase.Fresh()
         Session.LogOn()
