@@ -110,9 +110,13 @@ Public Class ShipOrdersTests
         Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Update(vl_Invt.Inventory)
     End Sub
 
-    ''' <summary>An open work order of one line (qty x 5.00), as order entry saves it.</summary>
-    Private Shared Sub AddOrder(ByVal invNo As String, ByVal qty As Decimal, Optional ByVal typeOrder As String = "W", Optional ByVal added As Date = Nothing)
+    ''' <summary>
+    ''' An open work order of one line (qty x 5.00), as order entry saves it; shipped is the quantity
+    ''' on hand to ship when less than ordered.
+    ''' </summary>
+    Private Shared Sub AddOrder(ByVal invNo As String, ByVal qty As Decimal, Optional ByVal typeOrder As String = "W", Optional ByVal added As Date = Nothing, Optional ByVal shipped As Decimal = -1)
         If added = Nothing Then added = Date.Today
+        If shipped < 0 Then shipped = qty
         Dim vl_Ords As New OrdersDataSet
         Dim vl_Total As Decimal = qty * 5D
         Dim vl_Mast = vl_Ords.Master.NewRow()
@@ -128,7 +132,7 @@ Public Class ShipOrdersTests
         vl_Line("c_keyid") = invNo & "0001" : vl_Line("c_invno") = invNo : vl_Line("c_warehouse") = "001"
         vl_Line("c_custno") = "100001" : vl_Line("c_shipno") = "200001" : vl_Line("c_itemno") = "MOULD1"
         vl_Line("c_invtkeyid") = "001MOULD1" : vl_Line("c_descrip") = "Oak moulding" : vl_Line("c_uom") = "FT" : vl_Line("c_class") = "Moulding"
-        vl_Line("c_qtyord") = qty : vl_Line("c_qtyship") = qty : vl_Line("c_aloc") = qty : vl_Line("c_ship") = True
+        vl_Line("c_qtyord") = qty : vl_Line("c_qtyship") = shipped : vl_Line("c_aloc") = shipped : vl_Line("c_ship") = True
         vl_Line("c_runitprice") = 5D : vl_Line("c_funitprice") = 5D : vl_Line("c_totprice") = vl_Total
         vl_Line("c_subtotal") = vl_Total : vl_Line("c_totsale") = vl_Total
         vl_Line("c_typeorder") = typeOrder : vl_Line("c_statcode") = "O" : vl_Line("c_typesale") = "Stock"
@@ -170,19 +174,16 @@ Public Class ShipOrdersTests
 
     ' ---------- jobs ----------
 
-    <Fact>
-    Public Sub ConfirmOrder_SetsTypeConfirmed()
-        Prepare()
-        AddCustomerAndItem()
-        AddOrder("00000101", 4)
+    ''' <summary>Confirms the order as the user does in Confirm Orders; the print left off.</summary>
+    Private Shared Sub ConfirmOrder(ByVal invNo As String)
         Harness.Expect(Of MiscUpdates)()
         Harness.Answer("Yes")   ' Save All?
         Harness.Ignore(Of OrderUpdates)()
         Harness.Ignore(Of GLUpdates)()
         Harness.Run(Sub()
                         Dim xForm = OpenShipOrders("C")
-                        FetchOrder(xForm, "101")
-                        Harness.WaitUntil(Function() xForm.C_invnoTextBox.Text = "00000101" AndAlso xForm.CmdCancelEdit.Enabled, 20)
+                        FetchOrder(xForm, invNo)
+                        Harness.WaitUntil(Function() xForm.C_invnoTextBox.Text = invNo AndAlso xForm.CmdCancelEdit.Enabled, 20)
                         PickTermsAndShipVia(xForm)
                         xForm.m_PrintCheckBox.Checked = False
                         xForm.C_dteconfirmDateTimePicker.Value = Date.Now
@@ -190,8 +191,41 @@ Public Class ShipOrdersTests
                         xForm.CmdSaveAll.PerformClick()
                         Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 30)
                     End Sub, 90)
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmOrder_SetsTypeConfirmed()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000101", 4)
+        ConfirmOrder("00000101")
         Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000101")))
         Assert.Equal("O", Trim(Scalar("SELECT c_statcode FROM Master WHERE c_invno = @p0", "00000101")))
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmOrder_ShortShipmentRecordsTheLostSale()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000112", 4, shipped:=3)
+        ConfirmOrder("00000112")
+        ' Each lost line takes the next number of the lost-sales counter (GLsystem 002).
+        Dim vl_Counter As String = Trim(Scalar("SELECT c_keyapcounter FROM GLsystem WHERE c_keyid = '002'"))
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Dim vl_Cmd As New SqlCommand("SELECT c_keyid, c_itemno, c_qtyord, c_qtyship, c_qtylost, c_reason FROM LostSales WHERE c_invno = @p0", vl_Con)
+            vl_Cmd.Parameters.AddWithValue("@p0", "00000112")
+            Using vl_Read = vl_Cmd.ExecuteReader()
+                Assert.True(vl_Read.Read())
+                Assert.Equal(CInt(vl_Counter) - 1, CInt(vl_Read("c_keyid")))
+                Assert.Equal("MOULD1", Trim(vl_Read("c_itemno")))
+                Assert.Equal(4D, CDec(vl_Read("c_qtyord")))
+                Assert.Equal(3D, CDec(vl_Read("c_qtyship")))
+                Assert.Equal(1D, CDec(vl_Read("c_qtylost")))
+                Assert.Equal("Short Shipped", Trim(vl_Read("c_reason")))
+                Assert.False(vl_Read.Read())
+            End Using
+        End Using
     End Sub
 
     ''' <summary>Posts the order's shipment as the user does in Post Shipments; prints and payment left off.</summary>
@@ -226,6 +260,20 @@ Public Class ShipOrdersTests
         Assert.Equal(20D, CDec(Scalar("SELECT c_balance FROM Billing WHERE c_custno = '100001'")))
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM History WHERE c_invno = @p0", "00000102")))
         Assert.True(CInt(Scalar("SELECT COUNT(*) FROM Journal")) > 0)
+    End Sub
+
+    <Fact>
+    Public Sub PostShipment_KeysTheHistoryLineAfterTheCustomersLast()
+        Prepare(True)
+        AddCustomerAndItem()
+        ' The customer's last history line, from an earlier sale.
+        Exec("INSERT INTO History (c_keyid, c_invno, c_refno, c_descrip, c_trandte, c_debit, c_credit, c_discamt, c_custno, c_typecode, c_cashid, c_balance) " &
+             "VALUES ('100001000007', '00000090', '', 'Sale', @p0, 15, 0, 0, '100001', 'S', '', 0)", Date.Today.AddDays(-20))
+        AddOrder("00000113", 4)
+        PostShipment("00000113")
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM History WHERE c_custno = '100001'")))
+        Assert.Equal("100001000008", Trim(Scalar("SELECT c_keyid FROM History WHERE c_invno = @p0", "00000113")))
+        Assert.Equal(20D, CDec(Scalar("SELECT c_debit FROM History WHERE c_invno = @p0", "00000113")))
     End Sub
 
     <Fact>
