@@ -175,8 +175,9 @@ Public Class ShipOrdersTests
     ' ---------- jobs ----------
 
     ''' <summary>Confirms the order as the user does in Confirm Orders; the print left off.</summary>
-    Private Shared Sub ConfirmOrder(ByVal invNo As String)
+    Private Shared Sub ConfirmOrder(ByVal invNo As String, Optional ByVal deleteLine As Boolean = False)
         Harness.Expect(Of MiscUpdates)()
+        If deleteLine Then Harness.Answer("Yes")   ' Delete this line item?
         Harness.Answer("Yes")   ' Save All?
         Harness.Ignore(Of OrderUpdates)()
         Harness.Ignore(Of GLUpdates)()
@@ -187,6 +188,7 @@ Public Class ShipOrdersTests
                         PickTermsAndShipVia(xForm)
                         xForm.m_PrintCheckBox.Checked = False
                         xForm.C_dteconfirmDateTimePicker.Value = Date.Now
+                        If deleteLine Then xForm.CmdDeleteItem.PerformClick()
                         xForm.CmdApply.PerformClick()
                         xForm.CmdSaveAll.PerformClick()
                         Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 30)
@@ -201,6 +203,18 @@ Public Class ShipOrdersTests
         ConfirmOrder("00000101")
         Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000101")))
         Assert.Equal("O", Trim(Scalar("SELECT c_statcode FROM Master WHERE c_invno = @p0", "00000101")))
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmOrder_DeletedLineIsALostSale()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000114", 4)
+        ConfirmOrder("00000114", True)
+        ' The line marked "D" is removed at the save.
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_invno = @p0", "00000114")))
+        Assert.Equal(4D, CDec(Scalar("SELECT c_qtylost FROM LostSales WHERE c_invno = @p0", "00000114")))
+        Assert.Equal("Line Deleted", Trim(Scalar("SELECT c_reason FROM LostSales WHERE c_invno = @p0", "00000114")))
     End Sub
 
     <Fact>
