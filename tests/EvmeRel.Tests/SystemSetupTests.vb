@@ -105,6 +105,27 @@ Public Class SystemSetupTests
     End Sub
 
     <Fact>
+    Public Sub NewWarehouseIdMustBeThreeDigitsAndUnused()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Harness.OnForm(Of Warehouse)(Sub(f)
+                                         f.CmdAddNewRec.PerformClick()
+                                         For Each vl_Id As String In {"0A2", "001"}
+                                             f.C_sysidTextBox.Text = vl_Id
+                                             f.SelectNextControl(f.C_sysidTextBox, True, True, True, True)
+                                             Assert.False(f.C_companyTextBox.Enabled)
+                                         Next
+                                         f.CmdCancelEdit.PerformClick()
+                                         CloseWarehouse(f)
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Run(Sub() OpenModal(New Warehouse))
+        Assert.Equal({"Invalid UserGroup ID - Must be 0-9", "SysID already exist.. please enter a unique code from 0-9..."}, Harness.Messages.ToArray())
+        Assert.Equal(1, CInt(New WarehouseTableAdapter().GetData().Rows.Count))
+    End Sub
+
+    <Fact>
     Public Sub SystemPasswordChangeIsKept()
         TestDatabase.Fresh()
         Session.LogOn()
