@@ -315,4 +315,55 @@ Public Class ReportTests
         Assert.Matches("filename=.*Statement_100001\.pdf", vl_Mail(0))
     End Sub
 
+    ''' <summary>
+    ''' The program's letter templates (LetterSys, shipped beside EvmeRel.exe) put where the running
+    ''' executable is, since the letters read them from Application.StartupPath.
+    ''' </summary>
+    Private Shared Sub InstallLetters()
+        Dim vl_From = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(PrtFormLetter).Assembly.Location), "LetterSys")
+        Dim vl_To = IO.Path.Combine(Application.StartupPath, "LetterSys")
+        IO.Directory.CreateDirectory(vl_To)
+        For Each vl_File In IO.Directory.GetFiles(vl_From, "FrmLetter_*.rtf")
+            IO.File.Copy(vl_File, IO.Path.Combine(vl_To, IO.Path.GetFileName(vl_File)), True)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub FormLetterMergesTheCustomersNameAndAddress()
+        Prepare()
+        InstallLetters()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        Exec("UPDATE Billing SET c_addr2 = 'ZNULL', c_addr3 = 'ZNULL', c_addr4 = 'ZNULL', c_contact = 'Ann Alder', c_email = 'ann@alder.example' WHERE c_custno = '100001'")
+        Dim vl_Letters As New List(Of String)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustAddrLabels)(Sub(f)
+                                                 f.m_GetNextPanelOrdNo.Text = "100001"
+                                                 LeaveField(f.m_GetNextPanelOrdNo)
+                                                 f.m_GetNextSearch.PerformClick()
+                                                 Harness.OnForm(Of PrtFormLetter)(Sub(l)
+                                                                                      For Each r As OrdersDataSet.WDOmasterRow In l.OrdersDataSet.WDOmaster
+                                                                                          vl_Letters.Add(r.c_note)
+                                                                                      Next
+                                                                                      vl_Shown = OnReport(Of PrtSingleLetter)(Function(r) r.ReportViewer1)
+                                                                                      l.CmdPrt.PerformClick()
+                                                                                      l.Close()
+                                                                                  End Sub)
+                                                 f.CmdBuild.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        ' Reports > Customers > Form Letters (Batch), as MunRptCustBatchLetters_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustAddrLabels
+                            m_Rpt.ReceiveVars("L")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Single(vl_Letters)
+        Dim vl_Lines = vl_Letters(0).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        Assert.Equal({"Alder Frames", "1 Main St", "Albany, NY 12201", "", "", "Dear Ann Alder,"}, vl_Lines.Take(6).ToArray())
+        Assert.Equal({"100001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_WDOmaster"), "c_keyid"))
+        Assert.Equal(vl_Letters(0), vl_Shown.Data.Tables("OrdersDataSet_WDOmaster").Rows(0)("c_note"))
+    End Sub
+
 End Class
