@@ -366,4 +366,141 @@ Public Class ReportTests
         Assert.Equal(vl_Letters(0), vl_Shown.Data.Tables("OrdersDataSet_WDOmaster").Rows(0)("c_note"))
     End Sub
 
+    ''' <summary>A new row of table with its values, the other columns as an entry screen leaves them, saved through update.</summary>
+    Private Shared Sub Save(ByVal table As DataTable, ByVal update As Action(Of DataTable), ByVal ParamArray values() As Object)
+        Dim vl_Row = table.NewRow()
+        For i As Integer = 0 To values.Length - 1 Step 2
+            vl_Row(CStr(values(i))) = values(i + 1)
+        Next
+        Defaults(vl_Row)
+        table.Rows.Add(vl_Row)
+        update(table)
+    End Sub
+
+    ''' <summary>f_ReturnStrDate's text of a date, as the reports print it.</summary>
+    Private Shared Function StrDate(ByVal d As Date) As String
+        Call f_ReturnStrDate(False, d)
+        Return v_StrToDayDate
+    End Function
+
+    <Fact>
+    Public Sub OpenOrdersReportShowsTheOpenOrdersOfTheChosenTypesAddedInTheTimeFrame()
+        Prepare()
+        Dim ods As New OrdersDataSet
+        Dim vl_Adapter As New OrdersDataSetTableAdapters.MasterTableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.MasterDataTable))
+        Save(ods.Master, vl_Update, "c_invno", "00005001", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001", "c_dteadded", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00005002", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "O", "c_typeorder", "Q", "c_warehouse", "001", "c_dteadded", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00005003", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001", "c_dteadded", Date.Today.AddDays(-400))
+        Save(ods.Master, vl_Update, "c_invno", "00005004", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "C", "c_typeorder", "W", "c_warehouse", "001", "c_dteadded", Date.Today)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptWork)(Sub(f)
+                                       f.m_FilterQuote.CheckState = CheckState.Unchecked
+                                       vl_Shown = OnReport(Of PrintWork)(Function(r) r.ReportViewer1)
+                                       f.CmdBuild.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        ' Reports > Work Orders > Open Orders (Master), as MunRptWorkOpenWork_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptWork
+                            Frm.ReceiveVars("M")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00005001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Master"), "c_invno"))
+        Assert.Equal("Open Orders (Master)", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal(StrDate(Date.Now.AddDays(-365)) & " To " & StrDate(Date.Now), vl_Shown.Parameters("OrderNum"))
+        Assert.Equal("WH = 001 Terr = 000 Type = WBRC Route = 00000 TaxCode = 000 SlsMan = 000", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub PeriodSalesReportShowsTheActiveSalesmenWithTheChosenYear()
+        Prepare()
+        Dim sds As New SystemDataSet
+        Dim vl_Adapter As New SystemDataSetTableAdapters.LookUp2TableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, SystemDataSet.LookUp2DataTable))
+        Save(sds.LookUp2, vl_Update, "c_keyid", "02001", "c_typeid", "02", "c_codeid", "001", "c_selname", "001 Sam", "c_level", "2", "c_active", True, "c_curt01", "100", "c_last01", "250")
+        Save(sds.LookUp2, vl_Update, "c_keyid", "02002", "c_typeid", "02", "c_codeid", "002", "c_selname", "002 Sue", "c_level", "2", "c_active", False, "c_curt01", "100", "c_last01", "300")
+        Save(sds.LookUp2, vl_Update, "c_keyid", "03001", "c_typeid", "03", "c_codeid", "001", "c_selname", "001 North", "c_level", "2", "c_active", True, "c_curt01", "100", "c_last01", "400")
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptPeriods)(Sub(f)
+                                          f.mRadioLastYear.Checked = True
+                                          vl_Shown = OnReport(Of PrintPeriods)(Function(r) r.ReportViewer1)
+                                          f.CmdBuild.PerformClick()
+                                          f.Close()
+                                      End Sub)
+        ' Reports > Sales > Period Sales, as MunRptSalesPrdSales_Click opens it
+        Harness.Run(Sub()
+                        Using frm As New RptPeriods
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Rows = vl_Shown.Data.Tables("SystemDataSet_LookUp2")
+        Assert.Equal({"02001"}, Column(vl_Rows, "c_keyid"))
+        Assert.Equal(250D, CDec(vl_Rows.Rows(0)("c_curt01")))
+        Assert.Equal("Salesman", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("Last Year - Period Sales", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentsLedgerShowsTheCustomersPaymentsOfTheBatch()
+        Prepare()
+        ' the payment types the criteria form lists (none are installed)
+        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10001', '10', '001', '001,Check', '2', 1)")
+        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10007', '10', '007', '007,Write-Off', '2', 1)")
+        Dim ods As New OrdersDataSet
+        Dim vl_Adapter As New OrdersDataSetTableAdapters.PaymentTableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.PaymentDataTable))
+        Save(ods.Payment, vl_Update, "c_cashid", "00000101", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0007", "c_type", "001,Check", "c_arcode", "P", "c_amtpaid", 50D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000102", "c_custno", "100002", "c_company", "Birch Framing", "c_warehouse", "001", "c_batch", "0007", "c_type", "001,Check", "c_arcode", "P", "c_amtpaid", 60D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000103", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0008", "c_type", "001,Check", "c_arcode", "P", "c_amtpaid", 70D, "c_dtepaid", Date.Today)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArPayment)(Sub(f)
+                                            f.m_BatchNo.Text = "0007"
+                                            f.m_CustNo.Text = "100001"
+                                            vl_Shown = OnReport(Of PrintPayments)(Function(r) r.ReportViewer1)
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        ' Reports > Accounts Receivable > Payments, as MunRptArPayments_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArPayment
+                            Frm.ReceiveVars("A")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00000101"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Payment"), "c_cashid"))
+        Assert.Equal("Payment(s) Ledger", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("WH = 001  Batch = 0007  CustNo = 100001", vl_Shown.Parameters("SubTitle"))
+        Assert.Equal("OFF", vl_Shown.Parameters("OrderNum"))
+    End Sub
+
+    <Fact>
+    Public Sub CustomerAccountsListingShowsTheActiveAccounts()
+        Prepare()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", False)
+        AddCustomer("100003", "Cedar Gallery", "NY", True)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustomer)(Sub(f)
+                                           vl_Shown = OnReport(Of PrintCustomer)(Function(r) r.ReportViewer1)
+                                           f.CmdBuild.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        ' Reports > Customers > Accounts List, as MunRptCustomerAcct_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustomer
+                            m_Rpt.ReceiveVars("A")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"100001", "100003"}, Column(vl_Shown.Data.Tables("CustomerDataSet_Billing"), "c_custno"))
+        Assert.Equal("Billing Accounts Listing", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("WH = 000  Class = ZZ", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
 End Class
