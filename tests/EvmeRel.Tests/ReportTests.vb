@@ -48,8 +48,12 @@ Public Class ReportTests
     End Function
 
     Private Shared Sub AddItem(ByVal itemNo As String, ByVal vendNo As String, ByVal active As Boolean, ByVal onHand As Decimal)
-        Exec("INSERT INTO Inventory (c_keyid, c_warehouse, c_itemno, c_descrip, c_vendno, c_catalog, c_type, c_active, c_nonstock, c_discontinued, c_website, c_onhand, c_price1) " &
-             "VALUES (@p0, '001', @p1, @p2, @p3, 'FRAMES', 'Stock', @p4, 0, 0, 0, @p5, 10)", "001" & itemNo, itemNo, itemNo & " item", vendNo, active, onHand)
+        Dim ids As New InventoryDataSet
+        Dim vl_Adapter As New InventoryDataSetTableAdapters.InventoryTableAdapter
+        ' the item file's key: the warehouse and item number, zero-filled to 30 characters
+        Save(ids.Inventory, Sub(t) vl_Adapter.Update(CType(t, InventoryDataSet.InventoryDataTable)),
+             "c_keyid", Right(New String("0"c, 30) & "001" & itemNo, 30), "c_warehouse", "001", "c_itemno", itemNo, "c_descrip", itemNo & " item",
+             "c_vendno", vendNo, "c_catalog", "FRAMES", "c_type", "Stock", "c_active", active, "c_onhand", onHand, "c_price1", 10D)
     End Sub
 
     <Fact>
@@ -501,6 +505,134 @@ Public Class ReportTests
         Assert.Equal({"100001", "100003"}, Column(vl_Shown.Data.Tables("CustomerDataSet_Billing"), "c_custno"))
         Assert.Equal("Billing Accounts Listing", vl_Shown.Parameters("MainTitle"))
         Assert.Equal("WH = 000  Class = ZZ", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub ItemNumberLabelsListEachChosenItemAsManyTimesAsItsCopies()
+        Prepare()
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00001", True, 5)
+        AddItem("MAT-100", "V00001", True, 5)
+        Dim vl_Total As String = Nothing
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptItemNoLabels)(Sub(f)
+                                               For Each vl_Pick In {New With {.Item = "FRAME-100", .Copies = "2"}, New With {.Item = "MAT-100", .Copies = "1"}}
+                                                   f.m_GetNextPanelOrdNo.Text = vl_Pick.Item
+                                                   LeaveField(f.m_GetNextPanelOrdNo)
+                                                   f.m_CopiesTextBox.Text = vl_Pick.Copies
+                                                   LeaveField(f.m_CopiesTextBox)
+                                                   f.m_GetNextSearch.PerformClick()
+                                               Next
+                                               vl_Total = f.m_RunningTotText.Text
+                                               vl_Shown = OnReport(Of PrintItemLabels)(Function(r) r.ReportViewer1)
+                                               f.CmdBuild.PerformClick()
+                                               f.Close()
+                                           End Sub)
+        ' Reports > Inventory > ItemNo Labels, as MunRptInvtItemNoLabels_Click opens it
+        Harness.Run(Sub()
+                        Using frm As New RptItemNoLabels
+                            frm.ReceiveVars("I")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("Total Labels: 3", vl_Total)
+        Assert.Equal({"FRAME-100", "FRAME-100", "MAT-100"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Details"), "c_itemno"))
+        Assert.Equal("Noo", vl_Shown.Parameters("PrtInvNo"))
+    End Sub
+
+    <Fact>
+    Public Sub OrderItemLabelsListTheLinesOfTheChosenOrders()
+        Prepare()
+        Dim ods As New OrdersDataSet
+        Dim vl_Master As New OrdersDataSetTableAdapters.MasterTableAdapter
+        Dim vl_Details As New OrdersDataSetTableAdapters.DetailsTableAdapter
+        Dim vl_SaveMaster As Action(Of DataTable) = Sub(t) vl_Master.Update(CType(t, OrdersDataSet.MasterDataTable))
+        Dim vl_SaveDetails As Action(Of DataTable) = Sub(t) vl_Details.Update(CType(t, OrdersDataSet.DetailsDataTable))
+        Save(ods.Master, vl_SaveMaster, "c_invno", "00005001", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001")
+        Save(ods.Master, vl_SaveMaster, "c_invno", "00005002", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001")
+        Save(ods.Details, vl_SaveDetails, "c_keyid", "000050010001", "c_invno", "00005001", "c_warehouse", "001", "c_itemno", "FRAME-100", "c_statcode", "O", "c_sortkey", "1")
+        Save(ods.Details, vl_SaveDetails, "c_keyid", "000050010002", "c_invno", "00005001", "c_warehouse", "001", "c_itemno", "MAT-100", "c_statcode", "O", "c_sortkey", "2")
+        Save(ods.Details, vl_SaveDetails, "c_keyid", "000050020001", "c_invno", "00005002", "c_warehouse", "001", "c_itemno", "FRAME-200", "c_statcode", "O", "c_sortkey", "1")
+        Dim vl_Total As String = Nothing
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptItemLabels)(Sub(f)
+                                             f.m_GetNextPanelOrdNo.Text = "5001"
+                                             LeaveField(f.m_GetNextPanelOrdNo)
+                                             f.m_GetNextSearch.PerformClick()
+                                             vl_Total = f.m_RunningTotText.Text
+                                             vl_Shown = OnReport(Of PrintItemLabels)(Function(r) r.ReportViewer1)
+                                             f.CmdBuild.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        ' Transactions > Print Order Item Labels, as MunTranPrtOrdItemLabels_Click opens it
+        Harness.Run(Sub()
+                        Using frm As New RptItemLabels
+                            frm.ReceiveVars("M")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("Total Labels: 2", vl_Total)
+        Assert.Equal({"FRAME-100", "MAT-100"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Details"), "c_itemno"))
+        Assert.Equal("Yes", vl_Shown.Parameters("PrtInvNo"))
+    End Sub
+
+    ''' <summary>
+    ''' An export screen opened as its menu handler opens it: once its rows are loaded, filter sets
+    ''' its criteria, and the lines the grid copies (headers first) come back.
+    ''' </summary>
+    Private Shared Function CopiedFrom(Of T As {Form, New})(ByVal grid As Func(Of T, DataGridView), ByVal filter As Action(Of T)) As String()
+        Dim vl_Copied As String = Nothing
+        Harness.OnForm(Of T)(Sub(f)
+                                 Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso grid(f).Rows.Count > 0, 20)
+                                 filter(f)
+                                 grid(f).SelectAll()
+                                 vl_Copied = grid(f).GetClipboardContent().GetText()
+                                 f.Close()
+                             End Sub)
+        Harness.Run(Sub()
+                        Using Frm As New T
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Return vl_Copied.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.TrimStart(vbTab(0))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ExportsCopyTheirFilteredRowsWithHeaders()
+        Prepare()
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00002", True, 5)
+        AddItem("MAT-100", "V00001", True, 5)
+        Dim cds As New CustomerDataSet
+        Dim vl_Disc As New CustomerDataSetTableAdapters.DiscountTableAdapter
+        Dim vl_SaveDisc As Action(Of DataTable) = Sub(t) vl_Disc.Update(CType(t, CustomerDataSet.DiscountDataTable))
+        Save(cds.Discount, vl_SaveDisc, "c_codeid", "D000000001", "c_custno", "100001", "c_descrip", "Alder frames", "c_vendno", "V00001", "c_itemno", "FRAME-100", "c_active", True, "c_enddate", Date.Today.AddDays(30))
+        Save(cds.Discount, vl_SaveDisc, "c_codeid", "D000000002", "c_custno", "100002", "c_descrip", "Birch frames", "c_vendno", "V00001", "c_itemno", "FRAME-100", "c_active", True, "c_enddate", Date.Today.AddDays(30))
+        Dim vl_Ship As New CustomerDataSetTableAdapters.ShipToTableAdapter
+        Dim vl_SaveShip As Action(Of DataTable) = Sub(t) vl_Ship.Update(CType(t, CustomerDataSet.ShipToDataTable))
+        Save(cds.ShipTo, vl_SaveShip, "c_shipno", "200001", "c_custno", "100001", "c_company", "Alder Frames Albany", "c_state", "NY", "c_active", True)
+        Save(cds.ShipTo, vl_SaveShip, "c_shipno", "200002", "c_custno", "100002", "c_company", "Birch Framing Newark", "c_state", "NJ", "c_active", True)
+
+        ' Utility > Export Inventory, Export Inventory (APT) and Reports > Inventory > Sales Browse: the vendor's items
+        For Each vl_Lines In {CopiedFrom(Of ExportInvt)(Function(f) f.InventoryDataGridView, Sub(f) f.m_FilterVendNo.Text = "V00001"),
+                              CopiedFrom(Of ExportInvtAPT)(Function(f) f.InventoryDataGridView, Sub(f) f.m_FilterVendNo.Text = "V00001"),
+                              CopiedFrom(Of ExportInvtSls)(Function(f) f.InventoryDataGridView, Sub(f) f.m_FilterVendNo.Text = "V00001")}
+            Assert.Equal(3, vl_Lines.Length)
+            Assert.Contains("Item", vl_Lines(0))
+            Assert.Contains("FRAME-100", vl_Lines(1))
+            Assert.Contains("MAT-100", vl_Lines(2))
+        Next
+        ' Utility > Export Discount Structure: the customer's discounts
+        Dim vl_Disc2 = CopiedFrom(Of ExportDisc)(Function(f) f.DiscountDataGridView, Sub(f) f.m_FilterCustNo.Text = "100002")
+        Assert.Equal(2, vl_Disc2.Length)
+        Assert.Contains("Birch frames", vl_Disc2(1))
+        ' Utility > Export ShipTo: the state's ship-to accounts
+        Dim vl_Ship2 = CopiedFrom(Of ExportShip)(Function(f) f.ShipToDataGridView, Sub(f) f.m_FilterState.Text = "NJ")
+        Assert.Equal(2, vl_Ship2.Length)
+        Assert.Contains("Birch Framing Newark", vl_Ship2(1))
     End Sub
 
 End Class
