@@ -451,7 +451,7 @@ Public Class ReportTests
     <Fact>
     Public Sub PaymentsLedgerShowsTheCustomersPaymentsOfTheBatch()
         Prepare()
-        ' the payment types the criteria form lists (none are installed)
+        ' the payment types the criteria form lists, as set up in the combo box lists
         Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10001', '10', '001', '001,Check', '2', 1)")
         Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10007', '10', '007', '007,Write-Off', '2', 1)")
         Dim ods As New OrdersDataSet
@@ -633,6 +633,81 @@ Public Class ReportTests
         Dim vl_Ship2 = CopiedFrom(Of ExportShip)(Function(f) f.ShipToDataGridView, Sub(f) f.m_FilterState.Text = "NJ")
         Assert.Equal(2, vl_Ship2.Length)
         Assert.Contains("Birch Framing Newark", vl_Ship2(1))
+    End Sub
+
+    <Fact>
+    Public Sub CriteriaLeftEmptyBadOrMatchingNothingGiveTheCodesMessages()
+        Prepare()
+        ' the item and payment types the criteria forms list, as set up in the combo box lists
+        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('04001', '04', '001', 'Stock', '2', 1)")
+        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10001', '10', '001', '001,Check', '2', 1)")
+        ' Reports > Inventory > Usage: the months box left empty, then out of range
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            For Each vl_Months In {"", "30"}
+                                                f.m_LastXmonths.Text = vl_Months
+                                                Harness.Answer("OK")
+                                                GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.m_LastXmonths, {EventArgs.Empty})
+                                            Next
+                                            f.Close()
+                                        End Sub)
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("U")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"Last X Months must be a value greater than 0 but less than 24...", "Last X Months must be a value greater than 0 but less than 24..."}, Harness.Messages.ToArray())
+
+        ' Reports > Inventory > ItemNo Labels: an item number that is not in the item file
+        Harness.OnForm(Of RptItemNoLabels)(Sub(f)
+                                               f.m_GetNextPanelOrdNo.Text = "NOPE-1"
+                                               LeaveField(f.m_GetNextPanelOrdNo)
+                                               LeaveField(f.m_CopiesTextBox)
+                                               Harness.Answer("OK")
+                                               f.m_GetNextSearch.PerformClick()
+                                               Assert.Equal("Total Labels: 00", f.m_RunningTotText.Text)
+                                               f.Close()
+                                           End Sub)
+        Harness.Run(Sub()
+                        Using frm As New RptItemNoLabels
+                            frm.ReceiveVars("I")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"Item Number Entered is NOT Found... Please Try Again..."}, Harness.Messages.ToArray())
+
+        ' Reports > Work Orders > Open Orders (Master) and Reports > Accounts Receivable > Payments with nothing to report
+        Harness.OnForm(Of RptWork)(Sub(f)
+                                       Harness.Ignore(Of PrintWork)()
+                                       Harness.Answer("OK")
+                                       f.CmdBuild.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Harness.Run(Sub()
+                        Using Frm As New RptWork
+                            Frm.ReceiveVars("M")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"(2a) No Master Orders found to report for Criteria given..."}, Harness.Messages.ToArray())
+        Harness.OnForm(Of RptArPayment)(Sub(f)
+                                            f.m_BatchNo.Text = "0009"
+                                            Harness.Ignore(Of PrintPayments)()
+                                            Harness.Answer("OK")
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Harness.Run(Sub()
+                        Using Frm As New RptArPayment
+                            Frm.ReceiveVars("A")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"(1) No Payments found to report for Criteria given..."}, Harness.Messages.ToArray())
     End Sub
 
 End Class
