@@ -710,4 +710,31 @@ Public Class ReportTests
         Assert.Equal({"(1) No Payments found to report for Criteria given..."}, Harness.Messages.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub FormLettersReportMergesEachActiveAccount()
+        Prepare()
+        InstallLetters()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", False)
+        Exec("UPDATE Billing SET c_contact = 'Ann Alder', c_email = 'ann@alder.example' WHERE c_custno = '100001'")
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustomer)(Sub(f)
+                                           vl_Shown = OnReport(Of PrintCustomer)(Function(r) r.ReportViewer1)
+                                           f.CmdBuild.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        ' Reports > Customers > Form Letters, as MunRptFormLetters_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustomer
+                            m_Rpt.ReceiveVars("F")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Letters = vl_Shown.Data.Tables("OrdersDataSet_WDOmaster")
+        Assert.Equal({"100001"}, Column(vl_Letters, "c_keyid"))
+        Assert.StartsWith("Alder Frames" & vbLf & "1 Main St" & vbLf, vl_Letters.Rows(0)("c_note").ToString().Replace(vbCrLf, vbLf))
+        Assert.Contains("Dear Ann Alder,", vl_Letters.Rows(0)("c_note").ToString())
+    End Sub
+
 End Class
