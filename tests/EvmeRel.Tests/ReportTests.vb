@@ -737,4 +737,54 @@ Public Class ReportTests
         Assert.Contains("Dear Ann Alder,", vl_Letters.Rows(0)("c_note").ToString())
     End Sub
 
+    <Fact>
+    Public Sub StatementsShowTheChosenCustomersOpenInvoices()
+        Prepare()
+        AddOpenInvoice("100001", "Alder Frames", "00006001", 120D, 10)
+        AddOpenInvoice("100002", "Birch Framing", "00006002", 80D, 10)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArMast)(Sub(f)
+                                         f.m_CustNo.Text = "100002"
+                                         vl_Shown = OnReport(Of PrintAging)(Function(r) r.ReportViewer1)
+                                         f.CmdBuild.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Statements, as MunRptArStatements_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArMast
+                            Frm.ReceiveVars("S")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00006002"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Invoice"), "c_invno"))
+        Assert.Equal("Statement Of Account", vl_Shown.Parameters("MainTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceLedgerShowsTheInvoicesOfTheTimeFrame()
+        Prepare()
+        AddOpenInvoice("100001", "Alder Frames", "00007001", 120D, 0)
+        AddOpenInvoice("100002", "Birch Framing", "00007002", 80D, 40)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArMast)(Sub(f)
+                                         f.m_From_DateTimePicker.Value = Date.Today.AddDays(-7)
+                                         f.m_To_DateTimePicker.Value = Date.Today
+                                         vl_Shown = OnReport(Of PrintAging)(Function(r) r.ReportViewer1)
+                                         f.CmdBuild.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Invoice Ledger, as MunRptArInvoice_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArMast
+                            Frm.ReceiveVars("I")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00007001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Invoice"), "c_invno"))
+        Assert.Equal("Invoice Ledger", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal(StrDate(Date.Today.AddDays(-7)) & " To " & StrDate(Date.Today), vl_Shown.Parameters("OrderNum"))
+    End Sub
+
 End Class
