@@ -450,15 +450,12 @@ Public Class ReportTests
     <Fact>
     Public Sub PaymentsLedgerShowsTheCustomersPaymentsOfTheBatch()
         Prepare()
-        ' the payment types the criteria form lists, as set up in the combo box lists
-        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10001', '10', '001', '001,Check', '2', 1)")
-        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10007', '10', '007', '007,Write-Off', '2', 1)")
         Dim ods As New OrdersDataSet
         Dim vl_Adapter As New OrdersDataSetTableAdapters.PaymentTableAdapter
         Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.PaymentDataTable))
-        Save(ods.Payment, vl_Update, "c_cashid", "00000101", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0007", "c_type", "001,Check", "c_arcode", "P", "c_amtpaid", 50D, "c_dtepaid", Date.Today)
-        Save(ods.Payment, vl_Update, "c_cashid", "00000102", "c_custno", "100002", "c_company", "Birch Framing", "c_warehouse", "001", "c_batch", "0007", "c_type", "001,Check", "c_arcode", "P", "c_amtpaid", 60D, "c_dtepaid", Date.Today)
-        Save(ods.Payment, vl_Update, "c_cashid", "00000103", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0008", "c_type", "001,Check", "c_arcode", "P", "c_amtpaid", 70D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000101", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0007", "c_type", "002 Check", "c_arcode", "P", "c_amtpaid", 50D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000102", "c_custno", "100002", "c_company", "Birch Framing", "c_warehouse", "001", "c_batch", "0007", "c_type", "002 Check", "c_arcode", "P", "c_amtpaid", 60D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000103", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0008", "c_type", "002 Check", "c_arcode", "P", "c_amtpaid", 70D, "c_dtepaid", Date.Today)
         Dim vl_Shown As Shown = Nothing
         Harness.OnForm(Of RptArPayment)(Sub(f)
                                             f.m_BatchNo.Text = "0007"
@@ -637,9 +634,6 @@ Public Class ReportTests
     <Fact>
     Public Sub CriteriaLeftEmptyBadOrMatchingNothingGiveTheCodesMessages()
         Prepare()
-        ' the item and payment types the criteria forms list, as set up in the combo box lists
-        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('04001', '04', '001', 'Stock', '2', 1)")
-        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('10001', '10', '001', '001,Check', '2', 1)")
         ' Reports > Inventory > Usage: the months box left empty, then out of range
         Harness.OnForm(Of RptInventory)(Sub(f)
                                             For Each vl_Months In {"", "30"}
