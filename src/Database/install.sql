@@ -62,18 +62,18 @@ INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], 
 VALUES ('04001', '04', '001', 'Stock', '', '2', 1);
 
 -- SelOptions type 10: payment types (Payment, the order screens' cash tab, RptArPayment); the code reads
--- the three leading digits (001/002 cash and check, 003 card, 007 write-off).
+-- the three leading digits (001/002 cash and check, 003 card, 007 write-off) and the full "007,Write-Off".
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
-VALUES ('10001', '10', '001', '001 Cash', '', '2', 1);
+VALUES ('10001', '10', '001', '001,Cash', '', '2', 1);
 
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
-VALUES ('10002', '10', '002', '002 Check', '', '2', 1);
+VALUES ('10002', '10', '002', '002,Check', '', '2', 1);
 
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
-VALUES ('10003', '10', '003', '003 Credit Card', '', '2', 1);
+VALUES ('10003', '10', '003', '003,Credit Card', '', '2', 1);
 
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])
-VALUES ('10007', '10', '007', '007 Write-Off', '', '2', 1);
+VALUES ('10007', '10', '007', '007,Write-Off', '', '2', 1);
 
 -- SelOptions type 12: the merge fields the form letters replace ({c_option} in a letter), kept in Form Letters Setup.
 INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], [c_option], [c_level], [c_active])

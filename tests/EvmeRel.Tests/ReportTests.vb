@@ -453,9 +453,9 @@ Public Class ReportTests
         Dim ods As New OrdersDataSet
         Dim vl_Adapter As New OrdersDataSetTableAdapters.PaymentTableAdapter
         Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.PaymentDataTable))
-        Save(ods.Payment, vl_Update, "c_cashid", "00000101", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0007", "c_type", "002 Check", "c_arcode", "P", "c_amtpaid", 50D, "c_dtepaid", Date.Today)
-        Save(ods.Payment, vl_Update, "c_cashid", "00000102", "c_custno", "100002", "c_company", "Birch Framing", "c_warehouse", "001", "c_batch", "0007", "c_type", "002 Check", "c_arcode", "P", "c_amtpaid", 60D, "c_dtepaid", Date.Today)
-        Save(ods.Payment, vl_Update, "c_cashid", "00000103", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0008", "c_type", "002 Check", "c_arcode", "P", "c_amtpaid", 70D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000101", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0007", "c_type", "002,Check", "c_arcode", "P", "c_amtpaid", 50D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000102", "c_custno", "100002", "c_company", "Birch Framing", "c_warehouse", "001", "c_batch", "0007", "c_type", "002,Check", "c_arcode", "P", "c_amtpaid", 60D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000103", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0008", "c_type", "002,Check", "c_arcode", "P", "c_amtpaid", 70D, "c_dtepaid", Date.Today)
         Dim vl_Shown As Shown = Nothing
         Harness.OnForm(Of RptArPayment)(Sub(f)
                                             f.m_BatchNo.Text = "0007"
