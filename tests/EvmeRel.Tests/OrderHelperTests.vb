@@ -496,6 +496,35 @@ Public Class OrderHelperTests
     End Sub
 
 
+    <Fact>
+    Public Sub AnOpenWorkOrderOfTheShipToIsOfferedForAnAddOn()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddAccounts()
+        OrderEntryTests.AddOrder("10000001", "001")
+        ' listed and picked, the new-order command opens that order instead of a new one
+        Harness.OnForm(Of OrdCustList)(Sub(f)
+                                           LoadAccount(f, "Acme")
+                                           f.CmdApply.PerformClick()
+                                       End Sub)
+        Harness.Answer("Yes")
+        Harness.OnForm(Of OpenOrdList)(Sub(f)
+                                           Assert.Equal(1, f.MasterDataGridView.Rows.Count)
+                                           f.CmdApply.PerformClick()
+                                       End Sub)
+        Assert.Equal({"NOGOOD", "10000001", "", ""}, CustList())
+        Assert.Equal("Open Work Orders Exist for this Account for Possible Add-On's... Would you like to List Them?", Harness.Messages(0))
+
+        ' not listed, a new order is made for the account
+        Harness.OnForm(Of OrdCustList)(Sub(f)
+                                           LoadAccount(f, "Acme")
+                                           f.CmdApply.PerformClick()
+                                       End Sub)
+        Harness.Answer("No")
+        Assert.Equal({"000100", "000101", "Work Order", "001"}, CustList())
+    End Sub
+
+
     ''' <summary>A fresh database in the current period with the sale type, terms and ship via the order screens offer.</summary>
     Private Shared Sub PrepareOrders()
         Harness.Ignore(Of MiscUpdates)()
