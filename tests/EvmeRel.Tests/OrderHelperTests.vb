@@ -131,6 +131,57 @@ Public Class OrderHelperTests
     End Sub
 
 
+    ''' <summary>Runs AutoCrdCard as Create/Edit Orders does when the order's terms want a card; returns slots 30 to 33.</summary>
+    Private Shared Function AutoCard(ByVal invno As String, ByVal cardOnly As String) As String()
+        Dim vl_Result As String() = Nothing
+        ' it does its work as it loads and closes itself, often before it is seen
+        Harness.Ignore(Of AutoCrdCard)()
+        Harness.Run(Sub()
+                        p_PassValuesC(30, "")
+                        Using NewCCard = New AutoCrdCard
+                            NewCCard.ReceiveVars("C00001", invno, "R0001", cardOnly)
+                            NewCCard.TopLevel = True
+                            NewCCard.ShowDialog()
+                        End Using
+                        vl_Result = {f_ReturnValuesC(30, 1), f_ReturnValuesC(31, 1), f_ReturnValuesC(32, 1), f_ReturnValuesC(33, 1)}
+                    End Sub)
+        Return vl_Result
+    End Function
+
+    <Fact>
+    Public Sub Job14_TheCustomersDefaultCardIsPutOnTheOrderOnce()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddCustomer()
+        Exec("INSERT INTO CreditCard (c_keyid, c_custno, c_name, c_addr1, c_city, c_state, c_zip, c_cardname, c_cardnumber, c_cardexpdte, c_cardvcode, c_default, c_active) " &
+             "VALUES ('000000000001', 'C00001', 'JOHN FIRST', '1 MAIN ST', 'AKRON', 'OHIO', '44301', 'VISA', 'TESTCARD01', @p0, '123', 1, 1)", New Date(2030, 5, 31))
+        Assert.Equal("GOOD", AutoCard("00000001", "N")(0))
+        Dim vl_Card = Query("SELECT * FROM CardTran WHERE c_invno = '00000001'")
+        Assert.Equal(1, vl_Card.Rows.Count)
+        Dim r = vl_Card.Rows(0)
+        Assert.Equal("00000001C", Trim(r("c_codeid")))
+        Assert.Equal("FIRST CUSTOMER", Trim(r("c_company")))
+        Assert.Equal("AKRON, OH 44301", Trim(r("c_addr2")))
+        Assert.Equal("TESTCARD01", Trim(r("c_cardnumber")))
+        Assert.Equal(New Date(2030, 5, 31), CDate(r("c_cardexpdte")).Date)
+        Assert.Equal("R0001", Trim(r("c_route")))
+        ' the order has its card: nothing more is added
+        Assert.Equal({"GOTIT", "GOOD"}, AutoCard("00000001", "N").Take(2))
+        Assert.Equal(1, Query("SELECT * FROM CardTran").Rows.Count)
+
+        ' asked for the card only, it is handed back and not written
+        Assert.Equal({"VISA", "TESTCARD01", "123"}, AutoCard("00000002", "Y").Where(Function(v, i) i <> 2))
+        Assert.Equal(0, Query("SELECT * FROM CardTran WHERE c_invno = '00000002'").Rows.Count)
+
+        ' an expired card still goes on the order, reported as expired; no default card, no card
+        Exec("UPDATE CreditCard SET c_cardexpdte = @p0", New Date(2020, 1, 31))
+        Assert.Equal({"GOOD", "EXPIRED"}, AutoCard("00000003", "N").Take(2))
+        Exec("UPDATE CreditCard SET c_default = 0")
+        Assert.Equal("NOCARD", AutoCard("00000004", "N")(0))
+        Assert.Equal(0, Query("SELECT * FROM CardTran WHERE c_invno = '00000004'").Rows.Count)
+    End Sub
+
+
     ''' <summary>A stock mat in warehouse 001 and the sale types line items offer (SelOptions "03").</summary>
     Private Shared Sub AddKitData()
         Exec("INSERT INTO Inventory (c_keyid, c_itemno, c_descrip, c_warehouse, c_active, c_type, c_class, c_uom, c_location, c_frmtype, c_price1, c_price2, c_price3, c_price4, c_price5, c_cost, c_costshp, c_onhand, c_aloc, c_onorder, " &
