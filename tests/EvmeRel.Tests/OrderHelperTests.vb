@@ -635,8 +635,9 @@ Public Class OrderHelperTests
         PrepareOrders()
         OrderEntryTests.AddCustomer()
         OrderEntryTests.AddOrder("10000001", "001")
+        Exec("UPDATE ShipTo SET c_route1 = 'R0001', c_route2 = 'R0002' WHERE c_shipno = '000101'")
         For Each r In {({"000001", "03", "1", "T01", "", "NORTH TERRITORY"}), ({"000002", "03", "1", "T02", "", "SOUTH TERRITORY"}),
-                       ({"000003", "02", "1", "S01", "", "JONES"}), ({"000004", "04", "2", "R01", "R0001", "MONDAY ROUTE"})}
+                       ({"000003", "02", "1", "S01", "", "JONES"}), ({"000004", "04", "2", "R01", "R0001", "MONDAY ROUTE"}), ({"000005", "04", "2", "R02", "R0002", "TUESDAY ROUTE"})}
             Exec("INSERT INTO LookUp2 (c_keyid, c_typeid, c_levelid, c_level, c_codeid, c_codeid5, c_selname, c_active) VALUES (@p0, @p1, @p2, '2', @p3, @p4, @p5, 1)", r(0), r(1), r(2), r(3), r(4), r(5))
         Next
         Exec("INSERT INTO TaxCodes (c_codeid, c_strate, c_ctrate, c_cyrate, c_active) VALUES ('T10', 6, 1, 0.5, 1)")
@@ -647,6 +648,20 @@ Public Class OrderHelperTests
                         Dim xForm = OpenOrder("10000001")
                         Harness.OnForm(Of LookUpComment)(Sub(f) f.CmdApply.PerformClick())
                         xForm.Comt2ShipToCmd.PerformClick()
+                        ' the ship-to's default routes offer theirs; the route box then takes the
+                        ' route lookup when the user leaves it
+                        Harness.OnForm(Of RouteMenuBar)(Sub(f)
+                                                            Assert.Equal({"R0001", "R0002"}, f.m_RoutesComboBox.Items.Cast(Of String)().ToArray())
+                                                            f.m_RoutesComboBox.SelectedIndex = 1
+                                                            f.m_CmdDone.PerformClick()
+                                                        End Sub)
+                        xForm.m_DefaultRoutesCmd.Focus()
+                        xForm.m_DefaultRoutesCmd.PerformClick()
+                        Harness.OnForm(Of LookUp2Sel)(Sub(f)
+                                                          Assert.Equal("R0002", f.m_TypeIDFilter.Text)
+                                                          Assert.Equal(1, f.LookUp2DataGridView.Rows.Count)
+                                                          f.CmdApply.PerformClick()
+                                                      End Sub)
                         ' the user types the start of a code and leaves the box: its list opens on what was typed
                         Dim vl_Pick = Sub(box As TextBox, typed As String)
                                           box.Focus()
@@ -661,13 +676,11 @@ Public Class OrderHelperTests
                         vl_Pick(xForm.C_terrcodeTextBox, "T")
                         Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
                         vl_Pick(xForm.C_deptcodeTextBox, "S")
-                        Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
-                        vl_Pick(xForm.C_routeTextBox, "R")
                         Harness.OnForm(Of LookUpTaxCode)(Sub(f) f.CmdApply.PerformClick())
                         vl_Pick(xForm.C_taxcodeTextBox, "T1")
                         vl_Boxes = {xForm.C_terrcodeTextBox.Text, xForm.C_deptcodeTextBox.Text, xForm.C_routeTextBox.Text, xForm.C_taxcodeTextBox.Text, xForm.C_comt2TextBox.Text}
                     End Sub, 90)
-        Assert.Equal({"T02", "S01", "R0001", "T10", "CALL BEFORE DELIVERY"}, vl_Boxes)
+        Assert.Equal({"T02", "S01", "R0002", "T10", "CALL BEFORE DELIVERY"}, vl_Boxes)
     End Sub
 
 End Class
