@@ -478,7 +478,7 @@ Public Class OrderHelperTests
     End Sub
 
     <Fact>
-    Public Sub ACustomerAndShipToPickedFromTheListGoToTheNewOrder()
+    Public Sub TheCustomerListTakesOnlyAnAccountWithAShipToAndHandsBackTheTypeChosen()
         TestDatabase.Fresh()
         Session.LogOn()
         AddAccounts()
@@ -682,5 +682,42 @@ Public Class OrderHelperTests
                     End Sub, 90)
         Assert.Equal({"T02", "S01", "R0002", "T10", "CALL BEFORE DELIVERY"}, vl_Boxes)
     End Sub
+
+    <Fact>
+    Public Sub TheCustomerAndShipToPickedGoOnTheNewOrderOfCreateEditOrders()
+        PrepareOrders()
+        AddAccounts()
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_Head As String = ""
+        Dim vl_Order As DataTable = Nothing
+        Harness.Run(Sub()
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New EditOrders
+                        xForm.ReceiveVars("E")
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.m_GetNextPanelOrdNo.Enabled, 30)
+                        Harness.OnForm(Of OrdCustList)(Sub(f)
+                                                           LoadAccount(f, "Zenith")
+                                                           f.ShipToDataGridView.CurrentCell = f.ShipToDataGridView.Rows(1).Cells(0)
+                                                           f.CmdApply.PerformClick()
+                                                       End Sub)
+                        xForm.m_GetNextAddNew.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False, 30)
+                        vl_Head = xForm.C_custnoTextBox.Text & " " & xForm.C_shipnoTextBox.Text
+                        vl_Order = Query("SELECT * FROM Master")
+                        ' left without lines, the new order is deleted as the screen closes
+                        Harness.Answer("Yes")
+                        xForm.Close()
+                    End Sub, 90)
+        Assert.Equal("000300 000302", vl_Head)
+        Assert.Equal(1, vl_Order.Rows.Count)
+        Assert.Equal("000300", Trim(vl_Order.Rows(0)("c_custno")))
+        Assert.Equal("000302", Trim(vl_Order.Rows(0)("c_shipno")))
+        Assert.Equal("W", Trim(vl_Order.Rows(0)("c_typeorder")))
+        Assert.Equal("001", Trim(vl_Order.Rows(0)("c_warehouse")))
+        Assert.StartsWith("You have Started A NEW Order Without Completing It", Harness.Messages.Last())
+    End Sub
+
 
 End Class
