@@ -484,6 +484,9 @@ Partial Public Class SalesCallFM
             C_companyShipToTextBox.Validated,
             C_mobilephoneShipToTextBox.Validated, C_locfaxphoneShipToTextBox.Validated, C_tolphoneShipToTextBox.Validated, C_locphoneShipToTextBox.Validated, C_addr1ShipToTextBox.Validated, C_weekincTextBox.Validated, C_classShipToTextBox.Validated
 
+        ' Mono validates every box, also the disabled ones, when the form closes: only a ship-to being edited is checked.
+        If Not vp_InputHasChg Then Exit Sub
+
         Dim SenderTextBox As TextBox = CType(sender, TextBox)
         Dim TxtBoxName As String = SenderTextBox.Name
 

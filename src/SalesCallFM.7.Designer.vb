@@ -3,6 +3,8 @@ Partial Public Class SalesCallFM
 
     Public Sub New()
         InitializeComponent()
+        ' The 100 sales call keys of one session (slots 0-99), which f_SetNewKeyID blanks and fills.
+        ReDim vp_HistoryCodes(99)
     End Sub
 
     'Form overrides dispose to clean up the component list.
