@@ -34,6 +34,8 @@ Partial Public Class SalesCallFM
     Private Sub C_emailTextBox_Validated(sender As Object, e As EventArgs) Handles C_emailShipToTextBox.Validated
         Dim v_FromForm As String
         Dim v_IsFound As Boolean
+        ' Mono validates every box, also the disabled ones, when the form closes: only a ship-to being edited is checked.
+        If Not vp_InputHasChg Then Exit Sub
 
         ' The sender's name is tested so the handler could serve other e-mail boxes; only the
         ' ship-to box is handled.
@@ -243,6 +245,8 @@ Partial Public Class SalesCallFM
         ' Data tabs open only when vp_InputHasChg is True and vp_UpdTabItems is False; otherwise
         ' selection goes back to the profile tab.
         If vp_IsTabLoading Then Exit Sub
+        ' Mono enters the page again when New switches off its focused button: a call being entered stays.
+        If vp_InputHasChg2 Then Exit Sub
         Dim v_FromForm As String = (CType(sender, System.Windows.Forms.TabPage).Name)
         ' When UpdTab by Process vp_IsTabActive is True so make it False. On a TabFolder selected determine 
         ' if active by Changes in input and if update Okay...

@@ -1,7 +1,20 @@
 ' Sales calls (issue 16): the sales call system on a customer's ship-to.
+Imports System.Data.SqlClient
 Imports EvmeRel
 
 Public Class SalesCallTests
+
+    ''' <summary>A user leaving a box: its Validated handler runs.</summary>
+    Private Shared Sub OnValidated(ByVal box As Control)
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A user's click on a button: it takes the focus (its page is entered), then clicks.</summary>
+    Private Shared Sub ClickButton(ByVal button As Button)
+        button.Select()
+        Application.DoEvents()
+        button.PerformClick()
+    End Sub
 
     ''' <summary>File > Sales Call System, as the menu opens it; returns once the ship-tos are loaded.</summary>
     Private Shared Function OpenSalesCalls() As SalesCallFM
@@ -14,17 +27,47 @@ Public Class SalesCallTests
     End Function
 
     <Fact>
-    Public Sub SalesCallSystemListsTheShipTosAndCloses()
+    Public Sub SalesCallIsLoggedForAShipTo()
         CustomerTests.FreshSession()
         CustomerTests.NewCustomerWithShipTo("Acme Frames")
-        Dim vl_Rows As Integer
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Call New SqlCommand("INSERT INTO LookUp2 (c_keyid, c_typeid, c_levelid, c_level, c_codeid, c_selname, c_active) VALUES ('000001', '02', '1', '2', 'S01', 'JONES', 1)", cn).ExecuteNonQuery()
+        End Using
+        Harness.Ignore(Of GLUpdates)()
+        Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
+        Harness.Answer("Yes")
         Harness.Run(Sub()
                         Dim f = OpenSalesCalls()
-                        vl_Rows = f.ShipToBindingSource.Count
+                        f.CmdEdit.PerformClick()
+                        f.TabControl1.SelectedTab = f.TabHistory
+                        Harness.WaitUntil(Function() Not v_cThreadRunning(1))
+                        ClickButton(f.CmdSlsCallNew)
+                        f.C_SlsCall_salesmanTextBox.Text = "S"
+                        OnValidated(f.C_SlsCall_salesmanTextBox)
+                        StartTests.ClickCheck(f.C_donea0CheckBox)
+                        f.C_SlsCall_note1TextBox.Text = "Showed the oak line"
+                        ClickButton(f.CmdSlsCallApply)
+                        f.TabControl1.SelectedTab = f.TabProFile
+                        ClickButton(f.CmdApply)
+                        f.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() f.CmdEdit.Enabled, 20)
                         f.Close()
                     End Sub)
-        Assert.Equal(1, vl_Rows)
-        Assert.Empty(Harness.Messages)
         Assert.False(v_OpenFormsL(19))
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.SalesCallTranTableAdapter().Fill(ds.SalesCallTran)
+        Call New CustomerDataSetTableAdapters.ShipToTableAdapter().Fill(ds.ShipTo)
+        Dim vl_Call = ds.SalesCallTran.Single()
+        Dim vl_Ship = ds.ShipTo.Single()
+        Assert.Equal("000000", vl_Call.c_custno)
+        Assert.Equal(vl_Ship.c_shipno, vl_Call.c_shipno)
+        Assert.Equal("001", vl_Call.c_warehouse)
+        Assert.Equal("S01", Trim(vl_Call.c_salesman))
+        Assert.True(vl_Call.c_donea0)
+        Assert.False(vl_Call.c_donea1)
+        Assert.Equal("Showed the oak line", vl_Call.c_note1)
+        Assert.Equal(Date.Today, vl_Call.c_dteposted.Date)
+        Assert.Equal(Date.Today, vl_Ship.c_lcdate.Date)
     End Sub
 End Class
