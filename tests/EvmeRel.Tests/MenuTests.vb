@@ -26,7 +26,7 @@ Public Class MenuTests
                         Dim m As New MainMenu
                         m.Show()
                         For Each vl_Item As ToolStripMenuItem In Leaves(m.MainMenuStrip.Items)
-                            If Not vl_Item.Enabled OrElse vl_Item.Name = "MnuExitEvmeRel" OrElse vl_Item.Name = "MunFileSalesCallSys" Then Continue For
+                            If Not vl_Item.Enabled OrElse vl_Item.Name = "MnuExitEvmeRel" Then Continue For
                             Dim vl_Before As Integer = Harness.Windows.Count
                             Console.WriteLine("ITEM " & vl_Item.Name)
                             vl_Item.PerformClick()
