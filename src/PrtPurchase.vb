@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Lists queued purchase orders and lets staff print one or e-mail it to its vendor. Picking a list
 ''' entry splits its text into order number, order type and add-on flag, then LoadData fetches the
 ''' order and its vendor from the server. LoadData fills the vp_ fields that the Print and e-Mail
@@ -26,6 +26,7 @@ Public Class PrtPurchase
     ''' until a selection loads an order.
     ''' </summary>
     Private Sub PrtOrders_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        v_cPrtPONumCodes(50) = "" ' the callers clear slots 0-49 only; Mono's list box takes no Nothing item
         OrdNumListBox.DataSource = v_cPrtPONumCodes
         m_Working.Text = ""
         m_PrtCost.CheckState = CheckState.Unchecked

@@ -1,0 +1,170 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Purchasing (issue 14): purchase orders entered, confirmed and received through PoOrderEntry as
+''' the Purchase menu opens it, and the PO history.
+''' </summary>
+<Collection("Screens")>
+Public Class PurchaseOrderTests
+
+    ''' <summary>Every column of the row gets a blank value of its type, as the entry screens save them.</summary>
+    Private Shared Sub Blank(ByVal r As DataRow)
+        For Each c As DataColumn In r.Table.Columns
+            If c.DataType Is GetType(String) Then r(c) = ""
+            If c.DataType Is GetType(Decimal) Then r(c) = 0D
+            If c.DataType Is GetType(Short) Then r(c) = CShort(0)
+            If c.DataType Is GetType(Integer) Then r(c) = 0
+            If c.DataType Is GetType(Boolean) Then r(c) = False
+            If c.DataType Is GetType(Date) Then r(c) = Date.Today
+        Next
+    End Sub
+
+    ''' <summary>One vendor, two items of warehouse 001, the ship-via, unit and terms pick lists.</summary>
+    Friend Shared Sub AddPurchaseData()
+        Dim vl_Sys As New SystemDataSet
+        Dim vl_LookUp As New SystemDataSetTableAdapters.LookUp1TableAdapter
+        vl_Sys.LookUp1.AddLookUp1Row("000301", "03", "2", "UPS Ground", True)
+        vl_Sys.LookUp1.AddLookUp1Row("000101", "01", "2", "Each", True)
+        vl_LookUp.Update(vl_Sys.LookUp1)
+        Dim vl_Terms As New SystemDataSetTableAdapters.TermsTableAdapter
+        vl_Terms.Fill(vl_Sys.Terms)
+        Dim vl_Term = vl_Sys.Terms.NewTermsRow()
+        vl_Term.c_keyid = "000130" : vl_Term.c_codeid = "030" : vl_Term.c_selname = "Net 30" : vl_Term.c_active = True
+        vl_Term.c_typeid = "01" : vl_Term.c_level = "2" : vl_Term.c_netdays = 30
+        vl_Sys.Terms.AddTermsRow(vl_Term)
+        vl_Terms.Update(vl_Sys.Terms)
+
+        Dim vl_Inv As New InventoryDataSet
+        Dim vl_Vend = vl_Inv.Vendor.NewVendorRow()
+        Blank(vl_Vend)
+        vl_Vend.c_vendno = "000100" : vl_Vend.c_company = "Acme Supply" : vl_Vend.c_active = True
+        vl_Vend.c_terms = "Net 30" : vl_Vend.c_acctnumber = "50000000" : vl_Vend.c_addr1 = "1 Mill Road"
+        vl_Vend.c_city = "Springfield" : vl_Vend.c_state = "IL" : vl_Vend.c_zip = "62701"
+        vl_Inv.Vendor.AddVendorRow(vl_Vend)
+        Dim vl_VendAdapter As New InventoryDataSetTableAdapters.VendorTableAdapter
+        vl_VendAdapter.Update(vl_Inv.Vendor)
+        AddItem(vl_Inv, "001", "BOARD-A", "Oak board", 5D)
+        AddItem(vl_Inv, "001", "BOARD-B", "Pine board", 3D)
+        Dim vl_InvAdapter As New InventoryDataSetTableAdapters.InventoryTableAdapter
+        vl_InvAdapter.Update(vl_Inv.Inventory)
+    End Sub
+
+    ''' <summary>An active stock item with no stock, nothing on order, cost as given.</summary>
+    Friend Shared Sub AddItem(ByVal ds As InventoryDataSet, ByVal warehouse As String, ByVal itemno As String, ByVal descrip As String, ByVal cost As Decimal)
+        Dim r = ds.Inventory.NewInventoryRow()
+        Blank(r)
+        Dim vl_Key As String = "000000000000000000000000000000" & warehouse & itemno
+        r.c_keyid = Mid(vl_Key, Len(vl_Key) - 29, 30)
+        r.c_warehouse = warehouse : r.c_itemno = itemno : r.c_descrip = descrip : r.c_vpartno = itemno
+        r.c_auxitemno = "" : r.c_class = "Stock" : r.c_type = "Lumber" : r.c_location = "A1" : r.c_uom = "Each"
+        r.c_pouom = "Each" : r.c_poaltqty = 1 : r.c_eoq = 10 : r.c_vendno = "000100" : r.c_catalog = "LUM"
+        r.c_cost = cost : r.c_active = True
+        ds.Inventory.AddInventoryRow(r)
+    End Sub
+
+    Friend Shared Function Scalar(ByVal sql As String) As Object
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Return New SqlCommand(sql, vl_Con).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Opens PoOrderEntry as the Purchase menu entry does and waits for its tables.</summary>
+    Friend Shared Function OpenPoEntry(ByVal runType As String, ByVal loadType As String) As PoOrderEntry
+        v_OpenFormsL(7) = True
+        Dim frm As New PoOrderEntry
+        frm.ReceiveVars(runType, loadType)
+        frm.TopLevel = True
+        frm.Show()
+        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso frm.CmdAddNewRec.Enabled OrElse loadType = "H" AndAlso v_cThreadRunning(1) = False, 30)
+        Return frm
+    End Function
+
+    ''' <summary>Types into the field and tabs out of it (its Leave event).</summary>
+    Friend Shared Sub Leave(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        Raise(box, "OnLeave")
+    End Sub
+
+    ''' <summary>Raises a focus event (OnEnter, OnLeave) of a control as moving the focus would.</summary>
+    Friend Shared Sub Raise(ByVal c As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks a tab of the screen (the tab control has the focus, so the page gets Enter).</summary>
+    Friend Shared Sub SelectTab(ByVal tabs As TabControl, ByVal page As TabPage)
+        tabs.Focus()
+        tabs.SelectedTab = page
+    End Sub
+
+    ''' <summary>
+    ''' Enters a PO for vendor 000100 with the two items (10 of each) as a user does: Add New, the
+    ''' vendor, a comment, Apply; each line Add Item, pick, quantity, ratio, cost, Apply Item; then
+    ''' Convert and Apply (the quote becomes an order) and Save All, answering its question.
+    ''' </summary>
+    Friend Shared Sub EnterPurchaseOrder(ByVal frm As PoOrderEntry)
+        frm.CmdAddNewRec.PerformClick()
+        frm.m_VendorFilterCustNo.Text = "000100"
+        frm.CmdSetVendor.PerformClick()
+        frm.C_comt1TextBox.Text = "Deliver to dock 2"
+        frm.CmdApply.PerformClick()
+        For Each vl_Item In {"BOARD-A", "BOARD-B"}
+            SelectTab(frm.TabControl1, frm.Details)
+            frm.ItemAddCmd.PerformClick()
+            frm.m_TypeIDFilter.Text = vl_Item
+            frm.CmdSetItem.PerformClick()
+            Leave(frm.DetailC_qtyordTextBox, "10")
+            Leave(frm.DetailC_runitpriceTextBox, frm.DetailC_runitpriceTextBox.Text)
+            Leave(frm.DetailC_altqtyTextBox, "1")
+            Leave(frm.DetailC_costTextBox, frm.DetailC_costTextBox.Text)
+            Raise(frm.DetailC_comt2TextBox, "OnEnter")
+            frm.ItemApplyCmd.PerformClick()
+        Next
+        SelectTab(frm.TabControl1, frm.Header)
+        frm.C_convquoteCheckBox.Checked = True
+        frm.CmdApply.PerformClick()
+        SaveAll(frm)
+    End Sub
+
+    ''' <summary>Save All (its question is answered by the caller) and wait for both stages.</summary>
+    Friend Shared Sub SaveAll(ByVal frm As PoOrderEntry)
+        frm.CmdSaveAll.PerformClick()
+        Harness.WaitUntil(Function() frm.CmdAddNewRec.Enabled AndAlso Not frm.Timer1.Enabled, 30)
+    End Sub
+
+    <Fact>
+    Public Sub NewPurchaseOrderForTwoItemsIsSavedPutsThemOnOrderAndPrints()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Dim vl_Printed As DataSet = Nothing
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")
+        ' the save's print dialog lists the new PO; the user prints it
+        Harness.OnForm(Of PrtPurchase)(Sub(f)
+                                           ' the load leaves Print off until the user clicks the PO in the list
+                                           f.OrdNumListBox.SelectedIndex = 1
+                                           f.OrdNumListBox.SelectedIndex = 0
+                                           Harness.WaitUntil(Function() f.CmdPrint.Enabled)
+                                           Harness.OnForm(Of CustomReports.PrintPOs)(Sub(r)
+                                                                                         vl_Printed = r.Rows
+                                                                                         r.Close()
+                                                                                     End Sub)
+                                           f.CmdPrint.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm)
+                        frm.Close()
+                    End Sub, 60)
+
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000100' AND c_typeorder = 'O' AND c_statcode = 'O'"))
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_custno = '000100' AND c_qtyord = 10"))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+        Assert.Equal(1, vl_Printed.Tables("Master").Rows.Count)
+        Assert.Equal({"BOARD-A", "BOARD-B"}, vl_Printed.Tables("Details").Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_itemno"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
+End Class
