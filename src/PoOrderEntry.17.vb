@@ -9,4 +9,13 @@ Partial Public Class PoOrderEntry
         p_BindOnChange(Me)
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a list box changed by choosing an item of its list raises no TextChanged, so its
+    ''' binding writes nothing into the order; while an order is added or edited the terms and ship
+    ''' via lists write their choice themselves.
+    ''' </summary>
+    Private Sub HeaderList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles C_termsComboBox.SelectedIndexChanged, C_shipviaComboBox.SelectedIndexChanged
+        If vp_InputHasChg Or vp_AddingNewOrder Then CType(sender, ComboBox).DataBindings(0).WriteValue()
+    End Sub
+
 End Class

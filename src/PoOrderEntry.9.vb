@@ -648,6 +648,7 @@ Partial Public Class PoOrderEntry
                 C_addressTextBox.Text = Mid(C_addressTextBox.Text, 1, 99)
             End If
 
+            C_termsComboBox.SelectedIndex = -1 : C_shipviaComboBox.SelectedIndex = -1 ' Mono: a list showing the new row's blank keeps its item selected and raises no change (so writes nothing into the row) when given that item again
             C_termsComboBox.Text = VendorC_termsTextBox.Text
             C_shipviaComboBox.SelectedIndex = 0
 

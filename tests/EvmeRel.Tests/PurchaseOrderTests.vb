@@ -38,7 +38,7 @@ Public Class PurchaseOrderTests
         Dim vl_Vend = vl_Inv.Vendor.NewVendorRow()
         Blank(vl_Vend)
         vl_Vend.c_vendno = "000100" : vl_Vend.c_company = "Acme Supply" : vl_Vend.c_active = True
-        vl_Vend.c_terms = "Net 30" : vl_Vend.c_acctnumber = "50000000" : vl_Vend.c_addr1 = "1 Mill Road"
+        vl_Vend.c_terms = "Net 30" : vl_Vend.c_acctnumber = "001-5000" :  vl_Vend.c_addr1 = "1 Mill Road"
         vl_Vend.c_city = "Springfield" : vl_Vend.c_state = "IL" : vl_Vend.c_zip = "62701"
         vl_Inv.Vendor.AddVendorRow(vl_Vend)
         Dim vl_VendAdapter As New InventoryDataSetTableAdapters.VendorTableAdapter
@@ -121,7 +121,7 @@ Public Class PurchaseOrderTests
             frm.ItemApplyCmd.PerformClick()
         Next
         SelectTab(frm.TabControl1, frm.Header)
-        frm.C_convquoteCheckBox.Checked = True
+        Raise(frm.C_convquoteCheckBox, "OnClick")
         frm.CmdApply.PerformClick()
         SaveAll(frm)
     End Sub
@@ -130,6 +130,84 @@ Public Class PurchaseOrderTests
     Friend Shared Sub SaveAll(ByVal frm As PoOrderEntry)
         frm.CmdSaveAll.PerformClick()
         Harness.WaitUntil(Function() frm.CmdAddNewRec.Enabled AndAlso Not frm.Timer1.Enabled, 30)
+    End Sub
+
+    ''' <summary>
+    ''' Receives the current PO in full as a user does: Edit, Post (the Shipment page shows the lines
+    ''' received as ordered), Post To AP with the vendor's invoice number, back to the header, Apply.
+    ''' </summary>
+    Friend Shared Sub ReceivePurchaseOrder(ByVal frm As PoOrderEntry, ByVal postToAP As Boolean)
+        frm.CmdEdit.PerformClick()
+        frm.CmdPost.PerformClick()
+        Assert.Same(frm.Shipment, frm.TabControl1.SelectedTab)
+        If postToAP Then
+            Raise(frm.m_PostToAPCheckBox, "OnClick")
+            Leave(frm.apC_InvNoTextBox, "INV-501")
+        End If
+        SelectTab(frm.TabControl1, frm.Header)
+        frm.CmdApply.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptPostedToApRaisesOnHandAndWritesThePayable()
+        TestDatabase.Fresh()
+        Scalar("UPDATE Warehouse SET c_holdsys = 1 WHERE c_sysid = '001'")
+        Session.LogOn()
+        AddPurchaseData()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm)
+                        ReceivePurchaseOrder(frm, True)
+                        SaveAll(frm)
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000100' AND c_typeorder = 'P' AND c_statcode = 'P'"))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(0D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+        ' the payable: the vendor's invoice for the PO's total (10 at 5.00 and 10 at 3.00) to its account
+        Assert.Equal(80D, CDec(Scalar("SELECT c_amount FROM apMaster WHERE c_vendno = '000100' AND c_invno = 'INV-501' AND c_ponum = '00000000'")))
+        Assert.Equal(80D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
+    End Sub
+
+    ''' <summary>A PO received without Post To AP is closed, writes no payable, and PO-History lists it.</summary>
+    <Fact>
+    Public Sub ReceivedPurchaseOrderIsInThePoHistory()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Dim vl_History As String = "", vl_CanAdd As Boolean = True
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm)
+                        ReceivePurchaseOrder(frm, False)
+                        SaveAll(frm)
+                        frm.Close()
+                        ' Purchase > PO-History, as MunPurchaseOrderHistory_Click opens it
+                        Dim vl_Hist = OpenPoEntry("S", "H")
+                        vl_History = String.Join(",", vl_Hist.InventoryDataSet.Master.Select().Select(Function(r) Trim(r("c_invno")) & " " & Trim(r("c_typeorder")) & Trim(r("c_statcode"))))
+                        vl_CanAdd = vl_Hist.CmdAddNewRec.Enabled
+                        vl_Hist.Close()
+                    End Sub, 90)
+        Assert.Equal("00000000 PP", vl_History)
+        Assert.False(vl_CanAdd)
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM apMaster"))
     End Sub
 
     <Fact>
