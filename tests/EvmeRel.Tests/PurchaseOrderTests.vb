@@ -210,6 +210,45 @@ Public Class PurchaseOrderTests
         Assert.Equal(0, Scalar("SELECT COUNT(*) FROM apMaster"))
     End Sub
 
+    ''' <summary>
+    ''' Auto Load of a PO's lines refuses an empty vendor unless All Vendors is checked, and an
+    ''' average of months outside 3-12, with the code's messages.
+    ''' </summary>
+    <Fact>
+    Public Sub AutoLoadRefusesAnEmptyVendorUnlessAllVendors()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Dim vl_Vendor As String = "", vl_Months As String = ""
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        frm.CmdAddNewRec.PerformClick()
+                        frm.m_VendorFilterCustNo.Text = "000100"
+                        frm.CmdSetVendor.PerformClick()
+                        frm.C_comt1TextBox.Text = "Restock"
+                        frm.CmdApply.PerformClick()
+                        SelectTab(frm.TabControl1, frm.AutoLoad)
+                        vl_Vendor = frm.m_ALvendorNumber.Text
+                        Leave(frm.m_ALvendorNumber, "")
+                        Raise(frm.m_ALallvendorsCheckBox, "OnClick")
+                        Leave(frm.m_ALvendorNumber, "")
+                        Leave(frm.m_CkLastXmonthsTextBox, "15")
+                        vl_Months = frm.m_CkLastXmonthsTextBox.Text
+                        ' leaving the screen without saving, as its question allows
+                        frm.Close()
+                    End Sub, 60)
+        Assert.Equal("000100", vl_Vendor)
+        Assert.Equal({"Invalid Input - Vendor Number cannot be blank",
+                      "Invalid Input - Average Months must be Numeric 3-12, Cannot be Zero...",
+                      v_ExitMessage}, Harness.Messages.ToArray())
+        Assert.Equal("3", vl_Months)
+        Assert.Equal(0, Scalar("SELECT COUNT(*) FROM poMaster"))
+    End Sub
+
     <Fact>
     Public Sub NewPurchaseOrderForTwoItemsIsSavedPutsThemOnOrderAndPrints()
         TestDatabase.Fresh()
