@@ -40,13 +40,14 @@ Public Class PoItemHsty
     Private Sub HostWIP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Set up Dates
-        m_From_DateTimePicker.Text = DateTime.Now.AddDays(-90)
+        ' Set through Value: Mono parses a picker's Text with its display format only.
+        m_From_DateTimePicker.Value = DateTime.Now.AddDays(-90)
         m_ItemNoRadio.Checked = True
         m_OrderNoRadio.Checked = False
         LoadAllData()
         vp_AllowSaveAll = False
         m_ReceiptsINCheckBox.CheckState = CheckState.Checked
-        m_To_DateTimePicker.Text = DateTime.Now.AddDays(30)
+        m_To_DateTimePicker.Value = DateTime.Now.AddDays(30)
         SetFilter()
         vp_HasLoaded = True
 

@@ -284,4 +284,72 @@ Public Class PurchaseOrderTests
         Assert.Equal({"BOARD-A", "BOARD-B"}, vl_Printed.Tables("Details").Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_itemno"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
+    ''' <summary>A PO line of warehouse 001 for the item, open or received (status P, done) as given.</summary>
+    Private Shared Sub AddPoLine(ByVal ds As InventoryDataSet, ByVal invno As String, ByVal itemno As String, ByVal received As Boolean)
+        Dim d = ds.Details.NewDetailsRow()
+        Blank(d)
+        Dim vl_Key As String = "000000000000000000000000000000001" & itemno
+        d.c_keyid = invno & "0001" : d.c_invno = invno : d.c_warehouse = "001" : d.c_shipno = "001" : d.c_custno = "000100"
+        d.c_itemno = itemno : d.c_descrip = itemno : d.c_invtkeyid = Mid(vl_Key, Len(vl_Key) - 29, 30)
+        d.c_typesale = "PO" : d.c_qtyord = 10 : d.c_altqty = 1 : d.c_cost = 2D
+        d.c_typeorder = If(received, "P", "O") : d.c_statcode = d.c_typeorder
+        If received Then d.c_qtyship = 8 : d.c_done = True : d.c_done2 = True
+        ds.Details.AddDetailsRow(d)
+    End Sub
+
+    ''' <summary>
+    ''' The purchasing inquiries show the rows they name: Open Items the open PO lines, PO-History
+    ''' Items the lines received into the warehouse (received quantity) and those still waiting, and
+    ''' the item and vendor sales histories their items' monthly sales.
+    ''' </summary>
+    <Fact>
+    Public Sub PurchasingInquiriesShowTheRowsTheyName()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Dim ds As New InventoryDataSet
+        AddPoLine(ds, "00000010", "BOARD-A", False)
+        AddPoLine(ds, "00000011", "BOARD-B", True)
+        Call New InventoryDataSetTableAdapters.DetailsTableAdapter().Update(ds.Details)
+        Scalar("UPDATE Inventory SET c_curt01 = 100, c_last01 = 40, c_curtq01 = 20 WHERE c_itemno = 'BOARD-A'")
+        Scalar("UPDATE Inventory SET c_curt02 = 30, c_last02 = 10, c_curtq02 = 6 WHERE c_itemno = 'BOARD-B'")
+        Dim vl_Open As String = "", vl_Receipts As String = ""
+        Dim vl_Item As String() = Nothing, vl_Vendor As String() = Nothing
+        Harness.OnForm(Of PoItemHsty)(Sub(f)
+                                          vl_Receipts = String.Join(",", f.DetailsBindingSource.Cast(Of DataRowView)().OrderBy(Function(r) r("c_itemno")).Select(Function(r) Trim(r("c_itemno")) & " " & Trim(r("c_class")) & " " & CDec(r("c_qtyback")).ToString("0")))
+                                          f.Close()
+                                      End Sub)
+        Harness.OnForm(Of ItemNoSales)(Sub(f)
+                                           vl_Item = {f.FormHeader.Text, f.vp_CurtTotalTextBox.Text, f.vp_LastTotalTextBox.Text, f.vp_CurtQTotalTextBox.Text}
+                                           f.Close()
+                                       End Sub)
+        Harness.OnForm(Of VendSales)(Sub(f)
+                                         vl_Vendor = {f.FormHeader.Text, f.vp_CurtTotalTextBox.Text, f.vp_LastTotalTextBox.Text}
+                                         f.Close()
+                                     End Sub)
+        Harness.Run(Sub()
+                        ' Purchase > Open Items, as MunPurchaseOpenItems_Click opens it
+                        v_OpenFormsL(8) = True
+                        Dim frm As New OpenPOs
+                        frm.TopLevel = True
+                        frm.Show()
+                        vl_Open = String.Join(",", frm.DetailsBindingSource.Cast(Of DataRowView)().Select(Function(r) Trim(r("c_invno")) & " " & Trim(r("c_itemno"))))
+                        frm.Close()
+                        ' Purchase > PO-History Items, as MunPurchaseOrderHistoryItems_Click opens it
+                        Using Frm2 As New PoItemHsty
+                            Frm2.ReceiveVars("All", Mid(v_CompNo, 1, 3))
+                            Frm2.TopLevel = True
+                            Frm2.ShowDialog()
+                        End Using
+                        ' an item's sales as PO entry opens them (the line's item key), and a vendor's
+                        Using viSyPass = New ItemNoSales : viSyPass.ReceiveVars("00000000000000000000001BOARD-A") : viSyPass.TopLevel = True : viSyPass.ShowDialog() : End Using
+                        Using viSyPass = New VendSales : viSyPass.ReceiveVars("000100") : viSyPass.TopLevel = True : viSyPass.ShowDialog() : End Using
+                    End Sub, 60)
+        Assert.Equal("00000010 BOARD-A", vl_Open)
+        Assert.False(v_OpenFormsL(8))
+        Assert.Equal("BOARD-A Waiting 0,BOARD-B Completed 8", vl_Receipts)
+        Assert.Equal({"ItemNo - BOARD-A, Oak board", "100.00", "40.00", "20.00"}, vl_Item)
+        Assert.Equal({"Vendor - 000100, Acme Supply", "130.00", "50.00"}, vl_Vendor)
+    End Sub
+
 End Class
