@@ -1,8 +1,9 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Purchasing (issue 14): purchase orders entered, confirmed and received through PoOrderEntry as
-''' the Purchase menu opens it, and the PO history.
+''' Purchasing (issue 14): purchase orders entered, printed and received (optionally into payables)
+''' through PoOrderEntry as the Purchase menu opens it, the PO history, Auto Load's vendor rule, and
+''' the purchasing inquiries (Open Items, PO-History Items, item and vendor sales histories).
 ''' </summary>
 <Collection("Screens")>
 Public Class PurchaseOrderTests
@@ -38,7 +39,7 @@ Public Class PurchaseOrderTests
         Dim vl_Vend = vl_Inv.Vendor.NewVendorRow()
         Blank(vl_Vend)
         vl_Vend.c_vendno = "000100" : vl_Vend.c_company = "Acme Supply" : vl_Vend.c_active = True
-        vl_Vend.c_terms = "Net 30" : vl_Vend.c_acctnumber = "001-5000" :  vl_Vend.c_addr1 = "1 Mill Road"
+        vl_Vend.c_terms = "Net 30" : vl_Vend.c_acctnumber = "001-5000" : vl_Vend.c_addr1 = "1 Mill Road"
         vl_Vend.c_city = "Springfield" : vl_Vend.c_state = "IL" : vl_Vend.c_zip = "62701"
         vl_Inv.Vendor.AddVendorRow(vl_Vend)
         Dim vl_VendAdapter As New InventoryDataSetTableAdapters.VendorTableAdapter
@@ -86,7 +87,7 @@ Public Class PurchaseOrderTests
         Raise(box, "OnLeave")
     End Sub
 
-    ''' <summary>Raises a focus event (OnEnter, OnLeave) of a control as moving the focus would.</summary>
+    ''' <summary>Raises a control's OnEnter or OnLeave as moving the focus would, or its OnClick as a click.</summary>
     Friend Shared Sub Raise(ByVal c As Control, ByVal method As String)
         GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
@@ -132,9 +133,46 @@ Public Class PurchaseOrderTests
         Harness.WaitUntil(Function() frm.CmdAddNewRec.Enabled AndAlso Not frm.Timer1.Enabled, 30)
     End Sub
 
+    ''' <summary>Purchase > PO-Order Entry (Home): a new PO for two items is saved, puts them on order and prints.</summary>
+    <Fact>
+    Public Sub NewPurchaseOrderForTwoItemsIsSavedPutsThemOnOrderAndPrints()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Dim vl_Printed As DataSet = Nothing
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")
+        ' the save's print dialog lists the new PO; the user prints it
+        Harness.OnForm(Of PrtPurchase)(Sub(f)
+                                           ' the load leaves Print off until the user clicks the PO in the list
+                                           f.OrdNumListBox.SelectedIndex = 1
+                                           f.OrdNumListBox.SelectedIndex = 0
+                                           Harness.WaitUntil(Function() f.CmdPrint.Enabled)
+                                           Harness.OnForm(Of CustomReports.PrintPOs)(Sub(r)
+                                                                                         vl_Printed = r.Rows
+                                                                                         r.Close()
+                                                                                     End Sub)
+                                           f.CmdPrint.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm)
+                        frm.Close()
+                    End Sub, 60)
+
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000100' AND c_typeorder = 'O' AND c_statcode = 'O'"))
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_custno = '000100' AND c_qtyord = 10"))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+        Assert.Equal(1, vl_Printed.Tables("Master").Rows.Count)
+        Assert.Equal({"BOARD-A", "BOARD-B"}, vl_Printed.Tables("Details").Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_itemno"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
     ''' <summary>
     ''' Receives the current PO in full as a user does: Edit, Post (the Shipment page shows the lines
-    ''' received as ordered), Post To AP with the vendor's invoice number, back to the header, Apply.
+    ''' received as ordered), if asked Post To AP with the vendor's invoice number, back to the header,
+    ''' Apply.
     ''' </summary>
     Friend Shared Sub ReceivePurchaseOrder(ByVal frm As PoOrderEntry, ByVal postToAP As Boolean)
         frm.CmdEdit.PerformClick()
@@ -148,6 +186,10 @@ Public Class PurchaseOrderTests
         frm.CmdApply.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Posting a PO's receipt with Post To AP (offered when the warehouse keeps a full journal)
+    ''' closes it, moves its lines from on-order to on-hand and writes the vendor's payable.
+    ''' </summary>
     <Fact>
     Public Sub ReceiptPostedToApRaisesOnHandAndWritesThePayable()
         TestDatabase.Fresh()
@@ -211,6 +253,47 @@ Public Class PurchaseOrderTests
     End Sub
 
     ''' <summary>
+    ''' On the Shipment page a negative received quantity is refused with the code's message and put
+    ''' back to the quantity ordered; a partial receipt raises on-hand by what was received.
+    ''' </summary>
+    <Fact>
+    Public Sub PartialReceiptRaisesOnHandByWhatWasReceived()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Dim vl_Reverted As Decimal = -1
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm)
+                        frm.CmdEdit.PerformClick()
+                        frm.CmdPost.PerformClick()
+                        Dim vl_Grid = frm.ShipMentDataGridView
+                        Dim vl_Row = vl_Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(3).Value) = "BOARD-A")
+                        vl_Grid.CurrentCell = vl_Row.Cells(1)
+                        vl_Row.Cells(1).Value = -2D
+                        vl_Reverted = CDec(vl_Row.Cells(1).Value)
+                        vl_Row.Cells(1).Value = 6D
+                        SelectTab(frm.TabControl1, frm.Header)
+                        frm.CmdApply.PerformClick()
+                        SaveAll(frm)
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Equal({"Invalid Value - You must enter a positive value..."}, Harness.Messages.Where(Function(m) m.StartsWith("Invalid")).ToArray())
+        Assert.Equal(10D, vl_Reverted)
+        Assert.Equal(6D, CDec(Scalar("SELECT c_qtyship FROM poDetails WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(6D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+    End Sub
+
+    ''' <summary>
     ''' Auto Load of a PO's lines refuses an empty vendor unless All Vendors is checked, and an
     ''' average of months outside 3-12, with the code's messages.
     ''' </summary>
@@ -247,41 +330,6 @@ Public Class PurchaseOrderTests
                       v_ExitMessage}, Harness.Messages.ToArray())
         Assert.Equal("3", vl_Months)
         Assert.Equal(0, Scalar("SELECT COUNT(*) FROM poMaster"))
-    End Sub
-
-    <Fact>
-    Public Sub NewPurchaseOrderForTwoItemsIsSavedPutsThemOnOrderAndPrints()
-        TestDatabase.Fresh()
-        Session.LogOn()
-        AddPurchaseData()
-        Dim vl_Printed As DataSet = Nothing
-        Harness.Expect(Of MiscUpdates)()
-        Harness.Answer("Yes")
-        ' the save's print dialog lists the new PO; the user prints it
-        Harness.OnForm(Of PrtPurchase)(Sub(f)
-                                           ' the load leaves Print off until the user clicks the PO in the list
-                                           f.OrdNumListBox.SelectedIndex = 1
-                                           f.OrdNumListBox.SelectedIndex = 0
-                                           Harness.WaitUntil(Function() f.CmdPrint.Enabled)
-                                           Harness.OnForm(Of CustomReports.PrintPOs)(Sub(r)
-                                                                                         vl_Printed = r.Rows
-                                                                                         r.Close()
-                                                                                     End Sub)
-                                           f.CmdPrint.PerformClick()
-                                           f.Close()
-                                       End Sub)
-        Harness.Run(Sub()
-                        Dim frm = OpenPoEntry("S", "C")
-                        EnterPurchaseOrder(frm)
-                        frm.Close()
-                    End Sub, 60)
-
-        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000100' AND c_typeorder = 'O' AND c_statcode = 'O'"))
-        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_custno = '000100' AND c_qtyord = 10"))
-        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-A'")))
-        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-B'")))
-        Assert.Equal(1, vl_Printed.Tables("Master").Rows.Count)
-        Assert.Equal({"BOARD-A", "BOARD-B"}, vl_Printed.Tables("Details").Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_itemno"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
     ''' <summary>A PO line of warehouse 001 for the item, open or received (status P, done) as given.</summary>
