@@ -170,6 +170,45 @@ Public Class PurchaseOrderTests
     End Sub
 
     ''' <summary>
+    ''' A user who confirms quotes by hand (user default 12 "N"): the PO saved with Convert checked
+    ''' stays a quote with nothing on order; Edit, Confirm, Apply and Save All make it an order and
+    ''' put its items on order.
+    ''' </summary>
+    <Fact>
+    Public Sub ConfirmTurnsAQuoteIntoAnOrder()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Dim vl_Defaults As String = v_UserDefaults
+        v_UserDefaults = Mid(v_UserDefaults, 1, 11) & "N" & Mid(v_UserDefaults, 13)
+        Dim vl_Quote As String = "", vl_QuoteOnOrder As Decimal = -1
+        Try
+            Harness.Ignore(Of MiscUpdates)()
+            Harness.Answer("Yes")
+            Harness.Answer("Yes")
+            Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+            Harness.Run(Sub()
+                            Dim frm = OpenPoEntry("S", "C")
+                            EnterPurchaseOrder(frm)
+                            vl_Quote = CStr(Scalar("SELECT c_typeorder FROM poMaster"))
+                            vl_QuoteOnOrder = CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-A'"))
+                            frm.CmdEdit.PerformClick()
+                            frm.CmdConfirm.PerformClick()
+                            frm.CmdApply.PerformClick()
+                            SaveAll(frm)
+                            frm.Close()
+                        End Sub, 90)
+        Finally
+            v_UserDefaults = vl_Defaults
+        End Try
+        Assert.Equal("W", Trim(vl_Quote))
+        Assert.Equal(0D, vl_QuoteOnOrder)
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_typeorder = 'O' AND c_statcode = 'O' AND c_usercf = '001'"))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-A'")))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+    End Sub
+
+    ''' <summary>
     ''' Receives the current PO in full as a user does: Edit, Post (the Shipment page shows the lines
     ''' received as ordered), if asked Post To AP with the vendor's invoice number, back to the header,
     ''' Apply.
