@@ -133,7 +133,7 @@ Public Class PurchaseOrderTests
         Harness.WaitUntil(Function() frm.CmdAddNewRec.Enabled AndAlso Not frm.Timer1.Enabled, 30)
     End Sub
 
-    ''' <summary>Purchase > PO-Order Entry (Home): a new PO for two items is saved, puts them on order and prints.</summary>
+    ''' <summary>Purchase > PO-Order Entry (Home): a new PO for two items is saved, puts them on order and prints; a line shows its item's sales.</summary>
     <Fact>
     Public Sub NewPurchaseOrderForTwoItemsIsSavedPutsThemOnOrderAndPrints()
         TestDatabase.Fresh()
@@ -155,9 +155,23 @@ Public Class PurchaseOrderTests
                                            f.CmdPrint.PerformClick()
                                            f.Close()
                                        End Sub)
+        Dim vl_Sales As String = ""
         Harness.Run(Sub()
                         Dim frm = OpenPoEntry("S", "C")
                         EnterPurchaseOrder(frm)
+                        ' back in the PO, a double-click on a line's item number shows the item's sales history
+                        Harness.OnForm(Of ItemNoSales)(Sub(f)
+                                                           vl_Sales = f.FormHeader.Text
+                                                           f.Close()
+                                                       End Sub)
+                        frm.CmdEdit.PerformClick()
+                        SelectTab(frm.TabControl1, frm.Details)
+                        Dim vl_Grid = frm.DetailsDataGridView
+                        Dim vl_Row = vl_Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(7).Value) = "BOARD-B")
+                        vl_Grid.CurrentCell = vl_Row.Cells(7)
+                        GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vl_Grid, {New DataGridViewCellEventArgs(7, vl_Row.Index)})
+                        SelectTab(frm.TabControl1, frm.Header)
+                        frm.CmdCancelEdit.PerformClick()
                         frm.Close()
                     End Sub, 60)
 
@@ -166,6 +180,7 @@ Public Class PurchaseOrderTests
         Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-A'")))
         Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_itemno = 'BOARD-B'")))
         Assert.Equal(1, vl_Printed.Tables("Master").Rows.Count)
+        Assert.Equal("ItemNo - BOARD-B, Pine board", vl_Sales)
         Assert.Equal({"BOARD-A", "BOARD-B"}, vl_Printed.Tables("Details").Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_itemno"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
