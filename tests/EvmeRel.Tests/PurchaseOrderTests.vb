@@ -100,11 +100,16 @@ Public Class PurchaseOrderTests
 
     ''' <summary>
     ''' Enters a PO for vendor 000100 with the two items (10 of each) as a user does: Add New, the
-    ''' vendor, a comment, Apply; each line Add Item, pick, quantity, ratio, cost, Apply Item; then
+    ''' warehouse if another, the vendor, a comment, Apply; each line Add Item, pick, quantity, ratio, cost, Apply Item; then
     ''' Convert and Apply (the quote becomes an order) and Save All, answering its question.
     ''' </summary>
-    Friend Shared Sub EnterPurchaseOrder(ByVal frm As PoOrderEntry)
+    Friend Shared Sub EnterPurchaseOrder(ByVal frm As PoOrderEntry, Optional ByVal warehouse As String = "")
         frm.CmdAddNewRec.PerformClick()
+        If warehouse <> "" Then
+            ' the warehouse list is open to a choice only in the global entry of company 001
+            Assert.True(frm.WarehouseDataGridView.Enabled)
+            frm.WarehouseBindingSource.Position = frm.WarehouseBindingSource.Find("c_sysid", warehouse)
+        End If
         frm.m_VendorFilterCustNo.Text = "000100"
         frm.CmdSetVendor.PerformClick()
         frm.C_comt1TextBox.Text = "Deliver to dock 2"
@@ -182,6 +187,41 @@ Public Class PurchaseOrderTests
         Assert.Equal(1, vl_Printed.Tables("Master").Rows.Count)
         Assert.Equal("ItemNo - BOARD-B, Pine board", vl_Sales)
         Assert.Equal({"BOARD-A", "BOARD-B"}, vl_Printed.Tables("Details").Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_itemno"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Purchase > PO-Order Entry (Global): company 001 may order for another warehouse; the PO and
+    ''' its lines belong to that warehouse and put its item, not the home warehouse's, on order.
+    ''' </summary>
+    <Fact>
+    Public Sub GlobalEntryOrdersForAnotherWarehouse()
+        TestDatabase.Fresh()
+        Dim vl_Sys As New SystemDataSet
+        Dim vl_Wh As New SystemDataSetTableAdapters.WarehouseTableAdapter
+        vl_Wh.Fill(vl_Sys.Warehouse)
+        Dim vl_Second = vl_Sys.Warehouse.NewWarehouseRow()
+        vl_Second.ItemArray = vl_Sys.Warehouse(0).ItemArray
+        vl_Second.c_sysid = "002" : vl_Second.c_selname = "002 Branch"
+        vl_Sys.Warehouse.AddWarehouseRow(vl_Second)
+        vl_Wh.Update(vl_Sys.Warehouse)
+        Session.LogOn()
+        AddPurchaseData()
+        Dim vl_Inv As New InventoryDataSet
+        AddItem(vl_Inv, "002", "BOARD-A", "Oak board", 5D)
+        AddItem(vl_Inv, "002", "BOARD-B", "Pine board", 3D)
+        Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Update(vl_Inv.Inventory)
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("G", "C")
+                        EnterPurchaseOrder(frm, "002")
+                        frm.Close()
+                    End Sub, 60)
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_warehouse = '002' AND c_typeorder = 'O'"))
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_warehouse = '002' AND c_shipno = '002'"))
+        Assert.Equal(10D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_warehouse = '002' AND c_itemno = 'BOARD-A'")))
+        Assert.Equal(0D, CDec(Scalar("SELECT c_onorder FROM Inventory WHERE c_warehouse = '001' AND c_itemno = 'BOARD-A'")))
     End Sub
 
     ''' <summary>
