@@ -190,6 +190,54 @@ Public Class PurchaseOrderTests
     End Sub
 
     ''' <summary>
+    ''' The print queue's e-Mail sends the PO to the vendor's address (the SendEmail dialog filled
+    ''' with it), by the sender's SMTP server.
+    ''' </summary>
+    <Fact>
+    Public Sub QueuedPurchaseOrderIsEmailedToTheVendor()
+        TestDatabase.Fresh()
+        TestSmtp.Start()
+        Session.LogOn()
+        AddPurchaseData()
+        Scalar("UPDATE Vendor SET c_email = 'orders@acme.example' WHERE c_vendno = '000100'")
+        Dim ds As New InventoryDataSet
+        Dim m = ds.Master.NewMasterRow()
+        Blank(m)
+        m.c_invno = "00000020" : m.c_custno = "000100" : m.c_company = "Acme Supply" : m.c_warehouse = "001"
+        m.c_typeorder = "O" : m.c_statcode = "O"
+        ds.Master.AddMasterRow(m)
+        Call New InventoryDataSetTableAdapters.MasterTableAdapter().Update(ds.Master)
+        For i As Integer = 0 To 49 : v_cPrtPONumCodes(i) = "" : Next
+        v_cPrtPONumCodes(0) = "00000020 - O"
+        Dim vl_To As String = ""
+        Harness.OnForm(Of PrtPurchase)(Sub(f)
+                                           f.OrdNumListBox.SelectedIndex = 1
+                                           f.OrdNumListBox.SelectedIndex = 0
+                                           Harness.WaitUntil(Function() f.CmdEmail.Enabled)
+                                           Harness.OnForm(Of SendEmail)(Sub(s)
+                                                                            s.vp_Body.Text = "Please confirm the delivery date."
+                                                                            s.CmdApply.PerformClick()
+                                                                        End Sub)
+                                           Harness.Answer("OK")
+                                           f.CmdEmail.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        Harness.Run(Sub()
+                        ' as PO entry's Print Queue opens it
+                        Using FrmKeyGen As New PrtPurchase
+                            FrmKeyGen.TopLevel = True
+                            FrmKeyGen.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Contains("eMail has been sent...", Harness.Messages)
+        Dim vl_Mail = TestSmtp.Messages()
+        Assert.Single(vl_Mail)
+        Assert.Contains("To: orders@acme.example", vl_Mail(0))
+        Assert.Contains("Subject: Purchase Order", vl_Mail(0))
+        Assert.Contains("Please confirm the delivery date.", TestSmtp.Decoded(vl_Mail(0)))
+    End Sub
+
+    ''' <summary>
     ''' Purchase > PO-Order Entry (Global): company 001 may order for another warehouse; the PO and
     ''' its lines belong to that warehouse and put its item, not the home warehouse's, on order.
     ''' </summary>
