@@ -1,4 +1,4 @@
-﻿''' <summary>
+''' <summary>
 ''' Lists queued purchase orders and lets staff print one or e-mail it to its vendor. Picking a list
 ''' entry splits its text into order number, order type and add-on flag, then LoadData fetches the
 ''' order and its vendor from the server. LoadData fills the vp_ fields that the Print and e-Mail
