@@ -39,8 +39,7 @@ Public Class PoItemHsty
     ''' </summary>
     Private Sub HostWIP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        ' Set up Dates
-        ' Set through Value: Mono parses a picker's Text with its display format only.
+        ' Set up Dates (Value: Mono's picker parses Text only in its own display format)
         m_From_DateTimePicker.Value = DateTime.Now.AddDays(-90)
         m_ItemNoRadio.Checked = True
         m_OrderNoRadio.Checked = False

@@ -48,14 +48,17 @@ Public Class ReportTests
     End Function
 
     Private Shared Sub AddItem(ByVal itemNo As String, ByVal vendNo As String, ByVal active As Boolean, ByVal onHand As Decimal)
-        Exec("INSERT INTO Inventory (c_keyid, c_warehouse, c_itemno, c_descrip, c_vendno, c_catalog, c_type, c_active, c_nonstock, c_discontinued, c_website, c_onhand, c_price1) " &
-             "VALUES (@p0, '001', @p1, @p2, @p3, 'FRAMES', 'Stock', @p4, 0, 0, 0, @p5, 10)", "001" & itemNo, itemNo, itemNo & " item", vendNo, active, onHand)
+        Dim ids As New InventoryDataSet
+        Dim vl_Adapter As New InventoryDataSetTableAdapters.InventoryTableAdapter
+        ' the item file's key: the warehouse and item number, zero-filled to 30 characters
+        Save(ids.Inventory, Sub(t) vl_Adapter.Update(CType(t, InventoryDataSet.InventoryDataTable)),
+             "c_keyid", Right(New String("0"c, 30) & "001" & itemNo, 30), "c_warehouse", "001", "c_itemno", itemNo, "c_descrip", itemNo & " item",
+             "c_vendno", vendNo, "c_catalog", "FRAMES", "c_type", "Stock", "c_active", active, "c_onhand", onHand, "c_price1", 10D)
     End Sub
 
     <Fact>
     Public Sub InventoryPriceListShowsTheActiveItemsOfTheVendor()
         Prepare()
-        Exec("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('04001', '04', '001', 'Stock', '2', 1)")
         AddItem("FRAME-100", "V00001", True, 5)
         AddItem("FRAME-200", "V00002", True, 5)
         AddItem("MAT-100", "V00001", False, 5)
@@ -313,6 +316,468 @@ Public Class ReportTests
         Assert.Single(vl_Mail)
         Assert.Contains("To: alder@shop.example", vl_Mail(0))
         Assert.Matches("filename=.*Statement_100001\.pdf", vl_Mail(0))
+    End Sub
+
+    ''' <summary>
+    ''' The program's letter templates (LetterSys, shipped beside EvmeRel.exe) put where the running
+    ''' executable is, since the letters read them from Application.StartupPath.
+    ''' </summary>
+    Private Shared Sub InstallLetters()
+        Dim vl_From = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(PrtFormLetter).Assembly.Location), "LetterSys")
+        Dim vl_To = IO.Path.Combine(Application.StartupPath, "LetterSys")
+        IO.Directory.CreateDirectory(vl_To)
+        For Each vl_File In IO.Directory.GetFiles(vl_From, "FrmLetter_*.rtf")
+            IO.File.Copy(vl_File, IO.Path.Combine(vl_To, IO.Path.GetFileName(vl_File)), True)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub FormLetterMergesTheCustomersNameAndAddress()
+        Prepare()
+        InstallLetters()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        Exec("UPDATE Billing SET c_addr2 = 'ZNULL', c_addr3 = 'ZNULL', c_addr4 = 'ZNULL', c_contact = 'Ann Alder', c_email = 'ann@alder.example' WHERE c_custno = '100001'")
+        Dim vl_Letters As New List(Of String)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustAddrLabels)(Sub(f)
+                                                 f.m_GetNextPanelOrdNo.Text = "100001"
+                                                 LeaveField(f.m_GetNextPanelOrdNo)
+                                                 f.m_GetNextSearch.PerformClick()
+                                                 Harness.OnForm(Of PrtFormLetter)(Sub(l)
+                                                                                      For Each r As OrdersDataSet.WDOmasterRow In l.OrdersDataSet.WDOmaster
+                                                                                          vl_Letters.Add(r.c_note)
+                                                                                      Next
+                                                                                      vl_Shown = OnReport(Of PrtSingleLetter)(Function(r) r.ReportViewer1)
+                                                                                      l.CmdPrt.PerformClick()
+                                                                                      l.Close()
+                                                                                  End Sub)
+                                                 f.CmdBuild.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        ' Reports > Customers > Form Letters (Batch), as MunRptCustBatchLetters_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustAddrLabels
+                            m_Rpt.ReceiveVars("L")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Single(vl_Letters)
+        Dim vl_Lines = vl_Letters(0).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        Assert.Equal({"Alder Frames", "1 Main St", "Albany, NY 12201", "", "", "Dear Ann Alder,"}, vl_Lines.Take(6).ToArray())
+        Assert.Equal({"100001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_WDOmaster"), "c_keyid"))
+        Assert.Equal(vl_Letters(0), vl_Shown.Data.Tables("OrdersDataSet_WDOmaster").Rows(0)("c_note"))
+    End Sub
+
+    ''' <summary>A new row of table with its values, the other columns as an entry screen leaves them, saved through update.</summary>
+    Private Shared Sub Save(ByVal table As DataTable, ByVal update As Action(Of DataTable), ByVal ParamArray values() As Object)
+        Dim vl_Row = table.NewRow()
+        For i As Integer = 0 To values.Length - 1 Step 2
+            vl_Row(CStr(values(i))) = values(i + 1)
+        Next
+        Defaults(vl_Row)
+        table.Rows.Add(vl_Row)
+        update(table)
+    End Sub
+
+    ''' <summary>f_ReturnStrDate's text of a date, as the reports print it.</summary>
+    Private Shared Function StrDate(ByVal d As Date) As String
+        Call f_ReturnStrDate(False, d)
+        Return v_StrToDayDate
+    End Function
+
+    <Fact>
+    Public Sub OpenOrdersReportShowsTheOpenOrdersOfTheChosenTypesAddedInTheTimeFrame()
+        Prepare()
+        Dim ods As New OrdersDataSet
+        Dim vl_Adapter As New OrdersDataSetTableAdapters.MasterTableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.MasterDataTable))
+        Save(ods.Master, vl_Update, "c_invno", "00005001", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001", "c_dteadded", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00005002", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "O", "c_typeorder", "Q", "c_warehouse", "001", "c_dteadded", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00005003", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001", "c_dteadded", Date.Today.AddDays(-400))
+        Save(ods.Master, vl_Update, "c_invno", "00005004", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "C", "c_typeorder", "W", "c_warehouse", "001", "c_dteadded", Date.Today)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptWork)(Sub(f)
+                                       f.m_FilterQuote.CheckState = CheckState.Unchecked
+                                       vl_Shown = OnReport(Of PrintWork)(Function(r) r.ReportViewer1)
+                                       f.CmdBuild.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        ' Reports > Work Orders > Open Orders (Master), as MunRptWorkOpenWork_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptWork
+                            Frm.ReceiveVars("M")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00005001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Master"), "c_invno"))
+        Assert.Equal("Open Orders (Master)", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal(StrDate(Date.Now.AddDays(-365)) & " To " & StrDate(Date.Now), vl_Shown.Parameters("OrderNum"))
+        Assert.Equal("WH = 001 Terr = 000 Type = WBRC Route = 00000 TaxCode = 000 SlsMan = 000", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub PeriodSalesReportShowsTheActiveSalesmenWithTheChosenYear()
+        Prepare()
+        Dim sds As New SystemDataSet
+        Dim vl_Adapter As New SystemDataSetTableAdapters.LookUp2TableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, SystemDataSet.LookUp2DataTable))
+        Save(sds.LookUp2, vl_Update, "c_keyid", "02001", "c_typeid", "02", "c_codeid", "001", "c_selname", "001 Sam", "c_level", "2", "c_active", True, "c_curt01", "100", "c_last01", "250")
+        Save(sds.LookUp2, vl_Update, "c_keyid", "02002", "c_typeid", "02", "c_codeid", "002", "c_selname", "002 Sue", "c_level", "2", "c_active", False, "c_curt01", "100", "c_last01", "300")
+        Save(sds.LookUp2, vl_Update, "c_keyid", "03001", "c_typeid", "03", "c_codeid", "001", "c_selname", "001 North", "c_level", "2", "c_active", True, "c_curt01", "100", "c_last01", "400")
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptPeriods)(Sub(f)
+                                          f.mRadioLastYear.Checked = True
+                                          vl_Shown = OnReport(Of PrintPeriods)(Function(r) r.ReportViewer1)
+                                          f.CmdBuild.PerformClick()
+                                          f.Close()
+                                      End Sub)
+        ' Reports > Sales > Period Sales, as MunRptSalesPrdSales_Click opens it
+        Harness.Run(Sub()
+                        Using frm As New RptPeriods
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Rows = vl_Shown.Data.Tables("SystemDataSet_LookUp2")
+        Assert.Equal({"02001"}, Column(vl_Rows, "c_keyid"))
+        Assert.Equal(250D, CDec(vl_Rows.Rows(0)("c_curt01")))
+        Assert.Equal("Salesman", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("Last Year - Period Sales", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentsLedgerShowsTheCustomersPaymentsOfTheBatch()
+        Prepare()
+        Dim ods As New OrdersDataSet
+        Dim vl_Adapter As New OrdersDataSetTableAdapters.PaymentTableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.PaymentDataTable))
+        Save(ods.Payment, vl_Update, "c_cashid", "00000101", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0007", "c_type", "002,Check", "c_arcode", "P", "c_amtpaid", 50D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000102", "c_custno", "100002", "c_company", "Birch Framing", "c_warehouse", "001", "c_batch", "0007", "c_type", "002,Check", "c_arcode", "P", "c_amtpaid", 60D, "c_dtepaid", Date.Today)
+        Save(ods.Payment, vl_Update, "c_cashid", "00000103", "c_custno", "100001", "c_company", "Alder Frames", "c_warehouse", "001", "c_batch", "0008", "c_type", "002,Check", "c_arcode", "P", "c_amtpaid", 70D, "c_dtepaid", Date.Today)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArPayment)(Sub(f)
+                                            f.m_BatchNo.Text = "0007"
+                                            f.m_CustNo.Text = "100001"
+                                            vl_Shown = OnReport(Of PrintPayments)(Function(r) r.ReportViewer1)
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        ' Reports > Accounts Receivable > Payments, as MunRptArPayments_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArPayment
+                            Frm.ReceiveVars("A")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00000101"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Payment"), "c_cashid"))
+        Assert.Equal("Payment(s) Ledger", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("WH = 001  Batch = 0007  CustNo = 100001", vl_Shown.Parameters("SubTitle"))
+        Assert.Equal("OFF", vl_Shown.Parameters("OrderNum"))
+    End Sub
+
+    <Fact>
+    Public Sub CustomerAccountsListingShowsTheActiveAccounts()
+        Prepare()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", False)
+        AddCustomer("100003", "Cedar Gallery", "NY", True)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustomer)(Sub(f)
+                                           vl_Shown = OnReport(Of PrintCustomer)(Function(r) r.ReportViewer1)
+                                           f.CmdBuild.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        ' Reports > Customers > Accounts List, as MunRptCustomerAcct_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustomer
+                            m_Rpt.ReceiveVars("A")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"100001", "100003"}, Column(vl_Shown.Data.Tables("CustomerDataSet_Billing"), "c_custno"))
+        Assert.Equal("Billing Accounts Listing", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("WH = 000  Class = ZZ", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub ItemNumberLabelsListEachChosenItemAsManyTimesAsItsCopies()
+        Prepare()
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00001", True, 5)
+        AddItem("MAT-100", "V00001", True, 5)
+        Dim vl_Total As String = Nothing
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptItemNoLabels)(Sub(f)
+                                               For Each vl_Pick In {New With {.Item = "FRAME-100", .Copies = "2"}, New With {.Item = "MAT-100", .Copies = "1"}}
+                                                   f.m_GetNextPanelOrdNo.Text = vl_Pick.Item
+                                                   LeaveField(f.m_GetNextPanelOrdNo)
+                                                   f.m_CopiesTextBox.Text = vl_Pick.Copies
+                                                   LeaveField(f.m_CopiesTextBox)
+                                                   f.m_GetNextSearch.PerformClick()
+                                               Next
+                                               vl_Total = f.m_RunningTotText.Text
+                                               vl_Shown = OnReport(Of PrintItemLabels)(Function(r) r.ReportViewer1)
+                                               f.CmdBuild.PerformClick()
+                                               f.Close()
+                                           End Sub)
+        ' Reports > Inventory > ItemNo Labels, as MunRptInvtItemNoLabels_Click opens it
+        Harness.Run(Sub()
+                        Using frm As New RptItemNoLabels
+                            frm.ReceiveVars("I")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("Total Labels: 3", vl_Total)
+        Assert.Equal({"FRAME-100", "FRAME-100", "MAT-100"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Details"), "c_itemno"))
+        Assert.Equal("Noo", vl_Shown.Parameters("PrtInvNo"))
+    End Sub
+
+    <Fact>
+    Public Sub OrderItemLabelsListTheLinesOfTheChosenOrders()
+        Prepare()
+        Dim ods As New OrdersDataSet
+        Dim vl_Master As New OrdersDataSetTableAdapters.MasterTableAdapter
+        Dim vl_Details As New OrdersDataSetTableAdapters.DetailsTableAdapter
+        Dim vl_SaveMaster As Action(Of DataTable) = Sub(t) vl_Master.Update(CType(t, OrdersDataSet.MasterDataTable))
+        Dim vl_SaveDetails As Action(Of DataTable) = Sub(t) vl_Details.Update(CType(t, OrdersDataSet.DetailsDataTable))
+        Save(ods.Master, vl_SaveMaster, "c_invno", "00005001", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001")
+        Save(ods.Master, vl_SaveMaster, "c_invno", "00005002", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001")
+        Save(ods.Details, vl_SaveDetails, "c_keyid", "000050010001", "c_invno", "00005001", "c_warehouse", "001", "c_itemno", "FRAME-100", "c_statcode", "O", "c_sortkey", "1")
+        Save(ods.Details, vl_SaveDetails, "c_keyid", "000050010002", "c_invno", "00005001", "c_warehouse", "001", "c_itemno", "MAT-100", "c_statcode", "O", "c_sortkey", "2")
+        Save(ods.Details, vl_SaveDetails, "c_keyid", "000050020001", "c_invno", "00005002", "c_warehouse", "001", "c_itemno", "FRAME-200", "c_statcode", "O", "c_sortkey", "1")
+        Dim vl_Total As String = Nothing
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptItemLabels)(Sub(f)
+                                             f.m_GetNextPanelOrdNo.Text = "5001"
+                                             LeaveField(f.m_GetNextPanelOrdNo)
+                                             f.m_GetNextSearch.PerformClick()
+                                             vl_Total = f.m_RunningTotText.Text
+                                             vl_Shown = OnReport(Of PrintItemLabels)(Function(r) r.ReportViewer1)
+                                             f.CmdBuild.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        ' Transactions > Print Order Item Labels, as MunTranPrtOrdItemLabels_Click opens it
+        Harness.Run(Sub()
+                        Using frm As New RptItemLabels
+                            frm.ReceiveVars("M")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("Total Labels: 2", vl_Total)
+        Assert.Equal({"FRAME-100", "MAT-100"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Details"), "c_itemno"))
+        Assert.Equal("Yes", vl_Shown.Parameters("PrtInvNo"))
+    End Sub
+
+    ''' <summary>
+    ''' An export screen opened as its menu handler opens it: once its rows are loaded, filter sets
+    ''' its criteria, and the lines the grid copies (headers first) come back.
+    ''' </summary>
+    Private Shared Function CopiedFrom(Of T As {Form, New})(ByVal grid As Func(Of T, DataGridView), ByVal filter As Action(Of T)) As String()
+        Dim vl_Copied As String = Nothing
+        Harness.OnForm(Of T)(Sub(f)
+                                 Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso grid(f).Rows.Count > 0, 20)
+                                 filter(f)
+                                 grid(f).SelectAll()
+                                 vl_Copied = grid(f).GetClipboardContent().GetText()
+                                 f.Close()
+                             End Sub)
+        Harness.Run(Sub()
+                        Using Frm As New T
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Return vl_Copied.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.TrimStart(vbTab(0))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ExportsCopyTheirFilteredRowsWithHeaders()
+        Prepare()
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00002", True, 5)
+        AddItem("MAT-100", "V00001", True, 5)
+        Dim cds As New CustomerDataSet
+        Dim vl_Disc As New CustomerDataSetTableAdapters.DiscountTableAdapter
+        Dim vl_SaveDisc As Action(Of DataTable) = Sub(t) vl_Disc.Update(CType(t, CustomerDataSet.DiscountDataTable))
+        Save(cds.Discount, vl_SaveDisc, "c_codeid", "D000000001", "c_custno", "100001", "c_descrip", "Alder frames", "c_vendno", "V00001", "c_itemno", "FRAME-100", "c_active", True, "c_enddate", Date.Today.AddDays(30))
+        Save(cds.Discount, vl_SaveDisc, "c_codeid", "D000000002", "c_custno", "100002", "c_descrip", "Birch frames", "c_vendno", "V00001", "c_itemno", "FRAME-100", "c_active", True, "c_enddate", Date.Today.AddDays(30))
+        Dim vl_Ship As New CustomerDataSetTableAdapters.ShipToTableAdapter
+        Dim vl_SaveShip As Action(Of DataTable) = Sub(t) vl_Ship.Update(CType(t, CustomerDataSet.ShipToDataTable))
+        Save(cds.ShipTo, vl_SaveShip, "c_shipno", "200001", "c_custno", "100001", "c_company", "Alder Frames Albany", "c_state", "NY", "c_active", True)
+        Save(cds.ShipTo, vl_SaveShip, "c_shipno", "200002", "c_custno", "100002", "c_company", "Birch Framing Newark", "c_state", "NJ", "c_active", True)
+
+        ' Utility > Export Inventory, Export Inventory (APT) and Reports > Inventory > Sales Browse: the vendor's items
+        For Each vl_Lines In {CopiedFrom(Of ExportInvt)(Function(f) f.InventoryDataGridView, Sub(f) f.m_FilterVendNo.Text = "V00001"),
+                              CopiedFrom(Of ExportInvtAPT)(Function(f) f.InventoryDataGridView, Sub(f) f.m_FilterVendNo.Text = "V00001"),
+                              CopiedFrom(Of ExportInvtSls)(Function(f) f.InventoryDataGridView, Sub(f) f.m_FilterVendNo.Text = "V00001")}
+            Assert.Equal(3, vl_Lines.Length)
+            Assert.Contains("Item", vl_Lines(0))
+            Assert.Contains("FRAME-100", vl_Lines(1))
+            Assert.Contains("MAT-100", vl_Lines(2))
+        Next
+        ' Utility > Export Discount Structure: the customer's discounts
+        Dim vl_Disc2 = CopiedFrom(Of ExportDisc)(Function(f) f.DiscountDataGridView, Sub(f) f.m_FilterCustNo.Text = "100002")
+        Assert.Equal(2, vl_Disc2.Length)
+        Assert.Contains("Birch frames", vl_Disc2(1))
+        ' Utility > Export ShipTo: the state's ship-to accounts
+        Dim vl_Ship2 = CopiedFrom(Of ExportShip)(Function(f) f.ShipToDataGridView, Sub(f) f.m_FilterState.Text = "NJ")
+        Assert.Equal(2, vl_Ship2.Length)
+        Assert.Contains("Birch Framing Newark", vl_Ship2(1))
+    End Sub
+
+    <Fact>
+    Public Sub CriteriaLeftEmptyBadOrMatchingNothingGiveTheCodesMessages()
+        Prepare()
+        ' Reports > Inventory > Usage: the months box left empty, then out of range
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            For Each vl_Months In {"", "30"}
+                                                f.m_LastXmonths.Text = vl_Months
+                                                Harness.Answer("OK")
+                                                GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.m_LastXmonths, {EventArgs.Empty})
+                                            Next
+                                            f.Close()
+                                        End Sub)
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("U")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"Last X Months must be a value greater than 0 but less than 24...", "Last X Months must be a value greater than 0 but less than 24..."}, Harness.Messages.ToArray())
+
+        ' Reports > Inventory > ItemNo Labels: an item number that is not in the item file
+        Harness.OnForm(Of RptItemNoLabels)(Sub(f)
+                                               f.m_GetNextPanelOrdNo.Text = "NOPE-1"
+                                               LeaveField(f.m_GetNextPanelOrdNo)
+                                               LeaveField(f.m_CopiesTextBox)
+                                               Harness.Answer("OK")
+                                               f.m_GetNextSearch.PerformClick()
+                                               Assert.Equal("Total Labels: 00", f.m_RunningTotText.Text)
+                                               f.Close()
+                                           End Sub)
+        Harness.Run(Sub()
+                        Using frm As New RptItemNoLabels
+                            frm.ReceiveVars("I")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"Item Number Entered is NOT Found... Please Try Again..."}, Harness.Messages.ToArray())
+
+        ' Reports > Work Orders > Open Orders (Master) and Reports > Accounts Receivable > Payments with nothing to report
+        Harness.OnForm(Of RptWork)(Sub(f)
+                                       Harness.Ignore(Of PrintWork)()
+                                       Harness.Answer("OK")
+                                       f.CmdBuild.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        Harness.Run(Sub()
+                        Using Frm As New RptWork
+                            Frm.ReceiveVars("M")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"(2a) No Master Orders found to report for Criteria given..."}, Harness.Messages.ToArray())
+        Harness.OnForm(Of RptArPayment)(Sub(f)
+                                            f.m_BatchNo.Text = "0009"
+                                            Harness.Ignore(Of PrintPayments)()
+                                            Harness.Answer("OK")
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Harness.Run(Sub()
+                        Using Frm As New RptArPayment
+                            Frm.ReceiveVars("A")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"(1) No Payments found to report for Criteria given..."}, Harness.Messages.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub FormLettersReportMergesEachActiveAccount()
+        Prepare()
+        InstallLetters()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", False)
+        Exec("UPDATE Billing SET c_contact = 'Ann Alder', c_email = 'ann@alder.example' WHERE c_custno = '100001'")
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustomer)(Sub(f)
+                                           vl_Shown = OnReport(Of PrintCustomer)(Function(r) r.ReportViewer1)
+                                           f.CmdBuild.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        ' Reports > Customers > Form Letters, as MunRptFormLetters_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustomer
+                            m_Rpt.ReceiveVars("F")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Letters = vl_Shown.Data.Tables("OrdersDataSet_WDOmaster")
+        Assert.Equal({"100001"}, Column(vl_Letters, "c_keyid"))
+        Assert.StartsWith("Alder Frames" & vbLf & "1 Main St" & vbLf, vl_Letters.Rows(0)("c_note").ToString().Replace(vbCrLf, vbLf))
+        Assert.Contains("Dear Ann Alder,", vl_Letters.Rows(0)("c_note").ToString())
+    End Sub
+
+    <Fact>
+    Public Sub StatementsShowTheChosenCustomersOpenInvoices()
+        Prepare()
+        AddOpenInvoice("100001", "Alder Frames", "00006001", 120D, 10)
+        AddOpenInvoice("100002", "Birch Framing", "00006002", 80D, 10)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArMast)(Sub(f)
+                                         f.m_CustNo.Text = "100002"
+                                         vl_Shown = OnReport(Of PrintAging)(Function(r) r.ReportViewer1)
+                                         f.CmdBuild.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Statements, as MunRptArStatements_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArMast
+                            Frm.ReceiveVars("S")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00006002"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Invoice"), "c_invno"))
+        Assert.Equal("Statement Of Account", vl_Shown.Parameters("MainTitle"))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceLedgerShowsTheInvoicesOfTheTimeFrame()
+        Prepare()
+        AddOpenInvoice("100001", "Alder Frames", "00007001", 120D, 0)
+        AddOpenInvoice("100002", "Birch Framing", "00007002", 80D, 40)
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptArMast)(Sub(f)
+                                         f.m_From_DateTimePicker.Value = Date.Today.AddDays(-7)
+                                         f.m_To_DateTimePicker.Value = Date.Today
+                                         vl_Shown = OnReport(Of PrintAging)(Function(r) r.ReportViewer1)
+                                         f.CmdBuild.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ' Reports > Accounts Receivable > Invoice Ledger, as MunRptArInvoice_Click opens it
+        Harness.Run(Sub()
+                        Using Frm As New RptArMast
+                            Frm.ReceiveVars("I")
+                            Frm.TopLevel = True
+                            Frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"00007001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Invoice"), "c_invno"))
+        Assert.Equal("Invoice Ledger", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal(StrDate(Date.Today.AddDays(-7)) & " To " & StrDate(Date.Today), vl_Shown.Parameters("OrderNum"))
     End Sub
 
 End Class
