@@ -142,10 +142,15 @@ Public Class PurchaseOrderTests
     <Fact>
     Public Sub NewPurchaseOrderForTwoItemsIsSavedPutsThemOnOrderAndPrints()
         TestDatabase.Fresh()
-        Session.LogOn()
         AddPurchaseData()
+        ' the program's start: trial, seat, logon, warehouse; then the main menu
+        StartTests.ContinueTrial(True)
+        Harness.OnForm(Of AssignLic)(Sub(f) f.CmdApply.PerformClick())
+        StartTests.LogOn("admin")
+        Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
+        ' the new PO's number, and the logout when the main menu closes
+        Harness.Ignore(Of MiscUpdates)()
         Dim vl_Printed As DataSet = Nothing
-        Harness.Expect(Of MiscUpdates)()
         Harness.Answer("Yes")
         ' the save's print dialog lists the new PO; the user prints it
         Harness.OnForm(Of PrtPurchase)(Sub(f)
@@ -162,7 +167,11 @@ Public Class PurchaseOrderTests
                                        End Sub)
         Dim vl_Sales As String = ""
         Harness.Run(Sub()
-                        Dim frm = OpenPoEntry("S", "C")
+                        Dim m As New MainMenu
+                        m.Show()
+                        m.MunPurchaseOrder.PerformClick()
+                        Dim frm = Application.OpenForms.OfType(Of PoOrderEntry)().Single()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso frm.CmdAddNewRec.Enabled, 30)
                         EnterPurchaseOrder(frm)
                         ' back in the PO, a double-click on a line's item number shows the item's sales history
                         Harness.OnForm(Of ItemNoSales)(Sub(f)
@@ -178,7 +187,8 @@ Public Class PurchaseOrderTests
                         SelectTab(frm.TabControl1, frm.Header)
                         frm.CmdCancelEdit.PerformClick()
                         frm.Close()
-                    End Sub, 60)
+                        m.Close()
+                    End Sub, 90)
 
         Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000100' AND c_typeorder = 'O' AND c_statcode = 'O'"))
         Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_custno = '000100' AND c_qtyord = 10"))
