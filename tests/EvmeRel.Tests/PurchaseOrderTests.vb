@@ -81,6 +81,14 @@ Public Class PurchaseOrderTests
         Return frm
     End Function
 
+    ''' <summary>Clicks a Purchase menu item of the main menu and waits for the PO screen it opens to load.</summary>
+    Friend Shared Function FromMenu(ByVal item As ToolStripMenuItem) As PoOrderEntry
+        item.PerformClick()
+        Dim frm = Application.OpenForms.OfType(Of PoOrderEntry)().Single()
+        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso (frm.CmdAddNewRec.Enabled OrElse frm.CmdEdit.Enabled), 30)
+        Return frm
+    End Function
+
     ''' <summary>Types into the field and tabs out of it (its Leave event).</summary>
     Friend Shared Sub Leave(ByVal box As Control, ByVal text As String)
         box.Text = text
@@ -169,9 +177,7 @@ Public Class PurchaseOrderTests
         Harness.Run(Sub()
                         Dim m As New MainMenu
                         m.Show()
-                        m.MunPurchaseOrder.PerformClick()
-                        Dim frm = Application.OpenForms.OfType(Of PoOrderEntry)().Single()
-                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso frm.CmdAddNewRec.Enabled, 30)
+                        Dim frm = FromMenu(m.MunPurchaseOrder)
                         EnterPurchaseOrder(frm)
                         ' back in the PO, a double-click on a line's item number shows the item's sales history
                         Harness.OnForm(Of ItemNoSales)(Sub(f)
@@ -372,12 +378,15 @@ Public Class PurchaseOrderTests
         Assert.Equal(80D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
     End Sub
 
-    ''' <summary>A PO received without Post To AP is closed, writes no payable, and PO-History lists it.</summary>
+    ''' <summary>From the main menu: a PO received without Post To AP is closed, writes no payable, and Purchase > PO-History lists it.</summary>
     <Fact>
     Public Sub ReceivedPurchaseOrderIsInThePoHistory()
         TestDatabase.Fresh()
-        Session.LogOn()
         AddPurchaseData()
+        StartTests.ContinueTrial(True)
+        Harness.OnForm(Of AssignLic)(Sub(f) f.CmdApply.PerformClick())
+        StartTests.LogOn("admin")
+        Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
         Harness.Ignore(Of MiscUpdates)()
         Harness.Ignore(Of GLUpdates)()
         Harness.Ignore(Of OrderUpdates)()
@@ -387,16 +396,18 @@ Public Class PurchaseOrderTests
         Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
         Dim vl_History As String = "", vl_CanAdd As Boolean = True
         Harness.Run(Sub()
-                        Dim frm = OpenPoEntry("S", "C")
+                        Dim m As New MainMenu
+                        m.Show()
+                        Dim frm = FromMenu(m.MunPurchaseOrder)
                         EnterPurchaseOrder(frm)
                         ReceivePurchaseOrder(frm, False)
                         SaveAll(frm)
                         frm.Close()
-                        ' Purchase > PO-History, as MunPurchaseOrderHistory_Click opens it
-                        Dim vl_Hist = OpenPoEntry("S", "H")
+                        Dim vl_Hist = FromMenu(m.MunPurchaseOrderHistory)
                         vl_History = String.Join(",", vl_Hist.InventoryDataSet.Master.Select().Select(Function(r) Trim(r("c_invno")) & " " & Trim(r("c_typeorder")) & Trim(r("c_statcode"))))
                         vl_CanAdd = vl_Hist.CmdAddNewRec.Enabled
                         vl_Hist.Close()
+                        m.Close()
                     End Sub, 90)
         Assert.Equal("00000000 PP", vl_History)
         Assert.False(vl_CanAdd)
