@@ -108,8 +108,9 @@ Public Class PurchaseOrderTests
 
     ''' <summary>
     ''' Enters a PO for vendor 000100 with the two items (10 of each) as a user does: Add New, the
-    ''' warehouse if another, the vendor, a comment, Apply; each line Add Item, pick, quantity, ratio, cost, Apply Item; then
-    ''' Convert and Apply (the quote becomes an order) and Save All, answering its question.
+    ''' warehouse if another, the vendor, a comment, Apply; each line Add Item, pick, quantity,
+    ''' ratio, cost, Apply Item; then Convert and Apply (the quote becomes an order) and Save All,
+    ''' whose question the caller answers.
     ''' </summary>
     Friend Shared Sub EnterPurchaseOrder(ByVal frm As PoOrderEntry, Optional ByVal warehouse As String = "")
         frm.CmdAddNewRec.PerformClick()
@@ -454,6 +455,51 @@ Public Class PurchaseOrderTests
         Assert.Equal(6D, CDec(Scalar("SELECT c_qtyship FROM poDetails WHERE c_itemno = 'BOARD-A'")))
         Assert.Equal(6D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-A'")))
         Assert.Equal(10D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+    End Sub
+
+    ''' <summary>
+    ''' The PO's item picker refuses the items that are not bought: a shipping add-on, a Misc item
+    ''' and a kit, each with the code's message, and no line is added.
+    ''' </summary>
+    <Fact>
+    Public Sub ItemPickerRefusesItemsThatAreNotPurchased()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Dim vl_Inv As New InventoryDataSet
+        AddItem(vl_Inv, "001", "SHIPPING-UPS", "Freight", 0D)
+        AddItem(vl_Inv, "001", "MISC-1", "Misc charge", 0D)
+        AddItem(vl_Inv, "001", "KIT-1", "Kit", 0D)
+        Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Update(vl_Inv.Inventory)
+        Scalar("UPDATE Inventory SET c_class = 'Misc' WHERE c_itemno = 'MISC-1'")
+        Scalar("UPDATE Inventory SET c_type = 'Custom Kit' WHERE c_itemno = 'KIT-1'")
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Dim vl_Lines As Integer = -1
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        frm.CmdAddNewRec.PerformClick()
+                        frm.m_VendorFilterCustNo.Text = "000100"
+                        frm.CmdSetVendor.PerformClick()
+                        frm.C_comt1TextBox.Text = "Restock"
+                        frm.CmdApply.PerformClick()
+                        SelectTab(frm.TabControl1, frm.Details)
+                        frm.ItemAddCmd.PerformClick()
+                        For Each vl_Item In {"SHIPPING-UPS", "MISC-1", "KIT-1"}
+                            frm.m_TypeIDFilter.Text = vl_Item
+                            frm.CmdSetItem.PerformClick()
+                        Next
+                        vl_Lines = frm.InventoryDataSet.Details.Rows.Count
+                        frm.Close()
+                    End Sub, 60)
+        Assert.Equal({"This type item is used for Shipping AddOns - Select another...",
+                      "This type of item is not purchased - Select another...",
+                      "This type of item is not purchased - Select another...",
+                      v_ExitMessage}, Harness.Messages.ToArray())
+        Assert.Equal(0, vl_Lines)
     End Sub
 
     ''' <summary>
