@@ -26,6 +26,7 @@ Public Class PrtPurchase
     ''' until a selection loads an order.
     ''' </summary>
     Private Sub PrtOrders_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        v_cPrtPONumCodes(50) = "" ' the callers clear slots 0-49 only; Mono's list box takes no Nothing item
         OrdNumListBox.DataSource = v_cPrtPONumCodes
         m_Working.Text = ""
         m_PrtCost.CheckState = CheckState.Unchecked
