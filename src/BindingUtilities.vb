@@ -41,6 +41,19 @@ Module BindingUtilities
         Next
     End Sub
 
+    ''' <summary>
+    ''' Sets when the bindings under cParent write their boxes into the row: Never while a commit
+    ''' pushes the row into the boxes (Mono would write each box back inside the commit).
+    ''' </summary>
+    Sub p_BindUpdateMode(ByVal cParent As Control, ByVal vMode As DataSourceUpdateMode)
+        For Each cControl As Control In cParent.Controls
+            For Each cBinding As Binding In cControl.DataBindings
+                cBinding.DataSourceUpdateMode = vMode
+            Next
+            p_BindUpdateMode(cControl, vMode)
+        Next
+    End Sub
+
     Private Sub p_BooleanToCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If IsDBNull(e.Value) OrElse e.Value Is Nothing Then
             e.Value = CheckState.Indeterminate

@@ -591,7 +591,9 @@ Partial Public Class Inventory
         ' p_SetStrToNull(True) runs before EndEdit, as the counterpart of the False call made when
         ' editing starts.
         p_SetStrToNull(True)
+        p_BindUpdateMode(Me, DataSourceUpdateMode.Never) ' for Mono: boxes written back into the row inside the commit's change events corrupt the table's index
         Me.InventoryBindingSource.EndEdit()
+        p_BindUpdateMode(Me, DataSourceUpdateMode.OnPropertyChanged)
         Me.InventoryBindingSource.Position = InventoryBindingSource.Find("c_keyid", vp_KeyID)
         p_SetupData(True, False)
 

@@ -157,11 +157,13 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
-    Public Sub AdjustmentChangesOnHandAndIsLogged()
+    Public Sub AdjustmentChangesOnHandIsLoggedAndPostsItsJournalLine()
         TestDatabase.Fresh()
+        Exec("UPDATE Warehouse SET c_holdsys = 1 WHERE c_sysid = '001'")
         Session.LogOn()
         AddPickLists()
         AddItem("FRAME-200", 5D, 2D)
+        Harness.Ignore(Of GLUpdates)()
         Harness.Run(Sub()
                         Dim f = OpenInventory("H")
                         f.m_TypeIDFilter.Text = "FRAME-200"
@@ -173,6 +175,8 @@ Public Class InventoryTests
                         f.m_AdjustNoteTextBox.Text = "Recount"
                         Harness.Answer("Yes")
                         TabOut(f, f.m_AdjustNoteTextBox)
+                        f.TabControl1.SelectedTab = f.MainTab
+                        f.CmdApply.PerformClick()
                         Harness.Answer("Yes")
                         f.CmdSaveAll.PerformClick()
                         Harness.Answer("No")
@@ -181,6 +185,8 @@ Public Class InventoryTests
         Assert.Equal(8D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal(3D, CDec(Scalar("SELECT c_varonhand FROM Adjust WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal("Recount", Scalar("SELECT c_note FROM Adjust WHERE c_itemno = 'FRAME-200'"))
+        ' the adjustment's journal line: 3 more on hand at cost 2.00
+        Assert.Equal(6D, CDec(Scalar("SELECT c_credit FROM Journal WHERE c_note = '001, ADJUSTMENTS - Recount - FRAME-200'")))
     End Sub
 
     <Fact>
