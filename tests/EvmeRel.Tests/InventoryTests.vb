@@ -402,4 +402,153 @@ Public Class InventoryTests
         Assert.Equal("Vendor V1 up 10%", Scalar("SELECT c_descrip FROM GlobalPrice WHERE c_vendno = 'V1'"))
     End Sub
 
+    ''' <summary>An open order line of warehouse 001 for the item (c_done False: still in work), with its order header.</summary>
+    Private Shared Sub AddOpenLine(ByVal keyId As String, ByVal invNo As String, ByVal itemNo As String, ByVal qty As Decimal, Optional ByVal done As Boolean = False)
+        Dim ods As New OrdersDataSet
+        Dim m = ods.Master.NewMasterRow()
+        FillDefaults(m)
+        m.c_invno = invNo : m.c_warehouse = "001" : m.c_statcode = "O" : m.c_typeorder = "W"
+        ods.Master.AddMasterRow(m)
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Update(ods.Master)
+        Dim ol = ods.Details.NewDetailsRow()
+        FillDefaults(ol)
+        ol.c_keyid = keyId : ol.c_invno = invNo : ol.c_warehouse = "001" : ol.c_itemno = itemNo : ol.c_invtkeyid = ItemKey(itemNo)
+        ol.c_statcode = "O" : ol.c_typeorder = "W" : ol.c_class = "Standard Unit" : ol.c_qtyord = qty : ol.c_aloc = qty : ol.c_done = done
+        ods.Details.AddDetailsRow(ol)
+        Call New OrdersDataSetTableAdapters.DetailsTableAdapter().Update(ods.Details)
+    End Sub
+
+    Private Shared Function GridInvNos(ByVal grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Trim(CType(r.DataBoundItem, DataRowView)("c_invno").ToString())).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub HostWIPListsTheOpenLinesNotDone()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-600", 5D, 2D)
+        AddOpenLine("W1", "601", "FRAME-600", 2D)
+        AddOpenLine("W2", "602", "FRAME-600", 3D, True)
+        Dim vl_Listed As String() = Nothing
+        Harness.Run(Sub()
+                        ' Orders > Host-WIP
+                        v_OpenFormsL(5) = True
+                        Dim xForm As New HostWIP
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Application.DoEvents()
+                        vl_Listed = GridInvNos(xForm.DetailsDataGridView)
+                        xForm.CmdCancelEdit.PerformClick()
+                    End Sub)
+        Assert.Equal({"601"}, vl_Listed)
+        Assert.False(v_OpenFormsL(5))
+    End Sub
+
+    <Fact>
+    Public Sub RemoteWIPListsTheOpenLinesNotDone()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-610", 5D, 2D)
+        AddOpenLine("W3", "611", "FRAME-610", 2D)
+        AddOpenLine("W4", "612", "FRAME-610", 3D, True)
+        Dim vl_Listed As String() = Nothing
+        Harness.Run(Sub()
+                        ' Orders > Remote-WIP
+                        v_OpenFormsL(6) = True
+                        Dim xForm As New RemoteWIP
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Application.DoEvents()
+                        vl_Listed = GridInvNos(xForm.DetailsDataGridView)
+                        xForm.CmdCancelEdit.PerformClick()
+                    End Sub)
+        Assert.Equal({"611"}, vl_Listed)
+        Assert.False(v_OpenFormsL(6))
+    End Sub
+
+    <Fact>
+    Public Sub InqHostWIPShowsTheItemsOpenLines()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-620", 5D, 2D)
+        AddItem("FRAME-621", 5D, 2D)
+        AddOpenLine("W5", "621", "FRAME-620", 2D)
+        AddOpenLine("W6", "622", "FRAME-621", 3D)
+        Dim vl_Listed As String() = Nothing
+        Harness.OnForm(Of InqHostWIP)(Sub(f)
+                                          vl_Listed = GridInvNos(f.DetailsDataGridView)
+                                          f.CmdCancelEdit.PerformClick()
+                                      End Sub)
+        Harness.Run(Sub()
+                        ' as the item file's WIP link opens it for the item shown
+                        Using ChgV3 As New InqHostWIP : ChgV3.ReceiveVars("I", "FRAME-620", ItemKey("FRAME-620")) : ChgV3.TopLevel = True : ChgV3.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal({"621"}, vl_Listed)
+    End Sub
+
+    <Fact>
+    Public Sub WidthOptionSavedInUserSelOptionsIsReadBack()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        Harness.OnForm(Of UserSelOptions)(Sub(f)
+                                              f.SelOptionsBindingSource.Position = f.SelOptionsBindingSource.Find("c_keyid", "W00001")
+                                              Dim r = CType(f.SelOptionsBindingSource.Current, DataRowView)
+                                              r("c_selname") = "2 inch"
+                                              f.SelOptionsBindingSource.EndEdit()
+                                              Harness.Answer("Yes")
+                                              f.CmdSaveAll.PerformClick()
+                                              f.CmdCancelEdit.PerformClick()
+                                          End Sub)
+        Harness.Run(Sub()
+                        ' System > LookUp Tables > Widths and Matrix
+                        Using xForm As New UserSelOptions
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("2 inch", Trim(Scalar("SELECT c_selname FROM SelOptions WHERE c_keyid = 'W00001'")))
+    End Sub
+
+    <Fact>
+    Public Sub RenameAllItemNumbersReplacesThePrefixInEveryTable()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        AddItem("OLD-700", 5D, 2D)
+        AddOpenLine("W7", "701", "OLD-700", 2D)
+        ' the list the export screen hands over: the item file rows to rename
+        Dim vl_List As New InventoryDataSet
+        Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Fill(vl_List.Inventory)
+        For Each vl_Item As InventoryDataSet.InventoryRow In vl_List.Inventory.Rows
+            Dim r = vl_List.SubInvtList.NewRow()
+            For Each c As DataColumn In vl_List.SubInvtList.Columns
+                If vl_List.Inventory.Columns.Contains(c.ColumnName) Then r(c) = vl_Item(c.ColumnName)
+            Next
+            vl_List.SubInvtList.Rows.Add(r)
+        Next
+        Harness.OnForm(Of ReNameItemGlobal)(Sub(f)
+                                                f.m_GetChrRemoved.Text = "OLD-"
+                                                Validated(f.m_GetChrRemoved)
+                                                f.m_GetChrAdded.Text = "NEW-"
+                                                Validated(f.m_GetChrAdded)
+                                                Harness.Answer("Yes")
+                                                Harness.Expect(Of GLUpdates)()
+                                                Harness.Input("na")
+                                                Harness.Answer("OK")
+                                                f.CmdApply.PerformClick()
+                                            End Sub)
+        Harness.Run(Sub()
+                        Using t_RenameForm As New ReNameItemGlobal
+                            t_RenameForm.ReceiveVars(vl_List)
+                            t_RenameForm.TopLevel = True
+                            t_RenameForm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_itemno = 'NEW-700'")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_itemno = 'OLD-700'")))
+        Assert.Equal("NEW-700", Trim(Scalar("SELECT c_itemno FROM Details WHERE c_keyid = 'W7'")))
+    End Sub
+
 End Class
