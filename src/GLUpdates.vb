@@ -814,6 +814,7 @@ Public Class GLUpdates
                     ' row's c_keyid through its data binding, and the loop below finds the row by
                     ' that key.
                     JournalBindingSource.AddNew()
+                    JournalBindingSource.Position = JournalBindingSource.Count - 1 ' Mono's AddNew leaves the position on the row before once the list holds one
                     C_keyidTextBox.Text = cTrnNoS
                     ' Mono's EndEdit does not pull a bound control's value into the row; WriteValue does it.
                     C_keyidTextBox.DataBindings("Text").WriteValue()

@@ -157,7 +157,7 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
-    Public Sub AdjustmentChangesOnHandIsLoggedAndPostsItsJournalLine()
+    Public Sub AdjustmentChangesOnHandIsLoggedAndPostsItsJournalLines()
         TestDatabase.Fresh()
         Exec("UPDATE Warehouse SET c_holdsys = 1 WHERE c_sysid = '001'")
         Session.LogOn()
@@ -185,8 +185,9 @@ Public Class InventoryTests
         Assert.Equal(8D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal(3D, CDec(Scalar("SELECT c_varonhand FROM Adjust WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal("Recount", Scalar("SELECT c_note FROM Adjust WHERE c_itemno = 'FRAME-200'"))
-        ' the adjustment's journal line: 3 more on hand at cost 2.00
-        Assert.Equal(6D, CDec(Scalar("SELECT c_credit FROM Journal WHERE c_note = '001, ADJUSTMENTS - Recount - FRAME-200'")))
+        ' the adjustment's journal lines: 3 more on hand at cost 2.00, debited and credited
+        Assert.Equal(6D, CDec(Scalar("SELECT SUM(c_debit) FROM Journal WHERE c_note = '001, ADJUSTMENTS - Recount - FRAME-200'")))
+        Assert.Equal(6D, CDec(Scalar("SELECT SUM(c_credit) FROM Journal WHERE c_note = '001, ADJUSTMENTS - Recount - FRAME-200'")))
     End Sub
 
     <Fact>
