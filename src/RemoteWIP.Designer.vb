@@ -333,9 +333,9 @@ Partial Class RemoteWIP
         Me.m_SortByComboBox.Name = "m_SortByComboBox"
         Me.m_SortByComboBox.Size = New System.Drawing.Size(100, 21)
         Me.m_SortByComboBox.TabIndex = 4
-        Me.m_SortByComboBox.Text = "Route"
         Me.m_SortByComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.m_SortByComboBox.Items.AddRange(New Object() {"Route", "ShipVia", "ItemNo", "CustNo", "Descrip", "OrderNo"})
+        Me.m_SortByComboBox.Text = "Route"
         '
         'Label3
         '
@@ -369,9 +369,9 @@ Partial Class RemoteWIP
         Me.m_TypeOrderComboBox.Name = "m_TypeOrderComboBox"
         Me.m_TypeOrderComboBox.Size = New System.Drawing.Size(50, 21)
         Me.m_TypeOrderComboBox.TabIndex = 8
-        Me.m_TypeOrderComboBox.Text = "A"
         Me.m_TypeOrderComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.m_TypeOrderComboBox.Items.AddRange(New Object() {"A", "S", "W"})
+        Me.m_TypeOrderComboBox.Text = "A"
         '
         'Label6
         '
