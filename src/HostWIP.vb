@@ -27,7 +27,7 @@ Public Class HostWIP
         Dim cTypeOrder As String = m_TypeOrderComboBox.Text
         Dim cFromDate As Date = m_FromDateTimePicker.Value
         Dim cToDate As Date = m_ToDateTimePicker.Value
-        Dim cRouteChk As String = ""
+        Dim cRouteChk As String = "B"   ' B: lines with a route and without
         Dim cKeyID As String = ""
         Using PrintForm As New PrintWIP
             PrintForm.ReceiveVars(cReportType, cSortKey, cFilterKey, cTypeOrder, cFromDate, cToDate, cRouteChk, cKeyID)

@@ -424,13 +424,19 @@ Public Class InventoryTests
     End Function
 
     <Fact>
-    Public Sub HostWIPListsTheOpenLinesNotDone()
+    Public Sub HostWIPListsTheOpenLinesNotDoneAndPrintsTheirRouteManifest()
         TestDatabase.Fresh()
         Session.LogOn()
         AddItem("FRAME-600", 5D, 2D)
-        AddOpenLine("W1", "601", "FRAME-600", 2D)
-        AddOpenLine("W2", "602", "FRAME-600", 3D, True)
+        AddOpenLine("W1", "00000601", "FRAME-600", 2D)
+        AddOpenLine("W2", "00000602", "FRAME-600", 3D, True)
         Dim vl_Listed As String() = Nothing
+        Dim vl_Printed As String() = Nothing
+        Harness.OnForm(Of PrintWIP)(Sub(f)
+                                        Harness.WaitUntil(Function() f.ReportViewer1.ReportData IsNot Nothing, 20)
+                                        vl_Printed = f.ReportViewer1.ReportData.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_invno").ToString())).ToArray()
+                                        f.Close()
+                                    End Sub)
         Harness.Run(Sub()
                         ' Orders > Host-WIP
                         v_OpenFormsL(5) = True
@@ -439,20 +445,29 @@ Public Class InventoryTests
                         xForm.Show()
                         Application.DoEvents()
                         vl_Listed = GridInvNos(xForm.DetailsDataGridView)
+                        xForm.CmdPrint.PerformClick()
                         xForm.CmdCancelEdit.PerformClick()
                     End Sub)
-        Assert.Equal({"601"}, vl_Listed)
+        Assert.Equal({"00000601"}, vl_Listed)
+        Assert.Equal({"00000601"}, vl_Printed)
         Assert.False(v_OpenFormsL(5))
     End Sub
 
     <Fact>
-    Public Sub RemoteWIPListsTheOpenLinesNotDone()
+    Public Sub RemoteWIPListsTheOpenLinesNotDoneAndPrintsTheirLoadSheet()
         TestDatabase.Fresh()
         Session.LogOn()
         AddItem("FRAME-610", 5D, 2D)
-        AddOpenLine("W3", "611", "FRAME-610", 2D)
-        AddOpenLine("W4", "612", "FRAME-610", 3D, True)
+        AddOpenLine("W3", "00000611", "FRAME-610", 2D)
+        AddOpenLine("W4", "00000612", "FRAME-610", 3D, True)
+        Exec("UPDATE Details SET c_shipfrom = '001' WHERE c_keyid = 'W3'")
         Dim vl_Listed As String() = Nothing
+        Dim vl_Printed As String() = Nothing
+        Harness.OnForm(Of PrintWIP)(Sub(f)
+                                        Harness.WaitUntil(Function() f.ReportViewer1.ReportData IsNot Nothing, 20)
+                                        vl_Printed = f.ReportViewer1.ReportData.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_invno").ToString())).ToArray()
+                                        f.Close()
+                                    End Sub)
         Harness.Run(Sub()
                         ' Orders > Remote-WIP
                         v_OpenFormsL(6) = True
@@ -461,9 +476,10 @@ Public Class InventoryTests
                         xForm.Show()
                         Application.DoEvents()
                         vl_Listed = GridInvNos(xForm.DetailsDataGridView)
+                        xForm.CmdPrint.PerformClick()
                         xForm.CmdCancelEdit.PerformClick()
                     End Sub)
-        Assert.Equal({"611"}, vl_Listed)
+        Assert.Equal({"00000611"}, vl_Listed)
         Assert.False(v_OpenFormsL(6))
     End Sub
 
@@ -473,8 +489,8 @@ Public Class InventoryTests
         Session.LogOn()
         AddItem("FRAME-620", 5D, 2D)
         AddItem("FRAME-621", 5D, 2D)
-        AddOpenLine("W5", "621", "FRAME-620", 2D)
-        AddOpenLine("W6", "622", "FRAME-621", 3D)
+        AddOpenLine("W5", "00000621", "FRAME-620", 2D)
+        AddOpenLine("W6", "00000622", "FRAME-621", 3D)
         Dim vl_Listed As String() = Nothing
         Harness.OnForm(Of InqHostWIP)(Sub(f)
                                           vl_Listed = GridInvNos(f.DetailsDataGridView)
@@ -485,7 +501,7 @@ Public Class InventoryTests
                         Using ChgV3 As New InqHostWIP : ChgV3.ReceiveVars("I", "FRAME-620", ItemKey("FRAME-620")) : ChgV3.TopLevel = True : ChgV3.ShowDialog()
                         End Using
                     End Sub)
-        Assert.Equal({"621"}, vl_Listed)
+        Assert.Equal({"00000621"}, vl_Listed)
     End Sub
 
     <Fact>
@@ -518,7 +534,7 @@ Public Class InventoryTests
         Session.LogOn()
         AddPickLists()
         AddItem("OLD-700", 5D, 2D)
-        AddOpenLine("W7", "701", "OLD-700", 2D)
+        AddOpenLine("W7", "00000701", "OLD-700", 2D)
         ' the list the export screen hands over: the item file rows to rename
         Dim vl_List As New InventoryDataSet
         Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Fill(vl_List.Inventory)
