@@ -191,6 +191,34 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub AnAdjustmentWithoutANoteIsRefusedAndOnHandRestored()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        AddItem("FRAME-210", 5D, 2D)
+        Dim vl_OnHand As String = Nothing
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("H")
+                        f.m_TypeIDFilter.Text = "FRAME-210"
+                        f.CmdEdit.PerformClick()
+                        f.TabControl1.SelectedTab = f.AdjustTab
+                        f.C_onhandTextBox.Focus()
+                        f.C_onhandTextBox.Text = "8.00"
+                        Validated(f.C_onhandTextBox)
+                        Harness.Answer("Yes")
+                        Harness.Answer("OK")
+                        TabOut(f, f.m_AdjustNoteTextBox)
+                        vl_OnHand = f.C_onhandTextBox.Text
+                        f.TabControl1.SelectedTab = f.MainTab
+                        f.CmdCancelEdit.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Contains("You must enter a Note to complete an Adjustment... Please try again...", Harness.Messages)
+        Assert.Equal(5D, CDec(vl_OnHand))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Adjust")))
+    End Sub
+
+    <Fact>
     Public Sub ChartRowSavedInUnitInchesIsReadBack()
         TestDatabase.Fresh()
         Session.LogOn()
