@@ -157,11 +157,13 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
-    Public Sub AdjustmentChangesOnHandAndIsLogged()
+    Public Sub AdjustmentChangesOnHandIsLoggedAndPostsItsJournalLines()
         TestDatabase.Fresh()
+        Exec("UPDATE Warehouse SET c_holdsys = 1 WHERE c_sysid = '001'")
         Session.LogOn()
         AddPickLists()
         AddItem("FRAME-200", 5D, 2D)
+        Harness.Ignore(Of GLUpdates)()
         Harness.Run(Sub()
                         Dim f = OpenInventory("H")
                         f.m_TypeIDFilter.Text = "FRAME-200"
@@ -173,6 +175,8 @@ Public Class InventoryTests
                         f.m_AdjustNoteTextBox.Text = "Recount"
                         Harness.Answer("Yes")
                         TabOut(f, f.m_AdjustNoteTextBox)
+                        f.TabControl1.SelectedTab = f.MainTab
+                        f.CmdApply.PerformClick()
                         Harness.Answer("Yes")
                         f.CmdSaveAll.PerformClick()
                         Harness.Answer("No")
@@ -181,6 +185,37 @@ Public Class InventoryTests
         Assert.Equal(8D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal(3D, CDec(Scalar("SELECT c_varonhand FROM Adjust WHERE c_itemno = 'FRAME-200'")))
         Assert.Equal("Recount", Scalar("SELECT c_note FROM Adjust WHERE c_itemno = 'FRAME-200'"))
+        ' the adjustment's journal lines: 3 more on hand at cost 2.00, debited and credited
+        Assert.Equal(6D, CDec(Scalar("SELECT SUM(c_debit) FROM Journal WHERE c_note = '001, ADJUSTMENTS - Recount - FRAME-200'")))
+        Assert.Equal(6D, CDec(Scalar("SELECT SUM(c_credit) FROM Journal WHERE c_note = '001, ADJUSTMENTS - Recount - FRAME-200'")))
+    End Sub
+
+    <Fact>
+    Public Sub AnAdjustmentWithoutANoteIsRefusedAndOnHandRestored()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        AddItem("FRAME-210", 5D, 2D)
+        Dim vl_OnHand As String = Nothing
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("H")
+                        f.m_TypeIDFilter.Text = "FRAME-210"
+                        f.CmdEdit.PerformClick()
+                        f.TabControl1.SelectedTab = f.AdjustTab
+                        f.C_onhandTextBox.Focus()
+                        f.C_onhandTextBox.Text = "8.00"
+                        Validated(f.C_onhandTextBox)
+                        Harness.Answer("Yes")
+                        Harness.Answer("OK")
+                        TabOut(f, f.m_AdjustNoteTextBox)
+                        vl_OnHand = f.C_onhandTextBox.Text
+                        f.TabControl1.SelectedTab = f.MainTab
+                        f.CmdCancelEdit.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Contains("You must enter a Note to complete an Adjustment... Please try again...", Harness.Messages)
+        Assert.Equal(5D, CDec(vl_OnHand))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Adjust")))
     End Sub
 
     <Fact>
@@ -394,6 +429,171 @@ Public Class InventoryTests
         Assert.Equal(10D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-901'")))
         Assert.Equal(10D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-902'")))
         Assert.Equal("Vendor V1 up 10%", Scalar("SELECT c_descrip FROM GlobalPrice WHERE c_vendno = 'V1'"))
+    End Sub
+
+    ''' <summary>An open order line of warehouse 001 for the item (c_done False: still in work), with its order header.</summary>
+    Private Shared Sub AddOpenLine(ByVal keyId As String, ByVal invNo As String, ByVal itemNo As String, ByVal qty As Decimal, Optional ByVal done As Boolean = False)
+        Dim ods As New OrdersDataSet
+        Dim m = ods.Master.NewMasterRow()
+        FillDefaults(m)
+        m.c_invno = invNo : m.c_warehouse = "001" : m.c_statcode = "O" : m.c_typeorder = "W"
+        ods.Master.AddMasterRow(m)
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Update(ods.Master)
+        Dim ol = ods.Details.NewDetailsRow()
+        FillDefaults(ol)
+        ol.c_keyid = keyId : ol.c_invno = invNo : ol.c_warehouse = "001" : ol.c_itemno = itemNo : ol.c_invtkeyid = ItemKey(itemNo)
+        ol.c_statcode = "O" : ol.c_typeorder = "W" : ol.c_class = "Standard Unit" : ol.c_qtyord = qty : ol.c_aloc = qty : ol.c_done = done
+        ods.Details.AddDetailsRow(ol)
+        Call New OrdersDataSetTableAdapters.DetailsTableAdapter().Update(ods.Details)
+    End Sub
+
+    Private Shared Function GridInvNos(ByVal grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Trim(CType(r.DataBoundItem, DataRowView)("c_invno").ToString())).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub HostWIPListsTheOpenLinesNotDoneAndPrintsTheirRouteManifest()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-600", 5D, 2D)
+        AddOpenLine("W1", "00000601", "FRAME-600", 2D)
+        AddOpenLine("W2", "00000602", "FRAME-600", 3D, True)
+        Dim vl_Listed As String() = Nothing
+        Dim vl_Printed As String() = Nothing
+        Harness.OnForm(Of PrintWIP)(Sub(f)
+                                        Harness.WaitUntil(Function() f.ReportViewer1.ReportData IsNot Nothing, 20)
+                                        vl_Printed = f.ReportViewer1.ReportData.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_invno").ToString())).ToArray()
+                                        f.Close()
+                                    End Sub)
+        Harness.Run(Sub()
+                        ' Orders > Host-WIP
+                        v_OpenFormsL(5) = True
+                        Dim xForm As New HostWIP
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Application.DoEvents()
+                        vl_Listed = GridInvNos(xForm.DetailsDataGridView)
+                        xForm.CmdPrint.PerformClick()
+                        xForm.CmdCancelEdit.PerformClick()
+                    End Sub)
+        Assert.Equal({"00000601"}, vl_Listed)
+        Assert.Equal({"00000601"}, vl_Printed)
+        Assert.False(v_OpenFormsL(5))
+    End Sub
+
+    <Fact>
+    Public Sub RemoteWIPListsTheOpenLinesNotDoneAndPrintsTheirLoadSheet()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-610", 5D, 2D)
+        AddOpenLine("W3", "00000611", "FRAME-610", 2D)
+        AddOpenLine("W4", "00000612", "FRAME-610", 3D, True)
+        Exec("UPDATE Details SET c_shipfrom = '001' WHERE c_keyid = 'W3'")
+        Dim vl_Listed As String() = Nothing
+        Dim vl_Printed As String() = Nothing
+        Harness.OnForm(Of PrintWIP)(Sub(f)
+                                        Harness.WaitUntil(Function() f.ReportViewer1.ReportData IsNot Nothing, 20)
+                                        vl_Printed = f.ReportViewer1.ReportData.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_invno").ToString())).ToArray()
+                                        f.Close()
+                                    End Sub)
+        Harness.Run(Sub()
+                        ' Orders > Remote-WIP
+                        v_OpenFormsL(6) = True
+                        Dim xForm As New RemoteWIP
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Application.DoEvents()
+                        vl_Listed = GridInvNos(xForm.DetailsDataGridView)
+                        xForm.CmdPrint.PerformClick()
+                        xForm.CmdCancelEdit.PerformClick()
+                    End Sub)
+        Assert.Equal({"00000611"}, vl_Listed)
+        Assert.False(v_OpenFormsL(6))
+    End Sub
+
+    <Fact>
+    Public Sub InqHostWIPShowsTheItemsOpenLines()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-620", 5D, 2D)
+        AddItem("FRAME-621", 5D, 2D)
+        AddOpenLine("W5", "00000621", "FRAME-620", 2D)
+        AddOpenLine("W6", "00000622", "FRAME-621", 3D)
+        Dim vl_Listed As String() = Nothing
+        Harness.OnForm(Of InqHostWIP)(Sub(f)
+                                          vl_Listed = GridInvNos(f.DetailsDataGridView)
+                                          f.CmdCancelEdit.PerformClick()
+                                      End Sub)
+        Harness.Run(Sub()
+                        ' as the item file's WIP link opens it for the item shown
+                        Using ChgV3 As New InqHostWIP : ChgV3.ReceiveVars("I", "FRAME-620", ItemKey("FRAME-620")) : ChgV3.TopLevel = True : ChgV3.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal({"00000621"}, vl_Listed)
+    End Sub
+
+    <Fact>
+    Public Sub WidthOptionSavedInUserSelOptionsIsReadBack()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        Harness.OnForm(Of UserSelOptions)(Sub(f)
+                                              f.SelOptionsBindingSource.Position = f.SelOptionsBindingSource.Find("c_keyid", "W00001")
+                                              Dim r = CType(f.SelOptionsBindingSource.Current, DataRowView)
+                                              r("c_selname") = "2 inch"
+                                              f.SelOptionsBindingSource.EndEdit()
+                                              Harness.Answer("Yes")
+                                              f.CmdSaveAll.PerformClick()
+                                              f.CmdCancelEdit.PerformClick()
+                                          End Sub)
+        Harness.Run(Sub()
+                        ' System > LookUp Tables > Widths and Matrix
+                        Using xForm As New UserSelOptions
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("2 inch", Trim(Scalar("SELECT c_selname FROM SelOptions WHERE c_keyid = 'W00001'")))
+    End Sub
+
+    <Fact>
+    Public Sub RenameAllItemNumbersReplacesThePrefixInEveryTable()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        AddItem("OLD-700", 5D, 2D)
+        AddOpenLine("W7", "00000701", "OLD-700", 2D)
+        ' the list the export screen hands over: the item file rows to rename
+        Dim vl_List As New InventoryDataSet
+        Call New InventoryDataSetTableAdapters.InventoryTableAdapter().Fill(vl_List.Inventory)
+        For Each vl_Item As InventoryDataSet.InventoryRow In vl_List.Inventory.Rows
+            Dim r = vl_List.SubInvtList.NewRow()
+            For Each c As DataColumn In vl_List.SubInvtList.Columns
+                If vl_List.Inventory.Columns.Contains(c.ColumnName) Then r(c) = vl_Item(c.ColumnName)
+            Next
+            vl_List.SubInvtList.Rows.Add(r)
+        Next
+        Harness.OnForm(Of ReNameItemGlobal)(Sub(f)
+                                                f.m_GetChrRemoved.Text = "OLD-"
+                                                Validated(f.m_GetChrRemoved)
+                                                f.m_GetChrAdded.Text = "NEW-"
+                                                Validated(f.m_GetChrAdded)
+                                                Harness.Answer("Yes")
+                                                Harness.Expect(Of GLUpdates)()
+                                                Harness.Input("na")
+                                                Harness.Answer("OK")
+                                                f.CmdApply.PerformClick()
+                                            End Sub)
+        Harness.Run(Sub()
+                        Using t_RenameForm As New ReNameItemGlobal
+                            t_RenameForm.ReceiveVars(vl_List)
+                            t_RenameForm.TopLevel = True
+                            t_RenameForm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_itemno = 'NEW-700'")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_itemno = 'OLD-700'")))
+        Assert.Equal("NEW-700", Trim(Scalar("SELECT c_itemno FROM Details WHERE c_keyid = 'W7'")))
     End Sub
 
 End Class
