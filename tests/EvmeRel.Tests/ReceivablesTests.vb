@@ -1,5 +1,6 @@
 ' Receivables and discounts (issue 16): discount classes in pricing, open credits, a payment
 ' application undone, a payment voided, account balances reset.
+Imports System.Data.SqlClient
 Imports EvmeRel
 
 Public Class ReceivablesTests
@@ -271,5 +272,52 @@ Public Class ReceivablesTests
         Assert.Equal(100D, vl_Bill.c_balance)
         Assert.Equal(0D, vl_Bill.c_pbalance)
         Assert.Equal(100D, vl_Bill.c_cbalance)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentWithNoAmountIsRefused()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 100D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        ' a payment type to pick, and the last period closed at the end of last month
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Call New SqlCommand("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('P00001', '10', '002', '002,Check', '2', 1)", cn).ExecuteNonQuery()
+            Dim vl_Close As New SqlCommand("UPDATE Warehouse SET c_lstcldate = @p0 WHERE c_sysid = '001'", cn)
+            vl_Close.Parameters.AddWithValue("@p0", New Date(Date.Today.Year, Date.Today.Month, 1).AddDays(-1))
+            vl_Close.ExecuteNonQuery()
+        End Using
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Answer("OK")
+        Dim vl_Locked As Boolean
+        Harness.Run(Sub()
+                        f_GetStrDate(True)
+                        p_PassValuesC(45, v_StrToDayDate)
+                        v_OpenFormsL(3) = True
+                        Dim f As New Payment
+                        f.ReceiveVars("ZZ")
+                        f.TopLevel = True
+                        f.Show()
+                        Harness.WaitUntil(Function() f.CmdPost.Enabled, 20)
+                        f.CmdPost.PerformClick()
+                        LeaveBox(f.CashC_dtepaidDateTimePicker)
+                        f.CashC_refnoTextBox.Text = "CHK100"
+                        LeaveBox(f.CashC_refnoTextBox)
+                        f.CashC_amtpaidTextBox.Text = "0.00"
+                        LeaveBox(f.CashC_amtpaidTextBox)
+                        vl_Locked = Not f.CashC_amtpaidTextBox.Enabled
+                        f.CmdCancelEdit.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("Payment Amount must be a positive value...", Harness.Messages.Single())
+        Assert.False(vl_Locked)
+        Assert.False(v_OpenFormsL(3))
+        Assert.Empty(ReadOrders().Payment)
+        Assert.Equal(100D, ReadBilling("000001").c_balance)
+    End Sub
+
+    ''' <summary>A user leaving a box: its Leave handler runs.</summary>
+    Private Shared Sub LeaveBox(ByVal box As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
     End Sub
 End Class
