@@ -305,7 +305,8 @@ Public Class OrderHelperTests
         Assert.Equal("A", ShipTo(True)(0))
         Assert.Equal("ACME FRAMES", Trim(Query("SELECT c_addr1 FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
 
-        ' the delete link (mode False) marks it deleted without showing it
+        ' the delete link (mode False) marks it deleted and closes by itself
+        Harness.Ignore(Of SetShipTo)()
         Assert.Equal("D", ShipTo(False)(0))
         Assert.Equal("D", Trim(Query("SELECT c_statcode FROM poShipTo WHERE c_ponum = '00000001'").Rows(0)(0)))
     End Sub
