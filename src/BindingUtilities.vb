@@ -6,7 +6,8 @@
 ''' cannot turn a Boolean column into a check box's CheckState or back, so those bindings convert
 ''' as Windows does (an empty column shows as Indeterminate, so the Unchecked the screens write
 ''' first on a new row is a change and reaches the row). A box emptied on its way to a new value
-''' leaves a number or date column empty (DBNull), as Windows does, instead of failing.
+''' leaves a number or date column empty (DBNull), as Windows does, instead of failing; and an empty
+''' date column leaves its date picker as it was, as Windows does (Mono would throw).
 ''' </summary>
 Module BindingUtilities
 
@@ -19,6 +20,7 @@ Module BindingUtilities
                     AddHandler cBinding.Parse, AddressOf p_CheckStateToBoolean
                 Else
                     AddHandler cBinding.Parse, AddressOf p_BlankIsNull
+                    If cBinding.PropertyName = "Value" Then AddHandler cBinding.Format, AddressOf p_NullKeepsValue
                 End If
             Next
             p_BindOnChange(cControl)
@@ -57,6 +59,10 @@ Module BindingUtilities
                 e.Value = (e.Value = CheckState.Checked)
             End If
         End If
+    End Sub
+
+    Private Sub p_NullKeepsValue(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsDBNull(e.Value) OrElse e.Value Is Nothing Then e.Value = CallByName(CType(sender, Binding).Control, "Value", CallType.Get)
     End Sub
 
     Private Sub p_BlankIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)

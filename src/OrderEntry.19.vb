@@ -394,6 +394,8 @@ Partial Public Class OrderEntry
         If CShort(Len(Trim(C_addressTextBox.Text))) > 100 Then C_addressTextBox.Text = Mid(C_addressTextBox.Text, 1, 99)
         C_termsComboBox.Text = BillingC_termsTextBox.Text
         C_shipviaComboBox.Text = ShipToC_shipviaTextBox.Text
+        ' For Mono: a list already on the entry just set raises no TextChanged, so its binding is written here.
+        C_termsComboBox.DataBindings("Text").WriteValue() : C_shipviaComboBox.DataBindings("Text").WriteValue()
         ' Warehouse option 4 leaves the order route blank instead of taking ship-to route 1.
         C_routeTextBox.Text = ShipToC_route1TextBox.Text : If v_cWareHouseOpt(4) Then C_routeTextBox.Text = ""
         C_ponumTextBox.Text = ""

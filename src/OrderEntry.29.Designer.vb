@@ -346,7 +346,7 @@ Partial Class OrderEntry
         Me.m_TypeIDFilterCustNo = New System.Windows.Forms.TextBox()
         Me.m_TypeIDFilterName = New System.Windows.Forms.TextBox()
         Me.OrdersDataSet = New EvmeRel.OrdersDataSet()
-        Me.MasterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MasterBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.MasterTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.MasterTableAdapter()
         Me.TableAdapterManager = New EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager()
         Me.MasterDataGridView = New System.Windows.Forms.DataGridView()
@@ -354,7 +354,7 @@ Partial Class OrderEntry
         Me.m_FilterType = New System.Windows.Forms.ComboBox()
         Me.ShipTo = New System.Windows.Forms.TabPage()
         Me.Shipment = New System.Windows.Forms.TabPage()
-        Me.DetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DetailsBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.DetailsTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.DetailsTableAdapter()
         Me.DetailsDataGridView = New System.Windows.Forms.DataGridView()
         Me.CustomerDataSet = New EvmeRel.CustomerDataSet()
@@ -2444,7 +2444,7 @@ Partial Class OrderEntry
         '
         'C_inhouseCheckBox
         '
-        Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_inhouseCheckBox.Location = New System.Drawing.Point(238, 318)
         Me.C_inhouseCheckBox.Name = "C_inhouseCheckBox"
         Me.C_inhouseCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2471,7 +2471,7 @@ Partial Class OrderEntry
         '
         'C_shippingCheckBox
         '
-        Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shippingCheckBox.Location = New System.Drawing.Point(702, 318)
         Me.C_shippingCheckBox.Name = "C_shippingCheckBox"
         Me.C_shippingCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2481,7 +2481,7 @@ Partial Class OrderEntry
         '
         'C_taxitemCheckBox
         '
-        Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxitemCheckBox.Location = New System.Drawing.Point(6, 344)
         Me.C_taxitemCheckBox.Name = "C_taxitemCheckBox"
         Me.C_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2491,7 +2491,7 @@ Partial Class OrderEntry
         '
         'C_salestaxCheckBox
         '
-        Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_salestaxCheckBox.Location = New System.Drawing.Point(238, 344)
         Me.C_salestaxCheckBox.Name = "C_salestaxCheckBox"
         Me.C_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2569,7 +2569,7 @@ Partial Class OrderEntry
         '
         'C_cashdiscCheckBox
         '
-        Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_cashdiscCheckBox.Location = New System.Drawing.Point(470, 370)
         Me.C_cashdiscCheckBox.Name = "C_cashdiscCheckBox"
         Me.C_cashdiscCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2646,7 +2646,7 @@ Partial Class OrderEntry
         '
         'C_convquoteCheckBox
         '
-        Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_convquoteCheckBox.Location = New System.Drawing.Point(702, 396)
         Me.C_convquoteCheckBox.Name = "C_convquoteCheckBox"
         Me.C_convquoteCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -3556,7 +3556,7 @@ Partial Class OrderEntry
         '
         'DetailC_salestaxCheckBox
         '
-        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(702, 370)
         Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
         Me.DetailC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -3583,7 +3583,7 @@ Partial Class OrderEntry
         '
         'DetailC_outsidecutCheckBox
         '
-        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(238, 396)
         Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
         Me.DetailC_outsidecutCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -3620,7 +3620,7 @@ Partial Class OrderEntry
         '
         'DetailC_discountonCheckBox
         '
-        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(238, 422)
         Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
         Me.DetailC_discountonCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -3743,7 +3743,7 @@ Partial Class OrderEntry
         '
         'DetailC_shipCheckBox
         '
-        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(238, 474)
         Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
         Me.DetailC_shipCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4027,7 +4027,7 @@ Partial Class OrderEntry
         '
         'DetailC_sortlockCheckBox
         '
-        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(702, 578)
         Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
         Me.DetailC_sortlockCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4053,7 +4053,7 @@ Partial Class OrderEntry
         '
         'DetailC_doneCheckBox
         '
-        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(238, 604)
         Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
         Me.DetailC_doneCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4253,7 +4253,7 @@ Partial Class OrderEntry
         '
         'DetailC_discid5CheckBox
         '
-        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(6, 708)
         Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
         Me.DetailC_discid5CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4279,7 +4279,7 @@ Partial Class OrderEntry
         '
         'DetailC_spare2CheckBox
         '
-        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(470, 708)
         Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
         Me.DetailC_spare2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4305,7 +4305,7 @@ Partial Class OrderEntry
         '
         'DetailC_done2CheckBox
         '
-        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(6, 734)
         Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
         Me.DetailC_done2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5689,7 +5689,7 @@ Partial Class OrderEntry
         '
         'BillingC_taxitemCheckBox
         '
-        Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_taxitemCheckBox.Location = New System.Drawing.Point(6, 500)
         Me.BillingC_taxitemCheckBox.Name = "BillingC_taxitemCheckBox"
         Me.BillingC_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5699,7 +5699,7 @@ Partial Class OrderEntry
         '
         'BillingC_salestaxCheckBox
         '
-        Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_salestaxCheckBox.Location = New System.Drawing.Point(238, 500)
         Me.BillingC_salestaxCheckBox.Name = "BillingC_salestaxCheckBox"
         Me.BillingC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5725,7 +5725,7 @@ Partial Class OrderEntry
         '
         'BillingC_colnoticeCheckBox
         '
-        Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_colnotice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_colnotice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_colnoticeCheckBox.Location = New System.Drawing.Point(702, 500)
         Me.BillingC_colnoticeCheckBox.Name = "BillingC_colnoticeCheckBox"
         Me.BillingC_colnoticeCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5735,7 +5735,7 @@ Partial Class OrderEntry
         '
         'BillingC_lockalertCheckBox
         '
-        Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_lockalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_lockalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_lockalertCheckBox.Location = New System.Drawing.Point(6, 526)
         Me.BillingC_lockalertCheckBox.Name = "BillingC_lockalertCheckBox"
         Me.BillingC_lockalertCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5745,7 +5745,7 @@ Partial Class OrderEntry
         '
         'BillingC_crdalertCheckBox
         '
-        Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_crdalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_crdalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_crdalertCheckBox.Location = New System.Drawing.Point(238, 526)
         Me.BillingC_crdalertCheckBox.Name = "BillingC_crdalertCheckBox"
         Me.BillingC_crdalertCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6882,7 +6882,7 @@ Partial Class OrderEntry
         '
         'ItemC_discontinuedCheckBox
         '
-        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(470, 344)
         Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
         Me.ItemC_discontinuedCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7043,7 +7043,7 @@ Partial Class OrderEntry
         '
         'ItemC_taxableCheckBox
         '
-        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_taxableCheckBox.Location = New System.Drawing.Point(6, 422)
         Me.ItemC_taxableCheckBox.Name = "ItemC_taxableCheckBox"
         Me.ItemC_taxableCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7182,7 +7182,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc4CheckBox
         '
-        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc4CheckBox.Location = New System.Drawing.Point(238, 474)
         Me.ItemC_altdisc4CheckBox.Name = "ItemC_altdisc4CheckBox"
         Me.ItemC_altdisc4CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7192,7 +7192,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc3CheckBox
         '
-        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc3CheckBox.Location = New System.Drawing.Point(470, 474)
         Me.ItemC_altdisc3CheckBox.Name = "ItemC_altdisc3CheckBox"
         Me.ItemC_altdisc3CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7202,7 +7202,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc2CheckBox
         '
-        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc2CheckBox.Location = New System.Drawing.Point(702, 474)
         Me.ItemC_altdisc2CheckBox.Name = "ItemC_altdisc2CheckBox"
         Me.ItemC_altdisc2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7212,7 +7212,7 @@ Partial Class OrderEntry
         '
         'ItemC_altdisc1CheckBox
         '
-        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc1CheckBox.Location = New System.Drawing.Point(6, 500)
         Me.ItemC_altdisc1CheckBox.Name = "ItemC_altdisc1CheckBox"
         Me.ItemC_altdisc1CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -7439,7 +7439,7 @@ Partial Class OrderEntry
         '
         'ItemC_nonstockCheckBox
         '
-        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(702, 578)
         Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
         Me.ItemC_nonstockCheckBox.Size = New System.Drawing.Size(224, 22)

@@ -59,7 +59,7 @@ Public Class OrderEntryTests
         Blank(s)
         s.c_custno = "000100" : s.c_shipno = "000101" : s.c_company = "Acme Builders"
         s.c_addr1 = "1 Mill Road" : s.c_city = "Springfield" : s.c_state = "IL" : s.c_zip = "62701"
-        s.c_misc5 = "001 Main Warehouse" : s.c_active = True
+        s.c_misc5 = "001 Main Warehouse" : s.c_shipvia = "Truck" : s.c_active = True
         vl_Cust.ShipTo.AddShipToRow(s)
         Dim vl_Bill As New CustomerDataSetTableAdapters.BillingTableAdapter
         vl_Bill.Update(vl_Cust.Billing)
@@ -115,7 +115,7 @@ Public Class OrderEntryTests
         r.c_keyid = Mid(vl_Key, Len(vl_Key) - 29, 30)
         r.c_warehouse = warehouse : r.c_itemno = itemno : r.c_descrip = descrip : r.c_vpartno = itemno
         r.c_class = "Stock" : r.c_type = "Lumber" : r.c_location = "A1" : r.c_uom = "Each"
-        r.c_price1 = price : r.c_onhand = onhand : r.c_active = True
+        r.c_price1 = price : r.c_price4 = price : r.c_onhand = onhand : r.c_active = True
         ds.Inventory.AddInventoryRow(r)
         Dim vl_Adapter As New InventoryDataSetTableAdapters.InventoryTableAdapter
         vl_Adapter.Update(ds.Inventory)
@@ -255,6 +255,141 @@ Public Class OrderEntryTests
         Assert.Equal(4D, CDec(Scalar("SELECT c_qtyord FROM Details WHERE c_keyid = '100000010001'")))
         Assert.Equal(2D, CDec(Scalar("SELECT c_qtyord FROM Details WHERE c_keyid = '100000010002'")))
         Assert.Equal("PO-77", Trim(CStr(Scalar("SELECT c_ponum FROM Master WHERE c_invno = '10000001'"))))
+    End Sub
+
+    ''' <summary>The type sales a new line offers, in place of "Each": Units, its default, is the sixth.</summary>
+    Friend Shared Sub AddTypeSales()
+        Scalar("DELETE FROM SelOptions WHERE c_typeid = '03'")
+        Dim vl_Sys As New SystemDataSet
+        Dim vl_Key As Integer = 300
+        For Each vl_Name In {"Chop", "Length", "Join", "Box", "Split Box", "Units", "Square", "Mat-Cut"}
+            vl_Key += 1
+            vl_Sys.SelOptions.AddSelOptionsRow("000" & vl_Key, "03", Mid(CStr(vl_Key), 2), vl_Name, "", "2", True)
+        Next
+        Call New SystemDataSetTableAdapters.SelOptionsTableAdapter().Update(vl_Sys.SelOptions)
+    End Sub
+
+    ''' <summary>Warehouse 002 "002 Branch", active, a copy of warehouse 001.</summary>
+    Friend Shared Sub AddWarehouse()
+        Dim ds As New SystemDataSet
+        Dim ta As New SystemDataSetTableAdapters.WarehouseTableAdapter
+        ta.Fill(ds.Warehouse)
+        Dim vl_Second = ds.Warehouse.NewWarehouseRow()
+        vl_Second.ItemArray = ds.Warehouse(0).ItemArray
+        vl_Second.c_sysid = "002" : vl_Second.c_selname = "002 Branch"
+        ds.Warehouse.AddWarehouseRow(vl_Second)
+        ta.Update(ds.Warehouse)
+    End Sub
+
+    ''' <summary>A control or component of the screen by its name (OrderEntry and OrderEntry3 name them alike).</summary>
+    Private Shared Function C(ByVal frm As Form, ByVal name As String) As Object
+        Return frm.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(frm)
+    End Function
+
+    ''' <summary>
+    ''' On an open order screen (OrderEntry or OrderEntry3) the user adds a work order for customer
+    ''' 000100: Add, the type, the customer number, Set Ship-To, a PO number and Apply; then on the
+    ''' Details tab each item found by its number (on OrderEntry3 in every warehouse, taking the
+    ''' stock of fromWarehouse where the item has some) with a
+    ''' quantity of 2 and applied; back on the Header, Apply and Save All. Returns the order number.
+    ''' </summary>
+    Private Shared Function EnterOrder(ByVal frm As Form, ByVal fromWarehouse As String, ByVal ParamArray items() As String) As String
+        C(frm, "CmdAddNewRec").PerformClick()
+        C(frm, "CmdTypeOrder").SelectedIndex = 1
+        C(frm, "m_BillFilterCustNo").Text = "000100"
+        C(frm, "CmdSetShipTo").PerformClick()
+        C(frm, "C_ponumTextBox").Focus()
+        C(frm, "C_ponumTextBox").Text = "PO-100"
+        Assert.True(C(frm, "CmdApply").Enabled)
+        C(frm, "CmdApply").PerformClick()
+        For Each vl_Item In items
+            C(frm, "TabControl1").SelectedTab = C(frm, "Details")
+            C(frm, "ItemAddCmd").PerformClick()
+            C(frm, "m_WarehouseCheckBox").Checked = fromWarehouse Is Nothing
+            C(frm, "m_TypeIDFilter").Text = vl_Item
+            If fromWarehouse IsNot Nothing Then
+                ' OrderEntry3 lists the item numbers; a double-click loads the item of every
+                ' warehouse, and the user takes the row of the warehouse it comes from
+                Dim vl_List As DataGridView = C(frm, "SubInvtListDataGridView")
+                vl_List.CurrentCell = vl_List.Rows(0).Cells(0)
+                GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vl_List, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                Dim vl_Stock As DataGridView = C(frm, "InventoryDataGridView")
+                For Each vl_Row As DataGridViewRow In vl_Stock.Rows
+                    If CStr(CType(vl_Row.DataBoundItem, DataRowView)("c_warehouse")) = fromWarehouse Then vl_Stock.CurrentCell = vl_Row.Cells(0)
+                Next
+            End If
+            C(frm, "CmdSetItem").PerformClick()
+            ' the sale type offered (Units) is taken, then the quantity
+            C(frm, "DetailC_typesaleComboBox").Focus()
+            frm.SelectNextControl(C(frm, "DetailC_typesaleComboBox"), True, True, True, True)
+            C(frm, "DetailC_qtyordTextBox").Focus()
+            C(frm, "DetailC_qtyordTextBox").Text = "2"
+            C(frm, "DetailC_comt1TextBox").Focus()
+            Assert.True(C(frm, "ItemApplyCmd").Enabled)
+            C(frm, "ItemApplyCmd").PerformClick()
+        Next
+        C(frm, "TabControl1").SelectedTab = C(frm, "Header")
+        C(frm, "CmdApply").PerformClick()
+        Assert.True(C(frm, "CmdSaveAll").Enabled)
+        Harness.Answer("Yes")
+        ' the print dialog the save opens is left without printing
+        Harness.OnForm(Of PrtOrders)(Sub(f) f.Close())
+        C(frm, "CmdSaveAll").PerformClick()
+        Harness.WaitUntil(Function() Not C(frm, "Timer1").Enabled AndAlso C(frm, "CmdAddNewRec").Enabled, 30)
+        Return C(frm, "C_invnoTextBox").Text
+    End Function
+
+    ''' <summary>The order's Master row (terms, ship via, PO, totals) and its lines (item, quantity, price, subtotal, ship-from).</summary>
+    Private Shared Function ReadOrder(ByVal invno As String) As String
+        Dim vl_Text As New List(Of String)
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            For Each vl_Sql In {"SELECT c_custno, c_warehouse, c_typeorder, c_statcode, c_terms, c_shipvia, c_ponum, c_subtotal, c_totsale FROM Master WHERE c_invno = @invno",
+                                "SELECT c_itemno, c_qtyord, c_funitprice, c_subtotal, c_shipfrom FROM Details WHERE c_invno = @invno ORDER BY c_keyid"}
+                Dim vl_Cmd As New SqlCommand(vl_Sql, vl_Con)
+                vl_Cmd.Parameters.AddWithValue("@invno", invno)
+                Using r = vl_Cmd.ExecuteReader()
+                    While r.Read()
+                        vl_Text.Add(String.Join(" ", Enumerable.Range(0, r.FieldCount).Select(Function(i) Trim(Convert.ToString(r.GetValue(i))))))
+                    End While
+                End Using
+            Next
+        End Using
+        Return String.Join(" | ", vl_Text)
+    End Function
+
+    ''' <summary>
+    ''' Orders > Order Entry (Home-Warehouse): a new work order with two items is saved and found again
+    ''' by its number, with its lines and totals, and the items are allocated to it.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry_NewOrderWithTwoItems_IsSavedAndFoundByItsNumber()
+        Prepare()
+        AddTypeSales()
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_InvNo As String = ""
+        Harness.Run(Sub() vl_InvNo = EnterOrder(OpenOrderEntry(), Nothing, "BOARD-A", "BOARD-B"), 120)
+        Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 001 Main Warehouse", ReadOrder(vl_InvNo))
+        Assert.Equal(4D, CDec(Scalar("SELECT SUM(c_aloc) FROM Inventory")))
+    End Sub
+
+    ''' <summary>
+    ''' Orders > Order Entry (Multi-Warehouse): the same order with its second item taken from the
+    ''' stock of warehouse 002 is saved with that line shipped from 002 and the item allocated there.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry3_NewOrderWithAnItemOfAnotherWarehouse_IsSaved()
+        Prepare()
+        AddTypeSales()
+        AddWarehouse()
+        Session.LogOn()
+        AddItem("002", "BOARD-B", "Pine board", 3D, 50D)
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_InvNo As String = ""
+        Harness.Run(Sub() vl_InvNo = EnterOrder(OpenOrderEntry3(), "002", "BOARD-A", "BOARD-B"), 120)
+        Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 002 Branch", ReadOrder(vl_InvNo))
+        Assert.Equal(2D, CDec(Scalar("SELECT c_aloc FROM Inventory WHERE c_warehouse = '002'")))
+        Assert.Equal(0D, CDec(Scalar("SELECT c_aloc FROM Inventory WHERE c_warehouse = '001' AND c_itemno = 'BOARD-B'")))
     End Sub
 
 End Class
