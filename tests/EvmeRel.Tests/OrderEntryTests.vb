@@ -323,6 +323,12 @@ Public Class OrderEntryTests
             C(frm, "DetailC_typesaleComboBox").Focus()
             frm.SelectNextControl(C(frm, "DetailC_typesaleComboBox"), True, True, True, True)
             C(frm, "DetailC_qtyordTextBox").Focus()
+            If vl_Item Is items(0) Then
+                ' a negative quantity is refused with the code's message
+                Harness.Answer("OK")
+                C(frm, "DetailC_qtyordTextBox").Text = "-1"
+                Harness.WaitUntil(Function() Harness.Messages.Any(Function(m) m.StartsWith("InValid Value - You must enter a positive Value")))
+            End If
             C(frm, "DetailC_qtyordTextBox").Text = "2"
             C(frm, "DetailC_comt1TextBox").Focus()
             Assert.True(C(frm, "ItemApplyCmd").Enabled)
