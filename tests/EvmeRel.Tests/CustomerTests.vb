@@ -22,7 +22,7 @@ Public Class CustomerTests
                     End Sub)
     End Sub
 
-    ''' <summary>File > Customer File (Global): a new customer and a ship-to, saved.</summary>
+    ''' <summary>File > Customer File (Global): a new customer with its address and terms, and a ship-to, saved.</summary>
     Friend Shared Sub NewCustomerWithShipTo(ByVal company As String)
         Harness.Expect(Of MiscUpdates)()
         Harness.Expect(Of MiscUpdates)()
@@ -36,8 +36,14 @@ Public Class CustomerTests
                         f.CmdAddNewRec.PerformClick()
                         CType(f.BillingBindingSource.Current, DataRowView)("c_company") = company
                         CType(f.BillingBindingSource.Current, DataRowView)("c_locphone") = "555-123-4567"
+                        CType(f.BillingBindingSource.Current, DataRowView)("c_addr1") = "12 Elm Street"
+                        CType(f.BillingBindingSource.Current, DataRowView)("c_city") = "Dayton"
+                        CType(f.BillingBindingSource.Current, DataRowView)("c_state") = "OH"
+                        CType(f.BillingBindingSource.Current, DataRowView)("c_zip") = "45402"
+                        CType(f.BillingBindingSource.Current, DataRowView)("c_terms") = "Net 30"
                         f.CmdAddShipTo.PerformClick()
                         CType(f.ShipToBindingSource.Current, DataRowView)("c_company") = company & " Store"
+                        CType(f.ShipToBindingSource.Current, DataRowView)("c_shipvia") = "Truck"
                         f.CmdSaveAll.PerformClick()
                         f.Close()
                     End Sub)
@@ -87,5 +93,60 @@ Public Class CustomerTests
         Dim ds As New CustomerDataSet
         Call New CustomerDataSetTableAdapters.BillingTableAdapter().Fill(ds.Billing)
         Assert.Empty(ds.Billing)
+    End Sub
+    ''' <summary>
+    ''' Orders > Order Entry (Home-Warehouse): the customer just saved through the customer file is
+    ''' chosen by its number; the header takes its billing and ship-to, and the saved order carries them.
+    ''' </summary>
+    <Fact>
+    Public Sub NewCustomerIsChosenInAnOrder()
+        FreshSession()
+        NewCustomerWithShipTo("Acme Frames")
+        OrderEntryTests.OpenCurrentPeriod()
+        OrderEntryTests.AddTermsAndShipVia()
+        Session.LogOn()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_Head As String = "", vl_InvNo As String = ""
+        Harness.Run(Sub()
+                        v_OpenFormsL(2) = True
+                        Dim frm As New OrderEntry
+                        frm.TopLevel = True
+                        frm.Show()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso frm.CmdAddNewRec.Enabled, 30)
+                        frm.CmdAddNewRec.PerformClick()
+                        frm.CmdTypeOrder.SelectedIndex = 1
+                        frm.m_BillFilterCustNo.Text = "000000"
+                        frm.CmdSetShipTo.PerformClick()
+                        vl_Head = String.Join("|", frm.C_custnoTextBox.Text, frm.C_shipnoTextBox.Text, frm.C_companyTextBox.Text,
+                                              frm.BillingC_companyTextBox.Text, frm.ShipToC_companyTextBox.Text, frm.ShipToC_locphoneTextBox.Text, frm.C_addressTextBox.Text, frm.C_termsComboBox.Text, frm.C_shipviaComboBox.Text, frm.C_warehouseTextBox.Text)
+                        frm.C_ponumTextBox.Focus()
+                        frm.C_ponumTextBox.Text = "PO-1"
+                        Assert.True(frm.CmdApply.Enabled)
+                        frm.CmdApply.PerformClick()
+                        ' the applied header goes on to its lines; the user leaves them and saves the header
+                        frm.CmdCancelEdit.PerformClick()
+                        Assert.True(frm.CmdSaveAll.Enabled)
+                        Harness.Answer("Yes")
+                        ' the print dialog the save opens is left without printing
+                        Harness.OnForm(Of PrtOrders)(Sub(f) f.Close())
+                        frm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() Not frm.Timer1.Enabled AndAlso frm.CmdAddNewRec.Enabled, 30)
+                        vl_InvNo = frm.C_invnoTextBox.Text
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Equal("000000|000000|Acme Frames|Acme Frames|Acme Frames Store|555-123-4567|12 Elm Street - Dayton,OH 45402|Net 30|Truck|001", vl_Head)
+        Dim ds As New OrdersDataSet
+        Call New OrdersDataSetTableAdapters.MasterTableAdapter().Fill(ds.Master)
+        Dim vl_Order = ds.Master.Single()
+        Assert.Equal(vl_InvNo, Trim(vl_Order.c_invno))
+        Assert.Equal("000000", Trim(vl_Order.c_custno))
+        Assert.Equal("000000", Trim(vl_Order.c_shipno))
+        Assert.Equal("Acme Frames", Trim(vl_Order.c_company))
+        Assert.Equal("Net 30", Trim(vl_Order.c_terms))
+        Assert.Equal("Truck", Trim(vl_Order.c_shipvia))
+        Assert.Equal("PO-1", Trim(vl_Order.c_ponum))
+        Assert.Equal("12 Elm Street - Dayton,OH 45402", Trim(vl_Order.c_address))
     End Sub
 End Class
