@@ -150,3 +150,64 @@ Public Class CustomerTests
         Assert.Equal("12 Elm Street - Dayton,OH 45402", Trim(vl_Order.c_address))
     End Sub
 End Class
+
+''' <summary>Vendors (issue 16): the vendor file, opened as File > Vendor File opens it.</summary>
+Public Class VendorTests
+
+    <Fact>
+    Public Sub NewVendorIsSaved()
+        CustomerTests.FreshSession()
+        Harness.OnForm(Of Vendor)(Sub(f)
+                                      f.CmdAddNewRec.PerformClick()
+                                      Dim r As DataRowView = f.VendorBindingSource.Current
+                                      r("c_company") = "Acme Supply"
+                                      r("c_addr1") = "1 Mill Road"
+                                      r("c_terms") = "Net 30"
+                                      f.CmdSaveAll.PerformClick()
+                                      f.CmdCancelEdit.PerformClick()
+                                  End Sub)
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Using xForm As New Vendor
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Dim ds As New InventoryDataSet
+        Call New InventoryDataSetTableAdapters.VendorTableAdapter().Fill(ds.Vendor)
+        Dim vl_Vend = ds.Vendor.Single()
+        Assert.Equal("000000", Trim(vl_Vend.c_vendno))
+        Assert.Equal("Acme Supply", Trim(vl_Vend.c_company))
+        Assert.Equal("1 Mill Road", Trim(vl_Vend.c_addr1))
+        Assert.Equal("Net 30", Trim(vl_Vend.c_terms))
+        Assert.Equal("000000,Acme Supply", Trim(vl_Vend.c_selname))
+        Assert.True(vl_Vend.c_active)
+    End Sub
+
+    ''' <summary>A vendor whose name is shorter than 3 characters is refused; leaving then drops it.</summary>
+    <Fact>
+    Public Sub VendorWithoutACompanyNameIsRefused()
+        CustomerTests.FreshSession()
+        Harness.OnForm(Of Vendor)(Sub(f)
+                                      f.CmdAddNewRec.PerformClick()
+                                      CType(f.VendorBindingSource.Current, DataRowView)("c_company") = "AB"
+                                      f.CmdSaveAll.PerformClick()
+                                      f.CmdCancelEdit.PerformClick()
+                                  End Sub)
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Using xForm As New Vendor
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("Invalid Input - Must be at least 3 characters long", Harness.Messages(0))
+        Assert.StartsWith("Changes made during this session have NOT been updated", Harness.Messages(1))
+        Dim ds As New InventoryDataSet
+        Call New InventoryDataSetTableAdapters.VendorTableAdapter().Fill(ds.Vendor)
+        Assert.Empty(ds.Vendor)
+    End Sub
+End Class
