@@ -82,10 +82,20 @@ Public Class ReceivablesTests
         Assert.Equal("CLSD07", Trim(vl_Rule.c_custno))
 
         ' an order line of item type 001 for a customer of discount class CLSD07, priced at 10.00
+        PriceLine("CLSD07")
+        Assert.Equal(9D, v_OrderPrice(1))
+        Assert.Equal(1S, v_OrderQty(1))
+        Assert.Equal("Class", f_ReturnValuesC(20, 1))
+        Assert.Equal("CLSD070001", f_ReturnValuesC(23, 1))
+    End Sub
+
+
+    ''' <summary>Prices one order line of item type 001 at 10.00 for customer 000001 of the discount class given, as order entry asks OrderUpdates "Discounts".</summary>
+    Private Shared Sub PriceLine(ByVal discclass As String)
         For i As Integer = 0 To 10 : v_OrderPrice(i) = 0 : Next
         For i As Integer = 0 To 12 : v_OrderQty(i) = 0 : v_OrderDisc(i) = 0 : Next
         v_OrderPrice(0) = 10D
-        p_PassValuesC(20, "000001") : p_PassValuesC(21, "CLSD07") : p_PassValuesC(22, "ITEM1") : p_PassValuesC(23, "001")
+        p_PassValuesC(20, "000001") : p_PassValuesC(21, discclass) : p_PassValuesC(22, "ITEM1") : p_PassValuesC(23, "001")
         p_PassValuesC(24, "") : p_PassValuesC(25, "V00001") : p_PassValuesC(26, "AAABBB") : p_PassValuesC(27, "")
         p_PassValuesC(28, "") : p_PassValuesC(29, "") : p_PassValuesC(30, "")
         Harness.Expect(Of OrderUpdates)()
@@ -96,12 +106,102 @@ Public Class ReceivablesTests
                             f.ShowDialog()
                         End Using
                     End Sub)
-        Assert.Equal(9D, v_OrderPrice(1))
-        Assert.Equal(1S, v_OrderQty(1))
-        Assert.Equal("Class", f_ReturnValuesC(20, 1))
-        Assert.Equal("CLSD070001", f_ReturnValuesC(23, 1))
     End Sub
 
+    ''' <summary>System > Discounts (Global or On-Sale, by mode): one rule for item type 001, a rate from a quantity, saved.</summary>
+    Private Shared Sub SaveRule(ByVal mode As String, ByVal qty As Integer, ByVal rate As Decimal)
+        Harness.OnForm(Of SysDisc)(Sub(f)
+                                       f.CmdAddNewRec.PerformClick()
+                                       Dim r As DataRowView = f.DiscountBindingSource.Current
+                                       r("c_descrip") = "Frames"
+                                       r("c_itemtype") = "001"
+                                       r("c_qty1") = qty
+                                       r("c_disc1") = rate
+                                       f.CmdSaveAll.PerformClick()
+                                       f.CmdCancelEdit.PerformClick()
+                                   End Sub)
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Using f As New SysDisc
+                            f.ReceiveVars(mode)
+                            f.TopLevel = True
+                            f.ShowDialog()
+                        End Using
+                    End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' System > Discounts > Global: the GLOBAL key is made on first use and its rule prices the line of
+    ''' a customer with no discount class.
+    ''' </summary>
+    <Fact>
+    Public Sub GlobalDiscountIsSavedAndUsedInPricing()
+        CustomerTests.FreshSession()
+        SaveRule("2", 1, 0.1D)
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.SysDiscTableAdapter().Fill(ds.SysDisc)
+        Call New CustomerDataSetTableAdapters.DiscountTableAdapter().Fill(ds.Discount)
+        Assert.Equal("GLOBAL", Trim(ds.SysDisc.Single().c_custno))
+        Assert.Equal("GLOBAL0001", Trim(ds.Discount.Single().c_codeid))
+
+        PriceLine("")
+        Assert.Equal(9D, v_OrderPrice(1))
+        Assert.Equal(1S, v_OrderQty(1))
+        Assert.Equal("Global", f_ReturnValuesC(20, 1))
+        Assert.Equal("GLOBAL0001", f_ReturnValuesC(23, 1))
+    End Sub
+
+    ''' <summary>
+    ''' System > Discounts > On-Sale: the ONSALE rule, from 5 pieces, is applied after the global one
+    ''' and gives the line its lower price.
+    ''' </summary>
+    <Fact>
+    Public Sub OnSaleDiscountIsSavedAndUsedInPricing()
+        CustomerTests.FreshSession()
+        SaveRule("2", 1, 0.1D)
+        SaveRule("3", 5, 0.25D)
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.DiscountTableAdapter().Fill(ds.Discount)
+        Assert.Equal("ONSALE", Trim(ds.Discount.Single(Function(r) Trim(r.c_codeid) = "ONSALE0001").c_custno))
+
+        PriceLine("")
+        Assert.Equal(7.5D, v_OrderPrice(1))
+        Assert.Equal(5S, v_OrderQty(1))
+        Assert.Equal("OnSale", f_ReturnValuesC(20, 1))
+        Assert.Equal("ONSALE0001", f_ReturnValuesC(23, 1))
+    End Sub
+
+    ''' <summary>A class code of one character, and a rule with no rate, are refused with the code's messages.</summary>
+    <Fact>
+    Public Sub BadClassCodeAndRuleWithoutRateAreRefused()
+        CustomerTests.FreshSession()
+        Harness.OnForm(Of SysDisc)(Sub(f)
+                                       f.m_ClassCode.Text = "7"
+                                       f.CmdAddClass.PerformClick()
+                                       f.m_ClassCode.Text = "07"
+                                       f.CmdAddClass.PerformClick()
+                                       f.CmdAddNewRec.PerformClick()
+                                       CType(f.DiscountBindingSource.Current, DataRowView)("c_itemtype") = "001"
+                                       f.CmdSaveAll.PerformClick()
+                                       f.CmdCancelEdit.PerformClick()
+                                   End Sub)
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Using f As New SysDisc
+                            f.ReceiveVars("1")
+                            f.TopLevel = True
+                            f.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("Invalid Input - Must be at least 2 characters long", Harness.Messages(0))
+        Assert.Equal("Invalid Input.. Value must be greater than Zero and not Blank..", Harness.Messages(1))
+        Assert.StartsWith("Changes made during this session have NOT been updated", Harness.Messages(2))
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.DiscountTableAdapter().Fill(ds.Discount)
+        Assert.Empty(ds.Discount)
+    End Sub
 
     <Fact>
     Public Sub OpenCreditIsAppliedToAnOpenInvoice()
