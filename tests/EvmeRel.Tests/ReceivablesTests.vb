@@ -21,7 +21,7 @@ Public Class ReceivablesTests
         r("c_invno") = invno : r("c_custno") = custno : r("c_company") = "Customer " & custno : r("c_statcode") = "P"
         r("c_totsale") = total : r("c_ibal") = balance : r("c_discbal") = 0 : r("c_discamt") = 0 : r("c_colamt") = 0
         r("c_dteship") = Date.Today : r("c_dtedue") = Date.Today.AddDays(30) : r("c_dteclosed") = Date.Today.AddYears(20)
-        r("c_typeorder") = "S" : r("c_terms") = "Net 30" : r("c_cardid") = ""
+        r("c_typeorder") = "S" : r("c_terms") = "Net 30" : r("c_cardid") = "" : r("c_discdays") = 0
         ds.Invoice.Rows.Add(r)
         Call New OrdersDataSetTableAdapters.InvoiceTableAdapter().Update(ds.Invoice)
     End Sub
@@ -275,6 +275,97 @@ Public Class ReceivablesTests
     End Sub
 
     <Fact>
+    Public Sub PaymentIsAppliedToAnOpenInvoice()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 100D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        CurrentPeriodAndFullJournal()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Dim f = OpenPayments()
+                        StartCheck(f, "CHK100", "100.00")
+                        PickInvoice(f)
+                        ' the user takes the offered amount and tabs through the discount
+                        f.m_PayAmtDiscount.Select()
+                        ValidateBox(f.m_PayAmtDiscount)
+                        f.CashCmdApply.PerformClick()
+                        f.CmdApply.PerformClick()
+                        f.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() f.CmdPost.Enabled AndAlso Not f.Timer1.Enabled, 20)
+                        f.Close()
+                    End Sub, 60)
+        Dim ds = ReadOrders()
+        Dim vl_Pay = ds.Payment.Single()
+        Assert.Equal(100D, vl_Pay.c_amtpaid)
+        Assert.Equal(0D, vl_Pay.c_openbal)
+        Assert.Equal("CHK100", Trim(vl_Pay.c_refno))
+        Assert.Equal("002,Check", Trim(vl_Pay.c_type))
+        Dim vl_Dist = ds.Distribution.Single()
+        Assert.Equal(Trim(vl_Pay.c_cashid), Trim(vl_Dist.c_cashid))
+        Assert.Equal("00000100", Trim(vl_Dist.c_invno))
+        Assert.Equal(100D, vl_Dist.c_amtpaid)
+        Assert.Equal(0D, ds.Invoice.Single().c_ibal)
+        Assert.Equal("C", Trim(ds.Invoice.Single().c_statcode))
+        Assert.Equal(0D, ReadBilling("000001").c_balance)
+        ' the journal: the check debited, receivables credited
+        Dim gs As New GeneralDataSet
+        Call New GeneralDataSetTableAdapters.JournalTableAdapter().Fill(gs.Journal)
+        Assert.Equal(2, gs.Journal.Count)
+        Assert.All(gs.Journal, Sub(j) Assert.Equal("CHK100", Trim(j.c_refno)))
+        Assert.Equal(100D, gs.Journal.Sum(Function(j) j.c_debit))
+        Assert.Equal(100D, gs.Journal.Sum(Function(j) j.c_credit))
+    End Sub
+
+    ''' <summary>Transactions > Payment (all customers), as the menu opens it; returns once the customers are loaded.</summary>
+    Private Shared Function OpenPayments() As Payment
+        f_GetStrDate(True)
+        p_PassValuesC(45, v_StrToDayDate)
+        v_OpenFormsL(3) = True
+        Dim f As New Payment
+        f.ReceiveVars("ZZ")
+        f.TopLevel = True
+        f.Show()
+        Harness.WaitUntil(Function() f.CmdPost.Enabled, 20)
+        Return f
+    End Function
+
+    ''' <summary>Post for the current customer: today's date, a check with its reference and amount, Done.</summary>
+    Private Shared Sub StartCheck(ByVal f As Payment, ByVal refno As String, ByVal amount As String)
+        f.CmdPost.PerformClick()
+        LeaveBox(f.CashC_dtepaidDateTimePicker)
+        f.CashC_refnoTextBox.Text = refno
+        LeaveBox(f.CashC_refnoTextBox)
+        f.CashC_amtpaidTextBox.Text = amount
+        LeaveBox(f.CashC_amtpaidTextBox)
+        f.CashC_typeComboBox.Text = "002,Check"
+        LeaveBox(f.CashC_typeComboBox)
+        f.CashCmdDone.PerformClick()
+    End Sub
+
+    ''' <summary>"S" on the first invoice row picks it for the payment.</summary>
+    Private Shared Sub PickInvoice(ByVal f As Payment)
+        f.InvoiceDataGridView.CurrentCell = f.InvoiceDataGridView.Rows(0).Cells(0)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.InvoiceDataGridView, {New KeyPressEventArgs("s"c)})
+    End Sub
+
+    ''' <summary>
+    ''' The last period closed at the end of last month, and warehouse 001 keeping the full journal
+    ''' (c_holdsys, read at logon as warehouse option 12).
+    ''' </summary>
+    Private Shared Sub CurrentPeriodAndFullJournal()
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Dim vl_Close As New SqlCommand("UPDATE Warehouse SET c_lstcldate = @p0, c_holdsys = 1 WHERE c_sysid = '001'", cn)
+            vl_Close.Parameters.AddWithValue("@p0", New Date(Date.Today.Year, Date.Today.Month, 1).AddDays(-1))
+            vl_Close.ExecuteNonQuery()
+        End Using
+        Session.LogOn()
+    End Sub
+
+    <Fact>
     Public Sub PaymentWithNoAmountIsRefused()
         CustomerTests.FreshSession()
         AddCustomer("000001", 100D)
@@ -319,5 +410,10 @@ Public Class ReceivablesTests
     ''' <summary>A user leaving a box: its Leave handler runs.</summary>
     Private Shared Sub LeaveBox(ByVal box As Control)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A user tabbing on from a box: its Validated handler runs.</summary>
+    Private Shared Sub ValidateBox(ByVal box As Control)
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
     End Sub
 End Class
