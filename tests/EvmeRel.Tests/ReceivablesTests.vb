@@ -279,7 +279,8 @@ Public Class ReceivablesTests
         CustomerTests.FreshSession()
         AddCustomer("000001", 100D)
         AddInvoice("00000100", "000001", 100D, 100D)
-        CurrentPeriodAndFullJournal()
+        CloseLastMonth(True)
+        Session.LogOn()
         Harness.Ignore(Of GLUpdates)()
         Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")   ' Save All?
@@ -290,7 +291,7 @@ Public Class ReceivablesTests
                         PickInvoice(f)
                         ' the user takes the offered amount and tabs through the discount
                         f.m_PayAmtDiscount.Select()
-                        ValidateBox(f.m_PayAmtDiscount)
+                        f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
                         f.CashCmdApply.PerformClick()
                         f.CmdApply.PerformClick()
                         f.CmdSaveAll.PerformClick()
@@ -317,6 +318,63 @@ Public Class ReceivablesTests
         Assert.All(gs.Journal, Sub(j) Assert.Equal("CHK100", Trim(j.c_refno)))
         Assert.Equal(100D, gs.Journal.Sum(Function(j) j.c_debit))
         Assert.Equal(100D, gs.Journal.Sum(Function(j) j.c_credit))
+    End Sub
+
+    ''' <summary>
+    ''' Receivables > Post Payments (Single) from the program's start: the customer picked in the
+    ''' pick list gets the payment screen to himself, which closes after its save and hands back to
+    ''' the pick list.
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentForThePickedCustomerIsPostedFromPostPaymentsSingle()
+        TestDatabase.Fresh()
+        AddCustomer("000001", 30D)
+        AddCustomer("000002", 100D)
+        AddInvoice("00000100", "000001", 30D, 30D)
+        AddInvoice("00000200", "000002", 100D, 100D)
+        CloseLastMonth(False)
+        StartTests.ContinueTrial(True)
+        Harness.OnForm(Of AssignLic)(Sub(f) f.CmdApply.PerformClick())
+        StartTests.LogOn("admin")
+        Harness.OnForm(Of AssignComp)(Sub(f) f.CmdApply.PerformClick())
+        ' the new cash id, the batch number, and the logout when the main menu closes
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.OnForm(Of CustSelection)(Sub(f)
+                                             f.m_TypeIDFilter.Text = "000002"
+                                             f.CmdApply.PerformClick()
+                                         End Sub)
+        Harness.OnForm(Of Payment)(Sub(f)
+                                       Harness.WaitUntil(Function() f.CmdPost.Enabled, 20)
+                                       StartCheck(f, "CHK200", "100.00")
+                                       PickInvoice(f)
+                                       f.m_PayAmtDiscount.Select()
+                                       f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
+                                       f.CashCmdApply.PerformClick()
+                                       f.CmdApply.PerformClick()
+                                       f.CmdSaveAll.PerformClick()
+                                   End Sub)
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Expect(Of OrderUpdates)()
+        Harness.OnForm(Of CustSelection)(Sub(f) f.CmdCancelEdit.PerformClick())
+        Harness.Run(Sub()
+                        Dim m As New MainMenu
+                        m.Show()
+                        m.MunTranPaymentsSingle.PerformClick()
+                        m.Close()
+                    End Sub, 90)
+        Dim ds = ReadOrders()
+        Dim vl_Pay = ds.Payment.Single()
+        Assert.Equal("000002", Trim(vl_Pay.c_custno))
+        Assert.Equal(100D, vl_Pay.c_amtpaid)
+        Assert.Equal(0D, vl_Pay.c_openbal)
+        Dim vl_Dist = ds.Distribution.Single()
+        Assert.Equal("00000200", Trim(vl_Dist.c_invno))
+        Assert.Equal(100D, vl_Dist.c_amtpaid)
+        Assert.Equal(0D, ds.Invoice.Single(Function(r) Trim(r.c_invno) = "00000200").c_ibal)
+        Assert.Equal(30D, ds.Invoice.Single(Function(r) Trim(r.c_invno) = "00000100").c_ibal)
+        Assert.Equal(0D, ReadBilling("000002").c_balance)
+        Assert.Equal(30D, ReadBilling("000001").c_balance)
     End Sub
 
     ''' <summary>Transactions > Payment (all customers), as the menu opens it; returns once the customers are loaded.</summary>
@@ -352,17 +410,17 @@ Public Class ReceivablesTests
     End Sub
 
     ''' <summary>
-    ''' The last period closed at the end of last month, and warehouse 001 keeping the full journal
-    ''' (c_holdsys, read at logon as warehouse option 12).
+    ''' The last period closed at the end of last month; with fullJournal warehouse 001 keeps the full
+    ''' journal (c_holdsys, read at logon as warehouse option 12).
     ''' </summary>
-    Private Shared Sub CurrentPeriodAndFullJournal()
+    Private Shared Sub CloseLastMonth(ByVal fullJournal As Boolean)
         Using cn As New SqlConnection(TestDatabase.ConnectionString)
             cn.Open()
-            Dim vl_Close As New SqlCommand("UPDATE Warehouse SET c_lstcldate = @p0, c_holdsys = 1 WHERE c_sysid = '001'", cn)
+            Dim vl_Close As New SqlCommand("UPDATE Warehouse SET c_lstcldate = @p0, c_holdsys = @p1 WHERE c_sysid = '001'", cn)
             vl_Close.Parameters.AddWithValue("@p0", New Date(Date.Today.Year, Date.Today.Month, 1).AddDays(-1))
+            vl_Close.Parameters.AddWithValue("@p1", fullJournal)
             vl_Close.ExecuteNonQuery()
         End Using
-        Session.LogOn()
     End Sub
 
     <Fact>
@@ -410,10 +468,5 @@ Public Class ReceivablesTests
     ''' <summary>A user leaving a box: its Leave handler runs.</summary>
     Private Shared Sub LeaveBox(ByVal box As Control)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>A user tabbing on from a box: its Validated handler runs.</summary>
-    Private Shared Sub ValidateBox(ByVal box As Control)
-        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
     End Sub
 End Class
