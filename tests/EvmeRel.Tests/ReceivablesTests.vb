@@ -1,5 +1,5 @@
-' Receivables and discounts (issue 16): discount classes in pricing, open credits, a payment
-' application undone, a payment voided, account balances reset.
+' Receivables and discounts (issue 16): discount classes in pricing, payments posted to open
+' invoices, open credits, a payment application undone, a payment voided, account balances reset.
 Imports System.Data.SqlClient
 Imports EvmeRel
 
@@ -377,7 +377,84 @@ Public Class ReceivablesTests
         Assert.Equal(30D, ReadBilling("000001").c_balance)
     End Sub
 
-    ''' <summary>Transactions > Payment (all customers), as the menu opens it; returns once the customers are loaded.</summary>
+    ''' <summary>
+    ''' A check above the invoice's balance pays the invoice off and leaves the rest on the account
+    ''' as open credit: the payment keeps it as its open balance, the customer's previous balance
+    ''' goes negative, and the journal credits it apart from receivables.
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentAboveTheInvoiceBalanceLeavesAnOpenCredit()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 100D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        CloseLastMonth(True)
+        Session.LogOn()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Expect(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Dim f = OpenPayments()
+                        StartCheck(f, "CHK150", "150.00")
+                        PickInvoice(f)
+                        f.m_PayAmtDiscount.Select()
+                        f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
+                        f.CashCmdApply.PerformClick()
+                        f.CmdApply.PerformClick()
+                        f.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() f.CmdPost.Enabled AndAlso Not f.Timer1.Enabled, 20)
+                        f.Close()
+                    End Sub, 60)
+        Dim ds = ReadOrders()
+        Assert.Equal(150D, ds.Payment.Single().c_amtpaid)
+        Assert.Equal(50D, ds.Payment.Single().c_openbal)
+        Assert.Equal(100D, ds.Distribution.Single().c_amtpaid)
+        Assert.Equal(0D, ds.Invoice.Single().c_ibal)
+        Dim vl_Bill = ReadBilling("000001")
+        Assert.Equal(0D, vl_Bill.c_balance)
+        Assert.Equal(-50D, vl_Bill.c_pbalance)
+        Assert.Equal(-50D, vl_Bill.c_cbalance)
+        Dim gs As New GeneralDataSet
+        Call New GeneralDataSetTableAdapters.JournalTableAdapter().Fill(gs.Journal)
+        Assert.Equal({150D}, gs.Journal.Where(Function(j) j.c_debit <> 0).Select(Function(j) j.c_debit))
+        Assert.Equal({50D, 100D}, gs.Journal.Where(Function(j) j.c_credit <> 0).Select(Function(j) j.c_credit).OrderBy(Function(x) x))
+    End Sub
+
+    ''' <summary>
+    ''' The payment screen refuses a payment date in the closed period, and an amount applied above
+    ''' the invoice's balance or above what is left of the payment, each with its own message.
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentOutsideThePeriodOrAppliedAboveABalanceIsRefused()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 100D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        CloseLastMonth(False)
+        Harness.Ignore(Of GLUpdates)()
+        For i As Integer = 1 To 3 : Harness.Answer("OK") : Next
+        Harness.Run(Sub()
+                        Dim f = OpenPayments()
+                        f.CmdPost.PerformClick()
+                        f.CashC_dtepaidDateTimePicker.Value = New Date(Date.Today.Year, Date.Today.Month, 1).AddDays(-1)
+                        LeaveBox(f.CashC_dtepaidDateTimePicker)
+                        f.CashC_dtepaidDateTimePicker.Value = Date.Today
+                        StartCheck(f, "CHK50", "50.00", False)
+                        PickInvoice(f)
+                        f.m_PayAmtApply.Text = "120.00"
+                        LeaveBox(f.m_PayAmtApply)
+                        f.m_PayAmtApply.Text = "80.00"
+                        LeaveBox(f.m_PayAmtApply)
+                        f.CmdCancelEdit.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Equal({"You CANNOT Post Payments Into Previous Period... Set The Payment Date Into Current Period...",
+                      "Apply Amount cannot be greater then Invoice Balance...",
+                      "Apply Amount cannot be greater then the Payment Open Balance Amount..."}, Harness.Messages)
+        Assert.Empty(ReadOrders().Payment)
+        Assert.Equal(100D, ReadOrders().Invoice.Single().c_ibal)
+    End Sub
+
+    ''' <summary>Receivables > Post Payments (Global), as the menu opens it; returns once the customers are loaded.</summary>
     Private Shared Function OpenPayments() As Payment
         f_GetStrDate(True)
         p_PassValuesC(45, v_StrToDayDate)
@@ -390,9 +467,9 @@ Public Class ReceivablesTests
         Return f
     End Function
 
-    ''' <summary>Post for the current customer: today's date, a check with its reference and amount, Done.</summary>
-    Private Shared Sub StartCheck(ByVal f As Payment, ByVal refno As String, ByVal amount As String)
-        f.CmdPost.PerformClick()
+    ''' <summary>Post (unless already posting) for the current customer: the date, a check with its reference and amount, Done.</summary>
+    Private Shared Sub StartCheck(ByVal f As Payment, ByVal refno As String, ByVal amount As String, Optional ByVal post As Boolean = True)
+        If post Then f.CmdPost.PerformClick()
         LeaveBox(f.CashC_dtepaidDateTimePicker)
         f.CashC_refnoTextBox.Text = refno
         LeaveBox(f.CashC_refnoTextBox)
