@@ -107,20 +107,21 @@ Public Class PurchaseOrderTests
     End Sub
 
     ''' <summary>
-    ''' Enters a PO for vendor 000100 with the two items (10 of each) as a user does: Add New, the
-    ''' warehouse if another, the vendor, a comment, Apply; each line Add Item, pick, quantity,
-    ''' ratio, cost, Apply Item; then Convert and Apply (the quote becomes an order) and Save All,
-    ''' whose question the caller answers.
+    ''' Enters a PO for the vendor (000100 unless given) with the two items (10 of each) as a user
+    ''' does: Add New, the warehouse if another, the vendor, the terms if given, a comment, Apply;
+    ''' each line Add Item, pick, quantity, ratio, cost, Apply Item; then Convert and Apply (the
+    ''' quote becomes an order) and Save All, whose question the caller answers.
     ''' </summary>
-    Friend Shared Sub EnterPurchaseOrder(ByVal frm As PoOrderEntry, Optional ByVal warehouse As String = "")
+    Friend Shared Sub EnterPurchaseOrder(ByVal frm As PoOrderEntry, Optional ByVal warehouse As String = "", Optional ByVal vendor As String = "000100", Optional ByVal terms As String = "")
         frm.CmdAddNewRec.PerformClick()
         If warehouse <> "" Then
             ' the warehouse list is open to a choice only in the global entry of company 001
             Assert.True(frm.WarehouseDataGridView.Enabled)
             frm.WarehouseBindingSource.Position = frm.WarehouseBindingSource.Find("c_sysid", warehouse)
         End If
-        frm.m_VendorFilterCustNo.Text = "000100"
+        frm.m_VendorFilterCustNo.Text = vendor
         frm.CmdSetVendor.PerformClick()
+        If terms <> "" Then frm.C_termsComboBox.SelectedIndex = frm.C_termsComboBox.FindStringExact(terms)
         frm.C_comt1TextBox.Text = "Deliver to dock 2"
         frm.CmdApply.PerformClick()
         For Each vl_Item In {"BOARD-A", "BOARD-B"}
@@ -539,6 +540,49 @@ Public Class PurchaseOrderTests
                       v_ExitMessage}, Harness.Messages.ToArray())
         Assert.Equal("3", vl_Months)
         Assert.Equal(0, Scalar("SELECT COUNT(*) FROM poMaster"))
+    End Sub
+
+    ''' <summary>
+    ''' A vendor saved in File > Vendor File with its name alone (its other text fields empty, not
+    ''' null) gets a PO: its terms picked in the header, saved and printed.
+    ''' </summary>
+    <Fact>
+    Public Sub VendorFromTheVendorFileGetsAPurchaseOrder()
+        CustomerTests.FreshSession()
+        AddPurchaseData()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.OnForm(Of Vendor)(Sub(f)
+                                      f.CmdAddNewRec.PerformClick()
+                                      CType(f.VendorBindingSource.Current, DataRowView)("c_company") = "Birch Mill"
+                                      f.CmdSaveAll.PerformClick()
+                                      f.CmdCancelEdit.PerformClick()
+                                  End Sub)
+        Harness.Answer("Yes")
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f)
+                                           f.OrdNumListBox.SelectedIndex = 1
+                                           f.OrdNumListBox.SelectedIndex = 0
+                                           Harness.WaitUntil(Function() f.CmdPrint.Enabled)
+                                           f.CmdPrint.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        Dim vl_Printed As DataSet = Nothing
+        Harness.OnForm(Of CustomReports.PrintPOs)(Sub(r)
+                                                      vl_Printed = r.Rows
+                                                      r.Close()
+                                                  End Sub)
+        Harness.Run(Sub()
+                        Using xForm As New Vendor
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm, vendor:="000000", terms:="Net 30")
+                        frm.Close()
+                    End Sub, 60)
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000000' AND c_company = 'Birch Mill' AND c_typeorder = 'O'"))
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_custno = '000000'"))
+        Assert.Equal("Birch Mill", Trim(vl_Printed.Tables("Master").Rows(0)("c_company")))
     End Sub
 
     ''' <summary>A PO line of warehouse 001 for the item, open or received (status P, done) as given.</summary>
