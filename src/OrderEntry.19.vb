@@ -392,6 +392,9 @@ Partial Public Class OrderEntry
         ' The length test uses the trimmed text and the cut keeps the first 99 characters, so a
         ' 100-character address stays whole and a 101-character one loses two.
         If CShort(Len(Trim(C_addressTextBox.Text))) > 100 Then C_addressTextBox.Text = Mid(C_addressTextBox.Text, 1, 99)
+        ' For Mono: a text not in the list leaves the last entry selected, so picking that entry changed nothing; none is selected, as on Windows.
+        If C_termsComboBox.FindStringExact(BillingC_termsTextBox.Text) = -1 Then C_termsComboBox.SelectedIndex = -1
+        If C_shipviaComboBox.FindStringExact(ShipToC_shipviaTextBox.Text) = -1 Then C_shipviaComboBox.SelectedIndex = -1
         C_termsComboBox.Text = BillingC_termsTextBox.Text
         C_shipviaComboBox.Text = ShipToC_shipviaTextBox.Text
         ' For Mono: a list already on the entry just set raises no TextChanged, so its binding is written here.

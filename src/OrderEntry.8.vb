@@ -52,6 +52,8 @@ Partial Public Class OrderEntry
                 Exit Sub
             End If
 
+            ' For Mono: picking the entry the box last matched raises no TextChanged, so its binding is written and Apply set here.
+            C_termsComboBox.DataBindings("Text").WriteValue() : AnyTextChanged_Mast(sender, e)
             CalCashDiscount()
             SetUp_SelCC_Link()
         End If
@@ -61,6 +63,11 @@ Partial Public Class OrderEntry
         ' The index is saved on entering the box so the terms handler can restore it when a locked
         ' term is picked.
         vp_oldTermsIndex = CShort(C_termsComboBox.SelectedIndex)
+    End Sub
+
+    ' For Mono: picking the entry the box last matched raises no TextChanged, so its binding is written and Apply set here.
+    Private Sub C_shipviaComboBox_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles C_shipviaComboBox.SelectedIndexChanged
+        If vp_InputHasChg Then C_shipviaComboBox.DataBindings("Text").WriteValue() : AnyTextChanged_Mast(sender, e)
     End Sub
 
     ''' <summary>

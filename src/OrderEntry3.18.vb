@@ -116,6 +116,9 @@ Partial Public Class OrderEntry3
                 C_addressTextBox.Text = Mid(C_addressTextBox.Text, 1, 99)
             End If
 
+            ' For Mono: a text not in the list leaves the last entry selected, so picking that entry changed nothing; none is selected, as on Windows.
+            If C_termsComboBox.FindStringExact(BillingC_termsTextBox.Text) = -1 Then C_termsComboBox.SelectedIndex = -1
+            If C_shipviaComboBox.FindStringExact(ShipToC_shipviaTextBox.Text) = -1 Then C_shipviaComboBox.SelectedIndex = -1
             C_termsComboBox.Text = BillingC_termsTextBox.Text
             C_shipviaComboBox.Text = ShipToC_shipviaTextBox.Text
             ' For Mono: a list already on the entry just set raises no TextChanged, so its binding is written here.

@@ -459,6 +459,8 @@ Partial Public Class OrderEntry3
             Exit Sub
         End If
 
+        ' For Mono: picking the entry the box last matched raises no TextChanged, so its binding is written and Apply set here.
+        C_termsComboBox.DataBindings("Text").WriteValue() : AnyTextChanged_Mast(sender, e)
         ' An allowed terms choice recomputes the cash discount and then calls SetUp_SelCC_Link.
         Call CalCashDiscount()
         Call SetUp_SelCC_Link()
@@ -470,6 +472,11 @@ Partial Public Class OrderEntry3
     ''' </summary>
     Private Sub C_termsComboBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles C_termsComboBox.Enter
         vp_oldTermsIndex = C_termsComboBox.SelectedIndex
+    End Sub
+
+    ' For Mono: picking the entry the box last matched raises no TextChanged, so its binding is written and Apply set here.
+    Private Sub C_shipviaComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles C_shipviaComboBox.SelectedIndexChanged
+        If vp_InputHasChg Then C_shipviaComboBox.DataBindings("Text").WriteValue() : AnyTextChanged_Mast(sender, e)
     End Sub
 
 End Class

@@ -294,10 +294,16 @@ Public Class OrderEntryTests
     ''' quantity of 2 and applied; back on the Header, Apply and Save All. Returns the order number.
     ''' </summary>
     Private Shared Function EnterOrder(ByVal frm As Form, ByVal fromWarehouse As String, ByVal ParamArray items() As String) As String
+        Return EnterOrder(frm, fromWarehouse, Nothing, items)
+    End Function
+
+    ''' <summary>EnterOrder, with header run on the Header once the ship-to is set (e.g. to pick the terms).</summary>
+    Private Shared Function EnterOrder(ByVal frm As Form, ByVal fromWarehouse As String, ByVal header As Action(Of Form), ByVal items() As String) As String
         C(frm, "CmdAddNewRec").PerformClick()
         C(frm, "CmdTypeOrder").SelectedIndex = 1
         C(frm, "m_BillFilterCustNo").Text = "000100"
         C(frm, "CmdSetShipTo").PerformClick()
+        If header IsNot Nothing Then header(frm)
         C(frm, "C_ponumTextBox").Focus()
         C(frm, "C_ponumTextBox").Text = "PO-100"
         Assert.True(C(frm, "CmdApply").Enabled)
@@ -396,6 +402,31 @@ Public Class OrderEntryTests
         Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 002 Branch", ReadOrder(vl_InvNo))
         Assert.Equal(2D, CDec(Scalar("SELECT c_aloc FROM Inventory WHERE c_warehouse = '002'")))
         Assert.Equal(0D, CDec(Scalar("SELECT c_aloc FROM Inventory WHERE c_warehouse = '001' AND c_itemno = 'BOARD-B'")))
+    End Sub
+
+    ''' <summary>
+    ''' A customer without terms and a ship-to without ship via start the order with both boxes blank;
+    ''' the first terms entry picked in its list and the ship via typed are saved with the order.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry_TermsAndShipViaPickedForACustomerWithoutThem_AreSaved()
+        Prepare()
+        AddTypeSales()
+        Scalar("UPDATE Billing SET c_terms = '' WHERE c_custno = '000100'")
+        Scalar("UPDATE ShipTo SET c_shipvia = '' WHERE c_custno = '000100'")
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_InvNo As String = ""
+        Harness.Run(Sub() vl_InvNo = EnterOrder(OpenOrderEntry(), Nothing,
+                                                Sub(f)
+                                                    Dim vl_Terms As ComboBox = C(f, "C_termsComboBox")
+                                                    Assert.Equal("", vl_Terms.Text)
+                                                    vl_Terms.Focus()
+                                                    vl_Terms.SelectedIndex = 0
+                                                    C(f, "C_shipviaComboBox").Focus()
+                                                    C(f, "C_shipviaComboBox").Text = "Truck"
+                                                    Assert.True(C(f, "CmdApply").Enabled)
+                                                End Sub, {"BOARD-A"}), 120)
+        Assert.Equal("000100 001 W O Net 30 Truck PO-100 10.00 10.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse", ReadOrder(vl_InvNo))
     End Sub
 
 End Class
