@@ -4997,6 +4997,7 @@ Partial Class OrderEntry
         '
         'm_PayInvNo
         '
+        Me.m_PayInvNo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DistributionBindingSource, "c_invno", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.m_PayInvNo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.m_PayInvNo.Location = New System.Drawing.Point(562, 136)
         Me.m_PayInvNo.Name = "m_PayInvNo"

@@ -78,14 +78,14 @@ Public Class OrderEntryTests
         vl_Bill.Update(vl_Cust.Billing)
     End Sub
 
-    ''' <summary>An open work order of the warehouse for customer 000100 with two lines of 2 at 5.00 and 3.00.</summary>
+    ''' <summary>An open work order of the warehouse for customer 000100 with two lines of 2 at 5.00 and 3.00 (balance 16.00).</summary>
     Friend Shared Sub AddOrder(ByVal invno As String, ByVal warehouse As String)
         Dim ds As New OrdersDataSet
         Dim m = ds.Master.NewMasterRow()
         Blank(m)
         m.c_invno = invno : m.c_custno = "000100" : m.c_shipno = "000101" : m.c_company = "Acme Builders"
         m.c_warehouse = warehouse : m.c_statcode = "O" : m.c_typeorder = "W" : m.c_subtotal = 16D : m.c_totsale = 16D
-        m.c_terms = "Net 30" : m.c_shipvia = "Truck"
+        m.c_terms = "Net 30" : m.c_shipvia = "Truck" : m.c_ibal = 16D : m.c_totbalpluscol = 16D
         ds.Master.AddMasterRow(m)
         Dim vl_Line As Integer = 0
         For Each vl_Item In {"BOARD-A", "BOARD-B"}
@@ -420,6 +420,66 @@ Public Class OrderEntryTests
         Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 002 Branch", ReadOrder(vl_InvNo))
         Assert.Equal(2D, CDec(Scalar("SELECT c_aloc FROM Inventory WHERE c_warehouse = '002'")))
         Assert.Equal(0D, CDec(Scalar("SELECT c_aloc FROM Inventory WHERE c_warehouse = '001' AND c_itemno = 'BOARD-B'")))
+    End Sub
+
+    ''' <summary>The fields of the only row the query finds, trimmed, joined by spaces.</summary>
+    Private Shared Function Fields(ByVal sql As String) As String
+        Using vl_Con As New SqlConnection(TestDatabase.ConnectionString)
+            vl_Con.Open()
+            Using r = New SqlCommand(sql, vl_Con).ExecuteReader()
+                Assert.True(r.Read())
+                Dim vl_Text As String = String.Join(" ", Enumerable.Range(0, r.FieldCount).Select(Function(i) Trim(Convert.ToString(r.GetValue(i)))))
+                Assert.False(r.Read())
+                Return vl_Text
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A user leaving a box (or, with validated, a box checked on its way out): its handler runs.</summary>
+    Private Shared Sub LeaveBox(ByVal box As Control, Optional ByVal validated As Boolean = False)
+        GetType(Control).GetMethod(If(validated, "OnValidated", "OnLeave"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Orders > Order Entry (Home-Warehouse): an open order is edited and posted as shipped with
+    ''' Post Payment ticked (Post, Header, Apply); the Cash tab then takes the customer's check for
+    ''' the whole balance (date, reference, amount, type, apply amount, discount, Apply) and Save
+    ''' All writes the invoice, closed by the payment, the payment and its distribution to the order.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry_PostShipmentWithAPaymentOnTheCashTab_SavesInvoiceAndPayment()
+        Prepare()
+        AddOrder("10000001", "001")
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Run(Sub()
+                        Dim frm = OpenOrderEntry()
+                        frm.CmdEdit.PerformClick()
+                        frm.CmdPost.PerformClick()
+                        Assert.True(frm.m_PostPaymentCheckBox.Enabled)
+                        frm.m_PostPaymentCheckBox.CheckState = CheckState.Checked
+                        frm.TabControl1.SelectedTab = frm.Header
+                        frm.CmdApply.PerformClick()
+                        Assert.Same(frm.Payment, frm.TabControl1.SelectedTab)
+                        LeaveBox(frm.CashC_dtepaidDateTimePicker)
+                        LeaveBox(frm.CashC_refnoTextBox)
+                        LeaveBox(frm.CashC_amtpaidTextBox)
+                        frm.CashC_typeComboBox.SelectedIndex = 1
+                        LeaveBox(frm.CashC_typeComboBox)
+                        LeaveBox(frm.C_DistamtpaidTextBox)
+                        LeaveBox(frm.C_DistdiscamtTextBox, True)
+                        Assert.True(frm.CashCmdApply.Enabled)
+                        frm.CashCmdApply.PerformClick()
+                        Harness.Answer("Yes")
+                        ' the print dialog the save opens is left without printing
+                        Harness.OnForm(Of PrtOrders)(Sub(f) f.Close())
+                        frm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() Not frm.Timer1.Enabled AndAlso frm.CmdAddNewRec.Enabled, 30)
+                    End Sub, 90)
+        Assert.Equal("S C 16.00 0.00", Fields("SELECT c_typeorder, c_statcode, c_totsale, c_ibal FROM Invoice WHERE c_invno = '10000001'"))
+        Assert.Equal("S C", Fields("SELECT c_typeorder, c_statcode FROM Master WHERE c_invno = '10000001'"))
+        Dim vl_CashId As String = Fields("SELECT c_cashid FROM Payment")
+        Assert.Equal(vl_CashId & " 000100 16.00 0.00 002,Check DEFAULTREF", Fields("SELECT c_cashid, c_custno, c_amtpaid, c_openbal, c_type, c_refno FROM Payment"))
+        Assert.Equal(vl_CashId & "0001 " & vl_CashId & " 10000001 16.00 0.00", Fields("SELECT c_keyid, c_cashid, c_invno, c_amtpaid, c_discamt FROM Distribution"))
     End Sub
 
 End Class
