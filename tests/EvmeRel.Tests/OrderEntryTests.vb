@@ -482,4 +482,52 @@ Public Class OrderEntryTests
         Assert.Equal(vl_CashId & "0001 " & vl_CashId & " 10000001 16.00 0.00", Fields("SELECT c_keyid, c_cashid, c_invno, c_amtpaid, c_discamt FROM Distribution"))
     End Sub
 
+    ''' <summary>
+    ''' The Cash tab's rules on a posted order's payment, each with the code's message: a zero
+    ''' amount, a write-off type, an apply amount above the invoice balance; Cancel then drops the
+    ''' payment and its distribution, and the screen is left without saving.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry_CashTab_RefusesABadAmountTypeOrApplyAmount()
+        Prepare()
+        AddOrder("10000001", "001")
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Dim vl_Rows As Integer = -1
+        Harness.Run(Sub()
+                        Dim frm = OpenOrderEntry()
+                        frm.CmdEdit.PerformClick()
+                        frm.CmdPost.PerformClick()
+                        frm.m_PostPaymentCheckBox.CheckState = CheckState.Checked
+                        frm.TabControl1.SelectedTab = frm.Header
+                        frm.CmdApply.PerformClick()
+                        LeaveBox(frm.CashC_dtepaidDateTimePicker)
+                        LeaveBox(frm.CashC_refnoTextBox)
+                        frm.CashC_amtpaidTextBox.Text = "0.00"
+                        LeaveBox(frm.CashC_amtpaidTextBox)
+                        frm.CashC_amtpaidTextBox.Text = "20.00"
+                        LeaveBox(frm.CashC_amtpaidTextBox)
+                        ' 007,Write-Off
+                        frm.CashC_typeComboBox.SelectedIndex = 3
+                        LeaveBox(frm.CashC_typeComboBox)
+                        frm.CashC_typeComboBox.SelectedIndex = 1
+                        LeaveBox(frm.CashC_typeComboBox)
+                        frm.C_DistamtpaidTextBox.Text = "20.00"
+                        LeaveBox(frm.C_DistamtpaidTextBox)
+                        frm.CashCmdCancel.PerformClick()
+                        vl_Rows = frm.OrdersDataSet.Payment.Rows.Count + frm.OrdersDataSet.Distribution.Rows.Count
+                        ' the user leaves the screen without saving the posting
+                        Harness.Answer("Yes")
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Equal({"Payment Amount must be a positive value...",
+                      "Payment Type is not allowed for this type of transaction...",
+                      "Apply Amount cannot be greater then Invoice Balance..."}, Harness.Messages.Take(3).ToArray())
+        Assert.Equal(0, vl_Rows)
+        Assert.Equal("O", Trim(CStr(Scalar("SELECT c_statcode FROM Master WHERE c_invno = '10000001'"))))
+    End Sub
+
+
 End Class
