@@ -316,6 +316,80 @@ Public Class ReceivablesTests
         Assert.Equal(100D, ReadBilling("000001").c_balance)
     End Sub
 
+    <Fact>
+    Public Sub QueuedPaymentIsPostedAsAnOpenCredit()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 100D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("Yes")
+        Harness.Expect(Of OrderUpdates)()
+        Dim vl_Left As Integer = -1
+        Harness.Run(Sub()
+                        v_OpenFormsL(3) = True
+                        Dim f As New PaymentQue
+                        f.TopLevel = True
+                        f.Show()
+                        f.CmdAddNewRec.PerformClick()
+                        Dim r As DataRowView = f.PaymentBindingSource.Current
+                        r("c_custno") = "000001"
+                        r("c_refno") = "CHK500"
+                        r("c_amtpaid") = 30D
+                        f.CmdPost.PerformClick()
+                        vl_Left = f.PaymentBindingSource.Count
+                        f.CmdCancelEdit.PerformClick()
+                    End Sub)
+        Assert.Equal(0, vl_Left)
+        Assert.False(v_OpenFormsL(3))
+        Dim vl_Pay = ReadOrders().Payment.Single()
+        Assert.Equal("000001", Trim(vl_Pay.c_custno))
+        Assert.Equal("Customer 000001", Trim(vl_Pay.c_company))
+        Assert.Equal(30D, vl_Pay.c_openbal)
+        Dim hs As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.HistoryTableAdapter().Fill(hs.History)
+        Assert.Equal(-30D, hs.History.Single().c_credit)
+        Assert.Equal("000001000001", Trim(hs.History.Single().c_keyid))
+        Assert.Equal(Trim(vl_Pay.c_cashid), Trim(hs.History.Single().c_cashid))
+        Dim vl_Bill = ReadBilling("000001")
+        Assert.Equal(100D, vl_Bill.c_balance)
+        Assert.Equal(-30D, vl_Bill.c_pbalance)
+        Assert.Equal(70D, vl_Bill.c_cbalance)
+    End Sub
+
+    <Fact>
+    Public Sub QueuedPaymentWithoutAccountReferenceOrAmountIsRefused()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 100D)
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Expect(Of MiscUpdates)()
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        v_OpenFormsL(3) = True
+                        Dim f As New PaymentQue
+                        f.TopLevel = True
+                        f.Show()
+                        f.CmdAddNewRec.PerformClick()
+                        Dim r As DataRowView = f.PaymentBindingSource.Current
+                        r("c_custno") = "000009"
+                        f.CmdPost.PerformClick()
+                        r("c_custno") = "000001"
+                        r("c_refno") = ""
+                        f.CmdPost.PerformClick()
+                        r("c_refno") = "CHK500"
+                        f.CmdPost.PerformClick()
+                        f.CmdCancelEdit.PerformClick()
+                    End Sub)
+        Assert.Equal("000009 - Not Found in Billing", Harness.Messages(0))
+        Assert.Equal("You should enter something as a Reference to this payment transaction...", Harness.Messages(1))
+        Assert.Equal("Payment Amount must be a positive value...", Harness.Messages(2))
+        Assert.False(v_OpenFormsL(3))
+        Assert.Empty(ReadOrders().Payment)
+    End Sub
+
     ''' <summary>A user leaving a box: its Leave handler runs.</summary>
     Private Shared Sub LeaveBox(ByVal box As Control)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
