@@ -17,7 +17,7 @@ Public Class OrderHelperTests
         End Using
     End Sub
 
-    Private Shared Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
+    Friend Shared Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
         Dim vl_Table As New DataTable
         Using cn As New SqlConnection(TestDatabase.ConnectionString)
             cn.Open()

@@ -780,4 +780,66 @@ Public Class ReportTests
         Assert.Equal(StrDate(Date.Today.AddDays(-7)) & " To " & StrDate(Date.Today), vl_Shown.Parameters("OrderNum"))
     End Sub
 
+    ''' <summary>A user's click in the middle of a grid cell.</summary>
+    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        Dim vl_Cell = grid.GetCellDisplayRectangle(column, row, False)
+        Dim vl_Click As New MouseEventArgs(MouseButtons.Left, 1, vl_Cell.X + vl_Cell.Width \ 2, vl_Cell.Y + vl_Cell.Height \ 2, 0)
+        For Each vl_Step As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(vl_Step, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {vl_Click})
+        Next
+    End Sub
+
+    ''' <summary>The order screens' way to put the customer's default card on an order (AutoCrdCard), for two work orders.</summary>
+    Private Shared Sub AddCardsOnTwoOrders()
+        Exec("INSERT INTO Billing (c_custno, c_company, c_locphone, c_active, c_taxitem, c_discclass) VALUES ('C00001', 'FIRST CUSTOMER', '555-0100', 1, 0, '')")
+        Exec("INSERT INTO CreditCard (c_keyid, c_custno, c_name, c_addr1, c_city, c_state, c_zip, c_cardname, c_cardnumber, c_cardexpdte, c_cardvcode, c_default, c_active) " &
+             "VALUES ('000000000001', 'C00001', 'JOHN FIRST', '1 MAIN ST', 'AKRON', 'OHIO', '44301', 'VISA', 'TESTCARD01', @p0, '123', 1, 1)", New Date(2030, 5, 31))
+        Harness.Ignore(Of AutoCrdCard)()
+        Harness.Run(Sub()
+                        For Each vl_InvNo As String In {"00000001", "00000002"}
+                            Using NewCCard = New AutoCrdCard
+                                NewCCard.ReceiveVars("C00001", vl_InvNo, "R0001", "N")
+                                NewCCard.TopLevel = True
+                                NewCCard.ShowDialog()
+                            End Using
+                        Next
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenCreditCardsPrintsTheTickedCardsAndMarksThemPrinted()
+        Prepare()
+        AddCardsOnTwoOrders()
+        Dim vl_Listed As Integer = -1
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCrdCards)(Sub(f)
+                                           f.m_RadioWorkOrder.Checked = True
+                                           f.CmdRefresh.PerformClick()
+                                           vl_Listed = f.CardTranDataGridView.Rows.Count
+                                           ' the user unticks the second order's card
+                                           f.CardTranDataGridView.CurrentCell = f.CardTranDataGridView.Rows(1).Cells(2)
+                                           ClickCell(f.CardTranDataGridView, 2, 1)
+                                           vl_Shown = OnReport(Of PrintCrdCards)(Function(r) r.ReportViewer1)
+                                           f.CmdPrtQue.PerformClick()
+                                           Harness.Answer("Yes")
+                                           f.CmdSaveAll.PerformClick()
+                                       End Sub)
+        ' Reports > Sales Orders > Open Credit Cards, as its menu handler opens it
+        Harness.Run(Sub()
+                        Using frm As New RptCrdCards
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal(2, vl_Listed)
+        Assert.Equal({"00000001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_CardTran"), "c_invno"))
+        Assert.Equal("Open Credit Cards", vl_Shown.Parameters("MainTitle"))
+        Dim vl_Card = OrderHelperTests.Query("SELECT c_invno, c_prtcode, c_printnow, c_cardnumber FROM CardTran ORDER BY c_invno")
+        Assert.Equal("Y", Trim(vl_Card.Rows(0)("c_prtcode")))
+        Assert.Equal("N", Trim(vl_Card.Rows(1)("c_prtcode")))
+        Assert.False(CBool(vl_Card.Rows(1)("c_printnow")))
+        ' the stored card numbers are saved back as they were read
+        Assert.Equal("TESTCARD01", Trim(vl_Card.Rows(0)("c_cardnumber")))
+    End Sub
+
 End Class
