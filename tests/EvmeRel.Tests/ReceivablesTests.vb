@@ -332,10 +332,10 @@ Public Class ReceivablesTests
                         f.TopLevel = True
                         f.Show()
                         f.CmdAddNewRec.PerformClick()
-                        Dim r As DataRowView = f.PaymentBindingSource.Current
-                        r("c_custno") = "000001"
-                        r("c_refno") = "CHK500"
-                        r("c_amtpaid") = 30D
+                        TypeInCell(f.PaymentDataGridView, "c_custno", "000001")
+                        TypeInCell(f.PaymentDataGridView, "c_refno", "CHK500")
+                        TypeInCell(f.PaymentDataGridView, "c_amtpaid", "30.00")
+                        f.CmdPost.Focus()
                         f.CmdPost.PerformClick()
                         vl_Left = f.PaymentBindingSource.Count
                         f.CmdCancelEdit.PerformClick()
@@ -388,6 +388,14 @@ Public Class ReceivablesTests
         Assert.Equal("Payment Amount must be a positive value...", Harness.Messages(2))
         Assert.False(v_OpenFormsL(3))
         Assert.Empty(ReadOrders().Payment)
+    End Sub
+
+    ''' <summary>A user typing into a cell of the grid's first row (the column bound to the field).</summary>
+    Private Shared Sub TypeInCell(ByVal grid As DataGridView, ByVal field As String, ByVal text As String)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = field).Index)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
     End Sub
 
     ''' <summary>A user leaving a box: its Leave handler runs.</summary>
