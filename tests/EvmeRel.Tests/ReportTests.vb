@@ -780,6 +780,56 @@ Public Class ReportTests
         Assert.Equal(StrDate(Date.Today.AddDays(-7)) & " To " & StrDate(Date.Today), vl_Shown.Parameters("OrderNum"))
     End Sub
 
+    <Fact>
+    Public Sub SalesCallPrintShowsTheCallSheetAndTheMonthlyTotalsOfTheShipTo()
+        ' as the main menu's load sets it before the start (the current year is read with it)
+        v_cCountry = "United States"
+        CustomerTests.FreshSession()
+        CustomerTests.NewCustomerWithShipTo("Acme Frames")
+        Dim cds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.ShipToTableAdapter().Fill(cds.ShipTo)
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Fill(cds.Billing)
+        Dim vl_Ship = cds.ShipTo.Single()
+        ' their addresses, as the user gives them on the customer file
+        For Each vl_Row As DataRow In {cds.Billing.Single(), vl_Ship}
+            vl_Row("c_addr1") = "1 Main St" : vl_Row("c_city") = "Akron" : vl_Row("c_state") = "OH" : vl_Row("c_zip") = "44301"
+            Defaults(vl_Row)
+        Next
+        Call New CustomerDataSetTableAdapters.BillingTableAdapter().Update(cds.Billing)
+        Call New CustomerDataSetTableAdapters.ShipToTableAdapter().Update(cds.ShipTo)
+        Dim vl_CallAdapter As New CustomerDataSetTableAdapters.SalesCallTranTableAdapter
+        Save(cds.SalesCallTran, Sub(t) vl_CallAdapter.Update(CType(t, CustomerDataSet.SalesCallTranDataTable)),
+             "c_keyid", "000000000001", "c_custno", vl_Ship.c_custno, "c_shipno", vl_Ship.c_shipno, "c_warehouse", "001", "c_salesman", "S01", "c_note1", "Showed the oak line")
+        ' a sale to the ship-to, shipped today
+        Dim ods As New OrdersDataSet
+        Dim vl_Master As New OrdersDataSetTableAdapters.MasterTableAdapter
+        Save(ods.Master, Sub(t) vl_Master.Update(CType(t, OrdersDataSet.MasterDataTable)),
+             "c_invno", "00008001", "c_custno", vl_Ship.c_custno, "c_shipno", vl_Ship.c_shipno, "c_company", "Acme Frames", "c_statcode", "O", "c_typeorder", "S", "c_warehouse", "001", "c_subtotal", 120D, "c_totsale", 120D)
+        Dim vl_Details As New OrdersDataSetTableAdapters.DetailsTableAdapter
+        Save(ods.Details, Sub(t) vl_Details.Update(CType(t, OrdersDataSet.DetailsDataTable)),
+             "c_keyid", "0000800101", "c_invno", "00008001", "c_custno", vl_Ship.c_custno, "c_shipno", vl_Ship.c_shipno, "c_statcode", "P", "c_typeorder", "S", "c_warehouse", "001", "c_itemno", "FRAME-100", "c_qtyord", 2D, "c_qtyship", 2D)
+        Dim vl_Sheet As Shown = Nothing
+        Dim vl_Totals As Shown = Nothing
+        Harness.Run(Sub()
+                        Dim f = SalesCallTests.OpenSalesCalls()
+                        Harness.WaitUntil(Function() Not v_cThreadRunning(1))
+                        vl_Sheet = OnReport(Of PrintCustomer)(Function(r) r.ReportViewer1)
+                        Harness.Answer("Yes")
+                        vl_Totals = OnReport(Of PrintWork)(Function(r) r.ReportViewer1)
+                        f.CmdPrtQue.PerformClick()
+                        f.Close()
+                    End Sub, 90)
+        ' the call sheet: the ship-to with its sales, and its calls
+        Assert.Equal("Sales Call Profile Sheet", vl_Sheet.Parameters("MainTitle"))
+        Assert.Equal({"000000000001"}, Column(vl_Sheet.Data.Tables("CustomerDataSet_SalesCallTran"), "c_keyid"))
+        Assert.Equal({"Total Sales - $120.00"}, Column(vl_Sheet.Data.Tables("CustomerDataSet_ShipTo"), "c_other"))
+        ' the monthly totals: the ship-to's order and its line
+        Assert.Equal("Sales Call Monthly Totals", vl_Totals.Parameters("MainTitle"))
+        Assert.Equal(" ShipNo = " & Trim(vl_Ship.c_shipno) & ", Acme Frames Store", vl_Totals.Parameters("SubTitle"))
+        Assert.Equal({"00008001"}, Column(vl_Totals.Data.Tables("OrdersDataSet_Master"), "c_invno"))
+        Assert.Equal({"FRAME-100"}, Column(vl_Totals.Data.Tables("OrdersDataSet_Details"), "c_itemno"))
+    End Sub
+
     ''' <summary>A user's click in the middle of a grid cell.</summary>
     Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
         Dim vl_Cell = grid.GetCellDisplayRectangle(column, row, False)

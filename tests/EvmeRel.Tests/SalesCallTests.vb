@@ -17,7 +17,7 @@ Public Class SalesCallTests
     End Sub
 
     ''' <summary>File > Sales Call System, as the menu opens it; returns once the ship-tos are loaded.</summary>
-    Private Shared Function OpenSalesCalls() As SalesCallFM
+    Friend Shared Function OpenSalesCalls() As SalesCallFM
         v_OpenFormsL(19) = True
         Dim f As New SalesCallFM
         f.TopLevel = True
