@@ -22,6 +22,9 @@ Module BindingUtilities
                     AddHandler cBinding.Parse, AddressOf p_BlankIsNull
                     If cBinding.PropertyName = "Value" Then AddHandler cBinding.Format, AddressOf p_NullKeepsValue
                 End If
+                If cBinding.PropertyName = "Text" AndAlso TypeOf cBinding.DataSource Is BindingSource Then
+                    AddHandler CType(cBinding.DataSource, BindingSource).ListChanged, Sub(s, a) p_BlankWhenEmpty(cBinding)
+                End If
             Next
             p_BindOnChange(cControl)
         Next
@@ -76,6 +79,18 @@ Module BindingUtilities
 
     Private Sub p_NullKeepsValue(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If IsDBNull(e.Value) OrElse e.Value Is Nothing Then e.Value = CallByName(CType(sender, Binding).Control, "Value", CallType.Get)
+    End Sub
+
+    ''' <summary>
+    ''' For Mono: a box whose list is left with no rows (e.g. by a filter) is blanked, as Windows
+    ''' does; Mono pushes nothing into it and it keeps the last row's value.
+    ''' </summary>
+    Private Sub p_BlankWhenEmpty(ByVal cBinding As Binding)
+        If CType(cBinding.DataSource, BindingSource).Count > 0 Then Exit Sub
+        Dim vMode As DataSourceUpdateMode = cBinding.DataSourceUpdateMode
+        cBinding.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        cBinding.Control.Text = ""
+        cBinding.DataSourceUpdateMode = vMode
     End Sub
 
     Private Sub p_BlankIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)

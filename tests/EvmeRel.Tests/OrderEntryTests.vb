@@ -179,6 +179,30 @@ Public Class OrderEntryTests
     End Sub
 
     ''' <summary>
+    ''' A new order for customer 000200, who has no ship-to account, is refused on both order
+    ''' screens with the code's message, and nothing is saved.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry_And_OrderEntry3_NewOrderForACustomerWithoutShipTo_IsRefused()
+        Prepare()
+        For Each vl_Open In New Func(Of Form)() {AddressOf OpenOrderEntry, AddressOf OpenOrderEntry3}
+            Harness.Ignore(Of MiscUpdates)()
+            Harness.Ignore(Of OrderUpdates)()
+            Harness.Answer("OK")
+            Harness.Run(Sub()
+                            Dim frm = vl_Open()
+                            C(frm, "CmdAddNewRec").PerformClick()
+                            C(frm, "CmdTypeOrder").SelectedIndex = 1
+                            C(frm, "m_BillFilterCustNo").Text = "000200"
+                            C(frm, "CmdSetShipTo").PerformClick()
+                            C(frm, "CmdCancelEdit").PerformClick()
+                        End Sub, 60)
+            Assert.Equal({"At least one ShipTo Account must be setup in CFM when creating a new order..."}, Harness.Messages.ToArray())
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Master")))
+        Next
+    End Sub
+
+    ''' <summary>
     ''' The home-warehouse screen lists the open orders of the warehouse logged into, the multi-warehouse
     ''' screen those of every warehouse, each with its lines.
     ''' </summary>
