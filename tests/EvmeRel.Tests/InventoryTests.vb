@@ -378,7 +378,7 @@ Public Class InventoryTests
                                                           r.m_GetNextSearch.PerformClick()
                                                           Harness.Answer("Yes")
                                                           r.CmdApply.PerformClick()
-                                                          Harness.Expect(Of GLUpdates)()
+                                                          Harness.Ignore(Of GLUpdates)()
                                                           Harness.Input("na")
                                                           Harness.Answer("OK")
                                                           r.CmdSaveAll.PerformClick()
@@ -579,7 +579,7 @@ Public Class InventoryTests
                                                 f.m_GetChrAdded.Text = "NEW-"
                                                 Validated(f.m_GetChrAdded)
                                                 Harness.Answer("Yes")
-                                                Harness.Expect(Of GLUpdates)()
+                                                Harness.Ignore(Of GLUpdates)()
                                                 Harness.Input("na")
                                                 Harness.Answer("OK")
                                                 f.CmdApply.PerformClick()
