@@ -24,6 +24,7 @@ Public NotInheritable Class Harness
     Private Shared vp_Deadline As Date
     Private Shared vp_Failure As String
     Private Shared vp_CloseAll As Boolean
+    Private Shared vp_Leaving As Boolean
     Private Shared ReadOnly vp_Ignored As New List(Of Type)
 
     ''' <summary>Texts of the message boxes shown during the last Run, in order.</summary>
@@ -120,11 +121,11 @@ Public NotInheritable Class Harness
                         Catch ex As Exception
                             vl_Error = ex
                         Finally
-                            vl_Timer.Stop()
-                            vl_Timer.Dispose()
                             vp_CloseAll = False
                             ' Windows the action left showing (shown without ShowDialog) are closed for the next
-                            ' test; hidden ones (the shared progress bar) are kept.
+                            ' test; hidden ones (the shared progress bar) are kept. The timer still runs, so a
+                            ' screen's exit question is answered Yes as a user leaving it would.
+                            vp_Leaving = True
                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(vl_Before).ToArray()
                                 If f Is DeclareSystemVar.v_WorkProGressBar Then
                                     f.Hide()
@@ -132,6 +133,9 @@ Public NotInheritable Class Harness
                                     f.Close()
                                 End If
                             Next
+                            vp_Leaving = False
+                            vl_Timer.Stop()
+                            vl_Timer.Dispose()
                             vl_Done.Set()
                         End Try
                     End Sub)
@@ -221,6 +225,7 @@ Public NotInheritable Class Harness
                 If vp_Answers.Count > 0 Then vl_Answer = vp_Answers.Dequeue().Value
             End SyncLock
             If vl_Answer Is Nothing AndAlso vp_CloseAll Then vl_Answer = AddressOf CloseWindow
+            If vl_Answer Is Nothing AndAlso vp_Leaving Then vl_Answer = Sub(f) If FindButton(f, "Yes") Is Nothing Then CloseWindow(f) Else ClickButton(f, "Yes")
             If vl_Answer Is Nothing Then
                 vp_Failure = "No answer queued for window '" & vl_Top.Text & "'" & If(vl_Text Is Nothing, "", ": " & vl_Text)
                 Exit Sub
