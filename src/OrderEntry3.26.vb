@@ -645,6 +645,9 @@ Partial Public Class OrderEntry3
         OrdersDataSet.LostSales.Clear()
 
         p_PassValuesC(12, "2")
+        ' This screen never merges the shared cached item list, so the loader must fill SubInvtList
+        ' itself, whatever another screen (Ship Orders, Edit Orders) left in this slot.
+        p_PassValuesL(1, False)
 
         ' The flag string is rebuilt keeping character 13 and setting character 14 to L;
         ' m_CompleteHandle reads both characters to choose a merge.

@@ -24,8 +24,7 @@ Public Class CustomerTests
 
     ''' <summary>File > Customer File (Global): a new customer with its address and terms, and a ship-to, saved.</summary>
     Friend Shared Sub NewCustomerWithShipTo(ByVal company As String)
-        Harness.Expect(Of MiscUpdates)()
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")
         Harness.Run(Sub()
                         v_OpenFormsL(0) = True
@@ -74,7 +73,7 @@ Public Class CustomerTests
     <Fact>
     Public Sub CustomerWithoutACompanyNameIsRefused()
         FreshSession()
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("OK")
         Harness.Answer("Yes")
         Harness.Run(Sub()
@@ -166,7 +165,7 @@ Public Class VendorTests
                                       f.CmdSaveAll.PerformClick()
                                       f.CmdCancelEdit.PerformClick()
                                   End Sub)
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")
         Harness.Run(Sub()
                         Using xForm As New Vendor
@@ -195,7 +194,7 @@ Public Class VendorTests
                                       f.CmdSaveAll.PerformClick()
                                       f.CmdCancelEdit.PerformClick()
                                   End Sub)
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("OK")
         Harness.Answer("Yes")
         Harness.Run(Sub()

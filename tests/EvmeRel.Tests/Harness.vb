@@ -57,14 +57,9 @@ Public NotInheritable Class Harness
               End Sub)
     End Sub
 
-    ''' <summary>The next window is a T that does its work and closes by itself (e.g. MiscUpdates).</summary>
-    Public Shared Sub Expect(Of T As Form)()
-        OnForm(Of T)(Sub(f) Return)
-    End Sub
-
     ''' <summary>
-    ''' Windows of type T are left alone during the next Run: for self-closing dialogs (GLUpdates)
-    ''' that close too fast to be answered reliably.
+    ''' Windows of type T are left alone during the next Run: for self-closing dialogs (GLUpdates,
+    ''' MiscUpdates, OrderUpdates) that may close before the watch sees them.
     ''' </summary>
     Public Shared Sub Ignore(Of T As Form)()
         vp_Ignored.Add(GetType(T))

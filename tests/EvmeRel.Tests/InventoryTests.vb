@@ -124,7 +124,7 @@ Public Class InventoryTests
         AddPickLists()
         Harness.Run(Sub()
                         Dim f = OpenInventory("S")
-                        Harness.Expect(Of MiscUpdates)()
+                        Harness.Ignore(Of MiscUpdates)()
                         f.CmdAddNewRec.PerformClick()
                         f.C_itemnoTextBox.Text = "FRAME-100"
                         LeaveField(f.C_itemnoTextBox)

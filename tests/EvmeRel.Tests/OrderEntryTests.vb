@@ -421,6 +421,8 @@ Public Class OrderEntryTests
         Session.LogOn()
         AddItem("002", "BOARD-B", "Pine board", 3D, 50D)
         Harness.Ignore(Of GLUpdates)()
+        ' as Ship Orders leaves the slot when it uses the cached item list
+        p_PassValuesL(1, True)
         Dim vl_InvNo As String = ""
         Harness.Run(Sub() vl_InvNo = EnterOrder(OpenOrderEntry3(), "002", "BOARD-A", "BOARD-B"), 120)
         Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 002 Branch", ReadOrder(vl_InvNo))

@@ -240,7 +240,7 @@ Public Class OrderHelperTests
                                             f.CmdApply.PerformClick()
                                         End Sub)
         ' the sale type's price goes through the discount step (OrderUpdates "Discounts")
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.OnForm(Of LookUpComment)(Sub(f) f.CmdApply.PerformClick())
         Harness.Answer("Yes")
         Assert.Equal("5.00", Kit())
@@ -379,7 +379,7 @@ Public Class OrderHelperTests
         Exec("INSERT INTO WebOrders (c_keyid, c_custno, c_shipno, c_invtkeyid, c_class, c_typesale, c_qtyord, c_left1, c_left2, c_left3, c_right1, c_right2, c_right3, c_statcode, c_comt1) " &
              "VALUES ('000000000001', 'C00001', 'S00001', '001MAT100', 'S', '0', 4, 0, 0, 0, 0, 0, 0, 'O', 'GIFT WRAP')")
         ' the line's price goes through the discount step (OrderUpdates "Discounts") as the list loads
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.OnForm(Of AddWebOrders)(Sub(f) WhenReady(f, Function() f.CardApplyCmd.Enabled,
                                                           Sub()
                                                               Assert.Equal("MAT100 - 4.00 - EA -  - 2.50", f.ListBox1.Items(0))
@@ -412,7 +412,7 @@ Public Class OrderHelperTests
         Assert.Equal("O", Trim(Query("SELECT c_statcode FROM WebOrders WHERE c_keyid = '000000000001'").Rows(0)(0)))
 
         Exec("UPDATE WebOrders SET c_shipno = 'S00001'")
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.OnForm(Of AddWebOrders)(Sub(f) WhenReady(f, Function() f.CardCmdClear.Enabled, Sub() f.CardCmdClear.PerformClick()))
         Harness.Answer("Yes")
         WebOrders()

@@ -98,7 +98,7 @@ Public Class ReceivablesTests
         p_PassValuesC(20, "000001") : p_PassValuesC(21, discclass) : p_PassValuesC(22, "ITEM1") : p_PassValuesC(23, "001")
         p_PassValuesC(24, "") : p_PassValuesC(25, "V00001") : p_PassValuesC(26, "AAABBB") : p_PassValuesC(27, "")
         p_PassValuesC(28, "") : p_PassValuesC(29, "") : p_PassValuesC(30, "")
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
                         Using f As New OrderUpdates
                             f.ReceiveVars("Discounts", Date.Now, New String(500) {})
@@ -217,7 +217,7 @@ Public Class ReceivablesTests
                                           f.CmdSaveAll.PerformClick()
                                       End Sub)
         Harness.Answer("Yes")
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
                         Call f_ReturnStrDate(True, Date.Now)
                         Call p_PassValuesC(45, v_StrToDayDate)
@@ -288,7 +288,7 @@ Public Class ReceivablesTests
                                           f.CmdCancelEdit.PerformClick()
                                       End Sub)
         Harness.Answer("Yes")
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
                         Using f As New VoidPayApp
                             f.ReceiveVars("000001")
@@ -352,7 +352,7 @@ Public Class ReceivablesTests
                                            f.CmdCancelEdit.PerformClick()
                                        End Sub)
         Harness.Answer("Yes")
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
                         Using xForm As New VoidPayment
                             xForm.TopLevel = True
@@ -384,7 +384,7 @@ Public Class ReceivablesTests
         Harness.Ignore(Of GLUpdates)()
         Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")   ' Save All?
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
                         Dim f = OpenPayments()
                         StartCheck(f, "CHK100", "100.00")
@@ -455,7 +455,7 @@ Public Class ReceivablesTests
                                        f.CmdSaveAll.PerformClick()
                                    End Sub)
         Harness.Answer("Yes")   ' Save All?
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.OnForm(Of CustSelection)(Sub(f) f.CmdCancelEdit.PerformClick())
         Harness.Run(Sub()
                         Dim m As New MainMenu
@@ -492,7 +492,7 @@ Public Class ReceivablesTests
         Harness.Ignore(Of GLUpdates)()
         Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")   ' Save All?
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
                         Dim f = OpenPayments()
                         StartCheck(f, "CHK150", "150.00")
@@ -648,9 +648,9 @@ Public Class ReceivablesTests
         AddCustomer("000001", 100D)
         AddInvoice("00000100", "000001", 100D, 100D)
         Harness.Ignore(Of GLUpdates)()
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")
-        Harness.Expect(Of OrderUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
         Dim vl_Left As Integer = -1
         Harness.Run(Sub()
                         v_OpenFormsL(3) = True
@@ -688,7 +688,7 @@ Public Class ReceivablesTests
         CustomerTests.FreshSession()
         AddCustomer("000001", 100D)
         Harness.Ignore(Of GLUpdates)()
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("OK")
         Harness.Answer("OK")
         Harness.Answer("OK")

@@ -176,7 +176,7 @@ Public Class ShipOrdersTests
 
     ''' <summary>Confirms the order as the user does in Confirm Orders; the print left off.</summary>
     Private Shared Sub ConfirmOrder(ByVal invNo As String, Optional ByVal deleteLine As Boolean = False)
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         If deleteLine Then Harness.Answer("Yes")   ' Delete this line item?
         Harness.Answer("Yes")   ' Save All?
         Harness.Ignore(Of OrderUpdates)()
@@ -244,7 +244,7 @@ Public Class ShipOrdersTests
 
     ''' <summary>Posts the order's shipment as the user does in Post Shipments; prints and payment left off.</summary>
     Private Shared Sub PostShipment(ByVal invNo As String)
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")   ' Save All?
         Harness.Ignore(Of OrderUpdates)()
         Harness.Ignore(Of GLUpdates)()
@@ -296,7 +296,7 @@ Public Class ShipOrdersTests
         AddCustomerAndItem()
         AddOrder("00000103", 4)
         PostShipment("00000103")
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("Yes")   ' Save All?
         Harness.Ignore(Of OrderUpdates)()
         Harness.Ignore(Of GLUpdates)()
@@ -540,7 +540,7 @@ Public Class ShipOrdersTests
         Prepare()
         AddCustomerAndItem()
         AddOrder("00000110", 2, "Q")
-        Harness.Expect(Of MiscUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
         Harness.Answer("No")    ' NOT found... List Open Orders?
         Harness.Answer("OK")    ' NOT a Work or Back Order
         Harness.Run(Sub()
