@@ -101,6 +101,10 @@ Public NotInheritable Class Harness
         Messages.Clear()
         Windows.Clear()
         vp_Failure = Nothing
+        ' The last test's forms are finalized now, while no window is being drawn: libgdiplus can
+        ' corrupt its heap when the finalizer frees a font while the UI thread makes one.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         StartUiThread()
         vp_Work.Add(Sub()
                         Dim vl_Before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
