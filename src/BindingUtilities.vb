@@ -93,6 +93,13 @@ Module BindingUtilities
         cBinding.DataSourceUpdateMode = vMode
     End Sub
 
+    ''' <summary>A new row's text columns start empty, not null (the screens that print or order from it read them as strings).</summary>
+    Sub p_TextColumnsEmpty(ByVal cRow As DataRow)
+        For Each cCol As DataColumn In cRow.Table.Columns
+            If cCol.DataType Is GetType(String) Then cRow(cCol) = ""
+        Next
+    End Sub
+
     Private Sub p_BlankIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If TypeOf e.Value Is String AndAlso e.DesiredType IsNot GetType(String) AndAlso Trim(e.Value) = "" Then
             e.Value = DBNull.Value

@@ -89,9 +89,7 @@ Public Class Customer
         m_TypeIDFilterCustNo.Text = ""
         Dim v_DR As CustomerDataSet.BillingRow = CustomerDataSet.Billing.NewBillingRow()
         ' Text fields start empty, not null: order entry and printing read them as strings.
-        For Each cCol As DataColumn In CustomerDataSet.Billing.Columns
-            If cCol.DataType Is GetType(String) Then v_DR(cCol) = ""
-        Next
+        p_TextColumnsEmpty(v_DR)
         v_DR.c_custno = NewCustNo
         v_DR.c_company = ""
         v_DR.c_active = True
@@ -137,9 +135,7 @@ Public Class Customer
             Exit Sub
         End If
         Dim v_DR As DataRow = CustomerDataSet.ShipTo.NewRow()
-        For Each cCol As DataColumn In CustomerDataSet.ShipTo.Columns
-            If cCol.DataType Is GetType(String) Then v_DR(cCol) = ""
-        Next
+        p_TextColumnsEmpty(v_DR)
         v_DR("c_shipno") = NewShipNo
         v_DR("c_custno") = c_Bill("c_custno")
         For Each cCol As String In New String() {"c_company", "c_addr1", "c_addr2", "c_addr3", "c_addr4", "c_city", "c_state", "c_zip", "c_contact", "c_locphone", "c_tolphone", "c_locfaxphone", "c_mobilephone", "c_email"}

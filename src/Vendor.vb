@@ -44,9 +44,7 @@ Public Class Vendor
         m_TypeIDFilter.Text = ""
         Dim v_DR As DataRow = InventoryDataSet.Vendor.NewRow()
         ' Text fields start empty, not null: PO printing reads them as strings.
-        For Each cCol As DataColumn In InventoryDataSet.Vendor.Columns
-            If cCol.DataType Is GetType(String) Then v_DR(cCol) = ""
-        Next
+        p_TextColumnsEmpty(v_DR)
         v_DR("c_vendno") = NewVendNo
         v_DR("c_company") = ""
         v_DR("c_active") = True
