@@ -6,10 +6,13 @@
 Public Class UsersForm
 
     Private Sub UsersForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Logon reads these of every new user: not logged on, all personal defaults on, no warehouse yet.
+        ' Logon reads these of every new user: not logged on, all personal defaults on, no warehouse yet,
+        ' not active and no changes allowed until ticked.
         Me.SystemDataSet.Users.c_logonColumn.DefaultValue = "N"
         Me.SystemDataSet.Users.c_defaultsColumn.DefaultValue = StrDup(50, "Y")
         Me.SystemDataSet.Users.c_warehouseColumn.DefaultValue = ""
+        Me.SystemDataSet.Users.c_activeColumn.DefaultValue = False
+        Me.SystemDataSet.Users.c_allowchgColumn.DefaultValue = False
         Me.UsersTableAdapter.Fill(Me.SystemDataSet.Users)
     End Sub
     Private Sub CmdSaveAll_Click(sender As Object, e As EventArgs) Handles CmdSaveAll.Click

@@ -43,6 +43,7 @@ Partial Public Class Warehouse
     '    'Warehouse
     '************************************************************************************
     Private Sub Warehouse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        p_BindOnChange(Me)  ' for Mono: an emptied number or date box leaves its column empty (see BindingUtilities)
         Me.SelOptionsTableAdapter.Fill(Me.SystemDataSet.SelOptions)
         Me.WarehouseTableAdapter.Fill(Me.SystemDataSet.Warehouse)
         C_sysidTextBox.Enabled = False

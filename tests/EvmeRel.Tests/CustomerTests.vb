@@ -176,11 +176,12 @@ Public Class VendorTests
         Dim ds As New InventoryDataSet
         Call New InventoryDataSetTableAdapters.VendorTableAdapter().Fill(ds.Vendor)
         Dim vl_Vend = ds.Vendor.Single()
-        Assert.Equal("000000", Trim(vl_Vend.c_vendno))
+        ' a number of its own: the A/P reports take 000000 as all vendors
+        Assert.Equal("000001", Trim(vl_Vend.c_vendno))
         Assert.Equal("Acme Supply", Trim(vl_Vend.c_company))
         Assert.Equal("1 Mill Road", Trim(vl_Vend.c_addr1))
         Assert.Equal("Net 30", Trim(vl_Vend.c_terms))
-        Assert.Equal("000000,Acme Supply", Trim(vl_Vend.c_selname))
+        Assert.Equal("000001,Acme Supply", Trim(vl_Vend.c_selname))
         Assert.True(vl_Vend.c_active)
     End Sub
 

@@ -577,11 +577,11 @@ Public Class PurchaseOrderTests
                             xForm.ShowDialog()
                         End Using
                         Dim frm = OpenPoEntry("S", "C")
-                        EnterPurchaseOrder(frm, vendor:="000000", terms:="Net 30")
+                        EnterPurchaseOrder(frm, vendor:="000001", terms:="Net 30")
                         frm.Close()
                     End Sub, 60)
-        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000000' AND c_company = 'Birch Mill' AND c_typeorder = 'O'"))
-        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_custno = '000000'"))
+        Assert.Equal(1, Scalar("SELECT COUNT(*) FROM poMaster WHERE c_custno = '000001' AND c_company = 'Birch Mill' AND c_typeorder = 'O'"))
+        Assert.Equal(2, Scalar("SELECT COUNT(*) FROM poDetails WHERE c_custno = '000001'"))
         Assert.Equal("Birch Mill", Trim(vl_Printed.Tables("Master").Rows(0)("c_company")))
     End Sub
 

@@ -27,6 +27,7 @@ Public Class ReportTests
     Private Class Shown
         Public Data As DataSet
         Public Parameters As New Dictionary(Of String, String)
+        Public Layout As String
     End Class
 
     ''' <summary>The next window is a report form of type T: waits for its viewer to show the report, keeps it, closes.</summary>
@@ -35,6 +36,7 @@ Public Class ReportTests
         Harness.OnForm(Of T)(Sub(f)
                                  Harness.WaitUntil(Function() viewer(f).ReportData IsNot Nothing, 20)
                                  vl_Shown.Data = viewer(f).ReportData
+                                 vl_Shown.Layout = viewer(f).LocalReport.ReportEmbeddedResource
                                  For Each p In viewer(f).LocalReport.Parameters
                                      vl_Shown.Parameters(p.Name) = String.Join(",", p.Values.Cast(Of String)())
                                  Next
@@ -752,6 +754,8 @@ Public Class ReportTests
                     End Sub, 60)
         Assert.Equal({"00006002"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Invoice"), "c_invno"))
         Assert.Equal("Statement Of Account", vl_Shown.Parameters("MainTitle"))
+        ' warehouse 001's statement style (Style I)
+        Assert.Equal("EvmeRel.ArStatement.rdlc", vl_Shown.Layout)
     End Sub
 
     <Fact>

@@ -58,7 +58,9 @@ Public Class SystemSetupTests
                                          f.C_companyTextBox.DataBindings("Text").WriteValue()
                                          ClickCheck(f.C_addcustCheckBox)
                                          f.C_addcustCheckBox.DataBindings("Checked").WriteValue()
+                                         Assert.True(f.CmdApply.Enabled)
                                          f.CmdApply.PerformClick()
+                                         Assert.True(f.CmdSaveAll.Enabled)
                                          f.CmdSaveAll.PerformClick()
                                          CloseWarehouse(f)
                                      End Sub)
@@ -71,6 +73,8 @@ Public Class SystemSetupTests
         Assert.Equal("Main Warehouse East", Trim(ds.Warehouse(0).c_company))
         Assert.Equal(Not vl_AddCust, ds.Warehouse(0).c_addcust)
         Assert.Equal("United States", Trim(ds.Warehouse(0).c_country))
+        ' the empty Date Added box leaves the column empty
+        Assert.True(ds.Warehouse(0).Isc_dteaddedNull())
     End Sub
 
     <Fact>
@@ -219,7 +223,6 @@ Public Class SystemSetupTests
                                          vl_Row("c_selname") = "002 Counter Clerk"
                                          vl_Row("c_usergroup") = "002 Clerks"
                                          vl_Row("c_active") = True
-                                         vl_Row("c_allowchg") = False
                                          f.CmdWareOptions.PerformClick()
                                          f.CmdSaveAll.PerformClick()
                                          f.CmdCancelEdit.PerformClick()
