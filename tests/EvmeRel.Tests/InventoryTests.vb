@@ -222,7 +222,6 @@ Public Class InventoryTests
     Public Sub ChartRowSavedInUnitInchesIsReadBack()
         TestDatabase.Fresh()
         Session.LogOn()
-        Exec("INSERT INTO UnitInches (c_ui, c_wth001) VALUES ('012', 1.00)")
         Harness.OnForm(Of UnitInches)(Sub(f)
                                           Dim col = f.UnitInchesDataGridView.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "c_wth001")
                                           f.UnitInchesDataGridView.CurrentCell = f.UnitInchesDataGridView.Rows(0).Cells(col.Index)
@@ -237,7 +236,7 @@ Public Class InventoryTests
                             xForm.ShowDialog()
                         End Using
                     End Sub)
-        Assert.Equal(2.75D, CDec(Scalar("SELECT c_wth001 FROM UnitInches WHERE c_ui = '012'")))
+        Assert.Equal(2.75D, CDec(Scalar("SELECT c_wth001 FROM UnitInches WHERE c_ui = '003'")))
     End Sub
 
     <Fact>

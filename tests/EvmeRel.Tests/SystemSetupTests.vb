@@ -551,4 +551,60 @@ Public Class SystemSetupTests
         Call New WarehouseTableAdapter().Fill(ds.Warehouse)
         Assert.Equal(1, ds.Warehouse.Count)
     End Sub
+
+    ''' <summary>A chart of System > Chart Tables: the user types the price into the row of the key.</summary>
+    Private Shared Sub TypeChartPrice(ByVal grid As DataGridView, ByVal key As String, ByVal column As String, ByVal price As Decimal)
+        Dim vl_Key = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "c_ui")
+        Dim vl_Col = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(CStr(r.Cells(vl_Key.Index).Value)) = key).Cells(vl_Col.Index)
+        grid.CurrentCell.Value = price
+    End Sub
+
+    <Fact>
+    Public Sub PricingChartsOfANewInstallationTakeThePricesLineItemEntryReads()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        ' System > Widths and Matrix: the width 1/8" (code 001)
+        AddThroughScreen(Function() New UserSelOptions, Function(f) f.SelOptionsBindingSource,
+                         "c_keyid", "05001", "c_typeid", "05", "c_codeid", "001", "c_selname", "1/8""", "c_level", "2", "c_active", True)
+        ' System > Chart Tables: 24 united inches of width 001, and the chop of frame type 001 at 24
+        Harness.OnForm(Of UnitInches)(Sub(f)
+                                          Assert.Equal(158, f.UnitInchesDataGridView.Rows.Count)
+                                          TypeChartPrice(f.UnitInchesDataGridView, "024", "c_wth001", 3.5D)
+                                          f.CmdSaveAll.PerformClick()
+                                          f.CmdCancelEdit.PerformClick()
+                                      End Sub)
+        Harness.Answer("Yes")
+        Harness.OnForm(Of ChopMatrix)(Sub(f)
+                                          Assert.Equal(56, f.ChopMatrixDataGridView.Rows.Count)
+                                          TypeChartPrice(f.ChopMatrixDataGridView, "001", "c_wth004", 7D)
+                                          f.CmdSaveAll.PerformClick()
+                                          f.CmdCancelEdit.PerformClick()
+                                      End Sub)
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        OpenModal(New UnitInches)
+                        OpenModal(New ChopMatrix)
+                    End Sub)
+
+        ' Line Item Entry's united-inches price (OrdLineItems.CalUnitInches): a 10 X 14 chop of frame type 001, width 1/8"
+        Dim vl_Footage As String = Nothing
+        Dim vl_Price As String = Nothing
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        p_PassValuesC(20, "10") : p_PassValuesC(21, "0") : p_PassValuesC(22, "0")
+                        p_PassValuesC(23, "14") : p_PassValuesC(24, "0") : p_PassValuesC(25, "0")
+                        p_PassValuesC(26, "001") : p_PassValuesC(27, "1/8""") : p_PassValuesC(28, "Chop")
+                        Using vl_Form As New OrderUpdates
+                            vl_Form.ReceiveVars("United Inches", Date.Today, New Object(0) {})
+                            vl_Form.TopLevel = True
+                            vl_Form.ShowDialog()
+                        End Using
+                        vl_Footage = f_ReturnValuesC(20, 1)
+                        vl_Price = f_ReturnValuesC(21, 1)
+                    End Sub)
+        ' a footage, so no "InValid United Inches Calculation", and the chop over it
+        Assert.Equal("3.50", vl_Footage)
+        Assert.Equal("2.00", vl_Price)
+    End Sub
 End Class
