@@ -216,17 +216,21 @@ Partial Public Class LoadDataThreadRpt
                     End If
                 Else
                     ' F, S and any other code also require the first three characters of
-                    ' c_shipfrom to equal the company prefix. Here l_Skip "S" keeps types W and B
-                    ' rather than S and C, and "W" imports nothing.
+                    ' c_shipfrom to equal the company prefix; l_Skip keeps the same types as above.
                     If Not row_Detl.c_typeorder = "Q" And
                         Not row_Detl.c_typeorder = "R" And
                         Mid(row_Detl.c_shipfrom, 1, 3) = Mid(v_CompNo, 1, 3) Then
-                        If l_Skip = "S" And (row_Detl.c_typeorder = "W" Or
-                            row_Detl.c_typeorder = "B") Then
+                        If l_Skip = "S" And (row_Detl.c_typeorder = "S" Or
+                                row_Detl.c_typeorder = "C") Then
                             dt_tbl_Print.ImportRow(row_Detl)
                             l_DataExists = False
                         End If
                         If l_Skip = "A" Then
+                            dt_tbl_Print.ImportRow(row_Detl)
+                            l_DataExists = False
+                        End If
+                        If l_Skip = "W" And (row_Detl.c_typeorder = "W" Or
+                            row_Detl.c_typeorder = "B") Then
                             dt_tbl_Print.ImportRow(row_Detl)
                             l_DataExists = False
                         End If

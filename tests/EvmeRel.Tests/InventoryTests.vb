@@ -512,6 +512,41 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub RemoteWIPManifestPrintsTheLinesOfTheChosenOrderType()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-630", 5D, 2D)
+        AddOpenLine("W6", "00000631", "FRAME-630", 2D)
+        AddOpenLine("W7", "00000632", "FRAME-630", 3D)
+        Exec("UPDATE Details SET c_shipfrom = '001'")
+        Exec("UPDATE Details SET c_typeorder = 'S' WHERE c_keyid = 'W7'")
+        Exec("UPDATE Master SET c_typeorder = 'S' WHERE c_invno = '00000632'")
+        Dim vl_Printed As New List(Of String)
+        For Each vl_Type As String In {"W", "S"}
+            Harness.OnForm(Of PrintWIP)(Sub(f)
+                                            Harness.WaitUntil(Function() f.ReportViewer1.ReportData IsNot Nothing, 20)
+                                            vl_Printed.Add(String.Join(",", f.ReportViewer1.ReportData.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("c_invno").ToString()))))
+                                            f.Close()
+                                        End Sub)
+        Next
+        Harness.Run(Sub()
+                        ' Orders > Remote-WIP, ShipTo Manifest of type W, then of type S
+                        v_OpenFormsL(6) = True
+                        Dim xForm As New RemoteWIP
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Application.DoEvents()
+                        xForm.m_ShipToManifestRadio.Checked = True
+                        For Each vl_Type As String In {"W", "S"}
+                            xForm.m_TypeOrderComboBox.SelectedItem = vl_Type
+                            xForm.CmdPrint.PerformClick()
+                        Next
+                        xForm.CmdCancelEdit.PerformClick()
+                    End Sub, 60)
+        Assert.Equal({"00000631", "00000632"}, vl_Printed.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub InqHostWIPShowsTheItemsOpenLines()
         TestDatabase.Fresh()
         Session.LogOn()
