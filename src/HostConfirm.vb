@@ -718,6 +718,14 @@ Partial Public Class HostConfirm
     Private Sub CmdSetFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSetFilter.Click
         Call SetFilter(True)
     End Sub
+
+    ''' <summary>
+    ''' For Mono: its grid never raises CurrentCellDirtyStateChanged, so a click on a CF box
+    ''' (raised after the box has toggled) takes that handler's way into the row.
+    ''' </summary>
+    Private Sub MasterDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MasterDataGridView.CellContentClick
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then MasterDataGridView_CurrentCellDirtyStateChanged(sender, e)
+    End Sub
     '
     '--------------------------------------------------------------
     ' CHECK "on Leave" for Critical DataGridView Entries...

@@ -676,6 +676,14 @@ Public Class HostRemove
         Call SetFilter(True)
     End Sub
 
+    ''' <summary>
+    ''' For Mono: its grid never raises CurrentCellDirtyStateChanged, so a click on a RM box
+    ''' (raised after the box has toggled) takes that handler's way into the row.
+    ''' </summary>
+    Private Sub MasterDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MasterDataGridView.CellContentClick
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then MasterDataGridView_CurrentCellDirtyStateChanged(sender, e)
+    End Sub
+
     Private Sub MasterDataGridView_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MasterDataGridView.CurrentCellDirtyStateChanged
 
         If vp_HasLoaded = True Then

@@ -325,18 +325,32 @@ Public Class ShipOrdersTests
     End Sub
 
     ''' <summary>
-    ''' Ticks the check-box cell of the order's row as a click does on Windows: the cell becomes current and
-    ''' the grid raises CurrentCellDirtyStateChanged (Mono's grid never raises it, so it is raised here).
+    ''' A user's press of the mouse on the middle of a cell's content, the first (a click) or the second
+    ''' (a double-click), as Mono's grid gets it: MouseDown (CellClick), then Click and MouseClick
+    ''' (CellContentClick) or DoubleClick (CellDoubleClick, where the pointer is) and MouseDoubleClick,
+    ''' then MouseUp.
     ''' </summary>
-    Private Shared Sub TickOrder(ByVal grid As DataGridView, ByVal invNo As String)
+    Private Shared Sub PressCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal clicks As Integer)
+        Dim vl_At As Drawing.Rectangle = grid(column, row).ContentBounds
+        vl_At.Offset(grid.GetCellDisplayRectangle(column, row, False).Location)
+        Dim vl_Args As New MouseEventArgs(MouseButtons.Left, clicks, vl_At.X + vl_At.Width \ 2, vl_At.Y + vl_At.Height \ 2, 0)
+        Cursor.Position = grid.PointToScreen(vl_Args.Location)
+        For Each vl_Step As String In If(clicks = 1, {"OnMouseDown", "OnClick", "OnMouseClick", "OnMouseUp"}, {"OnMouseDown", "OnDoubleClick", "OnMouseDoubleClick", "OnMouseUp"})
+            GetType(DataGridView).GetMethod(vl_Step, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {vl_Args})
+        Next
+    End Sub
+
+    ''' <summary>The order's row in the grid, found by its number in the column.</summary>
+    Private Shared Function OrderRow(ByVal grid As DataGridView, ByVal invNo As String, ByVal column As Integer) As Integer
         For Each r As DataGridViewRow In grid.Rows
-            If Trim(CStr(r.Cells(0).Value)) = invNo Then
-                grid.CurrentCell = r.Cells(1)
-                GetType(DataGridView).GetMethod("OnCurrentCellDirtyStateChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {EventArgs.Empty})
-                Exit Sub
-            End If
+            If Trim(CStr(r.Cells(column).Value)) = invNo Then Return r.Index
         Next
         Throw New InvalidOperationException("Order " & invNo & " is not listed")
+    End Function
+
+    ''' <summary>A user's click on the check box (column 1) of the order's row.</summary>
+    Private Shared Sub TickOrder(ByVal grid As DataGridView, ByVal invNo As String)
+        PressCell(grid, 1, OrderRow(grid, invNo, 0), 1)
     End Sub
 
     <Fact>
@@ -345,6 +359,7 @@ Public Class ShipOrdersTests
         AddCustomerAndItem()
         AddOrder("00000104", 2)
         AddOrder("00000105", 3)
+        AddOrder("00000112", 4)
         Harness.Answer("Yes")   ' Save All?
         Harness.Ignore(Of OrderUpdates)()
         Harness.Ignore(Of GLUpdates)()
@@ -356,7 +371,7 @@ Public Class ShipOrdersTests
                         Dim xForm As New HostConfirm
                         xForm.TopLevel = True
                         xForm.Show()
-                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 2 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 3 AndAlso xForm.CmdRefresh.Enabled, 20)
                         TickOrder(xForm.MasterDataGridView, "00000104")
                         TickOrder(xForm.MasterDataGridView, "00000105")
                         Assert.Equal("2", xForm.m_TotConfirmed.Text)
@@ -366,13 +381,16 @@ Public Class ShipOrdersTests
                     End Sub, 90)
         Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000104")))
         Assert.Equal("C", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000105")))
+        Assert.Equal("W", Trim(Scalar("SELECT c_typeorder FROM Master WHERE c_invno = @p0", "00000112")))
     End Sub
 
     <Fact>
-    Public Sub BatchRemoval_DeletesAnOldOrderWithItsLines()
+    Public Sub BatchRemoval_DeletesTheTickedOldOrdersWithTheirLines()
         Prepare()
         AddCustomerAndItem()
         AddOrder("00000106", 2, "W", Date.Today.AddDays(-60))
+        AddOrder("00000113", 2, "W", Date.Today.AddDays(-60))
+        AddOrder("00000114", 2, "W", Date.Today.AddDays(-60))
         Harness.Answer("Yes")   ' Delete all of the orders?
         Harness.Ignore(Of GLUpdates)()
         Harness.Ignore(Of OrderUpdates)()
@@ -383,13 +401,16 @@ Public Class ShipOrdersTests
                         Dim xForm As New HostRemove
                         xForm.TopLevel = True
                         xForm.Show()
-                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 1 AndAlso xForm.CmdRefresh.Enabled, 20)
+                        Harness.WaitUntil(Function() xForm.MasterBindingSource.Count = 3 AndAlso xForm.CmdRefresh.Enabled, 20)
                         TickOrder(xForm.MasterDataGridView, "00000106")
+                        TickOrder(xForm.MasterDataGridView, "00000114")
                         Assert.True(xForm.CmdSaveAll.Enabled)
                         xForm.CmdSaveAll.PerformClick()
-                        Harness.WaitUntil(Function() CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno = @p0", "00000106")) = 0, 30)
+                        Harness.WaitUntil(Function() CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno IN ('00000106', '00000114')")) = 0, 30)
                     End Sub, 90)
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_invno = @p0", "00000106")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_invno IN ('00000106', '00000114')")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Master WHERE c_invno = @p0", "00000113")))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Details WHERE c_invno = @p0", "00000113")))
     End Sub
 
     ''' <summary>
