@@ -106,4 +106,19 @@ Module BindingUtilities
         End If
     End Sub
 
+    ''' <summary>
+    ''' For Mono: its grid never raises CellContentDoubleClick (a double-click raises CellClick,
+    ''' CellContentClick, CellDoubleClick and DoubleClick), so a CellDoubleClick with the mouse on
+    ''' the cell's content goes to the screen's CellContentDoubleClick handler; Windows raises both,
+    ''' so there nothing is added.
+    ''' </summary>
+    Sub p_ContentDoubleClick(ByVal cGrid As DataGridView, ByVal cHandler As DataGridViewCellEventHandler)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        AddHandler cGrid.CellDoubleClick, Sub(sender, e)
+                                              Dim vl_Content As Rectangle = cGrid(e.ColumnIndex, e.RowIndex).ContentBounds
+                                              vl_Content.Offset(cGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Location)
+                                              If vl_Content.Contains(cGrid.PointToClient(Control.MousePosition)) Then cHandler(sender, e)
+                                          End Sub
+    End Sub
+
 End Module

@@ -114,6 +114,7 @@ Partial Public Class HostConfirm
     ''' </summary>
     Private Sub HostWIP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
+        p_ContentDoubleClick(MasterDataGridView, AddressOf MasterDataGridView_CellContentDoubleClick)
         If v_cThreadRunning(1) Then
             v_Msg = v_ThreadRunMessage
             v_MsgIcon = 1

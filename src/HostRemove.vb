@@ -74,6 +74,7 @@ Public Class HostRemove
 
     Private Sub HostWIP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        p_ContentDoubleClick(MasterDataGridView, AddressOf MasterDataGridView_CellContentDoubleClick)
         ' Slot 1 of v_cThreadRunning is shared with the loader; if a load is still running, the
         ' form refuses to open and closes itself before touching any data.
         If v_cThreadRunning(1) = True Then

@@ -377,6 +377,12 @@ Partial Public Class PoOrderEntry
 
     End Sub
 
+    ''' <summary>For Mono: a double-click on a cell's content reaches the grids' CellContentDoubleClick handlers (p_ContentDoubleClick).</summary>
+    Private Sub Grids_ContentDoubleClick(sender As Object, e As EventArgs) Handles MyBase.Load
+        p_ContentDoubleClick(InventoryDataGridView, AddressOf InventoryDataGridView_CellContentDoubleClick)
+        p_ContentDoubleClick(DetailsDataGridView, AddressOf DetailsDataGridView_CellContentDoubleClick)
+    End Sub
+
     Private Sub InventoryDataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles InventoryDataGridView.CellContentDoubleClick
 
         If vp_AddingNewItem Then

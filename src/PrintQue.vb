@@ -22,6 +22,7 @@ Public Class PrintQue
     Dim vp_DefCopies As String = "3"
 
     Private Sub HostWIP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        p_ContentDoubleClick(PrintQueueDataGridView, AddressOf PrintQueueDataGridView_CellContentDoubleClick)
 
         'Populate Warehouse ComboBox
         Dim vl_wh As String = ""

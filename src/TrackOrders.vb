@@ -18,6 +18,7 @@ Public Class TrackOrders
     Private vp_DefCopiesIV As Int16 = 1
 
     Private Sub HostWIP_Load(sender As Object, e As EventArgs) Handles Me.Load
+        p_ContentDoubleClick(TrackOrderDataGridView, AddressOf PrintQueueDataGridView_CellContentDoubleClick)
         ' filter warehousecombo..
         Dim vL_cWarehouse As String = ""
         ' Stops at the first empty code, so only the entries before it are listed. Each item keeps

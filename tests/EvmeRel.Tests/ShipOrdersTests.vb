@@ -438,16 +438,11 @@ Public Class ShipOrdersTests
         grid.DataSource = vl_Source
     End Sub
 
-    ''' <summary>Double-clicks a cell of the grid's row whose column 2 holds the order number.</summary>
+    ''' <summary>A user's double-click on the order number, shown in the grid's column.</summary>
     Private Shared Sub DoubleClickCell(ByVal grid As DataGridView, ByVal invNo As String, ByVal column As Integer)
-        For Each r As DataGridViewRow In grid.Rows
-            If Trim(CStr(r.Cells(2).Value)) = invNo Then
-                grid.CurrentCell = r.Cells(column)
-                GetType(DataGridView).GetMethod("OnCellContentDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, r.Index)})
-                Exit Sub
-            End If
-        Next
-        Throw New InvalidOperationException("Order " & invNo & " is not listed")
+        Dim vl_Row As Integer = OrderRow(grid, invNo, column)
+        PressCell(grid, column, vl_Row, 1)
+        PressCell(grid, column, vl_Row, 2)
     End Sub
 
     <Fact>
@@ -533,14 +528,21 @@ Public Class ShipOrdersTests
     End Sub
 
     <Fact>
-    Public Sub TrackOrders_ListsTheOrdersStatus()
+    Public Sub TrackOrders_ListsTheOrdersStatusAndReprintsTheDoubleClickedOrder()
         Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000108", 2, "C")
         ' Two orders' status rows, as the order screens record them (GLUpdates "TrackOrderUpd").
         For Each vl_Row As String() In {New String() {"00000108", "Confirmed"}, New String() {"00000109", "Work Order"}}
             Exec("INSERT INTO TrackOrder (c_warehouse, c_ordno, c_custno, c_company, c_crtdate, c_trndate, c_ordamt, c_typeorder, c_statcode, c_crtuser, c_trnuser, c_rptamt1, c_rptamt2, c_status) " &
                  "VALUES ('001', @p0, '100001', 'Acme Frames', @p1, @p1, 10, 'C', 'O', '001', '001', 0, 0, @p2)", vl_Row(0), Date.Now, vl_Row(1))
         Next
         Dim vl_Listed As New List(Of String)
+        Dim vl_Reprint As String = Nothing
+        Harness.OnForm(Of PrtOrders)(Sub(f)
+                                         vl_Reprint = CStr(f.OrdNumListBox.Items(0))
+                                         f.Close()
+                                     End Sub)
         Harness.Run(Sub()
                         ' As MunTranTrackOrders_Click opens it.
                         v_OpenFormsL(20) = True
@@ -552,8 +554,12 @@ Public Class ShipOrdersTests
                         For Each vl_View As DataRowView In xForm.TrackOrderBindingSource
                             vl_Listed.Add(Trim(vl_View("c_ordno")) & " " & Trim(vl_View("c_status")))
                         Next
+                        ShowGridRows(xForm.TrackOrderDataGridView)
+                        Harness.WaitUntil(Function() xForm.TrackOrderDataGridView.RowCount = 1, 5)
+                        DoubleClickCell(xForm.TrackOrderDataGridView, "00000108", 1)
                     End Sub, 60)
         Assert.Equal(New String() {"00000108 Confirmed"}, vl_Listed.ToArray())
+        Assert.Equal("00000108 - C1", vl_Reprint)
     End Sub
 
     <Fact>
