@@ -98,7 +98,8 @@ Partial Public Class LoadDataThreadRpt
                     End If
                     If f_IsThisCharPresent("SITC", v_SelStatus) Then
                         ' In posted mode the closed-status fill is passed v_Date4, 180 days before
-                        ' the from date; otherwise the open-status fill is passed v_Date2.
+                        ' the from date; otherwise the fill of orders no longer open (status other
+                        ' than "O") is passed v_Date2.
                         If v_SelPosted = "Y" Then
                             t_MasterTableAdapter.FillByStatClosed(t_OrdersDataSet.Master, "C", v_Date4)
                         Else

@@ -75,7 +75,7 @@ Partial Public Class LoadDataThreadRpt
                 If t_DataTable1 Then
                     RaiseEvent UpdProgressBar("Loading " & t_ThisForm & " Master Orders Data....")
                     LW_ItemNo = "Master"
-                    ' U loads masters by post date with status O. R also narrows by the customer
+                    ' U loads masters shipped since the post date and no longer open (not O). R also narrows by the customer
                     ' or ship-to number. If both letters are present, both fills run against the
                     ' same table.
                     If f_IsThisCharPresent("U", LW_LoadDataType) Then t_MasterTableAdapter.FillByPostDate(t_OrdersDataSet.Master, "O", LW_PostDate)

@@ -487,7 +487,7 @@ Namespace OrdersDataSetTableAdapters
                 "nvquote, c_comt1, c_comt2, c_comt3, c_orderfrom, c_route, c_arcode, c_discdays, "& _ 
                 "c_closed, c_userct, c_usercf, c_usersp, c_usered, c_deptcode, c_mapcode, c_cost,"& _ 
                 " c_commbase, c_commamt, c_inhouse, c_totbalpluscol FROM dbo.Master WHERE (c_stat"& _ 
-                "code = @c_statcode) AND (c_dteship >= @c_dteship)"
+                "code <> @c_statcode) AND (c_dteship >= @c_dteship)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@c_statcode", Global.System.Data.SqlDbType.NChar, 1, Global.System.Data.ParameterDirection.Input, 0, 0, "c_statcode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@c_dteship", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "c_dteship", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -418,6 +418,37 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub SalesLedgersShowTheOrdersPostedInTheTimeFrame()
+        Prepare()
+        Dim ods As New OrdersDataSet
+        Dim vl_Adapter As New OrdersDataSetTableAdapters.MasterTableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.MasterDataTable))
+        ' two sales posted today, two orders still open
+        Save(ods.Master, vl_Update, "c_invno", "00009001", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "P", "c_typeorder", "S", "c_warehouse", "001", "c_dteship", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00009002", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "P", "c_typeorder", "S", "c_warehouse", "001", "c_dteship", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00009003", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001", "c_dteship", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00009004", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "O", "c_typeorder", "S", "c_warehouse", "001", "c_dteship", Date.Today)
+        ' Reports > Sales Orders > Sales Ledger (Master) and Calendar Sales, as their menu handlers open them
+        For Each vl_Report In {New With {.Type = "S", .Title = "Sales Ledger (Master)"}, New With {.Type = "C", .Title = "Calendar Sales"}}
+            Dim vl_Shown As Shown = Nothing
+            Harness.OnForm(Of RptWork)(Sub(f)
+                                           vl_Shown = OnReport(Of PrintWork)(Function(r) r.ReportViewer1)
+                                           f.CmdBuild.PerformClick()
+                                           f.Close()
+                                       End Sub)
+            Harness.Run(Sub()
+                            Using Frm As New RptWork
+                                Frm.ReceiveVars(vl_Report.Type)
+                                Frm.TopLevel = True
+                                Frm.ShowDialog()
+                            End Using
+                        End Sub, 60)
+            Assert.Equal({"00009001", "00009002"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Master"), "c_invno"))
+            Assert.Equal(vl_Report.Title, vl_Shown.Parameters("MainTitle"))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub PeriodSalesReportShowsTheActiveSalesmenWithTheChosenYear()
         Prepare()
         Dim sds As New SystemDataSet
