@@ -95,7 +95,7 @@ Public Class CustRptSetUp
         Dim vp_focus As String
 
         len_vp_pathCode = Len(Trim(vp_path))
-        vp_customPath = Trim(Mid(vp_path, 7, len_vp_pathCode - 6))
+        vp_customPath = Application.StartupPath
 
         ' START (001) Create Variables to Read text file
         Dim objReader As IO.TextReader
