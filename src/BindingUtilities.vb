@@ -106,4 +106,19 @@ Module BindingUtilities
         End If
     End Sub
 
+    ''' <summary>
+    ''' For Mono: Ctrl+C in the grid puts its selected cells on the clipboard (with the headers its
+    ''' ClipboardCopyMode asks for), as Windows does; Mono's grid copies nothing.
+    ''' </summary>
+    Sub p_GridCopyKeys(ByVal cGrid As DataGridView)
+        AddHandler cGrid.KeyDown, AddressOf p_GridCopy
+    End Sub
+
+    Private Sub p_GridCopy(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If e.KeyData <> (Keys.Control Or Keys.C) Then Exit Sub
+        Dim cContent As DataObject = CType(sender, DataGridView).GetClipboardContent()
+        If cContent IsNot Nothing Then Clipboard.SetDataObject(cContent)
+        e.Handled = True
+    End Sub
+
 End Module

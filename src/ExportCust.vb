@@ -26,6 +26,7 @@ Public Class ExportCust
     Dim m_DataTablesUpd As String = "123456789012TL"
 
     Private Sub InventoryAloc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        p_GridCopyKeys(BillingDataGridView)
         ' Background slot 1 is shared with other screens, so the form refuses to open while a load
         ' is still running there.
         If v_cThreadRunning(1) = True Then

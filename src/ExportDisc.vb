@@ -30,6 +30,7 @@ Public Class ExportDisc
     Private Delegate Sub m_ProgressBarHandler(ByVal t_Title As String)
     Private Delegate Sub m_CancelHandler()
     Private Sub InventoryAloc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        p_GridCopyKeys(DiscountDataGridView)
         ' The form refuses to open while v_cThreadRunning(1) shows another load in progress, since
         ' a second load would share the same flag.
         If v_cThreadRunning(1) = True Then

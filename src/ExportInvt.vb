@@ -32,6 +32,7 @@ Public Class ExportInvt
     Private Delegate Sub m_ProgressBarHandler(ByVal t_Title As String)
 
     Private Sub InventoryAloc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        p_GridCopyKeys(InventoryDataGridView)
         ' Another load already holds the shared thread slot, so the form tells the user and closes
         ' instead of starting a second load.
         If v_cThreadRunning(1) Then

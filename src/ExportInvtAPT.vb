@@ -47,6 +47,7 @@ Public Class ExportInvtAPT
     ''' requested.
     ''' </summary>
     Private Sub InventoryAloc_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        p_GridCopyKeys(InventoryDataGridView)
 
         'Check to see if ANY other Threads are running before proceeding with form load...
         If v_cThreadRunning(1) Then

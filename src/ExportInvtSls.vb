@@ -42,6 +42,7 @@ Public Class ExportInvtSls
     ''' filter boxes, builds the empty rename dataset, and starts the first background load.
     ''' </summary>
     Private Sub InventoryAloc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        p_GridCopyKeys(InventoryDataGridView)
         'Allow Only One Instance of this program
         If v_cThreadRunning(1) = True Then
             v_Msg = v_ThreadRunMessage

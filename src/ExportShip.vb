@@ -25,6 +25,7 @@ Public Class ExportShip
     ''' </summary>
     Dim m_DataTablesUpd As String = "123456789012TL"
     Private Sub InventoryAloc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        p_GridCopyKeys(ShipToDataGridView)
         ' If another load is still running, the user is told and the form closes before any filter
         ' defaults are set or a load starts.
         If v_cThreadRunning(1) = True Then

@@ -37,6 +37,7 @@ Public Class InqLostSales
     End Sub
 
     Private Sub Base_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        p_GridCopyKeys(LostSalesDataGridView)
         FormHeader.Text = "All Detail Lost Sales"
         ' "C" puts the customer key in the header and "I" the trimmed item key; any other value
         ' keeps the all-sales header.

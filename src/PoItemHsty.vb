@@ -38,6 +38,7 @@ Public Class PoItemHsty
     ''' 90 days back to 30 days ahead.
     ''' </summary>
     Private Sub HostWIP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        p_GridCopyKeys(DetailsDataGridView)
 
         ' Set up Dates (Value: Mono's picker parses Text only in its own display format)
         m_From_DateTimePicker.Value = DateTime.Now.AddDays(-90)

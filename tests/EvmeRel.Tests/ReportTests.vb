@@ -169,25 +169,11 @@ Public Class ReportTests
         AddCustomer("100001", "Alder Frames", "NY", True)
         AddCustomer("100002", "Birch Framing", "NJ", True)
         AddCustomer("100003", "Cedar Gallery", "NY", False)
-        Dim vl_Copied As String = Nothing
-        Harness.OnForm(Of ExportCust)(Sub(f)
-                                          Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso f.BillingBindingSource.Count > 0)
-                                          f.m_FilterState.Text = "NY"
-                                          f.BillingDataGridView.SelectAll()
-                                          vl_Copied = f.BillingDataGridView.GetClipboardContent().GetText()
-                                          f.Close()
-                                      End Sub)
         ' Utility > Export Customers, as MunUtilityExportCustomers_Click opens it
-        Harness.Run(Sub()
-                        Using Frm As New ExportCust
-                            Frm.TopLevel = True
-                            Frm.ShowDialog()
-                        End Using
-                    End Sub)
-        Dim vl_Lines = vl_Copied.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim vl_Lines = CopiedFrom(Of ExportCust)(Function(f) f.BillingDataGridView, Sub(f) f.m_FilterState.Text = "NY")
         Assert.Equal(2, vl_Lines.Length)
-        Assert.StartsWith("AcctNo" & vbTab & "Customer Name" & vbTab & "Address", vl_Lines(0).TrimStart(vbTab(0)))
-        Assert.StartsWith("100001" & vbTab & "Alder Frames" & vbTab & "1 Main St", vl_Lines(1).TrimStart(vbTab(0)))
+        Assert.StartsWith("AcctNo" & vbTab & "Customer Name" & vbTab & "Address", vl_Lines(0))
+        Assert.StartsWith("100001" & vbTab & "Alder Frames" & vbTab & "1 Main St", vl_Lines(1))
     End Sub
 
     ''' <summary>Focus leaving a field: its Validated handlers run.</summary>
@@ -605,21 +591,31 @@ Public Class ReportTests
         Assert.Equal("Yes", vl_Shown.Parameters("PrtInvNo"))
     End Sub
 
+    ''' <summary>A key pressed in control c as Mono delivers it: ProcessCmdKey, then, if not taken there, OnKeyDown.</summary>
+    Private Shared Sub PressKey(ByVal c As Control, ByVal key As Keys)
+        Dim vl_Args As Object() = {Message.Create(c.Handle, &H100, CType(key And Keys.KeyCode, IntPtr), IntPtr.Zero), key}
+        If CBool(GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, vl_Args)) Then Exit Sub
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
     ''' <summary>
     ''' An export screen opened as its menu handler opens it: once its rows are loaded, filter sets
-    ''' its criteria, and the lines the grid copies (headers first) come back.
+    ''' its criteria, and the lines Ctrl+A, Ctrl+C in the grid put on the clipboard (headers first) come back.
     ''' </summary>
-    Private Shared Function CopiedFrom(Of T As {Form, New})(ByVal grid As Func(Of T, DataGridView), ByVal filter As Action(Of T)) As String()
+    Private Shared Function CopiedFrom(Of T As {Form, New})(ByVal grid As Func(Of T, DataGridView), ByVal filter As Action(Of T), Optional ByVal receiveVars As Action(Of T) = Nothing) As String()
         Dim vl_Copied As String = Nothing
         Harness.OnForm(Of T)(Sub(f)
                                  Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso grid(f).Rows.Count > 0, 20)
                                  filter(f)
-                                 grid(f).SelectAll()
-                                 vl_Copied = grid(f).GetClipboardContent().GetText()
+                                 Clipboard.Clear()
+                                 PressKey(grid(f), Keys.Control Or Keys.A)
+                                 PressKey(grid(f), Keys.Control Or Keys.C)
+                                 vl_Copied = Clipboard.GetText()
                                  f.Close()
                              End Sub)
         Harness.Run(Sub()
                         Using Frm As New T
+                            If receiveVars IsNot Nothing Then receiveVars(Frm)
                             Frm.TopLevel = True
                             Frm.ShowDialog()
                         End Using
@@ -660,6 +656,14 @@ Public Class ReportTests
         Dim vl_Ship2 = CopiedFrom(Of ExportShip)(Function(f) f.ShipToDataGridView, Sub(f) f.m_FilterState.Text = "NJ")
         Assert.Equal(2, vl_Ship2.Length)
         Assert.Contains("Birch Framing Newark", vl_Ship2(1))
+        ' and a grid offering the copy outside the exports: the receipts history, as the main menu opens it
+        Dim ids As New InventoryDataSet
+        Dim vl_PoLines As New InventoryDataSetTableAdapters.DetailsTableAdapter
+        Save(ids.Details, Sub(t) vl_PoLines.Update(CType(t, InventoryDataSet.DetailsDataTable)),
+             "c_keyid", "000000000001", "c_invno", "00002001", "c_warehouse", "002", "c_shipno", "001", "c_itemno", "MAT-100", "c_descrip", "Received mat", "c_statcode", "R", "c_dteship", Date.Today)
+        Dim vl_Receipts = CopiedFrom(Of PoItemHsty)(Function(f) f.DetailsDataGridView, Sub(f) Return, Sub(f) f.ReceiveVars("All", "001"))
+        Assert.Equal(2, vl_Receipts.Length)
+        Assert.Contains("MAT-100", vl_Receipts(1))
     End Sub
 
     <Fact>
