@@ -21,6 +21,7 @@ Public Class PrintInventory
     Dim vp_eCatalog As String = ""
     Dim vp_ItemWarehouse As String = ""
     Dim vp_cType As String = ""
+    Dim vp_LastXmonths As String = "", vp_Location As String = "", vp_Type2 As String = "", vp_Year As String = ""
 
     Dim vp_TimerCounter As Integer = 0
     Dim vp_TimerCall As String = "1"
@@ -28,8 +29,9 @@ Public Class PrintInventory
     ''' <summary>
     ''' Takes RptInventory's criteria: report type (U, V, S, R, P, C or L), sort order (Catalog or
     ''' Vendor), the filter flags string, vendor ("000000" for all), the time frame, the catalog
-    ''' range ("ZZZ" for an open end), the warehouse ("000" for all) and the item type. Slot 20 gets
-    ''' "2" as the other print forms do.
+    ''' range ("ZZZ" for an open end), the warehouse ("000" for all) and the item type. Slots 10, 11,
+    ''' 12 and 21 hold the last X months, the location, the type II (blank for all) and the year (C,
+    ''' L or P). Slot 20 gets "2" as the other print forms do.
     ''' </summary>
     Public Sub ReceiveVars(ByRef cReportType As String, ByRef cSortOrder As String, ByRef cFilter As String,
         ByRef cVendNo As String, ByRef cStartDate As Date, ByRef cEndDate As Date, ByRef cSCatalog As String,
@@ -44,6 +46,10 @@ Public Class PrintInventory
         vp_ItemWarehouse = cWarehouse
         vp_cType = cItemType
         vp_eCatalog = cECatalog
+        vp_LastXmonths = Trim(f_ReturnValuesC(10, 1))
+        vp_Location = Trim(f_ReturnValuesC(11, 1))
+        vp_Type2 = Trim(f_ReturnValuesC(12, 1))
+        vp_Year = Trim(f_ReturnValuesC(21, 1))
         p_PassValuesC(20, "2")
     End Sub
 
@@ -74,10 +80,10 @@ Public Class PrintInventory
         Timer1.Enabled = True
     End Sub
     ''' <summary>
-    ''' Row filter from the criteria: warehouse, vendor, catalog range, the Y/N/B flags at positions
-    ''' 2 to 5 of vp_Filter (active, website, stock, discontinued), the item type when position 6
-    ''' is "Y", and zero on-hand items left out when position 7 is "N" on the usage, value, sales
-    ''' and reorder reports.
+    ''' Row filter from the criteria: warehouse, vendor, catalog range, location and type II (when
+    ''' given), the Y/N/B flags at positions 2 to 5 of vp_Filter (active, website, stock,
+    ''' discontinued), the item type when position 6 is "Y", and zero on-hand items left out when
+    ''' position 7 is "N" on the usage, value, sales and reorder reports.
     ''' </summary>
     Private Sub SetFilter()
         Dim cFilter As String = "(c_itemno IS NOT NULL)"
@@ -85,6 +91,8 @@ Public Class PrintInventory
         If vp_VendNo <> "000000" Then cFilter = cFilter & " AND c_vendno = '" & vp_VendNo & "'"
         If vp_sCatalog <> "ZZZ" Then cFilter = cFilter & " AND c_catalog >= '" & vp_sCatalog & "'"
         If vp_eCatalog <> "ZZZ" Then cFilter = cFilter & " AND c_catalog <= '" & vp_eCatalog & "'"
+        If vp_Location <> "" Then cFilter = cFilter & " AND c_location = '" & vp_Location & "'"
+        If vp_Type2 <> "" Then cFilter = cFilter & " AND c_type2 = '" & vp_Type2 & "'"
         cFilter = cFilter & f_FlagFilter(Mid(vp_Filter, 2, 1), "c_active", "True")
         cFilter = cFilter & f_FlagFilter(Mid(vp_Filter, 3, 1), "c_website", "True")
         cFilter = cFilter & f_FlagFilter(Mid(vp_Filter, 4, 1), "c_nonstock", "False")
@@ -181,6 +189,18 @@ Public Class PrintInventory
             Exit Sub
         End If
         vp_SubTitle = "By " & vp_SortOrder
+        ' The other criteria are handed on in the subtitle: location, type II, the months of the
+        ' time frame and, on the usage and sales reports, the year.
+        If vp_Location <> "" Then vp_SubTitle = vp_SubTitle & "  Location = " & vp_Location
+        If vp_Type2 <> "" Then vp_SubTitle = vp_SubTitle & "  Type II = " & vp_Type2
+        If Mid(vp_Filter, 1, 1) = "Y" Then vp_SubTitle = vp_SubTitle & "  Last " & vp_LastXmonths & " Months"
+        If f_IsThisCharPresent("US", vp_ReportType) = True Then
+            Select Case vp_Year
+                Case "L" : vp_SubTitle = vp_SubTitle & "  Last Year"
+                Case "P" : vp_SubTitle = vp_SubTitle & "  Previous Year"
+                Case Else : vp_SubTitle = vp_SubTitle & "  Current Year"
+            End Select
+        End If
         Dim xOrderNum As String = "OFF"
         If Mid(vp_Filter, 1, 1) = "Y" Then
             f_ReturnStrDate(False, vp_StartDate)

@@ -101,6 +101,37 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub InventoryUsageShowsTheItemsOfTheLocationAndTypeIIAndHandsOnMonthsAndYear()
+        Prepare()
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00001", True, 5)
+        AddItem("MAT-100", "V00001", True, 5)
+        Exec("UPDATE Inventory SET c_location = 'B2', c_type2 = 'OAK' WHERE c_itemno = 'FRAME-100'")
+        Exec("UPDATE Inventory SET c_location = 'A1', c_type2 = 'OAK' WHERE c_itemno = 'FRAME-200'")
+        Exec("UPDATE Inventory SET c_location = 'B2', c_type2 = 'PINE' WHERE c_itemno = 'MAT-100'")
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            f.m_Location.Text = "B2"
+                                            f.m_Type2.Text = "OAK"
+                                            f.m_LastXmonths.Text = "9"
+                                            f.m_RadioYear2.Checked = True
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Dim vl_Shown = OnReport(Of PrintInventory)(Function(f) f.ReportViewer1)
+        ' Reports > Inventory > Usage, as its menu handler opens it
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("U")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"FRAME-100"}, Column(vl_Shown.Data.Tables("InventoryDataSet_Inventory"), "c_itemno"))
+        Assert.Equal("Inventory Usage Report", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("By Catalog  Location = B2  Type II = OAK  Last 9 Months  Last Year", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
     Public Sub InvoicePrintQueuePrintsTheUnprintedInvoicesAndMarksThem()
         Prepare()
         Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00002001', '100001', 'Alder Frames', 'P', 'I', 'NNN', @p0)", Date.Today)
