@@ -1928,8 +1928,8 @@ Public Class LoadDataThread
                 If t_DataTable6 = True Then
                     RaiseEvent UpdProgressBar("Loading " & t_ThisForm & " Master Orders Data....")
                     t_TableName = "Master"
-                    ' Cutoff 121 days before now, computed only when step 6 runs and passed
-                    ' together with status "O".
+                    ' Cutoff 121 days before now, computed only when step 6 runs: the orders no
+                    ' longer open (status other than "O") shipped since then.
                     Dim DtOld As Date = Date.Now.AddDays(-121)
                     t_MasterTableAdapter.FillByPostDate(t_OrdersDataSet.Master, "O", DtOld)
                     t_DataSetClone2.Tables(t_TableName).Clear()

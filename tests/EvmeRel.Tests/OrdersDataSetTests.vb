@@ -103,7 +103,7 @@ Public Class OrdersDataSetTests
         master.FillByShipNoStat(ds.Master, "S1", "O")
         Assert.Equal("M1,M3", Keys(ds.Master))
         master.FillByPostDate(ds.Master, "O", #2/1/2026#)
-        Assert.Equal("M3", Keys(ds.Master))
+        Assert.Equal("M2", Keys(ds.Master))
         master.FillByTestAddNo(ds.Master, "001", "S1", "W", "O")
         Assert.Equal("M1", Keys(ds.Master))
         master.FillByShipReturn(ds.Master, #3/1/2026#, "R", "O")
