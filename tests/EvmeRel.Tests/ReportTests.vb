@@ -103,6 +103,37 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub InventoryUsageShowsTheItemsOfTheLocationAndTypeIIAndHandsOnMonthsAndYear()
+        Prepare()
+        AddItem("FRAME-100", "V00001", True, 5)
+        AddItem("FRAME-200", "V00001", True, 5)
+        AddItem("MAT-100", "V00001", True, 5)
+        Exec("UPDATE Inventory SET c_location = 'B2', c_type2 = 'OAK' WHERE c_itemno = 'FRAME-100'")
+        Exec("UPDATE Inventory SET c_location = 'A1', c_type2 = 'OAK' WHERE c_itemno = 'FRAME-200'")
+        Exec("UPDATE Inventory SET c_location = 'B2', c_type2 = 'PINE' WHERE c_itemno = 'MAT-100'")
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            f.m_Location.Text = "B2"
+                                            f.m_Type2.Text = "OAK"
+                                            f.m_LastXmonths.Text = "9"
+                                            f.m_RadioYear2.Checked = True
+                                            f.CmdBuild.PerformClick()
+                                            f.Close()
+                                        End Sub)
+        Dim vl_Shown = OnReport(Of PrintInventory)(Function(f) f.ReportViewer1)
+        ' Reports > Inventory > Usage, as its menu handler opens it
+        Harness.Run(Sub()
+                        Using frm As New RptInventory
+                            frm.ReceiveVars("U")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal({"FRAME-100"}, Column(vl_Shown.Data.Tables("InventoryDataSet_Inventory"), "c_itemno"))
+        Assert.Equal("Inventory Usage Report", vl_Shown.Parameters("MainTitle"))
+        Assert.Equal("By Catalog  Location = B2  Type II = OAK  Last 9 Months  Last Year", vl_Shown.Parameters("SubTitle"))
+    End Sub
+
+    <Fact>
     Public Sub InvoicePrintQueuePrintsTheUnprintedInvoicesAndMarksThem()
         Prepare()
         Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00002001', '100001', 'Alder Frames', 'P', 'I', 'NNN', @p0)", Date.Today)
@@ -171,25 +202,11 @@ Public Class ReportTests
         AddCustomer("100001", "Alder Frames", "NY", True)
         AddCustomer("100002", "Birch Framing", "NJ", True)
         AddCustomer("100003", "Cedar Gallery", "NY", False)
-        Dim vl_Copied As String = Nothing
-        Harness.OnForm(Of ExportCust)(Sub(f)
-                                          Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso f.BillingBindingSource.Count > 0)
-                                          f.m_FilterState.Text = "NY"
-                                          f.BillingDataGridView.SelectAll()
-                                          vl_Copied = f.BillingDataGridView.GetClipboardContent().GetText()
-                                          f.Close()
-                                      End Sub)
         ' Utility > Export Customers, as MunUtilityExportCustomers_Click opens it
-        Harness.Run(Sub()
-                        Using Frm As New ExportCust
-                            Frm.TopLevel = True
-                            Frm.ShowDialog()
-                        End Using
-                    End Sub)
-        Dim vl_Lines = vl_Copied.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim vl_Lines = CopiedFrom(Of ExportCust)(Function(f) f.BillingDataGridView, Sub(f) f.m_FilterState.Text = "NY")
         Assert.Equal(2, vl_Lines.Length)
-        Assert.StartsWith("AcctNo" & vbTab & "Customer Name" & vbTab & "Address", vl_Lines(0).TrimStart(vbTab(0)))
-        Assert.StartsWith("100001" & vbTab & "Alder Frames" & vbTab & "1 Main St", vl_Lines(1).TrimStart(vbTab(0)))
+        Assert.StartsWith("AcctNo" & vbTab & "Customer Name" & vbTab & "Address", vl_Lines(0))
+        Assert.StartsWith("100001" & vbTab & "Alder Frames" & vbTab & "1 Main St", vl_Lines(1))
     End Sub
 
     ''' <summary>Focus leaving a field: its Validated handlers run.</summary>
@@ -420,6 +437,37 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub SalesLedgersShowTheOrdersPostedInTheTimeFrame()
+        Prepare()
+        Dim ods As New OrdersDataSet
+        Dim vl_Adapter As New OrdersDataSetTableAdapters.MasterTableAdapter
+        Dim vl_Update As Action(Of DataTable) = Sub(t) vl_Adapter.Update(CType(t, OrdersDataSet.MasterDataTable))
+        ' two sales posted today, two orders still open
+        Save(ods.Master, vl_Update, "c_invno", "00009001", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "P", "c_typeorder", "S", "c_warehouse", "001", "c_dteship", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00009002", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "P", "c_typeorder", "S", "c_warehouse", "001", "c_dteship", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00009003", "c_custno", "100001", "c_company", "Alder Frames", "c_statcode", "O", "c_typeorder", "W", "c_warehouse", "001", "c_dteship", Date.Today)
+        Save(ods.Master, vl_Update, "c_invno", "00009004", "c_custno", "100002", "c_company", "Birch Framing", "c_statcode", "O", "c_typeorder", "S", "c_warehouse", "001", "c_dteship", Date.Today)
+        ' Reports > Sales Orders > Sales Ledger (Master) and Calendar Sales, as their menu handlers open them
+        For Each vl_Report In {New With {.Type = "S", .Title = "Sales Ledger (Master)"}, New With {.Type = "C", .Title = "Calendar Sales"}}
+            Dim vl_Shown As Shown = Nothing
+            Harness.OnForm(Of RptWork)(Sub(f)
+                                           vl_Shown = OnReport(Of PrintWork)(Function(r) r.ReportViewer1)
+                                           f.CmdBuild.PerformClick()
+                                           f.Close()
+                                       End Sub)
+            Harness.Run(Sub()
+                            Using Frm As New RptWork
+                                Frm.ReceiveVars(vl_Report.Type)
+                                Frm.TopLevel = True
+                                Frm.ShowDialog()
+                            End Using
+                        End Sub, 60)
+            Assert.Equal({"00009001", "00009002"}, Column(vl_Shown.Data.Tables("OrdersDataSet_Master"), "c_invno"))
+            Assert.Equal(vl_Report.Title, vl_Shown.Parameters("MainTitle"))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub PeriodSalesReportShowsTheActiveSalesmenWithTheChosenYear()
         Prepare()
         Dim sds As New SystemDataSet
@@ -576,21 +624,31 @@ Public Class ReportTests
         Assert.Equal("Yes", vl_Shown.Parameters("PrtInvNo"))
     End Sub
 
+    ''' <summary>A key pressed in control c as Mono delivers it: ProcessCmdKey, then, if not taken there, OnKeyDown.</summary>
+    Private Shared Sub PressKey(ByVal c As Control, ByVal key As Keys)
+        Dim vl_Args As Object() = {Message.Create(c.Handle, &H100, CType(key And Keys.KeyCode, IntPtr), IntPtr.Zero), key}
+        If CBool(GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, vl_Args)) Then Exit Sub
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
     ''' <summary>
     ''' An export screen opened as its menu handler opens it: once its rows are loaded, filter sets
-    ''' its criteria, and the lines the grid copies (headers first) come back.
+    ''' its criteria, and the lines Ctrl+A, Ctrl+C in the grid put on the clipboard (headers first) come back.
     ''' </summary>
-    Private Shared Function CopiedFrom(Of T As {Form, New})(ByVal grid As Func(Of T, DataGridView), ByVal filter As Action(Of T)) As String()
+    Private Shared Function CopiedFrom(Of T As {Form, New})(ByVal grid As Func(Of T, DataGridView), ByVal filter As Action(Of T), Optional ByVal receiveVars As Action(Of T) = Nothing) As String()
         Dim vl_Copied As String = Nothing
         Harness.OnForm(Of T)(Sub(f)
                                  Harness.WaitUntil(Function() Not v_cThreadRunning(1) AndAlso grid(f).Rows.Count > 0, 20)
                                  filter(f)
-                                 grid(f).SelectAll()
-                                 vl_Copied = grid(f).GetClipboardContent().GetText()
+                                 Clipboard.Clear()
+                                 PressKey(grid(f), Keys.Control Or Keys.A)
+                                 PressKey(grid(f), Keys.Control Or Keys.C)
+                                 vl_Copied = Clipboard.GetText()
                                  f.Close()
                              End Sub)
         Harness.Run(Sub()
                         Using Frm As New T
+                            If receiveVars IsNot Nothing Then receiveVars(Frm)
                             Frm.TopLevel = True
                             Frm.ShowDialog()
                         End Using
@@ -631,6 +689,14 @@ Public Class ReportTests
         Dim vl_Ship2 = CopiedFrom(Of ExportShip)(Function(f) f.ShipToDataGridView, Sub(f) f.m_FilterState.Text = "NJ")
         Assert.Equal(2, vl_Ship2.Length)
         Assert.Contains("Birch Framing Newark", vl_Ship2(1))
+        ' and a grid offering the copy outside the exports: the receipts history, as the main menu opens it
+        Dim ids As New InventoryDataSet
+        Dim vl_PoLines As New InventoryDataSetTableAdapters.DetailsTableAdapter
+        Save(ids.Details, Sub(t) vl_PoLines.Update(CType(t, InventoryDataSet.DetailsDataTable)),
+             "c_keyid", "000000000001", "c_invno", "00002001", "c_warehouse", "002", "c_shipno", "001", "c_itemno", "MAT-100", "c_descrip", "Received mat", "c_statcode", "R", "c_dteship", Date.Today)
+        Dim vl_Receipts = CopiedFrom(Of PoItemHsty)(Function(f) f.DetailsDataGridView, Sub(f) Return, Sub(f) f.ReceiveVars("All", "001"))
+        Assert.Equal(2, vl_Receipts.Length)
+        Assert.Contains("MAT-100", vl_Receipts(1))
     End Sub
 
     <Fact>
