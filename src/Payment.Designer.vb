@@ -192,7 +192,8 @@ Partial Class Payment
         Me.m_PayOpenBal = New System.Windows.Forms.TextBox()
         Me.CashCmdDone = New System.Windows.Forms.Button()
         Me.C_DistdtepaidTextBox = New System.Windows.Forms.TextBox()
-        Me.DistributionBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        ' For Mono: its AddNew makes the new distribution current, as Windows does.
+        Me.DistributionBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.C_DistrefnoTextBox = New System.Windows.Forms.TextBox()
         Me.C_DistcustnoTextBox = New System.Windows.Forms.TextBox()
         Me.C_DistcashidTextBox = New System.Windows.Forms.TextBox()
@@ -208,7 +209,8 @@ Partial Class Payment
         Me.CashCmdCancel = New System.Windows.Forms.Button()
         Me.CashCmdApply = New System.Windows.Forms.Button()
         Me.CashC_openbalTextBox = New System.Windows.Forms.TextBox()
-        Me.PaymentBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        ' For Mono: its AddNew makes the new payment current, as Windows does.
+        Me.PaymentBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.CmdNewBatch = New System.Windows.Forms.Button()
         Me.CmdSchCrdCard = New System.Windows.Forms.Button()
         Me.CashC_cardexpdteTextBox = New System.Windows.Forms.TextBox()

@@ -421,6 +421,60 @@ Public Class ReceivablesTests
     End Sub
 
     ''' <summary>
+    ''' Receivables > Post Payments (Global): one check applied to two invoices, then another
+    ''' customer's check, all saved by one Save All; each application and each payment keeps its
+    ''' own row.
+    ''' </summary>
+    <Fact>
+    Public Sub ChecksOfTwoCustomersAppliedToThreeInvoicesAreAllSaved()
+        CustomerTests.FreshSession()
+        AddCustomer("000001", 150D)
+        AddCustomer("000002", 80D)
+        AddInvoice("00000100", "000001", 100D, 100D)
+        AddInvoice("00000101", "000001", 50D, 50D)
+        AddInvoice("00000200", "000002", 80D, 80D)
+        CloseLastMonth(True)
+        Session.LogOn()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("Yes")   ' Save All?
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        Dim f = OpenPayments()
+                        f.m_TypeIDFilterCustNo.Select()
+                        f.m_TypeIDFilterCustNo.Text = "000001"
+                        StartCheck(f, "CHK500", "150.00")
+                        For vl_Row As Integer = 0 To 1
+                            PickInvoice(f, vl_Row)
+                            f.m_PayAmtDiscount.Select()
+                            f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
+                            f.CashCmdApply.PerformClick()
+                        Next
+                        f.CmdApply.PerformClick()
+                        f.m_TypeIDFilterCustNo.Select()
+                        f.m_TypeIDFilterCustNo.Text = "000002"
+                        StartCheck(f, "CHK800", "80.00")
+                        PickInvoice(f)
+                        f.m_PayAmtDiscount.Select()
+                        f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
+                        f.CashCmdApply.PerformClick()
+                        f.CmdApply.PerformClick()
+                        f.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() f.CmdPost.Enabled AndAlso Not f.Timer1.Enabled, 20)
+                        f.Close()
+                    End Sub, 60)
+        Dim ds = ReadOrders()
+        Assert.Equal({"CHK500", "CHK800"}, ds.Payment.Select(Function(p) Trim(p.c_refno)).OrderBy(Function(x) x))
+        Assert.All(ds.Payment, Sub(p) Assert.Equal(0D, p.c_openbal))
+        Assert.Equal({"00000100", "00000101", "00000200"}, ds.Distribution.Select(Function(d) Trim(d.c_invno)).OrderBy(Function(x) x))
+        Assert.Equal({50D, 80D, 100D}, ds.Distribution.Select(Function(d) d.c_amtpaid).OrderBy(Function(x) x))
+        Assert.All(ds.Invoice, Sub(i) Assert.Equal("C", Trim(i.c_statcode)))
+        Assert.All(ds.Invoice, Sub(i) Assert.Equal(0D, i.c_ibal))
+        Assert.Equal(0D, ReadBilling("000001").c_balance)
+        Assert.Equal(0D, ReadBilling("000002").c_balance)
+    End Sub
+
+    ''' <summary>
     ''' Receivables > Post Payments (Single) from the program's start: the customer picked in the
     ''' pick list gets the payment screen to himself, which closes after its save and hands back to
     ''' the pick list.
@@ -580,9 +634,9 @@ Public Class ReceivablesTests
         f.CashCmdDone.PerformClick()
     End Sub
 
-    ''' <summary>"S" on the first invoice row picks it for the payment.</summary>
-    Private Shared Sub PickInvoice(ByVal f As Payment)
-        f.InvoiceDataGridView.CurrentCell = f.InvoiceDataGridView.Rows(0).Cells(0)
+    ''' <summary>"S" on an invoice row (the first unless told) picks it for the payment.</summary>
+    Private Shared Sub PickInvoice(ByVal f As Payment, Optional ByVal row As Integer = 0)
+        f.InvoiceDataGridView.CurrentCell = f.InvoiceDataGridView.Rows(row).Cells(0)
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.InvoiceDataGridView, {New KeyPressEventArgs("s"c)})
     End Sub
 
