@@ -141,7 +141,8 @@ Partial Public Class SalesCallFM
         Me.DataGridViewTextBoxColumn54 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.LoadDataThread1 = New EvmeRel.LoadDataThread(Me.components)
         Me.TabSales = New System.Windows.Forms.TabPage()
-        Me.SalesCallTranBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        ' For Mono: its AddNew makes the new call current, as Windows does.
+        Me.SalesCallTranBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.SalesCallTranTableAdapter = New EvmeRel.CustomerDataSetTableAdapters.SalesCallTranTableAdapter()
         Me.SalesCallTranDataGridView = New System.Windows.Forms.DataGridView()
         Me.OrdersDataSet = New EvmeRel.OrdersDataSet()

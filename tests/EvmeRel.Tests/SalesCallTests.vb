@@ -70,4 +70,61 @@ Public Class SalesCallTests
         Assert.Equal(Date.Today, vl_Call.c_dteposted.Date)
         Assert.Equal(Date.Today, vl_Ship.c_lcdate.Date)
     End Sub
+
+    ''' <summary>
+    ''' Three calls logged for one ship-to, two in one edit and one after a save, are three
+    ''' SalesCallTran rows, each with its own key and note.
+    ''' </summary>
+    <Fact>
+    Public Sub ThreeSalesCallsForAShipToAreThreeRows()
+        CustomerTests.FreshSession()
+        CustomerTests.NewCustomerWithShipTo("Acme Frames")
+        Using cn As New SqlConnection(TestDatabase.ConnectionString)
+            cn.Open()
+            Call New SqlCommand("INSERT INTO LookUp2 (c_keyid, c_typeid, c_levelid, c_level, c_codeid, c_selname, c_active) VALUES ('000001', '02', '1', '2', 'S01', 'JONES', 1)", cn).ExecuteNonQuery()
+        End Using
+        Harness.Ignore(Of GLUpdates)()
+        Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
+        Harness.Answer("Yes")
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Dim f = OpenSalesCalls()
+                        Dim vl_Edit As Boolean = False
+                        For Each vl_Note As String In {"First call", "Second call", "", "Third call"}
+                            If vl_Note = "" Then
+                                ' the two calls are saved, and the ship-to edited again
+                                f.TabControl1.SelectedTab = f.TabProFile
+                                ClickButton(f.CmdApply)
+                                f.CmdSaveAll.PerformClick()
+                                Harness.WaitUntil(Function() f.CmdEdit.Enabled, 20)
+                                vl_Edit = False
+                                Continue For
+                            End If
+                            If Not vl_Edit Then
+                                f.CmdEdit.PerformClick()
+                                f.TabControl1.SelectedTab = f.TabHistory
+                                Harness.WaitUntil(Function() Not v_cThreadRunning(1))
+                                vl_Edit = True
+                            End If
+                            ClickButton(f.CmdSlsCallNew)
+                            If vl_Note = "First call" Then
+                                f.C_SlsCall_salesmanTextBox.Text = "S"
+                                OnValidated(f.C_SlsCall_salesmanTextBox)
+                            End If
+                            f.C_SlsCall_note1TextBox.Text = vl_Note
+                            ClickButton(f.CmdSlsCallApply)
+                        Next
+                        f.TabControl1.SelectedTab = f.TabProFile
+                        ClickButton(f.CmdApply)
+                        f.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() f.CmdEdit.Enabled, 20)
+                        f.Close()
+                    End Sub)
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.SalesCallTranTableAdapter().Fill(ds.SalesCallTran)
+        Assert.Equal({"First call", "Second call", "Third call"}, ds.SalesCallTran.Select(Function(r) r.c_note1).OrderBy(Function(x) x))
+        Assert.Equal(3, ds.SalesCallTran.Select(Function(r) r.c_keyid).Distinct().Count())
+        Assert.All(ds.SalesCallTran, Sub(r) Assert.Equal("000000", r.c_custno))
+        Assert.All(ds.SalesCallTran, Sub(r) Assert.Equal("S01", Trim(r.c_salesman)))
+    End Sub
 End Class
