@@ -37,7 +37,8 @@ Partial Class PrintCustomer
         Me.ShipToBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.HistoryBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SalesCallTranBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.WDOmasterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        ' For Mono: its AddNew makes the new letter current, as Windows does.
+        Me.WDOmasterBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.OrdersDataSet = New EvmeRel.OrdersDataSet()
         Me.PrintHeader = New System.Windows.Forms.Label()
         Me.m_PrtVersion = New System.Windows.Forms.TextBox()

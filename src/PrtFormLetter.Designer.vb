@@ -51,7 +51,8 @@ Partial Class PrtFormLetter
         Me.ShipToBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.m_CustName = New System.Windows.Forms.Label()
         Me.OrdersDataSet = New EvmeRel.OrdersDataSet()
-        Me.WDOmasterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        ' For Mono: its AddNew makes the new letter current, as Windows does.
+        Me.WDOmasterBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.WDOmasterTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.WDOmasterTableAdapter()
         Me.TableAdapterManager2 = New EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager()
         Me.LetterC_noteTextBox = New System.Windows.Forms.TextBox()

@@ -730,6 +730,62 @@ Public Class ReportTests
         Assert.Contains("Dear Ann Alder,", vl_Letters.Rows(0)("c_note").ToString())
     End Sub
 
+    ''' <summary>
+    ''' Form letters for two accounts, from Reports > Customers > Form Letters and from Form Letters
+    ''' (Batch), are two letters, each holding its own account.
+    ''' </summary>
+    <Fact>
+    Public Sub FormLettersOfTwoAccountsHoldEachAccount()
+        Prepare()
+        InstallLetters()
+        AddCustomer("100001", "Alder Frames", "NY", True)
+        AddCustomer("100002", "Birch Framing", "NJ", True)
+        Exec("UPDATE Billing SET c_contact = 'Ann Alder', c_email = 'ann@alder.example'")
+        Dim vl_Shown As Shown = Nothing
+        Harness.OnForm(Of RptCustomer)(Sub(f)
+                                           vl_Shown = OnReport(Of PrintCustomer)(Function(r) r.ReportViewer1)
+                                           f.CmdBuild.PerformClick()
+                                           f.Close()
+                                       End Sub)
+        ' Reports > Customers > Form Letters, as MunRptFormLetters_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustomer
+                            m_Rpt.ReceiveVars("F")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Letters = vl_Shown.Data.Tables("OrdersDataSet_WDOmaster")
+        Assert.Equal({"100001", "100002"}, Column(vl_Letters, "c_keyid"))
+        Assert.Equal({"Alder Frames", "Birch Framing"}, vl_Letters.Rows.Cast(Of DataRow)().Select(Function(r) r("c_note").ToString().Split({vbCrLf, vbLf}, StringSplitOptions.None)(0)))
+
+        Harness.OnForm(Of RptCustAddrLabels)(Sub(f)
+                                                 For Each vl_Acct In {"100001", "100002"}
+                                                     f.m_GetNextPanelOrdNo.Text = vl_Acct
+                                                     LeaveField(f.m_GetNextPanelOrdNo)
+                                                     f.m_GetNextSearch.PerformClick()
+                                                 Next
+                                                 Harness.OnForm(Of PrtFormLetter)(Sub(l)
+                                                                                      vl_Shown = OnReport(Of PrtSingleLetter)(Function(r) r.ReportViewer1)
+                                                                                      l.CmdPrt.PerformClick()
+                                                                                      l.Close()
+                                                                                  End Sub)
+                                                 f.CmdBuild.PerformClick()
+                                                 f.Close()
+                                             End Sub)
+        ' Reports > Customers > Form Letters (Batch), as MunRptCustBatchLetters_Click opens it
+        Harness.Run(Sub()
+                        Using m_Rpt As New RptCustAddrLabels
+                            m_Rpt.ReceiveVars("L")
+                            m_Rpt.TopLevel = True
+                            m_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        vl_Letters = vl_Shown.Data.Tables("OrdersDataSet_WDOmaster")
+        Assert.Equal({"100001", "100002"}, Column(vl_Letters, "c_keyid"))
+        Assert.Equal({"Alder Frames", "Birch Framing"}, vl_Letters.Rows.Cast(Of DataRow)().Select(Function(r) r("c_note").ToString().Split({vbCrLf, vbLf}, StringSplitOptions.None)(0)))
+    End Sub
+
     <Fact>
     Public Sub StatementsShowTheChosenCustomersOpenInvoices()
         Prepare()
