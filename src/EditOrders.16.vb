@@ -299,6 +299,8 @@ Partial Public Class EditOrders
             ' text.
             C_termsComboBox.Text = BillingC_termsTextBox.Text
             C_shipviaComboBox.Text = ShipToC_shipviaTextBox.Text
+            ' For Mono: a list already on the entry just set raises no TextChanged, so its binding is written here.
+            C_termsComboBox.DataBindings("Text").WriteValue() : C_shipviaComboBox.DataBindings("Text").WriteValue()
 
             C_routeTextBox.Text = ShipToC_route1TextBox.Text
             ' When warehouse option 4 is set, the route is always cleared, whatever route1 holds.

@@ -283,7 +283,7 @@ Partial Class EditOrders
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.OrdersDataSet = New EvmeRel.OrdersDataSet()
-        Me.MasterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MasterBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.MasterTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.MasterTableAdapter()
         Me.TableAdapterManagerOrds = New EvmeRel.OrdersDataSetTableAdapters.TableAdapterManager()
         Me.C_userctTextBox = New System.Windows.Forms.TextBox()
@@ -307,7 +307,7 @@ Partial Class EditOrders
         Me.C_salestaxCheckBox = New System.Windows.Forms.CheckBox()
         Me.C_subtotalTextBox = New System.Windows.Forms.TextBox()
         Me.DetailsTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.DetailsTableAdapter()
-        Me.DetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DetailsBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.DetailsDataGridView = New System.Windows.Forms.DataGridView()
         Me.ShipC_subtotalTextBox = New System.Windows.Forms.TextBox()
         Me.ShipC_totpriceTextBox = New System.Windows.Forms.TextBox()
@@ -2171,7 +2171,7 @@ Partial Class EditOrders
         '
         'ItemC_altdisc4CheckBox
         '
-        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc4CheckBox.Location = New System.Drawing.Point(702, 324)
         Me.ItemC_altdisc4CheckBox.Name = "ItemC_altdisc4CheckBox"
         Me.ItemC_altdisc4CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2181,7 +2181,7 @@ Partial Class EditOrders
         '
         'ItemC_altdisc3CheckBox
         '
-        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc3CheckBox.Location = New System.Drawing.Point(6, 350)
         Me.ItemC_altdisc3CheckBox.Name = "ItemC_altdisc3CheckBox"
         Me.ItemC_altdisc3CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2191,7 +2191,7 @@ Partial Class EditOrders
         '
         'ItemC_altdisc2CheckBox
         '
-        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc2CheckBox.Location = New System.Drawing.Point(238, 350)
         Me.ItemC_altdisc2CheckBox.Name = "ItemC_altdisc2CheckBox"
         Me.ItemC_altdisc2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2201,7 +2201,7 @@ Partial Class EditOrders
         '
         'ItemC_altdisc1CheckBox
         '
-        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_altdisc1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_altdisc1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_altdisc1CheckBox.Location = New System.Drawing.Point(470, 350)
         Me.ItemC_altdisc1CheckBox.Name = "ItemC_altdisc1CheckBox"
         Me.ItemC_altdisc1CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2478,7 +2478,7 @@ Partial Class EditOrders
         '
         'ItemC_discontinuedCheckBox
         '
-        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_discontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_discontinued", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_discontinuedCheckBox.Location = New System.Drawing.Point(702, 454)
         Me.ItemC_discontinuedCheckBox.Name = "ItemC_discontinuedCheckBox"
         Me.ItemC_discontinuedCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -2712,7 +2712,7 @@ Partial Class EditOrders
         '
         'ItemC_taxableCheckBox
         '
-        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_taxableCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_taxable", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_taxableCheckBox.Location = New System.Drawing.Point(470, 558)
         Me.ItemC_taxableCheckBox.Name = "ItemC_taxableCheckBox"
         Me.ItemC_taxableCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -3235,7 +3235,7 @@ Partial Class EditOrders
         '
         'ItemC_nonstockCheckBox
         '
-        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ItemC_nonstockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.InventoryBindingSource, "c_nonstock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ItemC_nonstockCheckBox.Location = New System.Drawing.Point(702, 766)
         Me.ItemC_nonstockCheckBox.Name = "ItemC_nonstockCheckBox"
         Me.ItemC_nonstockCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4087,7 +4087,7 @@ Partial Class EditOrders
         '
         'C_cashdiscCheckBox
         '
-        Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_cashdiscCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_cashdisc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_cashdiscCheckBox.Location = New System.Drawing.Point(470, 290)
         Me.C_cashdiscCheckBox.Name = "C_cashdiscCheckBox"
         Me.C_cashdiscCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4182,7 +4182,7 @@ Partial Class EditOrders
         '
         'C_shippingCheckBox
         '
-        Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_shippingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_shipping", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_shippingCheckBox.Location = New System.Drawing.Point(6, 342)
         Me.C_shippingCheckBox.Name = "C_shippingCheckBox"
         Me.C_shippingCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -4192,7 +4192,7 @@ Partial Class EditOrders
         '
         'C_salestaxCheckBox
         '
-        Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_salestaxCheckBox.Location = New System.Drawing.Point(238, 342)
         Me.C_salestaxCheckBox.Name = "C_salestaxCheckBox"
         Me.C_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5032,7 +5032,7 @@ Partial Class EditOrders
         '
         'C_taxitemCheckBox
         '
-        Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_taxitemCheckBox.Location = New System.Drawing.Point(470, 680)
         Me.C_taxitemCheckBox.Name = "C_taxitemCheckBox"
         Me.C_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5042,7 +5042,7 @@ Partial Class EditOrders
         '
         'C_inhouseCheckBox
         '
-        Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_inhouseCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_inhouse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_inhouseCheckBox.Location = New System.Drawing.Point(702, 680)
         Me.C_inhouseCheckBox.Name = "C_inhouseCheckBox"
         Me.C_inhouseCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5312,7 +5312,7 @@ Partial Class EditOrders
         '
         'BillingC_taxitemCheckBox
         '
-        Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_taxitemCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_taxitem", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_taxitemCheckBox.Location = New System.Drawing.Point(6, 810)
         Me.BillingC_taxitemCheckBox.Name = "BillingC_taxitemCheckBox"
         Me.BillingC_taxitemCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5404,7 +5404,7 @@ Partial Class EditOrders
         '
         'DetailC_spare2CheckBox
         '
-        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_spare2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_spare2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_spare2CheckBox.Location = New System.Drawing.Point(702, 836)
         Me.DetailC_spare2CheckBox.Name = "DetailC_spare2CheckBox"
         Me.DetailC_spare2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5430,7 +5430,7 @@ Partial Class EditOrders
         '
         'DetailC_done2CheckBox
         '
-        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_done2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_done2CheckBox.Location = New System.Drawing.Point(238, 862)
         Me.DetailC_done2CheckBox.Name = "DetailC_done2CheckBox"
         Me.DetailC_done2CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5440,7 +5440,7 @@ Partial Class EditOrders
         '
         'DetailC_discid5CheckBox
         '
-        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discid5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discid5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discid5CheckBox.Location = New System.Drawing.Point(470, 862)
         Me.DetailC_discid5CheckBox.Name = "DetailC_discid5CheckBox"
         Me.DetailC_discid5CheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5482,7 +5482,7 @@ Partial Class EditOrders
         '
         'DetailC_doneCheckBox
         '
-        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_doneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_done", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_doneCheckBox.Location = New System.Drawing.Point(238, 888)
         Me.DetailC_doneCheckBox.Name = "DetailC_doneCheckBox"
         Me.DetailC_doneCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5524,7 +5524,7 @@ Partial Class EditOrders
         '
         'DetailC_sortlockCheckBox
         '
-        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_sortlockCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_sortlock", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_sortlockCheckBox.Location = New System.Drawing.Point(6, 914)
         Me.DetailC_sortlockCheckBox.Name = "DetailC_sortlockCheckBox"
         Me.DetailC_sortlockCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5566,7 +5566,7 @@ Partial Class EditOrders
         '
         'DetailC_shipCheckBox
         '
-        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_shipCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_ship", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_shipCheckBox.Location = New System.Drawing.Point(702, 914)
         Me.DetailC_shipCheckBox.Name = "DetailC_shipCheckBox"
         Me.DetailC_shipCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5835,7 +5835,7 @@ Partial Class EditOrders
         '
         'DetailC_salestaxCheckBox
         '
-        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_salestaxCheckBox.Location = New System.Drawing.Point(6, 1044)
         Me.DetailC_salestaxCheckBox.Name = "DetailC_salestaxCheckBox"
         Me.DetailC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -5947,7 +5947,7 @@ Partial Class EditOrders
         '
         'DetailC_outsidecutCheckBox
         '
-        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_outsidecutCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_outsidecut", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_outsidecutCheckBox.Location = New System.Drawing.Point(702, 1070)
         Me.DetailC_outsidecutCheckBox.Name = "DetailC_outsidecutCheckBox"
         Me.DetailC_outsidecutCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6081,7 +6081,7 @@ Partial Class EditOrders
         '
         'DetailC_discountonCheckBox
         '
-        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DetailC_discountonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DetailsBindingSource, "c_discounton", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailC_discountonCheckBox.Location = New System.Drawing.Point(702, 1122)
         Me.DetailC_discountonCheckBox.Name = "DetailC_discountonCheckBox"
         Me.DetailC_discountonCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6301,7 +6301,7 @@ Partial Class EditOrders
         '
         'C_convquoteCheckBox
         '
-        Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.C_convquoteCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.MasterBindingSource, "c_convquote", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.C_convquoteCheckBox.Location = New System.Drawing.Point(238, 1226)
         Me.C_convquoteCheckBox.Name = "C_convquoteCheckBox"
         Me.C_convquoteCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6402,7 +6402,7 @@ Partial Class EditOrders
         '
         'BillingC_colnoticeCheckBox
         '
-        Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_colnotice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_colnoticeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_colnotice", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_colnoticeCheckBox.Location = New System.Drawing.Point(6, 1278)
         Me.BillingC_colnoticeCheckBox.Name = "BillingC_colnoticeCheckBox"
         Me.BillingC_colnoticeCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6412,7 +6412,7 @@ Partial Class EditOrders
         '
         'BillingC_lockalertCheckBox
         '
-        Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_lockalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_lockalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_lockalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_lockalertCheckBox.Location = New System.Drawing.Point(238, 1278)
         Me.BillingC_lockalertCheckBox.Name = "BillingC_lockalertCheckBox"
         Me.BillingC_lockalertCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6422,7 +6422,7 @@ Partial Class EditOrders
         '
         'BillingC_crdalertCheckBox
         '
-        Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_crdalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_crdalertCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_crdalert", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_crdalertCheckBox.Location = New System.Drawing.Point(470, 1278)
         Me.BillingC_crdalertCheckBox.Name = "BillingC_crdalertCheckBox"
         Me.BillingC_crdalertCheckBox.Size = New System.Drawing.Size(224, 22)
@@ -6432,7 +6432,7 @@ Partial Class EditOrders
         '
         'BillingC_salestaxCheckBox
         '
-        Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BillingBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.BillingC_salestaxCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BillingBindingSource, "c_salestax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BillingC_salestaxCheckBox.Location = New System.Drawing.Point(702, 1278)
         Me.BillingC_salestaxCheckBox.Name = "BillingC_salestaxCheckBox"
         Me.BillingC_salestaxCheckBox.Size = New System.Drawing.Size(224, 22)

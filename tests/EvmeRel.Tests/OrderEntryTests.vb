@@ -281,6 +281,75 @@ Public Class OrderEntryTests
         Assert.Equal("PO-77", Trim(CStr(Scalar("SELECT c_ponum FROM Master WHERE c_invno = '10000001'"))))
     End Sub
 
+    ''' <summary>Opens Single-Style &gt; Create/Edit Orders as the Orders menu does and waits for its data.</summary>
+    Private Shared Function OpenEditOrders() As EditOrders
+        v_OpenFormsL(2) = True
+        Dim xForm As New EditOrders
+        xForm.ReceiveVars("E")
+        xForm.TopLevel = True
+        xForm.Show()
+        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.m_GetNextPanelOrdNo.Enabled, 30)
+        Return xForm
+    End Function
+
+    ''' <summary>On Create/Edit Orders the user adds an item: Add Item, its number, End in the list, Apply; Line Item Entry takes the quantity.</summary>
+    Private Shared Sub EditOrdersAddItem(ByVal xForm As EditOrders, ByVal itemno As String, ByVal qty As String)
+        xForm.CmdAddItem.PerformClick()
+        xForm.m_TypeIDFilter.Text = itemno
+        xForm.SubInvtListDataGridView.CurrentCell = xForm.SubInvtListDataGridView.Rows(0).Cells(0)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xForm.SubInvtListDataGridView, {New KeyEventArgs(Keys.End)})
+        Harness.OnForm(Of OrdLineItems)(Sub(f)
+                                            Harness.WaitUntil(Function() f.DetailC_keyidTextBox.Text <> "" AndAlso f.DetailC_typesaleComboBox.Enabled, 10)
+                                            f.DetailC_typesaleComboBox.Focus()
+                                            f.SelectNextControl(f.DetailC_typesaleComboBox, True, True, True, True)
+                                            f.DetailC_qtyordTextBox.Focus()
+                                            f.DetailC_qtyordTextBox.Text = qty
+                                            f.DetailC_comt1TextBox.Focus()
+                                            f.CmdApply.PerformClick()
+                                        End Sub)
+        Assert.True(xForm.m_GetNewItemPanelCmdApply.Enabled)
+        xForm.m_GetNewItemPanelCmdApply.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Single-Style &gt; Create/Edit Orders: Add New for customer 000100, two items each through Line
+    ''' Item Entry, a PO number, Apply and Save All: the order is saved under its real number with
+    ''' both lines, its totals and the customer's terms.
+    ''' </summary>
+    <Fact>
+    Public Sub EditOrders_NewOrderWithTwoLines_IsSavedUnderItsNumber()
+        Prepare()
+        AddTypeSales()
+        ' items without a hot note, as the inventory screen marks them
+        Scalar("UPDATE Inventory SET c_misc05 = 'ZNULL'")
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Run(Sub()
+                        Dim xForm = OpenEditOrders()
+                        Harness.OnForm(Of OrdCustList)(Sub(f)
+                                                           OrderHelperTests.LoadAccount(f, "Acme")
+                                                           f.CmdApply.PerformClick()
+                                                       End Sub)
+                        xForm.m_GetNextAddNew.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False, 30)
+                        EditOrdersAddItem(xForm, "BOARD-A", "2")
+                        EditOrdersAddItem(xForm, "BOARD-B", "2")
+                        ' then the PO number of the header, Apply and Save All
+                        xForm.C_ponumTextBox.Focus()
+                        xForm.C_ponumTextBox.Text = "PO-100"
+                        Assert.True(xForm.CmdApply.Enabled)
+                        xForm.CmdApply.PerformClick()
+                        Harness.Answer("Yes")
+                        ' the print dialog the save opens is left without printing
+                        Harness.OnForm(Of PrtOrders)(Sub(f) f.Close())
+                        xForm.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso Not xForm.Timer1.Enabled, 30)
+                    End Sub, 120)
+        ' the temporary number 000000X0 has given way to the warehouse's next order number
+        Dim vl_InvNo As String = Trim(CStr(Scalar("SELECT c_invno FROM Master")))
+        Assert.Equal("00000000", vl_InvNo)
+        Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 001 Main Warehouse", ReadOrder(vl_InvNo))
+    End Sub
+
     ''' <summary>The type sales a new line offers, in place of "Each": Units, its default, is the sixth.</summary>
     Friend Shared Sub AddTypeSales()
         Scalar("DELETE FROM SelOptions WHERE c_typeid = '03'")

@@ -471,7 +471,7 @@ Public Class OrderHelperTests
     End Function
 
     ''' <summary>The user types a name in the list's filter, clicks the account in the customer grid and presses End: the account and its ship-tos load.</summary>
-    Private Shared Sub LoadAccount(ByVal f As OrdCustList, ByVal name As String)
+    Friend Shared Sub LoadAccount(ByVal f As OrdCustList, ByVal name As String)
         f.m_BillFilterName.Text = name
         Assert.Equal(1, f.SubCustListDataGridView.Rows.Count)
         f.SubCustListDataGridView.CurrentCell = f.SubCustListDataGridView.Rows(0).Cells(0)
