@@ -90,8 +90,8 @@ Partial Public Class OrdLineItems
         ' Type Sale!
         Me.DetailC_typesaleComboBox.SelectedIndex = 0
         ' Index 0 is selected first so the combo starts from a known item. The passed type-sale
-        ' text from column 24 is then applied over it.
-        Me.DetailC_typesaleComboBox.Text = v_cOrdLineItemAry(0, 24)
+        ' text from column 24, trimmed of the blanks its column pads it with, is then applied over it.
+        Me.DetailC_typesaleComboBox.Text = Trim(v_cOrdLineItemAry(0, 24))
 
         Me.DetailC_typeorderTextBox.Text = v_cOrdLineItemAry(0, 25)
         Me.DetailC_statcodeTextBox.Text = v_cOrdLineItemAry(0, 26)

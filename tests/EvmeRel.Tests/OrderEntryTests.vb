@@ -350,6 +350,52 @@ Public Class OrderEntryTests
         Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 001 Main Warehouse", ReadOrder(vl_InvNo))
     End Sub
 
+    ''' <summary>Line Item Entry takes the sale type offered and the quantity, and applies.</summary>
+    Private Shared Sub LineEntry(ByVal f As OrdLineItems, ByVal qty As String)
+        Harness.WaitUntil(Function() f.DetailC_keyidTextBox.Text <> "" AndAlso f.DetailC_typesaleComboBox.Enabled, 10)
+        f.DetailC_typesaleComboBox.Focus()
+        f.SelectNextControl(f.DetailC_typesaleComboBox, True, True, True, True)
+        f.DetailC_qtyordTextBox.Focus()
+        f.DetailC_qtyordTextBox.Text = qty
+        f.DetailC_comt1TextBox.Focus()
+        f.CmdApply.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Create/Edit Orders: a line saved with the sale type "Units" reopens in Line Item Entry
+    ''' showing "Units" (not the list's first entry), and leaving the box and Apply take it
+    ''' without a word.
+    ''' </summary>
+    <Fact>
+    Public Sub EditOrders_ALineSavedAsUnits_ReopensAsUnits()
+        Prepare()
+        AddTypeSales()
+        AddOrder("10000001", "001")
+        Scalar("UPDATE Details SET c_typesale = 'Units'")
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_TypeSale As String = ""
+        Harness.Run(Sub()
+                        Dim xForm = OpenEditOrders()
+                        xForm.m_GetNextPanelOrdNo.Focus()
+                        xForm.m_GetNextPanelOrdNo.Text = "10000001"
+                        xForm.SelectNextControl(xForm.m_GetNextPanelOrdNo, True, True, True, True)
+                        xForm.m_GetNextSearch.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.FormHeader.Text.StartsWith("Edit Work Order"), 30)
+                        Harness.OnForm(Of OrdLineItems)(Sub(f)
+                                                            Harness.WaitUntil(Function() f.DetailC_keyidTextBox.Text <> "" AndAlso f.DetailC_typesaleComboBox.Enabled, 10)
+                                                            vl_TypeSale = f.DetailC_typesaleComboBox.Text
+                                                            LineEntry(f, "4")
+                                                        End Sub)
+                        Dim vl_Grid = xForm.DetailsDataGridView
+                        vl_Grid.CurrentCell = vl_Grid.Rows(0).Cells(0)
+                        GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vl_Grid, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                        Dim vl_Line = xForm.OrdersDataSet.Details.Select("c_keyid = '100000010001'")(0)
+                        Assert.Equal("4.00 Units", CDec(vl_Line("c_qtyord")).ToString("N2") & " " & Trim(vl_Line("c_typesale")))
+                    End Sub, 90)
+        Assert.Equal("Units", vl_TypeSale)
+        Assert.Empty(Harness.Messages)
+    End Sub
+
     ''' <summary>The type sales a new line offers, in place of "Each": Units, its default, is the sixth.</summary>
     Friend Shared Sub AddTypeSales()
         Scalar("DELETE FROM SelOptions WHERE c_typeid = '03'")
