@@ -57,7 +57,7 @@ Partial Class OrdItemSubKit
         Me.DetailC_costTextBox = New System.Windows.Forms.TextBox()
         Me.DetailC_taxableTextBox = New System.Windows.Forms.TextBox()
         Me.DetailC_statcodeTextBox = New System.Windows.Forms.TextBox()
-        Me.DetailKitBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DetailKitBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.DetailKitTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.DetailKitTableAdapter()
         Me.DetailC_warehouseTextBox = New System.Windows.Forms.TextBox()
         Me.DetailC_itemnoTextBox = New System.Windows.Forms.TextBox()

@@ -396,6 +396,49 @@ Public Class OrderEntryTests
         Assert.Empty(Harness.Messages)
     End Sub
 
+    ''' <summary>
+    ''' Create/Edit Orders: the Custom Frame line of an open order, applied in Line Item Entry,
+    ''' opens Order Kit Items; two components added there (Add Item, End in the list, Apply, Line
+    ''' Item Entry) and saved are two DetailKit rows with their items, quantities and amounts.
+    ''' </summary>
+    <Fact>
+    Public Sub EditOrders_KitTakesTwoComponents()
+        Prepare()
+        AddTypeSales()
+        AddOrder("10000001", "001")
+        Scalar("UPDATE Details SET c_type = 'Custom Frame', c_typesale = 'Units' WHERE c_keyid = '100000010001'")
+        AddItem("001", "GLASS-1", "Clear glass", 4D, 100D)
+        AddItem("001", "MAT-1", "White mat", 1.5D, 100D)
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Run(Sub()
+                        Dim xForm = OpenEditOrders()
+                        xForm.m_GetNextPanelOrdNo.Focus()
+                        xForm.m_GetNextPanelOrdNo.Text = "10000001"
+                        xForm.SelectNextControl(xForm.m_GetNextPanelOrdNo, True, True, True, True)
+                        xForm.m_GetNextSearch.PerformClick()
+                        Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso xForm.FormHeader.Text.StartsWith("Edit Work Order"), 30)
+                        Harness.OnForm(Of OrdLineItems)(Sub(f) LineEntry(f, "1"))
+                        Harness.OnForm(Of OrdItemSubKit)(Sub(f)
+                                                             For Each vl_Item In {"GLASS-1", "MAT-1"}
+                                                                 Harness.WaitUntil(Function() f.CmdAddItem.Enabled, 20)
+                                                                 f.CmdAddItem.PerformClick()
+                                                                 f.m_TypeIDFilter.Text = vl_Item
+                                                                 GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SubInvtListDataGridView, {New KeyEventArgs(Keys.End)})
+                                                                 Harness.OnForm(Of OrdLineItems)(Sub(l) LineEntry(l, If(vl_Item = "MAT-1", "3", "2")))
+                                                                 f.m_GetNewItemPanelCmdApply.PerformClick()
+                                                             Next
+                                                             Harness.Answer("Yes")
+                                                             f.CmdSaveAll.PerformClick()
+                                                         End Sub)
+                        Dim vl_Grid = xForm.DetailsDataGridView
+                        vl_Grid.CurrentCell = vl_Grid.Rows(0).Cells(0)
+                        GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vl_Grid, {New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                    End Sub, 60)
+        Assert.Equal("GLASS-1 2.00 8.00 BOARD-A | MAT-1 3.00 4.50 BOARD-A",
+                     String.Join(" | ", OrderHelperTests.Query("SELECT c_itemno, c_qtyord, c_subtotal, c_itemkey FROM DetailKit WHERE c_invno = '10000001' ORDER BY c_keyid").Rows.Cast(Of DataRow)().
+                                 Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) Trim(Convert.ToString(v)))))))
+    End Sub
+
     ''' <summary>The type sales a new line offers, in place of "Each": Units, its default, is the sixth.</summary>
     Friend Shared Sub AddTypeSales()
         Scalar("DELETE FROM SelOptions WHERE c_typeid = '03'")
