@@ -225,7 +225,7 @@ Partial Public Class PoOrderEntry
         Dim LvOrdTot As Decimal
         Dim lv_ShipAmt As Decimal
         Dim lv_TotalSale As Decimal
-        Dim lv_NumItems As Integer
+        Dim lv_NumItems As Decimal
         Dim lv_Runitprice As Decimal
         Dim lv_QtyOrd As Decimal
         Dim lv_QtyShip As Decimal
@@ -256,7 +256,7 @@ Partial Public Class PoOrderEntry
                 If LvRow.c_statcode <> "D" Then
                     ' TryParse sets the result to 0 when it fails, so a blank field gives 0 rather
                     ' than the previous line's value.
-                    Integer.TryParse(LvRow.c_altqty, lv_NumItems)
+                    Decimal.TryParse(LvRow.c_altqty, lv_NumItems)
                     Decimal.TryParse(LvRow.c_runitprice, lv_Runitprice)
                     Decimal.TryParse(LvRow.c_qtyord, lv_QtyOrd)
                     Decimal.TryParse(LvRow.c_qtyship, lv_QtyShip)

@@ -380,6 +380,47 @@ Public Class PurchaseOrderTests
         Assert.Equal(80D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
     End Sub
 
+    ''' <summary>
+    ''' A partial receipt posted to AP (the lines read back from the database, their ratio 1.00000)
+    ''' keeps the PO's total of what was received and writes it into the payable.
+    ''' </summary>
+    <Fact>
+    Public Sub PartialReceiptPostedToApKeepsTheTotalReceived()
+        TestDatabase.Fresh()
+        Scalar("UPDATE Warehouse SET c_holdsys = 1 WHERE c_sysid = '001'")
+        Session.LogOn()
+        AddPurchaseData()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Answer("OK")
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm)
+                        frm.CmdEdit.PerformClick()
+                        frm.CmdPost.PerformClick()
+                        Dim vl_Grid = frm.ShipMentDataGridView
+                        Dim vl_Row = vl_Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(3).Value) = "BOARD-B")
+                        vl_Grid.CurrentCell = vl_Row.Cells(1)
+                        vl_Row.Cells(1).Value = 6D
+                        Raise(frm.m_PostToAPCheckBox, "OnClick")
+                        Leave(frm.apC_InvNoTextBox, "INV-502")
+                        SelectTab(frm.TabControl1, frm.Header)
+                        frm.CmdApply.PerformClick()
+                        SaveAll(frm)
+                        frm.Close()
+                    End Sub, 90)
+        ' 10 at 5.00 and 6 at 3.00
+        Assert.Equal(68D, CDec(Scalar("SELECT c_totsale FROM poMaster WHERE c_custno = '000100'")))
+        Assert.Equal(68D, CDec(Scalar("SELECT c_amount FROM apMaster WHERE c_invno = 'INV-502'")))
+        Assert.Equal(68D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
+        Assert.Equal(6D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+    End Sub
+
     ''' <summary>From the main menu: a PO received without Post To AP is closed, writes no payable, and Purchase > PO-History lists it.</summary>
     <Fact>
     Public Sub ReceivedPurchaseOrderIsInThePoHistory()
