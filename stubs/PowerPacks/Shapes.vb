@@ -1,7 +1,9 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks (Visual Basic Power Packs), which is not to be
 ' had here. Only what the program's designer code uses: ShapeContainer (a control holding the
 ' shapes), Shape, RectangleShape, LineShape and BackStyle. The container paints its rectangles
-' as plain outlines (filled when opaque) and its lines as plain lines; the shapes do nothing else.
+' as plain outlines (filled when opaque) and its lines as plain lines onto its parent, beneath the
+' parent's controls, and is itself hidden and of no size, so every click reaches the controls (as
+' the real one lets them through); the shapes do nothing else.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing
@@ -28,7 +30,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Sub
 
         Protected Sub Repaint()
-            If m_Parent IsNot Nothing Then m_Parent.Invalidate()
+            If m_Parent IsNot Nothing Then m_Parent.Repaint()
         End Sub
 
         Friend MustOverride Sub Draw(g As Graphics, foreColor As Color)
@@ -195,20 +197,20 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Protected Overrides Sub InsertItem(index As Integer, item As Shape)
             MyBase.InsertItem(index, item)
             item.SetParent(m_Owner)
-            m_Owner.Invalidate()
+            m_Owner.Repaint()
         End Sub
 
         Protected Overrides Sub SetItem(index As Integer, item As Shape)
             Me(index).SetParent(Nothing)
             MyBase.SetItem(index, item)
             item.SetParent(m_Owner)
-            m_Owner.Invalidate()
+            m_Owner.Repaint()
         End Sub
 
         Protected Overrides Sub RemoveItem(index As Integer)
             Me(index).SetParent(Nothing)
             MyBase.RemoveItem(index)
-            m_Owner.Invalidate()
+            m_Owner.Repaint()
         End Sub
 
         Protected Overrides Sub ClearItems()
@@ -216,19 +218,23 @@ Namespace Microsoft.VisualBasic.PowerPacks
                 s.SetParent(Nothing)
             Next
             MyBase.ClearItems()
-            m_Owner.Invalidate()
+            m_Owner.Repaint()
         End Sub
     End Class
 
-    ''' <summary>The control that holds the shapes and paints them, in the order they were added.</summary>
+    ''' <summary>
+    ''' The control that holds the shapes and paints them, in the order they were added, on its
+    ''' parent's background (the parent's controls stay above them and get every click).
+    ''' </summary>
     Public Class ShapeContainer
         Inherits UserControl
 
         Private ReadOnly m_Shapes As ShapeCollection
+        Private m_Host As Control
 
         Public Sub New()
             m_Shapes = New ShapeCollection(Me)
-            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+            Visible = False
         End Sub
 
         Public ReadOnly Property Shapes As ShapeCollection
@@ -237,12 +243,31 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
         End Property
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        ''' <summary>Of no size, so no point of the parent finds it (GetChildAtPoint).</summary>
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, 0, 0, specified)
+        End Sub
+
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            If m_Host IsNot Nothing Then RemoveHandler m_Host.Paint, AddressOf PaintShapes
+            m_Host = Parent
+            If m_Host IsNot Nothing Then AddHandler m_Host.Paint, AddressOf PaintShapes
+            MyBase.OnParentChanged(e)
+            Repaint()
+        End Sub
+
+        Friend Sub Repaint()
+            If m_Host IsNot Nothing Then m_Host.Invalidate()
+        End Sub
+
+        Private Sub PaintShapes(sender As Object, e As PaintEventArgs)
+            Dim vl_State As Drawing2D.GraphicsState = e.Graphics.Save()
             e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
+            e.Graphics.TranslateTransform(Left, Top)
             For Each s As Shape In m_Shapes
                 s.Draw(e.Graphics, ForeColor)
             Next
+            e.Graphics.Restore(vl_State)
         End Sub
     End Class
 

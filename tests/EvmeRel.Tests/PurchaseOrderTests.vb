@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Drawing
 
 ''' <summary>
 ''' Purchasing (issue 14): purchase orders entered, printed and received (optionally into payables)
@@ -419,6 +420,58 @@ Public Class PurchaseOrderTests
         Assert.Equal(68D, CDec(Scalar("SELECT c_amount FROM apMaster WHERE c_invno = 'INV-502'")))
         Assert.Equal(68D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
         Assert.Equal(6D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+    End Sub
+
+    ''' <summary>The colour the screen shows at the middle of a control (what a user sees there).</summary>
+    Private Shared Function ScreenColor(ByVal c As Control) As Color
+        c.FindForm().Refresh()
+        Application.DoEvents()
+        Using vl_Shot As New Bitmap(1, 1)
+            Using g As Graphics = Graphics.FromImage(vl_Shot)
+                g.CopyFromScreen(c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)), Point.Empty, New Size(1, 1))
+            End Using
+            Return vl_Shot.GetPixel(0, 0)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The controls laid under a screen's shapes are reached and drawn: a click on the Shipment
+    ''' page's Post To AP box or on the Details page's lines lands on them, and Reports > Inventory
+    ''' shows its vendor box (white), not the shape's background over it.
+    ''' </summary>
+    <Fact>
+    Public Sub ControlsUnderShapesAreReachedAndDrawn()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("Yes")
+        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Dim vl_Box As Color
+        Harness.OnForm(Of RptInventory)(Sub(f)
+                                            vl_Box = ScreenColor(f.m_VendNo)
+                                            f.Close()
+                                        End Sub)
+        Dim vl_Hit As New List(Of String)
+        Harness.Run(Sub()
+                        Dim frm = OpenPoEntry("S", "C")
+                        EnterPurchaseOrder(frm)
+                        frm.CmdEdit.PerformClick()
+                        frm.CmdPost.PerformClick()
+                        Dim vl_Check = frm.m_PostToAPCheckBox
+                        vl_Hit.Add(frm.Shipment.GetChildAtPoint(vl_Check.Location + New Size(vl_Check.Width \ 2, vl_Check.Height \ 2))?.Name)
+                        Dim vl_Grid = frm.DetailsDataGridView
+                        vl_Hit.Add(frm.Details.GetChildAtPoint(vl_Grid.Location + New Size(vl_Grid.Width \ 2, vl_Grid.Height \ 2))?.Name)
+                        frm.Close()
+                        ' Reports > Inventory > Usage, as its menu handler opens it
+                        Using vl_Rpt As New RptInventory
+                            vl_Rpt.ReceiveVars("U")
+                            vl_Rpt.TopLevel = True
+                            vl_Rpt.ShowDialog()
+                        End Using
+                    End Sub, 90)
+        Assert.Equal({"m_PostToAPCheckBox", "DetailsDataGridView"}, vl_Hit.ToArray())
+        Assert.Equal(SystemColors.Window.ToArgb(), vl_Box.ToArgb())
     End Sub
 
     ''' <summary>From the main menu: a PO received without Post To AP is closed, writes no payable, and Purchase > PO-History lists it.</summary>
