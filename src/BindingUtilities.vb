@@ -106,4 +106,39 @@ Module BindingUtilities
         End If
     End Sub
 
+    ''' <summary>
+    ''' For Mono: a bound combo box shown a value that is none of its entries (a new row's empty
+    ''' column) is left on no entry, as Windows does; Mono keeps the entry it was on, so a screen
+    ''' that then picks that entry changes nothing and the row stays empty. And an entry picked
+    ''' reaches the row, which Mono's binding misses after no entry.
+    ''' </summary>
+    Sub p_BindComboNoEntry(ByVal cParent As Control)
+        For Each cControl As Control In cParent.Controls
+            For Each cBinding As Binding In cControl.DataBindings
+                If TypeOf cControl Is ComboBox AndAlso cBinding.PropertyName = "Text" Then
+                    AddHandler cBinding.Format, AddressOf p_NoEntryNoIndex
+                    AddHandler CType(cControl, ComboBox).SelectedIndexChanged, Sub(s, a) p_PickToRow(cBinding)
+                End If
+            Next
+            p_BindComboNoEntry(cControl)
+        Next
+    End Sub
+
+    Private Sub p_NoEntryNoIndex(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        Dim cBinding As Binding = CType(sender, Binding)
+        Dim cCombo As ComboBox = CType(cBinding.Control, ComboBox)
+        If cCombo.SelectedIndex < 0 OrElse cCombo.FindStringExact(If(IsDBNull(e.Value) OrElse e.Value Is Nothing, "", CStr(e.Value))) >= 0 Then Exit Sub
+        Dim vMode As DataSourceUpdateMode = cBinding.DataSourceUpdateMode
+        cBinding.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        cCombo.SelectedIndex = -1
+        cBinding.DataSourceUpdateMode = vMode
+    End Sub
+
+    Private Sub p_PickToRow(ByVal cBinding As Binding)
+        If Not cBinding.IsBinding OrElse cBinding.DataSourceUpdateMode <> DataSourceUpdateMode.OnPropertyChanged OrElse cBinding.Control.Text = "" Then Exit Sub
+        Dim cCurrent As Object = cBinding.BindingManagerBase.Current
+        If cCurrent Is Nothing OrElse Trim(cBinding.BindingManagerBase.GetItemProperties().Find(cBinding.BindingMemberInfo.BindingField, True).GetValue(cCurrent).ToString()) = Trim(cBinding.Control.Text) Then Exit Sub
+        cBinding.WriteValue()
+    End Sub
+
 End Module

@@ -156,6 +156,48 @@ Public Class InventoryTests
         Assert.Equal("FRAME-100 Oak frame", vl_Found)
     End Sub
 
+    ''' <summary>
+    ''' Add, as a user keys a Standard Unit item: its number (leaving the box fills the defaults),
+    ''' description, price 4, 12 at an alternate price, cost and re-order point; then Apply if it
+    ''' is offered. Returns the type and width the new item started with.
+    ''' </summary>
+    Private Shared Function AddStandardUnit(ByVal f As Inventory, ByVal itemNo As String) As String
+        f.CmdAddNewRec.PerformClick()
+        f.C_itemnoTextBox.Text = itemNo
+        LeaveField(f.C_itemnoTextBox)
+        Dim vl_Started As String = f.C_typeComboBox.Text & "/" & f.C_iwidthComboBox.Text
+        f.C_descripTextBox.Text = "Unit " & itemNo
+        f.C_price4TextBox.Text = "9.50"
+        f.C_altqty1TextBox.Text = "12"
+        f.C_altprice1TextBox.Text = "96.00"
+        f.C_costTextBox.Text = "4.2500"
+        f.C_reorderTextBox.Text = "6.00"
+        If f.CmdApply.Enabled Then f.CmdApply.PerformClick()
+        Return vl_Started
+    End Function
+
+    ''' <summary>File > Inventory (Single): a new item starts with the first Type and Width, so a Standard Unit item can be applied and saved.</summary>
+    <Fact>
+    Public Sub NewStandardUnitItemStartsWithTheFirstTypeAndWidthAndIsSaved()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        Dim vl_Started As String = ""
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("S")
+                        Harness.Ignore(Of MiscUpdates)()
+                        vl_Started = AddStandardUnit(f, "UNIT-100")
+                        Harness.Answer("Yes")
+                        Harness.Answer("No")
+                        f.CmdSaveAll.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("Stock/1 inch", vl_Started)
+        Dim vl_Col = Function(c As String) Trim(CStr(Scalar("SELECT " & c & " FROM Inventory WHERE c_itemno = 'UNIT-100'")))
+        Assert.Equal({"Standard Unit", "Stock", "1 inch"}, {vl_Col("c_class"), vl_Col("c_type"), vl_Col("c_iwidth")})
+        Assert.Equal({9.5D, 12D, 96D, 4.25D, 6D}, {CDec(vl_Col("c_price4")), CDec(vl_Col("c_altqty1")), CDec(vl_Col("c_altprice1")), CDec(vl_Col("c_cost")), CDec(vl_Col("c_reorder"))})
+    End Sub
+
     <Fact>
     Public Sub AdjustmentChangesOnHandIsLoggedAndPostsItsJournalLines()
         TestDatabase.Fresh()
