@@ -24,8 +24,15 @@ Public Class AddNewBindingSource
                 Try
                     vl_Binding.ReadValue()
                 Catch ex As Exception
-                    ' An empty column that the control cannot show (a check box's Boolean) keeps
-                    ' the control as it was; the screen writes it next.
+                    ' An empty column that the control cannot show (a check box's Boolean) leaves
+                    ' a check box unchecked, as Windows shows it, and anything else as it was; the
+                    ' screen writes it next.
+                    If vl_Binding.PropertyName = "Checked" Then
+                        Dim vl_Mode As System.Windows.Forms.DataSourceUpdateMode = vl_Binding.DataSourceUpdateMode
+                        vl_Binding.DataSourceUpdateMode = System.Windows.Forms.DataSourceUpdateMode.Never
+                        CallByName(vl_Binding.Control, "Checked", CallType.Let, False)
+                        vl_Binding.DataSourceUpdateMode = vl_Mode
+                    End If
                 End Try
             Next
         End If

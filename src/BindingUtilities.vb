@@ -110,17 +110,19 @@ Module BindingUtilities
     ''' For Mono: a bound combo box shown a value that is none of its entries (a new row's empty
     ''' column) is left on no entry, as Windows does; Mono keeps the entry it was on, so a screen
     ''' that then picks that entry changes nothing and the row stays empty. And an entry picked
-    ''' reaches the row, which Mono's binding misses after no entry.
+    ''' reaches the row, which Mono's binding misses after no entry. An emptied box leaves its
+    ''' number column empty, as p_BindOnChange does (Mono would throw out of the binding).
     ''' </summary>
-    Sub p_BindComboNoEntry(ByVal cParent As Control)
+    Sub p_BindBoxes(ByVal cParent As Control)
         For Each cControl As Control In cParent.Controls
             For Each cBinding As Binding In cControl.DataBindings
+                If cBinding.PropertyName = "Text" Then AddHandler cBinding.Parse, AddressOf p_BlankIsNull
                 If TypeOf cControl Is ComboBox AndAlso cBinding.PropertyName = "Text" Then
                     AddHandler cBinding.Format, AddressOf p_NoEntryNoIndex
                     AddHandler CType(cControl, ComboBox).SelectedIndexChanged, Sub(s, a) p_PickToRow(cBinding)
                 End If
             Next
-            p_BindComboNoEntry(cControl)
+            p_BindBoxes(cControl)
         Next
     End Sub
 

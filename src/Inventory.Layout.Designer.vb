@@ -651,7 +651,7 @@ Partial Class Inventory
         Me.PopUpsTab = New System.Windows.Forms.TabPage()
         Me.AltVendorTab = New System.Windows.Forms.TabPage()
         Me.InventoryDataSet = New EvmeRel.InventoryDataSet()
-        Me.InventoryBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.InventoryBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.InventoryTableAdapter = New EvmeRel.InventoryDataSetTableAdapters.InventoryTableAdapter()
         Me.TableAdapterManager = New EvmeRel.InventoryDataSetTableAdapters.TableAdapterManager()
         Me.InventoryDataGridView = New System.Windows.Forms.DataGridView()

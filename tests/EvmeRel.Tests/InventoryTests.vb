@@ -198,6 +198,36 @@ Public Class InventoryTests
         Assert.Equal({9.5D, 12D, 96D, 4.25D, 6D}, {CDec(vl_Col("c_price4")), CDec(vl_Col("c_altqty1")), CDec(vl_Col("c_altprice1")), CDec(vl_Col("c_cost")), CDec(vl_Col("c_reorder"))})
     End Sub
 
+    ''' <summary>Two new items added one after the other in one visit (Apply each, then Save All) are both saved whole and listed.</summary>
+    <Fact>
+    Public Sub TwoNewItemsInOneVisitAreBothSavedAndListed()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        Dim vl_Listed As String = ""
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("S")
+                        Harness.Ignore(Of MiscUpdates)()
+                        AddStandardUnit(f, "UNIT-100")
+                        AddStandardUnit(f, "UNIT-200")
+                        Harness.Answer("Yes")
+                        Harness.Answer("No")
+                        f.CmdSaveAll.PerformClick()
+                        f.Close()
+                        ' the item file opened again finds each by its number
+                        For Each vl_Item In {"UNIT-100", "UNIT-200"}
+                            f = OpenInventory("S")
+                            f.m_TypeIDFilter.Text = vl_Item
+                            Validated(f.m_TypeIDFilter)
+                            Harness.WaitUntil(Function() f.InventoryBindingSource.Count = 1 And Not v_cThreadRunning(1))
+                            vl_Listed &= If(vl_Listed = "", "", ",") & String.Join(",", From r As DataRowView In f.InventoryBindingSource Select Trim(r("c_itemno")))
+                            f.Close()
+                        Next
+                    End Sub)
+        Assert.Equal("UNIT-100,UNIT-200", vl_Listed)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_warehouse = '001' AND c_active = 1 AND c_type = 'Stock' AND c_price4 = 9.5")))
+    End Sub
+
     <Fact>
     Public Sub AdjustmentChangesOnHandIsLoggedAndPostsItsJournalLines()
         TestDatabase.Fresh()
