@@ -424,6 +424,55 @@ Public Class InventoryTests
         Assert.Equal(15D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-500'")))
     End Sub
 
+    ''' <summary>
+    ''' A user emptying a number box to type another value: in the item file (a price, the cost,
+    ''' the re-order point, an alternate quantity) and in Quick Inventory (a price), no error; the
+    ''' value typed next is kept.
+    ''' </summary>
+    <Fact>
+    Public Sub EmptyingANumberBoxOnTheWayToAnotherValueIsNoError()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        AddItem("FRAME-600", 5D, 2D)
+        Dim vl_Typed As String = ""
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("H")
+                        f.m_TypeIDFilter.Text = "FRAME-600"
+                        f.CmdEdit.PerformClick()
+                        For Each vl_Box In {f.C_price4TextBox, f.C_costTextBox, f.C_reorderTextBox, f.C_altqty1TextBox}
+                            vl_Box.Focus()
+                            vl_Box.Text = ""
+                            vl_Box.Text = "12"
+                        Next
+                        vl_Typed = String.Join(",", From c In {"c_price4", "c_cost", "c_reorder", "c_altqty1"} Select CDec(CType(f.InventoryBindingSource.Current, DataRowView)(c)).ToString("0"))
+                        f.CmdCancelEdit.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("12,12,12,12", vl_Typed)
+        Harness.OnForm(Of QuickInvt)(Sub(f)
+                                         Harness.WaitUntil(Function() f.CmdRefresh.Enabled And Not v_cThreadRunning(1))
+                                         f.m_TypeIDFilter.Text = "FRAME-600"
+                                         f.m_SaveAtApply.Checked = True
+                                         f.CmdEdit.PerformClick()
+                                         f.C_price1TextBox.Focus()
+                                         f.C_price1TextBox.Text = ""
+                                         f.C_price1TextBox.Text = "15.00"
+                                         Validated(f.C_price1TextBox)
+                                         f.CmdApply.PerformClick()
+                                         f.CmdCancelEdit.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Harness.Run(Sub()
+                        Using frm As New QuickInvt
+                            frm.ReceiveVars("S")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal(15D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-600'")))
+    End Sub
+
     <Fact>
     Public Sub RenamingAnItemNumberChangesItInEveryTable()
         TestDatabase.Fresh()
