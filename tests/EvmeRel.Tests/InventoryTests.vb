@@ -156,6 +156,78 @@ Public Class InventoryTests
         Assert.Equal("FRAME-100 Oak frame", vl_Found)
     End Sub
 
+    ''' <summary>
+    ''' Add, as a user keys a Standard Unit item: its number (leaving the box fills the defaults),
+    ''' description, price 4, 12 at an alternate price, cost and re-order point; then Apply if it
+    ''' is offered. Returns the type and width the new item started with.
+    ''' </summary>
+    Private Shared Function AddStandardUnit(ByVal f As Inventory, ByVal itemNo As String) As String
+        f.CmdAddNewRec.PerformClick()
+        f.C_itemnoTextBox.Text = itemNo
+        LeaveField(f.C_itemnoTextBox)
+        Dim vl_Started As String = f.C_typeComboBox.Text & "/" & f.C_iwidthComboBox.Text
+        f.C_descripTextBox.Text = "Unit " & itemNo
+        f.C_price4TextBox.Text = "9.50"
+        f.C_altqty1TextBox.Text = "12"
+        f.C_altprice1TextBox.Text = "96.00"
+        f.C_costTextBox.Text = "4.2500"
+        f.C_reorderTextBox.Text = "6.00"
+        If f.CmdApply.Enabled Then f.CmdApply.PerformClick()
+        Return vl_Started
+    End Function
+
+    ''' <summary>File > Inventory (Single): a new item starts with the first Type and Width, so a Standard Unit item can be applied and saved.</summary>
+    <Fact>
+    Public Sub NewStandardUnitItemStartsWithTheFirstTypeAndWidthAndIsSaved()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        Dim vl_Started As String = ""
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("S")
+                        Harness.Ignore(Of MiscUpdates)()
+                        vl_Started = AddStandardUnit(f, "UNIT-100")
+                        Harness.Answer("Yes")
+                        Harness.Answer("No")
+                        f.CmdSaveAll.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("Stock/1 inch", vl_Started)
+        Dim vl_Col = Function(c As String) Trim(CStr(Scalar("SELECT " & c & " FROM Inventory WHERE c_itemno = 'UNIT-100'")))
+        Assert.Equal({"Standard Unit", "Stock", "1 inch"}, {vl_Col("c_class"), vl_Col("c_type"), vl_Col("c_iwidth")})
+        Assert.Equal({9.5D, 12D, 96D, 4.25D, 6D}, {CDec(vl_Col("c_price4")), CDec(vl_Col("c_altqty1")), CDec(vl_Col("c_altprice1")), CDec(vl_Col("c_cost")), CDec(vl_Col("c_reorder"))})
+    End Sub
+
+    ''' <summary>Two new items added one after the other in one visit (Apply each, then Save All) are both saved whole and listed.</summary>
+    <Fact>
+    Public Sub TwoNewItemsInOneVisitAreBothSavedAndListed()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        Dim vl_Listed As String = ""
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("S")
+                        Harness.Ignore(Of MiscUpdates)()
+                        AddStandardUnit(f, "UNIT-100")
+                        AddStandardUnit(f, "UNIT-200")
+                        Harness.Answer("Yes")
+                        Harness.Answer("No")
+                        f.CmdSaveAll.PerformClick()
+                        f.Close()
+                        ' the item file opened again finds each by its number
+                        For Each vl_Item In {"UNIT-100", "UNIT-200"}
+                            f = OpenInventory("S")
+                            f.m_TypeIDFilter.Text = vl_Item
+                            Validated(f.m_TypeIDFilter)
+                            Harness.WaitUntil(Function() f.InventoryBindingSource.Count = 1 And Not v_cThreadRunning(1))
+                            vl_Listed &= If(vl_Listed = "", "", ",") & String.Join(",", From r As DataRowView In f.InventoryBindingSource Select Trim(r("c_itemno")))
+                            f.Close()
+                        Next
+                    End Sub)
+        Assert.Equal("UNIT-100,UNIT-200", vl_Listed)
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_warehouse = '001' AND c_active = 1 AND c_type = 'Stock' AND c_price4 = 9.5")))
+    End Sub
+
     <Fact>
     Public Sub AdjustmentChangesOnHandIsLoggedAndPostsItsJournalLines()
         TestDatabase.Fresh()
@@ -349,6 +421,55 @@ Public Class InventoryTests
                         End Using
                     End Sub)
         Assert.Equal(15D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-500'")))
+    End Sub
+
+    ''' <summary>
+    ''' A user emptying a number box to type another value: in the item file (a price, the cost,
+    ''' the re-order point, an alternate quantity) and in Quick Inventory (a price), no error; the
+    ''' value typed next is kept.
+    ''' </summary>
+    <Fact>
+    Public Sub EmptyingANumberBoxOnTheWayToAnotherValueIsNoError()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPickLists()
+        AddItem("FRAME-600", 5D, 2D)
+        Dim vl_Typed As String = ""
+        Harness.Run(Sub()
+                        Dim f = OpenInventory("H")
+                        f.m_TypeIDFilter.Text = "FRAME-600"
+                        f.CmdEdit.PerformClick()
+                        For Each vl_Box In {f.C_price4TextBox, f.C_costTextBox, f.C_reorderTextBox, f.C_altqty1TextBox}
+                            vl_Box.Focus()
+                            vl_Box.Text = ""
+                            vl_Box.Text = "12"
+                        Next
+                        vl_Typed = String.Join(",", From c In {"c_price4", "c_cost", "c_reorder", "c_altqty1"} Select CDec(CType(f.InventoryBindingSource.Current, DataRowView)(c)).ToString("0"))
+                        f.CmdCancelEdit.PerformClick()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("12,12,12,12", vl_Typed)
+        Harness.OnForm(Of QuickInvt)(Sub(f)
+                                         Harness.WaitUntil(Function() f.CmdRefresh.Enabled And Not v_cThreadRunning(1))
+                                         f.m_TypeIDFilter.Text = "FRAME-600"
+                                         f.m_SaveAtApply.Checked = True
+                                         f.CmdEdit.PerformClick()
+                                         f.C_price1TextBox.Focus()
+                                         f.C_price1TextBox.Text = ""
+                                         f.C_price1TextBox.Text = "15.00"
+                                         Validated(f.C_price1TextBox)
+                                         f.CmdApply.PerformClick()
+                                         f.CmdCancelEdit.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        Harness.Run(Sub()
+                        Using frm As New QuickInvt
+                            frm.ReceiveVars("S")
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal(15D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-600'")))
     End Sub
 
     <Fact>
