@@ -381,47 +381,6 @@ Public Class PurchaseOrderTests
         Assert.Equal(80D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
     End Sub
 
-    ''' <summary>
-    ''' A partial receipt posted to AP (the lines read back from the database, their ratio 1.00000)
-    ''' keeps the PO's total of what was received and writes it into the payable.
-    ''' </summary>
-    <Fact>
-    Public Sub PartialReceiptPostedToApKeepsTheTotalReceived()
-        TestDatabase.Fresh()
-        Scalar("UPDATE Warehouse SET c_holdsys = 1 WHERE c_sysid = '001'")
-        Session.LogOn()
-        AddPurchaseData()
-        Harness.Ignore(Of MiscUpdates)()
-        Harness.Ignore(Of GLUpdates)()
-        Harness.Ignore(Of OrderUpdates)()
-        Harness.Answer("Yes")
-        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
-        Harness.Answer("OK")
-        Harness.Answer("Yes")
-        Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
-        Harness.Run(Sub()
-                        Dim frm = OpenPoEntry("S", "C")
-                        EnterPurchaseOrder(frm)
-                        frm.CmdEdit.PerformClick()
-                        frm.CmdPost.PerformClick()
-                        Dim vl_Grid = frm.ShipMentDataGridView
-                        Dim vl_Row = vl_Grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Trim(r.Cells(3).Value) = "BOARD-B")
-                        vl_Grid.CurrentCell = vl_Row.Cells(1)
-                        vl_Row.Cells(1).Value = 6D
-                        Raise(frm.m_PostToAPCheckBox, "OnClick")
-                        Leave(frm.apC_InvNoTextBox, "INV-502")
-                        SelectTab(frm.TabControl1, frm.Header)
-                        frm.CmdApply.PerformClick()
-                        SaveAll(frm)
-                        frm.Close()
-                    End Sub, 90)
-        ' 10 at 5.00 and 6 at 3.00
-        Assert.Equal(68D, CDec(Scalar("SELECT c_totsale FROM poMaster WHERE c_custno = '000100'")))
-        Assert.Equal(68D, CDec(Scalar("SELECT c_amount FROM apMaster WHERE c_invno = 'INV-502'")))
-        Assert.Equal(68D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
-        Assert.Equal(6D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-B'")))
-    End Sub
-
     ''' <summary>The colour the screen shows at the middle of a control (what a user sees there).</summary>
     Private Shared Function ScreenColor(ByVal c As Control) As Color
         c.FindForm().Refresh()
@@ -513,11 +472,14 @@ Public Class PurchaseOrderTests
 
     ''' <summary>
     ''' On the Shipment page a negative received quantity is refused with the code's message and put
-    ''' back to the quantity ordered; a partial receipt raises on-hand by what was received.
+    ''' back to the quantity ordered; a partial receipt raises on-hand by what was received and, posted
+    ''' to AP (the lines read back from the database, their ratio 1.00000), keeps the PO's total of what
+    ''' was received and writes it into the payable.
     ''' </summary>
     <Fact>
     Public Sub PartialReceiptRaisesOnHandByWhatWasReceived()
         TestDatabase.Fresh()
+        Scalar("UPDATE Warehouse SET c_holdsys = 1 WHERE c_sysid = '001'")
         Session.LogOn()
         AddPurchaseData()
         Harness.Ignore(Of MiscUpdates)()
@@ -525,6 +487,7 @@ Public Class PurchaseOrderTests
         Harness.Ignore(Of OrderUpdates)()
         Harness.Answer("Yes")
         Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
+        Harness.Answer("OK")
         Harness.Answer("OK")
         Harness.Answer("Yes")
         Harness.OnForm(Of PrtPurchase)(Sub(f) f.Close())
@@ -540,6 +503,8 @@ Public Class PurchaseOrderTests
                         vl_Row.Cells(1).Value = -2D
                         vl_Reverted = CDec(vl_Row.Cells(1).Value)
                         vl_Row.Cells(1).Value = 6D
+                        Raise(frm.m_PostToAPCheckBox, "OnClick")
+                        Leave(frm.apC_InvNoTextBox, "INV-502")
                         SelectTab(frm.TabControl1, frm.Header)
                         frm.CmdApply.PerformClick()
                         SaveAll(frm)
@@ -550,6 +515,10 @@ Public Class PurchaseOrderTests
         Assert.Equal(6D, CDec(Scalar("SELECT c_qtyship FROM poDetails WHERE c_itemno = 'BOARD-A'")))
         Assert.Equal(6D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-A'")))
         Assert.Equal(10D, CDec(Scalar("SELECT c_onhand FROM Inventory WHERE c_itemno = 'BOARD-B'")))
+        ' 6 at 5.00 and 10 at 3.00
+        Assert.Equal(60D, CDec(Scalar("SELECT c_totsale FROM poMaster WHERE c_custno = '000100'")))
+        Assert.Equal(60D, CDec(Scalar("SELECT c_amount FROM apMaster WHERE c_invno = 'INV-502'")))
+        Assert.Equal(60D, CDec(Scalar("SELECT c_glamount FROM apDetails WHERE c_glacctno = '001-5000'")))
     End Sub
 
     ''' <summary>

@@ -355,13 +355,16 @@ Public Class ReportTests
         Prepare()
         InstallLetters()
         AddCustomer("100001", "Alder Frames", "NY", True)
-        Exec("UPDATE Billing SET c_addr2 = 'ZNULL', c_addr3 = 'ZNULL', c_addr4 = 'ZNULL', c_contact = 'Ann Alder', c_email = 'ann@alder.example' WHERE c_custno = '100001'")
+        AddCustomer("100002", "Birch Framing", "NJ", True)
+        Exec("UPDATE Billing SET c_addr2 = 'ZNULL', c_addr3 = 'ZNULL', c_addr4 = 'ZNULL', c_contact = 'Ann Alder', c_email = 'ann@alder.example'")
         Dim vl_Letters As New List(Of String)
         Dim vl_Shown As Shown = Nothing
         Harness.OnForm(Of RptCustAddrLabels)(Sub(f)
-                                                 f.m_GetNextPanelOrdNo.Text = "100001"
-                                                 LeaveField(f.m_GetNextPanelOrdNo)
-                                                 f.m_GetNextSearch.PerformClick()
+                                                 For Each vl_Acct In {"100001", "100002"}
+                                                     f.m_GetNextPanelOrdNo.Text = vl_Acct
+                                                     LeaveField(f.m_GetNextPanelOrdNo)
+                                                     f.m_GetNextSearch.PerformClick()
+                                                 Next
                                                  Harness.OnForm(Of PrtFormLetter)(Sub(l)
                                                                                       For Each r As OrdersDataSet.WDOmasterRow In l.OrdersDataSet.WDOmaster
                                                                                           vl_Letters.Add(r.c_note)
@@ -381,11 +384,13 @@ Public Class ReportTests
                             m_Rpt.ShowDialog()
                         End Using
                     End Sub, 60)
-        Assert.Single(vl_Letters)
+        ' each account its own letter, not the second written over the first
+        Assert.Equal(2, vl_Letters.Count)
         Dim vl_Lines = vl_Letters(0).Split({vbCrLf, vbLf}, StringSplitOptions.None)
         Assert.Equal({"Alder Frames", "1 Main St", "Albany, NY 12201", "", "", "Dear Ann Alder,"}, vl_Lines.Take(6).ToArray())
-        Assert.Equal({"100001"}, Column(vl_Shown.Data.Tables("OrdersDataSet_WDOmaster"), "c_keyid"))
-        Assert.Equal(vl_Letters(0), vl_Shown.Data.Tables("OrdersDataSet_WDOmaster").Rows(0)("c_note"))
+        Assert.StartsWith("Birch Framing" & vbLf, vl_Letters(1).Replace(vbCrLf, vbLf))
+        Assert.Equal({"100001", "100002"}, Column(vl_Shown.Data.Tables("OrdersDataSet_WDOmaster"), "c_keyid"))
+        Assert.Equal(vl_Letters, vl_Shown.Data.Tables("OrdersDataSet_WDOmaster").Rows.Cast(Of DataRow)().Select(Function(r) r("c_note").ToString()))
     End Sub
 
     ''' <summary>A new row of table with its values, the other columns as an entry screen leaves them, saved through update.</summary>
@@ -777,37 +782,7 @@ Public Class ReportTests
         InstallLetters()
         AddCustomer("100001", "Alder Frames", "NY", True)
         AddCustomer("100002", "Birch Framing", "NJ", False)
-        Exec("UPDATE Billing SET c_contact = 'Ann Alder', c_email = 'ann@alder.example' WHERE c_custno = '100001'")
-        Dim vl_Shown As Shown = Nothing
-        Harness.OnForm(Of RptCustomer)(Sub(f)
-                                           vl_Shown = OnReport(Of PrintCustomer)(Function(r) r.ReportViewer1)
-                                           f.CmdBuild.PerformClick()
-                                           f.Close()
-                                       End Sub)
-        ' Reports > Customers > Form Letters, as MunRptFormLetters_Click opens it
-        Harness.Run(Sub()
-                        Using m_Rpt As New RptCustomer
-                            m_Rpt.ReceiveVars("F")
-                            m_Rpt.TopLevel = True
-                            m_Rpt.ShowDialog()
-                        End Using
-                    End Sub, 60)
-        Dim vl_Letters = vl_Shown.Data.Tables("OrdersDataSet_WDOmaster")
-        Assert.Equal({"100001"}, Column(vl_Letters, "c_keyid"))
-        Assert.StartsWith("Alder Frames" & vbLf & "1 Main St" & vbLf, vl_Letters.Rows(0)("c_note").ToString().Replace(vbCrLf, vbLf))
-        Assert.Contains("Dear Ann Alder,", vl_Letters.Rows(0)("c_note").ToString())
-    End Sub
-
-    ''' <summary>
-    ''' Form letters for two accounts, from Reports > Customers > Form Letters and from Form Letters
-    ''' (Batch), are two letters, each holding its own account.
-    ''' </summary>
-    <Fact>
-    Public Sub FormLettersOfTwoAccountsHoldEachAccount()
-        Prepare()
-        InstallLetters()
-        AddCustomer("100001", "Alder Frames", "NY", True)
-        AddCustomer("100002", "Birch Framing", "NJ", True)
+        AddCustomer("100003", "Cedar Gallery", "CT", True)
         Exec("UPDATE Billing SET c_contact = 'Ann Alder', c_email = 'ann@alder.example'")
         Dim vl_Shown As Shown = Nothing
         Harness.OnForm(Of RptCustomer)(Sub(f)
@@ -824,34 +799,11 @@ Public Class ReportTests
                         End Using
                     End Sub, 60)
         Dim vl_Letters = vl_Shown.Data.Tables("OrdersDataSet_WDOmaster")
-        Assert.Equal({"100001", "100002"}, Column(vl_Letters, "c_keyid"))
-        Assert.Equal({"Alder Frames", "Birch Framing"}, vl_Letters.Rows.Cast(Of DataRow)().Select(Function(r) r("c_note").ToString().Split({vbCrLf, vbLf}, StringSplitOptions.None)(0)))
-
-        Harness.OnForm(Of RptCustAddrLabels)(Sub(f)
-                                                 For Each vl_Acct In {"100001", "100002"}
-                                                     f.m_GetNextPanelOrdNo.Text = vl_Acct
-                                                     LeaveField(f.m_GetNextPanelOrdNo)
-                                                     f.m_GetNextSearch.PerformClick()
-                                                 Next
-                                                 Harness.OnForm(Of PrtFormLetter)(Sub(l)
-                                                                                      vl_Shown = OnReport(Of PrtSingleLetter)(Function(r) r.ReportViewer1)
-                                                                                      l.CmdPrt.PerformClick()
-                                                                                      l.Close()
-                                                                                  End Sub)
-                                                 f.CmdBuild.PerformClick()
-                                                 f.Close()
-                                             End Sub)
-        ' Reports > Customers > Form Letters (Batch), as MunRptCustBatchLetters_Click opens it
-        Harness.Run(Sub()
-                        Using m_Rpt As New RptCustAddrLabels
-                            m_Rpt.ReceiveVars("L")
-                            m_Rpt.TopLevel = True
-                            m_Rpt.ShowDialog()
-                        End Using
-                    End Sub, 60)
-        vl_Letters = vl_Shown.Data.Tables("OrdersDataSet_WDOmaster")
-        Assert.Equal({"100001", "100002"}, Column(vl_Letters, "c_keyid"))
-        Assert.Equal({"Alder Frames", "Birch Framing"}, vl_Letters.Rows.Cast(Of DataRow)().Select(Function(r) r("c_note").ToString().Split({vbCrLf, vbLf}, StringSplitOptions.None)(0)))
+        ' each active account its own letter, not the second written over the first
+        Assert.Equal({"100001", "100003"}, Column(vl_Letters, "c_keyid"))
+        Assert.StartsWith("Alder Frames" & vbLf & "1 Main St" & vbLf, vl_Letters.Rows(0)("c_note").ToString().Replace(vbCrLf, vbLf))
+        Assert.Contains("Dear Ann Alder,", vl_Letters.Rows(0)("c_note").ToString())
+        Assert.StartsWith("Cedar Gallery" & vbLf, vl_Letters.Rows(1)("c_note").ToString().Replace(vbCrLf, vbLf))
     End Sub
 
     <Fact>
