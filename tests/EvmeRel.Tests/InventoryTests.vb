@@ -395,6 +395,7 @@ Public Class InventoryTests
         Assert.Equal("Larson Juhl", Scalar("SELECT c_descrip FROM Catalog WHERE c_keyid = 'LJ'"))
     End Sub
 
+    ''' <summary>Quick Inventory saves a price typed after the box was emptied (no error on the way).</summary>
     <Fact>
     Public Sub QuickEditChangesAPrice()
         TestDatabase.Fresh()
@@ -407,6 +408,7 @@ Public Class InventoryTests
                                          f.m_SaveAtApply.Checked = True
                                          f.CmdEdit.PerformClick()
                                          f.C_price1TextBox.Focus()
+                                         f.C_price1TextBox.Text = ""
                                          f.C_price1TextBox.Text = "15.00"
                                          Validated(f.C_price1TextBox)
                                          f.CmdApply.PerformClick()
@@ -424,9 +426,8 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' A user emptying a number box to type another value: in the item file (a price, the cost,
-    ''' the re-order point, an alternate quantity) and in Quick Inventory (a price), no error; the
-    ''' value typed next is kept.
+    ''' A user emptying a number box of the item file to type another value (a price, the cost,
+    ''' the re-order point, an alternate quantity): no error; the value typed next is kept.
     ''' </summary>
     <Fact>
     Public Sub EmptyingANumberBoxOnTheWayToAnotherValueIsNoError()
@@ -449,27 +450,6 @@ Public Class InventoryTests
                         f.Close()
                     End Sub)
         Assert.Equal("12,12,12,12", vl_Typed)
-        Harness.OnForm(Of QuickInvt)(Sub(f)
-                                         Harness.WaitUntil(Function() f.CmdRefresh.Enabled And Not v_cThreadRunning(1))
-                                         f.m_TypeIDFilter.Text = "FRAME-600"
-                                         f.m_SaveAtApply.Checked = True
-                                         f.CmdEdit.PerformClick()
-                                         f.C_price1TextBox.Focus()
-                                         f.C_price1TextBox.Text = ""
-                                         f.C_price1TextBox.Text = "15.00"
-                                         Validated(f.C_price1TextBox)
-                                         f.CmdApply.PerformClick()
-                                         f.CmdCancelEdit.PerformClick()
-                                         f.Close()
-                                     End Sub)
-        Harness.Run(Sub()
-                        Using frm As New QuickInvt
-                            frm.ReceiveVars("S")
-                            frm.TopLevel = True
-                            frm.ShowDialog()
-                        End Using
-                    End Sub)
-        Assert.Equal(15D, CDec(Scalar("SELECT c_price1 FROM Inventory WHERE c_itemno = 'FRAME-600'")))
     End Sub
 
     <Fact>

@@ -298,15 +298,7 @@ Public Class OrderEntryTests
         xForm.m_TypeIDFilter.Text = itemno
         xForm.SubInvtListDataGridView.CurrentCell = xForm.SubInvtListDataGridView.Rows(0).Cells(0)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xForm.SubInvtListDataGridView, {New KeyEventArgs(Keys.End)})
-        Harness.OnForm(Of OrdLineItems)(Sub(f)
-                                            Harness.WaitUntil(Function() f.DetailC_keyidTextBox.Text <> "" AndAlso f.DetailC_typesaleComboBox.Enabled, 10)
-                                            f.DetailC_typesaleComboBox.Focus()
-                                            f.SelectNextControl(f.DetailC_typesaleComboBox, True, True, True, True)
-                                            f.DetailC_qtyordTextBox.Focus()
-                                            f.DetailC_qtyordTextBox.Text = qty
-                                            f.DetailC_comt1TextBox.Focus()
-                                            f.CmdApply.PerformClick()
-                                        End Sub)
+        Harness.OnForm(Of OrdLineItems)(Sub(f) LineEntry(f, qty))
         Assert.True(xForm.m_GetNewItemPanelCmdApply.Enabled)
         xForm.m_GetNewItemPanelCmdApply.PerformClick()
     End Sub

@@ -388,11 +388,7 @@ Public Class ReceivablesTests
         Harness.Run(Sub()
                         Dim f = OpenPayments()
                         StartCheck(f, "CHK100", "100.00")
-                        PickInvoice(f)
-                        ' the user takes the offered amount and tabs through the discount
-                        f.m_PayAmtDiscount.Select()
-                        f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
-                        f.CashCmdApply.PerformClick()
+                        ApplyOffered(f)
                         f.CmdApply.PerformClick()
                         f.CmdSaveAll.PerformClick()
                         Harness.WaitUntil(Function() f.CmdPost.Enabled AndAlso Not f.Timer1.Enabled, 20)
@@ -445,19 +441,13 @@ Public Class ReceivablesTests
                         f.m_TypeIDFilterCustNo.Text = "000001"
                         StartCheck(f, "CHK500", "150.00")
                         For vl_Row As Integer = 0 To 1
-                            PickInvoice(f, vl_Row)
-                            f.m_PayAmtDiscount.Select()
-                            f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
-                            f.CashCmdApply.PerformClick()
+                            ApplyOffered(f, vl_Row)
                         Next
                         f.CmdApply.PerformClick()
                         f.m_TypeIDFilterCustNo.Select()
                         f.m_TypeIDFilterCustNo.Text = "000002"
                         StartCheck(f, "CHK800", "80.00")
-                        PickInvoice(f)
-                        f.m_PayAmtDiscount.Select()
-                        f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
-                        f.CashCmdApply.PerformClick()
+                        ApplyOffered(f)
                         f.CmdApply.PerformClick()
                         f.CmdSaveAll.PerformClick()
                         Harness.WaitUntil(Function() f.CmdPost.Enabled AndAlso Not f.Timer1.Enabled, 20)
@@ -501,10 +491,7 @@ Public Class ReceivablesTests
         Harness.OnForm(Of Payment)(Sub(f)
                                        Harness.WaitUntil(Function() f.CmdPost.Enabled, 20)
                                        StartCheck(f, "CHK200", "100.00")
-                                       PickInvoice(f)
-                                       f.m_PayAmtDiscount.Select()
-                                       f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
-                                       f.CashCmdApply.PerformClick()
+                                       ApplyOffered(f)
                                        f.CmdApply.PerformClick()
                                        f.CmdSaveAll.PerformClick()
                                    End Sub)
@@ -550,10 +537,7 @@ Public Class ReceivablesTests
         Harness.Run(Sub()
                         Dim f = OpenPayments()
                         StartCheck(f, "CHK150", "150.00")
-                        PickInvoice(f)
-                        f.m_PayAmtDiscount.Select()
-                        f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
-                        f.CashCmdApply.PerformClick()
+                        ApplyOffered(f)
                         f.CmdApply.PerformClick()
                         f.CmdSaveAll.PerformClick()
                         Harness.WaitUntil(Function() f.CmdPost.Enabled AndAlso Not f.Timer1.Enabled, 20)
@@ -632,6 +616,14 @@ Public Class ReceivablesTests
         f.CashC_typeComboBox.Text = "002,Check"
         LeaveBox(f.CashC_typeComboBox)
         f.CashCmdDone.PerformClick()
+    End Sub
+
+    ''' <summary>The user picks an invoice (the first unless told), takes the offered amount, tabs through the discount and applies it.</summary>
+    Private Shared Sub ApplyOffered(ByVal f As Payment, Optional ByVal row As Integer = 0)
+        PickInvoice(f, row)
+        f.m_PayAmtDiscount.Select()
+        f.SelectNextControl(f.m_PayAmtDiscount, True, True, True, True)
+        f.CashCmdApply.PerformClick()
     End Sub
 
     ''' <summary>"S" on an invoice row (the first unless told) picks it for the payment.</summary>

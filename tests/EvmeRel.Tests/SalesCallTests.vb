@@ -26,8 +26,11 @@ Public Class SalesCallTests
         Return f
     End Function
 
-    <Fact>
-    Public Sub SalesCallIsLoggedForAShipTo()
+    ''' <summary>
+    ''' A customer with a ship-to and a salesman S01 (JONES) to pick; the salesman pick list
+    ''' (LookUp2Sel) will be applied as shown and the first question answered Yes.
+    ''' </summary>
+    Private Shared Sub ShipToWithSalesman()
         CustomerTests.FreshSession()
         CustomerTests.NewCustomerWithShipTo("Acme Frames")
         Using cn As New SqlConnection(TestDatabase.ConnectionString)
@@ -37,6 +40,11 @@ Public Class SalesCallTests
         Harness.Ignore(Of GLUpdates)()
         Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
         Harness.Answer("Yes")
+    End Sub
+
+    <Fact>
+    Public Sub SalesCallIsLoggedForAShipTo()
+        ShipToWithSalesman()
         Harness.Run(Sub()
                         Dim f = OpenSalesCalls()
                         f.CmdEdit.PerformClick()
@@ -77,15 +85,7 @@ Public Class SalesCallTests
     ''' </summary>
     <Fact>
     Public Sub ThreeSalesCallsForAShipToAreThreeRows()
-        CustomerTests.FreshSession()
-        CustomerTests.NewCustomerWithShipTo("Acme Frames")
-        Using cn As New SqlConnection(TestDatabase.ConnectionString)
-            cn.Open()
-            Call New SqlCommand("INSERT INTO LookUp2 (c_keyid, c_typeid, c_levelid, c_level, c_codeid, c_selname, c_active) VALUES ('000001', '02', '1', '2', 'S01', 'JONES', 1)", cn).ExecuteNonQuery()
-        End Using
-        Harness.Ignore(Of GLUpdates)()
-        Harness.OnForm(Of LookUp2Sel)(Sub(f) f.CmdApply.PerformClick())
-        Harness.Answer("Yes")
+        ShipToWithSalesman()
         Harness.Answer("Yes")
         Harness.Run(Sub()
                         Dim f = OpenSalesCalls()
