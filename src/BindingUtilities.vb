@@ -122,6 +122,16 @@ Module BindingUtilities
     End Sub
 
     ''' <summary>
+    ''' For Mono: its grid never raises CurrentCellDirtyStateChanged for a check-box click (it raises
+    ''' CellClick and CellContentClick, after the box has toggled), so CellContentClick goes to the
+    ''' screen's dirty-state handler; Windows raises both, so there nothing is added.
+    ''' </summary>
+    Sub p_ContentClickDirty(ByVal cGrid As DataGridView, ByVal cHandler As EventHandler)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        AddHandler cGrid.CellContentClick, Sub(sender, e) cHandler(sender, e)
+    End Sub
+
+    ''' <summary>
     ''' For Mono: Ctrl+C in the grid puts its selected cells on the clipboard (with the headers its
     ''' ClipboardCopyMode asks for), as Windows does; Mono's grid copies nothing.
     ''' </summary>

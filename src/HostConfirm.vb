@@ -115,6 +115,7 @@ Partial Public Class HostConfirm
     Private Sub HostWIP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         p_ContentDoubleClick(MasterDataGridView, AddressOf MasterDataGridView_CellContentDoubleClick)
+        p_ContentClickDirty(MasterDataGridView, AddressOf MasterDataGridView_CurrentCellDirtyStateChanged)
         If v_cThreadRunning(1) Then
             v_Msg = v_ThreadRunMessage
             v_MsgIcon = 1
@@ -718,14 +719,6 @@ Partial Public Class HostConfirm
 
     Private Sub CmdSetFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSetFilter.Click
         Call SetFilter(True)
-    End Sub
-
-    ''' <summary>
-    ''' For Mono: its grid never raises CurrentCellDirtyStateChanged, so a click on a CF box
-    ''' (raised after the box has toggled) takes that handler's way into the row.
-    ''' </summary>
-    Private Sub MasterDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MasterDataGridView.CellContentClick
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then MasterDataGridView_CurrentCellDirtyStateChanged(sender, e)
     End Sub
     '
     '--------------------------------------------------------------

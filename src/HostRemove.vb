@@ -75,6 +75,7 @@ Public Class HostRemove
     Private Sub HostWIP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         p_ContentDoubleClick(MasterDataGridView, AddressOf MasterDataGridView_CellContentDoubleClick)
+        p_ContentClickDirty(MasterDataGridView, AddressOf MasterDataGridView_CurrentCellDirtyStateChanged)
         ' Slot 1 of v_cThreadRunning is shared with the loader; if a load is still running, the
         ' form refuses to open and closes itself before touching any data.
         If v_cThreadRunning(1) = True Then
@@ -675,14 +676,6 @@ Public Class HostRemove
 
     Private Sub CmdSetFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSetFilter.Click
         Call SetFilter(True)
-    End Sub
-
-    ''' <summary>
-    ''' For Mono: its grid never raises CurrentCellDirtyStateChanged, so a click on a RM box
-    ''' (raised after the box has toggled) takes that handler's way into the row.
-    ''' </summary>
-    Private Sub MasterDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MasterDataGridView.CellContentClick
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then MasterDataGridView_CurrentCellDirtyStateChanged(sender, e)
     End Sub
 
     Private Sub MasterDataGridView_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MasterDataGridView.CurrentCellDirtyStateChanged

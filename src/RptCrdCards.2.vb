@@ -3,19 +3,13 @@ Partial Public Class RptCrdCards
 
     ''' <summary>
     ''' The hidden On/Off box shows the card's c_printnow under Mono (see
-    ''' BindingUtilities.p_BindCheckStates), before Load fills the cards.
+    ''' BindingUtilities.p_BindCheckStates), before Load fills the cards; a click on an On/Off box
+    ''' takes the dirty-state handler's way under Mono (p_ContentClickDirty).
     ''' </summary>
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         p_BindCheckStates(Me)
+        p_ContentClickDirty(CardTranDataGridView, AddressOf CardTranDataGridView_CurrentCellDirtyStateChanged)
         MyBase.OnLoad(e)
-    End Sub
-
-    ''' <summary>
-    ''' For Mono: its grid never raises CurrentCellDirtyStateChanged, so a click on an On/Off box
-    ''' (raised after the box has toggled) takes that handler's way into the row.
-    ''' </summary>
-    Private Sub CardTranDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles CardTranDataGridView.CellContentClick
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then CardTranDataGridView_CurrentCellDirtyStateChanged(sender, e)
     End Sub
 
 End Class
