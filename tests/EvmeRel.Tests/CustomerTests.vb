@@ -59,11 +59,13 @@ Public Class CustomerTests
         Call New CustomerDataSetTableAdapters.ShipToTableAdapter().Fill(ds.ShipTo)
         Dim vl_Bill = ds.Billing.Single()
         Dim vl_Ship = ds.ShipTo.Single()
-        Assert.Equal("000000", vl_Bill.c_custno)
+        ' numbers of their own: the reports take 000000 as all customers and all ship-tos
+        Assert.Equal("000001", vl_Bill.c_custno)
         Assert.Equal("Acme Frames", vl_Bill.c_company)
-        Assert.Equal("000000,Acme Frames", vl_Bill.c_selname)
+        Assert.Equal("000001,Acme Frames", vl_Bill.c_selname)
         Assert.True(vl_Bill.c_active)
-        Assert.Equal("000000", vl_Ship.c_custno)
+        Assert.Equal("000001", vl_Ship.c_shipno)
+        Assert.Equal("000001", vl_Ship.c_custno)
         Assert.Equal("Acme Frames Store", vl_Ship.c_company)
         Assert.Equal("555-123-4567", vl_Ship.c_locphone)
         Assert.Equal("001 Main Warehouse", vl_Ship.c_misc5)
@@ -116,7 +118,7 @@ Public Class CustomerTests
                         Harness.WaitUntil(Function() v_cThreadRunning(1) = False AndAlso frm.CmdAddNewRec.Enabled, 30)
                         frm.CmdAddNewRec.PerformClick()
                         frm.CmdTypeOrder.SelectedIndex = 1
-                        frm.m_BillFilterCustNo.Text = "000000"
+                        frm.m_BillFilterCustNo.Text = "000001"
                         frm.CmdSetShipTo.PerformClick()
                         vl_Head = String.Join("|", frm.C_custnoTextBox.Text, frm.C_shipnoTextBox.Text, frm.C_companyTextBox.Text,
                                               frm.BillingC_companyTextBox.Text, frm.ShipToC_companyTextBox.Text, frm.ShipToC_locphoneTextBox.Text, frm.C_addressTextBox.Text, frm.C_termsComboBox.Text, frm.C_shipviaComboBox.Text, frm.C_warehouseTextBox.Text)
@@ -135,13 +137,13 @@ Public Class CustomerTests
                         vl_InvNo = frm.C_invnoTextBox.Text
                         frm.Close()
                     End Sub, 90)
-        Assert.Equal("000000|000000|Acme Frames|Acme Frames|Acme Frames Store|555-123-4567|12 Elm Street - Dayton,OH 45402|Net 30|Truck|001", vl_Head)
+        Assert.Equal("000001|000001|Acme Frames|Acme Frames|Acme Frames Store|555-123-4567|12 Elm Street - Dayton,OH 45402|Net 30|Truck|001", vl_Head)
         Dim ds As New OrdersDataSet
         Call New OrdersDataSetTableAdapters.MasterTableAdapter().Fill(ds.Master)
         Dim vl_Order = ds.Master.Single()
         Assert.Equal(vl_InvNo, Trim(vl_Order.c_invno))
-        Assert.Equal("000000", Trim(vl_Order.c_custno))
-        Assert.Equal("000000", Trim(vl_Order.c_shipno))
+        Assert.Equal("000001", Trim(vl_Order.c_custno))
+        Assert.Equal("000001", Trim(vl_Order.c_shipno))
         Assert.Equal("Acme Frames", Trim(vl_Order.c_company))
         Assert.Equal("Net 30", Trim(vl_Order.c_terms))
         Assert.Equal("Truck", Trim(vl_Order.c_shipvia))

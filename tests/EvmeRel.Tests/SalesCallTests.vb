@@ -68,7 +68,7 @@ Public Class SalesCallTests
         Call New CustomerDataSetTableAdapters.ShipToTableAdapter().Fill(ds.ShipTo)
         Dim vl_Call = ds.SalesCallTran.Single()
         Dim vl_Ship = ds.ShipTo.Single()
-        Assert.Equal("000000", vl_Call.c_custno)
+        Assert.Equal("000001", vl_Call.c_custno)
         Assert.Equal(vl_Ship.c_shipno, vl_Call.c_shipno)
         Assert.Equal("001", vl_Call.c_warehouse)
         Assert.Equal("S01", Trim(vl_Call.c_salesman))
@@ -124,7 +124,7 @@ Public Class SalesCallTests
         Call New CustomerDataSetTableAdapters.SalesCallTranTableAdapter().Fill(ds.SalesCallTran)
         Assert.Equal({"First call", "Second call", "Third call"}, ds.SalesCallTran.Select(Function(r) r.c_note1).OrderBy(Function(x) x))
         Assert.Equal(3, ds.SalesCallTran.Select(Function(r) r.c_keyid).Distinct().Count())
-        Assert.All(ds.SalesCallTran, Sub(r) Assert.Equal("000000", r.c_custno))
+        Assert.All(ds.SalesCallTran, Sub(r) Assert.Equal("000001", r.c_custno))
         Assert.All(ds.SalesCallTran, Sub(r) Assert.Equal("S01", Trim(r.c_salesman)))
     End Sub
 End Class
