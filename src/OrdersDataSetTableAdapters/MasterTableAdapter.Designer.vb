@@ -503,7 +503,7 @@ Namespace OrdersDataSetTableAdapters
                 "c_closed, c_userct, c_usercf, c_usersp, c_usered, c_deptcode, c_mapcode, c_cost,"& _ 
                 " c_commbase, c_commamt, c_inhouse, c_totbalpluscol FROM dbo.Master WHERE ((c_cus"& _ 
                 "tno = @c_custno) OR (c_shipno = @c_custno)) AND (c_dteship >= @c_dteship) AND (c"& _ 
-                "_statcode = @c_statcode)"
+                "_statcode <> @c_statcode)"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(6).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@c_custno", Global.System.Data.SqlDbType.NChar, 6, Global.System.Data.ParameterDirection.Input, 0, 0, "c_custno", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(6).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@c_dteship", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "c_dteship", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -878,11 +878,13 @@ Public Class ReportTests
         Dim vl_CallAdapter As New CustomerDataSetTableAdapters.SalesCallTranTableAdapter
         Save(cds.SalesCallTran, Sub(t) vl_CallAdapter.Update(CType(t, CustomerDataSet.SalesCallTranDataTable)),
              "c_keyid", "000000000001", "c_custno", vl_Ship.c_custno, "c_shipno", vl_Ship.c_shipno, "c_warehouse", "001", "c_salesman", "S01", "c_note1", "Showed the oak line")
-        ' a sale to the ship-to, shipped today
+        ' a sale to the ship-to, shipped and posted today, and an order still open
         Dim ods As New OrdersDataSet
         Dim vl_Master As New OrdersDataSetTableAdapters.MasterTableAdapter
-        Save(ods.Master, Sub(t) vl_Master.Update(CType(t, OrdersDataSet.MasterDataTable)),
-             "c_invno", "00008001", "c_custno", vl_Ship.c_custno, "c_shipno", vl_Ship.c_shipno, "c_company", "Acme Frames", "c_statcode", "O", "c_typeorder", "S", "c_warehouse", "001", "c_subtotal", 120D, "c_totsale", 120D)
+        For Each vl_Order In {New With {.InvNo = "00008001", .Stat = "P", .Total = 120D}, New With {.InvNo = "00008002", .Stat = "O", .Total = 0D}}
+            Save(ods.Master, Sub(t) vl_Master.Update(CType(t, OrdersDataSet.MasterDataTable)),
+                 "c_invno", vl_Order.InvNo, "c_custno", vl_Ship.c_custno, "c_shipno", vl_Ship.c_shipno, "c_company", "Acme Frames", "c_statcode", vl_Order.Stat, "c_typeorder", "S", "c_warehouse", "001", "c_subtotal", vl_Order.Total, "c_totsale", vl_Order.Total)
+        Next
         Dim vl_Details As New OrdersDataSetTableAdapters.DetailsTableAdapter
         Save(ods.Details, Sub(t) vl_Details.Update(CType(t, OrdersDataSet.DetailsDataTable)),
              "c_keyid", "0000800101", "c_invno", "00008001", "c_custno", vl_Ship.c_custno, "c_shipno", vl_Ship.c_shipno, "c_statcode", "P", "c_typeorder", "S", "c_warehouse", "001", "c_itemno", "FRAME-100", "c_qtyord", 2D, "c_qtyship", 2D)
@@ -901,7 +903,7 @@ Public Class ReportTests
         Assert.Equal("Sales Call Profile Sheet", vl_Sheet.Parameters("MainTitle"))
         Assert.Equal({"000000000001"}, Column(vl_Sheet.Data.Tables("CustomerDataSet_SalesCallTran"), "c_keyid"))
         Assert.Equal({"Total Sales - $120.00"}, Column(vl_Sheet.Data.Tables("CustomerDataSet_ShipTo"), "c_other"))
-        ' the monthly totals: the ship-to's order and its line
+        ' the monthly totals: the ship-to's posted order and its line, not the open order
         Assert.Equal("Sales Call Monthly Totals", vl_Totals.Parameters("MainTitle"))
         Assert.Equal(" ShipNo = " & Trim(vl_Ship.c_shipno) & ", Acme Frames Store", vl_Totals.Parameters("SubTitle"))
         Assert.Equal({"00008001"}, Column(vl_Totals.Data.Tables("OrdersDataSet_Master"), "c_invno"))
