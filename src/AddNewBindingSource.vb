@@ -4,7 +4,9 @@
 ''' the bound controls a screen fills right after AddNew would write into that old row; and moving
 ''' the position with bindings that update on every change stops at the first empty number or date
 ''' of the new row (Mono cannot show an empty column in every control). So the position is
-''' moved with the bindings suspended, and each bound control is then shown the new row's value.
+''' moved with the bindings suspended, and each bound control is then shown the new row's value;
+''' also when the new row is the list's first, where Mono's own push stops at the first such
+''' column and leaves the later controls showing the row before.
 ''' </summary>
 Public Class AddNewBindingSource
     Inherits System.Windows.Forms.BindingSource
@@ -16,7 +18,7 @@ Public Class AddNewBindingSource
     Public Overrides Function AddNew() As Object
         Dim vl_New As Object = MyBase.AddNew()
         Dim vl_Index As Integer = Me.IndexOf(vl_New)
-        If vl_Index >= 0 AndAlso Me.Position <> vl_Index Then
+        If vl_Index >= 0 Then
             Me.SuspendBinding()
             Me.Position = vl_Index
             Me.ResumeBinding()

@@ -198,7 +198,10 @@ Public Class InventoryTests
         Assert.Equal({9.5D, 12D, 96D, 4.25D, 6D}, {CDec(vl_Col("c_price4")), CDec(vl_Col("c_altqty1")), CDec(vl_Col("c_altprice1")), CDec(vl_Col("c_cost")), CDec(vl_Col("c_reorder"))})
     End Sub
 
-    ''' <summary>Two new items added one after the other in one visit (Apply each, then Save All) are both saved whole and listed.</summary>
+    ''' <summary>
+    ''' Two new items added one after the other in one visit (Apply and Save All each, so each is
+    ''' the first row of an emptied list) are both saved whole, with the screen's defaults, and listed.
+    ''' </summary>
     <Fact>
     Public Sub TwoNewItemsInOneVisitAreBothSavedAndListed()
         TestDatabase.Fresh()
@@ -208,11 +211,13 @@ Public Class InventoryTests
         Harness.Run(Sub()
                         Dim f = OpenInventory("S")
                         Harness.Ignore(Of MiscUpdates)()
-                        AddStandardUnit(f, "UNIT-100")
-                        AddStandardUnit(f, "UNIT-200")
-                        Harness.Answer("Yes")
+                        For Each vl_Item In {"UNIT-100", "UNIT-200"}
+                            AddStandardUnit(f, vl_Item)
+                            Harness.Answer("Yes")
+                            f.CmdSaveAll.PerformClick()
+                            Harness.WaitUntil(Function() f.CmdRefresh.Enabled And Not v_cThreadRunning(1))
+                        Next
                         Harness.Answer("No")
-                        f.CmdSaveAll.PerformClick()
                         f.Close()
                         ' the item file opened again finds each by its number
                         For Each vl_Item In {"UNIT-100", "UNIT-200"}
@@ -225,7 +230,7 @@ Public Class InventoryTests
                         Next
                     End Sub)
         Assert.Equal("UNIT-100,UNIT-200", vl_Listed)
-        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_warehouse = '001' AND c_active = 1 AND c_type = 'Stock' AND c_price4 = 9.5")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM Inventory WHERE c_warehouse = '001' AND c_active = 1 AND c_type = 'Stock' AND c_price4 = 9.5 AND c_color = 'Oak' AND c_webtype = 'None' AND c_frmtype = 'None'")))
     End Sub
 
     <Fact>
