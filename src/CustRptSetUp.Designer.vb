@@ -124,6 +124,8 @@ Partial Class CustRptSetUp
         Me.vp_Body.Size = New System.Drawing.Size(20, 20)
         Me.vp_Body.TabIndex = 109
         Me.vp_Body.TabStop = False
+        ' For Mono: its word wrap can split a CR LF in this 20-pixel box, and Lines then fails; on Windows Lines is the same either way.
+        Me.vp_Body.WordWrap = False
         '
         'FormHeader
         '
