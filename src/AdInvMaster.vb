@@ -51,8 +51,9 @@ Public Class AdInvMaster
 
             Int16.TryParse(m_TypeIDFilterCustNo.Text, vp_dPast1)
             vp_dPast1 = vp_dPast1 * -1
-            ' Typing the day count also ran the c_custno TextChanged filter, and that filter stays
-            ' on InvoiceBindingSource after this fill.
+            ' Typing the day count also ran the c_custno TextChanged filter, so that filter is
+            ' removed from InvoiceBindingSource before this fill.
+            InvoiceBindingSource.RemoveFilter()
             InvoiceTableAdapter.FillByPostDate(Me.OrdersDataSet.Invoice, Date.Now.AddDays(vp_dPast1))
             InvoiceDataGridView.Refresh()
 
@@ -173,16 +174,15 @@ Public Class AdInvMaster
     ''' </summary>
     Private Sub m_TypeIDFilter_TextChanged(sender As Object, e As EventArgs) Handles m_TypeIDFilter.TextChanged
         Try
-            ' Assigning the trimmed text raises TextChanged again only when trimming changed it;
-            ' the second pass finds nothing more to trim.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
+            ' The trimmed text is kept in a local, so the box text and its caret stay as typed.
+            Dim vp_FilterText As String = Trim(m_TypeIDFilter.Text)
             ' Single quotes are doubled so names like O'NEIL stay valid in the filter expression.
             ' "AB" becomes c_company LIKE 'AB%'.
-            Dim m_TypeID As String = Replace(m_TypeIDFilter.Text, "'", "''") & "%"
+            Dim m_TypeID As String = Replace(vp_FilterText, "'", "''") & "%"
             Dim strFilterTypeID As String = "(c_company LIKE '" & m_TypeID & "')"
             ' Empty box filter: passes every row whose value is not exactly XX.
             Dim strNoRowsTypeID As String = "(c_company NOT LIKE 'XX')"
-            If m_TypeIDFilter.Text = "" Then
+            If vp_FilterText = "" Then
                 InvoiceBindingSource.Filter = strNoRowsTypeID
             Else
                 InvoiceBindingSource.Filter = strFilterTypeID
@@ -240,6 +240,9 @@ Public Class AdInvMaster
 
         End If
         For Each row As DataRow In InvoiceTable.Rows
+            If row.RowState = DataRowState.Deleted Then
+                Continue For
+            End If
             l_Cnt = l_Cnt + 1
             vp_Waitcnt = vp_Waitcnt + 1
             ' With v_WaitMaxCnt 100 and multiplier 5, the prompt appears every 500 rows. A True in
@@ -269,13 +272,14 @@ Public Class AdInvMaster
                 End If
             End If
 
-            ' Route changes are not added to l_TotUpd.
+            ' Route changes are added to l_TotUpd like the other fields.
             If m_RadioRoute1.Checked = True Then
                 If IsDBNull(row("c_route")) = True Then
                     row("c_route") = Trim(m_TextReplace.Text)
                 End If
                 If Trim(CType(row("c_route"), String)) = Trim(m_TextFind.Text) Then
                     row("c_route") = Trim(m_TextReplace.Text)
+                    l_TotUpd = l_TotUpd + 1
                 End If
             End If
             If m_RadioTerms.Checked = True Then
