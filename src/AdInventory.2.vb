@@ -61,12 +61,13 @@ Partial Public Class AdInventory
         m_Length = Len(m_FilterCust)
 
         For Each row As DataRow In dr.Rows
+            If row.RowState = DataRowState.Deleted Then Continue For
             ' Reset for each row; any failing filter below turns it off, and a later filter never
             ' turns it back on.
             m_Area = True
             'CHECK WAREHOUSE
             If m_WarehouseCheckBox.Checked = True Then
-                If Not (row.Item("c_warehouse") = m_AddNewWarehouse) Then
+                If Not (row.Item("c_warehouse") = m_Cust) Then
                     m_Area = False
                 End If
             End If
@@ -196,7 +197,7 @@ Partial Public Class AdInventory
                 If m_RadioResetLoc.Checked = True Then
                     If IsDBNull(row.Item("c_location")) = False Then
                         If Mid(row.Item("c_location"), 1, m_FindTxtLen) = Trim(m_TextFind.Text) Then
-                            row.Item("c_location") = Mid(row.Item("c_location"), m_FindTxtLen + 1, 5 - m_FindTxtLen)
+                            row.Item("c_location") = Mid(row.Item("c_location"), m_FindTxtLen + 1, Math.Max(0, 5 - m_FindTxtLen))
                         End If
                     End If
                 End If
