@@ -138,7 +138,7 @@ Partial Public Class AdInventory
                             ' A null c_aloc raises a modal message naming the item and invoice
                             ' numbers, and the whole run waits until it is dismissed. The line's
                             ' subtotal has already been added by then.
-                            If IsDBNull(dr.Item("c_aloc")) = True Then MsgBox("NULL Aloc Item: " & dr.Item("c_itemno") & dr.Item("c_invno")) Else Decimal.TryParse(dr.Item("c_aloc"), regalo)
+                            If IsDBNull(dr.Item("c_aloc")) = True Then MsgBox("NULL Aloc Item: " & dr.Item("c_itemno") & dr.Item("c_invno")) : regalo = 0 Else Decimal.TryParse(dr.Item("c_aloc"), regalo)
                             aloc = aloc + regalo
                         End If
                     End If
@@ -153,7 +153,7 @@ Partial Public Class AdInventory
                         ' This is the same period, year and order-type test as for detail lines.
                         If prd = date1 And f_IsThisCharPresent("RS", rkt("c_typeorder")) And xyr = cyr Then
                             Decimal.TryParse(rkt.Item("c_subtotal"), xamt) : subt = subt + xamt
-                            If IsDBNull(rkt.Item("c_aloc")) = True Then MsgBox("NULL Aloc Item: " & rkt.Item("c_itemno") & rkt.Item("c_invno")) Else Decimal.TryParse(rkt.Item("c_aloc"), regalo)
+                            If IsDBNull(rkt.Item("c_aloc")) = True Then MsgBox("NULL Aloc Item: " & rkt.Item("c_itemno") & rkt.Item("c_invno")) : regalo = 0 Else Decimal.TryParse(rkt.Item("c_aloc"), regalo)
                             aloc = aloc + regalo
                         End If
                     End If
