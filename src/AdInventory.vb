@@ -135,13 +135,14 @@ Partial Public Class AdInventory
                     Call p_ProGressBar(True, "Updating Inventory Data...", 2)
                     ' UpdateAll writes every added, modified and deleted row in InventoryDataSet,
                     ' including rows from CmdAddNewRec_Click and removals from CmdDeleteRec_Click.
-                    ' If it throws, the catch shows the message and the progress calls below are
-                    ' skipped.
+                    ' If it throws, the progress calls below are skipped and the catch hides the
+                    ' progress bar and shows the message.
                     Me.TableAdapterManager.UpdateAll(Me.InventoryDataSet)
                     Call p_ProGressBar(False, "Retrieving Inventory Data........", 2)
                     Call p_ProGressBar(False, "Retrieving Inventory Data..............", 2)
                     v_WorkProGressBar.Hide()
                 Catch ex As Exception
+                    v_WorkProGressBar.Hide()
                     MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 End Try
             End If
@@ -179,14 +180,12 @@ Partial Public Class AdInventory
     ''' </summary>
     Private Sub m_TypeIDFilter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_TypeIDFilter.TextChanged
         Try                                                                                         ' Handling Exceptions for accessing the database via the DataSet offers a rudimentary level of protection for your Access database.
-            ' Writing back the trimmed text raises TextChanged again only when trimming changed
-            ' it. The second pass finds nothing to trim, so the recursion stops and the filter is
-            ' built from the trimmed value.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
+            ' The filter is built from the trimmed value, while the box keeps the text as typed.
+            Dim v_TrimText As String = Trim(m_TypeIDFilter.Text)
             ' Doubling single quotes keeps the filter expression well formed, and the trailing %
             ' makes a prefix match. For example, typing O'Ne gives c_descrip LIKE 'O''Ne%', which
             ' matches descriptions starting with O'Ne.
-            Dim v_FilterText As String = m_TypeIDFilter.Text.Replace("'", "''") + "%"
+            Dim v_FilterText As String = v_TrimText.Replace("'", "''") + "%"
             Dim v_SearchText As String = ""
             Dim v_SearchText2 As String = ""
             ' Mid from position 1 for length 3 takes the first three characters, or the whole
@@ -206,7 +205,7 @@ Partial Public Class AdInventory
                 v_SearchText2 = "(c_descrip NOT LIKE 'XXZXZXZX' AND c_warehouse NOT LIKE 'XYZ')"
             End If
 
-            If m_TypeIDFilter.Text = "" Then
+            If v_TrimText = "" Then
                 Me.InventoryBindingSource.Filter = v_SearchText2
             Else
                 Me.InventoryBindingSource.Filter = v_SearchText
@@ -223,8 +222,8 @@ Partial Public Class AdInventory
     ''' </summary>
     Private Sub m_TypeIDFilterCustNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_TypeIDFilterCustNo.TextChanged
         Try                                                                                             ' Handling Exceptions for accessing the database via the DataSet offers a rudimentary level of protection for your Access database.
-            m_TypeIDFilterCustNo.Text = Trim(m_TypeIDFilterCustNo.Text)
-            Dim v_FilterText As String = m_TypeIDFilterCustNo.Text.Replace("'", "''") + "%"
+            Dim v_TrimText As String = Trim(m_TypeIDFilterCustNo.Text)
+            Dim v_FilterText As String = v_TrimText.Replace("'", "''") + "%"
             Dim v_SearchText As String = ""
             Dim v_SearchText2 As String = ""
             Dim v_Where2BeginM As String = Mid(v_CompNo, 1, 3)
@@ -260,7 +259,7 @@ Partial Public Class AdInventory
             End If
 
             ' The test runs on the trimmed text, so a box holding only spaces also shows all rows.
-            If m_TypeIDFilterCustNo.Text = "" Then
+            If v_TrimText = "" Then
                 Me.InventoryBindingSource.Filter = v_SearchText2
             Else
                 Me.InventoryBindingSource.Filter = v_SearchText
