@@ -97,11 +97,13 @@ Public Class AdJournal
             p_ProGressBar(False, "Retrieving Journal Data..............", 2)
             v_WorkProGressBar.Hide()
         Catch ex As Exception
+            v_WorkProGressBar.Hide()
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+            Exit Sub
         End Try
 
-        ' Reloads whether or not the update succeeded, so the grid shows what the store holds
-        ' after the attempt.
+        ' Reloads only when the update succeeded, so the grid shows what the store holds; a
+        ' failed update keeps the unsaved changes.
         TrdLoadTables()
 
     End Sub
@@ -148,12 +150,12 @@ Public Class AdJournal
 
         Try
 
-            ' Trimming writes the text back into the box, which is set to upper case in the
+            ' The text is trimmed for the filter only; the box is set to upper case in the
             ' designer.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
+            Dim t_FilterText As String = Trim(m_TypeIDFilter.Text)
             ' Quotes are doubled for the filter expression and a trailing % makes a prefix match,
             ' so O'BRIEN becomes (c_descrip LIKE 'O''BRIEN%').
-            valueSearch = Replace(m_TypeIDFilter.Text, "'", "''") + "%"
+            valueSearch = Replace(t_FilterText, "'", "''") + "%"
 
             selection = "(c_descrip LIKE '" + valueSearch + "')"
             notSelection = "(c_descrip NOT LIKE 'XX')"
@@ -161,7 +163,7 @@ Public Class AdJournal
             ' An empty box switches to a filter that keeps every description except ones matching
             ' 'XX'. Each filter box replaces the whole Filter, so only the box edited last
             ' applies.
-            If m_TypeIDFilter.Text = "" Then
+            If t_FilterText = "" Then
                 JournalBindingSource.Filter = notSelection
             Else
                 JournalBindingSource.Filter = selection
@@ -210,6 +212,7 @@ Public Class AdJournal
         Me.GeneralDataSet.apRegister.Clear()
         Me.GeneralDataSet.apDistribution.Clear()
         Me.GeneralDataSet.apMaster.Clear()
+        Me.GeneralDataSet.Journal.Clear()
 
         ' Starting from "123456789012TL" this gives "123y56789012TL": Journal is marked for merge
         ' and the first-run character is kept.
