@@ -73,7 +73,8 @@ Public Class AdLostSales
                 v_WorkProGressBar.Hide()
 
             Catch ex As System.Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                v_WorkProGressBar.Hide()
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
 
         End If
@@ -99,7 +100,7 @@ Public Class AdLostSales
             Try
                 Me.LostSalesBindingSource.RemoveCurrent()
             Catch ex As System.Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
         End If
 UpdateEnd:
