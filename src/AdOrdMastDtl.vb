@@ -88,6 +88,7 @@ Partial Public Class AdOrdMastDtl
                 Main.p_ProGressBar(False, "Retrieving Order Master Data..............", 2)
                 DeclareSystemVar.v_WorkProGressBar.Hide()
             Catch ex As System.Exception
+                DeclareSystemVar.v_WorkProGressBar.Hide()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
@@ -158,13 +159,12 @@ Partial Public Class AdOrdMastDtl
 
         Try
 
-            ' Setting Text here raises TextChanged again when trimming changes it. The second pass
-            ' finds the text already trimmed and builds the same filter.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
+            ' The filter is built from the trimmed text, while the box keeps the text as typed.
+            Dim cc_FilterText As String = Trim(m_TypeIDFilter.Text)
             Dim cc_company As String
             ' Single quotes are doubled so they stay literal inside the filter string, and "%"
             ' makes this a prefix match. For example, "ab'c" becomes "(c_company LIKE 'ab''c%')".
-            cc_company = Replace(m_TypeIDFilter.Text, "'", "''") + "%"
+            cc_company = Replace(cc_FilterText, "'", "''") + "%"
 
             Dim filterExp As String = "(c_company LIKE '" + cc_company + "')"
 
@@ -173,7 +173,7 @@ Partial Public Class AdOrdMastDtl
             ' An empty box uses a filter that keeps every row whose c_company is not exactly "XX".
             ' This filter replaces any customer-number filter, because both boxes write the same
             ' MasterBindingSource.Filter.
-            If m_TypeIDFilter.Text = "" Then
+            If cc_FilterText = "" Then
                 Me.MasterBindingSource.Filter = defaultfilter
             Else
                 Me.MasterBindingSource.Filter = filterExp
