@@ -141,11 +141,12 @@ Public Class AdOrdMaster
                 p_ProGressBar(False, "Retrieving Order Master Data..............", 2)
 
                 ' Hides the progress window opened by the p_ProGressBar(True, ...) call above. An
-                ' exception skips this line, so the window stays open after the error box.
+                ' exception skips this line, so the Catch hides the window instead.
                 v_WorkProGressBar.Hide()
 
             Catch ex As Exception
-                MsgBox(ex.Message, , MsgBoxStyle.Critical)
+                v_WorkProGressBar.Hide()
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
         End If
@@ -219,7 +220,7 @@ Public Class AdOrdMaster
                 MasterBindingSource.RemoveCurrent()
 
             Catch ex As Exception
-                MsgBox(ex.Message, , MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
 
@@ -263,19 +264,17 @@ Public Class AdOrdMaster
 
         Try
 
-            ' Writing trimmed text back raises TextChanged again only when trimming changed it.
-            ' The second pass finds nothing to trim, so there is no loop.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
+            ' The filter is built from the trimmed text, while the box keeps the text as typed.
             ' Quotes are doubled for the filter syntax and a trailing % makes it a prefix match.
             ' For example, O'NEIL becomes the filter (c_company LIKE 'O''NEIL%').
-            FilterText = Replace(m_TypeIDFilter.Text, "'", "''") & "%"
+            FilterText = Replace(Trim(m_TypeIDFilter.Text), "'", "''") & "%"
 
             myFilter = "(c_company LIKE '" & FilterText & "')"
             myFilterNot = "(c_company NOT LIKE 'XX')"
 
             ' An empty box does not clear the filter; it swaps in the NOT LIKE 'XX' expression
             ' instead, which has no wildcard and so excludes only rows equal to XX.
-            If m_TypeIDFilter.Text = "" Then
+            If Trim(m_TypeIDFilter.Text) = "" Then
                 MasterBindingSource.Filter = myFilterNot
             Else
                 MasterBindingSource.Filter = myFilter
@@ -419,8 +418,9 @@ Public Class AdOrdMaster
         End If
 
         ' Iterates the DataTable's rows directly. Row edits change only column values, so the
-        ' collection is not altered during the loop.
+        ' collection is not altered during the loop. Rows deleted before Save All are skipped.
         For Each myRowI In myDataTbl.Rows
+            If myRowI.RowState = DataRowState.Deleted Then Continue For
 
             myLoopCntUpd = myLoopCntUpd + 1
 
@@ -478,6 +478,7 @@ Public Class AdOrdMaster
                 End If
                 If Trim(myRowI("c_route")) = Trim(m_TextFind.Text) Then
                     myRowI("c_route") = Trim(m_TextReplace.Text)
+                    myLoopCntHit = myLoopCntHit + 1
                 End If
             End If
 
@@ -849,9 +850,8 @@ Public Class AdOrdMaster
         v_cTrackOrderUpdAry(vp_UpdIdx, 12) = C_discbalTextBox.Text
 
         ' When c_typeorder contains C, the confirm date is run through f_ReturnStrDate and column
-        ' 3 takes v_StrToDayDate. An empty or non-date text fails the implicit DateTime
-        ' conversion.
-        If f_IsThisCharPresent("C", C_typeorderTextBox.Text) = True Then
+        ' 3 takes v_StrToDayDate. An empty or non-date text skips this step.
+        If f_IsThisCharPresent("C", C_typeorderTextBox.Text) = True AndAlso IsDate(C_dteconfirmTextBox.Text) Then
             Dim dtsRef As DateTime
             dtsRef = C_dteconfirmTextBox.Text
             f_ReturnStrDate(True, dtsRef)
@@ -861,7 +861,7 @@ Public Class AdOrdMaster
 
         ' Same step for status P with the ship date. It runs after the C step, so when both apply
         ' the P result is what stays in column 3.
-        If f_IsThisCharPresent("P", C_statcodeTextBox.Text) = True Then
+        If f_IsThisCharPresent("P", C_statcodeTextBox.Text) = True AndAlso IsDate(C_dteshipTextBox.Text) Then
             Dim dtsRef As DateTime
             dtsRef = C_dteshipTextBox.Text
             f_ReturnStrDate(True, dtsRef)
