@@ -57,6 +57,7 @@ Public Class AdPrtQueue
                     p_ProGressBar(False, "Retrieving Order Master Data..............", 2)
                     v_WorkProGressBar.Hide()
                 Catch ex As Exception
+                    v_WorkProGressBar.Hide()
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
             Else
