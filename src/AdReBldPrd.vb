@@ -100,6 +100,7 @@ Partial Public Class AdReBldPrd
             Catch ex As Exception
                 ' An exception stops the steps that follow, while data already saved by an earlier
                 ' UpdateAll stays written.
+                v_WorkProGressBar.Hide()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
