@@ -86,10 +86,12 @@ Public Class AdTrackOrders
                 p_ProGressBar(False, "Retrieving Journal Data..............", 2)
                 v_WorkProGressBar.Hide()
             Catch ex As Exception
+                v_WorkProGressBar.Hide()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
             End Try
 
-            ' Runs whether or not the update threw, clearing TrackOrder and reloading it through
+            ' Runs only when the update succeeded, clearing TrackOrder and reloading it through
             ' the background loader.
             TrdLoadTables()
 
@@ -145,7 +147,7 @@ Public Class AdTrackOrders
         Try
             ' Setting Text here raises TextChanged again when trimming changed the text; the
             ' second pass finds nothing to trim.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
+            m_TypeIDFilter.Text = LTrim(m_TypeIDFilter.Text)
             ' Doubling single quotes keeps a name inside the string literal, and the trailing %
             ' makes a prefix match: "O'NEIL" gives (c_company LIKE 'O''NEIL%').
             Dim tmpSrchStrJ As String = Replace(m_TypeIDFilter.Text, "'", "''") & "%"
