@@ -1274,18 +1274,21 @@ Public Class AddWebOrders
     End Sub
 
     ''' <summary>
-    ''' Saves the web-order status changes first and then inserts the new detail rows through the
-    ''' orders manager, as two separate UpdateAll calls.
+    ''' Inserts the new detail rows through the orders manager first and then saves the web-order
+    ''' status changes, as two separate UpdateAll calls.
     ''' </summary>
     Private Sub CardApplyCmd_Click(sender As System.Object, e As System.EventArgs) Handles CardApplyCmd.Click
         p_ProGressBar(True, "Updating Web Orders Data...", 2)
-        Me.TableAdapterManager.UpdateAll(Me.GenLedgerDataSet)
+        Try
+            Me.TableAdapterManagerOrds.UpdateAll(Me.OrdersDataSet)
 
-        p_ProGressBar(False, "Updating Web Orders Data...", 1)
-        Me.TableAdapterManagerOrds.UpdateAll(Me.OrdersDataSet)
+            p_ProGressBar(False, "Updating Web Orders Data...", 1)
+            Me.TableAdapterManager.UpdateAll(Me.GenLedgerDataSet)
 
-        p_ProGressBar(False, "Updating Web Orders Data...", 0)
-        v_WorkProGressBar.Hide()
+            p_ProGressBar(False, "Updating Web Orders Data...", 0)
+        Finally
+            v_WorkProGressBar.Hide()
+        End Try
 
         p_CloseThis()
     End Sub
@@ -1317,10 +1320,11 @@ Public Class AddWebOrders
 
         For Each rowDetail In tblDetail.Rows
             If (rowDetail.RowState <> DataRowState.Deleted) Then
-                ' Only rows whose customer and ship-to equal the values given to ReceiveVars are
-                ' marked.
+                ' Rows whose customer and ship-to equal the values given to ReceiveVars, and rows
+                ' already marked C by the loaders, are marked.
                 If (vp_CustNo = rowDetail.Item("c_custno") And _
-                    vp_ShipNo = rowDetail.Item("c_shipno")) Then
+                    vp_ShipNo = rowDetail.Item("c_shipno")) Or _
+                    rowDetail.Item("c_statcode") = "C" Then
                     rowDetail.Item("c_statcode") = "P"
                 End If
             End If
