@@ -292,9 +292,10 @@ Public Class AdminMenu
         l_defaultValue = ""
 
 
-        ' InputBox returns an empty string when the user cancels. The code does not check for
-        ' that, so the print form still opens with an empty number and an empty type.
+        ' InputBox returns an empty string when the user cancels. In that case, or when nothing
+        ' is entered, the handler returns without opening the print form.
         l_resp = InputBox(l_promptText, l_Title, l_defaultValue)
+        If CStr(l_resp) = "" Then Return
         ' The ninth character is the order type. For input "12345678A", l_ordr_type becomes "A".
         ' With eight characters or fewer, Mid returns an empty string.
         Dim l_ordr_type As String = Mid(l_resp, 9, 1)
