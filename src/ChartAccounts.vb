@@ -146,7 +146,7 @@ Public Class ChartAccounts
             AccountsBindingSource.Position = AccountsBindingSource.Find("c_acctno", vp_KeyID2)
             AccountsDataGridView.Refresh()
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -212,7 +212,7 @@ Public Class ChartAccounts
                     vp_AllowSaveAll = True
                     CmdsOnOff(True, True, False, False)
                 Catch ex As Exception
-                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 End Try
             End If
         End If
@@ -282,7 +282,7 @@ Public Class ChartAccounts
                 TableAdapterManager.UpdateAll(Me.GeneralDataSet)
 
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 v_Msg = "All Session changes may have been lost - You should make sure no other user is working in this process..."
                 v_MsgIcon = 3
                 p_GetOkOnly()
@@ -293,7 +293,7 @@ Public Class ChartAccounts
             Try
                 Me.AccountsTableAdapter.Fill(Me.GeneralDataSet.Accounts)
             Catch ex3 As Exception
-                MsgBox(ex3.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(ex3.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
             ' Save All is turned off again here, and closing will not ask about changes until
             ' another Apply, Sync or delete.
@@ -304,12 +304,13 @@ Public Class ChartAccounts
     End Sub
 
     ''' <summary>
-    ''' Leave handler for the description, type and account number boxes; the sender's Name picks
+    ''' Leave handler for the description, type, account number, sort sequence and amount boxes; the sender's Name picks
     ''' which check runs, and v_Msg is reset before each check so the shown message fits the failed
     ''' rule.
     ''' </summary>
     Private Sub c_IsValidInput(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles C_descripTextBox.Leave, C_accttypeTextBox.Leave, C_acctnoTextBox.Leave
+    Handles C_descripTextBox.Leave, C_accttypeTextBox.Leave, C_acctnoTextBox.Leave, _
+    C_sortseqTextBox.Leave, C_debitTextBox.Leave, C_creditTextBox.Leave, C_balanceTextBox.Leave
         ' Skipped while AddNew is setting defaults, because at that moment the control that lost
         ' focus is not one being validated.
         If vp_AddingNewItem = True Then
