@@ -481,7 +481,7 @@ Partial Public Class CloseGL
             If vWhatCall = "T" Then
                 m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
                 vKey = m_TypeIDFilter.Text
-                Dim vData As String = m_TypeIDFilter.Text + "%"
+                Dim vData As String = m_TypeIDFilter.Text.Replace("'", "''") + "%"
                 vSortKey = "(c_accttype LIKE '" + vData + "')"
                 vSortKeyALL = "(c_accttype NOT LIKE 'zxzxzx')"
             End If
@@ -489,17 +489,17 @@ Partial Public Class CloseGL
             If vWhatCall = "A" Then
                 m_TypeIDFilterCustNo.Text = Trim(m_TypeIDFilterCustNo.Text)
                 vKey = m_TypeIDFilterCustNo.Text
-                Dim vData As String = m_TypeIDFilterCustNo.Text + "%"
+                Dim vData As String = m_TypeIDFilterCustNo.Text.Replace("'", "''") + "%"
                 vSortKey = "(c_acctno LIKE '" + vData + "')"
                 vSortKeyALL = "(c_acctno NOT LIKE 'zxzxzx')"
             End If
             If vWhatCall = "B" Then
                 m_TypeIDFilterCustNo.Text = Trim(m_TypeIDFilterCustNo.Text)
                 vKey = m_TypeIDFilterCustNo.Text
-                Dim vData As String = m_TypeIDFilterCustNo.Text + "%"
+                Dim vData As String = m_TypeIDFilterCustNo.Text.Replace("'", "''") + "%"
                 m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
                 vKey = m_TypeIDFilter.Text
-                Dim vData2 As String = m_TypeIDFilter.Text + "%"
+                Dim vData2 As String = m_TypeIDFilter.Text.Replace("'", "''") + "%"
                 vSortKey = "(c_acctno LIKE '" + vData + "' AND c_accttype LIKE '" + vData2 + "')"
                 vSortKeyALL = "(c_acctno NOT LIKE 'zxzxzx')"
             End If
