@@ -79,10 +79,10 @@ Partial Public Class CloseGL
             Dim wk_AcctCode As String
             Dim wk_JourCode As String
 
-            ' wk_TotalCnt, wk_RecCnt and wk_ProgressCnt are Short. The customer count and the
-            ' progress size are stored in that range.
-            Dim wk_TotalCnt As Short = 0
-            Dim wk_RecCnt As Short = 0
+            ' wk_TotalCnt and wk_RecCnt are Integer so they hold any customer count.
+            ' wk_ProgressCnt is Short; the progress size is stored in that range.
+            Dim wk_TotalCnt As Integer = 0
+            Dim wk_RecCnt As Integer = 0
             Dim wk_ProgressCnt As Short = 0
 
             ' wk_TotalCnt is the Billing row count. It sizes the progress bar and appears in every
