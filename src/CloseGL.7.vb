@@ -80,10 +80,10 @@ Partial Public Class CloseGL
         Me.HistoryTableAdapter.FillByCustNo(Me.CustomerDataSet.History, v_TrimCustNo)
         HistoryBindingSource.Sort = "c_keyid"
         HistoryBindingSource.MoveLast()
-        Dim x As Int16 = 0
+        Dim x As Integer = 0
         ' Characters 7 to 12 hold the sequence. If they don't parse, x becomes 0, so numbering
         ' starts at 1.
-        Int16.TryParse(Mid(HistoryC_keyidTextBox.Text, 7, 6), x)
+        Integer.TryParse(Mid(HistoryC_keyidTextBox.Text, 7, 6), x)
         x = x + 1
         Dim v_histId As String = ""
         Dim v_lenid As Int16 = 0
