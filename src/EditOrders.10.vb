@@ -168,8 +168,8 @@ Partial Public Class EditOrders
                                 e_irow.c_dteclosed = CDate(C_dteclosedTextBox.Text)
                             End If
                             e_irow.c_dteconfirm = C_dteconfirmDateTimePicker.Value
-                            e_irow.c_dteship = C_dterequireDateTimePicker.Value
-                            e_irow.c_dterequire = C_dteshipDateTimePicker.Value
+                            e_irow.c_dteship = C_dteshipDateTimePicker.Value
+                            e_irow.c_dterequire = C_dterequireDateTimePicker.Value
                             e_irow.c_dtedue = CDate(C_dtedueTextBox.Text)
                             e_irow.c_ponum = C_ponumTextBox.Text
                             ' CheckState values are stored as the enum's numbers: Unchecked is 0,
