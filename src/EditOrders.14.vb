@@ -175,9 +175,9 @@ Partial Public Class EditOrders
         Dim v_FStockSize As Decimal = 0.0
         Dim v_Footage As Decimal = 0.0
         Dim v_StrKeyID As String = ""
-        ' Only the first 500 slots are read. Unfilled slots hold Nothing in column 1, fail the
-        ' invoice test and are skipped.
-        For v_Cnt = 0 To 499
+        ' All 501 slots are read. Unfilled slots hold Nothing in column 1, fail the invoice test
+        ' and are skipped.
+        For v_Cnt = 0 To 500
             If v_Items(v_Cnt, 1) = v_InvNo Then
                 ' AddNew starts a pending row, and setting the bound key text box gives it its
                 ' key. EndEdit then commits it into Details, so the search below can find it.
@@ -189,13 +189,13 @@ Partial Public Class EditOrders
                 ' as c_keyid are resolved at run time. Every row whose key matches receives the
                 ' saved values.
                 For Each v_Row In v_Details.Rows
-                    If v_Row.c_keyid = v_StrKeyID Then
+                    If v_Row.RowState <> DataRowState.Deleted AndAlso v_Row.c_keyid = v_StrKeyID Then
                         v_Row.C_invno = v_Items(v_Cnt, 1)
                         v_Row.C_warehouse = v_Items(v_Cnt, 2)
                         v_Row.C_custno = v_Items(v_Cnt, 3)
                         v_Row.C_shipno = v_Items(v_Cnt, 4)
                         v_Row.C_itemno = v_Items(v_Cnt, 5)
-                        v_Row.C_descrip.Text = v_Items(v_Cnt, 6)
+                        v_Row.C_descrip = v_Items(v_Cnt, 6)
                         v_Row.C_qtyord = v_Items(v_Cnt, 7)
                         v_Row.C_qtyship = v_Items(v_Cnt, 8)
                         v_Row.C_qtyback = v_Items(v_Cnt, 9)
