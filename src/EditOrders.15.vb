@@ -143,7 +143,7 @@ Partial Public Class EditOrders
                 ' The same cost amount is debited on line "4" and credited on line "6", so the two
                 ' lines balance each other. They are posted whether or not the order is in-house.
                 cDateForPostingStringAmt = C_costTextBox.Text
-                f_SetJournalEntry("S", vp_GLprogCode, "W", "4", cInvNo, cDateForPostingStringAmt, cDateForPosting, cDateForPostingStringDesc, "D")
+                f_SetJournalEntry(If(C_inhouseCheckBox.CheckState = CheckState.Unchecked, "S", "M"), vp_GLprogCode, "W", "4", cInvNo, cDateForPostingStringAmt, cDateForPosting, cDateForPostingStringDesc, "D")
                 'Capture Cost of Sales...
                 f_SetJournalEntry("S", vp_GLprogCode, "W", "6", cInvNo, cDateForPostingStringAmt, cDateForPosting, cDateForPostingStringDesc, "C")
         End Select
@@ -160,10 +160,10 @@ Partial Public Class EditOrders
         HistoryTableAdapter.FillByCustNo(Me.CustomerDataSet.History, cSearchCustNo)
         HistoryBindingSource.Sort = "c_keyid"
         HistoryBindingSource.MoveLast()
-        Dim vKeyId As Short = 0
+        Dim vKeyId As Integer = 0
         ' If no history row exists or the text is not numeric, the value stays 0, so numbering
         ' starts at 1.
-        Short.TryParse(Mid(HistC_keyidTextBox.Text, 7, 6), vKeyId)
+        Integer.TryParse(Mid(HistC_keyidTextBox.Text, 7, 6), vKeyId)
         vKeyId = vKeyId + 1  'Keeps the last 6-positions which is the seq#
         Dim vNewID As String = ""
         Dim vLen As Short = 0
@@ -380,13 +380,15 @@ Partial Public Class EditOrders
                         Sub8.TopLevel = True
                         Sub8.ShowDialog()
                     End Using
-                    ' On attempts 0-4 a NOGOOD leads on to the next attempt. The sixth failure
-                    ' shows an OK box with icon 1.
+                    ' On attempts 0-4 a NOGOOD asks whether to try again; No ends the retries.
+                    ' The sixth failure shows an OK box with icon 1.
                     If Trim(f_ReturnValuesC(8, 1)) = "NOGOOD" Then
                         If iCounter < 5 Then
                             v_Msg = "Unable to update Inventory Items, most likely another user has updated the table before you did... The system is designed to try at least 5 times before giving up, so you should select YES to try again... Would you like to try to update again?"
                             v_MsgIcon = 3
+                            p_GetYesNo()
                             If v_ans = "No" Then
+                                Exit For
                             End If
                         Else
                             v_Msg = "Unable to update one or more Inventory Items, you should record this transaction... Please contact System Administrator..."
