@@ -205,8 +205,8 @@ Partial Public Class EditOrders
 
         m_ShipToAddr1.Text = Trim(ShipToC_companyTextBox.Text)
         m_ShipToAddr2.Text = Trim(ShipToC_addr1TextBox.Text)
-        If f_IsStringEmpty(ShipToC_addr3TextBox.Text) = False Then
-            m_ShipToAddr3.Text = Trim(ShipToC_addr3TextBox.Text)
+        If f_IsStringEmpty(ShipToC_addr2TextBox.Text) = False Then
+            m_ShipToAddr3.Text = Trim(ShipToC_addr2TextBox.Text)
             m_ShipToAddr4.Text = Trim(ShipToC_cityTextBox.Text) & ", " & Trim(ShipToC_stateTextBox.Text) & " " & Trim(ShipToC_zipTextBox.Text)
         Else
             m_ShipToAddr3.Text = Trim(ShipToC_cityTextBox.Text) & ", " & Trim(ShipToC_stateTextBox.Text) & " " & Trim(ShipToC_zipTextBox.Text)
