@@ -255,7 +255,7 @@ Partial Public Class EditOrders
         If DetailsDataGridView.CurrentRow.Cells(9).Selected Then
             'user updated qty ship/ value
             If v_WasteTot < 0 Then
-                v_WasteTot = (v_WasteTot * 1)
+                v_WasteTot = (v_WasteTot * -1)
             End If
             ' For order type "R" with a positive unit price, the entered waste is stored with its
             ' sign flipped, so 5 becomes -5.
