@@ -8,7 +8,6 @@ Partial Public Class EditOrders
     ''' </summary>
     Private Sub m_GetNextQuit_Click(sender As Object, e As EventArgs) Handles m_GetNextQuit.Click
 
-        vp_HasNotPrintedQue = False
         If vp_HasNotPrintedQue = True Then
             Dim vX, vX2 As String
             vX = "You may have orders in the Print Queue that has not printed..."
