@@ -19,7 +19,7 @@ Partial Public Class EditOrders
                 ' Single quotes are doubled so the text stays inside the quoted filter literal,
                 ' and % is added on both sides for a contains-match. For example, O'Ring becomes
                 ' %O''Ring%.
-                Dim txtSearchText As String = "%" + Replace(m_TypeIDFilter.Text, "'", "''") + "%"
+                Dim txtSearchText As String = "%" + Replace(EscapeLikeText(m_TypeIDFilter.Text), "'", "''") + "%"
                 Dim w_CompNo As String = "001"
                 ' Overwrites the initial value with the first three characters of the company
                 ' number. It is used with LIKE and no wildcards, so only warehouses equal to it
@@ -85,6 +85,21 @@ Partial Public Class EditOrders
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Wraps the LIKE wildcard and bracket characters in brackets so they match literally.
+    ''' </summary>
+    Private Function EscapeLikeText(ByVal s As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In s
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("["c).Append(c).Append("]"c)
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     ''' <summary>
     ''' Limits the bound inventory rows to active ones, either in the warehouse typed in
