@@ -360,7 +360,7 @@ Partial Public Class EditOrders
         f_SetUpPrintUpd("Empty", False)
         f_SetTrackOrdersAryUpd("Empty", "0")
         'make file look fresh
-        Me.MasterBindingSource.Position = Me.MasterBindingSource.Find("c_invno", m_GetNextPanelOrdNo)
+        Me.MasterBindingSource.Position = Me.MasterBindingSource.Find("c_invno", m_GetNextPanelOrdNo.Text)
         'prep kit/bulid possible collect key id pointers
         vp_KeyIDCount = 0
         ' The rest runs only when the bound master record's invoice matches the requested order
