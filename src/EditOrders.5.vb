@@ -202,7 +202,7 @@ Partial Public Class EditOrders
 
         Catch ex As Exception
             v_WorkProGressBar.Hide()
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             ' Runs right after the failure so any row left with errors from the failed update can
             ' still be reported.
             FindUpdErrors()
