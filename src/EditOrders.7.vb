@@ -193,9 +193,12 @@ Partial Public Class EditOrders
             End If
         End If
 
-        If f_IsThisCharPresent(C_invnoTextBox.Text, "X") And v_DoNotPost = False Then
+        ' A typed temporary number is refused; the order that Add New is creating carries one until it is saved.
+        If f_IsThisCharPresent(C_invnoTextBox.Text, "X") And v_DoNotPost = False And vp_AddingNewOrderAddOn = False Then
             v_Msg = "Order Number - " & m_GetNextPanelOrdNo.Text & " is a InValid Order Number... It is used as a TEMP order number during Creation..."
             v_MsgIcon = 3
+            p_GetOkOnly()
+            v_DoNotPost = True
         End If
 
         ' Exit path. CmdsOnOff(True, ...) disables the grid, navigation and every command, and
