@@ -34,6 +34,7 @@ Partial Public Class EditOrders
                 C_termsComboBox.SelectedIndex = vp_oldTermsIndex
                 vp_InputHasChg = True
             Else
+                vp_oldTermsIndex = C_termsComboBox.SelectedIndex
                 CalCashDiscount()
                 SetUp_SelCC_Link()
                 '...ServerTasks setup to create 008 Web Order be converted to Confirm Order
@@ -156,7 +157,7 @@ Partial Public Class EditOrders
             If Not f_IsStringEmpty(vp_DeletedCodes(vl_LoopCnt)) Then
                 vl_SQLstr = vp_DeletedCodes(vl_LoopCnt)
                 For Each vl_Row In vl_DataTable.Rows
-                    If vl_Row.c_invno = vl_SQLstr Then
+                    If vl_Row.RowState <> DataRowState.Deleted AndAlso vl_Row.c_invno = vl_SQLstr Then
                         vl_Row.c_statcode = "D"
                         ' Kit, Finish-BOM and frame lines also hand their invoice and item to
                         ' f_SetUpKits.
@@ -178,9 +179,9 @@ Partial Public Class EditOrders
         For Each vl_Row As DataRow In vl_DataTable.Rows
             ' Only D lines that are not Misc, not of type Q or R, and have an aloc2 above zero
             ' release stock.
-            If vl_Row("c_statcode") = "D" And Trim(vl_Row("c_class")) <> "Misc" _
+            If vl_Row.RowState <> DataRowState.Deleted AndAlso (vl_Row("c_statcode") = "D" And Trim(vl_Row("c_class")) <> "Misc" _
                 And vl_Row("c_typeorder") <> "Q" And vl_Row("c_typeorder") <> "R" _
-                And f_IsGreaterThanZeroDec(vl_Row("c_aloc2")) Then
+                And f_IsGreaterThanZeroDec(vl_Row("c_aloc2"))) Then
                 vl_Str = vl_Row("c_invtkeyid")
                 ' TryParse leaves 0 when a value does not parse, so a blank field releases nothing
                 ' instead of failing.
