@@ -103,7 +103,7 @@ Public Class ExportCust
             Dim cTerms As String : cTerms = Trim(m_FilterTerms.Text).Replace("'", "''") & "%"
             ' Compared as text with c_curt13, which TrdMergeTables writes with the "N2" format, so
             ' a zero current-year total matches only when it is formatted the same way.
-            Dim cSales As String : cSales = "0.00"
+            Dim cSales As String : cSales = Decimal.Zero.ToString("N2")
             Dim cState As String : cState = Trim(m_FilterState.Text).Replace("'", "''") & "%"
             Dim cEMail As String : cEMail = Trim(m_FilterEmail.Text).Replace("'", "''") & "%"
             Dim cRowFilter As Boolean = False
@@ -319,7 +319,9 @@ Public Class ExportCust
             Dim vLineTotal As Decimal
             Dim vDetl As Decimal
             ' Merging into the designer's CustomerDataSet keeps the existing binding source and
-            ' grid attached. Clearing the source table afterwards frees its rows.
+            ' grid attached. It is emptied first, so rows deleted at the source do not stay.
+            ' Clearing the source table afterwards frees its rows.
+            Me.CustomerDataSet.Billing.Clear()
             Me.CustomerDataSet.Billing.Merge(m_DataSetClone1.Tables("Billing"))
             m_DataSetClone1.Tables("Billing").Clear()
             ''Enum Row Inq Totals.
