@@ -228,6 +228,7 @@ Public Class ExportInvt
             RenameInVentDataSetClone.Clear()
             Dim t_RecCnt As Integer = InventoryBindingSource.Count
             If t_RecCnt = 0 Then
+                m_Working.Text = ""
                 v_Msg = "No Inventory records found to rename..."
                 v_MsgIcon = 3
                 Call Main.p_GetOkOnly()
