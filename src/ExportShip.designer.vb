@@ -411,7 +411,7 @@ Partial Class ExportShip
         '
         Me.m_FilterEmail.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.m_FilterEmail.Location = New System.Drawing.Point(353, 60)
-        Me.m_FilterEmail.MaxLength = 5
+        Me.m_FilterEmail.MaxLength = 100
         Me.m_FilterEmail.Name = "m_FilterEmail"
         Me.m_FilterEmail.Size = New System.Drawing.Size(200, 20)
         Me.m_FilterEmail.TabIndex = 4
