@@ -249,6 +249,7 @@ Public Class ExportShip
             ' The loaded rows are merged into the DataSet that the grid is bound to. The clone's
             ' table is then cleared so its copies of the rows are not kept alive in
             ' m_DataSetClone1.
+            CustomerDataSet.ShipTo.Clear()
             CustomerDataSet.ShipTo.Merge(m_DataSetClone1.Tables("ShipTo"))
             m_DataSetClone1.Tables("ShipTo").Clear()
             ShipToDataGridView.Refresh()
