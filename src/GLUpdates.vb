@@ -416,12 +416,13 @@ Public Class GLUpdates
         End If
 
 
-        ' One UpdateAll saves every counter row changed above. A failure is shown in a message box
-        ' and the routine returns normally.
+        ' One UpdateAll saves every counter row changed above. A failure is shown in a message box,
+        ' index 9 is set back to "NOGOOD" and the routine returns normally.
         If vp_UpdateFile Then
             Try
                 TableAdapterManager.UpdateAll(GeneralDataSet)
             Catch ex As Exception
+                p_PassValuesC(9, "NOGOOD")
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
@@ -714,8 +715,9 @@ Public Class GLUpdates
 
                 ' The first LinkCodes row whose c_trantype equals the GL type supplies the
                 ' account. cAcctUse keeps the number without a prefix for the fallback further
-                ' down. If no row matches, cAcctNo and cAcctUse keep the values from the previous
-                ' entry, or stay empty for the first one.
+                ' down. Both are cleared first, so they stay empty if no row matches.
+                cAcctNo = ""
+                cAcctUse = ""
                 For Each row In LinkCodesDataTable.Rows
                     'Trace Thru to Link Codes Table and Get The Proper G/L Account #
                     If row.c_trantype = vp_sGLtype Then
