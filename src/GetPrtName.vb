@@ -175,7 +175,7 @@ Public Class GetPrtName
 
         Dim strOut As String = ""
 
-        j = Len(Trim(strIn))
+        j = Len(strIn)
 
         For i = 1 To j
             ch = Mid(strIn, i, 1)
