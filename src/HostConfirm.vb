@@ -413,6 +413,13 @@ Partial Public Class HostConfirm
             End Try
         Else
             Call Close()
+            ' When the exit question is answered No the form stays open, so the buttons and
+            ' grid ticks are made usable again.
+            If Not IsDisposed Then
+                vp_HasLoaded = True
+                CmdRefresh.Enabled = True
+                CmdSaveAll.Enabled = vp_AllowSaveAll
+            End If
         End If
 
     End Sub
