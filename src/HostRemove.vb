@@ -159,7 +159,7 @@ Public Class HostRemove
             LoadAllData()
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             v_WorkProGressBar.Hide()
         End Try
 
@@ -314,7 +314,7 @@ Public Class HostRemove
 
         Catch ex As Exception
             v_WorkProGressBar.Hide()
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             ' Names the first row that carries a row error.
             Call FindUpdErrors()
         End Try
@@ -325,7 +325,7 @@ Public Class HostRemove
             Try
                 LoadAllData()
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 v_WorkProGressBar.Hide()
             End Try
         Else
@@ -637,13 +637,15 @@ Public Class HostRemove
                     NextForm.TopLevel = True
                     NextForm.ShowDialog()
                 End Using
-                ' Any value other than "NOGOOD" ends the retries; the message appears only after
-                ' the sixth failure.
+                ' Any value other than "NOGOOD" ends the retries; after each of the first five
+                ' failures the user is asked whether to try again, and No ends the retries.
                 If Not Trim(f_ReturnValuesC(8, 1)) = "NOGOOD" Then Exit Do
                 If v_cntr3 < 5 Then
                     v_Msg = "Unable to update PrintQue, most likely another user has updated the table before you did... The system is designed to try at least 5 times before giving up, so you should select YES to try again... Would you like to try to update again?"
                     v_MsgIcon = 3
+                    p_GetYesNo()
                     If v_ans = "No" Then
+                        Exit Do
                     End If
                 Else
                     v_Msg = "Unable to update one or more Orders into the Print Queue, you should record this transaction... Make sure it gets printed..."
@@ -1004,12 +1006,15 @@ Public Class HostRemove
                             NextForm.TopLevel = True
                             NextForm.ShowDialog()
                         End Using
-                        ' Anything but "NOGOOD" ends the loop; only the sixth failure is reported.
+                        ' Anything but "NOGOOD" ends the loop; after each earlier failure the user is
+                        ' asked whether to try again, and No ends the loop.
                         If Not Trim(f_ReturnValuesC(8, 1)) = "NOGOOD" Then Exit Do
                         If v_cntr3 < 5 Then
                             v_Msg = "Unable to update Inventory Items, most likely another user has updated the table before you did... The system is designed to try at least 5 times before giving up, so you should select YES to try again... Would you like to try to update again?"
                             v_MsgIcon = 3
+                            p_GetYesNo()
                             If v_ans = "No" Then
+                                Exit Do
                             End If
                         Else
                             v_Msg = "Unable to update one or more Inventory Items, you should record this transaction... Please contact System Administrator..."
