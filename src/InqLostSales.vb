@@ -98,7 +98,7 @@ Public Class InqLostSales
         Dim v_LineSalesQty As Decimal
         v_VariableDTime1 = f_ReturnFilterDateTimes(True, LostSalesFromDateTimePicker.Value)
         v_VariableDTime2 = f_ReturnFilterDateTimes(False, LostSalesToDateTimePicker.Value)
-        v_cLookAhead_Itemno = Replace(Trim(LostSalesItemNoFilter.Text), "'", "''") & "%"
+        v_cLookAhead_Itemno = Replace(EscapeLikeText(Trim(LostSalesItemNoFilter.Text)), "'", "''") & "%"
         ' Both date bounds come from f_ReturnFilterDateTimes and are joined into the string
         ' through the default Date-to-text conversion.
         v_cFilterString = "(c_itemno LIKE '" & v_cLookAhead_Itemno & "' AND c_dtelost >= '" & v_VariableDTime1 & "' AND c_dtelost <= '" & v_VariableDTime2 & "')"
@@ -140,6 +140,18 @@ Public Class InqLostSales
         m_TotSalesAmtLost.Text = v_TotSalesAmt.ToString("N2")
         m_TotSalesQtyLost.Text = v_TotSalesQty.ToString("N2")
     End Sub
+
+    Private Function EscapeLikeText(ByVal cText As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each ch As Char In cText
+            If ch = "*"c OrElse ch = "%"c OrElse ch = "["c OrElse ch = "]"c Then
+                sb.Append("[").Append(ch).Append("]")
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub LostSalesCmdSetFilter_Click(sender As System.Object, e As System.EventArgs) Handles LostSalesCmdSetFilter.Click
         If vp_InputHasChg = True Then
