@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 Imports CustomReports
+Imports System.Collections.Generic
 
 Partial Public Class Inventory
     Inherits System.Windows.Forms.Form
@@ -29,11 +30,14 @@ Partial Public Class Inventory
             If Trim(C_classComboBox.Text) = "Moulding" Or Trim(C_classComboBox.Text) = "Standard Unit" And f_IsGreaterThanZeroDec(C_altprice4TextBox.Text) Then
                 Dim i_StringLn As Int16 = 0
                 ' Each limit is trimmed and left-padded with spaces to three characters. For
-                ' example "7" becomes "  7" and "12" becomes " 12". A blank limit stays blank, and
+                ' example "7" becomes "  7" and "12" becomes " 12". A blank left limit becomes three
+                ' spaces when the right limit is filled, any other blank limit stays blank, and
                 ' text longer than three characters is cut later by Mid.
                 m_LeftLimitChr.Text = Trim(m_LeftLimitChr.Text)
                 i_StringLn = Len(m_LeftLimitChr.Text)
                 Select Case i_StringLn
+                    Case 0
+                        If Len(Trim(m_RightLimitChr.Text)) > 0 Then m_LeftLimitChr.Text = "   "
                     Case 1
                         m_LeftLimitChr.Text = "  " & m_LeftLimitChr.Text
                     Case 2 : m_LeftLimitChr.Text = " " & m_LeftLimitChr.Text
@@ -105,6 +109,9 @@ Partial Public Class Inventory
         End If
     End Sub
 
+    ' Kit rows added after the snapshot, listed by CloneKits for DelAnyCanRecs to delete.
+    Private vp_KitRowsToCancel As New List(Of DataRow)
+
     ''' <summary>
     ''' "S" snapshots this item's kit rows into InventoryClone before an edit and resets the kit
     ''' change flag. "R" restores the snapshot when kit lines changed and then flags every row added
@@ -133,7 +140,7 @@ Partial Public Class Inventory
                 Dim b_DetFound As Boolean = False
                 ' A row of this item whose c_keyid is missing from the snapshot was added after it
                 ' was taken. For example, with snapshot keys A and B and live keys A, B and C,
-                ' only C gets c_sortlock set. DelAnyCanRecs then deletes it.
+                ' only C is listed in vp_KitRowsToCancel. DelAnyCanRecs then deletes it.
                 For Each dr In dtFrom.Rows
                     If dr.c_itemkey = s_searchKey Then
                         b_DetFound = True
@@ -144,7 +151,7 @@ Partial Public Class Inventory
                             End If
                         Next
                         If b_DetFound Then
-                            dr.c_sortlock = True
+                            vp_KitRowsToCancel.Add(CType(dr, DataRow))
                         End If
                     End If
                 Next
@@ -199,7 +206,7 @@ Partial Public Class Inventory
     End Sub
 
     ''' <summary>
-    ''' Deletes the rows that CloneKits and CloneAdjust flagged: kit rows with c_sortlock set, and
+    ''' Deletes the rows that CloneKits and CloneAdjust flagged: kit rows in vp_KitRowsToCancel, and
     ''' adjustment rows whose c_userid is "zze".
     ''' </summary>
     Private Sub DelAnyCanRecs()
@@ -212,13 +219,14 @@ Partial Public Class Inventory
             For Each dr As DataRow In dt.Rows
                 ' Fields of a row already marked Deleted cannot be read, so such rows are skipped.
                 If dr.RowState <> DataRowState.Deleted Then
-                    If dr("c_sortlock") = True Then
+                    If vp_KitRowsToCancel.Contains(dr) Then
                         dr.Delete() : b_Cont = True
                         Exit For
                     End If
                 End If
             Next
         End While
+        vp_KitRowsToCancel.Clear()
 
         ' Adjustment rows are cleaned only when vp_FillAdjust is False.
         If vp_FillAdjust = False Then
