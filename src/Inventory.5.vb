@@ -443,7 +443,7 @@ Partial Public Class Inventory
                     Call CmdsOnOff(True, True, False, False)      'ChgBtn, AddBtn, CancelBtn, and DelBtn
 
                 Catch ex As Exception
-                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 End Try
 
             End If
