@@ -314,13 +314,13 @@ Partial Public Class Inventory
                 ' warehouse, with every user included. The row count taken while this filter is in
                 ' place goes into vp_KeyIDCount, so it counts rows that the second filter then
                 ' hides.
-                mFilterConst = "(c_itemno LIKE '" & mParts & "' AND c_warehouse LIKE '" & mWarehouse & "')"
+                mFilterConst = "(c_itemno LIKE '" & mParts.Replace("'", "''") & "' AND c_warehouse LIKE '" & mWarehouse.Replace("'", "''") & "')"
                 AdjustBindingSource.Filter = mFilterConst
                 AdjustBindingSource.MoveLast()
                 vp_KeyIDCount = CType(AdjustBindingSource.Count(), Short)
                 ' The second filter hides rows whose user is 'zze'. It then sorts newest posting
                 ' date first, so the latest adjustments appear at the top.
-                mFilterConst = "(c_itemno LIKE '" & mParts & "' AND c_warehouse LIKE '" & mWarehouse & "' AND c_userid NOT LIKE 'zze')"
+                mFilterConst = "(c_itemno LIKE '" & mParts.Replace("'", "''") & "' AND c_warehouse LIKE '" & mWarehouse.Replace("'", "''") & "' AND c_userid NOT LIKE 'zze')"
                 AdjustBindingSource.Filter = mFilterConst
                 AdjustBindingSource.Sort = "c_postdte DESC"
                 m_MtlyAverageTextBox.Text = vp_MtlyAverage.ToString("N")
