@@ -302,9 +302,9 @@ Partial Public Class Inventory
     End Sub
     ''' <summary>
     ''' Decides whether the record can be saved. It starts from enabled and clears that for each
-    ''' failing check, with no early exit, so every check runs on every call. It only ever turns
-    ''' CmdApply on and sets vp_IsApplyOn and the update stamps; nothing here turns the button back
-    ''' off when a later call finds a failure.
+    ''' failing check, with no early exit, so every check runs on every call. On a pass it turns
+    ''' CmdApply on and sets vp_IsApplyOn and the update stamps; on a failure it turns both back
+    ''' off.
     ''' </summary>
     Private Sub p_SetApplyInvt()
         If vp_InputHasChg Then
@@ -511,6 +511,9 @@ Partial Public Class Inventory
                     Main.f_GetStrDate(True)
                     C_dteupdatedTextbox.Text = v_StrToDayDate
                     C_lstsyncTextBox.Text = v_StrToDayDate
+                Else
+                    vp_IsApplyOn = False
+                    CmdApply.Enabled = False
                 End If
             End If
         End If
