@@ -115,6 +115,7 @@ Public Class InventoryAloc
                 DeclareSystemVar.v_WorkProGressBar.Hide()
             Catch ex As Exception
                 ' Didn't work
+                DeclareSystemVar.v_WorkProGressBar.Hide()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
                 FindUpdErrors()
             End Try
