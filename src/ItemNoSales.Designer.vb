@@ -740,7 +740,7 @@ Partial Class ItemNoSales
         '
         'C_prev11TextBox
         '
-        Me.C_prev11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev11", True))
+        Me.C_prev11TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InventoryBindingSource, "c_prev11", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "N2"))
         Me.C_prev11TextBox.Location = New System.Drawing.Point(321, 338)
         Me.C_prev11TextBox.MaxLength = 20
         Me.C_prev11TextBox.Name = "C_prev11TextBox"
