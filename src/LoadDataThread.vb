@@ -1066,9 +1066,8 @@ Public Class LoadDataThread
                 If t_DataTable3 = True Then
                     t_TableName = "Billing"
                     ' Pads the phone search to 20 characters in the same way: "555" gets 17
-                    ' percent signs. Search text longer than 20 characters makes Mid throw at this
-                    ' line, even when the name search above succeeded.
-                    s_Use = Mid(s_Temp, 1, 20 - s_Step)
+                    ' percent signs. Search text of 20 characters or more gets no padding.
+                    s_Use = Mid(s_Temp, 1, Math.Max(0, 20 - s_Step))
                     t_BillingTableAdapter.FillByOrdPhone(t_CustomerDataSet.Billing, s_SearchVal & s_Use)
                     t_DataSetClone1.Tables(t_TableName).Clear()
                     t_DataSetClone1.Tables(t_TableName).Merge(t_CustomerDataSet.Billing)
@@ -2124,13 +2123,13 @@ Public Class LoadDataThread
         Else
             Dim s_EditType As String = f_ReturnValuesC(12, 1)
             Dim DtOld As Date = Date.Now.AddDays(-60)
-            ' The slot-13 text is converted with CType to Date before the Try, so it must parse as
-            ' a date under the current culture. The date then passes through
+            ' The slot-13 text is converted with CType to Date at the start of the Try, so it must
+            ' parse as a date under the current culture. The date then passes through
             ' f_ReturnFilterDateTimes with False to produce d_FilDt. The "2" branches use d_FilDt,
             ' and step 8 uses it in both modes.
-            Dim s_FilDate As String = f_ReturnValuesC(13, 1)
-            Dim d_FilDt As Date = f_ReturnFilterDateTimes(False, CType(s_FilDate, Date))
             Try
+                Dim s_FilDate As String = f_ReturnValuesC(13, 1)
+                Dim d_FilDt As Date = f_ReturnFilterDateTimes(False, CType(s_FilDate, Date))
 
                 If t_DataTable1 = True Then
                     RaiseEvent UpdProgressBar("Loading " & t_ThisForm & " AP Master Data....")
