@@ -160,7 +160,7 @@ Partial Public Class LoadDataThreadRpt
                 RecordCount = RecordCount + 1
                 ' Get Stats Changed....
                 If f_IsThisCharPresent("POBT", Row.c_typeorder) Then
-                    If f_IsThisCharPresent("IO", zIO) Then
+                    If f_IsThisCharPresent("IOE", zIO) Then
                         If zIO = "I" Then
                             ' In incoming mode, status "S" keeps only lines whose c_done flag is
                             ' set.
@@ -168,7 +168,7 @@ Partial Public Class LoadDataThreadRpt
                                 DT1.ImportRow(Row) : zEmpty = False
                             End If
                         Else
-                            ' In the other mode of this branch, status "S" keeps only lines whose
+                            ' In the other modes of this branch, status "S" keeps only lines whose
                             ' c_statcode is "P".
                             If zSta = "S" And Row.c_statcode = "P" Then
                                 DT1.ImportRow(Row) : zEmpty = False
