@@ -524,7 +524,8 @@ Partial Public Class LoadDataThreadRpt
             dt_tbl_Details.Merge(dt_tbl_Print)
             l_ds.Tables("Details").Clear()
             ' l_Cntr ends as the row count plus one, so arr_SortItems always keeps an empty slot
-            ' after the last distinct key, and the grouping loop stops there.
+            ' after the last distinct key, and the grouping loop takes the blank-key rows there
+            ' and then stops.
             Dim l_Cntr As Integer = 0
             For Each row_Details As Object In dt_tbl_Details.Rows
                 l_Cntr += 1
@@ -615,11 +616,15 @@ Partial Public Class LoadDataThreadRpt
             Next
             Dim l_TempValue As String = ""
             Dim l_ExitLoop_Case As Boolean = False
+            Dim l_BlankDone As Boolean = False
             ' Rows are imported one key at a time, so the output is grouped in order of first
             ' appearance, not sorted. For example, keys B, A, B give rows B, B, A.
             For l_Idx As Integer = 0 To l_Cntr - 1
-                If ValidationUtilities.f_IsStringEmpty(arr_SortItems(l_Idx)) Then Exit For
                 l_TempValue = Trim(arr_SortItems(l_Idx))
+                If l_TempValue = "" Then
+                    If l_BlankDone Then Exit For
+                    l_BlankDone = True
+                End If
                 For Each row_Detl As Object In dt_tbl_Details.Rows
                     l_ExitLoop_Case = False
                     If l_SortBy = "Route" Then
