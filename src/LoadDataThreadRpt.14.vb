@@ -259,6 +259,7 @@ Partial Public Class LoadDataThreadRpt
                         ' is used; with only 50.00 paid the date stays at v_Date3.
                         If xSMRow("c_typeorder") = "R" Then
                             xSMRow("c_dteship") = v_Date3
+                            v_Date5 = v_Date3
                             ' TryParse sets v_CurrTotal to 0 when c_totsale does not parse, so
                             ' each type "R" order starts its sum fresh.
                             Decimal.TryParse(xSMRow("c_totsale"), v_CurrTotal)
@@ -641,6 +642,7 @@ Partial Public Class LoadDataThreadRpt
                             If v_CurrCalDy = 7 Then
                                 v_CurrCalCntr = v_CurrCalCntr + 1
                                 v_CurrCalDy = 0
+                                If v_CurrCalCntr > 6 Then Exit Do
                             End If
                             Select Case v_CurrCalCntr
                                 Case 1
@@ -691,8 +693,9 @@ Partial Public Class LoadDataThreadRpt
                                 End If
                             Next
                             ' After the loop, v_CurrCalDate is the first day not written, either
-                            ' the day after the range end or the day after the 42nd day. That is
-                            ' why the sales test below uses a strict less-than.
+                            ' the day after the range end or the day after the last day of the
+                            ' sixth week row. That is why the sales test below uses a strict
+                            ' less-than.
                             v_CurrCalDate = v_CurrCalDate.AddDays(1)
                             v_CurrCalDy = v_CurrCalDy + 1
                             If v_CurrCalDate > v_EndStDate Then Exit Do
