@@ -557,6 +557,10 @@ Partial Public Class LoadDataThreadRpt
                             Sales.c_totsale = LW_InvTotal800.ToString("N2")
                             Sales.c_taxable = LW_InvTotal900.ToString("N2")
                         Next
+                        If v_CancelLoadDataSet Then
+                            RaiseEvent LoadDataSetCancel()
+                            Exit Sub
+                        End If
                         ' For reprints, Details ends up holding only the schedule rows, and the
                         ' individual lines are gone from the output.
                         t_DataSetClone1.Tables("Details").Clear()
