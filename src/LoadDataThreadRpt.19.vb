@@ -372,7 +372,7 @@ Public Delegate Sub UpdProgressBarEventHandler(t_Title As String)
                         t_UserSP(i) = tinvr.c_usersp
                         Exit For
                     Else
-                        If Trim(t_UserSP(i)) = tinvr.c_usersp Then
+                        If Trim(t_UserSP(i)) = Trim(tinvr.c_usersp) Then
                             Exit For
                         End If
                     End If
@@ -388,7 +388,7 @@ Public Delegate Sub UpdProgressBarEventHandler(t_Title As String)
                 Else
                     t_ThisUsersp = Trim(t_UserSP(i))
                     For Each tinvr In t_InvoiceTbl.Rows
-                        If t_ThisUsersp = tinvr.c_usersp Then
+                        If t_ThisUsersp = Trim(tinvr.c_usersp) Then
                             If tinvr.c_statcode = "D" Then
                             Else
 
