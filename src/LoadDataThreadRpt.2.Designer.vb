@@ -302,7 +302,7 @@ Partial Public Class LoadDataThreadRpt
             lb_AddFilterCriteria = False
 
             lb_DontLoadPymts = False
-            Dim li_InvoiceCtr As Short
+            Dim li_InvoiceCtr As Integer
             Dim li_InvoiceLen As Short
             li_InvoiceCtr = 1
             Dim ls_InvoiceNext As String
@@ -340,6 +340,7 @@ Partial Public Class LoadDataThreadRpt
                     ls_PymtWarehouse = oRowL.c_warehouse
                     ls_PymtCashID = oRowL.c_cashid
                     ls_PymtCustNo = oRowL.c_custno
+                    ls_PymtBatch = oRowL.c_batch
 
                     For Each oRowC As Object In lt_ReportDataTableC.Rows
 
