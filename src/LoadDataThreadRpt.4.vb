@@ -196,10 +196,10 @@ Partial Public Class LoadDataThreadRpt
                             Decimal.TryParse(myRow.c_ibal, a_OpenAmt)
                             a_CustomerBal += a_OpenAmt
                             ' Any invoice older than the hold-day limit sets the alert. Invoices
-                            ' closed above still count, with their balance of 0.
+                            ' closed above add their balance of 0 but do not set the alert.
                             Dim a_OpenInvDays As String = Main.f_ReturnDaysOld(a_Today, myRow.c_dtedue)
                             Short.TryParse(a_OpenInvDays, a_HoldDays)
-                            If a_HoldDays > a_MaxHoldDays Then
+                            If a_HoldDays > a_MaxHoldDays And myRow.c_statcode <> "C" Then
                                 a_NewCrAlert = True
                             End If
                         End If
