@@ -173,6 +173,11 @@ Partial Public Class LoadDataThreadRpt
                 t_InventoryDataSet.Inventory.Clear() 'clears table before retrieving the next block of data
             End If
 
+            If v_CancelLoadDataSet = True Then 'Checks the veriable. if true exit the thread process
+                RaiseEvent LoadDataSetCancel()
+                Exit Sub
+            End If
+
             ' With t_DataTable12 set the run only loads: completion is raised with the filled
             ' clones and no inventory row is changed.
             If t_DataTable12 = True Then
