@@ -689,7 +689,7 @@ Partial Public Class LoadDataThreadRpt
 
                             ' A Payment row whose c_cashid already holds the marker is not
                             ' accepted as a parent, even if the child's key is also "DELETE".
-                            If dgd2.c_cashid = RecKey And Trim(dgd2.c_cashid) <> "DELETE" Then
+                            If dgd2.c_cashid = RecKey And Trim(dgd2.c_cashid) <> "DELETE" And Trim(dgd2.c_custno) <> "DELETE" Then
                                 MatchFound = True
                                 Exit For
                             End If
@@ -921,9 +921,8 @@ Partial Public Class LoadDataThreadRpt
             CurProcess = "12"
             t_ErrProcess = "ProCess " & CurProcess
             RaiseEvent UpdProgressBar("Processing " & t_ThisForm & " Sales Order Detail (Step " & Trim(CurProcess) & " of " & Trim(MaxProcess) & " )")
-            ' Step 12 checks sales order Details against sales order Master on c_invno. Step 2
-            ' marked Master rows in c_custno, so their c_invno is unchanged and they still count
-            ' as parents here.
+            ' Step 12 checks sales order Details against sales order Master on c_invno. Master
+            ' rows that step 2 marked in c_custno do not count as parents here.
             dtSource = t_DataSetClone2.Tables("Master")
             dtSource2 = t_DataSetClone2.Tables("Details")
 
@@ -948,7 +947,7 @@ Partial Public Class LoadDataThreadRpt
 
                             ' A Master row whose c_invno holds the marker is not accepted as a
                             ' parent for any detail.
-                            If dgd2.c_invno = RecKey And Trim(dgd2.c_invno) <> "DELETE" Then
+                            If dgd2.c_invno = RecKey And Trim(dgd2.c_invno) <> "DELETE" And Trim(dgd2.c_custno) <> "DELETE" Then
                                 MatchFound = True
                                 Exit For
                             End If
@@ -1038,8 +1037,8 @@ Partial Public Class LoadDataThreadRpt
             t_ErrProcess = "ProCess " & CurProcess
             RaiseEvent UpdProgressBar("Processing " & t_ThisForm & " Purchase Order Details (Step " & Trim(CurProcess) & " of " & Trim(MaxProcess) & " )")
             ' Step 14 checks PO Details against PO Master in t_DataSetClone1 on c_invno. Step 4
-            ' wrote its marker to Master.c_custno, so the test below does not see those rows as
-            ' marked.
+            ' wrote its marker to Master.c_custno, and the test below does not accept those rows
+            ' as parents.
             dtSource = t_DataSetClone1.Tables("Master")
             dtSource2 = t_DataSetClone1.Tables("Details")
 
@@ -1063,7 +1062,7 @@ Partial Public Class LoadDataThreadRpt
                         For Each dgd2 In dtSource.Rows
                             ' As in step 12, a parent whose c_invno holds the marker does not
                             ' count as a match.
-                            If dgd2.c_invno = RecKey And Trim(dgd2.c_invno) <> "DELETE" Then
+                            If dgd2.c_invno = RecKey And Trim(dgd2.c_invno) <> "DELETE" And Trim(dgd2.c_custno) <> "DELETE" Then
                                 MatchFound = True
                                 Exit For
                             End If
