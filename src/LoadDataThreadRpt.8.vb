@@ -59,7 +59,7 @@ Partial Public Class LoadDataThreadRpt
         Dim tmpIdToTest As String
         Dim tmpCheckBal As Decimal
         Dim tmpNewRowAdded As Boolean
-        Dim tmpFirstCashOut As Int16
+        Dim tmpFirstCashOut As Int32
         Dim tmpFirstVendor As String
         Dim tmpLastRefNo As String
         Dim tmpNumVendors As Int32
