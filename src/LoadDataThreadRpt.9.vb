@@ -270,7 +270,7 @@ Partial Public Class LoadDataThreadRpt
                             ' or before C_dtedisc.
                             Decimal.TryParse(irow.c_discamt, lLastOpenForDisc)
                             If lLastOpenForDisc > 0.0 Then
-                                If Date.Now <= irow.C_dtedisc Then
+                                If Date.Today <= irow.C_dtedisc Then
                                     irow.c_arcode = "*"
                                 End If
                             End If
