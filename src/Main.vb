@@ -309,7 +309,7 @@ Module Main
         Dim c_SysFreeMemory, c_memGC As String
         Dim cUsageMemory As ULong
         Dim m_SysBarPreCent As Decimal
-        Dim i_memGC As Int32
+        Dim i_memGC As Int64
 
         v_IsMemoryOverLimit = False
 
@@ -391,7 +391,7 @@ Module Main
         If Len(strIn) = 0 Then
             f_StripDownToNumberInt = "0"
         Else
-            Dim int_StrCheckLen As Int16 = Len(Trim(strIn))
+            Dim int_StrCheckLen As Int16 = Len(strIn)
             StrNum = ""
             For I_Loop = 1 To int_StrCheckLen
                 If f_IsThisCharPresent("1234567890", Mid(strIn, I_Loop, 1)) Then
@@ -419,7 +419,7 @@ Module Main
                 strIn = Trim(strIn) & ".00"
             End If
 
-            Dim int_StrCheckLen As Int16 = Len(Trim(strIn))
+            Dim int_StrCheckLen As Int16 = Len(strIn)
             StrNum = ""
             For I_Loop = 1 To int_StrCheckLen
                 If f_IsThisCharPresent("1234567890.", Mid(strIn, I_Loop, 1)) Then
@@ -475,7 +475,7 @@ Module Main
         '*                    VB$ PROGRAM =  STRING ROUTINES FOR ALL PROGRAMS
         '**********************************************************************************
         p_Params(1) = Convert.ToInt32(v_PassVarN(p_Params(0)))
-        Return p_Params(1)
+        Return CSng(v_PassVarN(p_Params(0)))
     End Function
 
     Sub p_PassValuesL(ByVal p_VarNumber, ByVal p_VarValue)
@@ -1462,7 +1462,9 @@ Module Main
 
         Dim startP As ProcessStartInfo = New ProcessStartInfo(cProName)
         startP.Arguments = cArguments
-        Process.Start(startP).WaitForExit()
+        Using procSend As Process = Process.Start(startP)
+            procSend.WaitForExit()
+        End Using
 
     End Sub
 
