@@ -15,7 +15,7 @@ Partial Public Class MainMenu
     Private Sub MainMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DeclareSystemVar.v_cWareHouseOpt(10) = True
         DeclareSystemVar.v_cCountry = "United States"
-        DeclareSystemVar.v_ProductVersion = String.Concat(Trim(My.Application.Info.Version.Major.ToString) & "." & Trim(My.Application.Info.Version.Minor.ToString) & "." & Trim(My.Application.Info.Version.Build.ToString), Trim(My.Application.Info.Version.Revision.ToString))
+        DeclareSystemVar.v_ProductVersion = String.Concat(Trim(My.Application.Info.Version.Major.ToString) & "." & Trim(My.Application.Info.Version.Minor.ToString) & "." & Trim(My.Application.Info.Version.Build.ToString) & ".", Trim(My.Application.Info.Version.Revision.ToString))
         SysStartUp()
         If DeclareSystemVar.v_HasLogOn = False Then
             Me.Close()
