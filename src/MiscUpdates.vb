@@ -303,6 +303,7 @@ Public Class MiscUpdates
         Try
             Me.TableAdapterManager.UpdateAll(Me.SystemDataSet)
         Catch ex As Exception
+            p_PassValuesC(9, "NOGOOD")
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
