@@ -44,7 +44,7 @@ Public Class MnuOptions
         ' Mid("YNY",3,498)="Y", giving "YYY".
         For Each dr In Me.SystemDataSet.MnuOptions.Rows()
             If dr.c_storeid > 1 Then
-                vl_cFirst = Mid(vp_cOptions, 1, dr.c_storeid - 1)
+                vl_cFirst = Mid(vp_cOptions, 1, dr.c_storeid - 1).PadRight(CInt(dr.c_storeid) - 1, "N"c)
             Else
                 vl_cFirst = ""
             End If
