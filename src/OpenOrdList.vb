@@ -93,7 +93,7 @@ Public Class OpenOrdList
         End If
         ' Single quotes are doubled so they stay inside the filter's string literal, and "%" makes
         ' the search a prefix match. Typing "AB" in the account box gives c_custno LIKE 'AB%'.
-        cSearchValue = Replace(cSearchValue, "'", "''") & "%"
+        cSearchValue = Replace(EscapeLikeText(cSearchValue), "'", "''") & "%"
 
         ' This clause applies when all three boxes are blank (vSearchItem 4).
         Dim cSearchString As String = "(c_statcode NOT LIKE '" & cNonAllowedStatus & "' AND " & _
@@ -109,10 +109,25 @@ Public Class OpenOrdList
         MasterDataGridView.Refresh()
     End Sub
 
+    ' Wraps brackets, and wildcards after the first character, in brackets so LIKE reads them as text.
+    Private Function EscapeLikeText(ByVal cText As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For i As Integer = 0 To cText.Length - 1
+            Dim ch As Char = cText.Chars(i)
+            If ch = "["c OrElse ch = "]"c OrElse ((ch = "*"c OrElse ch = "%"c) AndAlso i > 0) Then
+                sb.Append("[").Append(ch).Append("]")
+            Else
+                sb.Append(ch)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
+
     Private Sub SetSelection()
 
         ' Cells(1) is the c_invno column, second in the grid's column list, so reordering the
         ' columns changes what is returned.
+        If MasterDataGridView.CurrentRow Is Nothing Then Exit Sub
         Dim vSelection As String = MasterDataGridView.CurrentRow.Cells(1).Value
         p_PassValuesC(10, vSelection)
         Me.Close()
