@@ -173,6 +173,9 @@ Public Class OrdItemSubCharge
                 Exit Sub
         End Select
 
+        CardApplyCmd.Enabled = True
+        DetailC_FinalPriceTextBox.Enabled = False
+
         If lf_Rate = 0 Then
             lf_MarkVal = lf_Price * lf_Rate1
             lf_Rate = lf_Price + lf_MarkVal
