@@ -142,12 +142,20 @@ Partial Public Class OrdLineItems
             If Trim(ItemC_altprice3TextBox.Text) = "0.00" Then CmdItemUnit4.Enabled = False
             If Trim(ItemC_altprice2TextBox.Text) = "0.00" Then CmdItemUnit3.Enabled = False
             If Trim(ItemC_altprice1TextBox.Text) = "0.00" Then CmdItemUnit2.Enabled = False
-            ' When Unit1 has no price and was checked, the check moves to Unit2, so a zero-priced
-            ' choice does not stay selected.
+            ' When Unit1 has no price and was checked, the check moves to the first enabled unit
+            ' after it, so a zero-priced choice does not stay selected.
             If Trim(ItemC_price4TextBox.Text) = "0.00" Then
                 CmdItemUnit1.Enabled = False
                 If CmdItemUnit1.CheckState = System.Windows.Forms.CheckState.Checked Then
-                    CmdItemUnit2.CheckState = System.Windows.Forms.CheckState.Checked
+                    If CmdItemUnit2.Enabled Then
+                        CmdItemUnit2.CheckState = System.Windows.Forms.CheckState.Checked
+                    ElseIf CmdItemUnit3.Enabled Then
+                        CmdItemUnit3.CheckState = System.Windows.Forms.CheckState.Checked
+                    ElseIf CmdItemUnit4.Enabled Then
+                        CmdItemUnit4.CheckState = System.Windows.Forms.CheckState.Checked
+                    ElseIf CmdItemUnit5.Enabled Then
+                        CmdItemUnit5.CheckState = System.Windows.Forms.CheckState.Checked
+                    End If
                     CmdItemUnit1.CheckState = System.Windows.Forms.CheckState.Unchecked
                 End If
             End If
