@@ -678,7 +678,7 @@ Partial Public Class OrdLineItems 'process line items
             Else
                 vl_NewVal = vl_NewVal & "-" & vl_OneVal & "/" & vl_TwoVal & ")"
             End If
-        Else
+        ElseIf Trim(m_CutLeft1.Text) <> "0" Then
             vl_NewVal = vl_NewVal & ")"
         End If
 
@@ -698,7 +698,7 @@ Partial Public Class OrdLineItems 'process line items
             Else
                 vl_NewVal = vl_NewVal & "-" & vl_OneVal & "/" & vl_TwoVal & ")"
             End If
-        Else
+        ElseIf Trim(m_CutTop1.Text) <> "0" Then
             vl_NewVal = vl_NewVal & ")"
         End If
 
@@ -719,7 +719,7 @@ Partial Public Class OrdLineItems 'process line items
             Else
                 vl_NewVal = vl_NewVal & "-" & vl_OneVal & "/" & vl_TwoVal & ")"
             End If
-        Else
+        ElseIf Trim(m_CutRight1.Text) <> "0" Then
             vl_NewVal = vl_NewVal & ")"
         End If
 
@@ -739,7 +739,7 @@ Partial Public Class OrdLineItems 'process line items
             Else
                 vl_NewVal = vl_NewVal & "-" & vl_OneVal & "/" & vl_TwoVal & ")"
             End If
-        Else
+        ElseIf Trim(m_CutBot1.Text) <> "0" Then
             vl_NewVal = vl_NewVal & ")"
         End If
 
