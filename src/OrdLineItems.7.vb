@@ -145,10 +145,11 @@ Partial Public Class OrdLineItems
             v_FoundDisc = False
         End If
 
-        ' Unchecking the discount box only writes "None" here and leaves v_FoundDisc alone. If
-        ' v_FoundDisc is still True, the block below sets the text to "Item" and runs anyway.
+        ' Unchecking the discount box writes "None" here and turns v_FoundDisc off, so the block
+        ' below does not run.
         If Me.DetailC_discountonCheckBox.CheckState = CheckState.Unchecked Then
             Me.DetailC_discdepTextBox.Text = "None"
+            v_FoundDisc = False
         End If
 
         'routine to find the best price 11/08/96 - may 30, 1997
