@@ -32,18 +32,18 @@ Partial Public Class OrdLineItems
         Next I
 
         v_Temp = Trim(v_Temp)
-        v_Others = Mid(vp_LastMatSize, v_MPos, v_Max + 1 - v_MPos)
+        If v_MPos > 0 Then : v_Others = Mid(vp_LastMatSize, v_MPos, v_Max + 1 - v_MPos) : End If
 
         v_TestOK = True
 
         v_Max = Len(v_Temp)
         ' The size text must start with a digit 1 to 9 and end with a digit. "16 X 20" passes,
         ' while "16 X" fails.
-        If Not f_IsThisCharPresent("123456789", Mid(v_Temp, 1, 1)) Or Not f_IsThisCharPresent("1234567890", Mid(v_Temp, v_Max, 1)) Then : v_TestOK = False : End If
+        If v_Max = 0 OrElse Not f_IsThisCharPresent("123456789", Mid(v_Temp, 1, 1)) OrElse Not f_IsThisCharPresent("1234567890", Mid(v_Temp, v_Max, 1)) Then : v_TestOK = False : End If
 
         v_Max = Len(v_Others)
         ' The border text must open with "(" and close with ")".
-        If Not f_IsThisCharPresent("(", Mid(v_Others, 1, 1)) Or Not f_IsThisCharPresent(")", Mid(v_Others, v_Max, 1)) Then : v_TestOK = False : End If
+        If v_Max = 0 OrElse Not f_IsThisCharPresent("(", Mid(v_Others, 1, 1)) OrElse Not f_IsThisCharPresent(")", Mid(v_Others, v_Max, 1)) Then : v_TestOK = False : End If
 
         If v_TestOK Then
             v_TempText = ""
