@@ -102,7 +102,7 @@ Partial Public Class OrdLineItems
         vp_LastUSuInches = ""
         vp_LastMTuInches = ""
         If Trim(DetailC_typesaleComboBox.Text) = "Chop" Or Trim(DetailC_typesaleComboBox.Text) = "Join" Then
-            vp_LastUSuInches = vp_LastMTuInches2
+            vp_LastUSuInches = vp_LastUSuInches2
             vp_LastMTuInches = vp_LastMTuInches2
         End If
 
