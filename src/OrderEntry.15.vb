@@ -131,7 +131,7 @@ Partial Public Class OrderEntry
                 c_Amount = Me.C_costTextBox.Text
                 ' The cost of goods posts for every invoice as a debit on "W","4" and a credit on
                 ' "W","6" of the same unparsed cost text. The two lines balance each other.
-                Main.f_SetJournalEntry("S", Me.vp_GLprogCode, "W", "4", c_Refno, c_Amount, _
+                Main.f_SetJournalEntry(If(Me.C_inhouseCheckBox.CheckState = 0, "S", "M"), Me.vp_GLprogCode, "W", "4", c_Refno, c_Amount, _
                                         c_StrToDayDate, c_Descript, "D")
                 Main.f_SetJournalEntry("S", Me.vp_GLprogCode, "W", "6", c_Refno, c_Amount, _
                                         c_StrToDayDate, c_Descript, "C")
@@ -409,12 +409,11 @@ Partial Public Class OrderEntry
 
         ' Find last history id saved for this number
         Me.HistoryBindingSource.MoveLast()
-        Dim us_Var As Short
+        Dim us_Var As Integer
         us_Var = 0
         ' Characters 7-12 of the last key are the sequence. No rows or an unreadable value leave
-        ' 0, so numbering starts at 1. Six digits above 32767 do not fit a Short and also restart
-        ' at 1.
-        Int16.TryParse(Mid(Me.HistoryC_keyidTextBox.Text, 7, 6), us_Var)
+        ' 0, so numbering starts at 1.
+        Integer.TryParse(Mid(Me.HistoryC_keyidTextBox.Text, 7, 6), us_Var)
         us_Var = us_Var + 1
         Dim c_PriKey As String = ""
         Dim i_Len As Short = 0
@@ -660,7 +659,7 @@ Partial Public Class OrderEntry
 
                         ' us_Var counts failures from 0. Failures at 0 to 4 take the retry branch,
                         ' and the failure at 5 shows the OK-only notice. The loop then stops after
-                        ' six attempts in all.
+                        ' six attempts in all, or at the first No answer.
                         If Trim(Main.f_ReturnValuesC(8, 1)) = "NOGOOD" Then
                             ' error - unable to update
                             If us_Var < 5 Then
@@ -668,8 +667,10 @@ Partial Public Class OrderEntry
                                                          "The system is designed to try at least 5 times before giving up, so you should select YES to try again... " & _
                                                          "Would you like to try to update again?"
                                 DeclareSystemVar.v_MsgIcon = 3
+                                Call Main.p_GetYesNo()
                                 If DeclareSystemVar.v_ans = "No" Then
                                     ' end routine after rejection
+                                    Exit Do
                                 End If
                             Else
                                 DeclareSystemVar.v_Msg = "Unable to update one or more Inventory Items, you should record this transaction... Please contact System Administrator..."
