@@ -502,6 +502,7 @@ Partial Public Class OrderEntry
         End If
 
         If Trim(DetailC_typesaleComboBox.Text) = "Square" Then
+            CntError = True
             If f_IsGreaterThanZeroInt(DetailC_right1TextBox.Text) Then
                 CntError = False
             End If
