@@ -76,9 +76,9 @@ Partial Public Class OrderEntry
             Else
                 Tmp02 = Tmp02 & "-" & Tmp00 & "/" & tmp & ")"
             End If
-        Else
-            ' With no fraction only the closing parenthesis is added. A whole value of 2 alone
-            ' gives "(2)".
+        ElseIf Trim(m_CutLeft1.Text) <> "0" Then
+            ' With no fraction but a whole value only the closing parenthesis is added. A whole
+            ' value of 2 alone gives "(2)".
             Tmp02 = Tmp02 & ")"
         End If
 
@@ -95,7 +95,7 @@ Partial Public Class OrderEntry
             Else
                 Tmp02 = Tmp02 & "-" & Tmp00 & "/" & tmp & ")"
             End If
-        Else
+        ElseIf Trim(m_CutTop1.Text) <> "0" Then
             Tmp02 = Tmp02 & ")"
         End If
 
@@ -112,7 +112,7 @@ Partial Public Class OrderEntry
             Else
                 Tmp02 = Tmp02 & "-" & Tmp00 & "/" & tmp & ")"
             End If
-        Else
+        ElseIf Trim(m_CutRight1.Text) <> "0" Then
             Tmp02 = Tmp02 & ")"
         End If
 
@@ -129,7 +129,7 @@ Partial Public Class OrderEntry
             Else
                 Tmp02 = Tmp02 & "-" & Tmp00 & "/" & tmp & ")"
             End If
-        Else
+        ElseIf Trim(m_CutBot1.Text) <> "0" Then
             Tmp02 = Tmp02 & ")"
         End If
 
@@ -291,7 +291,7 @@ Partial Public Class OrderEntry
             DetailC_discdepTextBox.Text = "None"
             tCheckDiscounts = False ' No Discounts follow at end during standard pricing 
         End If
-        If DetailC_discountonCheckBox.CheckState = System.Windows.Forms.CheckState.Unchecked Then DetailC_discdepTextBox.Text = "None"
+        If DetailC_discountonCheckBox.CheckState = System.Windows.Forms.CheckState.Unchecked Then DetailC_discdepTextBox.Text = "None" : tCheckDiscounts = False
         If tCheckDiscounts = True Then
             DetailC_discdepTextBox.Text = "Item"
             ' The item's own quantity discount schedule applies only to plain Units sales with alt
