@@ -142,9 +142,13 @@ Partial Public Class OrderEntry
                 End If
 
             Case Is = "Disc"
-                ' The discount is a fraction of the current price: 0.20 × 10.00 = 2.00, so the
-                ' price becomes 8.00. For exactly 0.99, the amount equals the restored old price.
-                ' Since it is not below the price, the price then stays the old price.
+                ' The discount is a fraction of the price before any earlier discount: 0.20 × 10.00
+                ' = 2.00, so the price becomes 8.00. For exactly 0.99, the amount equals the
+                ' restored old price. Since it is not below the price, the price then stays the old price.
+                If Me.DetailC_discid4TextBox.Text = "Y" Then
+                    vl_Price = vl_Price + vl_DiscAmt 'undo the discount already in the shown price
+                End If
+
                 If vl_Disc = 0.99 Then
                     vl_Price = vl_OldPrice
                     vl_DiscA = vl_Price
