@@ -48,6 +48,7 @@ Partial Public Class OrderEntry
             ' or R are skipped. The rows are late-bound Objects, so the column names are resolved
             ' at run time.
             For Each dr As Object In .Details.Rows
+                If dr.RowState = System.Data.DataRowState.Deleted Then Continue For
                 If (dr.c_typeorder <> "Q") And (dr.c_typeorder <> "R") Then
                     If (dr.c_invtkeyid = ItemC_keyidTextBox.Text) And (dr.c_keyid <> DetailC_keyidTextBox.Text) Then
                         Decimal.TryParse(dr.c_aloc3, LncCurAqty3)
@@ -412,7 +413,7 @@ Partial Public Class OrderEntry
         ' it is negated when the unit price is positive. Otherwise credit is recomputed from the
         ' extension.
         If ShipMentDataGridView.CurrentRow.Cells(8).Selected = True Then
-            If v_Credit < 0 Then v_Credit *= 1
+            If v_Credit < 0 Then v_Credit *= -1
             If C_typeorderTextBox.Text = "R" And v_Unitprice > 0 Then
                 v_Credit *= -1
             End If
@@ -422,6 +423,8 @@ Partial Public Class OrderEntry
                 ' Finding the item moves the inventory grid's current row to this line's item as a
                 ' side effect. The key comparison confirms the Find landed on it before the waste
                 ' is read.
+                Dim v_SavedFilter As String = InventoryBindingSource.Filter
+                InventoryBindingSource.RemoveFilter()
                 InventoryBindingSource.Position = InventoryBindingSource.Find("c_keyid", cGotKey)
                 If ItemC_keyidTextBox.Text = cGotKey Then
                     Decimal.TryParse(ItemC_wasteTextBox.Text, v_nWaste)
@@ -432,6 +435,7 @@ Partial Public Class OrderEntry
                         v_Credit += v_AddCredit
                     End If
                 End If
+                InventoryBindingSource.Filter = v_SavedFilter
             End If
         End If
         ' The shipment subtotal box is only rewritten when the good-quantity cell is the one being
@@ -474,7 +478,7 @@ Partial Public Class OrderEntry
                 If f_IsStringEmpty(vp_DeletedCodes(i)) = False Then
                     ' Duplicates are found by comparing the first eight characters of each stored
                     ' entry with the invoice box text.
-                    If Mid$(vp_DeletedCodes(i), 1, 8) = C_invnoTextBox.Text Then
+                    If Mid$(vp_DeletedCodes(i), 1, 8) = Mid$(Trim$(C_invnoTextBox.Text), 1, 8) Then
                         v_AddCode = False
                         Exit For
                     End If
