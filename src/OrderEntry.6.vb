@@ -73,8 +73,8 @@ Partial Public Class OrderEntry
             End If
 
             If m_FilterType.Text = "Confirmed" Then
-                FilterString3 = "C"
                 FilterString3 = "Z"
+                FilterString3 = "C"
             End If
 
             If m_FilterType.Text = "Back Orders" Then
@@ -582,7 +582,7 @@ Partial Public Class OrderEntry
 
             If TabName.StartsWith("Payment") Then
                 ' The payment set-up runs only on the first entry to the tab. vp_PaymentLoaded
-                ' blocks any repeat.
+                ' blocks any repeat unless the batch number lookup failed.
                 If vp_PaymentLoaded = False Then
                     vp_PaymentLoaded = True
 
@@ -599,6 +599,7 @@ Partial Public Class OrderEntry
                     ' any payment row is added.
                     If Mid(t_Value, 1, 6) = "NOGOOD" Then
                         v_Msg = "Counter not found... Check with administrator..." : v_MsgIcon = 1 : p_GetOkOnly()
+                        vp_PaymentLoaded = False
                         vp_InputHasChg2 = False
 
                         CmdsOnOff(True, True, False, False)
