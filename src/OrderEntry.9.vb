@@ -101,7 +101,7 @@ Partial Public Class OrderEntry
                 'pp. Retrieving all deleted code
                 For Each ItemRow In myInputDataTable.Rows
                     With ItemRow
-                        If .c_invno = vl_ShipTo Then
+                        If .RowState <> DataRowState.Deleted AndAlso .c_invno = vl_ShipTo Then
                             .c_statcode = "D"
                             If Trim(.c_type) = "Custom Kit" _
                                 Or Trim(.c_type) = "Finish-BOM" _
@@ -128,11 +128,11 @@ Partial Public Class OrderEntry
             With ItemRow
                 ' Only marked lines that are not Misc class, not order type Q or R, and have
                 ' c_aloc2 above zero give back inventory allocation here.
-                If .Item("c_statcode") = "D" _
+                If .RowState <> DataRowState.Deleted AndAlso (.Item("c_statcode") = "D" _
                    And Trim(.Item("c_class")) <> "Misc" _
                    And .Item("c_typeorder") <> "Q" _
                    And .Item("c_typeorder") <> "R" _
-                   And ValidationUtilities.f_IsGreaterThanZeroDec(.Item("c_aloc2")) Then
+                   And ValidationUtilities.f_IsGreaterThanZeroDec(.Item("c_aloc2"))) Then
 
                     vl_InvtKeyId = .Item("c_invtkeyid")
                     ' Decimal.TryParse leaves zero when the text does not parse, so a bad value
@@ -352,6 +352,7 @@ Partial Public Class OrderEntry
                                             vl_RefTmp = C_custnoTextBox.Text & ",RS - " _
                                             & Trim(.Item("c_shipfrom")) _
                                             & " - " & Trim(.Item("c_itemno"))
+                                            Decimal.TryParse(.Item("c_cost"), vl_OnhandCost)
                                             vl_OnhandCost = vl_OnhandCost * vl_UsageTmp
                                             vl_PriceSoldStr = vl_OnhandCost.ToString("N2")
 
