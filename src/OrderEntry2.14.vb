@@ -195,7 +195,7 @@ Partial Public Class OrderEntry2
             v_UsageB = 0.00
             v_SubTotal = 0.00
             Dim v_Inx As Integer
-            For v_Inx = 0 To c_MaxB - 1
+            For v_Inx = 0 To c_MaxB
                 ' Filled slots carry the current invoice number in column 1, and this test picks
                 ' them out of the fixed-size array.
                 If a_Data(v_Inx, 1) = v_Invno Then
