@@ -116,7 +116,7 @@ Partial Public Class OrderEntry2
         End If
 
         cTemp = C_costTextBox.Text
-        f_SetJournalEntry("S", vp_GLprogCode, "W", "4", cInvNo, cTemp, [cDate], cMemo, "D")
+        f_SetJournalEntry(If(C_inhouseCheckBox.CheckState = CheckState.Unchecked, "S", "M"), vp_GLprogCode, "W", "4", cInvNo, cTemp, [cDate], cMemo, "D")
 
         f_SetJournalEntry("S", vp_GLprogCode, "W", "6", cInvNo, cTemp, [cDate], cMemo, "C")
 
@@ -304,7 +304,7 @@ PostReturn:
     Private Sub PostHistoryID(ByRef v_CustNo As String)
         Dim ix As Integer
         Dim cCustNo As String
-        Dim iHistoryID As Short
+        Dim iHistoryID As Integer
         Dim cTemp As String
         Dim iWork As Short
 
@@ -318,9 +318,7 @@ PostReturn:
         ' Characters 7 to 12 of the key are read as the sequence, which matches only a
         ' six-character customer prefix. With no rows or unreadable text the sequence starts at 0,
         ' so the first new key ends in 000001.
-        Short.TryParse(Mid(HistoryC_keyidTextBox.Text, 7, 6), iHistoryID)
-        ' Short arithmetic is checked by default in VB, so going past 32767 throws an
-        ' OverflowException.
+        Integer.TryParse(Mid(HistoryC_keyidTextBox.Text, 7, 6), iHistoryID)
         iHistoryID = iHistoryID + 1
 
         cTemp = ""
@@ -531,6 +529,8 @@ UpdateItems:
                 If iTries < 5 Then
                     v_Msg = "Unable to update General Journal, most likely another user has updated the table before you did... The system is designed to try at least 5 times before giving up, so you should select YES to try again... Would you like to try to update again?"
                     v_MsgIcon = 3
+                    Call p_GetYesNo()
+                    If v_ans = "No" Then Exit For
                 Else
                     v_Msg = "Unable to update one or more Inventory Items, you should record this transaction... Please contact System Administrator..."
                     v_MsgIcon = 1
