@@ -421,10 +421,10 @@ Partial Public Class OrderEntry2
                 ' into v_OrderQty 6 to 10. This keeps them apart from the tier quantities in slots
                 ' 1 to 5.
                 Single.TryParse(ItemC_disc1TextBox.Text, v_OrderDisc(1))
-                Single.TryParse(ItemC_disc1TextBox.Text, v_OrderDisc(2))
-                Single.TryParse(ItemC_disc1TextBox.Text, v_OrderDisc(3))
-                Single.TryParse(ItemC_disc1TextBox.Text, v_OrderDisc(4))
-                Single.TryParse(ItemC_disc1TextBox.Text, v_OrderDisc(5))
+                Single.TryParse(ItemC_disc2TextBox.Text, v_OrderDisc(2))
+                Single.TryParse(ItemC_disc3TextBox.Text, v_OrderDisc(3))
+                Single.TryParse(ItemC_disc4TextBox.Text, v_OrderDisc(4))
+                Single.TryParse(ItemC_disc5TextBox.Text, v_OrderDisc(5))
                 Short.TryParse(ItemC_qty1TextBox.Text, v_OrderQty(6))
                 Short.TryParse(ItemC_qty2TextBox.Text, v_OrderQty(7))
                 Short.TryParse(ItemC_qty3TextBox.Text, v_OrderQty(8))
