@@ -266,6 +266,7 @@ Partial Public Class OrderEntry2
                         ' The shipped quantity drives the subtotal for every row in this case,
                         ' including rows outside the tier check.
                         Decimal.TryParse(l_DetailsDataRow.c_qtyship, l_QtyDisc)
+                        Decimal.TryParse(l_DetailsDataRow.c_qtyship, l_QtyOrd)
                         'Runitprice into 0, aprice1-5 into 1-5, aqty1-5 into 1-5
                         Decimal.TryParse(l_DetailsDataRow.c_runitprice, v_OrderPrice(0))
                         Decimal.TryParse(l_DetailsDataRow.c_aprice1, v_OrderPrice(1))
