@@ -73,15 +73,14 @@ Partial Public Class OrderEntry2
         If Not InventoryDataGridView.Enabled Then Exit Sub
 
         Try
-            ' Writing the trimmed text back raises TextChanged again when spaces were removed, so
-            ' this method re-enters once; on that second pass there is nothing left to trim and
-            ' the recursion stops.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
+            ' The trimmed text is kept in a local so the box itself is left as typed and the
+            ' caret does not move.
+            Dim v_Text As String = Trim(m_TypeIDFilter.Text)
 
             ' Single quotes are doubled so the text can sit inside a quoted filter literal, and
             ' the trailing % makes it a prefix match, e.g. O'Neil becomes O''Neil% and matches
             ' O'Neil123.
-            Dim v_SearchField As String = m_TypeIDFilter.Text.Replace("'", "''") + "%"
+            Dim v_SearchField As String = v_Text.Replace("'", "''") + "%"
             Dim v_DefaultWhse As String = C_warehouseTextBox.Text.Replace("'", "''")
 
             Dim v_Filter1 As String = ""
@@ -143,7 +142,7 @@ Partial Public Class OrderEntry2
 
             ' An empty search box uses the second filter, so clearing the text still keeps the
             ' warehouse restriction instead of showing nothing.
-            If m_TypeIDFilter.Text = "" Then
+            If v_Text = "" Then
                 InventoryBindingSource.Filter = v_Filter2
             Else
                 InventoryBindingSource.Filter = v_Filter1
@@ -415,7 +414,7 @@ Partial Public Class OrderEntry2
 
         'SetUp the Discount Field
         If ShipMentDataGridView.CurrentRow.Cells(8).Selected Then
-            If v_Discount < 0 Then v_Discount = v_Discount * 1D
+            If v_Discount < 0 Then v_Discount = v_Discount * -1D
             ' While the discount cell itself is being edited, the typed value is kept. For order
             ' type "R" with a positive gross price its sign is flipped, e.g. 15 becomes -15.
             If C_typeorderTextBox.Text = "R" And v_GrsPrice > 0 Then
@@ -430,6 +429,8 @@ Partial Public Class OrderEntry2
             ' This moves the inventory binding to that item as a side effect, which changes the
             ' inventory grid's current row.
             If (v_SalesUnit = "Chop" Or v_SalesUnit = "Join") And C_typeorderTextBox.Text <> "R" Then
+                Dim v_SavedFilter As String = InventoryBindingSource.Filter
+                InventoryBindingSource.RemoveFilter()
                 InventoryBindingSource.Position = InventoryBindingSource.Find("c_keyid", v_ItemKeyID)
                 ' The key comparison confirms that the bound item text box now shows this line's
                 ' item before its waste is read. If it does not, no waste is added. Example: value
@@ -441,6 +442,7 @@ Partial Public Class OrderEntry2
                         v_Discount = v_Discount + v_WasteUnits
                     End If
                 End If
+                InventoryBindingSource.Filter = v_SavedFilter
             End If
         End If
 
