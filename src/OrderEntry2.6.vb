@@ -291,6 +291,9 @@ Partial Public Class OrderEntry2
                     v_MsgIcon = 1
                     p_GetOkOnly()
 
+                    'Allow the payment setup to run again on the next entry...
+                    vp_PaymentLoaded = False
+
                     'Set variable to allow Apply button to have an ON status...
                     vp_InputHasChg2 = False
 
