@@ -43,7 +43,7 @@ Partial Public Class OrderEntry2
                 ' Row is typed Object, so c_invno, c_statcode and c_type are resolved late at run
                 ' time against the typed details row.
                 For Each Row As Object In DetailsTable.Rows
-                    If Row.c_invno = DeletedCode Then
+                    If Row.RowState <> DataRowState.Deleted AndAlso Row.c_invno = DeletedCode Then
                         Row.c_statcode = "D"
                         ' Check to see if the deleted code has a Custom or Finish-BOM kit type; if so update the c_statcode 
                         ' for the components as "D" for deleted;  If component has been deleted we don't want to make them available
@@ -69,9 +69,9 @@ Partial Public Class OrderEntry2
 
         ' Only marked lines release allocation, and only if they are not Misc class, not type Q or
         ' R, and have an original allocation above zero; VB's And evaluates every part, so each
-        ' column is read for every row.
+        ' column is read for every row that is not in Deleted state.
         For Each Row As DataRow In DetailsTable.Rows
-            If Row("c_statcode") = "D" And Trim(Row("c_class")) <> "Misc" And Row("c_typeorder") <> "Q" And Row("c_typeorder") <> "R" And f_IsGreaterThanZeroDec(Row("c_aloc2")) Then
+            If Row.RowState <> DataRowState.Deleted AndAlso Row("c_statcode") = "D" And Trim(Row("c_class")) <> "Misc" And Row("c_typeorder") <> "Q" And Row("c_typeorder") <> "R" And f_IsGreaterThanZeroDec(Row("c_aloc2")) Then
                 c_invtkeyid = Row("c_invtkeyid")
                 'Convert String values to Type Decimal. If null, set equal to 0.0
 
