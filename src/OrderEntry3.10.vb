@@ -96,15 +96,15 @@ Partial Public Class OrderEntry3
                         hd_billinfo = hd_billinfo & "," & Trim(BillingC_stateTextBox.Text)
                         hd_billinfo = hd_billinfo & " " & Trim(BillingC_zipTextBox.Text)
                         ' EndEdit commits the new row into the Invoice table, so the scan below
-                        ' can find it by its number.
-                        InvoiceBindingSource.AddNew()
+                        ' can find it.
+                        Dim newInvRow As DataRow = CType(InvoiceBindingSource.AddNew(), DataRowView).Row
                         InvC_invnoTextBox.Text = hd_invno
                         InvoiceBindingSource.EndEdit()
                         ' Rows are handled as Object, so columns are reached by late binding under
-                        ' Option Strict Off. If an earlier Invoice row already has this number,
-                        ' that first row is the one filled in.
+                        ' Option Strict Off. Only the row just added is filled in, even if an
+                        ' earlier Invoice row already has this number.
                         For Each myTableRow As Object In myTable.Rows
-                            If myTableRow.c_invno = hd_invno Then
+                            If myTableRow Is newInvRow Then
                                 myTableRow.c_company = Me.BillingC_companyTextBox.Text
                                 myTableRow.c_address = Me.C_addressTextBox.Text
                                 myTableRow.c_warehouse = Me.C_warehouseTextBox.Text
@@ -168,7 +168,7 @@ Partial Public Class OrderEntry3
                                 ' and closes it.
                                 If Z1 = 0.0 Then
                                     myTableRow.c_statcode = "C"
-                                    myTableRow.c_dteclosed = CDate(Me.C_dteclosedTextBox.Text)
+                                    If IsDate(Me.C_dteclosedTextBox.Text) Then myTableRow.c_dteclosed = CDate(Me.C_dteclosedTextBox.Text) Else myTableRow.c_dteclosed = Date.Now
                                 End If
                                 myTableRow.c_cardid = Me.C_cardidTextBox.Text
                                 myTableRow.c_comt1 = Me.C_comt1TextBox.Text
@@ -197,7 +197,7 @@ Partial Public Class OrderEntry3
                                 myTableRow.c_deptcode = Me.C_deptcodeTextBox.Text
                                 myTableRow.c_mapcode = Me.C_mapcodeTextBox.Text
 
-                                ' Only the first Invoice row with this number is filled.
+                                ' Only the newly added Invoice row is filled.
                                 Exit For
                             End If
                         Next
