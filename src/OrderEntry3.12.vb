@@ -117,7 +117,7 @@ Partial Public Class OrderEntry3
                     ' Rows are typed Object, so the column properties below are bound late, at run
                     ' time. The "0.00" strings are converted to the column types on assignment.
                     For Each Row As Object In DomTabl.Rows
-                        If Row.c_invno = v_nuInvNo Then
+                        If Row.RowState <> DataRowState.Deleted AndAlso Row.c_invno = v_nuInvNo Then
                             Row.c_company = v_SaveCompany : Row.c_address = v_SaveAddress : Row.c_warehouse = v_SaveWarehouse
                             ' Every money field starts at zero. Real totals come from ReCalTotal
                             ' after the items are added.
