@@ -100,7 +100,7 @@ Partial Public Class OrderEntry3
                 vAmount = C_costTextBox.Text
                 ' Cost of goods is debited to key "4" and the same amount credited to key "6", so
                 ' this pair always nets to zero whether or not the invoice is in-house.
-                Call Main.f_SetJournalEntry("S", vp_GLprogCode, "W", "4", vRef, vAmount, vStrDate, vControlMemo, "D")
+                Call Main.f_SetJournalEntry(If(C_inhouseCheckBox.CheckState = CheckState.Unchecked, "S", "M"), vp_GLprogCode, "W", "4", vRef, vAmount, vStrDate, vControlMemo, "D")
                 'GL Entry 5 Inventory 
                 Call Main.f_SetJournalEntry("S", vp_GLprogCode, "W", "6", vRef, vAmount, vStrDate, vControlMemo, "C")
 
@@ -323,9 +323,9 @@ Partial Public Class OrderEntry3
         'get last keyid = value shown
 
         Dim vOldKeyID As String = Mid(HistoryC_keyidTextBox.Text, 7, 6)
-        Dim vNewKeyID As Short = 0
+        Dim vNewKeyID As Integer = 0
         ' With no history or a non-numeric key the parse leaves 0, so numbering starts at 000001.
-        Short.TryParse(vOldKeyID, vNewKeyID)
+        Integer.TryParse(vOldKeyID, vNewKeyID)
         vNewKeyID = vNewKeyID + 1
         Dim vKeyNum As String = ""
         Dim vKeyLength As Short = 0
@@ -527,7 +527,9 @@ Partial Public Class OrderEntry3
                         If vLC < 5 Then
                             v_Msg = "Unable to update Inventory Items, most likely another user has updated the table before you did... The system is designed to try at least 5 times before giving up, so you should select YES to try again... Would you like to try to update again?"
                             v_MsgIcon = 3
+                            Call p_GetYesNo()
                             If v_ans = "No" Then
+                                Exit For
                             End If
                         Else
                             ' Shown only after the sixth failed attempt.
