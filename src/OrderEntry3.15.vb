@@ -37,7 +37,7 @@ Partial Public Class OrderEntry3
                 ' The invoice number is trimmed for matching, but the untrimmed text box value is
                 ' what gets stored in column 0.
                 Dim vp_InvNo As String = Trim(C_invnoTextBox.Text)
-                Dim vp_ArySub As Integer = 0
+                Dim vp_ArySub As Integer = -1
                 ' Rows fill from slot 0 without gaps, so each index is tested for the same invoice
                 ' before being tested as empty; a repeat save of one invoice reuses its row
                 ' instead of adding another.
@@ -51,8 +51,14 @@ Partial Public Class OrderEntry3
                         Exit For
                     End If
                 Next
-                ' When all 50 rows hold other invoices, vp_ArySub is still 0 and row 0 is
-                ' overwritten.
+                ' When all 50 rows hold other invoices, vp_ArySub is still -1 and no row is
+                ' written.
+                If vp_ArySub = -1 Then
+                    v_Msg = "Unable to track this order, the tracking list is full... Check with administrator..."
+                    v_MsgIcon = 1
+                    p_GetOkOnly()
+                    Exit Sub
+                End If
                 v_cTrackOrderUpdAry(vp_ArySub, 0) = C_invnoTextBox.Text
                 v_cTrackOrderUpdAry(vp_ArySub, 1) = C_custnoTextBox.Text
                 v_cTrackOrderUpdAry(vp_ArySub, 2) = C_dteaddedTextBox.Text
