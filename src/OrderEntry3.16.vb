@@ -740,6 +740,9 @@ KitDetailTestedKit:
                                 drKitDetailRow("c_aloc2") = "0.00"
                                 vp_TypeOrder = drKitDetailRow("c_typeorder")
                                 vp_StatCode = drKitDetailRow("c_statcode")
+                                If vp_StatCode = "P" Then
+                                    vp_StringPeriod = Main.f_ReturnPeriod(drKitDetailRow("c_dteship"))
+                                End If
                                 vp_SortKey = drKitDetailRow("c_class")
                                 Dim vp_Type As String = drKitDetailRow("c_type")
                                 If vp_TypeOrder <> "Q" And vp_TypeOrder <> "R" Then
