@@ -526,8 +526,8 @@ Partial Public Class OrderEntry3
         End If
         DetailC_chopsizeTextBox.Text = Trim(DetailC_chopsizeTextBox.Text)
         ' Each margin becomes one parenthesised group. Whole 2 with 1/4 gives "(2-1/4)", whole 2
-        ' alone gives "(2)", and 0 with 3/8 gives "(3/8)". The groups run in the order left, top,
-        ' right, bottom, for example "(2-1/4)(2)(2-1/4)(2)".
+        ' alone gives "(2)", 0 with 3/8 gives "(3/8)", and 0 alone adds nothing. The groups run
+        ' in the order left, top, right, bottom, for example "(2-1/4)(2)(2-1/4)(2)".
         Dim strCutting As String = ""
         vTempString = Trim(m_CutLeft1.Text)
         If vTempString <> "0" Then
@@ -543,7 +543,7 @@ Partial Public Class OrderEntry3
             Else
                 strCutting = strCutting & "-" & vTempString & "/" & vDenom & ")"
             End If
-        Else
+        ElseIf Trim(m_CutLeft1.Text) <> "0" Then
             strCutting = strCutting & ")"
         End If
         vTempString = Trim(m_CutTop1.Text)
@@ -558,7 +558,7 @@ Partial Public Class OrderEntry3
             Else
                 strCutting = strCutting & "-" & vTempString & "/" & vDenom & ")"
             End If
-        Else
+        ElseIf Trim(m_CutTop1.Text) <> "0" Then
             strCutting = strCutting & ")"
         End If
         vTempString = Trim(m_CutRight1.Text)
@@ -573,7 +573,7 @@ Partial Public Class OrderEntry3
             Else
                 strCutting = strCutting & "-" & vTempString & "/" & vDenom & ")"
             End If
-        Else
+        ElseIf Trim(m_CutRight1.Text) <> "0" Then
             strCutting = strCutting & ")"
         End If
         vTempString = Trim(m_CutBot1.Text)
@@ -588,7 +588,7 @@ Partial Public Class OrderEntry3
             Else
                 strCutting = strCutting & "-" & vTempString & "/" & vDenom & ")"
             End If
-        Else
+        ElseIf Trim(m_CutBot1.Text) <> "0" Then
             strCutting = strCutting & ")"
         End If
         ' For window 16 X 20 with 2-inch margins all round, the line reads "Window=16 X 20
