@@ -15,7 +15,7 @@ Partial Public Class OrderEntry3
 
         ' v_Ok controls the break reset, the discount work and the dialog. It turns False when
         ' discid4 already holds "Y" or when the line is a Misc item whose type does not begin with
-        ' "Custom".
+        ' "Custom". An unchecked discount box turns it False after the break reset.
         Dim v_Ok As Boolean = True
         ' Stays empty when no sale-type case sets it, for example Square with an alt id other than
         ' 4. Slot 23 then passes an empty type code, unless a Custom Frame or Custom Kit override
@@ -147,12 +147,9 @@ Partial Public Class OrderEntry3
             v_Ok = False
         End If
         '
-        If DetailC_discountonCheckBox.CheckState = CheckState.Unchecked Then DetailC_discdepTextBox.Text = "None"
+        If DetailC_discountonCheckBox.CheckState = CheckState.Unchecked Then DetailC_discdepTextBox.Text = "None" : v_Ok = False
         '
         If v_Ok Then
-            ' This replaces the None set just above for an unchecked discount box, so an unchecked
-            ' box alone does not skip this section. CalExtItemSale still ignores the breaks unless
-            ' the box is checked.
             DetailC_discdepTextBox.Text = "Item"
             ' Only Units lines with alt id exactly "0" build item discount breaks. Other sale
             ' types, or an empty alt id, keep the reset breaks.
