@@ -455,7 +455,7 @@ Partial Public Class OrderEntry3
     ' If the user is editing the sold UOM cell itself, the typed value is kept. On R orders with a
     ' positive price its sign is flipped, so 10 becomes -10.
     If ShipMentDataGridView.CurrentRow.Cells(8).Selected Then
-      If CDbl(decSoldUom) < 0 Then decSoldUom = decSoldUom * 1
+      If CDbl(decSoldUom) < 0 Then decSoldUom = decSoldUom * -1
       If C_typeorderTextBox.Text = "R" And CDbl(decPriceAmt) > 0 Then
         decSoldUom = decSoldUom * -1
       End If
