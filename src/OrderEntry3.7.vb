@@ -456,6 +456,8 @@ Partial Public Class OrderEntry3
             vp_InputHasChg = False
             C_termsComboBox.SelectedIndex = vp_oldTermsIndex
             vp_InputHasChg = True
+            Call CalCashDiscount()
+            Call SetUp_SelCC_Link()
             Exit Sub
         End If
 
