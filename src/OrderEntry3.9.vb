@@ -342,7 +342,9 @@ Partial Public Class OrderEntry3
                                             vl_TransDate = DeclareSystemVar.v_StrToDayDate
                                             vl_TransNote = Me.C_custnoTextBox.Text & ",RS - " & Trim(xRow.Item("c_shipfrom")) & " - " & Trim(xRow.Item("c_itemno"))
 
-                                            vl_UpcCost = vl_UpcCost * vl_UsageQty
+                                            If Not (vl_InHouse And Trim(vl_type) = "Finish-BOM") Then
+                                                vl_UpcCost = vl_UpcCost * vl_UsageQty
+                                            End If
 
                                             vl_AmtAdd = vl_UpcCost.ToString("N2")
 
