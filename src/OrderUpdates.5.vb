@@ -302,9 +302,9 @@ Partial Public Class OrderUpdates
                     End If
                 Next
 
-                ' This runs after a match too, before the While test ends the loop, so the size
-                ' later passed in slot 22 is one above the c_ui that matched. A size of 24 that
-                ' matches at once is reported as 25. When nothing matches, it ends at 161.
+                ' After a match the loop ends here, so the size later passed in slot 22 is the
+                ' c_ui that matched. When nothing matches, it ends at 161.
+                If vl_lDataFound Then Exit While
                 vl_cUInches += 1
 
                 If vl_cUInches > 160 Then Exit While
