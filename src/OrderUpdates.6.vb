@@ -307,6 +307,9 @@ Partial Class OrderUpdates
                         Exit For
                     End If
                 Next
+                If yStatus Then
+                    Exit While
+                End If
                 i_Size = i_Size + 1
                 If i_Size > 160 Then
                     Exit While
