@@ -98,15 +98,15 @@ Partial Public Class Payment
         '
         v_GLAmt = vd_AmtPaid.ToString("N2")
         v_GLRefNo = CashC_refnoTextBox.Text
-        ' Source code for the payment debit. Cash gives "1", Check gives "2", and every other type
-        ' keeps "0".
+        ' Source code for the payment debit. Cash gives "1", Check gives "2", card types 003 and 004
+        ' take a code from the card name, and every other type keeps "0".
         v_GLSrce = "0"
         '----------
         Select Case v_PayType
             Case "001,Cash" : v_GLSrce = "1"
             Case "002,Check" : v_GLSrce = "2"
         End Select
-        If v_GLSrce = "" Then
+        If Mid(v_PayType, 1, 3) = "003" Or Mid(v_PayType, 1, 3) = "004" Then
             v_GLSrce = "7"
             '------ all credit cards
             If Mid(CashC_cardnameTextBox.Text, 1, 3) = "001" Then v_GLSrce = "4"
@@ -176,10 +176,10 @@ Partial Public Class Payment
         HistoryBindingSource.MoveLast()
         '---------------------------
         Dim i As Integer
-        Dim v_Keyid5 As Int16 = 0
+        Dim v_Keyid5 As Integer = 0
         ' Reads six characters starting at position 7 of that key as the last sequence number. If
         ' nothing parses, as with no prior history, numbering starts at 1.
-        Int16.TryParse(Mid(HistoryC_keyidTextBox.Text, 7, 6), v_Keyid5)
+        Integer.TryParse(Mid(HistoryC_keyidTextBox.Text, 7, 6), v_Keyid5)
         v_Keyid5 = v_Keyid5 + 1
         Dim v_f20 As String = ""
         Dim v_CustNoLn As Int16 = 0
