@@ -166,7 +166,6 @@ Partial Public Class PoOrderEntry
             Else
                 Me.DetailC_itemkeyTextBox.Text = Trim(vp_DefVendPartNo)
             End If
-            Me.DetailC_itemkeyTextBox.Text = Trim(vp_DefVendPartNo)
         End If
 
         ' Check for CrossWareHouse Transaction... To correct Items Available for ShipTo...
@@ -179,11 +178,14 @@ Partial Public Class PoOrderEntry
             v_XCreateKey = "000000000000000000000000000000" & Trim(Me.DetailC_warehouseTextBox.Text) & Trim(Me.DetailC_itemnoTextBox.Text)
             Dim v_XKL As Short = Len(Trim(v_XCreateKey))
             Dim v_XFindKeyID As String = Mid(v_XCreateKey, v_XKL - 29, 30)
-            Me.InventoryBindingSource.Position = Me.InventoryBindingSource.Find("c_keyid", v_XFindKeyID)
-            ' A location that f_IsEnull reports is replaced with an empty string before it is
-            ' trimmed and copied into spare1.
-            If f_IsEnull(Me.ItemC_locationTextBox.Text) Then Me.ItemC_locationTextBox.Text = ""
-            Me.DetailC_spare1TextBox.Text = Trim(Me.ItemC_locationTextBox.Text)
+            Dim v_XPos As Integer = Me.InventoryBindingSource.Find("c_keyid", v_XFindKeyID)
+            If v_XPos >= 0 Then
+                Me.InventoryBindingSource.Position = v_XPos
+                ' A location that f_IsEnull reports is replaced with an empty string before it is
+                ' trimmed and copied into spare1.
+                If f_IsEnull(Me.ItemC_locationTextBox.Text) Then Me.ItemC_locationTextBox.Text = ""
+                Me.DetailC_spare1TextBox.Text = Trim(Me.ItemC_locationTextBox.Text)
+            End If
         End If
 
         ' EndEdit commits the bound text box values into the details row, and the saved key then
@@ -211,7 +213,7 @@ Partial Public Class PoOrderEntry
         Dim DeleteChk As Boolean = 1
         v_Msg = "This will Remove this line item from order... Are you sure? Delete this line item"
         v_MsgIcon = 2
-        v_ans = "Yes"
+        p_GetYesNo()
         If v_ans = "No" Then DeleteChk = 0
         If DeleteChk Then
             Try
@@ -229,7 +231,7 @@ Partial Public Class PoOrderEntry
                 vp_HasDetailsChg = 1
 
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
         End If
         DetailsDataGridView.Focus()
@@ -605,7 +607,7 @@ Partial Public Class PoOrderEntry
             Dim vp_TempTotRunitCost As Decimal = 0
             Dim vp_TempRunitPrice As Decimal = 0
 
-            Dim vp_Ratio As Integer = 0
+            Dim vp_Ratio As Decimal = 0
             ' When the unit price differs from the cost, the price is reset to the cost (0.5 if
             ' the cost is zero or less), shown with four decimals, and nothing further happens.
             ' When they match, the quantity stage simply stays open.
