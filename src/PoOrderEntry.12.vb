@@ -47,12 +47,12 @@ Partial Public Class PoOrderEntry
         End If
 
         ' Unit cost is checked only when its own cell is selected. A value under 0.0001, including
-        ' 0, is replaced by process total divided by unit price. For example, 12 / 3 gives 4.
+        ' 0, is replaced by process total divided by a nonzero unit price. For example, 12 / 3 gives 4.
         If DetailsDataGridView.CurrentRow.Cells(5).Selected() Then      'UnitCost
             If CDbl(db_UnitCost) < 0.0001 Then
                 v_MsgIcon = 3
                 p_GetOkOnly()
-                db_UnitCost = db_ProcessTot / db_UnitPrice
+                db_UnitCost = If(db_UnitPrice <> 0, db_ProcessTot / db_UnitPrice, db_UnitCost)
             End If
         End If
 
@@ -179,7 +179,7 @@ Partial Public Class PoOrderEntry
             If CDbl(dbC_UnitCost) < 0.0001 Then
                 v_MsgIcon = 3
                 p_GetOkOnly()
-                dbC_UnitCost = dbProcessTot / dbC_UnitPrice
+                dbC_UnitCost = If(dbC_UnitPrice <> 0, dbProcessTot / dbC_UnitPrice, dbC_UnitCost)
             End If
         End If
         ' Total weight and extended price both equal quantity to ship times unit price. For
