@@ -425,7 +425,11 @@ Partial Public Class PoOrderEntry
                         v_totsale = v_alloc * v_price
                         ' Cost per stock unit is total sale divided by usage, so 10.00 / 8 gives
                         ' 1.25.
-                        v_tmp1 = v_totsale / v_usage
+                        If v_usage <> 0 Then
+                            v_tmp1 = v_totsale / v_usage
+                        Else
+                            v_tmp1 = 0
+                        End If
                         DetailC_qtyordTextBox.Text = v_alloc.ToString("N2")
                         DetailC_runitpriceTextBox.Text = v_price.ToString("N4")
                         DetailC_totsaleTextBox.Text = v_totsale.ToString("N4")
