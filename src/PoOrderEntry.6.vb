@@ -260,7 +260,7 @@ Partial Public Class PoOrderEntry
             v_LineSaleTot = 0.0
             v_SaleTot = 0.0
             ' Rows whose slot 1 does not hold x_Inv were never staged and are skipped.
-            For vpy As Integer = 0 To 99
+            For vpy As Integer = 0 To vp_Bck.GetUpperBound(0)
                 If vp_Bck(vpy, 1) <> x_Inv Then
                 Else
                     ' AddNew creates a detail record and makes it current, so the control
