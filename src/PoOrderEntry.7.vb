@@ -251,7 +251,6 @@ Partial Public Class PoOrderEntry
                                         Else
                                             ItemC_vpartnoTextBox.Text = v_thisVpart
                                         End If
-                                        ItemC_vpartnoTextBox.Text = v_thisVpart
                                         ItemC_eoqTextBox.Text = v_thisEOQ
                                         ' The check boxes take the line flags as mapped here:
                                         ' point lock from c_discounton and non-stock from
