@@ -71,7 +71,7 @@ Partial Public Class PriceChg
             InventoryDataSetClone.Clear()
 
         Catch ex As Exception
-            MsgBox(ex.Message, , MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         ' A fresh load has nothing pending, so Refresh will not ask before discarding.
@@ -166,7 +166,7 @@ Partial Public Class PriceChg
             v_WorkProGressBar.Hide()
 
         Catch ex As Exception
-            MsgBox(ex.Message, , MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             ' On failure the first row carrying an error is reported so the user knows which
             ' record blocked the save.
             FindUpdErrors()
@@ -220,7 +220,7 @@ Partial Public Class PriceChg
                 CmdsOnOff(True, True, False, False)
 
             Catch ex As Exception
-                MsgBox(ex.Message, , MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
 
@@ -439,6 +439,9 @@ Partial Public Class PriceChg
                     CmdApply.Enabled = True : vp_WhatCmdOn = "FTT"
 
             End Select
+        Else
+            vp_IsApplyOn = False
+            CmdApply.Enabled = False
         End If
 
     End Sub
@@ -634,6 +637,7 @@ Partial Public Class PriceChg
 
         If v_SetID = "AddCode" Then
             For s_iFill = 0 To 199
+                If vp_DeletedCodes(s_iFill) = C_keyidTextBox.Text Then Exit For
                 If f_IsStringEmpty(vp_DeletedCodes(s_iFill)) Then
                     vp_DeletedCodes(s_iFill) = C_keyidTextBox.Text
                     Exit For
