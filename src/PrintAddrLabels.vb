@@ -103,6 +103,7 @@ Public Class PrintAddrLabels
                 p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
         Me.ReportViewer1.RefreshReport()
     End Sub
@@ -126,7 +127,7 @@ Public Class PrintAddrLabels
         ' vp_Found works in reverse here: True means nothing was found yet and the report is
         ' skipped.
         vp_Found = True
-        Dim vp_Count As Int16 = 0
+        Dim vp_Count As Integer = 0
         vp_Count = Me.BillingBindingSource.Count
         p_ProGressBar(False, "Finalizing Report for display... Record Cnt: " & vp_Count.ToString("N0"), 0)
         If vp_Count > 0 Then vp_Found = False
