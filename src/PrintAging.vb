@@ -383,6 +383,7 @@ Public Class PrintAging
                 Call p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
 
 
@@ -406,6 +407,7 @@ Public Class PrintAging
                 Call p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
 
         ReportViewer1.RefreshReport()
@@ -427,6 +429,7 @@ Public Class PrintAging
                 Call p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
 
         ReportViewer1.RefreshReport()
@@ -1758,6 +1761,8 @@ Public Class PrintAging
     ''' </summary>
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
 
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False               'Thread completed cleanly...
 
         'Report error to User...
@@ -1799,6 +1804,8 @@ Public Class PrintAging
     ''' </summary>
     Private Sub m_CancelHandle()
 
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False               'Thread completed cleanly...
 
         'Report cancel to User...
