@@ -227,6 +227,7 @@ Public Class PrintApPayments
                 p_GetOkOnly()
             End If
             Close()
+            Exit Sub
         End If
         ReportViewer1.RefreshReport()
 
@@ -262,7 +263,7 @@ Public Class PrintApPayments
         Dim x_Records As Boolean = True
         ' Counts the rows visible through ApRegisterBindingSource, which reads
         ' GeneralDataSet.apRegister, so this reflects the rows TrdMergeTables merged.
-        Dim s_Records As Short = ApRegisterBindingSource.Count
+        Dim s_Records As Integer = ApRegisterBindingSource.Count
         p_ProGressBar(False, "Finalizing Report for display... Record Cnt: " & s_Records.ToString("N0"), 0)
         If s_Records > 0 Then
             x_Records = False
@@ -398,6 +399,8 @@ Public Class PrintApPayments
     ''' </summary>
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
         'Display error message, set global variable to false, close if single table load
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "Error trying to load table - " & Trim(t_TableName) & vbCrLf & "This program will be closed..."
@@ -418,6 +421,8 @@ Public Class PrintApPayments
 
     Private Delegate Sub m_CancelHandler()
     Private Sub m_CancelHandle()
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "This operation has been cancelled..." & vbCrLf & "This program will be closed..."
