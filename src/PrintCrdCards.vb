@@ -38,6 +38,7 @@ Public Class PrintCrdCards
             v_MsgIcon = 3
             p_GetOkOnly()
             Close()
+            Exit Sub
         End If
         Me.ReportViewer1.RefreshReport()
     End Sub
@@ -82,7 +83,7 @@ Public Class PrintCrdCards
             CardTranBindingSource.MoveFirst()
             Dim vp_incoming_string(iCnt) As Object
             For ix = 0 To iCnt - 1
-                vp_incoming_string(ix) = C_codeidTextBox.Text
+                vp_incoming_string(ix) = Trim(C_codeidTextBox.Text)
                 If ix < iCnt - 1 Then CardTranBindingSource.MoveNext()
             Next
 
@@ -90,11 +91,12 @@ Public Class PrintCrdCards
             OrdersDataSetClone.Tables("CardTran").Clear()
             Dim orow As DataTable = OrdersDataSetClone.Tables("CardTran")
             Dim irow As DataTable = Me.OrdersDataSet.CardTran
-            ' For each code in customer order, every row with that code is copied into the clone,
-            ' and a blank code ends the loop. A code that appears on two rows is listed twice, so
-            ' rows A, A, B give five imported rows.
+            ' For each distinct code in customer order, every row with that code is copied into the
+            ' clone once, and a blank code is skipped. A code that appears on two rows is handled
+            ' only at its first slot, so rows A, A, B give three imported rows.
             For ix = 0 To iCnt - 1
-                If Trim(vp_incoming_string(ix)) = "" Then Exit For
+                If Trim(vp_incoming_string(ix)) = "" Then Continue For
+                If Array.IndexOf(vp_incoming_string, vp_incoming_string(ix)) < ix Then Continue For
                 vp_Customer = Trim(vp_incoming_string(ix))
                 For Each arec In irow.Rows
                     If Trim(arec.c_codeid) = vp_Customer Then
