@@ -256,6 +256,7 @@ Public Class PrintCustomer
                 p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
         Me.ReportViewer1.RefreshReport()
     End Sub
@@ -287,6 +288,7 @@ Public Class PrintCustomer
             Catch ex As Exception
                 MsgBox(ex.Message & " (1)", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 Me.Close()
+                Exit Sub
             End Try
         Else
             v_Msg = "This Form Letter Document - " & Work_Letter & " ... cannot be found in the default path (1)..."
@@ -331,43 +333,43 @@ Public Class PrintCustomer
                                     vp_ReplaceValue = Trim(r_FLcust("c_shipno"))
                                 End If
                             Case "c_company"
-                                If Not IsDBNull(r_FLcust("c_company")) And Trim(r_FLcust("c_company")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_company")) AndAlso Trim(r_FLcust("c_company")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_company"))
                                 End If
                             Case "c_addr1"
-                                If Not IsDBNull(r_FLcust("c_addr1")) And Trim(r_FLcust("c_addr1")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_addr1")) AndAlso Trim(r_FLcust("c_addr1")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_addr1"))
                                 End If
                             Case "c_addr2"
-                                If Not IsDBNull(r_FLcust("c_addr2")) And Trim(r_FLcust("c_addr2")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_addr2")) AndAlso Trim(r_FLcust("c_addr2")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_addr2"))
                                 End If
                             Case "c_addr3"
-                                If Not IsDBNull(r_FLcust("c_addr3")) And Trim(r_FLcust("c_addr3")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_addr3")) AndAlso Trim(r_FLcust("c_addr3")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_addr3"))
                                 End If
                             Case "c_addr4"
-                                If Not IsDBNull(r_FLcust("c_addr4")) And Trim(r_FLcust("c_addr4")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_addr4")) AndAlso Trim(r_FLcust("c_addr4")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_addr4"))
                                 End If
                             Case "c_contact"
-                                If Not IsDBNull(r_FLcust("c_contact")) And Trim(r_FLcust("c_contact")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_contact")) AndAlso Trim(r_FLcust("c_contact")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_contact"))
                                 End If
                             Case "c_locphone"
-                                If Not IsDBNull(r_FLcust("c_locphone")) And Trim(r_FLcust("c_locphone")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_locphone")) AndAlso Trim(r_FLcust("c_locphone")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_locphone"))
                                 End If
                             Case "c_mobilephone"
-                                If Not IsDBNull(r_FLcust("c_mobilephone")) And Trim(r_FLcust("c_mobilephone")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_mobilephone")) AndAlso Trim(r_FLcust("c_mobilephone")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_mobilephone"))
                                 End If
                             Case "c_website"
-                                If Not IsDBNull(r_FLcust("c_website")) And Trim(r_FLcust("c_website")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_website")) AndAlso Trim(r_FLcust("c_website")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_website"))
                                 End If
                             Case "c_email"
-                                If Not IsDBNull(r_FLcust("c_email")) And Trim(r_FLcust("c_email")) <> "ZNULL" Then
+                                If Not IsDBNull(r_FLcust("c_email")) AndAlso Trim(r_FLcust("c_email")) <> "ZNULL" Then
                                     vp_ReplaceValue = Trim(r_FLcust("c_email"))
                                 End If
                             Case "c_cbalance"
@@ -381,19 +383,19 @@ Public Class PrintCustomer
                                 End If
                             Case "c_route1"
                                 If vp_FLTyp = "2" Then
-                                    If Not IsDBNull(r_FLcust("c_route1")) And Trim(r_FLcust("c_route1")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_route1")) AndAlso Trim(r_FLcust("c_route1")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_route1"))
                                     End If
                                 End If
                             Case "c_owner"
                                 If vp_FLTyp = "2" Then
-                                    If Not IsDBNull(r_FLcust("c_owner")) And Trim(r_FLcust("c_owner")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_owner")) AndAlso Trim(r_FLcust("c_owner")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_owner"))
                                     End If
                                 End If
                             Case "c_manager"
                                 If vp_FLTyp = "2" Then
-                                    If Not IsDBNull(r_FLcust("c_manager")) And Trim(r_FLcust("c_manager")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_manager")) AndAlso Trim(r_FLcust("c_manager")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_manager"))
                                     End If
                                 End If
@@ -413,31 +415,31 @@ Public Class PrintCustomer
                                 End If
                             Case "c_misc1"
                                 If vp_FLTyp = "1" Then
-                                    If Not IsDBNull(r_FLcust("c_misc1")) And Trim(r_FLcust("c_misc1")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_misc1")) AndAlso Trim(r_FLcust("c_misc1")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_misc1"))
                                     End If
                                 End If
                             Case "c_misc2"
                                 If vp_FLTyp = "1" Then
-                                    If Not IsDBNull(r_FLcust("c_misc2")) And Trim(r_FLcust("c_misc2")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_misc2")) AndAlso Trim(r_FLcust("c_misc2")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_misc2"))
                                     End If
                                 End If
                             Case "c_misc3"
                                 If vp_FLTyp = "1" Then
-                                    If Not IsDBNull(r_FLcust("c_misc3")) And Trim(r_FLcust("c_misc3")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_misc3")) AndAlso Trim(r_FLcust("c_misc3")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_misc3"))
                                     End If
                                 End If
                             Case "c_misc4"
                                 If vp_FLTyp = "1" Then
-                                    If Not IsDBNull(r_FLcust("c_misc4")) And Trim(r_FLcust("c_misc4")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_misc4")) AndAlso Trim(r_FLcust("c_misc4")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_misc4"))
                                     End If
                                 End If
                             Case "c_misc5"
                                 If vp_FLTyp = "1" Then
-                                    If Not IsDBNull(r_FLcust("c_misc5")) And Trim(r_FLcust("c_misc5")) <> "ZNULL" Then
+                                    If Not IsDBNull(r_FLcust("c_misc5")) AndAlso Trim(r_FLcust("c_misc5")) <> "ZNULL" Then
                                         vp_ReplaceValue = Trim(r_FLcust("c_misc5"))
                                     End If
                                 End If
@@ -480,11 +482,11 @@ Public Class PrintCustomer
             Else
                 LetterC_keyidTextBox.Text = r_FLcust("c_shipno")
             End If
-            LetterC_companyTextBox.Text = r_FLcust("c_company")
-            LetterC_addr1TextBox.Text = r_FLcust("c_addr1")
-            LetterC_addr2TextBox.Text = r_FLcust("c_addr2")
-            LetterC_addr3TextBox.Text = r_FLcust("c_addr3")
-            LetterC_addr4TextBox.Text = r_FLcust("c_addr4")
+            LetterC_companyTextBox.Text = r_FLcust("c_company").ToString()
+            LetterC_addr1TextBox.Text = r_FLcust("c_addr1").ToString()
+            LetterC_addr2TextBox.Text = r_FLcust("c_addr2").ToString()
+            LetterC_addr3TextBox.Text = r_FLcust("c_addr3").ToString()
+            LetterC_addr4TextBox.Text = r_FLcust("c_addr4").ToString()
             ' c_note holds at most 3500 characters, which matches the bound text box's MaxLength.
             ' A longer letter is replaced by a notice instead of being cut.
             If Len(Trim(RichTextBox1.Text)) > 3500 Then
@@ -805,6 +807,8 @@ Public Class PrintCustomer
     ''' slot 1 again.
     ''' </summary>
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "Error trying to load table - " & Trim(t_TableName) & vbNewLine &
@@ -824,6 +828,8 @@ Public Class PrintCustomer
     ''' hiding the bar.
     ''' </summary>
     Private Sub m_CancelHandle()
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "This operation has been cancelled..." & vbNewLine &
