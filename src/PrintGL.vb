@@ -112,6 +112,7 @@ Public Class PrintGL
             v_MsgIcon = 3
             p_GetOkOnly()
             Me.Close()
+            Exit Sub
         End If
         Me.ReportViewer1.RefreshReport()
     End Sub
@@ -288,9 +289,8 @@ Public Class PrintGL
                 JournalBindingSource.Sort = "c_jcode,c_acctno"
         End Select
         vp_NotGood = True
-        ' This counts the filtered, sorted view. It must fit Int16, so a count above 32767 raises
-        ' an overflow.
-        Dim vl_RowCnt As Int16 = JournalBindingSource.Count
+        ' This counts the filtered, sorted view.
+        Dim vl_RowCnt As Integer = JournalBindingSource.Count
         JournalBindingSource.MoveFirst()
         ' Stepping the view with MoveNext makes the bound C_keyidTextBox show each row's c_keyid
         ' in turn, which collects the keys in sorted order. The array has one spare slot.
@@ -452,6 +452,15 @@ Public Class PrintGL
                 vl_PrevSort = Mid(vl_Row.c_acctno, 5, 2)
             End If
         Next
+        If vl_SubTotA > 1 Then
+            For Sx = 0 To 299
+                If f_IsStringEmpty(vp_SubTotARY(Sx, 0)) Then
+                    vp_SubTotARY(Sx, 0) = vl_LastAcctNo
+                    vp_SubTotARY(Sx, 1) = vl_AmountTotal.ToString("N2")
+                    Exit For
+                End If
+            Next
+        End If
         SetSubtotal()
 
     End Sub
