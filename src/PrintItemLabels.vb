@@ -137,6 +137,7 @@ Public Class PrintItemLabels
                 Call p_GetOkOnly()
             End If
             Me.Close()
+            Return
         End If
 
 
