@@ -163,7 +163,7 @@ Public Class PrintPayables
             End If
 
             Me.Close()
-
+            Exit Sub
         End If
 
         Me.ReportViewer1.RefreshReport()
@@ -190,7 +190,7 @@ Public Class PrintPayables
         End If
 
         Dim t_Flag As Boolean = True
-        Dim t_cnt As Short = ApMasterBindingSource.Count
+        Dim t_cnt As Integer = ApMasterBindingSource.Count
 
         p_ProGressBar(False, "Finalizing Report for display... Record Cnt: " + t_cnt.ToString("N0"), 0)
         ' Zero bound rows means nothing matched the criteria, so the form reports that and stops.
@@ -332,6 +332,8 @@ Public Class PrintPayables
     ''' waiting, hides the progress bar, names the failed table and closes the form.
     ''' </summary>
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "Error trying to load table - " + Trim(t_TableName) + vbCrLf +
@@ -358,6 +360,8 @@ Public Class PrintPayables
     ''' Follows the same closing path as m_ErrorHandle, but with a cancel message.
     ''' </summary>
     Private Sub m_CancelHandle()
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "This operation has been cancelled..." + vbCrLf +
