@@ -225,6 +225,7 @@ Exit_Trap:
                 p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
 
         ReportViewer1.RefreshReport()
@@ -441,6 +442,8 @@ Exit_Trap:
     ''' </summary>
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
 
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "Error trying to load table - " & Trim(t_TableName) & vbCrLf & "This program will be closed..."
@@ -458,6 +461,8 @@ Exit_Trap:
 
     Private Sub m_CancelHandle()
 
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "This operation has been cancelled..." & vbCrLf & "This program will be closed..."
