@@ -80,6 +80,7 @@ Public Class PrintPeriods
             v_MsgIcon = 3
             p_GetOkOnly()
             Me.Close()
+            Exit Sub
         End If
 
         ReportViewer1.RefreshReport()
