@@ -50,6 +50,7 @@ Public Class PrintQue
             If x > 99 Then Exit Do
         Loop
         ' Must run before LoadAllData, which reads the combo's text to pick the warehouse to load.
+        If y >= m_WarehouseComboBox.Items.Count Then y = -1S
         m_WarehouseComboBox.SelectedIndex = y
 
         LoadAllData()
@@ -107,7 +108,7 @@ Public Class PrintQue
             vp_HasLoaded = False
             LoadAllData()
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             DeclareSystemVar.v_WorkProGressBar.Hide()
         End Try
         SetFilter()
@@ -121,7 +122,7 @@ Public Class PrintQue
         Dim vl_statcode As String = "X"
         ' Doubles single quotes so typed text cannot break the filter string, then appends % for a
         ' prefix match: "AB" becomes c_custno LIKE 'AB%'.
-        Dim vl_Key As String = Replace(Trim(m_FilterKey.Text), "'", "''") & "%"
+        Dim vl_Key As String = Replace(EscapeLikeValue(Trim(m_FilterKey.Text)), "'", "''") & "%"
         ' Default filter by date only, excluding rows whose c_statcode is X.
         Dim vl_First As String = "(c_statcode NOT LIKE '" & vl_statcode & "' AND c_dteupdated >= '" & CStr(vl_Sdate) & "' AND c_dteupdated <= '" & CStr(vl_Edate) & "')"
         Dim vl_Second As String = ""
@@ -153,6 +154,18 @@ Public Class PrintQue
         End If
 
     End Sub
+
+    Private Function EscapeLikeValue(ByVal vl_Text As String) As String
+        Dim vl_Sb As New System.Text.StringBuilder()
+        For Each vl_Ch As Char In vl_Text
+            If vl_Ch = "["c OrElse vl_Ch = "]"c OrElse vl_Ch = "*"c OrElse vl_Ch = "%"c Then
+                vl_Sb.Append("[").Append(vl_Ch).Append("]")
+            Else
+                vl_Sb.Append(vl_Ch)
+            End If
+        Next
+        Return vl_Sb.ToString()
+    End Function
 
     Private Sub OrderEntry_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
@@ -261,7 +274,7 @@ Public Class PrintQue
                 ' Same guarded reload as Refresh, for the newly chosen warehouse.
                 LoadAllData()
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 DeclareSystemVar.v_WorkProGressBar.Hide()
             End Try
             SetFilter()
