@@ -293,6 +293,7 @@ Public Class PrintTransFer
                 p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
         ReportViewer1.RefreshReport()
     End Sub
@@ -436,6 +437,8 @@ Public Class PrintTransFer
     ''' check in PrintOrders_Load.
     ''' </summary>
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "Error trying to load table - " & Trim(t_TableName) & vbCrLf & "This program will be closed..."
@@ -452,6 +455,8 @@ Public Class PrintTransFer
     ''' Same shutdown as the error path, with a cancel message instead.
     ''' </summary>
     Private Sub m_CancelHandle()
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "This operation has been cancelled..." & vbCrLf & "This program will be closed..."
