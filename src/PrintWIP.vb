@@ -367,6 +367,7 @@ Public Class PrintWIP
                 p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
 
         ReportViewer1.RefreshReport()
@@ -399,7 +400,7 @@ Public Class PrintWIP
 
         ' ---------------------- Detail Records ------------------------
         vx_Boolean = True
-        Dim cRecCount As Int16
+        Dim cRecCount As Integer
         ' Counts through DetailsBindingSource, so any filter set on it applies; a count of 0 ends
         ' the report with a message.
         cRecCount = Me.DetailsBindingSource.Count()
@@ -534,6 +535,8 @@ Public Class PrintWIP
     ''' progress bar, reports the table name and closes the form.
     ''' </summary>
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False  ' Tell Bkground Thread Done
 
         v_WorkProGressBar.Hide()
@@ -551,6 +554,8 @@ Public Class PrintWIP
     ''' Same shutdown as the error path, with a cancellation message.
     ''' </summary>
     Private Sub m_CancelHandle()
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False  ' Tell Bkground Thread Done
         v_WorkProGressBar.Hide()
 
