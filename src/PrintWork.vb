@@ -268,6 +268,7 @@ Public Class PrintWork
                 p_GetOkOnly()
             End If
             Me.Close()
+            Return
         End If
         ReportViewer1.RefreshReport()
     End Sub
@@ -289,14 +290,14 @@ Public Class PrintWork
         p_PassValuesC(20, "0")
 
         Dim bNoItems As Boolean = True
-        Dim iTotItemCount As Short = 0
+        Dim iTotItemCount As Integer = 0
         ' Item-based types (D, I, U, Y, R) are counted on Details and the rest on Master, matching
-        ' the table each layout lists. CShort keeps the count within the Short range, up to
-        ' 32,767.
+        ' the table each layout lists. The count is held as an Integer, the same type as the
+        ' binding source count.
         If (f_IsThisCharPresent("DIUYR", vp_ReportType)) Then
-            iTotItemCount = CShort(DetailsBindingSource.Count)
+            iTotItemCount = DetailsBindingSource.Count
         Else
-            iTotItemCount = CShort(MasterBindingSource.Count)
+            iTotItemCount = MasterBindingSource.Count
         End If
         p_ProGressBar(False, "Finalizing Report for display... Record Cnt: " & iTotItemCount.ToString("N0"), 0)
 
@@ -520,8 +521,9 @@ Public Class PrintWork
     End Sub
 
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
-        ' Clearing the flag first lets the timer stop waiting; the form then closes after the
-        ' message.
+        ' The timer is stopped and the flag cleared; the form then closes after the message.
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "Error trying to load table - " & Trim(t_TableName) & vbCrLf _
@@ -539,6 +541,8 @@ Public Class PrintWork
     ''' Same close path as an error, with a cancel message.
     ''' </summary>
     Private Sub m_CancelHandle()
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "This operation has been cancelled..." & vbCrLf _
