@@ -178,6 +178,8 @@ Public Class PrtFormLetter
             Catch ex As Exception
                 MsgBox(ex.Message & " (1)", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 Me.Close()
+                v_WorkProGressBar.Hide()
+                Exit Sub
             End Try
             If ValidationUtilities.f_IsStringEmpty(LetterC_keyidTextBox.Text) Then
                 InsertData(vp_FirstTimeLoad)
@@ -823,6 +825,7 @@ Public Class PrtFormLetter
         startInfo.Arguments = vp_SavePath1
         startInfo.Verb = "open"
         Dim vx As Process = Diagnostics.Process.Start(startInfo)
+        If vx IsNot Nothing Then vx.Dispose()
         ' Timer1's interval is set only here; with 500 ms and the action on the fourth tick, the
         ' prompt appears about two seconds after WordPad starts, not when it closes.
         Timer1.Interval = 500
