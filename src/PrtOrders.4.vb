@@ -150,6 +150,9 @@ Partial Public Class PrtOrders
             ' Reset for each order, so a manual ship-to on one order does not carry over to the
             ' next.
             v_ShipToIsManual = False
+            v_BillToCompany = "" : v_BillToAddr1 = "" : v_BillToAddr2 = "" : v_BillToAddr3 = "" : v_BillToAddr4 = ""
+            v_ShipToCompany = "" : v_ShipToAddr1 = "" : v_ShipToAddr2 = "" : v_ShipToAddr3 = "" : v_ShipToAddr4 = ""
+            v_ShipToLocPhone = "" : v_ShipToFax = ""
 
             For Each row As DataRow In TableMaster.Rows
                 If row!c_invno = v_InvNo Then
