@@ -192,6 +192,9 @@ Partial Public Class PrtOrders
 
 
                 pFoundPoShipToRec = False
+                pBillCompany = "" : pBillAddr1 = "" : pBillAddr2 = "" : pBillAddr3 = "" : pBillAddr4 = ""
+                pShipCompany = "" : pShipAddr1 = "" : pShipAddr2 = "" : pShipAddr3 = "" : pShipAddr4 = ""
+                pPhoneLoc = "" : pFaxLoc = ""
                 For Each mrow As DataRow In pmasterrows.Rows
                     If mrow!c_invno = OrderNo Then
                         If Trim(mrow!c_address) = "***Manual ShipTo Address***" Then pFoundPoShipToRec = True
@@ -783,14 +786,18 @@ Partial Public Class PrtOrders
                                         If Not IsDBNull(mrow!c_terrcode) Then prow!c_terrcode = mrow!c_terrcode
 
                                         ' Rebuilt rows take the master tax code only outside types
-                                        ' "I" and "S", and "" otherwise. The "UKN" default and the
-                                        ' vp_AddOn value apply to the first row only.
-                                        prow!c_taxcode = ""
+                                        ' "I" and "S", and "UKN" otherwise. Add-on orders take
+                                        ' vp_AddOn, as on the first row.
+                                        prow!c_taxcode = "UKN"
 
                                         If Not f_IsThisCharPresent("IS", vp_OrdType) Then
                                             If Not IsDBNull(mrow!c_taxcode) Then
                                                 prow!c_taxcode = mrow!c_taxcode
                                             End If
+                                        End If
+
+                                        If vp_OrdType = "A" Then
+                                            prow!c_taxcode = vp_AddOn
                                         End If
 
                                         prow!c_shipvia = mrow!c_shipvia
