@@ -27,6 +27,8 @@ Public Class PrtPurchase
     ''' </summary>
     Private Sub PrtOrders_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         v_cPrtPONumCodes(50) = "" ' the callers clear slots 0-49 only; Mono's list box takes no Nothing item
+        CmdPrint.Enabled = False
+        CmdEmail.Enabled = False
         OrdNumListBox.DataSource = v_cPrtPONumCodes
         m_Working.Text = ""
         m_PrtCost.CheckState = CheckState.Unchecked
@@ -34,8 +36,6 @@ Public Class PrtPurchase
         If f_IsStringEmpty(v_cPrtPONumCodes(0)) Then
             FormHeader.Text = "Print Single Orders"
         End If
-        CmdPrint.Enabled = False
-        CmdEmail.Enabled = False
         OrdNumListBox.Focus()
     End Sub
 
