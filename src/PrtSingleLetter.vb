@@ -66,6 +66,7 @@ Public Class PrtSingleLetter
                 p_GetOkOnly()
             End If
             Me.Close()
+            Exit Sub
         End If
         ReportViewer1.RefreshReport()
     End Sub
