@@ -211,6 +211,7 @@ Partial Public Class PurgeHist
                 v_WorkProGressBar.Hide()
 
             Catch ex As System.Exception
+                v_WorkProGressBar.Hide()
                 ' The exception text is shown first, then FindUpdErrors adds a second message
                 ' naming the first row with an error, if it finds one.
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
