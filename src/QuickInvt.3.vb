@@ -662,6 +662,7 @@ Partial Public Class QuickInvt
                 vp_AllowSaveAll = False
 
             Catch ex As Exception
+                v_WorkProGressBar.Hide()
                 MsgBox(ex.Message, vbCritical + vbOKOnly)
 
             End Try
