@@ -910,7 +910,7 @@ Public Class ReNameItem
                 ' On failure the progress bar is hidden, the message shown and the form closed,
                 ' leaving slot 20 at NoGood.
                 v_WorkProGressBar.Hide()
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
                 Me.Close()
                 Exit Sub
             End Try
