@@ -11,7 +11,7 @@ Public Class ReNameItemGlobal
 
 
     ''' <summary>
-    ''' Item number of the SubInvtList row being processed, taken as stored and not trimmed. Every
+    ''' Item number of the SubInvtList row being processed, taken trimmed. Every
     ''' fill call filters on it, and each delete loop compares trimmed row values against it.
     ''' </summary>
     Dim vp_OldItemNo As String = ""
@@ -43,7 +43,7 @@ Public Class ReNameItemGlobal
     ''' <summary>
     ''' Running total of rows loaded by every SubRun routine, carried across all items of one run.
     ''' </summary>
-    Dim vp_TotRunItems As Int16 = 0
+    Dim vp_TotRunItems As Integer = 0
     ''' <summary>
     ''' Rows visited since the last pause. RunUpdate and the SubRun loops share it, so it keeps
     ''' counting across tables and items.
@@ -180,9 +180,9 @@ Public Class ReNameItemGlobal
         ' The hidden bound text boxes show the current row after this fill, which is how the found
         ' check and the kit check below read it.
         InventoryTableAdapter.FillBySubItemNo(Me.InventoryDataSet.Inventory, vp_OldItemNo)
-        ' The comparison is exact against the stored, untrimmed number, so an empty result or a
+        ' The comparison is against the trimmed number, so an empty result or a
         ' different current row counts as not found and SetEdit stops.
-        If Not C_itemnoTextBox.Text = vp_OldItemNo Then
+        If Not Trim(C_itemnoTextBox.Text) = vp_OldItemNo Then
             vp_GoodItemNo = False
             Exit Sub
         End If
@@ -811,7 +811,7 @@ Public Class ReNameItemGlobal
                     Exit For
                 End If
             End If
-            vp_OldItemNo = dr.c_itemno
+            vp_OldItemNo = Trim(dr.c_itemno)
             IsChar = Trim(dr.c_itemno)
             OriChar = Trim(dr.c_itemno)
             vp_OldItemNoKey = Trim(dr.c_keyid)
@@ -862,7 +862,7 @@ Public Class ReNameItemGlobal
                             p_ProGressBar(False, "Finalizing Update.......", 0)
                         Catch ex As Exception
                             v_WorkProGressBar.Hide()
-                            MsgBox(ex.Message, , MsgBoxStyle.Critical)
+                            MsgBox(ex.Message, MsgBoxStyle.Critical)
                         End Try
                         v_WorkProGressBar.Hide()
                     End If
