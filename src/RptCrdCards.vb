@@ -16,6 +16,10 @@ Public Class RptCrdCards
     ''' only the rows that are switched on.
     ''' </summary>
     Private OrdersDataSetClone As DataSet
+    ''' <summary>
+    ''' Rows of the current load that have been sent to the report window.
+    ''' </summary>
+    Private vp_PrintedRows As New List(Of Object)
 
     Private Sub HostWIP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -76,6 +80,7 @@ Public Class RptCrdCards
 
         ' DataSet.Clone copies tables and columns but no rows.
         OrdersDataSetClone = Me.OrdersDataSet.Clone
+        vp_PrintedRows.Clear()
 
         p_ProGressBar(False, "Finalizing Load...", 0)
 
@@ -109,11 +114,10 @@ Public Class RptCrdCards
 
             p_ProGressBar(True, "Initializing Open Credit Cards Updates...", 2)
 
-            ' Every row still switched on is marked printed, including rows that were already "N"
-            ' and never sent to the report window.
+            ' Every row still switched on that was sent to the report window is marked printed.
             For Each Row As Object In Me.OrdersDataSet.CardTran.Rows
 
-                If Row.c_printnow Then
+                If Row.c_printnow AndAlso vp_PrintedRows.Contains(Row) Then
 
                     Row.c_prtcode = "Y"
 
@@ -290,12 +294,14 @@ Public Class RptCrdCards
         Dim TheCardTranClone As DataTable = OrdersDataSetClone.Tables("CardTran")
         Dim CardTranClone As DataRow = TheCardTranClone.NewRow
         Dim NumberColumns As Int16 = OrdersDataSetClone.Tables("CardTran").Columns.Count
+        Dim vp_MatchedRows As New List(Of Object)
 
         For Each Row As Object In CardTran.Rows
 
             If Row.c_printnow Then
 
                 vp_FoundPrt = True
+                vp_MatchedRows.Add(Row)
 
                 ' Copying column by column by index depends on the clone having the same column
                 ' order as CardTran, which Clone ensures.
@@ -329,6 +335,8 @@ Public Class RptCrdCards
                 HoldPrtCrd.ShowDialog()
 
             End Using
+
+            vp_PrintedRows.AddRange(vp_MatchedRows)
 
             vp_AllowSaveAll = True
 
