@@ -285,6 +285,7 @@ Public Class RptInventory
                         frm.TopLevel = True
                     End If
                     frm.ShowDialog()
+                    frm.Dispose()
                     If f_IsStringEmpty(f_ReturnValuesC(11, 1)) = False Then
                         ' A chosen vendor is shown as "code,name" from slots 11 and 12.
                         m_VendNo.Text = Trim(f_ReturnValuesC(11, 1)) + "," + Trim(f_ReturnValuesC(12, 1))
@@ -305,6 +306,7 @@ Public Class RptInventory
                         frm.TopLevel = True
                     End If
                     frm.ShowDialog()
+                    frm.Dispose()
                     'the lookup returns the main and the sub catalog together
                     m_Catalog1.Text = Mid(f_ReturnValuesC(11, 1), 1, 3)
                     m_Catalog2.Text = Mid(f_ReturnValuesC(11, 1), 4, 3)
