@@ -105,8 +105,8 @@ Partial Public Class SalesCallFM
         p_SetStrToNullShip(True)
 
         ' EndEdit pushes the bound controls' values into the current ShipTo row. If it or a later
-        ' step throws, the message is shown and the method carries on with the steps after the Try
-        ' block.
+        ' step throws, the message is shown and the method returns with the form left in edit
+        ' mode.
         Try
             ShipToBindingSource.EndEdit()
             ShipToDataGridView.Refresh()
@@ -116,6 +116,8 @@ Partial Public Class SalesCallFM
             CloneSlsHistory("S")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            vp_InputHasChg = True
+            Exit Sub
         End Try
 
         ' Set before CmdsOnOff runs, because CmdsOnOff reads this flag to decide whether Save All
@@ -523,14 +525,15 @@ Partial Public Class SalesCallFM
         v_Msg = "Invalid Input - Must be greater than ZERO and Not Blank..."
         ' A valid increment recomputes the next-call date as the date in C_lcdateTextBox plus
         ' increment times 7 days, so "3" sets the picker 21 days later. Text that Int16.TryParse
-        ' rejects leaves pvInt at 0, and the date then equals the last-call date.
+        ' rejects leaves pvInt at 0, and the date then equals the last-call date. When the
+        ' last-call box holds no date, the picker is left as it is.
         If TxtBoxName.StartsWith("C_weekinc") Then
             If f_IsLessThanZeroInt(C_weekincTextBox.Text) Then
                 v_MsgIcon = 3
                 p_GetOkOnly()
                 C_weekincTextBox.Focus()
                 Exit Sub
-            Else
+            ElseIf IsDate(C_lcdateTextBox.Text) Then
                 Dim pvcdate As Date = C_lcdateTextBox.Text
 
                 Dim pvInt As Int16
