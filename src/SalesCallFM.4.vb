@@ -253,7 +253,7 @@ Partial Public Class SalesCallFM
         vp_IsTabActive = vp_InputHasChg
         If vp_UpdTabItems Then vp_IsTabActive = False                   ' Set this to show update is not from User
         If vp_IsTabActive Then
-            If v_FromForm.StartsWith("PeriodSales") Then
+            If v_FromForm.StartsWith("TabSales") Then
                 ' If character 56 of v_UsersOptions (GetChar counts from 1) is N, the tab is
                 ' blocked with a security message and the user is sent back to the profile tab.
                 If VB.GetChar(v_UsersOptions, 56) = "N" Then
@@ -264,7 +264,7 @@ Partial Public Class SalesCallFM
                     vp_IsTabActive = False
                 End If
             End If
-            If v_FromForm.StartsWith("DetailSales") Then
+            If v_FromForm.StartsWith("TabLostSales") Then
                 If VB.GetChar(v_UsersOptions, 56) = "N" Then
                     v_Msg = "Security Restriction – This user account does not have permissions to perform " &
                             "this action.. Please contact Administrator..."
