@@ -236,13 +236,6 @@ Partial Public Class SalesCallFM
     Private Sub TrdLoadSubTables(ByVal cKeyID As String, _
                                  ByVal cFileID As String)
 
-        If Trim(cFileID) = "H" Then CustomerDataSet.SalesCallTran.Clear()
-        If Trim(cFileID) = "D" Then
-            OrdersDataSet.DetailKit.Clear()
-            OrdersDataSet.Details.Clear()
-        End If
-        If Trim(cFileID) = "L" Then OrdersDataSet.LostSales.Clear()
-
         ' Only one load may run at a time. The flag is cleared again in m_CompleteHandle,
         ' m_ErrorHandle and m_CancelHandle.
         If v_cThreadRunning(1) = True Then
@@ -251,6 +244,13 @@ Partial Public Class SalesCallFM
             p_GetOkOnly()
             Exit Sub
         End If
+
+        If Trim(cFileID) = "H" Then CustomerDataSet.SalesCallTran.Clear()
+        If Trim(cFileID) = "D" Then
+            OrdersDataSet.DetailKit.Clear()
+            OrdersDataSet.Details.Clear()
+        End If
+        If Trim(cFileID) = "L" Then OrdersDataSet.LostSales.Clear()
 
         ' Slot 11 carries the key for the loader; the same slot is used for the territory code
         ' when printing.
