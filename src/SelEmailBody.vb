@@ -47,6 +47,7 @@ Public Class SelEmailBody
         ' earlier template cannot be imported.
         vp_AllowSaveAll = False
         Me.CmdSaveAll.Enabled = False
+        Me.CmdInsert.Enabled = True
         Me.RichTextBox2.Text = ""
     End Sub
 
