@@ -178,6 +178,8 @@ Public Class SelectCrdCard
 
             p_PassValuesC(30, "GOOD")
         Catch ex As Exception
+            p_ProGressBar(False, "Updating Credit Card File...", 0)
+            v_WorkProGressBar.Hide()
             MessageBox.Show(ex.Message)
             p_PassValuesC(30, "CANCEL")
         End Try
