@@ -148,8 +148,9 @@ Public Class SendEmail
                 Next
             End With
         End If
+        Dim vl_RowFound As Boolean = vp_GoodEmailSent
 
-        ' Each failing check overwrites v_Msg, so only the last failure is reported. For example,
+        ' When a row matched, each failing check overwrites v_Msg, so only the last failure is reported. For example,
         ' if both the port and all recipients are empty, the user sees only the "NO Send To"
         ' message.
         If f_IsStringEmpty(vp_SendFrom.Text) Then
@@ -182,6 +183,10 @@ Public Class SendEmail
         If f_IsStringEmpty(vp_SendTo.Text) And f_IsStringEmpty(vp_SendBcc.Text) And f_IsStringEmpty(vp_Sendcc.Text) Then
             v_Msg = "NO Send To eMail Address... " & Trim(v_UserSelName) & "   Please enter a valid SendTo eMail Address..."
             vp_GoodEmailSent = False
+        End If
+
+        If vl_RowFound = False Then
+            v_Msg = "CodeID not found... " & Trim(v_UserSelName) & "   Please see System Administrator..."
         End If
 
         ' On any missing setting the dialog reports failure to slot 5 and closes itself before it
@@ -319,10 +324,18 @@ Public Class SendEmail
         Call p_LoadEmailArray(vp_SendTo.Text)
 
         ' --- USES System.Net.Mail 
-        Dim fromAddress As New MailAddress(Trim(vp_SendFrom.Text), vp_UserFullName, Encoding.UTF8) ' USES System.Net.Mail 
-        ' Only this first recipient is built outside a Try. The remaining addresses are each added
-        ' inside one.
-        Dim toAddress As New MailAddress(Trim(v_SendToAry(0)))
+        Dim fromAddress As MailAddress = Nothing
+        ' The first recipient is built here, and the remaining addresses are each added inside a
+        ' Try of their own.
+        Dim toAddress As MailAddress = Nothing
+        Try
+            fromAddress = New MailAddress(Trim(vp_SendFrom.Text), vp_UserFullName, Encoding.UTF8) ' USES System.Net.Mail 
+            toAddress = New MailAddress(Trim(v_SendToAry(0)))
+        Catch ex As Exception
+            vp_GoodEmailSent = False
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         Dim message As New MailMessage(fromAddress, toAddress)
 
         message.IsBodyHtml = True
@@ -413,7 +426,7 @@ Public Class SendEmail
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         message.Dispose()
-        client = Nothing
+        client.Dispose()
 
     End Sub
 
