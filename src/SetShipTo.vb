@@ -236,6 +236,7 @@ Public Class SetShipTo
                 End If
                 v_Msg = "TO EXIT - Click the X Button or Enter a Company Name..."
                 v_MsgIcon = 3
+                p_GetOkOnly()
                 ShipToC_addr1TextBox.Focus()
                 ShipToCmdApply.Enabled = False
                 Exit Sub
