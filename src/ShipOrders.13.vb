@@ -136,7 +136,7 @@ Partial Public Class ShipOrders
                     ' Rows are taken As Object, so the typed columns are set by late binding and
                     ' string amounts such as "0.00" are converted on assignment.
                     For Each drMain As Object In dtTable.Rows
-                        If drMain.c_invno = cBackOrder Then
+                        If drMain.RowState <> DataRowState.Deleted AndAlso drMain.c_invno = cBackOrder Then
                             drMain.c_company = cCompany
                             drMain.c_address = cAddress
                             drMain.c_warehouse = cWarehouse
