@@ -38,9 +38,9 @@ Partial Public Class ShipOrders
         Dim v_len1 As Int16
         v_len1 = 0
 
-        ' Staging buffer with rows 0 to 500 and columns 0 to 100. Each row holds one line as text,
+        ' Staging buffer with one row per table row (plus one) and columns 0 to 100. Each row holds one line as text,
         ' and columns 0 to 82 are filled in the fixed order listed by the numbered comments below.
-        Dim v_LoadInvTable(500, 100) As String
+        Dim v_LoadInvTable(v_InvTable.Rows.Count, 100) As String
 
         '-------------------------------
         For Each v_OldDataRow In v_InvTable.Rows
@@ -299,9 +299,9 @@ Partial Public Class ShipOrders
 
             '-------------------------------
             v_c = 0
-            ' Only slots 0 to 499 are read back. A slot is acted on only when its column 1 holds
+            ' Only the staged slots are read back. A slot is acted on only when its column 1 holds
             ' the current invoice number, which every staged slot has.
-            Do While v_c <= 499
+            Do While v_c < v_len
 
                 If v_LoadInvTable(v_c, 1) = v_inv Then
 
@@ -464,8 +464,7 @@ Partial Public Class ShipOrders
                     Next v_DataRow
 
                 End If
-                ' Every slot up to 499 is visited, so the loop always runs 500 times regardless of
-                ' how many lines were staged.
+                ' Every staged slot is visited, so the loop runs once per staged line.
                 v_c += 1
             Loop
         End If
