@@ -197,7 +197,7 @@ Partial Public Class ShipOrders
         '********RESET 2 SPACES FOR DOCNUM AFTER FILEADD
         Dim x_CustNo As String = Trim(v_CustNo)
         Dim i_SubScript As Integer
-        Dim v_StrNum As Int16 = 0
+        Dim v_StrNum As Integer = 0
         Dim y_DocNum As String = ""
         Dim v_LenNum As Int16 = 0
 
@@ -207,9 +207,8 @@ Partial Public Class ShipOrders
         Me.HistoryBindingSource.Sort = "c_keyid"
         Me.HistoryBindingSource.MoveLast()
         ' The key is read from the bound text box after MoveLast, so the box must follow this
-        ' binding source. Digits that don't parse, including values above Int16's 32767, give 0,
-        ' so numbering starts at 000001.
-        Int16.TryParse(Mid(Me.HistC_keyidTextBox.Text, 7, 6), v_StrNum)
+        ' binding source. Digits that don't parse give 0, so numbering starts at 000001.
+        Integer.TryParse(Mid(Me.HistC_keyidTextBox.Text, 7, 6), v_StrNum)
         v_StrNum = v_StrNum + 1
         For i_SubScript = 0 To 99
             If vp_arHistoryAry(i_SubScript, 0) = x_CustNo Then
