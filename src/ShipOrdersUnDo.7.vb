@@ -612,13 +612,13 @@ Partial Public Class ShipOrdersUnDo
         HistoryBindingSource.Sort = "c_keyid"
         HistoryBindingSource.MoveLast()
 
-        Dim v_TempBox9 As Short = 0
+        Dim v_TempBox9 As Integer = 0
         Dim v_TempBox1 As String = ""
         Dim v_TempBox2 As Short = 0
 
-        ' Characters 7 to 12 of that key are read as the last sequence. An empty history, or a
-        ' value above the Short maximum of 32767, parses to 0, so numbering starts at 1.
-        Short.TryParse(Mid(HistC_keyidTextBox.Text, 7, 6), v_TempBox9)
+        ' Characters 7 to 12 of that key are read as the last sequence. An empty history parses
+        ' to 0, so numbering starts at 1.
+        Integer.TryParse(Mid(HistC_keyidTextBox.Text, 7, 6), v_TempBox9)
 
         v_TempBox9 = v_TempBox9 + 1
 
