@@ -266,11 +266,11 @@ Partial Public Class ShipOrders
         m_ShipToAddr1.Text = Trim(ShipToC_companyTextBox.Text)
 
         m_ShipToAddr2.Text = Trim(ShipToC_addr1TextBox.Text)
-        ' With an addr3 the display uses four lines. Without one, the city line moves up to
-        ' line three and line four stays blank. addr2 and addr4 are not shown here; the city
+        ' With an addr2 the display uses four lines. Without one, the city line moves up to
+        ' line three and line four stays blank. addr3 and addr4 are not shown here; the city
         ' line reads like "Atlanta, GA 30301".
-        If Not f_IsStringEmpty(ShipToC_addr3TextBox.Text) Then
-            m_ShipToAddr3.Text = Trim(ShipToC_addr3TextBox.Text)
+        If Not f_IsStringEmpty(ShipToC_addr2TextBox.Text) Then
+            m_ShipToAddr3.Text = Trim(ShipToC_addr2TextBox.Text)
             m_ShipToAddr4.Text = Trim(ShipToC_cityTextBox.Text) +
                     ", " + Trim(ShipToC_stateTextBox.Text) + " " + Trim(ShipToC_zipTextBox.Text)
         Else
