@@ -531,7 +531,7 @@ Public Class DotPrintLabels
         End If
 
         Dim cUseTo As String = ""
-        Dim intMx As Int16 = Len(Trim(strIn))
+        Dim intMx As Int16 = Len(strIn)
 
         'Strip out Commas
         For intJ As Int16 = 1 To intMx
