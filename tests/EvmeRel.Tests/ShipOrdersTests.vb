@@ -291,6 +291,17 @@ Public Class ShipOrdersTests
     End Sub
 
     <Fact>
+    Public Sub PostShipment_PostsTheSalesLineToNoOtherLinesAccount()
+        Prepare(True)
+        AddCustomerAndItem()
+        ' Only receivables ("A") is linked to an account; the sales line ("W") that follows it has no link code.
+        Exec("INSERT INTO LinkCodes (c_trantype, c_subtype, c_acctno, c_active) VALUES ('A', '0', '1200', 1)")
+        AddOrder("00000114", 4)
+        PostShipment("00000114")
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Journal WHERE c_acctno = '001-1200'")))
+    End Sub
+
+    <Fact>
     Public Sub UnPostShipment_ReturnsTheOrderToOpen()
         Prepare(True)
         AddCustomerAndItem()
