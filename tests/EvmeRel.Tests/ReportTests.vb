@@ -705,6 +705,25 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ExportShipToRefreshDropsAnAccountDeletedMeanwhile()
+        Prepare()
+        Dim cds As New CustomerDataSet
+        Dim vl_Ship As New CustomerDataSetTableAdapters.ShipToTableAdapter
+        Dim vl_SaveShip As Action(Of DataTable) = Sub(t) vl_Ship.Update(CType(t, CustomerDataSet.ShipToDataTable))
+        Save(cds.ShipTo, vl_SaveShip, "c_shipno", "200002", "c_custno", "100002", "c_company", "Birch Framing Newark", "c_state", "NJ", "c_active", True)
+        Save(cds.ShipTo, vl_SaveShip, "c_shipno", "200003", "c_custno", "100002", "c_company", "Birch Framing Trenton", "c_state", "NJ", "c_active", True)
+        ' Utility > Export ShipTo: one account is deleted elsewhere, Refresh, then the state's ship-to accounts
+        Dim vl_Lines = CopiedFrom(Of ExportShip)(Function(f) f.ShipToDataGridView, Sub(f)
+                                                                                      Exec("DELETE FROM ShipTo WHERE c_shipno = '200003'")
+                                                                                      f.CmdRefresh.PerformClick()
+                                                                                      Harness.WaitUntil(Function() Not v_cThreadRunning(1), 20)
+                                                                                      f.m_FilterState.Text = "NJ"
+                                                                                  End Sub)
+        Assert.Equal(2, vl_Lines.Length)
+        Assert.Contains("Birch Framing Newark", vl_Lines(1))
+    End Sub
+
+    <Fact>
     Public Sub CriteriaLeftEmptyBadOrMatchingNothingGiveTheCodesMessages()
         Prepare()
         ' Reports > Inventory > Usage: the months box left empty, then out of range
