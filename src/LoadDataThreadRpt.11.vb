@@ -244,6 +244,7 @@ Partial Public Class LoadDataThreadRpt
 
                     vl_WhareHouse = vl_Row.c_warehouse
                     vl_PrevCashID = vl_Row.c_cashid
+                    vl_SaveCompany = vl_Row.c_batch
                     vl_BranchNo2 = vl_Row.c_custno
                     ' The payment's open balance moves to c_netamt and its applied, discount and
                     ' open amounts are zeroed, leaving those amounts to the rows added below.
