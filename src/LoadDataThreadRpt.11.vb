@@ -205,7 +205,7 @@ Partial Public Class LoadDataThreadRpt
             RaiseEvent UpdProgressBar("Processing " + t_ThisForm + " Distribution Data (Step " + Trim(vl_CurrentStep) + " of " + Trim(vl_TotalSteps) + " )")
 
             Dim vl_AddRec As Boolean
-            Dim vl_Counter As Short
+            Dim vl_Counter As Integer
             Dim vl_Counter2 As String
             Dim vl_ArcCashID As String
 
@@ -264,8 +264,7 @@ Partial Public Class LoadDataThreadRpt
                             ' The new ID is the last eight characters of 000000SS plus the
                             ' counter. Counter 1 gives 000000SS1, length 9, and Mid from position
                             ' 2 yields 00000SS1; counter 12 yields 0000SS12. The counter runs
-                            ' across all payments, so IDs differ within a run, and passing 32767
-                            ' overflows the Short.
+                            ' across all payments, so IDs differ within a run.
                             vl_Counter2 = "000000SS" + Trim(vl_Counter2)
                             vl_Rec = Len(Trim(vl_Counter2))
                             vl_ArcCashID = Mid(vl_Counter2, vl_Rec - 7, 8)
