@@ -127,4 +127,25 @@ Public Class SalesCallTests
         Assert.All(ds.SalesCallTran, Sub(r) Assert.Equal("000001", r.c_custno))
         Assert.All(ds.SalesCallTran, Sub(r) Assert.Equal("S01", Trim(r.c_salesman)))
     End Sub
+
+    ''' <summary>A week increment typed on a ship-to that has had no call yet (no last-call date) is kept and saved.</summary>
+    <Fact>
+    Public Sub WeekIncrementOnAShipToWithNoCallYetIsSaved()
+        CustomerTests.FreshSession()
+        CustomerTests.NewCustomerWithShipTo("Acme Frames")
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Dim f = OpenSalesCalls()
+                        f.CmdEdit.PerformClick()
+                        f.C_weekincTextBox.Text = "2"
+                        OnValidated(f.C_weekincTextBox)
+                        ClickButton(f.CmdApply)
+                        f.CmdSaveAll.PerformClick()
+                        Harness.WaitUntil(Function() f.CmdEdit.Enabled, 20)
+                        f.Close()
+                    End Sub)
+        Dim ds As New CustomerDataSet
+        Call New CustomerDataSetTableAdapters.ShipToTableAdapter().Fill(ds.ShipTo)
+        Assert.Equal(2, CInt(ds.ShipTo.Single().c_weekinc))
+    End Sub
 End Class
