@@ -991,4 +991,28 @@ Public Class ReportTests
         Assert.Equal("TESTCARD01", Trim(vl_Card.Rows(0)("c_cardnumber")))
     End Sub
 
+    <Fact>
+    Public Sub OpenCreditCardsUpdateWithoutPrintingMarksNoCardPrinted()
+        Prepare()
+        AddCardsOnTwoOrders()
+        Harness.OnForm(Of RptCrdCards)(Sub(f)
+                                           f.m_RadioWorkOrder.Checked = True
+                                           f.CmdRefresh.PerformClick()
+                                           ' the user unticks the second order's card and updates without printing
+                                           f.CardTranDataGridView.CurrentCell = f.CardTranDataGridView.Rows(1).Cells(2)
+                                           ClickCell(f.CardTranDataGridView, 2, 1)
+                                           Harness.Answer("Yes")
+                                           f.CmdSaveAll.PerformClick()
+                                       End Sub)
+        Harness.Run(Sub()
+                        Using frm As New RptCrdCards
+                            frm.TopLevel = True
+                            frm.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Dim vl_Card = OrderHelperTests.Query("SELECT c_invno, c_prtcode FROM CardTran ORDER BY c_invno")
+        Assert.Equal("N", Trim(vl_Card.Rows(0)("c_prtcode")))
+        Assert.Equal("N", Trim(vl_Card.Rows(1)("c_prtcode")))
+    End Sub
+
 End Class
