@@ -125,8 +125,8 @@ Partial Public Class OrderEntry3
             End If
             If m_FilterType.Text = "Work Orders" Then vTypeOrder = "W"
             If m_FilterType.Text = "Confirmed" Then
-                vTypeOrder = "C"
                 vTypeOrder = "Z"
+                vTypeOrder = "C"
             End If
             If m_FilterType.Text = "Back Orders" Then vTypeOrder = "B"
             If m_FilterType.Text = "Returns" Then vTypeOrder = "R"
