@@ -116,6 +116,29 @@ Public Class EmailTests
         Assert.Empty(TestSmtp.Messages())
     End Sub
 
+    ''' <summary>A recipient typed without its "@" is refused with a message when Send is pressed; nothing is sent.</summary>
+    <Fact>
+    Public Sub MistypedRecipientIsRefusedWhenSent()
+        Prepare()
+        Harness.OnForm(Of SendEmail)(Sub(f)
+                                         f.CmdApply.PerformClick()
+                                         f.CmdCancelEdit.PerformClick()
+                                     End Sub)
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        p_PassValuesC(5, "clerk.localhost.localdomain") : p_PassValuesC(6, "Internal eMail") : p_PassValuesC(7, "Please call.")
+                        p_PassValuesC(8, "") : p_PassValuesC(9, "") : p_PassValuesC(10, "")
+                        Using vl_Form = New SendEmail()
+                            vl_Form.ReceiveVars("Internal eMail", "000", False, False)
+                            vl_Form.TopLevel = True
+                            vl_Form.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Single(Harness.Messages)
+        Assert.False(f_ReturnValuesL(5, 1))
+        Assert.Empty(TestSmtp.Messages())
+    End Sub
+
     ''' <summary>A user's click on a check box (it toggles and raises Click).</summary>
     Private Shared Sub ClickCheck(ByVal box As CheckBox)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})

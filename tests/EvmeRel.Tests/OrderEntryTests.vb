@@ -471,8 +471,11 @@ Public Class OrderEntryTests
         Return EnterOrder(frm, fromWarehouse, Nothing, items)
     End Function
 
-    ''' <summary>EnterOrder, with header run on the Header once the ship-to is set (e.g. to pick the terms).</summary>
-    Private Shared Function EnterOrder(ByVal frm As Form, ByVal fromWarehouse As String, ByVal header As Action(Of Form), ByVal items() As String) As String
+    ''' <summary>
+    ''' EnterOrder, with header run on the Header once the ship-to is set (e.g. to pick the terms)
+    ''' and line run on each line once its quantity is typed.
+    ''' </summary>
+    Private Shared Function EnterOrder(ByVal frm As Form, ByVal fromWarehouse As String, ByVal header As Action(Of Form), ByVal items() As String, Optional ByVal line As Action(Of Form) = Nothing) As String
         C(frm, "CmdAddNewRec").PerformClick()
         C(frm, "CmdTypeOrder").SelectedIndex = 1
         C(frm, "m_BillFilterCustNo").Text = "000100"
@@ -511,6 +514,7 @@ Public Class OrderEntryTests
             End If
             C(frm, "DetailC_qtyordTextBox").Text = "2"
             C(frm, "DetailC_comt1TextBox").Focus()
+            If line IsNot Nothing Then line(frm)
             Assert.True(C(frm, "ItemApplyCmd").Enabled)
             C(frm, "ItemApplyCmd").PerformClick()
         Next
@@ -557,6 +561,27 @@ Public Class OrderEntryTests
         Harness.Run(Sub() vl_InvNo = EnterOrder(OpenOrderEntry(), Nothing, "BOARD-A", "BOARD-B"), 120)
         Assert.Equal("000100 001 W O Net 30 Truck PO-100 16.00 16.00 | BOARD-A 2.00 5.00 10.00 001 Main Warehouse | BOARD-B 2.00 3.00 6.00 001 Main Warehouse", ReadOrder(vl_InvNo))
         Assert.Equal(4D, CDec(Scalar("SELECT SUM(c_aloc) FROM Inventory")))
+    End Sub
+
+    ''' <summary>
+    ''' Order Entry (Home-Warehouse): a discount of 0.20 typed on a line at 5.00 and the discount box
+    ''' left a second time without a change: the line is saved at 4.00, the discount taken once.
+    ''' </summary>
+    <Fact>
+    Public Sub OrderEntry_DiscountBoxLeftTwice_TakesTheDiscountOnce()
+        Prepare()
+        AddTypeSales()
+        Harness.Ignore(Of GLUpdates)()
+        Dim vl_InvNo As String = ""
+        Harness.Run(Sub() vl_InvNo = EnterOrder(OpenOrderEntry(), Nothing, Nothing, {"BOARD-A"},
+                                                Sub(f)
+                                                    C(f, "DetailC_discTextBox").Focus()
+                                                    C(f, "DetailC_discTextBox").Text = "0.20"
+                                                    C(f, "DetailC_comt1TextBox").Focus()
+                                                    C(f, "DetailC_discTextBox").Focus()
+                                                    C(f, "DetailC_comt1TextBox").Focus()
+                                                End Sub), 120)
+        Assert.Equal("000100 001 W O Net 30 Truck PO-100 8.00 8.00 | BOARD-A 2.00 4.00 8.00 001 Main Warehouse", ReadOrder(vl_InvNo))
     End Sub
 
     ''' <summary>
