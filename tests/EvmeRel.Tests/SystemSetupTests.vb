@@ -607,4 +607,37 @@ Public Class SystemSetupTests
         Assert.Equal("3.50", vl_Footage)
         Assert.Equal("2.00", vl_Price)
     End Sub
+
+    <Fact>
+    Public Sub OutsideCutReadsTheUnitedInchesSizeThatWasPriced()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        ' the width 1/8" (code 001), and 24 united inches of it at 3.50
+        OrderEntryTests.Scalar("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('05001', '05', '001', '1/8""', '2', 1)")
+        OrderEntryTests.Scalar("UPDATE UnitInches SET c_wth001 = 3.5 WHERE c_ui = '024'")
+        ' Line Item Entry: a 10 X 14 chop of frame type 001 priced by united inches, then its
+        ' outside cut (OrdLineItems.8), which starts from the sizes the first job handed back
+        Dim vl_Footage As String = Nothing
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Run(Sub()
+                        p_PassValuesC(20, "10") : p_PassValuesC(21, "0") : p_PassValuesC(22, "0")
+                        p_PassValuesC(23, "14") : p_PassValuesC(24, "0") : p_PassValuesC(25, "0")
+                        p_PassValuesC(26, "001") : p_PassValuesC(27, "1/8""") : p_PassValuesC(28, "Chop")
+                        Using vl_Form As New OrderUpdates
+                            vl_Form.ReceiveVars("United Inches", Date.Today, New Object(0) {})
+                            vl_Form.TopLevel = True
+                            vl_Form.ShowDialog()
+                        End Using
+                        p_PassValuesC(22, f_ReturnValuesC(22, 1)) : p_PassValuesC(23, f_ReturnValuesC(23, 1))
+                        p_PassValuesC(26, "001") : p_PassValuesC(27, "1/8""") : p_PassValuesC(28, "Chop")
+                        Using vl_Form As New OrderUpdates
+                            vl_Form.ReceiveVars("OutSideCut", Date.Today, New Object(0) {})
+                            vl_Form.TopLevel = True
+                            vl_Form.ShowDialog()
+                        End Using
+                        vl_Footage = f_ReturnValuesC(20, 1)
+                    End Sub)
+        ' with no outside-cut allowance the 24 inches priced first are priced again
+        Assert.Equal("3.50", vl_Footage)
+    End Sub
 End Class
