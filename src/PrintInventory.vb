@@ -237,6 +237,8 @@ Public Class PrintInventory
     End Sub
     Private Delegate Sub m_ErrorHandler(ByRef t_TableName As String)
     Private Sub m_ErrorHandle(ByRef t_TableName As String)
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "Error trying to load table - " & Trim(t_TableName) & vbCrLf & "This program will be closed..."
@@ -250,6 +252,8 @@ Public Class PrintInventory
     End Sub
     Private Delegate Sub m_CancelHandler()
     Private Sub m_CancelHandle()
+        vp_TimerOnOff = False
+        Timer1.Enabled = False
         v_cThreadRunning(1) = False
         v_WorkProGressBar.Hide()
         v_Msg = "This operation has been cancelled..." & vbCrLf & "This program will be closed..."
