@@ -16,6 +16,8 @@ Partial Public Class PrtOrders
         ' Binds the list box straight to the shared v_cPrtOrderNumCodes collection, so whatever
         ' order numbers the caller put there are listed as-is.
         v_cPrtOrderNumCodes(50) = "" ' the callers clear slots 0-49 only; Mono's list box takes no Nothing item
+        CmdPrint.Enabled = False ' disable buttons
+        CmdEmail.Enabled = False
         OrdNumListBox.DataSource = v_cPrtOrderNumCodes
         m_Working.Text = ""
         FormHeader.Text = "Print Batch Orders"
@@ -39,8 +41,6 @@ Partial Public Class PrtOrders
         m_EmailInvMsg.Text = ""
         ' Repaints the cleared label at once rather than waiting for the message loop.
         m_EmailInvMsg.Refresh()
-        CmdPrint.Enabled = False ' disable buttons
-        CmdEmail.Enabled = False
         ' The check box is disabled, so it only shows the auto-print setting and the user cannot
         ' toggle it here.
         m_PrtAutoMateCheckBox.Enabled = False
