@@ -104,15 +104,16 @@ Public Class AdCustomer
                     ' shared v_WorkProGressBar.
                     v_WorkProGressBar.Hide()
                 Catch ex As Exception
-                    ' A failed update is only reported. Execution still falls through to the
-                    ' reload below.
+                    ' A failed update is reported and keeps the unsaved changes; the reload below
+                    ' is skipped.
+                    v_WorkProGressBar.Hide()
                     MsgBox(ex.Message, vbOKOnly + vbCritical)
+                    Exit Sub
                 End Try
                 ' FLL(N)
                 m_DataTablesUpd = "123456789012FL"
-                ' The reload runs whether or not UpdateAll succeeded. Because TrdLoadTables clears
-                ' Billing first, rows not written to the store are replaced by what the store
-                ' returns.
+                ' The reload runs only after UpdateAll succeeded. TrdLoadTables clears Billing
+                ' first, so the grid shows what the store returns.
                 TrdLoadTables()
             End If
         End If
@@ -182,15 +183,13 @@ Public Class AdCustomer
     Private Sub m_TypeIDFilter_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles m_TypeIDFilter.TextChanged
         ' Filter out items in the grid starting from what's typed into the textbox
         Try
-            ' Writing the trimmed text back raises TextChanged again only when trimming changed
-            ' something. The second pass finds nothing to trim and does not loop.
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
-            Dim customerFilter As String = Replace(m_TypeIDFilter.Text, "'", "''") & "%"
+            ' The filter is built from the trimmed text, while the box keeps the text as typed.
+            Dim customerFilter As String = Replace(Trim(m_TypeIDFilter.Text), "'", "''") & "%"
             Dim filterString As String = "(c_company LIKE '" & customerFilter & "')"
             ' An empty box switches to this expression, which keeps every row whose c_company is
             ' not exactly "XX", since LIKE without a wildcard compares the whole value.
             Dim initialString As String = "(c_company NOT LIKE 'XX')"
-            If m_TypeIDFilter.Text = "" Then
+            If Trim(m_TypeIDFilter.Text) = "" Then
                 BillingBindingSource.Filter = initialString
             Else
                 BillingBindingSource.Filter = filterString
