@@ -28,6 +28,7 @@ Public Class AdVendor
                 Catch ex As Exception
                     v_WorkProGressBar.Hide()
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    Exit Sub
                 End Try
                 TrdLoadTables()
             End If
