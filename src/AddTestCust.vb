@@ -31,6 +31,7 @@ Public Class AddTestCust
                 Catch ex As Exception
                     v_WorkProGressBar.Hide()
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    Exit Sub
                 End Try
                 TrdLoadTables()
             End If
