@@ -109,7 +109,7 @@ Public Class AdPrdBalFwd
                 Catch ex As Exception
                     ' A failed update is reported here and not retried; rows that were not written
                     ' keep their pending state in the DataSet.
-                    MsgBox(ex.Message, , MsgBoxStyle.Critical)
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
             End If
         End If
@@ -144,7 +144,7 @@ Public Class AdPrdBalFwd
                 Try
                     PrdBalFwdBindingSource.RemoveCurrent()
                 Catch ex As Exception
-                    MsgBox(ex.Message, , MsgBoxStyle.Critical)
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
             End If
         End If
@@ -161,16 +161,15 @@ Public Class AdPrdBalFwd
         '== what records will be seen in the dataGridview.
 
         Try
-            m_TypeIDFilter.Text = Trim(m_TypeIDFilter.Text)
             '* Sets the filter and find. This will allow 'like'
             '* searches and sorting.
-            Dim n_WorkStr As String = Replace(m_TypeIDFilter.Text, "'", "''") + "%"
+            Dim n_WorkStr As String = Replace(Trim(m_TypeIDFilter.Text), "'", "''") + "%"
             Dim filterText As String = "(c_descrip LIKE '" + n_WorkStr + "')"
             Dim filterText1 As String = "(c_descrip NOT LIKE 'XX')"
             '* Set the filter in the BindingSource in response 
             '* to a request from the user.
 
-            If m_TypeIDFilter.Text = "" Then
+            If Trim(m_TypeIDFilter.Text) = "" Then
                 PrdBalFwdBindingSource.Filter = filterText1
             Else
                 ' Setting Filter replaces the whole expression, so this drops any customer-number
@@ -809,7 +808,7 @@ Public Class AdPrdBalFwd
                 ' with the next step.
                 TableAdapterManagerCust.UpdateAll(CustomerDataSet)
             Catch ex As Exception
-                MsgBox(ex.Message, , MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
 
