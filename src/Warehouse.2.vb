@@ -67,13 +67,13 @@ Partial Public Class Warehouse
                 TableAdapterManager.UpdateAll(Me.SystemDataSet)
                 v_Msg = "You should make sure each user performs a Logoff and Logon for changes to take affect..." : v_MsgIcon = 4 : p_GetOkOnly()
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, vbCritical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or vbCritical)
                 v_Msg = "All Session changes may have been lost - You should make sure no other user is working in this process..." : v_MsgIcon = 3 : p_GetOkOnly()
 2:          End Try
             Try
                 Me.WarehouseTableAdapter.Fill(Me.SystemDataSet.Warehouse)
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.OkOnly, vbCritical)
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or vbCritical)
 3:          End Try
             C_sysidTextBox.Enabled = False  'set prim key unalterable unless add new
             vp_AllowSaveAll = False
