@@ -297,7 +297,7 @@ Public Class eMailInvQue
             vp_HasLoaded = False
             LoadAllData()
         Catch ex As Exception
-            MsgBox(ex.Message, , MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             v_WorkProGressBar.Hide()
         End Try
         vp_HasLoaded = True
@@ -485,7 +485,7 @@ Public Class eMailInvQue
                     Try
                         My.Computer.FileSystem.DeleteFile(cFullPath)
                     Catch ex As Exception
-                        MsgBox(ex.Message & " (D2)", , MsgBoxStyle.Critical)
+                        MsgBox(ex.Message & " (D2)", MsgBoxStyle.Critical)
                         Exit Sub
                     End Try
                 End If
@@ -679,7 +679,7 @@ GetOutOfHere:
                 If vp_eMailTestModeOn = False Then My.Computer.FileSystem.DeleteFile(CCecipient)
             Catch ex As Exception
 
-                MsgBox(ex.Message & " (D6)", , MsgBoxStyle.Critical)
+                MsgBox(ex.Message & " (D6)", MsgBoxStyle.Critical)
             End Try
         End If
 
