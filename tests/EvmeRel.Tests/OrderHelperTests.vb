@@ -422,6 +422,29 @@ Public Class OrderHelperTests
     End Sub
 
 
+    ''' <summary>A corner sample waits under the fixed pair 004902/004370, its customer and ship-to in c_comt1; Clear sets it aside as P, not as imported.</summary>
+    <Fact>
+    Public Sub Job4_ClearSetsACornerSampleAsideUnimported()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddWebOrderData()
+        Exec("INSERT INTO WebOrders (c_keyid, c_custno, c_shipno, c_invtkeyid, c_class, c_typesale, c_qtyord, c_left1, c_left2, c_left3, c_right1, c_right2, c_right3, c_statcode, c_comt1) " &
+             "VALUES ('000000000001', '004902', '004370', '001MAT100', 'S', '0', 1, 0, 0, 0, 0, 0, 0, 'O', 'C00001-S00001')")
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.OnForm(Of AddWebOrders)(Sub(f) WhenReady(f, Function() f.CardCmdClear.Enabled, Sub() f.CardCmdClear.PerformClick()))
+        Harness.Answer("Yes")
+        Harness.Run(Sub()
+                        Using myInvoices As New AddWebOrders
+                            myInvoices.ReceiveVars("C00001", "00000001", "S00001", False, "000", "Y")
+                            myInvoices.TopLevel = True
+                            myInvoices.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("P", Trim(Query("SELECT c_statcode FROM WebOrders WHERE c_keyid = '000000000001'").Rows(0)(0)))
+        Assert.Equal(0, Query("SELECT * FROM Details WHERE c_invno = '00000001'").Rows.Count)
+    End Sub
+
+
     ''' <summary>Customer 000100 (ship-to 000101 of warehouse 001), 000200 without ship-to, and 000300 with ship-tos 000301 and 000302.</summary>
     Private Shared Sub AddAccounts()
         OrderEntryTests.AddCustomer()
