@@ -180,10 +180,10 @@ Partial Public Class OrderEntry
             Dim v_BQty As Decimal = 0 : Dim v_QtyBack As Decimal = 0
             Dim v_SPrice As Decimal = 0 : Dim v_TPrice As Decimal = 0
             Dim v_Tot As Decimal = 0 : Dim v_SAPrice As Decimal = 0
-            ' Scans staging rows 0 through 499 and copies those whose column 1 carries the current
+            ' Scans staging rows 0 through 500 and copies those whose column 1 carries the current
             ' invoice number; unwritten rows hold Nothing and do not match a non-empty invoice
             ' number.
-            For v_Cnt = 0 To 499
+            For v_Cnt = 0 To 500
                 If v_TempItemAry(v_Cnt, 1) = v_InvNo Then
                     ' AddNew makes a fresh detail record current, so the bound controls filled
                     ' below write into it until EndEdit commits it.
