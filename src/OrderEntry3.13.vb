@@ -182,7 +182,7 @@ Partial Public Class OrderEntry3
 
             ' Each matching slot gets its own AddNew, then the detail controls are filled and
             ' EndEdit commits the row. That keeps the order AddNew, fill, EndEdit for every line.
-            For ctr As Integer = 0 To 499
+            For ctr As Integer = 0 To 500
 
                 If ar_itemdetl(ctr, 1) = v_InvNo Then
 
