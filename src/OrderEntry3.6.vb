@@ -268,6 +268,7 @@ Partial Public Class OrderEntry3
                         v_Msg = "Counter not found... Check with administrator..."
                         v_MsgIcon = 1
                         Main.p_GetOkOnly()
+                        vp_PaymentLoaded = False
                         vp_InputHasChg2 = False
                         CmdsOnOff(True, True, False, False)
                         SetTabsOnOff(True, False, False, False, False, False, False)
