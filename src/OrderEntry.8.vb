@@ -47,8 +47,8 @@ Partial Public Class OrderEntry
                 vp_InputHasChg = False
                 C_termsComboBox.SelectedIndex = vp_oldTermsIndex
                 vp_InputHasChg = True
-                ' Leaving here skips CalCashDiscount and SetUp_SelCC_Link, so the restored term
-                ' keeps the discount already worked out for it.
+                CalCashDiscount()
+                SetUp_SelCC_Link()
                 Exit Sub
             End If
 
