@@ -509,6 +509,8 @@ Partial Public Class ShipOrders
                 vp_InputHasChg = False
                 C_termsComboBox.SelectedIndex = vp_oldTermsIndex
                 vp_InputHasChg = True
+                CalCashDiscount()
+                SetUp_SelCC_Link()
             Else
                 ' Allowed terms recompute the cash discount from the new terms before the link
                 ' setup runs.
