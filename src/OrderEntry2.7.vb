@@ -471,6 +471,7 @@ Partial Public Class OrderEntry2
             vp_InputHasChg = False
             C_termsComboBox.SelectedIndex = vp_oldTermsIndex
             vp_InputHasChg = True
+            CalCashDiscount()
         Else
             CalCashDiscount()
         End If
