@@ -181,7 +181,7 @@ Partial Public Class ShipOrders
         ' the debit under "W"/"4" and the credit under "W"/"6", so the two always carry equal
         ' amounts.
         v_GLAmount = C_costTextBox.Text
-        Call f_SetJournalEntry("S", vp_GLprogCode, "W", "4", v_SalesCode, v_GLAmount, v_RefDate, v_Descrip, "D") 'ACCOUNT REC
+        Call f_SetJournalEntry(If(C_inhouseCheckBox.CheckState = CheckState.Unchecked, "S", "M"), vp_GLprogCode, "W", "4", v_SalesCode, v_GLAmount, v_RefDate, v_Descrip, "D") 'ACCOUNT REC
         Call f_SetJournalEntry("S", vp_GLprogCode, "W", "6", v_SalesCode, v_GLAmount, v_RefDate, v_Descrip, "C") 'ACCOUNT REC
 
     End Sub
@@ -427,6 +427,8 @@ Partial Public Class ShipOrders
                         "The system is designed to try at least 5 times before giving up, so you should select YES to try again... " & _
                         "Would you like to try to update again?"
                         v_MsgIcon = 3
+                        Call p_GetYesNo()
+                        If v_ans = "No" Then Exit Do
                     Else
                         v_Msg = "Unable to update one or more Inventory Items, you should record this transaction... Please contact System Administrator..."
                         v_MsgIcon = 1
