@@ -735,7 +735,7 @@ Partial Class OrderEntry
         Me.ShipC_funitpriceTextBox = New System.Windows.Forms.TextBox()
         Me.ShipC_subtotalTextBox = New System.Windows.Forms.TextBox()
         Me.ShipC_totpriceTextBox = New System.Windows.Forms.TextBox()
-        Me.InvoiceBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.InvoiceBindingSource = New EvmeRel.AddNewBindingSource(Me.components)
         Me.InvoiceTableAdapter = New EvmeRel.OrdersDataSetTableAdapters.InvoiceTableAdapter()
         Me.InvC_invnoTextBox = New System.Windows.Forms.TextBox()
         Me.C_dtedueTextBox = New System.Windows.Forms.TextBox()
