@@ -87,21 +87,6 @@ Partial Public Class EditOrders
     End Sub
 
     ''' <summary>
-    ''' Wraps the LIKE wildcard and bracket characters in brackets so they match literally.
-    ''' </summary>
-    Private Function EscapeLikeText(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In s
-            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
-                sb.Append("["c).Append(c).Append("]"c)
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
-
-    ''' <summary>
     ''' Limits the bound inventory rows to active ones, either in the warehouse typed in
     ''' C_warehouseTextBox (exact match, since no wildcards are added) or across all warehouses
     ''' except one equal to the fixed literal.

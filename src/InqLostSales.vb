@@ -141,18 +141,6 @@ Public Class InqLostSales
         m_TotSalesQtyLost.Text = v_TotSalesQty.ToString("N2")
     End Sub
 
-    Private Function EscapeLikeText(ByVal cText As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each ch As Char In cText
-            If ch = "*"c OrElse ch = "%"c OrElse ch = "["c OrElse ch = "]"c Then
-                sb.Append("[").Append(ch).Append("]")
-            Else
-                sb.Append(ch)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
-
     Private Sub LostSalesCmdSetFilter_Click(sender As System.Object, e As System.EventArgs) Handles LostSalesCmdSetFilter.Click
         If vp_InputHasChg = True Then
             Call LostSalesSetFilter()

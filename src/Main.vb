@@ -433,6 +433,21 @@ Module Main
 
     End Function
 
+    ''' <summary>
+    ''' Wraps the LIKE wildcard and bracket characters in brackets so a filter matches them literally.
+    ''' </summary>
+    Function EscapeLikeText(ByVal s As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In s
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("["c).Append(c).Append("]"c)
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
+
     Sub p_PassValuesC(ByVal p_VarNumber, ByVal p_VarValue)
         '**********************************************************************************
         '*                    VB$ PROGRAM =  STRING ROUTINES FOR ALL PROGRAMS

@@ -147,7 +147,7 @@ Public Class PoItemHsty
         ' Single quotes are doubled so the key stays inside the quoted filter literal, the
         ' characters * % [ ] are bracketed so they match literally, and the trailing % makes it
         ' a prefix match. For example, AB'C becomes AB''C%.
-        cFilterKey = System.Text.RegularExpressions.Regex.Replace(Trim(m_FilterKey.Text).Replace("'", "''"), "[\[\]*%]", "[$0]") & "%"
+        cFilterKey = EscapeLikeText(Trim(m_FilterKey.Text)).Replace("'", "''") & "%"
         cFilter = ""
 
         cFilter = "(c_statcode LIKE '" & cStatCode & "' AND c_dteship >= '" & vp_From_DteTime & "' AND c_dteship <= '" & vp_To_DteTime & "')"

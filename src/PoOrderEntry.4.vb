@@ -458,7 +458,7 @@ Partial Public Class PoOrderEntry
             ' characters * % [ ] are bracketed so they match literally, and "%" makes it a prefix
             ' match. For example, typing O'B in the name box gives "(c_company LIKE 'O''B%' AND
             ' c_typeorder NOT LIKE 'X')".
-            Dim Filter As String = System.Text.RegularExpressions.Regex.Replace(FieldToSearch.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%"
+            Dim Filter As String = EscapeLikeText(FieldToSearch).Replace("'", "''") & "%"
             Dim cFilter As String = "" : Dim cFilter2 As String = ""
             Dim coldfilter As String = "X"
             Dim cInvFilter As String = "ZXZXZXZX"

@@ -429,7 +429,7 @@ Partial Public Class PoOrderEntry
             ' Quotes are doubled for the filter expression, the characters * % [ ] are bracketed so
             ' they match literally, and "%" is appended for a prefix match. For example, O'Br
             ' becomes O''Br%, which matches O'Brien.
-            v_StrToFind = System.Text.RegularExpressions.Regex.Replace(v_StrToFind.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%"
+            v_StrToFind = EscapeLikeText(v_StrToFind).Replace("'", "''") & "%"
             Dim v_StrToIvData As String = ""
             ' Mode 3 always lists active vendors except the fixed vendor number 'XXZXZZ'.
             Dim v_StrToNoData As String = "(c_vendno NOT LIKE 'XXZXZZ' AND c_active = True)"

@@ -122,7 +122,7 @@ Public Class PrintQue
         Dim vl_statcode As String = "X"
         ' Doubles single quotes so typed text cannot break the filter string, then appends % for a
         ' prefix match: "AB" becomes c_custno LIKE 'AB%'.
-        Dim vl_Key As String = Replace(EscapeLikeValue(Trim(m_FilterKey.Text)), "'", "''") & "%"
+        Dim vl_Key As String = Replace(EscapeLikeText(Trim(m_FilterKey.Text)), "'", "''") & "%"
         ' Default filter by date only, excluding rows whose c_statcode is X.
         Dim vl_First As String = "(c_statcode NOT LIKE '" & vl_statcode & "' AND c_dteupdated >= '" & CStr(vl_Sdate) & "' AND c_dteupdated <= '" & CStr(vl_Edate) & "')"
         Dim vl_Second As String = ""
@@ -154,18 +154,6 @@ Public Class PrintQue
         End If
 
     End Sub
-
-    Private Function EscapeLikeValue(ByVal vl_Text As String) As String
-        Dim vl_Sb As New System.Text.StringBuilder()
-        For Each vl_Ch As Char In vl_Text
-            If vl_Ch = "["c OrElse vl_Ch = "]"c OrElse vl_Ch = "*"c OrElse vl_Ch = "%"c Then
-                vl_Sb.Append("[").Append(vl_Ch).Append("]")
-            Else
-                vl_Sb.Append(vl_Ch)
-            End If
-        Next
-        Return vl_Sb.ToString()
-    End Function
 
     Private Sub OrderEntry_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 

@@ -19,10 +19,10 @@ Partial Public Class QuickInvt
             ' of spaces as empty.
             Me.m_TypeIDFilter.Text = Trim(Me.m_TypeIDFilter.Text)
             'STD Filters
-            Dim var_cmdStr As String = "%" & EscLike(Me.m_TypeIDFilter.Text) & "%"
+            Dim var_cmdStr As String = "%" & EscapeLikeText(Me.m_TypeIDFilter.Text) & "%"
             If m_CatalogRadio.Checked Or m_VendNoRadio.Checked Then
                 ' Catalog and vendor searches match from the start only, so "FR" becomes "FR%".
-                var_cmdStr = EscLike(Me.m_TypeIDFilter.Text) & "%"
+                var_cmdStr = EscapeLikeText(Me.m_TypeIDFilter.Text) & "%"
             End If
 
             ' Holds the second half of a "six characters, comma, rest" search. It stays empty for
@@ -38,11 +38,11 @@ Partial Public Class QuickInvt
                 If Len(Me.m_TypeIDFilter.Text) > 6 AndAlso Mid(Me.m_TypeIDFilter.Text, 7, 1) = "," Then
 
                     var_MaxLen6 = Len(Me.m_TypeIDFilter.Text)
-                    var_VendorFilter = EscLike(Mid(Me.m_TypeIDFilter.Text, 8, var_MaxLen6 - 7)) & "%"
+                    var_VendorFilter = EscapeLikeText(Mid(Me.m_TypeIDFilter.Text, 8, var_MaxLen6 - 7)) & "%"
 
                     ' The first six characters replace the whole search text, so only the part
                     ' before the comma is used as the primary pattern.
-                    var_cmdStr = EscLike(Mid(Me.m_TypeIDFilter.Text, 1, 6)) & "%"
+                    var_cmdStr = EscapeLikeText(Mid(Me.m_TypeIDFilter.Text, 1, 6)) & "%"
                 End If
             End If
 
@@ -54,9 +54,9 @@ Partial Public Class QuickInvt
                 If Len(Me.m_TypeIDFilter.Text) > 6 AndAlso Mid(Me.m_TypeIDFilter.Text, 7, 1) = "," Then
 
                     var_MaxLen6 = Len(Me.m_TypeIDFilter.Text)
-                    var_VendorFilter = EscLike(Mid(Me.m_TypeIDFilter.Text, 8, var_MaxLen6 - 7)) & "%"
+                    var_VendorFilter = EscapeLikeText(Mid(Me.m_TypeIDFilter.Text, 8, var_MaxLen6 - 7)) & "%"
 
-                    var_cmdStr = EscLike(Mid(Me.m_TypeIDFilter.Text, 1, 6)) & "%"
+                    var_cmdStr = EscapeLikeText(Mid(Me.m_TypeIDFilter.Text, 1, 6)) & "%"
                 End If
             End If
             ' End Filters
@@ -178,19 +178,6 @@ Partial Public Class QuickInvt
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-
-    ' Wraps LIKE wildcard and bracket characters in brackets so they match literally.
-    Private Function EscLike(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In s
-            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
 
 #Region "Required for any QuickEntry"
 
