@@ -138,7 +138,9 @@ Partial Public Class ShipOrdersUnDo
         If C_invnoTextBox.Text <> m_GetNextPanelOrdNo.Text Then
             v_Msg = "Order Number - " & m_GetNextPanelOrdNo.Text & " NOT found... Do you want to List Open Orders?"
             v_MsgIcon = 2
+            p_GetYesNo()
             If v_ans = "Yes" Then
+                vp_CallOpenOrdList = True
             End If
             v_Err = True
         End If
@@ -297,8 +299,8 @@ Partial Public Class ShipOrdersUnDo
             End If
         End If
 
-        ' vp_CallOpenOrdList was cleared at the start, so this call always reopens the empty
-        ' order-number panel rather than the open order list.
+        ' vp_CallOpenOrdList was cleared at the start and set only when the user asks for the open
+        ' order list, so otherwise this call reopens the empty order-number panel.
         If v_Err = True Then
             CmdsOnOff(True, False, False, False, False)
             Exit Sub
