@@ -6,6 +6,7 @@ Public Class TestComponent
     ''' Holds only the most recently started worker, because each WhatThread call replaces it.
     ''' </summary>
     Public MyThread As Threading.Thread
+    Private loadThread As Threading.Thread
     Public Event CalculateComplete(ByVal mInput As Decimal, ByVal mAnswer As Decimal)
     Public Event LoadInventoryComplete(ByRef filename As DataSet)
     ''' <summary>
@@ -74,6 +75,7 @@ Public Class TestComponent
                 MyThread.Start()
                 Exit Sub
             Case 2
+                If loadThread IsNot Nothing AndAlso loadThread.IsAlive Then Exit Sub
                 If tClear = True Then
                     ' Clone copies only the structure, so the first call for case 2 needs tClear
                     ' True, or LoadInventory has no copy to fill.
@@ -82,6 +84,7 @@ Public Class TestComponent
                 End If
 
                 MyThread = New Threading.Thread(AddressOf LoadInventory)
+                loadThread = MyThread
                 MyThread.Start()
                 Exit Sub
 
