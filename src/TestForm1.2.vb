@@ -19,12 +19,13 @@ Partial Public Class TestForm1
 
     'Posting value on Main Screen which is add it with i
     Private Sub TestComponent1_UpdProgressBar(ByVal t_Title As String) Handles TestComponent1.UpdProgressBar
-        ' Cross-thread checking is switched off so that p_ProGressBar can touch form controls if
-        ' this event arrives from a thread other than the UI thread, and it is switched back on
-        ' right afterwards.
-        Control.CheckForIllegalCrossThreadCalls = False
+        ' If this event arrives from a thread other than the UI thread, it is passed on to the
+        ' UI thread so that p_ProGressBar touches form controls only there.
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New MethodInvoker(Sub() TestComponent1_UpdProgressBar(t_Title)))
+            Return
+        End If
         p_ProGressBar(False, t_Title, 0)
-        Control.CheckForIllegalCrossThreadCalls = True
     End Sub
 
     Private Sub TestComponent1_CalculateComplete(mnothing As Decimal, mAnswer As Decimal) Handles TestComponent1.CalculateComplete
@@ -35,14 +36,17 @@ Partial Public Class TestForm1
     End Sub
 
     Private Sub TestComponent1_LoadInventoryComplete(ByRef cDataSetClone As DataSet) Handles TestComponent1.LoadInventoryComplete
-        Control.CheckForIllegalCrossThreadCalls = False
+        If Me.InvokeRequired Then
+            Dim ds As DataSet = cDataSetClone
+            Me.BeginInvoke(New MethodInvoker(Sub() TestComponent1_LoadInventoryComplete(ds)))
+            Return
+        End If
         ' Keeps the loaded DataSet so that fUpdMyDataSets, and later updgrid, can merge it into
         ' the bound InventoryDataSet. fUpdMyDataSets re-enables rerun when it finishes.
         m_InventoryDataSetClone = cDataSetClone
         Me.rerun.Enabled = False
         Me.updgrid.Enabled = True
         fUpdMyDataSets()
-        Control.CheckForIllegalCrossThreadCalls = True
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
