@@ -39,6 +39,7 @@ Public Class TrackOrders
             vL_iLocation += 1
         Next
 
+        If vL_iLocation >= m_WarehouseComboBox.Items.Count Then vL_iLocation = -1
         m_WarehouseComboBox.SelectedIndex = vL_iLocation
         m_CustNoRadio.Checked = False
         m_OrderNoRadio.Checked = True
