@@ -38,9 +38,9 @@ Public Class Upd002
 
             Dim p_DataTable As DataTable = Me.SystemDataSet.SysMisc
             Dim p_Row As DataRow = Me.SystemDataSet.SysMisc.NewRow
-            ' Row count after the fill; each added row takes the next number, so new keys are
-            ' consecutive.
-            Dim p_NumRecords As Int16 = Me.SysMiscBindingSource.Count
+            ' Highest existing key id, found in the loop below; each added row takes the next
+            ' number, so new keys are consecutive.
+            Dim p_NumRecords As Int16 = 0
             Dim p_Cnt As String = ""
             Dim p_Keyid As String = ""
             Dim p_RecordOK1 As Boolean = True
@@ -51,6 +51,7 @@ Public Class Upd002
             ' Each matching row clears its flag, so a duplicate in the table does not cause a
             ' second insert.
             For Each tRow As System.Data.DataRow In p_DataTable.Rows
+                If Val(tRow("c_keyid").ToString()) > p_NumRecords Then p_NumRecords = CShort(Val(tRow("c_keyid").ToString()))
                 If tRow("c_typecode") = "00" And tRow("c_typekeyid") = "001" And tRow("c_typesubid") = "01" Then p_RecordOK1 = False
                 If tRow("c_typecode") = "00" And tRow("c_typekeyid") = "001" And tRow("c_typesubid") = "02" Then p_RecordOK2 = False
                 If tRow("c_typecode") = "00" And tRow("c_typekeyid") = "001" And tRow("c_typesubid") = "03" Then p_RecordOK3 = False
@@ -204,13 +205,18 @@ Public Class Upd002
     ''' <summary>
     ''' Validate and EndEdit push any pending edits into the dataset. UpdateAll then saves SysMisc
     ''' and Warehouse changes through their adapters, inserts before updates as set on the manager.
-    ''' There is no Try here, so a save error surfaces to the caller before Close.
+    ''' A save error is shown in a message box and the form stays open.
     ''' </summary>
     Private Sub CmdApply_Click(sender As Object, e As EventArgs) Handles CmdApply.Click
         Me.Validate()
         Me.WarehouseBindingSource.EndEdit()
         Me.SysMiscBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.SystemDataSet)
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.SystemDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
+            Exit Sub
+        End Try
         Me.Close()
     End Sub
 
