@@ -102,9 +102,9 @@ Public Class UserDefaults
         If m_CheckBox20.CheckState = CheckState.Checked Then v_UserDefaults = Mid(v_UserDefaults, 1, 19) & "Y" & Mid(v_UserDefaults, 21, 30) Else v_UserDefaults = Mid(v_UserDefaults, 1, 19) & "N" & Mid(v_UserDefaults, 21, 30)
         If m_CheckBox21.CheckState = CheckState.Checked Then v_UserDefaults = Mid(v_UserDefaults, 1, 20) & "Y" & Mid(v_UserDefaults, 22, 29) Else v_UserDefaults = Mid(v_UserDefaults, 1, 20) & "N" & Mid(v_UserDefaults, 22, 29)
         ' Positions 1 to 48 are kept, the trimmed day text goes at 49, and position 50 is kept. If
-        ' the string is shorter than 48 characters, the digit follows directly after it. For
-        ' example, 21 flags plus "3" gives 22 characters, with the digit at position 22.
-        v_UserDefaults = Mid(v_UserDefaults, 1, 48) & Trim(m_TextBox49.Text) & Mid(v_UserDefaults, 50, 1)
+        ' the string is shorter than 48 characters, it is padded with spaces to 48 first. For
+        ' example, 21 flags plus "3" gives 49 characters, with the digit at position 49.
+        v_UserDefaults = Mid(v_UserDefaults, 1, 48).PadRight(48) & Trim(m_TextBox49.Text) & Mid(v_UserDefaults, 50, 1)
 
         ' The record key is the first three characters of v_UserSelName. The adapter clears the
         ' Users table before filling, so the table holds only the rows this query returns.
