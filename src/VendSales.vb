@@ -134,10 +134,9 @@ Public Class VendSales
         ' binding at run time, not checked at compile time.
         Dim lr As Object
         For Each lr In lt.Rows
-            ' Only the first six characters of the item's vendor field are compared, so "ABC123X"
-            ' matches a vp_VendNo of "ABC123"; a vp_VendNo longer than six characters never
-            ' matches and every sum stays 0.
-            If Mid(lr.c_vendno, 1, 6) = vp_VendNo Then
+            ' The item's vendor field and vp_VendNo are compared with surrounding spaces removed,
+            ' so a vendor number of any length matches its own items.
+            If Trim(lr.c_vendno) = Trim(vp_VendNo) Then
                 ' --- Accumulate the current sales year...
                 Decimal.TryParse(lr.c_curt01, v_TempAmt)
                 ' Each month adds its parsed amount to the running total for that month across all
