@@ -183,7 +183,7 @@ Partial Public Class Warehouse
         C_spare1TextBox.Text = "na"
         C_spare2TextBox.Text = "na"
         C_spare3TextBox.Text = "N"
-        C_spare5TextBox.Text = "na"
+        C_spare4TextBox.Text = "na"
         C_spare5TextBox.Text = "0"
         C_spare6TextBox.Text = "0"
         C_spare7CheckBox.CheckState = CheckState.Checked
