@@ -61,7 +61,7 @@ Public Class eMailInvQue
     ''' SysTimeOut dialog appears and the count restarts. For example, with v_WaitMaxCnt at 50000
     ''' the dialog appears after every 20 PDFs.
     ''' </summary>
-    Dim vp_Waitcnt As Int16 = 0
+    Dim vp_Waitcnt As Integer = 0
     Dim vp_WaitcntTimes As Int16 = 4
 
     ''' <summary>
@@ -579,7 +579,7 @@ GetOutOfHere:
                     cEmailAddr = Trim(cRowB.c_email)
                     ' ZNULL marks an absent value, the same marker written below for an empty
                     ' mailbox, sender or attachment.
-                    If cEmailAddr <> "ZNULL" Then
+                    If cEmailAddr <> "ZNULL" And Not f_IsStringEmpty(cEmailAddr) Then
                         lEmailOK = True
                         m_ErrorCode = "G"
                     End If
