@@ -594,6 +594,29 @@ Public Class ShipOrdersTests
     End Sub
 
     <Fact>
+    Public Sub UnPostShipment_AsksToListTheOpenOrdersForAnUnknownNumber()
+        Prepare()
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Answer("Yes")   ' NOT found... List Open Orders?
+        Harness.OnForm(Of OpenOrdList)(Sub(f) f.Close())
+        Harness.Run(Sub()
+                        v_OpenFormsL(2) = True
+                        Dim xForm As New ShipOrdersUnDo
+                        xForm.ReceiveVars("P")
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        Harness.WaitUntil(Function() xForm.m_GetNextPanel.Visible, 20)
+                        xForm.m_GetNextPanelOrdNo.Focus()
+                        xForm.m_GetNextPanelOrdNo.Text = "999"
+                        xForm.ValidateChildren()
+                        Harness.WaitUntil(Function() xForm.m_GetNextSearch.Enabled)
+                        xForm.m_GetNextSearch.PerformClick()
+                        Harness.WaitUntil(Function() Harness.Messages.Count = 1 AndAlso xForm.m_GetNextPanel.Visible AndAlso xForm.m_GetNextPanelOrdNo.Text = "", 20)
+                    End Sub, 60)
+        Assert.Equal("Order Number - 00000999 NOT found... Do you want to List Open Orders?", Harness.Messages(0))
+    End Sub
+
+    <Fact>
     Public Sub BatchRemoval_WrongPasswordDeletesNothing()
         Prepare()
         AddCustomerAndItem()
