@@ -106,7 +106,12 @@ Public Class Upd001
         Me.WarehouseBindingSource.EndEdit()
         Me.LookUp2BindingSource.EndEdit()
         ' Writes both the LookUp2 and Warehouse changes, because the manager holds both adapters.
-        Me.TableAdapterManager.UpdateAll(Me.SystemDataSet)
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.SystemDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, CType(MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, MsgBoxStyle))
+            Exit Sub
+        End Try
         Me.Close()
     End Sub
     Private Sub CmdCancel_Click(sender As Object, e As EventArgs) Handles CmdCancel.Click
