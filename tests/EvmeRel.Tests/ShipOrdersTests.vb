@@ -574,6 +574,22 @@ Public Class ShipOrdersTests
     End Sub
 
     <Fact>
+    Public Sub TrackOrders_OpensWhenTheOwnWarehouseIsNotListed()
+        Prepare()
+        ' Only another warehouse is active, so the list holds no entry for the company's own.
+        v_cWarehouseCodes(0) = "002 Second Warehouse"
+        Dim vl_Listed As Integer = -1
+        Harness.Run(Sub()
+                        v_OpenFormsL(20) = True
+                        Dim xForm As New TrackOrders
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        vl_Listed = xForm.m_WarehouseComboBox.Items.Count
+                    End Sub, 60)
+        Assert.Equal(1, vl_Listed)
+    End Sub
+
+    <Fact>
     Public Sub ConfirmOrder_RefusesAnUnknownNumberAndAQuote()
         Prepare()
         AddCustomerAndItem()
