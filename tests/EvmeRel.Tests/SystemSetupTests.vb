@@ -182,6 +182,20 @@ Public Class SystemSetupTests
         Assert.Equal("LaserJet", Trim(vl_Mine(1).c_miscchr100))
     End Sub
 
+    <Fact>
+    Public Sub PrinterDefaultsInstallerKeysTheCompanyRowsAfterTheHighestKey()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        ' A user's printer rows 001 and 003 (002 was deleted), as the installer of update 2 finds them.
+        OrderEntryTests.Scalar("INSERT INTO SysMisc (c_keyid, c_typecode, c_typekeyid, c_typesubid) VALUES ('001', '00', '002', '01'), ('003', '00', '002', '02')")
+        Harness.OnForm(Of Upd002)(Sub(f) f.CmdApply.PerformClick())
+        Harness.Run(Sub() OpenModal(New Upd002))
+        Dim ds As New SystemDataSet
+        Call New SysMiscTableAdapter().FillByTypeSet(ds.SysMisc, "00")
+        Dim vl_Company = ds.SysMisc.Where(Function(r) Trim(r.c_typekeyid) = "001").OrderBy(Function(r) r.c_typesubid)
+        Assert.Equal("004,005,006,007", String.Join(",", vl_Company.Select(Function(r) Trim(r.c_keyid))))
+    End Sub
+
     ''' <summary>A user's click in a grid cell's content (a check box column): the grid raises CellContentClick.</summary>
     Private Shared Sub ClickCell(ByVal grid As DataGridView)
         GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
