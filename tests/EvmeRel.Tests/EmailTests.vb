@@ -230,4 +230,31 @@ Public Class EmailTests
         Next
     End Sub
 
+    ''' <summary>A queued invoice whose customer's billing address is empty is not sent, not even to the sender, and not marked e-mailed.</summary>
+    <Fact>
+    Public Sub InvoiceEmailRunSkipsCustomerWithEmptyAddress()
+        Prepare()
+        Exec("UPDATE GLsystem SET c_password9 = '001' WHERE c_keyid = '002'")
+        Exec("INSERT INTO Billing (c_custno, c_company, c_email, c_emailinv, c_emaillist, c_active) VALUES ('100002', 'Birch Framing', '', 1, 1, 1)")
+        Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00001003', '100002', 'Birch Framing', 'P', 'I', 'NNN', @p0)", Date.Today)
+        Harness.Ignore(Of GLUpdates)()
+        Harness.Ignore(Of CustomReports.PrintOrders)()
+        Harness.Ignore(Of SendEmail)()
+        Harness.Ignore(Of OrderUpdates)()
+        Harness.Ignore(Of SysTimeOut)()
+        Harness.Input("na")
+        Harness.Answer("OK")
+        Harness.Run(Sub()
+                        v_OpenFormsL(21) = True
+                        Dim frm As New eMailInvQue
+                        frm.TopLevel = True
+                        frm.Show()
+                        frm.CmdeMail.PerformClick()
+                        frm.Close()
+                    End Sub, 90)
+        Assert.Contains("Process has Completed...", Harness.Messages)
+        Assert.Empty(TestSmtp.Messages())
+        Assert.Equal("NNN", Trim(Scalar("SELECT c_usered FROM Invoice WHERE c_invno = '00001003'")))
+    End Sub
+
 End Class
