@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 Imports CustomReports
-Imports System.Collections.Generic
 
 Partial Public Class Inventory
     Inherits System.Windows.Forms.Form
@@ -109,9 +108,6 @@ Partial Public Class Inventory
         End If
     End Sub
 
-    ' Kit rows added after the snapshot, listed by CloneKits for DelAnyCanRecs to delete.
-    Private vp_KitRowsToCancel As New List(Of DataRow)
-
     ''' <summary>
     ''' "S" snapshots this item's kit rows into InventoryClone before an edit and resets the kit
     ''' change flag. "R" restores the snapshot when kit lines changed and then flags every row added
@@ -140,7 +136,7 @@ Partial Public Class Inventory
                 Dim b_DetFound As Boolean = False
                 ' A row of this item whose c_keyid is missing from the snapshot was added after it
                 ' was taken. For example, with snapshot keys A and B and live keys A, B and C,
-                ' only C is listed in vp_KitRowsToCancel. DelAnyCanRecs then deletes it.
+                ' only C gets c_sortlock set. DelAnyCanRecs then deletes it.
                 For Each dr In dtFrom.Rows
                     If dr.c_itemkey = s_searchKey Then
                         b_DetFound = True
@@ -151,7 +147,7 @@ Partial Public Class Inventory
                             End If
                         Next
                         If b_DetFound Then
-                            vp_KitRowsToCancel.Add(CType(dr, DataRow))
+                            dr.c_sortlock = True
                         End If
                     End If
                 Next
@@ -206,7 +202,7 @@ Partial Public Class Inventory
     End Sub
 
     ''' <summary>
-    ''' Deletes the rows that CloneKits and CloneAdjust flagged: kit rows in vp_KitRowsToCancel, and
+    ''' Deletes the rows that CloneKits and CloneAdjust flagged: kit rows with c_sortlock set, and
     ''' adjustment rows whose c_userid is "zze".
     ''' </summary>
     Private Sub DelAnyCanRecs()
@@ -219,14 +215,13 @@ Partial Public Class Inventory
             For Each dr As DataRow In dt.Rows
                 ' Fields of a row already marked Deleted cannot be read, so such rows are skipped.
                 If dr.RowState <> DataRowState.Deleted Then
-                    If vp_KitRowsToCancel.Contains(dr) Then
+                    If dr("c_sortlock") = True Then
                         dr.Delete() : b_Cont = True
                         Exit For
                     End If
                 End If
             Next
         End While
-        vp_KitRowsToCancel.Clear()
 
         ' Adjustment rows are cleaned only when vp_FillAdjust is False.
         If vp_FillAdjust = False Then
