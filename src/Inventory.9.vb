@@ -327,11 +327,10 @@ Partial Public Class Inventory
                 ' exists only as a pending edit of the binding source.
                 InventoryBindingSource.EndEdit()
             Catch err As Exception
-                ' A failure in AddNew, the restore or EndEdit drops the pending new row, turns change
-                ' tracking back on and is reported in a message box; r_keyid keeps the new key
-                ' either way.
+                ' A failure in AddNew, the restore or EndEdit drops the pending new row and is
+                ' reported in a message box; change tracking stays off, as after a success (Apply has
+                ' ended the edit). r_keyid keeps the new key either way.
                 InventoryBindingSource.CancelEdit()
-                vp_InputHasChg = True
                 MsgBox(err.Message, MsgBoxStyle.Critical)
             End Try
         End If
