@@ -111,7 +111,6 @@ Partial Public Class OrdItemSubKit
                     v_cOrdLineItemAry(n, 38) = DetailRow("c_totsale")
                     v_cOrdLineItemAry(n, 39) = "False"
                     If DetailRow("c_salestax") = True Then
-                        v_cOrdLineItemAry(n, 39) = "True"
                     End If
                     v_cOrdLineItemAry(n, 40) = DetailRow("c_sttax")
                     v_cOrdLineItemAry(n, 41) = DetailRow("c_cttax")
@@ -159,7 +158,7 @@ Partial Public Class OrdItemSubKit
                     v_cOrdLineItemAry(n, 71) = DetailRow("c_altid")
                     v_cOrdLineItemAry(n, 72) = "False"
                     If DetailRow("c_outsidecut") = True Then v_cOrdLineItemAry(n, 72) = "True"
-                    v_cOrdLineItemAry(n, 73) = "False"
+                    v_cOrdLineItemAry(n, 73) = "True"
                     If DetailRow("c_sortlock") = True Then v_cOrdLineItemAry(n, 73) = "True"
                     v_cOrdLineItemAry(n, 74) = "None"
                     If Not IsDBNull(DetailRow("c_sortkey")) Then v_cOrdLineItemAry(n, 74) = DetailRow("c_sortkey")
