@@ -372,8 +372,8 @@ Partial Public Class HostConfirm
         vp_TimerCallPrint = True
 
         Try
-            ' vp_HasLoaded stays False from here on, so grid cell events are ignored while rows
-            ' are rewritten.
+            ' vp_HasLoaded is False while rows are rewritten, so grid cell events are ignored. It is
+            ' set True again below when the form stays open after the save.
             vp_HasLoaded = False
             Call p_ProGressBar(True, "Initializing Work-In-Process Updates...", 2)
 
@@ -1397,7 +1397,7 @@ Partial Public Class HostConfirm
     ''' Used by Save All's reload. It merges Master, Details and DetailKit by flag without running
     ''' ClearData, so the tables hold the rows as stored and SubUpdate can reapply the ticks. The
     ''' tracking and print lists are not cleared here, and vp_HasLoaded stays False, so grid ticks
-    ''' are ignored from then on.
+    ''' are ignored until CmdSaveAll_SubUpdate2 sets it again when the form stays open.
     ''' </summary>
     Private Sub TrdMergeSubTables()                'Note: Assign Each DataSet to a "RealTable" in this Dataset...
 
