@@ -435,11 +435,12 @@ Module Main
 
     ''' <summary>
     ''' Wraps the LIKE wildcard and bracket characters in brackets so a filter matches them literally.
+    ''' A leading * or % stays a wildcard, as the user typed it: "%ABC" then finds ABC anywhere.
     ''' </summary>
     Function EscapeLikeText(ByVal s As String) As String
         Dim sb As New System.Text.StringBuilder()
         For Each c As Char In s
-            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+            If c = "["c OrElse c = "]"c OrElse ((c = "*"c OrElse c = "%"c) AndAlso sb.Length > 0) Then
                 sb.Append("["c).Append(c).Append("]"c)
             Else
                 sb.Append(c)

@@ -144,9 +144,9 @@ Public Class PoItemHsty
             cStatCode = "R"
         End If
 
-        ' Single quotes are doubled so the key stays inside the quoted filter literal, the
-        ' characters * % [ ] are bracketed so they match literally, and the trailing % makes it
-        ' a prefix match. For example, AB'C becomes AB''C%.
+        ' Single quotes are doubled so the key stays inside the quoted filter literal, [ ] and a
+        ' * or % after the first character are bracketed so they match literally, and the
+        ' trailing % makes it a prefix match. For example, AB'C becomes AB''C%.
         cFilterKey = EscapeLikeText(Trim(m_FilterKey.Text)).Replace("'", "''") & "%"
         cFilter = ""
 

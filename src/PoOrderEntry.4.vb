@@ -454,10 +454,10 @@ Partial Public Class PoOrderEntry
             If Len(FieldToSearch) = 0 Then FieldToSearch = Trim(m_TypeIDFilterCustNo.Text) : Indicator = 2
             If Len(FieldToSearch) = 0 Then FieldToSearch = Trim(m_TypeIDFilterName.Text) : Indicator = 3
             If Len(FieldToSearch) = 0 Then Indicator = 4
-            ' Single quotes are doubled so they stay literal inside the filter expression, the
-            ' characters * % [ ] are bracketed so they match literally, and "%" makes it a prefix
-            ' match. For example, typing O'B in the name box gives "(c_company LIKE 'O''B%' AND
-            ' c_typeorder NOT LIKE 'X')".
+            ' Single quotes are doubled so they stay literal inside the filter expression, [ ] and a
+            ' * or % after the first character are bracketed so they match literally, and "%" makes
+            ' it a prefix match. For example, typing O'B in the name box gives "(c_company LIKE
+            ' 'O''B%' AND c_typeorder NOT LIKE 'X')".
             Dim Filter As String = EscapeLikeText(FieldToSearch).Replace("'", "''") & "%"
             Dim cFilter As String = "" : Dim cFilter2 As String = ""
             Dim coldfilter As String = "X"

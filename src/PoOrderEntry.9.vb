@@ -426,9 +426,9 @@ Partial Public Class PoOrderEntry
                 v_Which = 3
             End If
 
-            ' Quotes are doubled for the filter expression, the characters * % [ ] are bracketed so
-            ' they match literally, and "%" is appended for a prefix match. For example, O'Br
-            ' becomes O''Br%, which matches O'Brien.
+            ' Quotes are doubled for the filter expression, [ ] and a * or % after the first character
+            ' are bracketed so they match literally, and "%" is appended for a prefix match. For
+            ' example, O'Br becomes O''Br%, which matches O'Brien.
             v_StrToFind = EscapeLikeText(v_StrToFind).Replace("'", "''") & "%"
             Dim v_StrToIvData As String = ""
             ' Mode 3 always lists active vendors except the fixed vendor number 'XXZXZZ'.

@@ -716,4 +716,33 @@ Public Class PurchaseOrderTests
         Assert.Equal({"Vendor - 000100, Acme Supply", "130.00", "50.00"}, vl_Vendor)
     End Sub
 
+    ''' <summary>
+    ''' A search typed with a leading wildcard keeps it (Main.EscapeLikeText brackets only later
+    ''' ones): "%-B" in PO-History Items' key box lists BOARD-B.
+    ''' </summary>
+    <Fact>
+    Public Sub PoHistorySearchKeepsALeadingWildcard()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddPurchaseData()
+        Dim ds As New InventoryDataSet
+        AddPoLine(ds, "00000010", "BOARD-A", False)
+        AddPoLine(ds, "00000011", "BOARD-B", True)
+        Call New InventoryDataSetTableAdapters.DetailsTableAdapter().Update(ds.Details)
+        Dim vl_Items As String = ""
+        Harness.OnForm(Of PoItemHsty)(Sub(f)
+                                          f.m_FilterKey.Text = "%-B"
+                                          vl_Items = String.Join(",", f.DetailsBindingSource.Cast(Of DataRowView)().Select(Function(r) Trim(r("c_itemno"))))
+                                          f.Close()
+                                      End Sub)
+        Harness.Run(Sub()
+                        Using Frm2 As New PoItemHsty
+                            Frm2.ReceiveVars("All", Mid(v_CompNo, 1, 3))
+                            Frm2.TopLevel = True
+                            Frm2.ShowDialog()
+                        End Using
+                    End Sub, 60)
+        Assert.Equal("BOARD-B", vl_Items)
+    End Sub
+
 End Class
