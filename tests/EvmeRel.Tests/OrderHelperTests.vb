@@ -599,6 +599,31 @@ Public Class OrderHelperTests
     End Sub
 
 
+    ''' <summary>Select with no open order listed closes nothing and chooses no order (slot 10 stays NOGOOD).</summary>
+    <Fact>
+    Public Sub SelectOnAnEmptyOpenOrderListLeavesNoOrderChosen()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        Dim vl_Rows As Integer = -1
+        Harness.OnForm(Of OpenOrdList)(Sub(f)
+                                           vl_Rows = f.MasterDataGridView.Rows.Count
+                                           f.CmdApply.PerformClick()
+                                           f.CmdCancelEdit.PerformClick()
+                                       End Sub)
+        Dim vl_Chosen As String = ""
+        Harness.Run(Sub()
+                        Using vl_List As New OpenOrdList
+                            vl_List.ReceiveVars("E")
+                            vl_List.TopLevel = True
+                            vl_List.ShowDialog()
+                        End Using
+                        vl_Chosen = f_ReturnValuesC(10, 1)
+                    End Sub, 60)
+        Assert.Equal(0, vl_Rows)
+        Assert.Equal("NOGOOD", vl_Chosen)
+    End Sub
+
+
     ''' <summary>A fresh database in the current period with the sale type, terms and ship via the order screens offer.</summary>
     Private Shared Sub PrepareOrders()
         Harness.Ignore(Of MiscUpdates)()
