@@ -109,20 +109,6 @@ Public Class OpenOrdList
         MasterDataGridView.Refresh()
     End Sub
 
-    ' Wraps brackets, and wildcards after the first character, in brackets so LIKE reads them as text.
-    Private Function EscapeLikeText(ByVal cText As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For i As Integer = 0 To cText.Length - 1
-            Dim ch As Char = cText.Chars(i)
-            If ch = "["c OrElse ch = "]"c OrElse ((ch = "*"c OrElse ch = "%"c) AndAlso i > 0) Then
-                sb.Append("[").Append(ch).Append("]")
-            Else
-                sb.Append(ch)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
-
     Private Sub SetSelection()
 
         ' Cells(1) is the c_invno column, second in the grid's column list, so reordering the
