@@ -439,30 +439,31 @@ Public Class PrintGL
                 ' 0. Example: 001-1200 (10), 001-1210 (5), 001-1220 (2), then 001-1300 stores
                 ' ("001-1220", "17.00").
                 If vl_SubTotA > 1 Then
-                    For Sx = 0 To 299
-                        If f_IsStringEmpty(vp_SubTotARY(Sx, 0)) Then
-                            vp_SubTotARY(Sx, 0) = vl_LastAcctNo
-                            vp_SubTotARY(Sx, 1) = vl_AmountTotal.ToString("N2")
-                            Exit For
-                        End If
-                    Next
+                    StoreSubtotal(vl_LastAcctNo, vl_AmountTotal)
                 End If
                 vl_AmountTotal = vl_AmountEntered
                 vl_SubTotA = 0
                 vl_PrevSort = Mid(vl_Row.c_acctno, 5, 2)
             End If
         Next
+        ' The last group has no following row to store it, so it is stored here.
         If vl_SubTotA > 1 Then
-            For Sx = 0 To 299
-                If f_IsStringEmpty(vp_SubTotARY(Sx, 0)) Then
-                    vp_SubTotARY(Sx, 0) = vl_LastAcctNo
-                    vp_SubTotARY(Sx, 1) = vl_AmountTotal.ToString("N2")
-                    Exit For
-                End If
-            Next
+            StoreSubtotal(vl_LastAcctNo, vl_AmountTotal)
         End If
         SetSubtotal()
 
+    End Sub
+    ''' <summary>
+    ''' Stores a group's total against its last account in the first empty slot of vp_SubTotARY.
+    ''' </summary>
+    Private Sub StoreSubtotal(ByVal vl_AcctNo As String, ByVal vl_Amount As Decimal)
+        For Sx = 0 To 299
+            If f_IsStringEmpty(vp_SubTotARY(Sx, 0)) Then
+                vp_SubTotARY(Sx, 0) = vl_AcctNo
+                vp_SubTotARY(Sx, 1) = vl_Amount.ToString("N2")
+                Exit For
+            End If
+        Next
     End Sub
     ''' <summary>
     ''' Writes each stored group total into c_last12 of the account whose c_acctno equals the stored
