@@ -294,14 +294,13 @@ Public Class RptCrdCards
         Dim TheCardTranClone As DataTable = OrdersDataSetClone.Tables("CardTran")
         Dim CardTranClone As DataRow = TheCardTranClone.NewRow
         Dim NumberColumns As Int16 = OrdersDataSetClone.Tables("CardTran").Columns.Count
-        Dim vp_MatchedRows As New List(Of Object)
 
         For Each Row As Object In CardTran.Rows
 
             If Row.c_printnow Then
 
                 vp_FoundPrt = True
-                vp_MatchedRows.Add(Row)
+                vp_PrintedRows.Add(Row)
 
                 ' Copying column by column by index depends on the clone having the same column
                 ' order as CardTran, which Clone ensures.
@@ -335,8 +334,6 @@ Public Class RptCrdCards
                 HoldPrtCrd.ShowDialog()
 
             End Using
-
-            vp_PrintedRows.AddRange(vp_MatchedRows)
 
             vp_AllowSaveAll = True
 
