@@ -202,22 +202,7 @@ Public Class EmailTests
             Exec("INSERT INTO Billing (c_custno, c_company, c_email, c_emailinv, c_emaillist, c_active) VALUES (@p0, @p1, @p2, 1, 1, 1)", vl_Cust(0), vl_Cust(1), vl_Cust(2))
             Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES (@p0, @p1, @p2, 'P', 'I', 'NNN', @p3)", vl_Cust(3), vl_Cust(0), vl_Cust(1), Date.Today)
         Next
-        Harness.Ignore(Of GLUpdates)()
-        Harness.Ignore(Of CustomReports.PrintOrders)()
-        Harness.Ignore(Of SendEmail)()
-        Harness.Ignore(Of OrderUpdates)()
-        Harness.Ignore(Of SysTimeOut)()
-        Harness.Input("na")
-        Harness.Answer("OK")
-        Harness.Run(Sub()
-                        ' Reports > Accounts Receivable > Invoice eMail, as MunRptArInvEmail_Click opens it
-                        v_OpenFormsL(21) = True
-                        Dim frm As New eMailInvQue
-                        frm.TopLevel = True
-                        frm.Show()
-                        frm.CmdeMail.PerformClick()
-                        frm.Close()
-                    End Sub, 90)
+        RunInvoiceEmailQueue()
         Assert.Contains("Process has Completed...", Harness.Messages)
         Dim vl_Mail = TestSmtp.Messages()
         Assert.Equal(2, vl_Mail.Count)
@@ -230,13 +215,8 @@ Public Class EmailTests
         Next
     End Sub
 
-    ''' <summary>A queued invoice whose customer's billing address is empty is not sent, not even to the sender, and not marked e-mailed.</summary>
-    <Fact>
-    Public Sub InvoiceEmailRunSkipsCustomerWithEmptyAddress()
-        Prepare()
-        Exec("UPDATE GLsystem SET c_password9 = '001' WHERE c_keyid = '002'")
-        Exec("INSERT INTO Billing (c_custno, c_company, c_email, c_emailinv, c_emaillist, c_active) VALUES ('100002', 'Birch Framing', '', 1, 1, 1)")
-        Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00001003', '100002', 'Birch Framing', 'P', 'I', 'NNN', @p0)", Date.Today)
+    ''' <summary>Reports > Accounts Receivable > Invoice eMail, as MunRptArInvEmail_Click opens it: e-Mail sends the queue.</summary>
+    Private Shared Sub RunInvoiceEmailQueue()
         Harness.Ignore(Of GLUpdates)()
         Harness.Ignore(Of CustomReports.PrintOrders)()
         Harness.Ignore(Of SendEmail)()
@@ -252,6 +232,16 @@ Public Class EmailTests
                         frm.CmdeMail.PerformClick()
                         frm.Close()
                     End Sub, 90)
+    End Sub
+
+    ''' <summary>A queued invoice whose customer's billing address is empty is not sent, not even to the sender, and not marked e-mailed.</summary>
+    <Fact>
+    Public Sub InvoiceEmailRunSkipsCustomerWithEmptyAddress()
+        Prepare()
+        Exec("UPDATE GLsystem SET c_password9 = '001' WHERE c_keyid = '002'")
+        Exec("INSERT INTO Billing (c_custno, c_company, c_email, c_emailinv, c_emaillist, c_active) VALUES ('100002', 'Birch Framing', '', 1, 1, 1)")
+        Exec("INSERT INTO Invoice (c_invno, c_custno, c_company, c_statcode, c_typeorder, c_usered, c_dteship) VALUES ('00001003', '100002', 'Birch Framing', 'P', 'I', 'NNN', @p0)", Date.Today)
+        RunInvoiceEmailQueue()
         Assert.Contains("Process has Completed...", Harness.Messages)
         Assert.Empty(TestSmtp.Messages())
         Assert.Equal("NNN", Trim(Scalar("SELECT c_usered FROM Invoice WHERE c_invno = '00001003'")))

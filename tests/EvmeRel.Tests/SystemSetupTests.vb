@@ -606,14 +606,7 @@ Public Class SystemSetupTests
         Dim vl_Price As String = Nothing
         Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
-                        p_PassValuesC(20, "10") : p_PassValuesC(21, "0") : p_PassValuesC(22, "0")
-                        p_PassValuesC(23, "14") : p_PassValuesC(24, "0") : p_PassValuesC(25, "0")
-                        p_PassValuesC(26, "001") : p_PassValuesC(27, "1/8""") : p_PassValuesC(28, "Chop")
-                        Using vl_Form As New OrderUpdates
-                            vl_Form.ReceiveVars("United Inches", Date.Today, New Object(0) {})
-                            vl_Form.TopLevel = True
-                            vl_Form.ShowDialog()
-                        End Using
+                        PriceTenByFourteenChop()
                         vl_Footage = f_ReturnValuesC(20, 1)
                         vl_Price = f_ReturnValuesC(21, 1)
                     End Sub)
@@ -634,14 +627,7 @@ Public Class SystemSetupTests
         Dim vl_Footage As String = Nothing
         Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
-                        p_PassValuesC(20, "10") : p_PassValuesC(21, "0") : p_PassValuesC(22, "0")
-                        p_PassValuesC(23, "14") : p_PassValuesC(24, "0") : p_PassValuesC(25, "0")
-                        p_PassValuesC(26, "001") : p_PassValuesC(27, "1/8""") : p_PassValuesC(28, "Chop")
-                        Using vl_Form As New OrderUpdates
-                            vl_Form.ReceiveVars("United Inches", Date.Today, New Object(0) {})
-                            vl_Form.TopLevel = True
-                            vl_Form.ShowDialog()
-                        End Using
+                        PriceTenByFourteenChop()
                         p_PassValuesC(22, f_ReturnValuesC(22, 1)) : p_PassValuesC(23, f_ReturnValuesC(23, 1))
                         p_PassValuesC(26, "001") : p_PassValuesC(27, "1/8""") : p_PassValuesC(28, "Chop")
                         Using vl_Form As New OrderUpdates
@@ -653,5 +639,20 @@ Public Class SystemSetupTests
                     End Sub)
         ' with no outside-cut allowance the 24 inches priced first are priced again
         Assert.Equal("3.50", vl_Footage)
+    End Sub
+
+    ''' <summary>
+    ''' Line Item Entry's united-inches price (OrdLineItems.CalUnitInches) of a 10 X 14 chop of frame
+    ''' type 001, width 1/8": the footage and price come back in slots 20 and 21.
+    ''' </summary>
+    Private Shared Sub PriceTenByFourteenChop()
+        p_PassValuesC(20, "10") : p_PassValuesC(21, "0") : p_PassValuesC(22, "0")
+        p_PassValuesC(23, "14") : p_PassValuesC(24, "0") : p_PassValuesC(25, "0")
+        p_PassValuesC(26, "001") : p_PassValuesC(27, "1/8""") : p_PassValuesC(28, "Chop")
+        Using vl_Form As New OrderUpdates
+            vl_Form.ReceiveVars("United Inches", Date.Today, New Object(0) {})
+            vl_Form.TopLevel = True
+            vl_Form.ShowDialog()
+        End Using
     End Sub
 End Class
