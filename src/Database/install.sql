@@ -131,7 +131,7 @@ INSERT INTO [dbo].[SelOptions] ([c_keyid], [c_typeid], [c_codeid], [c_selname], 
 VALUES ('12005', '12', '005', 'Contact', 'c_contact', '2', 1);
 
 -- MnuOptions: the menu access options a user group's option string holds, one Y/N at position c_storeid,
--- named after the menu items the main menu switches off with them (MainMenu.2.vb SysSetMenu), or after
+-- named after the menu items the main menu switches off with them (MainMenu.SetMenu.vb SysSetMenu), or after
 -- the screens that read them; User Groups > Menu Options lists them.
 INSERT INTO [dbo].[MnuOptions] ([c_storeid], [c_option], [c_note], [c_selected])
 VALUES (1, 'User Groups', 'User Groups', 0);

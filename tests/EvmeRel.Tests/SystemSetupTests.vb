@@ -623,7 +623,7 @@ Public Class SystemSetupTests
         OrderEntryTests.Scalar("INSERT INTO SelOptions (c_keyid, c_typeid, c_codeid, c_selname, c_level, c_active) VALUES ('05001', '05', '001', '1/8""', '2', 1)")
         OrderEntryTests.Scalar("UPDATE UnitInches SET c_wth001 = 3.5 WHERE c_ui = '024'")
         ' Line Item Entry: a 10 X 14 chop of frame type 001 priced by united inches, then its
-        ' outside cut (OrdLineItems.8), which starts from the sizes the first job handed back
+        ' outside cut (OrdLineItems.LineTotalsAndInputs), which starts from the sizes the first job handed back
         Dim vl_Footage As String = Nothing
         Harness.Ignore(Of OrderUpdates)()
         Harness.Run(Sub()
