@@ -147,11 +147,11 @@ Public Class UserDefaults
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler is bound to Validated, so it runs after focus has left the
-    ''' box. v_Msg and v_MsgIcon are assigned before p_GetOkOnly is called. When the text fails the
-    ''' check, focus is sent back to the box and Apply keeps its current state.
+    ''' Bound to Validated, so it runs after focus has left the box. v_Msg and v_MsgIcon are
+    ''' assigned before p_GetOkOnly is called. When the text fails the check, focus is sent back
+    ''' to the box and Apply keeps its current state.
     ''' </summary>
-    Private Sub m_TextBox49_Leave(sender As Object, e As EventArgs) Handles m_TextBox49.Validated
+    Private Sub m_TextBox49_Validated(sender As Object, e As EventArgs) Handles m_TextBox49.Validated
         v_Msg = "Invalid Input - Must be a single digit 0-9"
         If Not f_IsValidID1d(m_TextBox49.Text) Then
             v_MsgIcon = 3
