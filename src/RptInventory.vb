@@ -15,7 +15,7 @@ Public Class RptInventory
     ''' </summary>
     Dim vp_ReportType As String = ""
     ''' <summary>
-    ''' Any_TextChanged sets this and Any_Validated clears it, so a lookup runs at most once per
+    ''' Any_TextChanged sets this and Any_Leave clears it, so a lookup runs at most once per
     ''' edit.
     ''' </summary>
     Dim vp_ValidateEntry As Boolean = False
@@ -212,7 +212,7 @@ Public Class RptInventory
         ' The combo text is always passed; position 6 of vp_Filter says whether the report should
         ' use it.
         Dim vp_cType As String = Trim(m_typeComboBox.Text)
-        ' Slot 11 is also used by the lookups in Any_Validated, so it is overwritten here with the
+        ' Slot 11 is also used by the lookups in Any_Leave, so it is overwritten here with the
         ' location when the report is built.
         p_PassValuesC(10, m_LastXmonths.Text)
         p_PassValuesC(11, m_Location.Text)
@@ -262,9 +262,9 @@ Public Class RptInventory
         End If
     End Sub
     ''' <summary>
-    ''' Despite the name, this handles Leave, not Validated.
+    ''' Leaving the vendor or first catalog box after an edit looks up the text typed there.
     ''' </summary>
-    Private Sub Any_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_VendNo.Leave, _
+    Private Sub Any_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_VendNo.Leave, _
          m_Catalog1.Leave
         Dim tb As TextBox = DirectCast(sender, TextBox)
         Dim ThisControlName = tb.Name
