@@ -587,19 +587,19 @@ GetOutOfHere:
                 Exit For
             End If
         Next
-        Dim CCecipient As String = cFaxFileName
+        Dim cAttachPath As String = cFaxFileName
         ' In test mode nothing is sent. The PDF path is shown, and answering Yes still lets
         ' StartRun record the invoice as e-mailed while the error code is logged.
         If vp_eMailTestModeOn = True Then
             v_WorkProGressBar.Hide()
-            MsgBox(CCecipient)  'Testing
+            MsgBox(cAttachPath)  'Testing
             lEmailOK = False
             v_Msg = "Update As eMailed?"
             v_MsgIcon = 2
             p_GetYesNo()
             If v_ans = "Yes" Then vp_SendFileGood = True
         End If
-        If CCecipient = "ERR" Then
+        If cAttachPath = "ERR" Then
             m_ErrorCode = "F"
             lEmailOK = False
         End If
@@ -624,7 +624,7 @@ GetOutOfHere:
             p_PassValuesC(5, cEmailAddr)   '  eMail TO Name or Address... (Contact Name) on PO
             p_PassValuesC(6, cTitle)          '  eMail Sender Name own User Setup
             p_PassValuesC(7, "")                    ' eMail CC Data Not Used (Passing Empty String "")
-            p_PassValuesC(8, CCecipient)       ' eMail Attach Full Path and Property File Name
+            p_PassValuesC(8, cAttachPath)       ' eMail Attach Full Path and Property File Name
             p_PassValuesC(9, cSenderEmail)       ' eMail Default return Address
             p_PassValuesC(10, cSenderFax)
             '
@@ -674,9 +674,9 @@ GetOutOfHere:
             f_UpdLogFile(cInvNo, "E")
         End If
         '
-        If My.Computer.FileSystem.FileExists(CCecipient) Then
+        If My.Computer.FileSystem.FileExists(cAttachPath) Then
             Try
-                If vp_eMailTestModeOn = False Then My.Computer.FileSystem.DeleteFile(CCecipient)
+                If vp_eMailTestModeOn = False Then My.Computer.FileSystem.DeleteFile(cAttachPath)
             Catch ex As Exception
 
                 MsgBox(ex.Message & " (D6)", MsgBoxStyle.Critical)
