@@ -21,9 +21,9 @@ Partial Public Class PoOrderEntry
 
         Dim LvDataTableApD As DataTable
 
-        Dim lv_CrDrAcctNo1 As String
+        Dim lv_PostDate As String
         Dim lv_DisplayMsg As String
-        Dim lv_CrDrAcctNo As String
+        Dim lv_OrderTotal As String
         Dim lv_DrCrAcctNo As String
         Dim lv_STotAmount As String
         Dim lv_NewInvoNum As String
@@ -175,16 +175,15 @@ Partial Public Class PoOrderEntry
         'Mise a jour Account Payable
         f_ReturnStrDate(True, C_dteshipDateTimePicker.Value)
         ' The ship date string becomes the date of both journal entries.
-        lv_CrDrAcctNo1 = v_StrToDayDate
+        lv_PostDate = v_StrToDayDate
         lv_DisplayMsg = "PURCHASE, Terms - " & Trim(C_termsComboBox.Text) & " - " & C_custnoTextBox.Text & ", " & C_userspTextBox.Text
         ' This text is the description passed to both journal entries.
         lv_DisplayMsg = C_custnoTextBox.Text & ", PO:" & C_invnoTextBox.Text & " - " & Trim(C_companyTextBox.Text)
 
-        lv_CrDrAcctNo = ""
+        lv_OrderTotal = ""
         lv_NewInvoNum = apC_InvNoTextBox.Text
-        ' Despite its name, this holds the order total, which becomes the amount of the control
-        ' credit below.
-        lv_CrDrAcctNo = C_totsaleTextBox.Text
+        ' The order total becomes the amount of the control credit below.
+        lv_OrderTotal = C_totsaleTextBox.Text
         lv_DrCrAcctNo = ""
         lv_STotAmount = ""
         ' Writes one debit entry per detail row of this payable, using the first 8 characters of
@@ -195,11 +194,11 @@ Partial Public Class PoOrderEntry
                 lv_DrCrAcctNo = Mid(LvRow.c_glacctno, 1, 8)
                 lv_STotAmount = LvRow.c_glamount
                 'Detail Rec. of Inventory
-                f_SetJournalEntry("M", vp_GLprogCode, "D", lv_DrCrAcctNo, lv_NewInvoNum, lv_STotAmount, lv_CrDrAcctNo1, lv_DisplayMsg, "D")
+                f_SetJournalEntry("M", vp_GLprogCode, "D", lv_DrCrAcctNo, lv_NewInvoNum, lv_STotAmount, lv_PostDate, lv_DisplayMsg, "D")
             End If
         Next
         'Control Rec. of the Account payable reeord
-        f_SetJournalEntry("S", vp_GLprogCode, "T", "1", lv_NewInvoNum, lv_CrDrAcctNo, lv_CrDrAcctNo1, lv_DisplayMsg, "C")
+        f_SetJournalEntry("S", vp_GLprogCode, "T", "1", lv_NewInvoNum, lv_OrderTotal, lv_PostDate, lv_DisplayMsg, "C")
     End Sub
     ''' <summary>
     ''' Runs the GLUpdates posting program named "PostJournal" plus vp_GLprogCode, for example
