@@ -65,7 +65,7 @@ Partial Public Class Warehouse
     ''' Runs after the ID box validates and decides whether the typed ID may be used; success moves
     ''' the screen from the ID step to full input.
     ''' </summary>
-    Private Sub C_sysidTextBox_Leave(sender As Object, e As EventArgs) Handles C_sysidTextBox.Validated
+    Private Sub C_sysidTextBox_Validated(sender As Object, e As EventArgs) Handles C_sysidTextBox.Validated
         Dim v_Found As Boolean = True
         ' Step one is the format check; a failure skips the duplicate scan because v_Found is
         ' already False.
@@ -130,7 +130,7 @@ Partial Public Class Warehouse
     End Sub
     ''' <summary>
     ''' Starts a new warehouse record, fills defaults and asks for an ID; the record is finished by
-    ''' C_sysidTextBox_Leave and committed by CmdApply_Click.
+    ''' C_sysidTextBox_Validated and committed by CmdApply_Click.
     ''' </summary>
     Private Sub CmdAddNewRec_Click(sender As Object, e As EventArgs) Handles CmdAddNewRec.Click
         ' The change flag is turned off before the defaults are written, so the many assignments
@@ -207,7 +207,7 @@ Partial Public Class Warehouse
         p_ReadOnlyFields()
         CmdsOnOff(False, False, False, True)
         f_SetNewKeyID(1)
-        ' Focus on the ID box means leaving it fires the validation in C_sysidTextBox_Leave.
+        ' Focus on the ID box means leaving it fires the validation in C_sysidTextBox_Validated.
         C_sysidTextBox.Focus()
         ' Set last; CmdApply_Click reads it to advance vp_KeyIDCount and then clears it.
         vp_IncMentCounter = True
