@@ -443,7 +443,7 @@ Public Class OrdCustList
     ''' The End key in the customer grid loads the current row's account, the same as a row-header
     ''' double-click. It is guarded for a grid with no current row.
     ''' </summary>
-    Private Sub SubInvtListDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles SubCustListDataGridView.KeyDown
+    Private Sub SubCustListDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles SubCustListDataGridView.KeyDown
 
         If e.KeyCode = Keys.End Then
             e.Handled = True

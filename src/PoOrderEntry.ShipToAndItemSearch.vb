@@ -594,7 +594,7 @@ Partial Public Class PoOrderEntry
     ''' End in the grid is taken over to accept the current row through SetSelection, replacing the
     ''' grid's default jump.
     ''' </summary>
-    Private Sub SubInvtListDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles InventoryDataGridView.KeyDown
+    Private Sub InventoryDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles InventoryDataGridView.KeyDown
 
         If e.KeyCode = Keys.End Then
             e.Handled = True
