@@ -1,4 +1,4 @@
-' Customers (issue 16): the customer file (billing and ship-to accounts).
+' Customers: the customer file (billing and ship-to accounts).
 Imports EvmeRel
 
 Public Class CustomerTests
@@ -152,7 +152,7 @@ Public Class CustomerTests
     End Sub
 End Class
 
-''' <summary>Vendors (issue 16): the vendor file, opened as File > Vendor File opens it.</summary>
+''' <summary>Vendors: the vendor file, opened as File > Vendor File opens it.</summary>
 Public Class VendorTests
 
     <Fact>

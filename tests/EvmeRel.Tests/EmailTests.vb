@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Reflection
 
 ''' <summary>
-''' E-mail (issue 19): the program's mail goes by SMTP (System.Net.Mail) to the host and port in
+''' E-mail: the program's mail goes by SMTP (System.Net.Mail) to the host and port in
 ''' the sender's Users row, here a real SMTP server (TestSmtp) that keeps what it receives.
 ''' </summary>
 Public Class EmailTests

@@ -1,4 +1,4 @@
-' The inventory jobs (issue 15): the item file, quick edit, on-hand inquiry, global price change,
+' The inventory jobs: the item file, quick edit, on-hand inquiry, global price change,
 ' allocation reset, item rename and the pricing charts, each opened as its menu entry opens it.
 Imports System.Data.SqlClient
 Imports EvmeRel

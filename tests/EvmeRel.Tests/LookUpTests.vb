@@ -1,5 +1,5 @@
-' The selection dialogs the order, inventory, purchasing, customer and report screens open
-' (issue 12): each is opened the way its callers open it (typed text in a value slot, ReceiveVars,
+' The selection dialogs the order, inventory, purchasing, customer and report screens open:
+' each is opened the way its callers open it (typed text in a value slot, ReceiveVars,
 ' ShowDialog) and hands its pick back in the slots the callers read.
 Imports System.Data.SqlClient
 Imports EvmeRel

@@ -1,4 +1,4 @@
-' The whole program, joined (issue 22): from a fresh start, every menu item opens its screen and
+' The whole program, joined: from a fresh start, every menu item opens its screen and
 ' closes again without an error.
 Imports EvmeRel
 

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Order entry (issue 11): orders entered in OrderEntry (home warehouse), OrderEntry3 (all
+''' Order entry: orders entered in OrderEntry (home warehouse), OrderEntry3 (all
 ''' warehouses) and EditOrders (one order at a time), opened as the Orders menu entries open them.
 ''' </summary>
 <Collection("Screens")>

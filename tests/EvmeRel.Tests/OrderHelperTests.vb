@@ -1,4 +1,4 @@
-' The order helpers of issue 12 (jobs 4, 14, 15, 16, 17 of jobs.md): each is opened the way the
+' The order helpers: each is opened the way the
 ' order screens open it, used as a user would, and what it saved is read back from the database.
 Imports System.Data.SqlClient
 Imports EvmeRel

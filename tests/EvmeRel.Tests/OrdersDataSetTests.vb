@@ -1,4 +1,4 @@
-' Tests of OrdersDataSet and OrdersDataSetTableAdapters (issue 7) through the SQL Server stand-in:
+' Tests of OrdersDataSet and OrdersDataSetTableAdapters through the SQL Server stand-in:
 ' the FillByXxx queries the jobs rest on return the rows their filter names and no others, and
 ' TableAdapterManager.UpdateAll saves added, changed and deleted rows.
 Imports EvmeRel.OrdersDataSetTableAdapters

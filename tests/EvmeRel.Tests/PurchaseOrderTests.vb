@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Drawing
 
 ''' <summary>
-''' Purchasing (issue 14): purchase orders entered, printed and received (optionally into payables)
+''' Purchasing: purchase orders entered, printed and received (optionally into payables)
 ''' through PoOrderEntry as the Purchase menu opens it, the PO history, Auto Load's vendor rule, and
 ''' the purchasing inquiries (Open Items, PO-History Items, item and vendor sales histories).
 ''' </summary>

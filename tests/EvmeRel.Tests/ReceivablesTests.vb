@@ -1,4 +1,4 @@
-' Receivables and discounts (issue 16): discount classes in pricing, payments posted to open
+' Receivables and discounts: discount classes in pricing, payments posted to open
 ' invoices, open credits, a payment application undone, a payment voided, account balances reset.
 Imports System.Data.SqlClient
 Imports EvmeRel

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Reports, labels, letters, exports and the print / e-mail queues (issue 18). A report works when
+''' Reports, labels, letters, exports and the print / e-mail queues. A report works when
 ''' its criteria form hands the viewer exactly the rows for its criteria and its parameters; the
 ''' viewer stand-in keeps what it was shown (ReportViewer.ReportData, LocalReport.Parameters).
 ''' </summary>

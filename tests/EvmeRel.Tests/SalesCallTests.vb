@@ -1,4 +1,4 @@
-' Sales calls (issue 16): the sales call system on a customer's ship-to.
+' Sales calls: the sales call system on a customer's ship-to.
 Imports System.Data.SqlClient
 Imports EvmeRel
 

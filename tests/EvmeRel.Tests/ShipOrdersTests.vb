@@ -2,7 +2,7 @@ Imports System.Configuration
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Confirming, shipping, un-posting, removing, printing and tracking orders (issue 13). Orders are
+''' Confirming, shipping, un-posting, removing, printing and tracking orders. Orders are
 ''' made through the OrdersDataSet adapters as the entry screens save them (a work order "W", open
 ''' "O", with its lines); the screens are opened the way their menu handlers open them.
 ''' </summary>

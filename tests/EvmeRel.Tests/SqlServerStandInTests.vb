@@ -1,4 +1,4 @@
-' Tests of the SQL Server stand-in (issue 3): the first commit's Calendar adapter runs through Mono's
+' Tests of the SQL Server stand-in: the program's Calendar adapter runs through Mono's
 ' SqlClient against it; a statement on a missing table raises SqlException.
 Imports System.Data.SqlClient
 

@@ -1,4 +1,4 @@
-' The program's start (issue 10): trial check, EULA, logon, seat, warehouse, main menu.
+' The program's start: trial check, EULA, logon, seat, warehouse, main menu.
 Imports EvmeRel
 
 Public Class StartTests

@@ -1,4 +1,4 @@
-' System setup, security, lookup tables and utilities (issue 20): each screen opened as its menu
+' System setup, security, lookup tables and utilities: each screen opened as its menu
 ' item does (New, TopLevel, ShowDialog), edited, saved, and read back from the database.
 Imports EvmeRel
 Imports EvmeRel.SystemDataSetTableAdapters

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Transfers between warehouses (issue 14): a transfer line from warehouse 001 to 002 is shipped out
+''' Transfers between warehouses: a transfer line from warehouse 001 to 002 is shipped out
 ''' in 001's Transfers OUT and received in 002's Transfers IN, each opened as its menu entry opens it.
 ''' </summary>
 Public Class TransferTests
