@@ -11,8 +11,7 @@ Public Class HostWIP
         Try
             Me.DetailsTableAdapter.FillByWIP1(Me.OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False)
             Me.DetailKitTableAdapter.FillByWIP1(Me.OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False)
-            Dim orderTable3 As System.Data.DataTable = Me.OrdersDataSet.DetailKit
-            Me.OrdersDataSet.Details.Merge(orderTable3)
+            Me.OrdersDataSet.Details.Merge(Me.OrdersDataSet.DetailKit)
             Me.DetailsBindingSource.Sort = "c_invno"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)

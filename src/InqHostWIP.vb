@@ -20,8 +20,7 @@ Public Class InqHostWIP
         Try
             Me.DetailsTableAdapter.FillByAlocSet(Me.OrdersDataSet.Details, vp_KeyID, "O")
             Me.DetailKitTableAdapter.FillByAlocSet(Me.OrdersDataSet.DetailKit, vp_KeyID, "O")
-            Dim orderTable3 As System.Data.DataTable = Me.OrdersDataSet.DetailKit
-            Me.OrdersDataSet.Details.Merge(orderTable3)
+            Me.OrdersDataSet.Details.Merge(Me.OrdersDataSet.DetailKit)
             Me.DetailsBindingSource.Sort = "c_invno"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)

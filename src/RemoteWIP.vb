@@ -12,8 +12,7 @@ Public Class RemoteWIP
             Dim lc_Rpqt_Kit As String = Mid(v_CompNo, 1, 3) & "," & New String("%"c, 61)
             Me.DetailsTableAdapter.FillByWIP2(Me.OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
             Me.DetailKitTableAdapter.FillByWIP2(Me.OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
-            Dim orderTable3 As System.Data.DataTable = Me.OrdersDataSet.DetailKit
-            Me.OrdersDataSet.Details.Merge(orderTable3)
+            Me.OrdersDataSet.Details.Merge(Me.OrdersDataSet.DetailKit)
             Me.DetailsBindingSource.Sort = "c_invno"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
