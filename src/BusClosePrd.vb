@@ -24,7 +24,7 @@ Public Class BusClosePrd
             vGLUpdates.TopLevel = True
             vGLUpdates.ShowDialog()
         End Using
-        If Not CStr(InputBox("Please enter the Close Password:", "Close BS Security", "")) = f_ReturnValuesC(17, 1) Then
+        If Not InputBox("Please enter the Close Password:", "Close BS Security", "") = f_ReturnValuesC(17, 1) Then
             v_Msg = "Invalid Password... This process requires a unique password for security reasons... Please contact Administrator for that password..." : v_MsgIcon = 3 : p_GetOkOnly() : Exit Sub
         End If
 

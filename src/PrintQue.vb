@@ -58,8 +58,8 @@ Public Class PrintQue
         m_OrderNoRadio.Checked = True
         ' Default window runs from 15 days ago to 10 days ahead; SetFilter applies it to
         ' c_dteupdated.
-        m_From_DateTimePicker.Value = CStr(DateTime.Now.AddDays(-15))
-        m_To_DateTimePicker.Value = CStr(DateTime.Now.AddDays(10))
+        m_From_DateTimePicker.Value = DateTime.Now.AddDays(-15)
+        m_To_DateTimePicker.Value = DateTime.Now.AddDays(10)
         m_NotPrtCheckBox.CheckState = CheckState.Unchecked
         SetFilter()
         ' When character 97 of the user options string is "N", the user cannot switch warehouses.

@@ -126,7 +126,7 @@ Public Class SystemSetupTests
         Harness.Answer("OK")
         Harness.Run(Sub() OpenModal(New Warehouse))
         Assert.Equal({"Invalid UserGroup ID - Must be 0-9", "SysID already exist.. please enter a unique code from 0-9..."}, Harness.Messages.ToArray())
-        Assert.Equal(1, CInt(New WarehouseTableAdapter().GetData().Rows.Count))
+        Assert.Equal(1, New WarehouseTableAdapter().GetData().Rows.Count)
     End Sub
 
     <Fact>
