@@ -15,8 +15,8 @@ Public Class DelStartUp
             f_GLUpdates.TopLevel = True
             f_GLUpdates.ShowDialog()
         End Using
-        Dim p As String = f_ReturnValuesC(18, 1)
-        If InputBox("Please enter the Update Password:", "Delete Security", "") <> p Then
+        Dim v_Password As String = f_ReturnValuesC(18, 1)
+        If InputBox("Please enter the Update Password:", "Delete Security", "") <> v_Password Then
             v_Msg = "Invalid Password... This process requires a unique password for security reasons... Please contact Administrator for that password..."
             v_MsgIcon = 3
             p_GetOkOnly()

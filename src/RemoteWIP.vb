@@ -9,9 +9,9 @@ Public Class RemoteWIP
         m_FromDateTimePicker.Value = Date.Today.AddMonths(-1)
         m_ToDateTimePicker.Value = Date.Today.AddMonths(1)
         Try
-            Dim lc_Rpqt_Kit As String = Mid(v_CompNo, 1, 3) & "," & New String("%"c, 61)
-            Me.DetailsTableAdapter.FillByWIP2(Me.OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
-            Me.DetailKitTableAdapter.FillByWIP2(Me.OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
+            Dim lc_KitPattern As String = Mid(v_CompNo, 1, 3) & "," & New String("%"c, 61)
+            Me.DetailsTableAdapter.FillByWIP2(Me.OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False, False, lc_KitPattern)
+            Me.DetailKitTableAdapter.FillByWIP2(Me.OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_KitPattern)
             Me.OrdersDataSet.Details.Merge(Me.OrdersDataSet.DetailKit)
             Me.DetailsBindingSource.Sort = "c_invno"
         Catch ex As Exception
