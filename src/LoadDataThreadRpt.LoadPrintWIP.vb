@@ -51,7 +51,7 @@ Partial Public Class LoadDataThreadRpt
         Dim lc_Rpqt As String = ",%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%%"
         ' The kit pattern is the three-character company prefix followed by lc_Rpqt, and it is the
         ' last argument of both FillByWIP2 calls.
-        Dim lc_Rpqt_Kit As String = Mid(v_CompNo, 1, 3) & lc_Rpqt
+        Dim lc_KitPattern As String = Mid(v_CompNo, 1, 3) & lc_Rpqt
 
         Try
 
@@ -68,11 +68,11 @@ Partial Public Class LoadDataThreadRpt
                         Me.t_DetailsTableAdapter.FillByWIP1(t_OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False)
                         Me.t_DetailKitTableAdapter.FillByWIP1(t_OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False)
                     Case "F"
-                        Me.t_DetailsTableAdapter.FillByWIP2(t_OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
-                        Me.t_DetailKitTableAdapter.FillByWIP2(t_OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
+                        Me.t_DetailsTableAdapter.FillByWIP2(t_OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False, False, lc_KitPattern)
+                        Me.t_DetailKitTableAdapter.FillByWIP2(t_OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_KitPattern)
                     Case "S"
-                        Me.t_DetailsTableAdapter.FillByWIP2(t_OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
-                        Me.t_DetailKitTableAdapter.FillByWIP2(t_OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_Rpqt_Kit)
+                        Me.t_DetailsTableAdapter.FillByWIP2(t_OrdersDataSet.Details, Mid(v_CompNo, 1, 3), False, False, lc_KitPattern)
+                        Me.t_DetailKitTableAdapter.FillByWIP2(t_OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), False, False, lc_KitPattern)
                     Case "I"
                         Me.t_DetailsTableAdapter.FillByItemNo(t_OrdersDataSet.Details, l_InvNo, "O")
                         Me.t_DetailKitTableAdapter.FillByItemNo(t_OrdersDataSet.DetailKit, l_InvNo, "O")
