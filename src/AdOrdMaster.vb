@@ -9,9 +9,10 @@ Imports System.Drawing.SystemIcons
 ''' MasterBindingSource.Filter, while Update runs the checked radio option over every row of the
 ''' Master DataTable, whatever the filter shows. Most options change rows only in memory, so Save
 ''' All, behind a password and a yes/no prompt, writes Master and Details through
-''' TableAdapterManager; the Details, territory and TrackOrders options write live as they go. Two
-''' pieces of state are shared: m_DataTablesUpd steers the merge, and the hidden bound text boxes
-''' feed the TrackOrders batch array from the current row.
+''' TableAdapterManager; the Details option, behind the same password, and the territory and
+''' TrackOrders options write live as they go. Two pieces of state are shared: m_DataTablesUpd
+''' steers the merge, and the hidden bound text boxes feed the TrackOrders batch array from the
+''' current row.
 ''' </summary>
 Public Class AdOrdMaster
 
@@ -360,6 +361,23 @@ Public Class AdOrdMaster
 
             End If
 
+        End If
+
+        ' Details writes live, so it asks for the same password as Save All first.
+        If m_RadioDetails.Checked = True Then
+            Using GLUpdates1 As New GLUpdates
+                With GLUpdates1
+                    .ReceiveVars("GetPassword")
+                    .TopLevel = True
+                    .ShowDialog()
+                End With
+            End Using
+            If InputBox("Please enter the Admin Editer Password:", "Editer Security", "") <> f_ReturnValuesC(25, 1) Then
+                v_Msg = "Invalid Password... This process requires a unique password for security reasons... Please contact Administrator for that password..."
+                v_MsgIcon = 3
+                p_GetOkOnly()
+                Exit Sub
+            End If
         End If
 
         m_WorkingText.Text = "Working..."
