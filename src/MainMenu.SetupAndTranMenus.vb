@@ -77,12 +77,13 @@ Partial Public Class MainMenu
     End Sub
     ''' <summary>
     ''' AdminMenu is reached only when the value AdPassword leaves in return slot 25 matches the
-    ''' expected password, which this method handed to the dialog beforehand.
+    ''' expected password, the AdminPassword setting, which this method handed to the dialog
+    ''' beforehand.
     ''' </summary>
     Private Sub UtilityAdminBrowse_Click(sender As Object, e As EventArgs) Handles UtilityAdminBrowse.Click
         p_SysMemoryTest()
         If v_IsMemoryOverLimit Then Exit Sub
-        Dim v_Password As String = "$642"
+        Dim v_Password As String = My.MySettings.Default.AdminPassword
         Using xForm As New AdPassword
             xForm.ReceiveVars(v_Password)
             xForm.TopLevel = True

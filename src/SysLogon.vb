@@ -166,7 +166,7 @@ Public Class SysLogon
         End If
 
         If C_usernameTextBox.Text = "ElmeTra Software" Then
-            Dim vl_ElmeTraTxt As String = f_ReturnPeriod(Date.Now) & "$642"
+            Dim vl_ElmeTraTxt As String = f_ReturnPeriod(Date.Now) & My.MySettings.Default.AdminPassword
             Using AdPassword As New AdPassword
                 AdPassword.ReceiveVars(vl_ElmeTraTxt)
                 AdPassword.TopLevel = True

@@ -37,5 +37,14 @@ Namespace My
                 Return CType(Me("EvmeRelOrdersConnectionString"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("$642")>  _
+        Public ReadOnly Property AdminPassword() As String
+            Get
+                Return CType(Me("AdminPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
