@@ -250,6 +250,9 @@ Partial Public Class EditOrders
                 Me.MasterBindingSource.Position = MasterBindingSource.Find("c_invno", vl_SQLstr)
                 ' If Find cannot position the master on that invoice, the whole code is skipped.
                 If C_invnoTextBox.Text <> vl_SQLstr Then vl_Exists = False
+                ' An in-house order is what lets its Finish-BOM lines be re-kitted and their usage
+                ' added back to on-hand below.
+                If vl_Exists And C_inhouseCheckBox.CheckState = CheckState.Checked Then vl_IsChops = True
                 If vl_Exists Then
                     For Each vl_Row As DataRow In vl_DataTable.Rows
                         ' vl_Exists is reset for each row, so one skipped line does not cause the
