@@ -139,11 +139,12 @@ Partial Public Class LoadDataThreadRpt
                             a_InvoiceDiscAmt = 0.0
                         End If
                         ' Rows are written only when the computed balance differs from the stored
-                        ' c_ibal. Values are written as culture-formatted "N2" strings.
+                        ' c_ibal, and their updated date is stamped. Values are written as
+                        ' culture-formatted "N2" strings.
                         If a_InvoiceAmt <> a_CurInvoiceBal Then
                             inRow2.c_ibal = a_InvoiceAmt.ToString("N2")
                             inRow2.c_discbal = a_InvoiceDiscAmt.ToString("N2")
-                            inRow2.c_cardid = "Updatedzz"
+                            inRow2.c_dteupdated = Date.Now
                             a_InvCount += 1
                             ' A zero balance closes the invoice. The close date is the last
                             ' distribution's paid date, and the updated date is now.
