@@ -143,10 +143,12 @@ Partial Public Class ShipOrders
 
                 ' Positions the header so the customer, ship date and other header boxes show this
                 ' invoice; if the box shows a different number, the invoice was not found and is
-                ' skipped.
+                ' skipped. An in-house invoice sets the kit flag for its Finish-BOM lines.
                 MasterBindingSource.Position = MasterBindingSource.Find("c_invno", vl_DelCode)
                 If C_invnoTextBox.Text <> vl_DelCode Then
                     vl_ProcessFlg = False
+                ElseIf C_inhouseCheckBox.CheckState = CheckState.Checked Then
+                    vl_KitFlg = True
                 End If
 
                 If vl_ProcessFlg Then
