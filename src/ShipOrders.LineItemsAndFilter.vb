@@ -69,15 +69,28 @@ Partial Public Class ShipOrders
         v_DSou = 0
         Dim v_DAlocbo As Decimal
         v_DAlocbo = 0
+        Dim v_DLineAloc As Decimal
+        v_DLineAloc = 0
         Dim v_DCost As Decimal
         v_DCost = 0
         Dim v_DCostship As Decimal
         v_DCostship = 0
 
-        ' TryParse leaves a total at 0 when its box can't be parsed. For example, on-hand "10" and
-        ' allocated "3" give 7, shown as "7.00" because of the N2 format.
+        ' TryParse leaves a total at 0 when its box can't be parsed. For example, on-hand "10",
+        ' allocated "3", this line's aloc2 "2" and no other line give 9, shown as "9.00" because
+        ' of the N2 format.
         Decimal.TryParse(ItemC_onhandTextBox.Text, v_DOnHand)
         Decimal.TryParse(ItemC_alocTextBox.Text, v_DAloc)
+        Decimal.TryParse(DetailC_aloc2TextBox.Text, v_DSou)
+        ' The back-order term is the aloc3 of the other live lines for this item; quote and
+        ' return lines are left out.
+        For Each v_DRow As Object In OrdersDataSet.Details.Rows
+            If v_DRow.RowState = DataRowState.Deleted Then Continue For
+            If v_DRow.c_typeorder <> "Q" And v_DRow.c_typeorder <> "R" And v_DRow.c_invtkeyid = ItemC_keyidTextBox.Text And v_DRow.c_keyid <> DetailC_keyidTextBox.Text Then
+                Decimal.TryParse(v_DRow.c_aloc3, v_DLineAloc)
+                v_DAlocbo += v_DLineAloc
+            End If
+        Next
         v_DAloc = v_DAloc + v_DAlocbo
         v_DAvail = v_DOnHand + v_DSou - v_DAloc
         ' For returned ("R") orders the sou term is left out of the total.
