@@ -1366,8 +1366,8 @@ Public Class LoadDataThread
                     Exit Sub
                 End If
 
-                ' Only types "S" and "1" run a query here. For type "2" and any other type, the
-                ' clone's DetailKit ends up empty.
+                ' Kit lines follow the same three-way choice as the Master and Details steps;
+                ' any other type leaves the clone's DetailKit empty.
                 If t_DataTable9 = True Then
                     RaiseEvent UpdProgressBar("Loading " & t_ThisForm & " Detail Kit Line Items Data....")
                     t_TableName = "DetailKit"
@@ -1378,6 +1378,10 @@ Public Class LoadDataThread
 
                     If s_EditWType = "1" Then
                         t_DetailKitTableAdapter.FillByStatCode(t_OrdersDataSet.DetailKit, Mid(v_CompNo, 1, 3), "O")
+                    End If
+
+                    If s_EditWType = "2" Then
+                        t_DetailKitTableAdapter.FillByStatOnly(t_OrdersDataSet.DetailKit, "O")
                     End If
 
                     t_DataSetClone2.Tables(t_TableName).Clear()
