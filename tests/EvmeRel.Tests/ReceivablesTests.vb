@@ -313,6 +313,14 @@ Public Class ReceivablesTests
         AddCustomer("000001", 999D)
         AddInvoice("00000100", "000001", 100D, 100D)
         AddPayment("00000001", "000001", 30D, 30D)
+        ' A second invoice, paid in full by a distribution its stored balance does not show yet.
+        AddInvoice("00000101", "000001", 50D, 50D)
+        Dim dd As New OrdersDataSet
+        Dim r As DataRow = dd.Distribution.NewRow()
+        r("c_keyid") = "000000020001" : r("c_cashid") = "00000002" : r("c_custno") = "000001" : r("c_invno") = "00000101"
+        r("c_refno") = "CHK02" : r("c_dtepaid") = Date.Today : r("c_amtpaid") = 50D : r("c_discamt") = 0D
+        dd.Distribution.Rows.Add(r)
+        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Update(dd.Distribution)
         Harness.OnForm(Of CustomerAR2)(Sub(f)
                                            f.CmdApply.PerformClick()
                                            Harness.WaitUntil(Function() f.CmdApply.Enabled, 30)
@@ -331,6 +339,11 @@ Public Class ReceivablesTests
         Assert.Equal(100D, vl_Bill.c_balance)
         Assert.Equal(-30D, vl_Bill.c_pbalance)
         Assert.Equal(70D, vl_Bill.c_cbalance)
+        ' The reworked invoice is closed and keeps its card ID.
+        Dim vl_Inv = ReadOrders().Invoice.FindByc_invno("00000101")
+        Assert.Equal(0D, vl_Inv.c_ibal)
+        Assert.Equal("C", Trim(vl_Inv.c_statcode))
+        Assert.Equal("", Trim(vl_Inv.c_cardid))
     End Sub
 
     <Fact>
