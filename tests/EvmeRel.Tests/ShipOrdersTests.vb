@@ -242,6 +242,30 @@ Public Class ShipOrdersTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ConfirmOrder_ItemPanelCountsTheLinesOwnAllocationAsAvailable()
+        Prepare()
+        AddCustomerAndItem()
+        AddOrder("00000115", 4)
+        ' The line's 4 are allocated on the item and held in the line's aloc2, as order entry leaves them.
+        Exec("UPDATE Inventory SET c_aloc = 4 WHERE c_keyid = '001MOULD1'")
+        Exec("UPDATE Details SET c_aloc2 = 4 WHERE c_invno = @p0", "00000115")
+        Dim vl_Available As String = ""
+        Harness.Ignore(Of MiscUpdates)()
+        Harness.Run(Sub()
+                        Dim xForm = OpenShipOrders("C")
+                        FetchOrder(xForm, "00000115")
+                        Harness.WaitUntil(Function() xForm.C_invnoTextBox.Text = "00000115" AndAlso xForm.CmdCancelEdit.Enabled, 20)
+                        ' Add Item, the item number, End in the list: the panel shows the item's available quantity.
+                        xForm.CmdAddItem.PerformClick()
+                        xForm.m_TypeIDFilter.Text = "MOULD1"
+                        xForm.SubInvtListDataGridView.CurrentCell = xForm.SubInvtListDataGridView.Rows(0).Cells(0)
+                        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(xForm.SubInvtListDataGridView, {New KeyEventArgs(Keys.End)})
+                        vl_Available = xForm.m_AvailableTextBox.Text
+                    End Sub, 60)
+        Assert.Equal("100.00", vl_Available)
+    End Sub
+
     ''' <summary>Posts the order's shipment as the user does in Post Shipments; prints and payment left off.</summary>
     Private Shared Sub PostShipment(ByVal invNo As String)
         Harness.Ignore(Of MiscUpdates)()
