@@ -461,6 +461,7 @@ Partial Public Class PrtOrders
                             v_ShipToLocPhone = customerRow.c_locphone
                             v_ShipToFax = customerRow.c_mobilephone
                             v_ShipToFax = customerRow.c_locfaxphone
+                            If Not f_IsEnull(customerRow!c_email) Then v_BillEmail = Trim(customerRow!c_email)
                             Exit For
                         End If
                     Next
@@ -584,6 +585,7 @@ Partial Public Class PrtOrders
                             v_ShipToAddr2 = shipToRow.c_addr2
                             v_ShipToAddr3 = shipToRow.c_addr3
                             v_ShipToAddr4 = shipToRow.c_addr4
+                            If Not f_IsEnull(shipToRow!c_email) Then v_ShipEmail = Trim(shipToRow!c_email)
 
                             ' A ship-to phone of "ZNULL" keeps the billing phone from 378.
                             If Trim(shipToRow.c_locphone) <> "ZNULL" Then

@@ -457,6 +457,7 @@ Partial Public Class PrtOrders
                                 pBillAddr4 = brow.c_addr4
                                 pPhoneLoc = brow.c_locphone
                                 pFaxLoc = brow.c_locfaxphone
+                                If Not f_IsEnull(brow!c_email) Then wcSendBill = Trim(brow!c_email)
 
                                 Exit For
 
@@ -557,6 +558,7 @@ Partial Public Class PrtOrders
                                 pShipAddr2 = srow.c_addr2
                                 pShipAddr3 = srow.c_addr3
                                 pShipAddr4 = srow.c_addr4
+                                If Not f_IsEnull(srow!c_email) Then wcSendShip = Trim(srow!c_email)
 
                                 ' A ship-to phone replaces the billing phone unless it is "ZNULL".
                                 ' A "ZNULL" fax leaves through Exit For before the assignment, so

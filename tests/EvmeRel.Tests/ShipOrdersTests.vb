@@ -562,6 +562,41 @@ Public Class ShipOrdersTests
         Assert.True(CBool(Scalar("SELECT c_printed FROM PrintQueue WHERE c_invno = @p0", "00000110")))
     End Sub
 
+    ''' <summary>
+    ''' A confirmed order printed as a batch (PrintAll) and a work order printed in copies (PtCopies), both
+    ''' from the print queue, for a customer with an e-mail address: each offers the address and Email.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintQueue_BatchAndCopiesOfferTheCustomersEmail()
+        Prepare()
+        AddCustomerAndItem()
+        Exec("UPDATE Billing SET c_email = @p0", "acme@localhost.localdomain")
+        For Each vl_Order As String() In {New String() {"00000111", "C"}, New String() {"00000112", "W"}}
+            AddOrder(vl_Order(0), 2, vl_Order(1))
+            Exec("INSERT INTO PrintQueue (c_keyid, c_invno, c_customer, c_warehouse, c_custno, c_terms, c_totsale, c_dteadded, c_dteupdated, c_dterequire, c_addon, c_typeorder, c_statcode, c_userct, c_usered, c_printed) " &
+                 "VALUES (@p0, @p0, @p1, '001', '100001', 'Net 30', 10, @p2, @p2, @p2, '', @p3, 'O', '001', '001', 0)", vl_Order(0), "Acme Frames", Date.Now, vl_Order(1))
+            ' The user picks the PrintAll or PtCopies line under the order.
+            Harness.OnForm(Of PrtOrders)(Sub(f)
+                                             f.OrdNumListBox.ClearSelected()
+                                             f.OrdNumListBox.SelectedIndex = 1
+                                             Harness.WaitUntil(Function() f.CmdPrint.Enabled)
+                                             Assert.Equal("acme@localhost.localdomain", f.m_BillEmail.Text)
+                                             Assert.True(f.CmdEmail.Enabled)
+                                             f.Close()
+                                         End Sub)
+        Next
+        Harness.Run(Sub()
+                        v_OpenFormsL(18) = True
+                        Dim xForm As New PrintQue
+                        xForm.TopLevel = True
+                        xForm.Show()
+                        ShowGridRows(xForm.PrintQueueDataGridView)
+                        Harness.WaitUntil(Function() xForm.PrintQueueDataGridView.RowCount = 2, 5)
+                        DoubleClickCell(xForm.PrintQueueDataGridView, "00000111", 2)
+                        DoubleClickCell(xForm.PrintQueueDataGridView, "00000112", 2)
+                    End Sub, 60)
+    End Sub
+
     <Fact>
     Public Sub TrackOrders_ListsTheOrdersStatusAndReprintsTheDoubleClickedOrder()
         Prepare()
