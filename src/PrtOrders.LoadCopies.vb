@@ -84,8 +84,8 @@ Partial Public Class PrtOrders
             Dim pshiprows = CustomerDataSet.ShipTo
             Dim pprintbatchrows = OrdersDataSet.PrintBatch
             ' pmasterrows defaults to Master. When f_IsThisCharPresent reports vp_OrdType among
-            ' "I" and "S", it is switched to Invoice, and the order loop reads headers from that
-            ' table, while the per-order Fill still targets Master.
+            ' "I" and "S", it is switched to Invoice, and the order loop fills and reads headers
+            ' from that table.
             Dim pmasterrows As DataTable = OrdersDataSet.Master
             Dim pItems = OrdersDataSet.Details
             Dim pItemskit = OrdersDataSet.DetailKit
@@ -184,10 +184,14 @@ Partial Public Class PrtOrders
 
                 pWareHouseCopies = pWareHouseRepFlag
 
-                ' Loads this order's header. The loop below then takes each row of pmasterrows
-                ' whose c_invno equals OrderNo, and each matching header produces its own set of
-                ' print rows.
-                MasterTableAdapter.FillByInvNo(OrdersDataSet.Master, OrderNo)
+                ' Loads this order's header into the table pmasterrows points at. The loop below
+                ' then takes each row of pmasterrows whose c_invno equals OrderNo, and each
+                ' matching header produces its own set of print rows.
+                If f_IsThisCharPresent("IS", vp_OrdType) Then
+                    InvoiceTableAdapter.FillByInvNo(OrdersDataSet.Invoice, OrderNo)
+                Else
+                    MasterTableAdapter.FillByInvNo(OrdersDataSet.Master, OrderNo)
+                End If
 
 
 
