@@ -5,8 +5,9 @@
 ''' </summary>
 Public Class Upd002
     ''' <summary>
-    ''' Success flag shared by the two update steps and Base_Load. Each step sets it True only when
-    ''' it changes a row, and sets it False on an exception.
+    ''' Success flag shared by the two update steps and Base_Load. The SysMisc step sets it True once
+    ''' the four rows are there (found or added), the warehouse step only when it changes a row, and
+    ''' each sets it False on an exception.
     ''' </summary>
     Dim vp_GoodUpdate As Boolean = False
     Dim vp_UpdNo As String = "0"
@@ -57,6 +58,8 @@ Public Class Upd002
                 If tRow("c_typecode") = "00" And tRow("c_typekeyid") = "001" And tRow("c_typesubid") = "03" Then p_RecordOK3 = False
                 If tRow("c_typecode") = "00" And tRow("c_typekeyid") = "001" And tRow("c_typesubid") = "04" Then p_RecordOK4 = False
             Next tRow
+            ' Rows found already count as done, so a second run still goes on to the warehouse step.
+            vp_GoodUpdate = True
             If p_RecordOK1 = True Then
                 p_Row = Me.SystemDataSet.SysMisc.NewRow()
                 ' Pads the count with three zeros and keeps the last three characters. For

@@ -194,6 +194,10 @@ Public Class SystemSetupTests
         Call New SysMiscTableAdapter().FillByTypeSet(ds.SysMisc, "00")
         Dim vl_Company = ds.SysMisc.Where(Function(r) Trim(r.c_typekeyid) = "001").OrderBy(Function(r) r.c_typesubid)
         Assert.Equal("004,005,006,007", String.Join(",", vl_Company.Select(Function(r) Trim(r.c_keyid))))
+        ' A second run finds the four rows there and still raises the install number (4 at install).
+        Harness.OnForm(Of Upd002)(Sub(f) f.CmdApply.PerformClick())
+        Harness.Run(Sub() OpenModal(New Upd002), 10)
+        Assert.Equal("6", Trim(CStr(OrderEntryTests.Scalar("SELECT c_installid FROM Warehouse WHERE c_sysid = '001'"))))
     End Sub
 
     ''' <summary>A user's click in a grid cell's content (a check box column): the grid raises CellContentClick.</summary>
