@@ -328,7 +328,7 @@ Partial Public Class PriceChg
     ''' 21.307. DoWhat "2" adds the rate as a fixed amount: 19.37 + 1.50 gives 20.87. A negative
     ''' result becomes 0. When sType is "P" and round-up is checked, the result is rounded to the
     ''' nearest whole number and the up value is added, so 21.307 becomes 21 + 0.99 = 21.99. Any
-    ''' other DoWhat leaves vp_GlobalReturn unchanged.
+    ''' other DoWhat, such as a blank type, returns vp_GlobalValue unchanged.
     ''' </summary>
     Private Sub p_CalValue(ByVal DoWhat As String, ByVal sType As String)
         Dim G_PRICE As Decimal
@@ -339,6 +339,7 @@ Partial Public Class PriceChg
         G_VALUE = 0
         Dim G_RETVALUE As Decimal
         G_RETVALUE = 0
+        vp_GlobalReturn = vp_GlobalValue
         If f_IsThisCharPresent("134", DoWhat) = True Then
             G_VALUE = vp_GlobalValue * vp_GlobalRate
             G_RETVALUE = vp_GlobalValue + G_VALUE

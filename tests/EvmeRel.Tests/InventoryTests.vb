@@ -536,6 +536,34 @@ Public Class InventoryTests
         Assert.Equal("Vendor V1 up 10%", Scalar("SELECT c_descrip FROM GlobalPrice WHERE c_vendno = 'V1'"))
     End Sub
 
+    ''' <summary>A stored price change without an update type changes no price and counts nothing.</summary>
+    <Fact>
+    Public Sub GlobalPriceChangeWithoutAnUpdateTypeLeavesThePrices()
+        TestDatabase.Fresh()
+        Session.LogOn()
+        AddItem("FRAME-900", 5D, 2D, "V1")
+        Exec("UPDATE Inventory SET c_catalog = 'ABC' WHERE c_itemno = 'FRAME-900'")
+        Exec("INSERT INTO GlobalPrice (c_keyid, c_descrip, c_vendno, c_catalog1, c_rate1, c_base) VALUES ('00001', 'No type', 'V1', 'ABC', 0.1, '1')")
+        Dim vl_Count As String = ""
+        Dim vl_Price As Decimal = -1
+        Harness.OnForm(Of PriceChg)(Sub(f)
+                                        Harness.WaitUntil(Function() f.CmdAddNewRec.Enabled And Not v_cThreadRunning(1))
+                                        f.TabControl1.SelectedTab = f.TabUpdate
+                                        f.UpdCmdUpdate.PerformClick()
+                                        vl_Count = f.C_updcountTextBox.Text
+                                        vl_Price = f.InventoryDataSet.Inventory(0).c_price1
+                                        f.Close()
+                                    End Sub)
+        Harness.Run(Sub()
+                        Using xForm As New PriceChg
+                            xForm.TopLevel = True
+                            xForm.ShowDialog()
+                        End Using
+                    End Sub)
+        Assert.Equal("0", vl_Count)
+        Assert.Equal(10D, vl_Price)
+    End Sub
+
     ''' <summary>An open order line of warehouse 001 for the item (c_done False: still in work), with its order header.</summary>
     Private Shared Sub AddOpenLine(ByVal keyId As String, ByVal invNo As String, ByVal itemNo As String, ByVal qty As Decimal, Optional ByVal done As Boolean = False)
         Dim ods As New OrdersDataSet
