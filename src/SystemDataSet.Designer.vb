@@ -118,13 +118,21 @@ Partial Public Class SystemDataSet
             If (Not (ds.Tables("SysMisc")) Is Nothing) Then
                 Me.Tables.Add(New SysMiscDataTable(ds.Tables("SysMisc")))
             End If
-            Me.GetSerializationData(info, context)
-            Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
-            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler
-            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
         Else
             Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
         End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler Me.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

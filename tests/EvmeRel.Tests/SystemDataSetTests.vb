@@ -182,4 +182,23 @@ Public Class SystemDataSetTests
         Assert.Equal(0, gl.WebOrders.Count)
     End Sub
 
+    ''' <summary>A SystemDataSet passed through serialization arrives with its rows, with or without its schema.</summary>
+    <Fact>
+    Public Sub SerializedDataSetArrivesWithItsRows()
+        For Each vl_Mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
+            Dim ds As New SystemDataSet() With {.SchemaSerializationMode = vl_Mode}
+            Dim r = ds.SysMisc.NewSysMiscRow()
+            r.c_keyid = "001" : r.c_typecode = "00"
+            ds.SysMisc.AddSysMiscRow(r)
+            Dim vl_Copy As SystemDataSet
+            Using vl_Stream As New IO.MemoryStream()
+                Dim vl_Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+                vl_Formatter.Serialize(vl_Stream, ds)
+                vl_Stream.Position = 0
+                vl_Copy = CType(vl_Formatter.Deserialize(vl_Stream), SystemDataSet)
+            End Using
+            Assert.Equal("001", Keys(vl_Copy.SysMisc, "c_keyid"))
+        Next
+    End Sub
+
 End Class
