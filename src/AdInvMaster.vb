@@ -214,7 +214,7 @@ Public Class AdInvMaster
     ''' <summary>
     ''' Bulk replace over every loaded Invoice row, driven by the checked radio button. A match
     ''' means the trimmed value equals the trimmed Find text exactly. Null values are first set to
-    ''' the Replace text, then compared like any other value.
+    ''' empty text, then compared like any other value.
     ''' </summary>
     Private Sub m_CmdUpdate_Click(sender As Object, e As EventArgs) Handles m_CmdUpdate.Click
         Dim l_CloseMaster As Boolean
@@ -264,7 +264,7 @@ Public Class AdInvMaster
 
             If m_RadioShipVia.Checked = True Then
                 If IsDBNull(row("c_shipvia")) = True Then
-                    row("c_shipvia") = Trim(m_TextReplace.Text)
+                    row("c_shipvia") = ""
                 End If
                 If Trim(CType(row("c_shipvia"), String)) = Trim(m_TextFind.Text) Then
                     row("c_shipvia") = Trim(m_TextReplace.Text)
@@ -275,7 +275,7 @@ Public Class AdInvMaster
             ' Route changes are added to l_TotUpd like the other fields.
             If m_RadioRoute1.Checked = True Then
                 If IsDBNull(row("c_route")) = True Then
-                    row("c_route") = Trim(m_TextReplace.Text)
+                    row("c_route") = ""
                 End If
                 If Trim(CType(row("c_route"), String)) = Trim(m_TextFind.Text) Then
                     row("c_route") = Trim(m_TextReplace.Text)
@@ -284,7 +284,7 @@ Public Class AdInvMaster
             End If
             If m_RadioTerms.Checked = True Then
                 If IsDBNull(row("c_terms")) = True Then
-                    row("c_terms") = Trim(m_TextReplace.Text)
+                    row("c_terms") = ""
                 End If
                 If Trim(CType(row("c_terms"), String)) = Trim(m_TextFind.Text) Then
                     row("c_terms") = Trim(m_TextReplace.Text)
