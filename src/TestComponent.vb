@@ -10,6 +10,10 @@ Public Class TestComponent
     Public Event CalculateComplete(ByVal mInput As Decimal, ByVal mAnswer As Decimal)
     Public Event LoadInventoryComplete(ByRef filename As DataSet)
     ''' <summary>
+    ''' Raised instead of LoadInventoryComplete when a load fails, carrying the error text.
+    ''' </summary>
+    Public Event LoadInventoryError(ByVal t_Message As String)
+    ''' <summary>
     ''' Raised between table loads, carrying the caption for the next stage.
     ''' </summary>
     Public Event UpdProgressBar(ByVal t_Title As String)
@@ -32,34 +36,39 @@ Public Class TestComponent
 
     Public Sub LoadInventory()
 
-        'Load the data from Inventory table into Component
-        TestForm1.InventoryDataSet.Inventory.Clear()
-        TestForm1.InventoryTableAdapter.Fill(TestForm1.InventoryDataSet.Inventory)
-        ' The copy is cleared before merging, so after each load it holds only the freshly filled
-        ' rows.
-        t_InventoryDataSetClone.Tables("Inventory").Clear()
-        t_InventoryDataSetClone.Tables("Inventory").Merge(TestForm1.InventoryDataSet.Inventory)
+        Try
+            'Load the data from Inventory table into Component
+            TestForm1.InventoryDataSet.Inventory.Clear()
+            TestForm1.InventoryTableAdapter.Fill(TestForm1.InventoryDataSet.Inventory)
+            ' The copy is cleared before merging, so after each load it holds only the freshly filled
+            ' rows.
+            t_InventoryDataSetClone.Tables("Inventory").Clear()
+            t_InventoryDataSetClone.Tables("Inventory").Merge(TestForm1.InventoryDataSet.Inventory)
 
-        'Update ProgressBar
-        RaiseEvent UpdProgressBar("Retrieving Inventory BOM/Kit Data....")
+            'Update ProgressBar
+            RaiseEvent UpdProgressBar("Retrieving Inventory BOM/Kit Data....")
 
-        'Load the data from BOMKit table into Component
-        TestForm1.InventoryDataSet.BomKit.Clear()
-        TestForm1.BomKitTableAdapter.Fill(TestForm1.InventoryDataSet.BomKit)
-        t_InventoryDataSetClone.Tables("BomKit").Clear()
-        t_InventoryDataSetClone.Tables("BomKit").Merge(TestForm1.InventoryDataSet.BomKit)
+            'Load the data from BOMKit table into Component
+            TestForm1.InventoryDataSet.BomKit.Clear()
+            TestForm1.BomKitTableAdapter.Fill(TestForm1.InventoryDataSet.BomKit)
+            t_InventoryDataSetClone.Tables("BomKit").Clear()
+            t_InventoryDataSetClone.Tables("BomKit").Merge(TestForm1.InventoryDataSet.BomKit)
 
-        'Update ProgressBar
-        RaiseEvent UpdProgressBar("Retrieving Inventory Vendor Data....")
+            'Update ProgressBar
+            RaiseEvent UpdProgressBar("Retrieving Inventory Vendor Data....")
 
-        'Load the data from Vendor table into Component
-        TestForm1.InventoryDataSet.Vendor.Clear()
-        TestForm1.VendorTableAdapter.Fill(TestForm1.InventoryDataSet.Vendor)
-        t_InventoryDataSetClone.Tables("Vendor").Clear()
-        t_InventoryDataSetClone.Tables("Vendor").Merge(TestForm1.InventoryDataSet.Vendor)
+            'Load the data from Vendor table into Component
+            TestForm1.InventoryDataSet.Vendor.Clear()
+            TestForm1.VendorTableAdapter.Fill(TestForm1.InventoryDataSet.Vendor)
+            t_InventoryDataSetClone.Tables("Vendor").Clear()
+            t_InventoryDataSetClone.Tables("Vendor").Merge(TestForm1.InventoryDataSet.Vendor)
 
-        ' Hands the copy to handlers only after all three tables have been merged.
-        RaiseEvent LoadInventoryComplete(t_InventoryDataSetClone)
+            ' Hands the copy to handlers only after all three tables have been merged.
+            RaiseEvent LoadInventoryComplete(t_InventoryDataSetClone)
+        Catch ex As Exception
+            ' A failed load is handed to the form, which shows it and lets the user run it again.
+            RaiseEvent LoadInventoryError(ex.Message)
+        End Try
 
     End Sub
 

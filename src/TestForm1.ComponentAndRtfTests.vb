@@ -49,6 +49,18 @@ Partial Public Class TestForm1
         fUpdMyDataSets()
     End Sub
 
+    Private Sub TestComponent1_LoadInventoryError(ByVal t_Message As String) Handles TestComponent1.LoadInventoryError
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New MethodInvoker(Sub() TestComponent1_LoadInventoryError(t_Message)))
+            Return
+        End If
+        ' The load stopped: the progress display is hidden, the error is shown, and rerun is
+        ' enabled so the user can try again.
+        v_WorkProGressBar.Hide()
+        MsgBox(t_Message, MsgBoxStyle.Critical)
+        Me.rerun.Enabled = True
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim i As Decimal = 0
         ' TryParse sets i to 0 when the text is empty or not a number, so "abc" sends 0 to the
