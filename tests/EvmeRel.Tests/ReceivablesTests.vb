@@ -36,6 +36,15 @@ Public Class ReceivablesTests
         Call New OrdersDataSetTableAdapters.PaymentTableAdapter().Update(ds.Payment)
     End Sub
 
+    Private Shared Sub AddDistribution(ByVal cashid As String, ByVal invno As String, ByVal amount As Decimal)
+        Dim ds As New OrdersDataSet
+        Dim r As DataRow = ds.Distribution.NewRow()
+        r("c_keyid") = cashid & "0001" : r("c_cashid") = cashid : r("c_custno") = "000001" : r("c_invno") = invno
+        r("c_refno") = "CHK" & cashid.Substring(6) : r("c_dtepaid") = Date.Today : r("c_amtpaid") = amount : r("c_discamt") = 0D
+        ds.Distribution.Rows.Add(r)
+        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Update(ds.Distribution)
+    End Sub
+
     Private Shared Function ReadOrders() As OrdersDataSet
         Dim ds As New OrdersDataSet
         Call New OrdersDataSetTableAdapters.InvoiceTableAdapter().Fill(ds.Invoice)
@@ -275,12 +284,7 @@ Public Class ReceivablesTests
         AddCustomer("000001", 60D)
         AddInvoice("00000100", "000001", 100D, 60D)
         AddPayment("00000001", "000001", 40D, 0D)
-        Dim dd As New OrdersDataSet
-        Dim r As DataRow = dd.Distribution.NewRow()
-        r("c_keyid") = "000000010001" : r("c_cashid") = "00000001" : r("c_custno") = "000001" : r("c_invno") = "00000100"
-        r("c_refno") = "CHK01" : r("c_dtepaid") = Date.Today : r("c_amtpaid") = 40D : r("c_discamt") = 0D
-        dd.Distribution.Rows.Add(r)
-        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Update(dd.Distribution)
+        AddDistribution("00000001", "00000100", 40D)
 
         Harness.OnForm(Of VoidPayApp)(Sub(f)
                                           Assert.Equal(1, f.DistributionBindingSource.Count)
@@ -315,12 +319,7 @@ Public Class ReceivablesTests
         AddPayment("00000001", "000001", 30D, 30D)
         ' A second invoice, paid in full by a distribution its stored balance does not show yet.
         AddInvoice("00000101", "000001", 50D, 50D)
-        Dim dd As New OrdersDataSet
-        Dim r As DataRow = dd.Distribution.NewRow()
-        r("c_keyid") = "000000020001" : r("c_cashid") = "00000002" : r("c_custno") = "000001" : r("c_invno") = "00000101"
-        r("c_refno") = "CHK02" : r("c_dtepaid") = Date.Today : r("c_amtpaid") = 50D : r("c_discamt") = 0D
-        dd.Distribution.Rows.Add(r)
-        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Update(dd.Distribution)
+        AddDistribution("00000002", "00000101", 50D)
         Harness.OnForm(Of CustomerAR2)(Sub(f)
                                            f.CmdApply.PerformClick()
                                            Harness.WaitUntil(Function() f.CmdApply.Enabled, 30)
@@ -352,12 +351,7 @@ Public Class ReceivablesTests
         AddCustomer("000001", 60D)
         AddInvoice("00000100", "000001", 100D, 60D)
         AddPayment("00000001", "000001", 40D, 0D)
-        Dim dd As New OrdersDataSet
-        Dim r As DataRow = dd.Distribution.NewRow()
-        r("c_keyid") = "000000010001" : r("c_cashid") = "00000001" : r("c_custno") = "000001" : r("c_invno") = "00000100"
-        r("c_refno") = "CHK01" : r("c_dtepaid") = Date.Today : r("c_amtpaid") = 40D : r("c_discamt") = 0D
-        dd.Distribution.Rows.Add(r)
-        Call New OrdersDataSetTableAdapters.DistributionTableAdapter().Update(dd.Distribution)
+        AddDistribution("00000001", "00000100", 40D)
 
         Harness.OnForm(Of VoidPayment)(Sub(f)
                                            f.m_TypeIDFilterCustNo.Text = "000001"
