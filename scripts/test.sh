@@ -15,7 +15,9 @@ Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$dfile" >/dev/null 2>&
 xvfb=$!
 for _ in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
 export DISPLAY=":$(head -1 "$dfile")"
-timeout 3000 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none -verbose 2>&1 | tee "$out" | grep -v "\[STARTING\]\|\[FINISHED\]"
+# The run takes about ten minutes; a runner that hangs (even in Mono's crash handler after the last
+# test) is killed, and each line is passed on as it comes, so a log shows where a run stopped.
+timeout -k 30 1500 mono "$runner" tests/EvmeRel.Tests/bin/Debug/EvmeRel.Tests.dll -noshadow -parallel none -verbose </dev/null 2>&1 | tee "$out" | grep --line-buffered -v "\[STARTING\]\|\[FINISHED\]"
 kill "$xvfb" 2>/dev/null; rm -f "$dfile"
 set -e
 # Counted from the runner's per-test lines: Mono may crash in a finalizer after the last test has
